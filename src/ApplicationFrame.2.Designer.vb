@@ -1,0 +1,52 @@
+Partial Class ApplicationFrame
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents RibbonApplicationControl As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents RibbonPageSalon As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibGrpLogin As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibBarLogin As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibBarLogout As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibGrpSalon As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibGrpVerwaltung As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibGrpSystem As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibGrpMarketing As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibBarIncome As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibBarSchedule As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibBarExpense As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarJournal As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibBarCustomer As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibBarEmployee As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarArticle As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibBarControl As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibBarSerialWord As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibBarSerialEmail As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents DefaultLookAndFeel1 As DevExpress.LookAndFeel.DefaultLookAndFeel
+    Friend WithEvents RibbonPageOffice As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents XtraTabbedMdiManager1 As DevExpress.XtraTabbedMdi.XtraTabbedMdiManager
+    Friend WithEvents StatusbarProgress As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents EditProgressBar As DevExpress.XtraEditors.Repository.RepositoryItemProgressBar
+    Friend WithEvents ApplicationStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents ApplicationMenu1 As DevExpress.XtraBars.Ribbon.ApplicationMenu
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarService As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibGrpJournals As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RBarJournalMonthly As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarJournalYearly As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibGrpReports As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RButStatistix As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RButGallery As DevExpress.XtraBars.RibbonGalleryBarItem
+    Friend WithEvents RibGrpStaff As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonGalleryBarItem1 As DevExpress.XtraBars.RibbonGalleryBarItem
+    Friend WithEvents RibGrpLoggedUser As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RBarAdminMode As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RButOverview As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdAbout As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents autoBackupTimer As System.Windows.Forms.Timer
+    Friend WithEvents RButStylists As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,66 @@
+Partial Class ApplicationFrame
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents DBFilter As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DBDateTo As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DBDateFrom As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents DBFilterEmployee As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents DBFilterAgency As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents SetNow As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DBDateChooser As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents DBDateDay As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents XtraTabPage3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage4 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage5 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DBDateYear As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents DBDateMonth As DevExpress.XtraScheduler.UI.MonthEdit
+    Friend WithEvents DBDateWeek As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents playButton As System.Windows.Forms.PictureBox
+    Friend WithEvents dotimages As System.Windows.Forms.ImageList
+    Friend WithEvents DBCalWeek As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents DBCalWeekYear As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl24 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DBTakeHomeCountS As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DBServiceCountS As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DBTicketCountS As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DBClientCountS As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DBServiceGRID As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ServiceChart As DevExpress.XtraCharts.ChartControl
+    Friend WithEvents TakeHomeChart As DevExpress.XtraCharts.ChartControl
+    Friend WithEvents DBTakeHomeGRID As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents DBTabEmployee As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents DBEmployeeGRID As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView3 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents EmployeeChart As DevExpress.XtraCharts.ChartControl
+    Friend WithEvents Icons As System.Windows.Forms.ImageList
+    Friend WithEvents LogonButton As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DashboardPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents DashboardTimer As System.Windows.Forms.Timer
+
+    Friend WithEvents RBarStatComment As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents DBAbs As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl25 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents SplitContainerControl2 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents SplitContainerControl3 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents hideContainerBottom As DevExpress.XtraBars.Docking.AutoHideContainer
+End Class

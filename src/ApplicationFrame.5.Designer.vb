@@ -1,0 +1,60 @@
+Partial Class ApplicationFrame
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RBarBonusSystem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarCoupon As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarPrintDailyCashClose As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents NewsDockPanel As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents ControlContainer1 As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents cmdGetRSS As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SplitContainerControl4 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents RSSFeedHeadlines As DevExpress.XtraGrid.GridControl
+    Friend WithEvents SmsprorssDataSetBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Sms_pro_rssDataSet As calrodex.sms_pro_rssDataSet
+    Friend WithEvents RSSFeedHeadlinesView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents WebNewsItemTableAdapter As calrodex.sms_pro_rssDataSetTableAdapters.WebNewsItemTableAdapter
+    Friend WithEvents WebNewsItemBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents colID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colWebNewsSourceID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLink As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colArticleDescription As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RSSWebBrowser As System.Windows.Forms.WebBrowser
+    Friend WithEvents cmdOpenBrowser As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ColUpdated As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ColMessageRead As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cmdDeleteFeed As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SplitContainerControl5 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents RSSFeedSources As DevExpress.XtraGrid.GridControl
+    Friend WithEvents RSSFeedSourcesView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents WebNewsSourceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents WebNewsSourceTableAdapter As calrodex.sms_pro_rssDataSetTableAdapters.WebNewsSourceTableAdapter
+    Friend WithEvents colID1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLastUpdate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFeedName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSource As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RBarSubPMPluginReports As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents RBar As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ClientPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents RBarSubPluginReports As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents DBCalMonthYear As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents LabelControl26 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RBarProtocolList As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarRss As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl6 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl7 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl8 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents DBCalWeekSpan As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DownloadAlert As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents AlertImages As System.Windows.Forms.ImageList
+    Friend WithEvents AlertButtons As System.Windows.Forms.ImageList
+    Friend WithEvents AlertButtonsL As System.Windows.Forms.ImageList
+    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RGrpEmail As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RBarSendEmail As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarSubSupport As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents RBarFeedback As DevExpress.XtraBars.BarButtonItem
+
+End Class

@@ -1,0 +1,138 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class DlgEingabeReasonDeleteAppointment
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Wird vom Windows Form-Designer benötigt.
+    Private components As System.ComponentModel.IContainer
+
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
+    <System.Diagnostics.DebuggerStepThrough()> _
+	Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(DlgEingabeReasonDeleteAppointment))
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
+        Me.edReasons = New DevExpress.XtraEditors.RadioGroup()
+        Me.QText = New DevExpress.XtraEditors.LabelControl()
+        Me.Eingabe = New DevExpress.XtraEditors.TextEdit()
+        Me.Ok_Button = New DevExpress.XtraEditors.SimpleButton()
+        Me.Cancel_Button = New DevExpress.XtraEditors.SimpleButton()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl1.SuspendLayout()
+        CType(Me.edReasons.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Eingabe.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Appearance.BackColor2 = System.Drawing.Color.White
+        Me.PanelControl1.Controls.Add(Me.edReasons)
+        Me.PanelControl1.Controls.Add(Me.QText)
+        Me.PanelControl1.Controls.Add(Me.Eingabe)
+        Me.PanelControl1.Location = New System.Drawing.Point(0, 0)
+        Me.PanelControl1.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.Size = New System.Drawing.Size(537, 274)
+        Me.PanelControl1.TabIndex = 0
+        '
+        'edReasons
+        '
+        Me.edReasons.EditValue = 0
+        Me.edReasons.Location = New System.Drawing.Point(64, 54)
+        Me.edReasons.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.edReasons.Name = "edReasons"
+        Me.edReasons.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.edReasons.Properties.Appearance.Options.UseBackColor = True
+        Me.edReasons.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.edReasons.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(0, "Kunde hat Termin abgesagt"), New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Kunde ist nicht gekommen"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Falsches Datum"), New DevExpress.XtraEditors.Controls.RadioGroupItem(3, "Termin falsch eingegeben"), New DevExpress.XtraEditors.Controls.RadioGroupItem(4, "Sonstiges")})
+        Me.edReasons.Size = New System.Drawing.Size(410, 160)
+        Me.edReasons.TabIndex = 5
+        '
+        'QText
+        '
+        Me.QText.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.QText.Location = New System.Drawing.Point(68, 21)
+        Me.QText.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.QText.Name = "QText"
+        Me.QText.Size = New System.Drawing.Size(299, 21)
+        Me.QText.TabIndex = 4
+        Me.QText.Text = "Bitte geben Sie den Löschgrund an"
+        '
+        'Eingabe
+        '
+        Me.Eingabe.Location = New System.Drawing.Point(93, 214)
+        Me.Eingabe.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.Eingabe.Name = "Eingabe"
+        Me.Eingabe.Size = New System.Drawing.Size(408, 26)
+        Me.Eingabe.TabIndex = 0
+        Me.Eingabe.Visible = False
+        '
+        'Ok_Button
+        '
+        Me.Ok_Button.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Ok_Button.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Ok_Button.Image = CType(resources.GetObject("Ok_Button.Image"), System.Drawing.Image)
+        Me.Ok_Button.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.Ok_Button.Location = New System.Drawing.Point(300, 294)
+        Me.Ok_Button.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.Ok_Button.Name = "Ok_Button"
+        Me.Ok_Button.Size = New System.Drawing.Size(105, 68)
+        Me.Ok_Button.TabIndex = 1
+        Me.Ok_Button.Text = "OK"
+        '
+        'Cancel_Button
+        '
+        Me.Cancel_Button.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Cancel_Button.Image = CType(resources.GetObject("Cancel_Button.Image"), System.Drawing.Image)
+        Me.Cancel_Button.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
+        Me.Cancel_Button.Location = New System.Drawing.Point(414, 294)
+        Me.Cancel_Button.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.Cancel_Button.Name = "Cancel_Button"
+        Me.Cancel_Button.Size = New System.Drawing.Size(105, 68)
+        Me.Cancel_Button.TabIndex = 2
+        Me.Cancel_Button.Text = "Abbruch"
+        '
+        'DlgEingabeReasonDeleteAppointment
+        '
+        Me.AcceptButton = Me.Ok_Button
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(144.0!, 144.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
+        Me.AutoSize = True
+        Me.CancelButton = Me.Cancel_Button
+        Me.ClientSize = New System.Drawing.Size(537, 380)
+        Me.Controls.Add(Me.PanelControl1)
+        Me.Controls.Add(Me.Cancel_Button)
+        Me.Controls.Add(Me.Ok_Button)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "DlgEingabeReasonDeleteAppointment"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Eingabe"
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl1.ResumeLayout(False)
+        Me.PanelControl1.PerformLayout()
+        CType(Me.edReasons.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Eingabe.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents Cancel_Button As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Ok_Button As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents QText As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Eingabe As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents edReasons As DevExpress.XtraEditors.RadioGroup
+End Class

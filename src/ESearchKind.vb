@@ -1,0 +1,7 @@
+''' <summary>
+''' byEAN is 0, the value an unset ESearchKind holds.
+''' </summary>
+Public Enum ESearchKind As Integer
+    byEAN
+    byBARCODE
+End Enum

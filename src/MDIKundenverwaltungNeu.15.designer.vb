@@ -1,0 +1,61 @@
+Partial Class MdiKundenverwaltungNeu
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+    Implements INormModule
+
+    Friend WithEvents dbEmail As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbMobil As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbTelefon_office As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbTelefon As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbBemerkung As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents dbLadengeschaeft As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl30 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl28 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl27 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl26 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl25 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl24 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dbGeschlecht As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GeschlechtluBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Geschlecht_luTableAdapter As calrodex.sms_pro_systemDataSetTableAdapters.geschlecht_luTableAdapter
+    Friend WithEvents customerListGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents customerListGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents PanelControl10 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl31 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents amountCustomers As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GroupControl8 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl7 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl6 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents BehandlungTableAdapter As calrodex.sms_pro_customerDataSetTableAdapters.behandlungTableAdapter
+    Friend WithEvents Rezeptur_farbeTableAdapter As calrodex.sms_pro_customerDataSetTableAdapters.rezeptur_farbeTableAdapter
+    Friend WithEvents Rezeptur_welleTableAdapter As calrodex.sms_pro_customerDataSetTableAdapters.rezeptur_welleTableAdapter
+    Friend WithEvents GroupControl9 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl10 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl11 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl13 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl12 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl15 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl14 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GroupControl17 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl16 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ContextItemRemoveFromFilterlist As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents dbDiscountProd As DevExpress.XtraEditors.SpinEdit
+End Class

@@ -1,0 +1,51 @@
+Partial Class MdiArtikelverwaltung
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RBarRemoveDistributor As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Artikeltab As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents TABArticles As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents TABStock As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents SplitContainerControl2 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControlArticle As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TABStockentry As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents TABOrder As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents TABArticleMove As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents PanelControl5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TABInventory As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents TABDistributor As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents SplitContainerControl3 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents PanelControl6 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelDistributor As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl7 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents dbDistOrt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbDistPlz As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbDistStrasse As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbDistFirma As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbDistKundennummer As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbDistTelefax As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbDistTelefon As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbDistBemerkungen As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents dbDistBestellshop As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbDistEmail As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbDistHomepage As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbDistTelefon_ansprechpartner As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbDistAnsprechpartner As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbArtikelnummer As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbBnc_nummer As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbHersteller As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents dbWarengruppe As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents dbBezeichnung As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ArtEQBar As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents dbArtikeltyp As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents dbEinheit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbLieferant As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents dbPreisEK As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbBestellnummer As DevExpress.XtraEditors.TextEdit
+End Class

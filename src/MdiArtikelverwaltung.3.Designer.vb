@@ -1,0 +1,65 @@
+Partial Class MdiArtikelverwaltung
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+    Implements INormModule
+
+    Friend WithEvents dbLagerhaltung As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents dbMwst_satz As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents dbPreisVK As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbPreisErfragen As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SplitContainerWareneingang As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents PanelControl14 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents listInc As System.Windows.Forms.ToolStripButton
+    Friend WithEvents listDec As System.Windows.Forms.ToolStripButton
+    Friend WithEvents listRemove As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GridWareneingang As System.Windows.Forms.DataGridView
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents changeDeliv As System.Windows.Forms.Label
+    Friend WithEvents LabelFirma As System.Windows.Forms.Label
+    Friend WithEvents LabelOrt As System.Windows.Forms.Label
+    Friend WithEvents RibPgGoodsReceipt As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarStaticItem2 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarScanWare As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarManuelWare As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageStockEntry As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibPgGrpStep1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibPgGrpStep2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RBarOK As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarCancel As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarAsNewArticle As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarUse As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarClose4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibPgGrpCommon2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RepositoryItemLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents HelpText As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridControlStock As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridControlStockView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colid As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents collagermenge As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colim_zulauf As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colmindest_lagermenge As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colinterne_artikel_nr As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colbnc_nummer As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colbezeichnung As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coleinheit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colwarengruppe As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colartikeltyp As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colpreis As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colhersteller As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents collieferant As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colpreis_ek As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colmwst_satz As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents collagerhaltung As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colbestellnummer As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemLookUpEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+End Class

@@ -1,0 +1,63 @@
+Partial Class MdiArtikelverwaltung
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+    Implements INormModule
+
+    Friend WithEvents RepositoryItemLookUpEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RepositoryItemLookUpEdit4 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RepositoryItemLookUpEdit5 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RepositoryItemLookUpEdit6 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents LookupDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GridControlGoodMovement As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridControlGoodMovementView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colid1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colartikelbewegung As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colneuer_bestand As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coldatum As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colmitarbeiter As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemLookUpEdit7 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents colbemerkung As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colartikelnummer As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colartikel As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemLookUpEdit8 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RepositoryItemRichTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemRichTextEdit
+    Friend WithEvents SplitContainerOrder As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents SplitContainerControl5 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents PanelControl15 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl16 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RBarClose3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarEditOrder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageOrder As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibPgGrpCommon3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibPgGrpOrderStep1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibPgGrpOrderStep2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents TABOrderView As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents BestellungBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents RBarAutoOrder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarScanOrder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarCancelOrder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarSaveOrder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarEMailOrder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarPrintOrder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PanelControl20 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents dbOrderDistributor As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RBarNewOrder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents dbOrderAddress As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents OrderPositionsGridControl As DevExpress.XtraGrid.GridControl
+    Friend WithEvents OrderPositionsGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents MySpinEdit As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents dbOrderEmail As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BarButtonItem6 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RepositoryItemSpinEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents DelButton As System.Windows.Forms.Button
+    Friend WithEvents RBarFinishOrder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdAddArticleToOrder As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ToolTipController1 As DevExpress.Utils.ToolTipController
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,56 @@
+Partial Class MdiArtikelverwaltung
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RBarInventorySave As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarInventoryCancel As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RepositoryItemLookUpEdit13 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RepositoryItemSpinEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
+    Friend WithEvents RepositoryItemLookUpEdit14 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents WarengruppeluBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents RepositoryItemLookUpEdit15 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RepositoryItemLookUpEdit16 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents ArtikelBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents PrintingSystem1 As DevExpress.XtraPrinting.PrintingSystem
+    Friend WithEvents PrintableComponentLinkGrid1 As DevExpress.XtraPrinting.PrintableComponentLink
+    Friend WithEvents RBarInventoryFinish As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarInventoryPrintResult As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colprintCounted As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colinterne_artikel_nr3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemLookUpEdit17 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RBarInventoryReady As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents InvRecalcActualValue As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents RBarInventoryAllOK As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarInventoryDelete As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents colbarcode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PanelControl24 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ButtonStockFilterStockArticles As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents ButtonStockFilterAllArticles As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents RBarServicePrintList As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarPrintArticleList As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ArtikeltypBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents ArtSelect As DevExpress.XtraGrid.GridControl
+    Friend WithEvents ArtSelectView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colid7 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colbezeichnung3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coleinheit1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GroupControl7 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl9 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl8 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl10 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl11 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl14 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl13 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl12 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl15 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents barcodeFails As System.Windows.Forms.PictureBox
+    Friend WithEvents barcodeOK As System.Windows.Forms.PictureBox
+    Friend WithEvents DistributorList As DevExpress.XtraEditors.ImageListBoxControl
+    Friend WithEvents ListControlArticleGroups As DevExpress.XtraEditors.ImageListBoxControl
+    Friend WithEvents RBarSearchArticle As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents changeDSU As System.Windows.Forms.Label
+    Friend WithEvents RBarSaveStockEntry As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,56 @@
+Partial Class MdiDienstleistungen
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RibbonControlService As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents RibbonPageService As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibPgGrpMisc As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibBarClose As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Sms_pro_artikelDataSet As calrodex.sms_pro_artikelDataSet
+    Friend WithEvents ContextMenuDienstleistungsart As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents NeueDienstleistungsartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UmbenennenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LoescheDienstleistungsartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuDienstleistung As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents NeuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpeichernToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LoeschenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RibPgGrpServices As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibBarNewService As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibBarDeleteService As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibBarSave As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Sms_pro_serviceDataSet As calrodex.sms_pro_serviceDataSet
+    Friend WithEvents DienstleistungtypluBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Dienstleistung_typ_luTableAdapter As calrodex.sms_pro_serviceDataSetTableAdapters.dienstleistung_typ_luTableAdapter
+    Friend WithEvents DienstleistungBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DienstleistungTableAdapter As calrodex.sms_pro_serviceDataSetTableAdapters.dienstleistungTableAdapter
+    Friend WithEvents Sms_pro_systemDataSet As calrodex.sms_pro_systemDataSet
+    Friend WithEvents MwstsatzBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Mwst_satzTableAdapter As calrodex.sms_pro_systemDataSetTableAdapters.mwst_satzTableAdapter
+    Friend WithEvents PreislisteluBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Preisliste_luTableAdapter As calrodex.sms_pro_serviceDataSetTableAdapters.preisliste_luTableAdapter
+    Friend WithEvents RBarServicePrintList As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolTipController1 As DevExpress.Utils.ToolTipController
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents changeDS As System.Windows.Forms.Label
+    Friend WithEvents DLtyp As System.Windows.Forms.Label
+    Friend WithEvents DLname As System.Windows.Forms.Label
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SplitContainerControl2 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents EditIt As System.Windows.Forms.TextBox
+    Friend WithEvents ServiceGroupList As DevExpress.XtraEditors.ListBoxControl
+    Friend WithEvents Dienstleistungen As DevExpress.XtraEditors.ListBoxControl
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents PanelControlService As DevExpress.XtraEditors.XtraScrollableControl
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents dbMwst As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents dbPreis As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbCheckPreis As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents dbParallelplanung As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents barcodeFails As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class MdiDienstleistungen
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents barcodeOK As System.Windows.Forms.PictureBox
+    Friend WithEvents ArtEQBar As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents dbId As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbBnc_nummer As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbInterneArtikelNr As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Code As System.Windows.Forms.Label
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents dbBezeichnung As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbServiceGroup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents dbPreisliste As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents dbPlanService As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents dbZielgruppe As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ZielgruppeluBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Zielgruppe_luTableAdapter As calrodex.sms_pro_systemDataSetTableAdapters.zielgruppe_luTableAdapter
+    Friend WithEvents ServicetaskperformluBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Service_task_perform_luTableAdapter As calrodex.sms_pro_systemDataSetTableAdapters.service_task_perform_luTableAdapter
+    Friend WithEvents RBarPlanning As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibPgPlanning As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents dbTaskPlanning As DevExpress.XtraEditors.ImageListBoxControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BCNProposal As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Scan As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Sms_pro_terminDataSet As calrodex.sms_pro_terminDataSet
+    Friend WithEvents PlanserviceluBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Planservice_luTableAdapter As calrodex.sms_pro_terminDataSetTableAdapters.planservice_luTableAdapter
+    Friend WithEvents bonusOn As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents dbBonusCredits As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dbServiceType As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ServicetypluBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Service_typ_luTableAdapter As calrodex.sms_pro_systemDataSetTableAdapters.service_typ_luTableAdapter
+    Friend WithEvents RButCopyService As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarDeleteAll As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents dbServiceFactor As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,56 @@
+Partial Class MdiKundenverwaltungNeu
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents RepositoryItemComboBox6 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents RepositoryItemComboBox7 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents RepositoryItemComboBox8 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents BarEditItem1 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RBarCListVisibility As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents RBarButtonListOff As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarFilterOff As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarSerialSubMenu As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents RBarSerialWord As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarSerialEmail As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarImport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarExport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibImExport As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RBarPrintCustomer As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PanelControl11 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RepositoryItemDateEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents RBarFilterMonth As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemMonth1 As DevExpress.XtraScheduler.UI.RepositoryItemMonth
+    Friend WithEvents RepositoryItemComboBox9 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents RBarSortierung As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositorySort As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents contactButtonPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents dbAnzahlBesuche As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents IdKunde As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbActive As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents Sms_pro_systemDataSet As calrodex.sms_pro_systemDataSet
+    Friend WithEvents JaneinleichtluBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Janeinleicht_luTableAdapter As calrodex.sms_pro_systemDataSetTableAdapters.janeinleicht_luTableAdapter
+    Friend WithEvents HaarlaengeluBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Haarlaenge_luTableAdapter As calrodex.sms_pro_systemDataSetTableAdapters.haarlaenge_luTableAdapter
+    Friend WithEvents KontaktartluBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Kontaktart_luTableAdapter As calrodex.sms_pro_systemDataSetTableAdapters.kontaktart_luTableAdapter
+    Friend WithEvents RBarFlexCombo As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemImageComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents RBarFilterTyp As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemImageComboBox2 As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents LayoutControl3 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents XtraScrollableControl11 As DevExpress.XtraEditors.XtraScrollableControl
+    Friend WithEvents lastColorTreatment As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents XtraScrollableControl12 As DevExpress.XtraEditors.XtraScrollableControl
+    Friend WithEvents lastWaveTreatment As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LayoutControlGroup3 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlItem5 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem6 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ContextMenuTreatment As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents NeuToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BearbeitenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LöschenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmdNewColorFormula As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdEditColorFormula As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,56 @@
+Partial Class MdiKundenverwaltungNeu
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CreditPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl32 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dbCredit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbAnrede As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents RBarSerialRTF As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarLetterRTF As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cmdPrintColorFormula As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdPrintWaveFormula As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl18 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents dbBonusSystem As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LabelControl33 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BonussystemluBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Bonus_system_luTableAdapter As calrodex.sms_pro_systemDataSetTableAdapters.bonus_system_luTableAdapter
+    Friend WithEvents PanelRabattValues As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents SplitRabattPanel As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents LabelControl34 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dbBonusCredits As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents LabelControl35 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents contactListGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents contactListGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GenderImageList As System.Windows.Forms.ImageList
+    Friend WithEvents FarbtechnikluBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Farbtechnik_luTableAdapter As calrodex.sms_pro_customerDataSetTableAdapters.farbtechnik_luTableAdapter
+    Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents cmdEditBonusPoints As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents dbBriefanrede As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents VGridFragebogen As DevExpress.XtraVerticalGrid.VGridControl
+    Friend WithEvents RepositoryYesNo As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents rowid As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowtaegliches_makeup As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowtaegliches_haarewaschen As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowdauer_hairstyling As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowfrisur_seit_wann As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowveraederung_frisur As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowveraenderung_farbe As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowwunschfrisur As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowhaarwunsch_modischer_look As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowhaarwunsch_neuer_schnitt As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowhaarwunsch_glanz As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowhaarwunsch_volumen As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowhaarwunsch_natuerliche_locken As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowhaarwunsch_straehnen_natuerlich As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowhaarwunsch_straehnen_auffallend As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowhaarwunsch_intensive_naturhaarfarbe As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowhaarwunsch_andere_haarfarbe As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowhaarwunsch_variationsmoeglichkeit As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowhaarwunsch2_analyse As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowhaarwunsch2_pflegeinfo As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowhaarwunsch2_beratung As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowhaarwunsch2_styling_tipps As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents rowempfehlung_zeitung As DevExpress.XtraVerticalGrid.Rows.EditorRow
+End Class

@@ -1,0 +1,51 @@
+Partial Class MdiMitarbeiter
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents colarbeitstag As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents RepositoryItemLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RepositoryItemTimeEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTimeEdit
+    Friend WithEvents RibPGrpHoliday As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RBarNewHoliday As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibGrpAbsence As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RepositoryItemComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents RBarRemoveHoliday As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarPrintHolidays As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarChangeHoliday As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarHolidayTaken As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarAbsenseNew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarAbsenseRemove As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarAbsenseChange As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colbemerkung As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemLookUpEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents dbProvisionsmodell As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ProvisionGroup As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents RibGrpProvision As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RBarProvisionRemove As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarProvisionsRemoveAll As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RepositoryItemLookUpEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents ArbeitstagBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ProvisionBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ProvisionTableAdapter As calrodex.sms_pro_employeeDataSetTableAdapters.provisionTableAdapter
+    Friend WithEvents dbProvisionGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents dbProvisionGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colid1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colmitarbeiter_id As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colfaktor_ab As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colabsolut_ab As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colprovision_prozent As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colprovisionsart As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemLookUpEdit4 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RBarProvisionAssistent As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colpayedprovision As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents dbID As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Urlaubsjahr As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents dbAvailableVacation As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dbOldVacation As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents FZJahr As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents RBarAbsensePrint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SmsprosystemDataSetBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Sms_pro_systemDataSet As calrodex.sms_pro_systemDataSet
+    Friend WithEvents dbAusweisnummer As DevExpress.XtraEditors.TextEdit
+End Class

@@ -1,0 +1,56 @@
+Partial Class MdiMitarbeiter
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents prod_per_cust_total As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents total_cust_serv_grp As DevExpress.XtraVerticalGrid.Rows.CategoryRow
+    Friend WithEvents total_cust_prod_grp As DevExpress.XtraVerticalGrid.Rows.CategoryRow
+    Friend WithEvents servums_per_cust_total As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents produms_per_cust_total As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents total_ums As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents total_ums_per_cust As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents RepositoryItemMonth2 As DevExpress.XtraScheduler.UI.RepositoryItemMonth
+    Friend WithEvents rowmonth_name As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents MonthlyChart As DevExpress.XtraCharts.ChartControl
+    Friend WithEvents totalDataChartSPLIT As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents viewBoth As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents viewList As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents viewChart As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents ComboPalette As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents PaletteImageList As System.Windows.Forms.ImageList
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents FilterEmployees As DevExpress.XtraEditors.ImageComboBoxEdit
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents RBarProvisionNew As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents RBarProvisionNewP As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarProvisionNewS As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarProvisionNewT As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents changeDS As System.Windows.Forms.Label
+    Friend WithEvents Sollarbeitszeit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EmployeeList As DevExpress.XtraEditors.ImageListBoxControl
+    Friend WithEvents UrlaubBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents FehlzeitmitarbeiterBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dbKonfessionHelper As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents Confession_luTableAdapter As calrodex.sms_pro_employeeDataSetTableAdapters.confession_luTableAdapter
+    Friend WithEvents ConfessionluBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CopyEvenToOdd As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CopyOddToEven As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents CompanyTableAdapter As calrodex.sms_pro_pabDataSetTableAdapters.companyTableAdapter
+    Friend WithEvents Sms_pro_pabDataSet As calrodex.sms_pro_pabDataSet
+    Friend WithEvents CompanyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents editCustomerNumber As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents RBarSync As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents RBarSyncSend1Employee As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarSyncRequest1Employee As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem2 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents RBarSyncSendAllEmployees As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarSyncRequestAllEmployees As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rowtotalturnover As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RBarPrintTurnaround As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents OpenWorktimeAssistent As DevExpress.XtraEditors.SimpleButton
+End Class

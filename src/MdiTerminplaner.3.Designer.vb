@@ -1,0 +1,42 @@
+Partial Class MdiTerminplaner
+    Inherits DevExpress.XtraEditors.XtraForm
+    Private WithEvents ToolTipController1 As DevExpress.Utils.ToolTipController
+    Private WithEvents TerminTableAdapter As calrodex.sms_pro_terminDataSetTableAdapters.terminTableAdapter
+    Private WithEvents Sms_pro_terminDataSet As calrodex.sms_pro_terminDataSet
+    Friend WithEvents ViewSelectorItem1 As DevExpress.XtraScheduler.UI.ViewSelectorItem
+    Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents RibbonPageScheduler As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibGrpCommon As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents SplitContainerControl2 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents DateNavigator1 As DevExpress.XtraScheduler.DateNavigator
+    Friend WithEvents dbTerminplaner As DevExpress.XtraScheduler.SchedulerControl
+    Friend WithEvents SplitContainerControl3 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents SmsproterminDataSetBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ResourceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ResourceTableAdapter As calrodex.sms_pro_terminDataSetTableAdapters.resourceTableAdapter
+    Friend WithEvents TerminBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MySchedulerStorage As DevExpress.XtraScheduler.SchedulerStorage
+    Friend WithEvents ResourceList As DevExpress.XtraScheduler.UI.ResourcesCheckedListBoxControl
+    Friend WithEvents RBarClose As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarPrint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibGrpFunctions As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RBarLabelEdit As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ContextStripOrder As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents NachObenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NachUntenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents UncheckOthersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RBarGroupByContent As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents RepositoryItemLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents RepositoryItemResourcesComboBox1 As DevExpress.XtraScheduler.UI.RepositoryItemResourcesComboBox
+    Friend WithEvents RBarGroupBy As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemImageComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents SplitContainerRight As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents EditorRow1 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents EditorRow2 As DevExpress.XtraVerticalGrid.Rows.EditorRow
+    Friend WithEvents RepositoryItemAppointmentResource2 As DevExpress.XtraScheduler.UI.RepositoryItemAppointmentResource
+    Friend WithEvents RepositoryItemAppointmentResource3 As DevExpress.XtraScheduler.UI.RepositoryItemAppointmentResource
+End Class

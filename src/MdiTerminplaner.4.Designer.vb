@@ -1,0 +1,54 @@
+Partial Class MdiTerminplaner
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents ViewSelectorItem2 As DevExpress.XtraScheduler.UI.ViewSelectorItem
+    Friend WithEvents ViewSelectorItem3 As DevExpress.XtraScheduler.UI.ViewSelectorItem
+    Friend WithEvents ViewSelectorItem4 As DevExpress.XtraScheduler.UI.ViewSelectorItem
+    Friend WithEvents RibGrpViews As DevExpress.XtraScheduler.UI.ViewSelectorRibbonPageGroup
+    Friend WithEvents RibbonViewSelector1 As DevExpress.XtraScheduler.UI.RibbonViewSelector
+    Friend WithEvents ViewNavigatorRibbonPageGroup1 As DevExpress.XtraScheduler.UI.ViewNavigatorRibbonPageGroup
+    Friend WithEvents ViewNavigatorBackwardItem1 As DevExpress.XtraScheduler.UI.ViewNavigatorBackwardItem
+    Friend WithEvents ViewNavigatorForwardItem1 As DevExpress.XtraScheduler.UI.ViewNavigatorForwardItem
+    Friend WithEvents ViewNavigatorTodayItem1 As DevExpress.XtraScheduler.UI.ViewNavigatorTodayItem
+    Friend WithEvents ViewNavigatorZoomInItem1 As DevExpress.XtraScheduler.UI.ViewNavigatorZoomInItem
+    Friend WithEvents ViewNavigatorZoomOutItem1 As DevExpress.XtraScheduler.UI.ViewNavigatorZoomOutItem
+    Friend WithEvents RibGrpNavigation As DevExpress.XtraScheduler.UI.ViewNavigatorRibbonPageGroup
+    Friend WithEvents RibbonViewNavigator1 As DevExpress.XtraScheduler.UI.RibbonViewNavigator
+    Friend WithEvents ScheduleMenuImages As System.Windows.Forms.ImageList
+    Friend WithEvents ContextMenuCustomerlist As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents RBarAutoCreateAppointment As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents RibGrpAppointment As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RBarAppointmentCreate As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarAppointmentDelete As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarCustomerView As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarCustomerEdit As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RBarMaxCal As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents TaskGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents TaskGridView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents AufgabenBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AufgabenTableAdapter As calrodex.sms_pro_terminDataSetTableAdapters.aufgabenTableAdapter
+    Friend WithEvents colok As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colbeschreibung As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colid As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colresource_id As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colstartzeit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colerinnerung As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents RepositoryItemTimeEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTimeEdit
+    Friend WithEvents colstartzeit1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemDateEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents ContextMenuTasks As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TaskNewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TaskEditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TaskCompletedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TaskRemoveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RBarCustomerPay As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colbetreff As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coloverdue As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemImageComboBox2 As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents TasksDeleteAllCompletedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RepositoryItemLookUpEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents ScheduleAppointmentImages As System.Windows.Forms.ImageList
+End Class

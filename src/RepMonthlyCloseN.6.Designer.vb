@@ -1,0 +1,4 @@
+Partial Class RepMonthlyCloseN
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
