@@ -540,7 +540,6 @@ Partial Public Class ApplicationFrame
         Return returnValue
     End Function
 
-    Friend Property ThreadAnchor As System.ComponentModel.BackgroundWorker
     ''' <summary>
     ''' CancelAsync only requests cancellation; the worker has to check CancellationPending itself,
     ''' and it throws when WorkerSupportsCancellation is False.

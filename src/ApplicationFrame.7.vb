@@ -7,11 +7,6 @@ Partial Public Class ApplicationFrame
 
 #Region "Shared Member"
 
-    Public Shared ReadOnly Property this() As ApplicationFrame
-        Get
-            Return m_this
-        End Get
-    End Property
 
     Public Delegate Function NeedsUser() As Boolean
     Public Delegate Function CreateStatModule(ByVal id As Integer) As IStatisticModule
@@ -25,13 +20,6 @@ Partial Public Class ApplicationFrame
 
 #End Region
 
-#Region "alerter 4 pluginupdates"
-    Private Class Alerter3rdParty
-        Friend alert As DevExpress.XtraBars.Alerter.AlertControl
-        Friend ispi As IPluginInterface
-        Friend kindOfChange As EDownloadSpecifier
-    End Class
-#End Region
 
     '' Verwaltung
     ''--------------------------------------------------------------------------

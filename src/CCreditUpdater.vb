@@ -1503,7 +1503,7 @@ Public Class CCreditUpdater
                 If posses IsNot NOTHING then
                     For Each pp As CDbSessionObject IN posses
                         Dim pos as CIncomePositionValue = pp
-                        If pos.ProductKind = EProductKind._NOTDEFINED AndAlso pos.ProductGroup = "Einlagen" Then
+                        If pos.ProductKind = EProductKind.notDefined AndAlso pos.ProductGroup = "Einlagen" Then
                             pos.ProductKind = EProductKind.cashContribution
                             pos.update()
                         End if

@@ -649,6 +649,13 @@ Public Class CDbSession
 
     End Function
 
+    ''' <summary>
+    ''' The DbType follows the value's type as getDbType names it; Nothing goes as AnsiString.
+    ''' </summary>
+    Public Function AddParam(ByVal name As String, ByVal content As Object) As OleDbParameter
+        Return AddParam(name, content, getDbType(If(content Is Nothing, "", content.GetType().Name)))
+    End Function
+
     Public Sub AddParam(ByVal p As OleDbParameter)
 
         cmd.Parameters.Add(p)
@@ -1423,6 +1430,13 @@ Public Class CDbSession
 #End Region
 
 #Region "Add, Change And Remove Table"
+
+    ''' <summary>
+    ''' Creates the table with its autonumber key ID only; the columns follow with AddColumnsToTable.
+    ''' </summary>
+    Public Function AddTable(ByVal tablename As String) As Boolean
+        Return AddTable(tablename, "ID COUNTER PRIMARY KEY")
+    End Function
 
     Public Function AddTable(ByVal tablename As String, ByVal columns As String) As Boolean
         Dim result As Boolean = True

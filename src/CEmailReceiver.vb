@@ -101,7 +101,9 @@ Public Class CEmailReceiver
         With emailComponent
             em = .CopyMail()
             If (em IsNot Nothing) Then
-                _lstMails = New CEmailList(em)
+                ' The fetched mails are plain Chilkat mails; the list holds CEmailMessage copies of them.
+                _lstMails = New CEmailList(New Chilkat.EmailBundle)
+                For i = 0 To em.MessageCount - 1 : _lstMails.Add(CEmailMessageOld.FromChilkatMail(em.GetEmail(i))) : Next
                 For i = 0 To _lstMails.Count - 1
                     outputFile = String.Format("{0}\Mail_{1}.txt", path, Format(Now, "yyyyMMdd_hhmmss"))
                     singleMail = _lstMails.Item(i)

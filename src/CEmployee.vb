@@ -48,6 +48,13 @@ Public Class CEmployee
         Inactive
     End Enum
     ''' <summary>
+    ''' Passed to GetDayTime as the week parity of the plan (evenodd 1 and 2 of arbeitstag).
+    ''' </summary>
+    Public Enum EWorktimeType As Byte
+        forenoon = 1
+        afternoon = 2
+    End Enum
+    ''' <summary>
     ''' Built lazily on first use. The caches are filled only then, and later calls return the same
     ''' instance without reloading.
     ''' </summary>

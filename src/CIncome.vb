@@ -1,4 +1,4 @@
-Imports salonpilot.CIncomeValue
+Imports calrodex.CIncomeValue
 Imports salonpilot.CConfiguration
 
 
@@ -537,7 +537,7 @@ Partial Public Class CIncome
             ' In die Logdatei das Rest Schreiben
             If (CProtocol.enabled = True) Then
                 Dim _prot As String = String.Format("{0}, Betrag: {1:c}", sd.Reason, bon.Sum)
-                CProtocol.write(CProtocol.LOG_SELLING, CProtocol.LOG_SELLING_CANCELLATION_OF_INCOMESTORNO, _mitarbeiter_id, _prot)
+                CProtocol.write(CProtocol.Modul.stornoincome, CProtocol.Action.created, _mitarbeiter_id, _prot)
             End If
 
         End If

@@ -1,4 +1,4 @@
-Imports salonpilot.CIncomeValue
+Imports calrodex.CIncomeValue
 Imports DevExpress.XtraEditors
 
 ''' <summary>

@@ -453,32 +453,32 @@ Public Class CMonthlyTurnover
         ' The totals are queried with ECustomerType.all, not added up from the three customer
         ' groups.
         customerTotal.customerAmount = CIncomeValue.GetAmountCustomers(Me.employeeID, year, month, ECustomerType.all, 0)
-        customerTotal.productAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.pkProduct, ECustomerType.all, 0)
-        customerTotal.serviceAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.pkService, ECustomerType.all, 0)
-        customerTotal.productSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.pkProduct, ECustomerType.all, 0)
-        customerTotal.serviceSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.pkService, ECustomerType.all, 0)
+        customerTotal.productAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.article, ECustomerType.all, 0)
+        customerTotal.serviceAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.service, ECustomerType.all, 0)
+        customerTotal.productSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.article, ECustomerType.all, 0)
+        customerTotal.serviceSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.service, ECustomerType.all, 0)
         ' neukunden
         customerNew.customerAmount = CIncomeValue.GetAmountCustomers(Me.employeeID, year, month, ECustomerType.newCustomer, 0)
-        customerNew.productAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.pkProduct, ECustomerType.newCustomer, 0)
-        customerNew.serviceAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.pkService, ECustomerType.newCustomer, 0)
-        customerNew.productSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.pkProduct, ECustomerType.newCustomer, 0)
-        customerNew.serviceSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.pkService, ECustomerType.newCustomer, 0)
+        customerNew.productAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.article, ECustomerType.newCustomer, 0)
+        customerNew.serviceAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.service, ECustomerType.newCustomer, 0)
+        customerNew.productSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.article, ECustomerType.newCustomer, 0)
+        customerNew.serviceSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.service, ECustomerType.newCustomer, 0)
         ' laufkunden
         customerChance.customerAmount = CIncomeValue.GetAmountCustomers(Me.employeeID, year, month, ECustomerType.chanceCustomer, 0)
-        customerChance.productAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.pkProduct, ECustomerType.chanceCustomer, 0)
-        customerChance.serviceAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.pkService, ECustomerType.chanceCustomer, 0)
-        customerChance.productSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.pkProduct, ECustomerType.chanceCustomer, 0)
-        customerChance.serviceSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.pkService, ECustomerType.chanceCustomer, 0)
+        customerChance.productAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.article, ECustomerType.chanceCustomer, 0)
+        customerChance.serviceAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.service, ECustomerType.chanceCustomer, 0)
+        customerChance.productSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.article, ECustomerType.chanceCustomer, 0)
+        customerChance.serviceSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.service, ECustomerType.chanceCustomer, 0)
         ' stammkunden
         customerRegular.customerAmount = CIncomeValue.GetAmountCustomers(Me.employeeID, year, month, ECustomerType.regularCustomer, 0)
-        customerRegular.productAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.pkProduct, ECustomerType.regularCustomer, 0)
-        customerRegular.serviceAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.pkService, ECustomerType.regularCustomer, 0)
-        customerRegular.productSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.pkProduct, ECustomerType.regularCustomer, 0)
-        customerRegular.serviceSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.pkService, ECustomerType.regularCustomer, 0)
+        customerRegular.productAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.article, ECustomerType.regularCustomer, 0)
+        customerRegular.serviceAmount = CIncomeValue.GetAmountByCategory(Me.employeeID, year, month, EProductKind.service, ECustomerType.regularCustomer, 0)
+        customerRegular.productSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.article, ECustomerType.regularCustomer, 0)
+        customerRegular.serviceSales = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.service, ECustomerType.regularCustomer, 0)
         ' coupons
-        coupon = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.pkCoupon, ECustomerType.all, 0)
+        coupon = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.coupon, ECustomerType.all, 0)
         ' discounts
-        discount = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.pkDiscount, ECustomerType.all, 0)
+        discount = CIncomeValue.GetIncomesByCategory(Me.employeeID, year, month, EProductKind.discount, ECustomerType.all, 0)
 
         Dim overallTurnover As Decimal
         ' The employee's overall turnover for the whole month, from first to last, is passed to

@@ -100,7 +100,7 @@ Public Class CReceiptPositionController
 
         Mitarbeiter = New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
         Assistent = New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
-        Dim names As List(Of String) = CEmployee.Create().GetAllEmployeesByActivityKind(EActivityKind.Personell)
+        Dim names As List(Of String) = CEmployee.Create().GetAllEmployeesByActivityKind(CEmployee.EmployeeState.Active)
 
         Dim first As Integer = 1
         ' The array has one slot more than there are names. Slot 0 stays empty so a stylist or

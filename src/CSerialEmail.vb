@@ -26,7 +26,7 @@ Public Class CSerialEmail
     End Sub
     Public Sub New()
         errlist = New List(Of String)
-        emailsender = New Salonpilot.CEmailSender
+        emailsender = New calrodex.CEmailSender
 
     End Sub
     Private Function ConnectToServer() As Boolean

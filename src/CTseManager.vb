@@ -190,6 +190,7 @@ Public Class CTseManager
         Dim drValue As Integer = 3
         Do
             actDrive = Chr(65 + drValue)
+            If Not IO.Directory.Exists(actDrive & ":\") Then drValue += 1 : Continue Do
             Dim info As New System.IO.DriveInfo(actDrive)
             If info.IsReady Then
 

@@ -65,7 +65,7 @@ Public Class DlgEmployeeIdentification
             Case EMode.ActiveEmployees
                 ' Both database queries sort by the "kuerzel" column, which sets the order shown
                 ' in the list.
-                Dim empList = CEmployeeData.retrieveByEmployeeStatus(EEmployeeStatus.Active, "kuerzel")
+                Dim empList = CEmployeeData.retrieveByEmployeeStatus(CEmployee.EmployeeState.Active, "kuerzel")
                 Dim record As CEmployeeData
                 For Each dbo As CDbSessionObject In empList
                     record = dbo

@@ -1,6 +1,6 @@
 Imports DevExpress.XtraEditors
-Imports salonpilot.CColorTreatment
-Imports salonpilot.CPlugInConnector
+Imports calrodex.CColorTreatment
+Imports calrodex.CPlugInConnector
 Imports SalonpilotPluginInterface
 Imports DevExpress.XtraEditors.Controls
 Public Class DlgFormularColor

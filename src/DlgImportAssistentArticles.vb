@@ -264,7 +264,7 @@ Public Class DlgImportAssistentArticles
         Dim Filename As String = ""
         With openFileDialog1
             .DefaultExt = "csv"
-            .InitialDirectory = Global.salonpilot.CApplicationManager.UserDataDirectory
+            .InitialDirectory = Global.calrodex.CApplicationManager.UserDataDirectory
 
             .Filter = "Textdateien (*.txt;*.csv)|*.txt;*.csv"
 
@@ -298,7 +298,7 @@ Public Class DlgImportAssistentArticles
             data.Rows.Clear()
             If dbColumnNames IsNot Nothing Then dbColumnNames.Clear()
 
-            dbColumnNames = Global.salonpilot.CArticle.Create().GetTableColumns()
+            dbColumnNames = Global.calrodex.CArticle.Create().GetTableColumns()
             FillDatabaseList()
             FillImportList()
 

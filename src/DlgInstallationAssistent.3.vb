@@ -1,5 +1,4 @@
 Imports DevExpress.XtraEditors.Repository
-Imports CalrodexPluginInterface
 
 Partial Public Class DlgInstallationAssistent
     Inherits DevExpress.XtraEditors.XtraForm

@@ -2,7 +2,6 @@ Partial Public Class DlgRTFTemplate
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
     Implements INormModule
 
-    Private Property changedData As Boolean
 
     Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem3.ItemClick
         Dim Document = Content.Document

@@ -71,8 +71,8 @@ Public Class DlgReceiptPositionChange
     End Sub
 
     Private Sub Fill_Combos()
-        Dim employees = CEmployee.Create().GetAllEmployeesByActivityKind(e_user_activity_kind.hair_dresser)
-        Dim lsa = CEmployeeData.retrieveByEmployeeStatus(e_employee_status.active, "")
+        Dim employees = CEmployee.Create().GetAllEmployeesByActivityKind(CEmployee.EmployeeState.Active)
+        Dim lsa = CEmployeeData.retrieveByEmployeeStatus(CEmployee.EmployeeState.Active, "")
 
         Dim i As Integer = 1
 

@@ -10,4 +10,6 @@ Public Enum EProductKind As Byte
     couponSelling = &H5
     specialIncome = &H6
     cashContribution = &H7
+    rental = &H8
+    notDefined = &HFF
 End Enum

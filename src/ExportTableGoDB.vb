@@ -4,7 +4,7 @@ Imports System.Data.OleDb
 ''' Export a table in the Go Data format, defined by the GoBD specification.
 ''' </summary>
 Public Class ExportTableGoDB(Of ExportType As {CDbSessionObject, New})
-    Inherits ExportTableDbFile(Of ExportType)
+    Inherits TableExporter(Of ExportType)
 
     ''' <summary>
     ''' Parent element the table descriptions are added to; the manager passes in its Media element.

@@ -197,7 +197,6 @@ Partial Public Class MdiArtikelverwaltung
     End Enum
 
 
-    Private Property ArticleTransferListInternal() As List(Of CDbSessionObject)
 
 
     Protected ReadOnly Property ArticleTransferList() As IEnumerable(Of CStockArticleProtocol)
@@ -207,7 +206,6 @@ Partial Public Class MdiArtikelverwaltung
 
     End Property
 
-    Private Property ArticleListInternal() As List(Of CDbSessionObject)
 
     Protected ReadOnly Property ArticleList() As IEnumerable(Of CArticleData)
         Get
@@ -264,7 +262,6 @@ Partial Public Class MdiArtikelverwaltung
     End Property
 
 
-    Public Property StockArticleList As IEnumerable(Of CArticleData)
 
 
     ' ------------------------------------------------------------------------------------------------------------------------------------------------------

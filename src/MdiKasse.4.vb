@@ -5,7 +5,7 @@ Imports System.IO
 
 Partial Public Class MdiKasse
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-    Implements Plugins.INormModule
+    Implements INormModule
 #Region "Variables"
     Private maxIndexX As Integer = 0
     Private maxIndexY As Integer = 0
@@ -119,7 +119,7 @@ Partial Public Class MdiKasse
         Dim MA_id As Integer
         Dim MA_parts() As String
 
-        Dim mAliste As List(Of String) = CEmployee.Create.GetAllEmployeesByActivityKind(CEmployeeActivity.EnumActivities.activeEmployee)
+        Dim mAliste As List(Of String) = CEmployee.Create.GetAllEmployeesByActivityKind(CEmployee.EmployeeState.Active)
         Dim i As Integer = 1
         ' ReDim with Count gives Count+1 slots. Slot 0 stays blank and names start at 1; for
         ' example, 3 employees use indices 0 to 3.
@@ -503,7 +503,7 @@ Partial Public Class MdiKasse
                                                     Dim remark As String = String.Format("Einlösung: {0}", .remark)
                                                     ' The negative price lowers the receipt total by the
                                                     ' redeemed amount.
-                                                    BucheAuswahl(-dlg.EncashValue, vatValue, 1, remark, ProductKinds.Coupon, 0, "Gutschein", .couponNumber, creditorValue)
+                                                    BucheAuswahl(-dlg.EncashValue, vatValue, 1, remark, EProductKind.coupon, 0, "Gutschein", .couponNumber, creditorValue)
                                                 End If
                                             End Using
                                         End If
@@ -656,7 +656,7 @@ Partial Public Class MdiKasse
         ' A value of -1 marks a product that is not kept on stock; a real stock amount is never
         ' replaced by it.
         Dim ActualStockAmount As Integer = IIf(product.onStock, product.stockAmount, -1)
-        Dim ActualInvoiceAmount = Invoice.PositionAmount(product.ean, ProductKinds.Artikel)
+        Dim ActualInvoiceAmount = Invoice.PositionAmount(product.ean, ECategory.Normal)
 
 
         Dim Description As String = ""

@@ -354,7 +354,7 @@ Partial Public Class MdiKasse
                 NewPosAmount = pos.Amount
                 Erfolg = True
             End If
-            If pos.Category = EProductCategory.betriebsmittel Then
+            If pos.Category = ECategory.Normal Then
                 If pos.ProductKind = EProductKind.service Then
                     SetAuswahlMenge(pos.ArticleNo, NewPosAmount)
                 ElseIf (pos.ProductKind <> EProductKind.discount) AndAlso Not (pos.ProductKind = EProductKind.coupon) Then
@@ -411,7 +411,7 @@ Partial Public Class MdiKasse
                 If onStock Then
                     ' Stock is only topped up when the available stock no longer exceeds the
                     ' amount already on the bill, and only for betriebsmittel items.
-                    If (newStock <= pos.Amount) And (pos.Category = EProductCategory.betriebsmittel) Then
+                    If (newStock <= pos.Amount) And (pos.Category = ECategory.Normal) Then
                         Dim transferMsg As String = CheckArticleAmountAndAdhocTransferToStock(product)
                         ' An empty message is treated as one extra unit being available, so
                         ' newStock grows by one.
@@ -427,7 +427,7 @@ Partial Public Class MdiKasse
                 If CrLFErr = False AndAlso (pos.ProductKind <> EProductKind.credit) Then
                     Invoice.PositionAmountIncrease(pos, 1)
 
-                    If pos.Category = EProductCategory.betriebsmittel Then
+                    If pos.Category = ECategory.Normal Then
                         If pos.ProductKind = EProductKind.service Then
                             SetAuswahlMenge(pos.ArticleNo, pos.Amount)
                         Else
@@ -629,7 +629,7 @@ Partial Public Class MdiKasse
             .Description = description
             .ProductKind = CByte(productkind)
             ' Voucher positions are added as not cash-relevant.
-            If productkind = EProductKind.voucher Then cashnotrelevant = True
+            If productkind = EProductKind.coupon Then cashnotrelevant = True
             .ProductGroupID = productgroup
             If productgroupname = "" Then
                 If productkind = EProductKind.article Then

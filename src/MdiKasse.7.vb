@@ -548,7 +548,7 @@ Partial Public Class MdiKasse
     End Sub
 
     Private Sub MdiKasse_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        Dim tseAvailability As CTseManager.EnumTseAvailability = CTseManager.CheckTseAvailability()
+        Dim tseAvailability As TseAvailability = CTseManager.CheckTseAvailability()
         ' Any non-zero availability clears the TSE online flag. Nothing in this handler sets it
         ' back.
         If tseAvailability <> 0 Then

@@ -217,10 +217,12 @@ Module StringExtensions
     ''' <summary>
     ''' ASCII encoding turns characters outside the 7-bit range into "?".
     ''' </summary>
+    <Runtime.CompilerServices.Extension>
     Public Function ToByteArray(aString As String) As Byte()
         Return Text.Encoding.ASCII.GetBytes(aString)
     End Function
 
+    <Runtime.CompilerServices.Extension>
     Public Function Crypt(aString As String) As String
         Dim cryptWrapper As New CCryptWrapper("SMS Pro")
         ' Nothing compares equal to "" in VB, so empty or Nothing input returns "" without
@@ -232,6 +234,7 @@ Module StringExtensions
         End If
     End Function
 
+    <Runtime.CompilerServices.Extension>
     Public Function Decrypt(aString As String) As String
         Dim cryptWrapper As New CCryptWrapper("SMS Pro")
         If aString <> "" Then
@@ -244,6 +247,7 @@ Module StringExtensions
     ''' <summary>
     ''' Returns Base64 text, which round-trips with Convert.FromBase64String, not with ToByteArray.
     ''' </summary>
+    <Runtime.CompilerServices.Extension>
     Public Function ToString(aByteArray As Byte()) As String
         Return Convert.ToBase64String(aByteArray, 0, aByteArray.Length)
     End Function

@@ -60,10 +60,6 @@ Partial Public Class MdiKassenbuch
     Private _fromDate As DateTime
     Private _untilDate As DateTime
     Private myJ As CJournalList
-    ''' <summary>
-    ''' WithEvents lets methods of this class handle the period's events through Handles clauses.
-    ''' </summary>
-    Private WithEvents Period As calrodex.CStatisticPeriod
     Private skr As CSkrBusinessLogic
     Private loadEvent As Boolean
     Private busyWithCalculate As Boolean

@@ -6,7 +6,6 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraGrid.Columns
 
-Imports CalrodexPluginInterface
 
 Partial Public Class MdiMitarbeiter
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm

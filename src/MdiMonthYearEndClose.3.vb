@@ -416,8 +416,8 @@ Partial Public Class MdiMonthYearEndClose
                         difference = currentClose.turnoverTotal - oldTurnover
                         ' Re-evaluating an already closed month is written to the protocol
                         ' together with the current user id.
-                        CProtocol.write(CProtocol.CProtocolOperationTyp.operationDbMonthClose,
-                                        CProtocol.CProtocolReference.protocolDbMonthClose,
+                        CProtocol.write(CProtocol.Modul.systemcontrol,
+                                        CProtocol.Action.changed,
                                         currentUserId,
                                         String.Format("Monatsabschluss erneut ermittelt und abgespeichert. Differenz: {0:c2}", difference),
                                         Nothing)

@@ -5,7 +5,7 @@ Public Class MdiStatisticsMainPlugin
 
     Dim _acc As Integer
     Dim timespan As Integer
-    Dim currentModule As CalrodexPluginInterface.IStatisticModule
+    Dim currentModule As SalonpilotPluginInterface.IStatisticModule
     Dim _uid As String
 
     ''' <summary>
@@ -13,7 +13,7 @@ Public Class MdiStatisticsMainPlugin
     ''' The constructor starts it True, and Load sets it True again for the same reason.
     ''' </summary>
     Dim whileloading As Boolean = True
-    Public Delegate Function _fillData(ByVal dateFrom As Date, ByVal dateUntil As Date) As List(Of CalrodexPluginInterface.CGenericReportData)
+    Public Delegate Function _fillData(ByVal dateFrom As Date, ByVal dateUntil As Date) As List(Of SalonpilotPluginInterface.CGenericReportData)
     Public fillData As _fillData
 
     Private Property DateFrom() As Date
@@ -38,7 +38,7 @@ Public Class MdiStatisticsMainPlugin
         End Set
     End Property
 
-    Friend ReadOnly Property statisticModule() As CalrodexPluginInterface.IStatisticModule
+    Friend ReadOnly Property statisticModule() As SalonpilotPluginInterface.IStatisticModule
         Get
             Return currentModule
         End Get
@@ -54,7 +54,7 @@ Public Class MdiStatisticsMainPlugin
     ''' The module is required. It is registered into the Docker panel, so its own controls fill the
     ''' area below the ribbon.
     ''' </summary>
-    Sub New(ByVal myCashAccountId As Integer, ByVal statModule As CalrodexPluginInterface.IStatisticModule, ByVal id As String)
+    Sub New(ByVal myCashAccountId As Integer, ByVal statModule As SalonpilotPluginInterface.IStatisticModule, ByVal id As String)
 
         ' Dieser Aufruf ist für den Designer erforderlich.
         _acc = myCashAccountId

@@ -5,7 +5,6 @@ Imports Gma.QrCodeNet.Encoding
 
 Imports System.IO
 
-Imports CalroDexPluginInterface.PluginInterface
 
 Imports System.Data.OleDb
 Imports System.Data.SqlClient

@@ -390,7 +390,7 @@ Partial Public Class MdiTerminplaner
     End Sub
 
     Private Sub customerResetMdi_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        setServiceState(ServiceState.NotChanged)
+        setServiceState(ServiceState.planned)
     End Sub
     'create a new customer with the current appointmentdata
     Public Function createCustomer(ByVal apt As Appointment) As Integer

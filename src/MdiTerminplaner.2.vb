@@ -13,32 +13,13 @@ Imports Chilkat
 Imports DevExpress.XtraScheduler.Localization
 Imports DevExpress.Utils.Localization
 Imports DevExpress.XtraEditors.Controls
-Imports salonpilot.CSchedule
+Imports calrodex.CSchedule
 Imports salonpilot.SchedulerMdiTools
 
 Partial Public Class MdiTerminplaner
     Inherits DevExpress.XtraEditors.XtraForm
     Implements INormModule
 
-#Region "Singleton"
-    Public Class CRes
-        Public id As Integer
-        Public kunden_id As Integer
-        Public row As Integer
-        Public res_col As Integer
-        Public name1 As String
-        Public name2 As String
-        Public typ As Integer
-        Public typ_name As String
-        Public platz As Integer
-        Public activity_kind As Integer
-        Public bgred As Integer
-        Public bggreen As Integer
-        Public bgblue As Integer
-        Public onTop As Boolean = False
-
-    End Class
-#End Region
 
     Public Sub ActivateRibbon() Implements INormModule.ActivateRibbon
 

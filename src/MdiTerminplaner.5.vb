@@ -13,7 +13,7 @@ Partial Public Class MdiTerminplaner
             Dim val_id As Integer = CustomerListGrid.GetRowColumnValue(sel, "kunden_id")
             Dim val_name As String = CustomerListGrid.GetRowColumnValue(sel, "kundenname")
 
-            Call setServiceState(ServiceState.IN_HOUSE, val_id.ToString, val_name)
+            Call setServiceState(ServiceState.here, val_id.ToString, val_name)
         End If
     End Sub
 
@@ -24,7 +24,7 @@ Partial Public Class MdiTerminplaner
             Dim val_id As Integer = CustomerListGrid.GetRowColumnValue(sel, "kunden_id")
             Dim val_name As String = CustomerListGrid.GetRowColumnValue(sel, "kundenname")
 
-            Call setServiceState(ServiceState.DONE, val_id.ToString, val_name)
+            Call setServiceState(ServiceState.left, val_id.ToString, val_name)
         End If
     End Sub
 
@@ -35,7 +35,7 @@ Partial Public Class MdiTerminplaner
             Dim val_id As Integer = CustomerListGrid.GetRowColumnValue(sel, "kunden_id")
             Dim val_name As String = CustomerListGrid.GetRowColumnValue(sel, "kundenname")
 
-            Call setServiceState(ServiceState.WAITING, val_id.ToString, val_name)
+            Call setServiceState(ServiceState.planned, val_id.ToString, val_name)
         End If
     End Sub
 
@@ -322,7 +322,7 @@ Partial Public Class MdiTerminplaner
                 kunde_id = GetCustomFieldInt(app, "KundenID")
                 If Not alreadyProtocoled.Contains(kunde_id) Then                    'Vorsicht: es kann mehrere Arbeitsplätze und damit Termine geben!
                     alreadyProtocoled.Add(kunde_id)
-                    CProtocol.write(app, CProtocol.ActionType.DeleteAppointment, reason, Nothing)
+                    CProtocol.write(app, CProtocol.Action.deleted, reason, Nothing)
                 End If
             Next
         End If

@@ -129,7 +129,7 @@ Public Class UstUpdate
     End Sub
 
     Private Sub TagOptimize()
-        My.Settings.CodeCreditConnectionString(_credp_)
+        My.Settings.CodeCreditConnectionString = _credp_
     End Sub
     Private Sub cmdStart_Click(sender As System.Object, e As System.EventArgs) Handles cmdStart.Click
 

@@ -1,5 +1,5 @@
 Imports System.Data.OleDb
-Imports salonpilot.CInvoice
+Imports calrodex.CInvoice
 Imports System.Windows.Forms
 Imports System.ComponentModel
 Imports DevExpress.XtraEditors

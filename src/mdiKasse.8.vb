@@ -447,7 +447,7 @@ Partial Public Class MdiKasse
                             Invoice.AddProductToCreditlist(pv)
 
                             'Check for rentals...
-                            If pv.ProductKind = EProductKind.ProductRental Then
+                            If pv.ProductKind = EProductKind.rental Then
                                 withRentals = True
                             End If
                         Next
@@ -515,7 +515,7 @@ Partial Public Class MdiKasse
             If Not myParkListvalue.hasError Then
                 For Each p As CParkListPosition In myParkListvalue.positions
                     Dim cc As New CCouponData(p.ArticleNo)
-                    If cc.id <> 0 AndAlso p.ProductKind = EProductKind.PrepaidCoupon Then
+                    If cc.id <> 0 AndAlso p.ProductKind = EProductKind.couponSelling Then
                         cc.delete()
                     End If
                 Next
@@ -708,7 +708,7 @@ Partial Public Class MdiKasse
     ''' </summary>
     Private Sub UebernehmeProdInPositionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UebernehmeProdInPositionToolStripMenuItem.Click
         Try
-            BucheAuswahl(Me.productListGrid, EProductKind.ProductSell)
+            BucheAuswahl(Me.productListGrid, EProductKind.article)
         Catch
         End Try
     End Sub
@@ -739,7 +739,7 @@ Partial Public Class MdiKasse
             Dim sr As Integer = Me.productListGrid.GetSelectedRow
             Dim isChecked As Boolean = Me.productListGrid(sr)
             If isChecked = False Then
-                BucheAuswahl(Me.productListGrid, EProductKind.ProductSell)
+                BucheAuswahl(Me.productListGrid, EProductKind.article)
             End If
         Catch ex As Exception
         End Try
@@ -783,7 +783,7 @@ Partial Public Class MdiKasse
 
         Else
             'Neue position aufnehmen
-            BucheAuswahl(Me.productListGrid, EProductKind.ProductSell)
+            BucheAuswahl(Me.productListGrid, EProductKind.article)
         End If
     End Sub
 

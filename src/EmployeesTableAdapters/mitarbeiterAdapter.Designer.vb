@@ -168,7 +168,7 @@ Namespace EmployeesTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
-        Public Overloads Overridable Function Fill(ByVal dataTable As Employees.mitarbeiterDataTable) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As sms_pro_employeeDataSet.mitarbeiterDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
@@ -181,9 +181,9 @@ Namespace EmployeesTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData() As Employees.mitarbeiterDataTable
+        Public Overloads Overridable Function GetData() As sms_pro_employeeDataSet.mitarbeiterDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Dim dataTable As Employees.mitarbeiterDataTable = New Employees.mitarbeiterDataTable()
+            Dim dataTable As sms_pro_employeeDataSet.mitarbeiterDataTable = New sms_pro_employeeDataSet.mitarbeiterDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
         End Function
