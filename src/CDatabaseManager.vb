@@ -69,6 +69,22 @@ Public NotInheritable Class CDatabaseManager
 
     End Sub
 
+    ''' <summary>
+    ''' Reads the TSE settings of the profile and checks them against the licence. Without a TSE licence or
+    ''' before the TSE is set up there is nothing to check (the cash register reports a missing TSE itself);
+    ''' a TSE set up with incomplete settings stops the program.
+    ''' </summary>
+    Public Function retrieveAndValidateTSESettings() As Boolean
+        If Not DravaNia.SalonPilot.MyApplication.GetTseEnabled() Then Return True
+        Dim tse As TseProfileValues = TseProfileValues.GetFromConfig()
+        If Not tse.Successful Then Return True
+        If String.IsNullOrEmpty(tse.ClientId) OrElse String.IsNullOrEmpty(tse.Manufacturer) Then
+            MsgBox("Die Einstellungen der TSE sind unvollständig (Kassen-ID oder Hersteller fehlt). Bitte richten Sie die TSE neu ein.", MsgBoxStyle.Critical, "TSE")
+            Return False
+        End If
+        Return True
+    End Function
+
     Public Sub New()
         Sources = New List(Of CDatabase)()
     End Sub

@@ -101,13 +101,16 @@ Public Class CEmailReceiver
         With emailComponent
             em = .CopyMail()
             If (em IsNot Nothing) Then
-                ' The fetched mails are plain Chilkat mails; the list holds CEmailMessage copies of them.
+                ' The fetched mails are plain Chilkat mails: each is copied into a CEmailMessage through
+                ' its file in the Inbox folder.
                 _lstMails = New CEmailList(New Chilkat.EmailBundle)
-                For i = 0 To em.MessageCount - 1 : _lstMails.Add(CEmailMessageOld.FromChilkatMail(em.GetEmail(i))) : Next
-                For i = 0 To _lstMails.Count - 1
+                For i = 0 To em.MessageCount - 1
                     outputFile = String.Format("{0}\Mail_{1}.txt", path, Format(Now, "yyyyMMdd_hhmmss"))
-                    singleMail = _lstMails.Item(i)
+                    singleMail = New CEmailMessage
+                    em.GetEmail(i).SaveEml(outputFile)
+                    singleMail.LoadEml(outputFile)
                     singleMail.path = outputFile
+                    _lstMails.Add(singleMail)
                 Next
                 If (deleteReadMail) Then
                     If (.DeleteBundle(em) <> True) Then

@@ -93,10 +93,7 @@ Public MustInherit Class CTableAdapterBase(Of TTable As {Global.System.Data.Data
     ''' <summary>Fills the table with "SELECT columns FROM table " &amp; clause; each ? in clause takes the next value.</summary>
     Protected Function FillWhere(ByVal dataTable As TTable, ByVal clause As String, ByVal ParamArray values() As Object) As Integer
         Dim list As String = If(Columns.Length = 0, "*", String.Join(", ", Bracketed(Columns)))
-        Dim cmd As Global.System.Data.OleDb.OleDbCommand = NewCommand("SELECT " & list & " FROM [" & _tableName & "] " & clause)
-        For i As Integer = 0 To values.Length - 1
-            cmd.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("p" & i.ToString(), If(values(i), DBNull.Value)))
-        Next
+        Dim cmd As Global.System.Data.OleDb.OleDbCommand = NewCommand("SELECT " & list & " FROM [" & _tableName & "] " & clause, values)
         Adapter.SelectCommand = cmd
         If _clearBeforeFill Then dataTable.Clear()
         Return Adapter.Fill(dataTable)
@@ -104,10 +101,7 @@ Public MustInherit Class CTableAdapterBase(Of TTable As {Global.System.Data.Data
 
     ''' <summary>Runs a scalar query on the adapter's connection (opened for the call if closed).</summary>
     Protected Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
-        Dim cmd As Global.System.Data.OleDb.OleDbCommand = NewCommand(sql)
-        For i As Integer = 0 To values.Length - 1
-            cmd.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("p" & i.ToString(), If(values(i), DBNull.Value)))
-        Next
+        Dim cmd As Global.System.Data.OleDb.OleDbCommand = NewCommand(sql, values)
         Dim wasClosed As Boolean = (cmd.Connection.State = Global.System.Data.ConnectionState.Closed)
         If wasClosed Then cmd.Connection.Open()
         Try
@@ -117,9 +111,13 @@ Public MustInherit Class CTableAdapterBase(Of TTable As {Global.System.Data.Data
         End Try
     End Function
 
-    Private Function NewCommand(ByVal sql As String) As Global.System.Data.OleDb.OleDbCommand
+    ''' <summary>A command on the adapter's connection and transaction; the values fill its ? placeholders in order.</summary>
+    Private Function NewCommand(ByVal sql As String, ByVal ParamArray values() As Object) As Global.System.Data.OleDb.OleDbCommand
         Dim cmd As New Global.System.Data.OleDb.OleDbCommand(sql, Connection)
         cmd.Transaction = _transaction
+        For i As Integer = 0 To values.Length - 1
+            cmd.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("p" & i.ToString(), If(values(i), DBNull.Value)))
+        Next
         Return cmd
     End Function
 

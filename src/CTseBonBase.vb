@@ -79,10 +79,10 @@ Public MustInherit Class CTseBonBase
             Me.dateTimeOfInvoice = .receiptDate.ToUniversalTime
             ' Per-rate sums are looked up by the VAT rate value itself, and the tax-free share is
             ' the entry keyed 0.
-            Me.sumNormVat = CType(.Item(norm), Double)
-            Me.sumReduced1Vat = CType(.Item(reduced), Double)
-            Me.sumReduced2Vat = CType(.Item(reduced2), Double)
-            Me.sumNoVat = CType(.Item(0), Double)
+            Me.sumNormVat = CType(bon(norm), Double)
+            Me.sumReduced1Vat = CType(bon(reduced), Double)
+            Me.sumReduced2Vat = CType(bon(reduced2), Double)
+            Me.sumNoVat = CType(bon(0), Double)
             Me.sumCash = .SumCash
             Me.sumNonCash = .SumNonCash
             Me.sumSpecial = CType(special1, Double)

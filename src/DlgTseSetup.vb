@@ -114,9 +114,9 @@ Public Class DlgTseSetup
     'Bevor wir die TSE einrichten, einen Selftest durchführen
 
     Dim result As Integer = tseWrapperGermany.RunSelfTest()
-    ' Zero and TSE_ERROR_KNOWN_PIN_USER_UNKNOWN both count as a passed self-test. Any other code
+    ' Zero and TSE_ERROR_CLIENT_NOT_REGISTERED both count as a passed self-test. Any other code
     ' marks the stored config as not successful.
-    If (result <> 0) And Not (result = CTseAPIBase.TseErrorCode.TSE_ERROR_KNOWN_PIN_USER_UNKNOWN) Then
+    If (result <> 0) And Not (result = CTseAPIBase.TseErrorCode.TSE_ERROR_CLIENT_NOT_REGISTERED) Then
       MsgBox(String.Format("Der Selbsttest des TSE Moduls ist fehlerhaft. Fehlernummer: {0}", result))
       config.Successful = False
       TseProfileValues.WriteToConfig(config)

@@ -167,6 +167,13 @@ Partial Public Class MdiArtikelverwaltung
     ''' </summary>
     Private scanmode As EScanmode
     Private inmode As EIncomingMode
+    Private Enum EScanmode
+        none
+        inventory
+    End Enum
+    Private Enum EIncomingMode
+        none
+    End Enum
     Private previousValue As Object
     Private orderPos As COrderPositions
     ''' <summary>

@@ -49,7 +49,7 @@ Partial Public Class MdiTerminplaner
     ''' An unknown label id falls back to the first entry of myScheduleLabelList, so that list must
     ''' hold at least one label before this is read.
     ''' </summary>
-    Private Default ReadOnly Property LabelItem(id As Integer) As CScheduleLabel
+    Friend Default ReadOnly Property LabelItem(id As Integer) As CScheduleLabel
         Get
             Dim label As CScheduleLabel = Nothing
             If myScheduleLabelDict.TryGetValue(id, label) Then

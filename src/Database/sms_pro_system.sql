@@ -402,7 +402,7 @@ INSERT INTO "evenodd_lu" ("id", "bezeichnung") VALUES (1, 'jede Woche');
 INSERT INTO "evenodd_lu" ("id", "bezeichnung") VALUES (2, 'gerade Woche');
 INSERT INTO "evenodd_lu" ("id", "bezeichnung") VALUES (3, 'ungerade Woche');
 INSERT INTO "bool_lu" ("id", "bezeichnung") VALUES (1, 'ja');
-INSERT INTO "bool_lu" ("id", "bezeichnung") VALUES (2, 'nein');
+INSERT INTO "bool_lu" ("id", "bezeichnung") VALUES (0, 'nein');
 INSERT INTO "janeinleicht_lu" ("id", "beschreibung") VALUES (1, 'ja');
 INSERT INTO "janeinleicht_lu" ("id", "beschreibung") VALUES (2, 'nein');
 INSERT INTO "janeinleicht_lu" ("id", "beschreibung") VALUES (3, 'leicht');

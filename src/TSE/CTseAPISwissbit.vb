@@ -517,7 +517,7 @@ _end:
         Public Overrides Function GetCertificationId() As String
             Dim ReturnValue As String
             Try
-                Dim certificateLength As Object = 0 'uinteger
+                Dim certificateLength As Integer = 0
                 Dim result As Integer
                 Dim certificateData As IntPtr
 

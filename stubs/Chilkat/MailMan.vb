@@ -55,9 +55,12 @@ Namespace Chilkat
             Return ok
         End Function
 
-        ''' <summary>Connects (if not yet) and logs in; True also when no user name is set.</summary>
+        ''' <summary>Logs in (True also when no user name is set); a connection opened for this is closed again.</summary>
         Public Function VerifySmtpLogin() As Boolean
-            Return Attempt(Sub() SmtpReady())
+            Dim wasOpen As Boolean = _smtp IsNot Nothing AndAlso _smtp.IsConnected
+            Dim ok As Boolean = Attempt(Sub() SmtpReady())
+            If Not wasOpen Then SmtpReset()
+            Return ok
         End Function
 
         Public Function OpenSmtpConnection() As Boolean

@@ -456,6 +456,7 @@ Namespace DevExpress.XtraEditors
         Both = 0
         Panel1 = 1
         Panel2 = 2
+        AllVisible = 0
     End Enum
 
     Public Enum SplitFixedPanel

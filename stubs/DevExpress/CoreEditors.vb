@@ -91,6 +91,12 @@ Namespace DevExpress.XtraEditors
         Public Property ErrorText As String = ""
         Public Property IsModified As Boolean
 
+        Public ReadOnly Property IsEditorActive As Boolean
+            Get
+                Return ContainsFocus
+            End Get
+        End Property
+
         Public Property [ReadOnly] As Boolean
             Get
                 Return _properties.ReadOnly

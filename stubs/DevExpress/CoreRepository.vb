@@ -39,6 +39,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AllowFocused As Boolean = True
         Public Property AllowNullInput As DefaultBoolean = DefaultBoolean.Default
         Public Property NullText As String = ""
+        Public Property EditValueChangedFiringMode As EditValueChangedFiringMode
 
         Public Property [ReadOnly] As Boolean
             Get
@@ -291,6 +292,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ValueGrayed As Object
         Public Property AllowGrayed As Boolean
         Public Property GlyphAlignment As HorzAlignment
+        Public Property NullStyle As StyleIndeterminate
 
         Friend Overrides Function CreateEditor() As BaseEdit
             Return New CheckEdit()
@@ -308,6 +310,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property IsFloatValue As Boolean = True
         Public Property MaxValue As Decimal
         Public Property MinValue As Decimal
+        Public Property SpinStyle As SpinStyles
 
         Friend Overrides Function CreateEditor() As BaseEdit
             Return New SpinEdit()
@@ -325,6 +328,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property MaxValue As Date
         Public Property ShowToday As Boolean = True
         Public Property ShowClear As Boolean = True
+        Public ReadOnly Property VistaTimeProperties As New RepositoryItemTimeEdit()
 
         Public Overrides Function GetDisplayText(editValue As Object) As String
             If TypeOf editValue Is Date AndAlso (DisplayFormat.FormatType = FormatType.None OrElse DisplayFormat.FormatString = "") AndAlso Not Mask.UseMaskAsDisplayFormat Then
@@ -485,6 +489,8 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Class ImageComboBoxItem
+        Inherits ComboBoxItem
+
         Public Sub New()
         End Sub
         Public Sub New(description As String, value As Object, imageIndex As Integer)
@@ -502,7 +508,6 @@ Namespace DevExpress.XtraEditors.Controls
             Me.New(Convert.ToString(value), value, -1)
         End Sub
         Public Property Description As String = ""
-        Public Property Value As Object
         Public Property ImageIndex As Integer = -1
         Public Overrides Function ToString() As String
             Return Description

@@ -96,6 +96,12 @@ Namespace DevExpress.Utils
         Public Property FormatString As String = ""
         Public Property Format As IFormatProvider
 
+        Public Function GetFormatString() As String
+            If String.IsNullOrEmpty(FormatString) Then Return "{0}"
+            If FormatString.Contains("{0") Then Return FormatString
+            Return "{0:" & FormatString & "}"
+        End Function
+
         Public Function GetDisplayText(val As Object) As String
             If val Is Nothing OrElse TypeOf val Is DBNull Then Return ""
             Dim fs = FormatString
@@ -127,6 +133,14 @@ Namespace DevExpress.Utils
         Public Property VAlignment As VertAlignment
         Public Property WordWrap As WordWrap
         Public Property Trimming As Trimming
+
+        Public Shared ReadOnly Property DefaultOptionsMultiLine As New TextOptions() With {.WordWrap = WordWrap.Wrap}
+
+        Public Function GetStringFormat(defaultOptions As TextOptions) As StringFormat
+            Dim sf = GetStringFormat()
+            If WordWrap = WordWrap.Default AndAlso defaultOptions IsNot Nothing AndAlso defaultOptions.WordWrap = WordWrap.Wrap Then sf.FormatFlags = sf.FormatFlags And Not StringFormatFlags.NoWrap
+            Return sf
+        End Function
 
         Public Function GetStringFormat() As StringFormat
             Dim sf As New StringFormat()
@@ -339,8 +353,20 @@ Namespace DevExpress.Utils
         Public Property ShowBeak As Boolean
         Public Property ToolTipLocation As ToolTipLocation
         Public Property IconType As ToolTipIconType
+        Public Property CloseOnClick As DefaultBoolean
+        Public ReadOnly Property Appearance As New AppearanceObject()
+        Public ReadOnly Property AppearanceTitle As New AppearanceObject()
+
+        ''' <summary>The object the shown hint is about (set by the control asking for the hint).</summary>
+        Public Property ActiveObject As Object
 
         Public Event BeforeShow As EventHandler(Of ToolTipControllerShowEventArgs)
+
+        ''' <summary>Shows the super tip's text as the control's tooltip.</summary>
+        Public Sub SetSuperTip(c As Control, tip As SuperToolTip)
+            If c Is Nothing Then Return
+            _tip.SetToolTip(c, If(tip Is Nothing, Nothing, tip.ToText()))
+        End Sub
 
         Public Sub ShowHint(text As String, location As Point)
             _tip.Show(text, Form.ActiveForm, If(Form.ActiveForm Is Nothing, location, Form.ActiveForm.PointToClient(location)), AutoPopDelay)
@@ -405,6 +431,7 @@ Namespace DevExpress.LookAndFeel
         Public Property UseWindowsXPTheme As Boolean
         Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
         Public Property SkinName As String = "DevExpress Style"
+        Public Property ParentLookAndFeel As UserLookAndFeel
 
         Public ReadOnly Property ActiveSkinName As String
             Get

@@ -838,6 +838,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property WordWrap As Boolean = True
         Public Property ScrollBars As ScrollBars = ScrollBars.Vertical
         Public Property AcceptsTab As Boolean
+        Public Property LinesCount As Integer
 
         Friend Overrides Function CreateEditor() As BaseEdit
             Return New MemoEdit()

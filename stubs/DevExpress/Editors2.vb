@@ -130,11 +130,18 @@ Namespace DevExpress.XtraEditors
         Public Event SelectedIndexChanged As EventHandler
         Public Event SelectedValueChanged As EventHandler
 
-        Public ReadOnly Property Items As ListBox.ObjectCollection
+        Private _items As ListBoxItemCollection
+
+        Public ReadOnly Property Items As ListBoxItemCollection
             Get
-                Return List.Items
+                If _items Is Nothing Then _items = CreateItems()
+                Return _items
             End Get
         End Property
+
+        Protected Overridable Function CreateItems() As ListBoxItemCollection
+            Return New ListBoxItemCollection(List)
+        End Function
 
         Public Property DataSource As Object
             Get
@@ -247,6 +254,10 @@ Namespace DevExpress.XtraEditors
             Return List.FindStringExact(s)
         End Function
 
+        Public Function FindStringExact(s As String, startIndex As Integer) As Integer
+            Return List.FindStringExact(s, startIndex - 1)
+        End Function
+
         Public Sub SetSelected(index As Integer, value As Boolean)
             List.SetSelected(index, value)
         End Sub
@@ -278,6 +289,16 @@ Namespace DevExpress.XtraEditors
     Public Class ImageListBoxControl
         Inherits BaseImageListBoxControl
 
+        Protected Overrides Function CreateItems() As ListBoxItemCollection
+            Return New ImageListBoxItemCollection(List)
+        End Function
+
+        Public Shadows ReadOnly Property Items As ImageListBoxItemCollection
+            Get
+                Return DirectCast(MyBase.Items, ImageListBoxItemCollection)
+            End Get
+        End Property
+
         Public Shadows Property SelectedItem As ImageListBoxItem
             Get
                 Return TryCast(List.SelectedItem, ImageListBoxItem)
@@ -290,6 +311,16 @@ Namespace DevExpress.XtraEditors
 
     Public Class BaseCheckedListBoxControl
         Inherits BaseListBoxControl
+
+        Protected Overrides Function CreateItems() As ListBoxItemCollection
+            Return New CheckedListBoxItemCollection(List)
+        End Function
+
+        Public Shadows ReadOnly Property Items As CheckedListBoxItemCollection
+            Get
+                Return DirectCast(MyBase.Items, CheckedListBoxItemCollection)
+            End Get
+        End Property
 
         Protected Overrides Function CreateList() As ListBox
             Dim l As New CheckedListBox()
@@ -306,10 +337,8 @@ Namespace DevExpress.XtraEditors
         Public Event ItemCheck As DevExpress.XtraEditors.Controls.ItemCheckEventHandler
         Public Event ItemChecking As ItemCheckingEventHandler
 
-        Private _syncing As Boolean
-
         Private Sub List_ItemCheck(sender As Object, e As System.Windows.Forms.ItemCheckEventArgs)
-            If _syncing Then Return
+            If Items.Syncing Then Return
             Dim ce As New ItemCheckingEventArgs(e.Index, e.NewValue, e.CurrentValue)
             RaiseEvent ItemChecking(Me, ce)
             If ce.Cancel Then
@@ -317,7 +346,7 @@ Namespace DevExpress.XtraEditors
                 Return
             End If
             Dim item = TryCast(List.Items(e.Index), CheckedListBoxItem)
-            If item IsNot Nothing Then item.CheckState = e.NewValue
+            If item IsNot Nothing Then item.SetStateQuietly(e.NewValue)
             BeginInvoke(New Action(Sub() RaiseEvent ItemCheck(Me, New DevExpress.XtraEditors.Controls.ItemCheckEventArgs(e.Index, e.NewValue))))
         End Sub
 
@@ -346,23 +375,6 @@ Namespace DevExpress.XtraEditors
             CheckedList.SetItemCheckState(index, value)
         End Sub
 
-        ''' <summary>Shows the items' own check states.</summary>
-        Protected Overrides Sub OnCreateControl()
-            MyBase.OnCreateControl()
-            SyncChecks()
-        End Sub
-
-        Friend Sub SyncChecks()
-            _syncing = True
-            Try
-                For i = 0 To List.Items.Count - 1
-                    Dim it = TryCast(List.Items(i), CheckedListBoxItem)
-                    If it IsNot Nothing Then CheckedList.SetItemCheckState(i, it.CheckState)
-                Next
-            Finally
-                _syncing = False
-            End Try
-        End Sub
 
         Public Sub CheckAll()
             For i = 0 To List.Items.Count - 1
@@ -524,12 +536,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public ReadOnly Property IsEditorActive As Boolean
-            Get
-                Return ContainsFocus
-            End Get
-        End Property
-
         Private Function TimeFormat() As String
             Dim m = Properties.Mask.EditMask
             If Not String.IsNullOrEmpty(m) Then Return m
@@ -632,6 +638,15 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function ParseText(text As String) As Object
             Return EditValue
         End Function
+
+        Public Overrides Property Text As String
+            Get
+                Return Convert.ToString(EditValue)
+            End Get
+            Set(value As String)
+                EditValue = value
+            End Set
+        End Property
 
         Protected Overrides Function FormatValue(value As Object, editing As Boolean) As String
             Return String.Join(Properties.SeparatorChar & " ", Properties.Items.Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) i.ToString()))
@@ -927,8 +942,24 @@ Namespace DevExpress.XtraEditors.Controls
             Me.CheckState = checkState
         End Sub
         Public Property Description As String
-        Public Property CheckState As CheckState
         Public Property Enabled As Boolean = True
+        Friend StateChanged As Action(Of CheckedListBoxItem)
+        Private _checkState As CheckState
+
+        Public Property CheckState As CheckState
+            Get
+                Return _checkState
+            End Get
+            Set(value As CheckState)
+                _checkState = value
+                StateChanged?.Invoke(Me)
+            End Set
+        End Property
+
+        Friend Sub SetStateQuietly(value As CheckState)
+            _checkState = value
+        End Sub
+
         Public Overrides Function ToString() As String
             Return If(String.IsNullOrEmpty(Description), MyBase.ToString(), Description)
         End Function
@@ -959,6 +990,152 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Delegate Sub ItemCheckingEventHandler(sender As Object, e As ItemCheckingEventArgs)
+
+    ''' <summary>A list box's items, kept in its native list.</summary>
+    Public Class ListBoxItemCollection
+        Implements IEnumerable
+
+        Protected ReadOnly Native As ListBox
+        Friend Syncing As Boolean
+
+        Friend Sub New(native As ListBox)
+            Me.Native = native
+        End Sub
+
+        Default Public Property Item(index As Integer) As Object
+            Get
+                Return Native.Items(index)
+            End Get
+            Set(value As Object)
+                Native.Items(index) = value
+                OnItemPlaced(index)
+            End Set
+        End Property
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return Native.Items.Count
+            End Get
+        End Property
+
+        Public Function Add(item As Object) As Integer
+            Dim i = Native.Items.Add(item)
+            OnItemPlaced(i)
+            Return i
+        End Function
+
+        Public Sub AddRange(items As Object())
+            For Each it In items
+                Add(it)
+            Next
+        End Sub
+
+        Public Sub Insert(index As Integer, item As Object)
+            Native.Items.Insert(index, item)
+            OnItemPlaced(index)
+        End Sub
+
+        Public Sub Remove(item As Object)
+            Native.Items.Remove(item)
+        End Sub
+
+        Public Sub RemoveAt(index As Integer)
+            Native.Items.RemoveAt(index)
+        End Sub
+
+        Public Sub Clear()
+            Native.Items.Clear()
+        End Sub
+
+        Public Function IndexOf(item As Object) As Integer
+            Return Native.Items.IndexOf(item)
+        End Function
+
+        Public Function Contains(item As Object) As Boolean
+            Return Native.Items.Contains(item)
+        End Function
+
+        Public Sub BeginUpdate()
+            Native.BeginUpdate()
+        End Sub
+
+        Public Sub EndUpdate()
+            Native.EndUpdate()
+        End Sub
+
+        Protected Overridable Sub OnItemPlaced(index As Integer)
+        End Sub
+
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return Native.Items.GetEnumerator()
+        End Function
+    End Class
+
+    Public Class ImageListBoxItemCollection
+        Inherits ListBoxItemCollection
+
+        Friend Sub New(native As ListBox)
+            MyBase.New(native)
+        End Sub
+
+        Public Overloads Function Add(value As Object, imageIndex As Integer) As Integer
+            Return Add(New ImageListBoxItem(value, imageIndex))
+        End Function
+    End Class
+
+    ''' <summary>A checked list's items: CheckedListBoxItems whose CheckState shows in the list.</summary>
+    Public Class CheckedListBoxItemCollection
+        Inherits ListBoxItemCollection
+
+        Friend Sub New(native As ListBox)
+            MyBase.New(native)
+        End Sub
+
+        Default Public Shadows Property Item(index As Integer) As CheckedListBoxItem
+            Get
+                Return TryCast(Native.Items(index), CheckedListBoxItem)
+            End Get
+            Set(value As CheckedListBoxItem)
+                MyBase.Item(index) = value
+            End Set
+        End Property
+
+        Public Overloads Function Add(value As Object, isChecked As Boolean) As Integer
+            Return Add(New CheckedListBoxItem(value, isChecked))
+        End Function
+
+        Public Overloads Function Add(value As Object, description As String) As Integer
+            Return Add(New CheckedListBoxItem(value, description))
+        End Function
+
+        Public Overloads Function Add(value As Object, description As String, checkState As CheckState, enabled As Boolean) As Integer
+            Return Add(New CheckedListBoxItem(value, description, checkState) With {.Enabled = enabled})
+        End Function
+
+        Public Overloads Sub AddRange(items As CheckedListBoxItem())
+            For Each it In items
+                Add(it)
+            Next
+        End Sub
+
+        Protected Overrides Sub OnItemPlaced(index As Integer)
+            Dim it = TryCast(Native.Items(index), CheckedListBoxItem)
+            If it Is Nothing Then Return
+            it.StateChanged = AddressOf ShowState
+            ShowState(it)
+        End Sub
+
+        Private Sub ShowState(it As CheckedListBoxItem)
+            Dim idx = Native.Items.IndexOf(it)
+            If idx < 0 Then Return
+            Syncing = True
+            Try
+                DirectCast(Native, CheckedListBox).SetItemCheckState(idx, it.CheckState)
+            Finally
+                Syncing = False
+            End Try
+        End Sub
+    End Class
 
 End Namespace
 
@@ -1024,12 +1201,25 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemCheckedComboBoxEdit
         Inherits RepositoryItemPopupBase
 
-        Public ReadOnly Property Items As New DXCollection(Of CheckedListBoxItem)
+        Public ReadOnly Property Items As New CheckedComboBoxItemCollection()
         Public Property SeparatorChar As Char = ","c
         Public Property SelectAllItemCaption As String = ""
         Public Property SelectAllItemVisible As Boolean = True
         Public Property ShowPopupCloseButton As Boolean = True
         Public Property PopupFormMinSize As Size
+    End Class
+
+    Public Class CheckedComboBoxItemCollection
+        Inherits DXCollection(Of CheckedListBoxItem)
+
+        Public Overloads Sub Add(value As Object)
+            Dim it = TryCast(value, CheckedListBoxItem)
+            MyBase.Add(If(it, New CheckedListBoxItem(value)))
+        End Sub
+
+        Public Overloads Sub Add(value As Object, description As String)
+            MyBase.Add(New CheckedListBoxItem(value, description))
+        End Sub
     End Class
 
     Public Class RepositoryItemCalcEdit

@@ -35,6 +35,34 @@ Namespace DevExpress.XtraGrid
         Public Property FieldName As String = ""
         Public Property DisplayFormat As String = ""
         Public Property Tag As Object
+        Friend Column As Columns.GridColumn
+
+        ''' <summary>The total over the view's rows (the item's field, else its column's field).</summary>
+        Public ReadOnly Property SummaryValue As Object
+            Get
+                If Column Is Nothing OrElse Column.View Is Nothing Then Return Nothing
+                Dim v = Column.View
+                Dim field = If(String.IsNullOrEmpty(FieldName), Column.FieldName, FieldName)
+                Dim col = If(v.Columns.ColumnByFieldName(field), Column)
+                Dim vals As New List(Of Decimal)
+                For h = 0 To v.RowCount - 1
+                    Dim x = v.GetRowCellValue(h, col)
+                    If x Is Nothing OrElse TypeOf x Is DBNull Then Continue For
+                    Try
+                        vals.Add(Convert.ToDecimal(x))
+                    Catch ex As Exception
+                    End Try
+                Next
+                Select Case SummaryType
+                    Case SummaryItemType.Count : Return v.RowCount
+                    Case SummaryItemType.Min : Return If(vals.Count = 0, Nothing, CObj(vals.Min()))
+                    Case SummaryItemType.Max : Return If(vals.Count = 0, Nothing, CObj(vals.Max()))
+                    Case SummaryItemType.Average : Return If(vals.Count = 0, Nothing, CObj(vals.Average()))
+                    Case SummaryItemType.None : Return Nothing
+                    Case Else : Return vals.Sum()
+                End Select
+            End Get
+        End Property
 
         Public Sub New()
         End Sub
@@ -160,6 +188,10 @@ Namespace DevExpress.XtraGrid.Columns
         Public ReadOnly Property AppearanceCell As New AppearanceObject()
         Public ReadOnly Property AppearanceHeader As New AppearanceObject()
         Public ReadOnly Property SummaryItem As New GridSummaryItem()
+
+        Public Sub New()
+            SummaryItem.Column = Me
+        End Sub
 
         Public Property Caption As String
             Get

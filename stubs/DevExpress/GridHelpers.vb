@@ -24,6 +24,23 @@ Namespace DevExpress.XtraGrid
             Return Nothing
         End Function
 
+        ''' <summary>The texts a cell editor offers to choose from (lookup display texts, combo items), or Nothing.</summary>
+        Public Function ChoiceTexts(item As RepositoryItem) As List(Of String)
+            Dim lu = TryCast(item, RepositoryItemLookUpEditBase)
+            If lu IsNot Nothing Then
+                Dim res As New List(Of String)
+                For Each r In lu.GetRows()
+                    res.Add(Convert.ToString(lu.GetField(r, If(lu.DisplayMember <> "", lu.DisplayMember, lu.ValueMember))))
+                Next
+                Return res
+            End If
+            Dim ic = TryCast(item, RepositoryItemImageComboBox)
+            If ic IsNot Nothing Then Return ic.Items.Cast(Of Object)().Select(Function(i) item.GetDisplayText(i.Value)).ToList()
+            Dim cb = TryCast(item, RepositoryItemComboBox)
+            If cb IsNot Nothing Then Return cb.Items.Cast(Of Object)().Select(Function(i) Convert.ToString(i)).ToList()
+            Return Nothing
+        End Function
+
         Public Function IsCheck(item As RepositoryItem) As Boolean
             Return TypeOf item Is RepositoryItemCheckEdit
         End Function
@@ -35,6 +52,13 @@ Namespace DevExpress.XtraGrid
                 For Each r In lu.GetRows()
                     Dim shown = Convert.ToString(lu.GetField(r, If(lu.DisplayMember <> "", lu.DisplayMember, lu.ValueMember)))
                     If String.Equals(shown, CStr(v), StringComparison.CurrentCultureIgnoreCase) Then Return lu.GetField(r, lu.ValueMember)
+                Next
+                If CStr(v) = "" Then Return DBNull.Value
+            End If
+            Dim ic = TryCast(item, RepositoryItemImageComboBox)
+            If ic IsNot Nothing AndAlso TypeOf v Is String Then
+                For Each i In ic.Items
+                    If item.GetDisplayText(i.Value) = CStr(v) Then Return i.Value
                 Next
             End If
             Return v

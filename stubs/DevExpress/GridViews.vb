@@ -41,6 +41,7 @@ Namespace DevExpress.XtraGrid.Views.Base
     Public Class CustomColumnDataEventArgs
         Inherits EventArgs
         Public ReadOnly Property Column As GridColumn
+        Public Property RowHandle As Integer = XtraGrid.GridControl.InvalidRowHandle
         Public ReadOnly Property ListSourceRowIndex As Integer
         Public ReadOnly Property IsGetData As Boolean
         Public ReadOnly Property Row As Object
@@ -320,6 +321,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim pd = Data.FindProperty(col.FieldName)
             If pd IsNot Nothing AndAlso col.UnboundType = UnboundColumnType.Bound Then Return pd.GetValue(row)
             Dim e As New CustomColumnDataEventArgs(col, sourceIndex, row, Nothing, True)
+            Dim h = Data.Rows.IndexOf(sourceIndex)
+            If h >= 0 Then e.RowHandle = h
             RaiseEvent CustomUnboundColumnData(Me, e)
             If e.Value Is Nothing AndAlso pd IsNot Nothing Then Return pd.GetValue(row)
             Return e.Value
@@ -488,7 +491,14 @@ Namespace DevExpress.XtraGrid.Views.Base
             FocusedRowHandle = Math.Max(0, _focused + delta)
         End Sub
 
+        Friend Overridable ReadOnly Property IsMultiSelect As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
         Public Function GetSelectedRows() As Integer()
+            If Not IsMultiSelect Then Return If(IsValidRowHandle(_focused), New Integer() {_focused}, New Integer() {})
             If _selected.Count = 0 AndAlso IsValidRowHandle(_focused) Then Return New Integer() {_focused}
             Return _selected.Where(Function(h) IsValidRowHandle(h)).OrderBy(Function(h) h).ToArray()
         End Function
@@ -746,9 +756,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim bs = TryCast(GridControl.DataSource, BindingSource)
                 If bs IsNot Nothing AndAlso String.IsNullOrEmpty(GridControl.DataMember) Then
                     _cm = bs.CurrencyManager
-                Else
-                    Dim ctx = If(GridControl.BindingContext, New BindingContext())
-                    _cm = TryCast(ctx(GridControl.DataSource, If(GridControl.DataMember, "")), CurrencyManager)
+                ElseIf GridControl.BindingContext IsNot Nothing Then
+                    _cm = TryCast(GridControl.BindingContext(GridControl.DataSource, If(GridControl.DataMember, "")), CurrencyManager)
                 End If
             Catch ex As Exception
                 _cm = Nothing
@@ -797,6 +806,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Overrides Sub Attach()
             BuildDisplayColumns()
+            If Data.List IsNot Nothing Then HookCurrency()
             RefreshData()
         End Sub
 
@@ -821,6 +831,13 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim dc As DataGridViewColumn
                 If c.ColumnType Is GetType(Boolean) OrElse GridEditorHelper.IsCheck(c.ColumnEdit) Then
                     dc = New DataGridViewCheckBoxColumn()
+                ElseIf CanEdit(c) AndAlso CanEditView() AndAlso GridEditorHelper.ChoiceTexts(c.ColumnEdit) IsNot Nothing Then
+                    Dim cc As New DataGridViewComboBoxColumn() With {.DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing, .FlatStyle = FlatStyle.Flat}
+                    cc.Items.Add("")
+                    For Each t In GridEditorHelper.ChoiceTexts(c.ColumnEdit)
+                        If Not cc.Items.Contains(t) Then cc.Items.Add(t)
+                    Next
+                    dc = cc
                 Else
                     dc = New DataGridViewTextBoxColumn()
                 End If
@@ -1224,6 +1241,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Overrides Function CanEditView() As Boolean
             Return OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly
         End Function
+
+        Friend Overrides ReadOnly Property IsMultiSelect As Boolean
+            Get
+                Return OptionsSelection.MultiSelect
+            End Get
+        End Property
 
         Friend Overrides Sub ApplyViewOptions(g As DataGridView)
             g.ColumnHeadersVisible = OptionsView.ShowColumnHeaders

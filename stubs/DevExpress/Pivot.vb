@@ -261,11 +261,11 @@ Namespace DevExpress.XtraPivotGrid
             End Function
 
             Public Overloads Function GetHashCode(obj As Object()) As Integer Implements IEqualityComparer(Of Object()).GetHashCode
-                Dim h = 17
+                Dim h As Long = 17
                 For Each o In obj
-                    h = h * 31 + If(o Is Nothing, 0, o.GetHashCode())
+                    h = (h * 31 + If(o Is Nothing, 0, o.GetHashCode())) And &H7FFFFFFFL
                 Next
-                Return h
+                Return CInt(h)
             End Function
         End Class
 

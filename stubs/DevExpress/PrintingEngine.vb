@@ -254,10 +254,10 @@ Namespace DevExpress.XtraPrinting
             Private Shared ReadOnly Dirs As String() = {"/usr/share/fonts/truetype/dejavu", "/usr/share/fonts/truetype/liberation",
                 "/usr/share/fonts/truetype", "/usr/share/fonts", Environment.GetFolderPath(Environment.SpecialFolder.Fonts)}
             Private Shared ReadOnly Faces As New Dictionary(Of String, String())() From {
-                {"R", {"DejaVuSans.ttf", "LiberationSans-Regular.ttf", "arial.ttf"}},
-                {"B", {"DejaVuSans-Bold.ttf", "LiberationSans-Bold.ttf", "arialbd.ttf"}},
-                {"I", {"DejaVuSans-Oblique.ttf", "LiberationSans-Italic.ttf", "ariali.ttf"}},
-                {"BI", {"DejaVuSans-BoldOblique.ttf", "LiberationSans-BoldItalic.ttf", "arialbi.ttf"}}}
+                {"R", {"LiberationSans-Regular.ttf", "arial.ttf", "DejaVuSansCondensed.ttf", "DejaVuSans.ttf"}},
+                {"B", {"LiberationSans-Bold.ttf", "arialbd.ttf", "DejaVuSansCondensed-Bold.ttf", "DejaVuSans-Bold.ttf"}},
+                {"I", {"LiberationSans-Italic.ttf", "ariali.ttf", "DejaVuSansCondensed-Oblique.ttf", "DejaVuSans-Oblique.ttf"}},
+                {"BI", {"LiberationSans-BoldItalic.ttf", "arialbi.ttf", "DejaVuSansCondensed-BoldOblique.ttf", "DejaVuSans-BoldOblique.ttf"}}}
 
             Public Function ResolveTypeface(familyName As String, bold As Boolean, italic As Boolean) As PdfSharp.Fonts.FontResolverInfo Implements PdfSharp.Fonts.IFontResolver.ResolveTypeface
                 Dim key = If(bold, "B", "") & If(italic, "I", "")
@@ -277,9 +277,9 @@ Namespace DevExpress.XtraPrinting
             Private Shared Function FindFile(face As String) As String
                 Dim names As String() = Nothing
                 If Not Faces.TryGetValue(face, names) Then Return Nothing
-                For Each d In Dirs
-                    If String.IsNullOrEmpty(d) OrElse Not System.IO.Directory.Exists(d) Then Continue For
-                    For Each n In names
+                For Each n In names
+                    For Each d In Dirs
+                        If String.IsNullOrEmpty(d) OrElse Not System.IO.Directory.Exists(d) Then Continue For
                         Dim p = System.IO.Path.Combine(d, n)
                         If System.IO.File.Exists(p) Then Return p
                     Next
@@ -319,6 +319,7 @@ Namespace DevExpress.XtraPrinting
                 Dim pp = pdf.AddPage()
                 pp.Width = PdfSharp.Drawing.XUnit.FromPoint(page.Width * 0.72)
                 pp.Height = PdfSharp.Drawing.XUnit.FromPoint(page.Height * 0.72)
+                If page.Items.Count = 0 Then Continue For
                 Using xg = PdfSharp.Drawing.XGraphics.FromPdfPage(pp)
                     xg.ScaleTransform(0.72)
                     For Each it In page.Items

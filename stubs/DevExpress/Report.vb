@@ -26,7 +26,7 @@ Namespace DevExpress.XtraReports.Parameters
     End Class
 
     Public Class ParameterCollection
-        Inherits DXCollection(Of Parameter)
+        Inherits DevExpress.XtraReports.UI.XRCollectionBase(Of Parameter)
 
         Default Public Overloads ReadOnly Property Item(name As String) As Parameter
             Get
@@ -73,6 +73,16 @@ Namespace DevExpress.XtraReports.UI
         UseColumnWidth = 2
     End Enum
 
+    ''' <summary>A report collection: adding an element it already holds changes nothing, as a designer may add it twice.</summary>
+    Public Class XRCollectionBase(Of T)
+        Inherits DXCollection(Of T)
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            If Contains(item) Then Return
+            MyBase.InsertItem(index, item)
+        End Sub
+    End Class
+
     ''' <summary>Binds a control property (Text) to a data field, "table.field" or "field".</summary>
     Public Class XRBinding
         Friend ReadOnly PropertyName As String
@@ -118,11 +128,11 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class XRControlStyleSheet
-        Inherits DXCollection(Of XRControlStyle)
+        Inherits XRCollectionBase(Of XRControlStyle)
     End Class
 
     Public Class XRControlCollection
-        Inherits DXCollection(Of XRControl)
+        Inherits XRCollectionBase(Of XRControl)
     End Class
 
     ''' <summary>Base of every report element; sizes are in the report's units (see <see cref="XtraReport.Dpi"/>).</summary>
@@ -153,8 +163,8 @@ Namespace DevExpress.XtraReports.UI
         Public Property CanGrow As Boolean = True
         Public Property KeepTogether As Boolean
         Public Property StyleName As String = ""
-        Public Property BorderColor As Color = Color.Black
-        Public Property BorderWidth As Single = 1
+        Friend BorderColor As Color = Color.Black
+        Friend BorderWidth As Single = 1
         Public Property Padding As PaddingInfo
         Public Property SnapLinePadding As PaddingInfo
         Public Property AnchorVertical As VerticalAnchorStyles
@@ -276,22 +286,11 @@ Namespace DevExpress.XtraReports.UI
         End Property
 
         ''' <summary>The report this control belongs to.</summary>
-        Public ReadOnly Property Report As XtraReportBase
+        Friend ReadOnly Property Report As XtraReportBase
             Get
                 Dim c As XRControl = Me
                 While c IsNot Nothing
                     If TypeOf c Is XtraReportBase Then Return DirectCast(c, XtraReportBase)
-                    c = c.Parent
-                End While
-                Return Nothing
-            End Get
-        End Property
-
-        Friend ReadOnly Property RootReport As XtraReport
-            Get
-                Dim c As XRControl = Me
-                While c IsNot Nothing
-                    If TypeOf c Is XtraReport Then Return DirectCast(c, XtraReport)
                     c = c.Parent
                 End While
                 Return Nothing
@@ -328,7 +327,7 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class XRTableCellCollection
-        Inherits DXCollection(Of XRTableCell)
+        Inherits XRCollectionBase(Of XRTableCell)
     End Class
 
     Public Class XRTableRow
@@ -343,7 +342,7 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class XRTableRowCollection
-        Inherits DXCollection(Of XRTableRow)
+        Inherits XRCollectionBase(Of XRTableRow)
     End Class
 
     Public Class XRTable
@@ -390,12 +389,12 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class CalculatedFieldCollection
-        Inherits DXCollection(Of CalculatedField)
+        Inherits XRCollectionBase(Of CalculatedField)
     End Class
 
     Public Class GroupField
-        Public Property FieldName As String
-        Public Property SortOrder As XRColumnSortOrder
+        Friend ReadOnly FieldName As String
+        Friend ReadOnly SortOrder As XRColumnSortOrder
 
         Public Sub New(fieldName As String, sortOrder As XRColumnSortOrder)
             Me.FieldName = fieldName
@@ -421,7 +420,7 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class BandCollection
-        Inherits DXCollection(Of Band)
+        Inherits XRCollectionBase(Of Band)
     End Class
 
     Public Class DetailBand

@@ -97,7 +97,8 @@ Namespace DevExpress.XtraReports.UI
             Dim prevKeys As String() = Nothing
             For i = 0 To owner.Rows.Count - 1
                 owner.RowIndex = i
-                Dim keys = groups.Select(Function(g) GroupKey(owner.Rows(i), g)).ToArray()
+                Dim row = owner.Rows(i)
+                Dim keys = groups.Select(Function(g) GroupKey(row, g)).ToArray()
                 For gi = 0 To groups.Count - 1
                     If prevKeys Is Nothing OrElse keys(gi) <> prevKeys(gi) Then
                         For gj = gi To groups.Count - 1

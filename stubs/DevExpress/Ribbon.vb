@@ -435,6 +435,8 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Caption As String = ""
         Public Property Description As String = ""
         Public Property Image As Image
+        Public Property HoverImage As Image
+        Public Property Hint As String = ""
         Public Property Tag As Object
         Public Property Value As Object
         Public Property Checked As Boolean

@@ -47,7 +47,7 @@ Namespace DevExpress.XtraRichEdit
                 If String.IsNullOrEmpty(value) Then
                     Text = ""
                 ElseIf value.TrimStart().StartsWith("{\rtf") Then
-                    Rtf = value
+                    Rtf = EscapeNonAscii(value)
                 Else
                     Text = value
                 End If
@@ -56,6 +56,24 @@ Namespace DevExpress.XtraRichEdit
 
         ''' <summary>RTF files are 8-bit text (Windows-1252), written without a byte order mark.</summary>
         Private Shared ReadOnly RtfEncoding As System.Text.Encoding = System.Text.Encoding.GetEncoding(1252)
+
+        ''' <summary>Writes characters above 127 as RTF escapes, as the RichTextBox reads only 7-bit RTF reliably.</summary>
+        Private Shared Function EscapeNonAscii(rtf As String) As String
+            Dim sb As New System.Text.StringBuilder(rtf.Length)
+            For Each ch In rtf
+                If AscW(ch) < 128 Then
+                    sb.Append(ch)
+                Else
+                    Dim bytes = RtfEncoding.GetBytes(ch.ToString())
+                    If bytes.Length = 1 AndAlso bytes(0) <> AscW("?"c) Then
+                        sb.Append("\'").Append(bytes(0).ToString("x2"))
+                    Else
+                        sb.Append("\u").Append(CShort(AscW(ch) - If(AscW(ch) > 32767, 65536, 0))).Append("?"c)
+                    End If
+                End If
+            Next
+            Return sb.ToString()
+        End Function
 
         Public Sub LoadDocument(fileName As String, format As DocumentFormat)
             If format = DocumentFormat.PlainText Then

@@ -361,7 +361,11 @@ Namespace DevExpress.XtraRichEdit.UI
     Public Class QuickPrintItem
         Inherits RichEditCommandBarButtonItem
         Friend Overrides Sub Execute(box As RichEditControl)
-            box.Print()
+            Try
+                box.Print()
+            Catch ex As Drawing.Printing.InvalidPrinterException
+                MessageBox.Show(ex.Message)
+            End Try
         End Sub
     End Class
 
@@ -370,7 +374,11 @@ Namespace DevExpress.XtraRichEdit.UI
         Friend Overrides Sub Execute(box As RichEditControl)
             Using pd = box.CreatePrintDocument(), dlg As New System.Windows.Forms.PrintDialog()
                 dlg.Document = pd
-                If dlg.ShowDialog() = DialogResult.OK Then pd.Print()
+                Try
+                    If dlg.ShowDialog() = DialogResult.OK Then pd.Print()
+                Catch ex As Drawing.Printing.InvalidPrinterException
+                    MessageBox.Show(ex.Message)
+                End Try
             End Using
         End Sub
     End Class
@@ -380,7 +388,11 @@ Namespace DevExpress.XtraRichEdit.UI
         Friend Overrides Sub Execute(box As RichEditControl)
             Using pd = box.CreatePrintDocument(), dlg As New PrintPreviewDialog()
                 dlg.Document = pd
-                dlg.ShowDialog()
+                Try
+                    dlg.ShowDialog()
+                Catch ex As Drawing.Printing.InvalidPrinterException
+                    MessageBox.Show(ex.Message)
+                End Try
             End Using
         End Sub
     End Class

@@ -105,6 +105,8 @@ Namespace DevExpress.XtraScheduler
     End Class
 
     Public Class TimeOfDayInterval
+        Public Shared ReadOnly Property Empty As New TimeOfDayInterval(TimeSpan.Zero, TimeSpan.Zero)
+
         Public Property Start As TimeSpan
         Public Property [End] As TimeSpan
 
@@ -167,6 +169,11 @@ Namespace DevExpress.XtraScheduler
     Public Class RecurrenceInfo
         Public Property Start As DateTime
         Public Property [End] As DateTime
+
+        ''' <summary>A plain description of an appointment's recurrence (the stand-in stores no patterns).</summary>
+        Public Shared Function GetDescription(apt As Appointment, firstDayOfWeek As DayOfWeek) As String
+            Return apt.Start.ToString("t") & " - " & apt.End.ToString("t")
+        End Function
     End Class
 
     ''' <summary>An appointment; when it belongs to a storage, each change is written to its DataSource row.</summary>
@@ -676,13 +683,25 @@ Namespace DevExpress.XtraScheduler
 
         Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
             If Loading OrElse (Owner IsNot Nothing AndAlso Owner.Writing) Then Return
-            If e.ListChangedType = ListChangedType.ItemChanged AndAlso e.PropertyDescriptor IsNot Nothing Then
-                ' a field edited elsewhere: reread
+            If e.ListChangedType = ListChangedType.ItemChanged AndAlso RereadItem(e.NewIndex) Then
+                If Owner IsNot Nothing Then Owner.OnDataChanged()
+                Return
             End If
             Reload()
         End Sub
 
         Friend MustOverride Sub Load()
+
+        ''' <summary>Rereads the object of one changed row; False when a full reload is needed.</summary>
+        Friend Overridable Function RereadItem(index As Integer) As Boolean
+            Return False
+        End Function
+
+        ''' <summary>The identity of a row (the DataRow behind a DataRowView), to keep objects across reloads.</summary>
+        Friend Shared Function RowKey(row As Object) As Object
+            Dim drv = TryCast(row, DataRowView)
+            Return If(drv Is Nothing, row, drv.Row)
+        End Function
 
         Friend Shared Function GetField(row As Object, member As String) As Object
             If row Is Nothing OrElse String.IsNullOrEmpty(member) Then Return Nothing
@@ -766,17 +785,36 @@ Namespace DevExpress.XtraScheduler
         End Function
 
         Friend Overrides Sub Load()
+            Dim old As New Dictionary(Of Object, Appointment)
+            For Each a In Items
+                If a.Row IsNot Nothing Then old(RowKey(a.Row)) = a
+            Next
             Items.Clear()
             Dim l = GetList()
             If l Is Nothing Then Return
             For Each row In l
-                Dim a As New Appointment()
+                Dim a As Appointment = Nothing
+                If Not old.TryGetValue(RowKey(row), a) Then a = New Appointment()
                 ReadRow(a, row)
                 a.Row = row
                 a.Storage = Me
                 Items.Add(a)
             Next
         End Sub
+
+        Friend Overrides Function RereadItem(index As Integer) As Boolean
+            Dim l = GetList()
+            If l Is Nothing OrElse index < 0 OrElse index >= l.Count Then Return False
+            Dim key = RowKey(l(index))
+            For Each a In Items
+                If a.Row IsNot Nothing AndAlso RowKey(a.Row) Is key Then
+                    ReadRow(a, l(index))
+                    a.Row = l(index)
+                    Return True
+                End If
+            Next
+            Return False
+        End Function
 
         Private Sub ReadRow(a As Appointment, row As Object)
             Dim st = GetField(row, Mappings.Start)
@@ -976,6 +1014,10 @@ Namespace DevExpress.XtraScheduler
                     Case FieldValueType.DateTime : tp = GetType(DateTime)
                     Case FieldValueType.Boolean : tp = GetType(Boolean)
                     Case FieldValueType.Integer : tp = GetType(Integer)
+                    Case FieldValueType.Object
+                        Dim nn = n
+                        Dim sample = Items.Select(Function(r) r.CustomFields(nn)).FirstOrDefault(Function(v) v IsNot Nothing AndAlso Not TypeOf v Is DBNull)
+                        If sample IsNot Nothing AndAlso (TypeOf sample Is Integer OrElse TypeOf sample Is Short OrElse TypeOf sample Is Long OrElse TypeOf sample Is Byte) Then tp = GetType(Integer)
                 End Select
                 t.Columns.Add(n, tp)
             Next

@@ -109,10 +109,55 @@ Namespace DevExpress.XtraScheduler.UI
                 _scheduler = value
                 If value IsNot Nothing Then AddHandler value.StorageDataChanged, Sub(s, e) ReloadResources()
                 ReloadResources()
+                If Not _hooked Then
+                    _hooked = True
+                    AddHandler ItemCheck, Sub(s, e) ShowChecked()
+                End If
             End Set
         End Property
 
+        Private _hooked As Boolean
+        Private _reloading As Boolean
+
+        Public ReadOnly Property CheckedItems As List(Of DevExpress.XtraEditors.Controls.CheckedListBoxItem)
+            Get
+                Return Items.OfType(Of DevExpress.XtraEditors.Controls.CheckedListBoxItem)().Where(Function(i) i.CheckState = CheckState.Checked).ToList()
+            End Get
+        End Property
+
+        ''' <summary>Shows the checked resources' columns in the scheduler, hides the others.</summary>
+        Private Sub ShowChecked()
+            If _reloading OrElse _scheduler Is Nothing Then Return
+            For Each it In Items
+                Dim r = TryCast(it, ResourceCheckedListBoxItem)
+                If r IsNot Nothing Then r.Resource.Visible = (r.CheckState = CheckState.Checked)
+            Next
+            _scheduler.Invalidate()
+        End Sub
+
         Friend Sub ReloadResources()
+            If _reloading Then Return
+            _reloading = True
+            Try
+                ReloadItems()
+            Finally
+                _reloading = False
+            End Try
+        End Sub
+
+        Private _shown As String
+
+        Private Sub ReloadItems()
+            Dim now = If(_scheduler Is Nothing OrElse _scheduler.Storage Is Nothing, "",
+                         String.Join("|", _scheduler.Storage.Resources.Items.Select(Function(r) Convert.ToString(r.Id) & ":" & r.Caption)))
+            If now = _shown AndAlso Items.Count = _scheduler.Storage.Resources.Items.Count Then
+                For i = 0 To Items.Count - 1
+                    Dim it = TryCast(Items(i), ResourceCheckedListBoxItem)
+                    If it IsNot Nothing Then it.Rebind(_scheduler.Storage.Resources.Items(i))
+                Next
+                Return
+            End If
+            _shown = now
             Items.Clear()
             If _scheduler Is Nothing OrElse _scheduler.Storage Is Nothing Then Return
             For Each r In _scheduler.Storage.Resources.Items
@@ -125,11 +170,22 @@ Namespace DevExpress.XtraScheduler.UI
     Public Class ResourceCheckedListBoxItem
         Inherits DevExpress.XtraEditors.Controls.CheckedListBoxItem
 
+        Private _resource As Resource
+
         Public ReadOnly Property Resource As Resource
+            Get
+                Return _resource
+            End Get
+        End Property
+
+        Friend Sub Rebind(r As Resource)
+            _resource = r
+            r.Visible = (CheckState = CheckState.Checked)
+        End Sub
 
         Public Sub New(resource As Resource)
             MyBase.New(Nothing, resource.Visible)
-            Me.Resource = resource
+            _resource = resource
             Value = Me
             Description = resource.Caption
         End Sub
@@ -224,10 +280,12 @@ Namespace DevExpress.XtraScheduler.UI
 
     Public Class ViewNavigatorRibbonPageGroup
         Inherits DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Public Property ShowCaptionButtonMode As DevExpress.XtraBars.Commands.Ribbon.ShowCaptionButtonMode
     End Class
 
     Public Class ViewSelectorRibbonPageGroup
         Inherits DevExpress.XtraBars.Ribbon.RibbonPageGroup
+        Public Property ShowCaptionButtonMode As DevExpress.XtraBars.Commands.Ribbon.ShowCaptionButtonMode
     End Class
 
     ''' <summary>Links the ribbon's scheduler items (view selector, navigator) to a scheduler.</summary>
@@ -237,6 +295,8 @@ Namespace DevExpress.XtraScheduler.UI
 
         Private _ribbon As DevExpress.XtraBars.Ribbon.RibbonControl
         Private _scheduler As SchedulerControl
+
+        Public Property TargetRibbonPageName As String = ""
 
         Public Sub New()
         End Sub

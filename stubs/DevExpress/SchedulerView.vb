@@ -277,9 +277,7 @@ Namespace DevExpress.XtraScheduler
             If e.Button <> MouseButtons.Left Then Return
             Dim box = HitBox(e.Location)
             If box IsNot Nothing Then
-                If Not ShowInplaceEditor(box.Appointment, box) Then
-                    If CanDo(AllowAppointmentEditEvent, OptionsCustomization.AllowAppointmentEdit, box.Appointment) Then ShowEditAppointmentForm(box.Appointment)
-                End If
+                If CanDo(AllowAppointmentEditEvent, OptionsCustomization.AllowAppointmentEdit, box.Appointment) Then ShowEditAppointmentForm(box.Appointment)
             Else
                 CreateNewAppointment()
             End If
@@ -296,6 +294,10 @@ Namespace DevExpress.XtraScheduler
             If e.Handled Then Return
             If e.KeyCode = Keys.Delete AndAlso SelectedAppointments.Count > 0 Then DeleteSelectedAppointments()
             If e.KeyCode = Keys.Enter AndAlso SelectedAppointments.Count > 0 Then ShowEditAppointmentForm(SelectedAppointments(0))
+            If e.KeyCode = Keys.F2 AndAlso SelectedAppointments.Count = 1 Then
+                Dim box = _boxes.FirstOrDefault(Function(b) b.Appointment Is SelectedAppointments(0))
+                If box IsNot Nothing Then ShowInplaceEditor(box.Appointment, box)
+            End If
         End Sub
     End Class
 

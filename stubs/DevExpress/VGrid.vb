@@ -349,6 +349,7 @@ Namespace DevExpress.XtraVerticalGrid.Rows
         Public Property ImageIndex As Integer = -1
         Public Property Width As Integer
         Public Property CellWidth As Integer
+        Public Property UnboundType As DevExpress.Data.UnboundColumnType
         Public ReadOnly Property Format As New FormatInfo()
         Public Property Value As Object
     End Class

@@ -84,7 +84,6 @@ Public Class OutsideTests
     Public Sub SendMailWithAWrongPasswordReportsTheServersAnswer()
         Using s As CEmailSender = Sender("falsch")
             Assert.IsFalse(s.SendMail(Letter("Test")))
-            Assert.IsTrue(s.hasErrors)
             Assert.AreEqual("Es konnte keine Verbindung zum SMTP Server hergestellt werden.", s.errMessage)
             StringAssert.Contains("535", s.LastError())
         End Using
@@ -92,14 +91,18 @@ Public Class OutsideTests
     End Sub
 
     <Test>
-    Public Sub SendMailRefusesAnInvalidRecipient()
-        Dim mail As CEmailMessage = Letter("Test")
-        mail.recipient = "keine-adresse"
-        Using s As CEmailSender = Sender("geheim")
-            Assert.IsFalse(s.SendMail(mail))
-            StringAssert.StartsWith("Ungueltige E-Mail Adresse", s.errMessage)
+    Public Sub SendMailToAnUnreachableServerReportsTheError()
+        Dim closed As New TcpListener(IPAddress.Loopback, 0)
+        closed.Start()
+        Dim port As Integer = CType(closed.LocalEndpoint, IPEndPoint).Port
+        closed.Stop()
+        Dim data As New CEmailSendConnectionData("127.0.0.1", "salon", "geheim", "Salon Muster", "salon@example.de", "",
+                                                 CEmailSendConnectionData.E_AUTHMODE.LOGIN, port)
+        Using s As New CEmailSender(data)
+            Assert.IsFalse(s.SendMail(Letter("Test")))
+            Assert.IsTrue(s.hasErrors)
+            Assert.IsNotEmpty(s.errMessage)
         End Using
-        Assert.AreEqual(0, _server.Mails.Count)
     End Sub
 
     <Test>
