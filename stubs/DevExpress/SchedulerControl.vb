@@ -434,7 +434,7 @@ Namespace DevExpress.XtraScheduler
                 If value.Date = _start Then Return
                 _start = value.Date
                 SelectedInterval.Start = _start + SelectedInterval.Start.TimeOfDay
-                RaiseEvent VisibleIntervalChanged(Me, EventArgs.Empty)
+                If _initLock = 0 Then RaiseEvent VisibleIntervalChanged(Me, EventArgs.Empty)
                 Invalidate()
             End Set
         End Property
@@ -456,8 +456,10 @@ Namespace DevExpress.XtraScheduler
             Set(value As SchedulerViewType)
                 If value = _activeViewType Then Return
                 _activeViewType = value
-                RaiseEvent ActiveViewChanged(Me, EventArgs.Empty)
-                RaiseEvent VisibleIntervalChanged(Me, EventArgs.Empty)
+                If _initLock = 0 Then
+                    RaiseEvent ActiveViewChanged(Me, EventArgs.Empty)
+                    RaiseEvent VisibleIntervalChanged(Me, EventArgs.Empty)
+                End If
                 Invalidate()
             End Set
         End Property
@@ -519,12 +521,14 @@ Namespace DevExpress.XtraScheduler
             If _lock = 0 Then Invalidate()
         End Sub
 
+        Private _initLock As Integer
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-            _lock += 1
+            _initLock += 1
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
-            _lock = Math.Max(0, _lock - 1)
+            _initLock = Math.Max(0, _initLock - 1)
             Invalidate()
         End Sub
 
