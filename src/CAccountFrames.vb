@@ -26,6 +26,16 @@ Public Class CAccountFrames : Implements IDisposable
       Return Me.SkrTable(CurrentAccountFrame)
     End Get
   End Property
+  ''' <summary>
+  ''' The account serving the function in the current cash account's frame, "" when none (SkrTable()(function)).
+  ''' </summary>
+  Public ReadOnly Property SkrTable(ByVal _function As ESkrFunction) As String
+    Get
+      Dim skr As CSkrBusinessLogic = Me.SkrTable()
+      If skr Is Nothing Then Return ""
+      Return skr(_function)
+    End Get
+  End Property
   Public ReadOnly Property SkrTable(ByVal accountFrame As String) As CSkrBusinessLogic
     Get
       Dim skr As CSkrBusinessLogic = Nothing

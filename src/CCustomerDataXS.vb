@@ -24,12 +24,13 @@ Public Class CCustomerDataListXS
     ''' </summary>
     Public Function retrieveAllCustomers() As List(Of CCustomerDataXS)
         cdl.Clear()
-        With CCustomerDataList._session
+        Dim sess As CDbSession = CCustomerDataList._session
+        With sess
             Try
                 .PrepareSelect("SELECT id, nachname, vorname FROM kunde ORDER BY nachname, vorname")
                 If .ExecuteSelect() Then
                     While .Read()
-                        cdl.Add(New CCustomerDataXS With {.id = .Value("id", DbType.Int32), .nachname = .Value("nachname", DbType.AnsiString), .vorname = .Value("vorname", DbType.AnsiString)})
+                        cdl.Add(New CCustomerDataXS With {.id = sess.Value("id", DbType.Int32), .nachname = sess.Value("nachname", DbType.AnsiString), .vorname = sess.Value("vorname", DbType.AnsiString)})
                     End While
                 End If
                 .FinishSelect()

@@ -478,7 +478,7 @@ Partial Public Class CIncome
                     result = terminal.StornoValue(sd.CardTicketNumber, value)
                     ' Retries until the terminal reports success or the user cancels the message
                     ' box.
-                    While result <> CCashCardGeneric.ECode.ERROR_NONE
+                    While result <> CCashCardGeneric.ECode.OK
 
                         Dim answer As DialogResult = MsgBox(terminal.errMessage, MsgBoxStyle.RetryCancel, "Kartenterminal")
                         If answer = System.Windows.Forms.DialogResult.Cancel Then
@@ -492,7 +492,7 @@ Partial Public Class CIncome
                 End Using
 
                 ' A cancelled retry throws, which aborts the caller's session.
-                If result <> CCashCardGeneric.ECode.ERROR_NONE Then
+                If result <> CCashCardGeneric.ECode.OK Then
                     Throw New Exception("Es wurde kein Storno einer Kartenzahlung am Terminal durchgeführt.")
                 End If
             End If

@@ -627,7 +627,12 @@ Public Class CIncomeValue
             Dim rio As New CReceiptIO
             rio.retrieveByIncome(_source)
             If rio.id = 0 Then
+                ' Changed in place: the copy now stands for the original receipt.
                 _source.swapCashEc()
+                id = _source.id
+                Beleg = _source.Beleg
+                IncomeDate = _source.IncomeDate
+                IncomeTime = _source.IncomeTime
                 Return 99
             End If
         End If

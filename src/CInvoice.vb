@@ -1194,7 +1194,7 @@ Public Class CInvoice
                     If (article.id > 0) Then
                         ' The stock log gets -Amount, so a sale of 2 logs -2 and a return (Amount
                         ' -1) logs +1. The stock is moved only if the log entry was written.
-                        CStockArticleProtocol.TransferFromToStockLog(article, -p.Amount, zeitstempel, c.EmployeeId, CStockArticleProtocol.EDeltaReasonKind.article_sell, insertMessage)
+                        CStockArticleProtocol.TransferFromToStockLog(article, -p.Amount, zeitstempel, c.EmployeeId, CStockArticleProtocol.ACTIONS.selling, insertMessage)
                         If CDbSessionObject._hasError Then
                             errstring = String.Format("{0}Protokoll für Artikel {1} wurde nicht geschrieben.{2}", errstring, p.ArticleNo, vbNewLine)
                         Else

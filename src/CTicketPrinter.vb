@@ -109,7 +109,7 @@ Public Class CTicketPrinter
         DocSize = templateDat.Paper.size
         If DocSize.Height = 0 Then DocSize.Height = 297
         templateDat.CalcLogoSizeAndPosition()
-        Dim header = dc.MeasureString(templateDat.HeaderText, ph)
+        Dim header = Measure(dc, templateDat.HeaderText, ph, PrintAreaWidth())
         Dim headersum As Single
         If templateDat.HeaderLogoSideBySide Then
             headersum = Math.Max(header.Height, templateDat.LogoSize.Height) + 10
@@ -126,7 +126,7 @@ Public Class CTicketPrinter
         xs(4) = pxy.X + PrintArea.Width
 
         ' The last page keeps room for about 30 lines of totals and footers.
-        Dim lineHeight As Single = CSng(dc.MeasureString("123", p).Height * paragraphFactor)
+        Dim lineHeight As Single = CSng(p.GetHeight(dc) * paragraphFactor)
         positionsPerPage = Math.Max(1, CInt(Math.Floor((PrintArea.Height - 2 * lineHeight) / lineHeight)))
         Dim count As Integer = If(dbPrintData Is Nothing, 0, dbPrintData.count)
         Dim lastPageRoom As Integer = Math.Max(1, positionsPerPage - 30)
@@ -218,10 +218,10 @@ Public Class CTicketPrinter
         If DocSize.Width <= 0 Then Return
         dc.Clear(Color.White)
         Dim width As Integer = If(BitmapPreviewSize.Width > 0, BitmapPreviewSize.Width, CInt(dc.VisibleClipBounds.Width))
-        Dim dpi As Single = CSng(width / (DocSize.Width / 25.4))
-        Using bm As Bitmap = RenderPage(aktPage, dpi)
+        ' Drawn at screen resolution, then scaled to the preview's width.
+        Using bm As Bitmap = RenderPage(aktPage, 96)
             dc.PageUnit = GraphicsUnit.Pixel
-            dc.DrawImage(bm, 0, 0, bm.Width, bm.Height)
+            dc.DrawImage(bm, 0, 0, width, CInt(bm.Height * width / bm.Width))
         End Using
     End Sub
 
@@ -267,7 +267,7 @@ Public Class CTicketPrinter
         Dim width As Single = paper.Width - templateDat.Margin.left - templateDat.Margin.right
         Dim y As Single = templateDat.Margin.top
         Do While simpleLineNo < simpleLines.Length
-            Dim sz = dc.MeasureString(simpleLines(simpleLineNo) & " ", p, CInt(Math.Max(width, 1)))
+            Dim sz = Measure(dc, simpleLines(simpleLineNo) & " ", p, width)
             If y + sz.Height > pageHeight - templateDat.Margin.bottom AndAlso y > templateDat.Margin.top Then Return True
             dc.DrawString(simpleLines(simpleLineNo), p, Brushes.Black, New RectangleF(templateDat.Margin.left, y, width, sz.Height))
             y += sz.Height
@@ -291,7 +291,7 @@ Public Class CTicketPrinter
     ''' </summary>
     Protected Overridable Function PrintPageContent(ByVal dc As Graphics, ByVal pageNo As Integer) As Decimal
         If dc Is Nothing Then Return 0
-        Dim lineHeight As Single = CSng(dc.MeasureString("123", p).Height * paragraphFactor)
+        Dim lineHeight As Single = CSng(p.GetHeight(dc) * paragraphFactor)
         Dim right As New StringFormat With {.Alignment = StringAlignment.Far, .LineAlignment = StringAlignment.Near}
         Dim y As Single = pxy.Y
         dc.FillRectangle(Brushes.White, New RectangleF(0, 0, DocSize.Width + 1, DocSize.Height + 1))
@@ -360,7 +360,7 @@ Public Class CTicketPrinter
                 textTop += templateDat.LogoSize.Height
             End If
         End If
-        Dim header = dc.MeasureString(templateDat.HeaderText, ph, CInt(Math.Max(textWidth, 1)))
+        Dim header = Measure(dc, templateDat.HeaderText, ph, textWidth)
         dc.DrawString(templateDat.HeaderText, ph, Brushes.Black, New RectangleF(textLeft, textTop, textWidth, header.Height + 1), AlignFormat(templateDat.HeaderAlign))
         Dim headerBottom As Single = If(templateDat.HeaderLogoSideBySide, Math.Max(textTop + header.Height, location.Y + templateDat.LogoSize.Height), textTop + header.Height)
 
@@ -369,6 +369,21 @@ Public Class CTicketPrinter
         dc.DrawString(line, p, Brushes.Black, location.X, headerBottom + 2)
         location.Y = headerBottom + 10
     End Sub
+
+    Private Function PrintAreaWidth() As Single
+        Return templateDat.Paper.size.Width - templateDat.Margin.left - templateDat.Margin.right
+    End Function
+
+    ''' <summary>
+    ''' Size of text wrapped to width, in page units. Some graphics libraries measure in pixels
+    ''' whatever the page unit; the font's line height tells the two apart.
+    ''' </summary>
+    Private Shared Function Measure(ByVal dc As Graphics, ByVal text As String, ByVal f As Font, ByVal width As Single) As SizeF
+        Dim factor As Single = f.GetHeight(dc) / Math.Max(dc.MeasureString("X", f).Height, 0.001F)
+        If factor > 0.6F Then factor = 1
+        Dim sz = dc.MeasureString(If(text, ""), f, CInt(Math.Max(width, 1) / factor))
+        Return New SizeF(sz.Width * factor, sz.Height * factor)
+    End Function
 
     Private Shared Function AlignFormat(ByVal align As Integer) As StringFormat
         Dim sf As New StringFormat
@@ -380,7 +395,7 @@ Public Class CTicketPrinter
     ''' Total, payment, VAT split and the serving employee. pos.Y is moved below the block.
     ''' </summary>
     Protected Overridable Sub PrintSumBlock(ByVal dc As Graphics, ByRef pos As PointF)
-        Dim lineHeight As Single = CSng(dc.MeasureString("123", p).Height * paragraphFactor)
+        Dim lineHeight As Single = CSng(p.GetHeight(dc) * paragraphFactor)
         Dim right As New StringFormat With {.Alignment = StringAlignment.Far}
         Dim y As Single = pos.Y
         dc.DrawLine(blackpen, CSng(xs(1)), y, CSng(xs(4)), y)
@@ -436,7 +451,7 @@ Public Class CTicketPrinter
     ''' On a cancellation with payout: the amount paid out and a line for the receiver's signature.
     ''' </summary>
     Protected Overridable Sub PrintCancellationFooter(ByVal dc As Graphics, ByRef pos As PointF)
-        Dim lineHeight As Single = CSng(dc.MeasureString("123", p).Height * paragraphFactor)
+        Dim lineHeight As Single = CSng(p.GetHeight(dc) * paragraphFactor)
         Dim y As Single = pos.Y
         dc.DrawString(String.Format("Betrag von {0:c2} bar erhalten", -dbPrintData.byCash), p, Brushes.Black, CSng(xs(1)), y)
         y += 3 * lineHeight
@@ -466,7 +481,7 @@ Public Class CTicketPrinter
         Dim text As String = String.Format("Ich ermächtige Sie, den Betrag von {0:c2} von meinem Konto einzuziehen.{1}Kontoinhaber: {2}{1}IBAN: {3}",
                                            dbPrintData.sum, vbCrLf, dbPrintData.accountOwner, dbPrintData.Iban)
         Dim y As Single = DrawBlock(dc, text, p, 0, pos.Y)
-        Dim lineHeight As Single = CSng(dc.MeasureString("123", p).Height)
+        Dim lineHeight As Single = CSng(p.GetHeight(dc))
         y += 2 * lineHeight
         dc.DrawLine(blackpen, CSng(xs(1)), y, CSng(xs(1)) + PrintArea.Width * 0.7F, y)
         dc.DrawString("Unterschrift", pi, Brushes.Black, CSng(xs(1)), y + lineHeight / 4)
@@ -521,7 +536,7 @@ Public Class CTicketPrinter
     ''' </summary>
     Private Function DrawBlock(ByVal dc As Graphics, ByVal text As String, ByVal f As Font, ByVal align As Integer, ByVal y As Single) As Single
         Dim width As Single = Math.Max(PrintArea.Width, 1)
-        Dim sz = dc.MeasureString(text, f, CInt(width))
+        Dim sz = Measure(dc, text, f, width)
         dc.DrawString(text, f, Brushes.Black, New RectangleF(PrintArea.X, y, width, sz.Height + 1), AlignFormat(align))
         Return y + sz.Height + 1
     End Function

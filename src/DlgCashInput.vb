@@ -37,7 +37,7 @@ Public Class DlgCashInput
         Me.InitializeComponent()
         ' The radio group starts on value 9, its first item, so the account and description shown
         ' on opening match that default.
-        Dim ret As String = CSkrBusinessLogic.get_theSkrAccountByFunction(Me.edUse.EditValue)
+        Dim ret As String = CSkrBusinessLogic.theSkrAccountByFunction(Me.edUse.EditValue)
         Me.dbBeschreibung.Text = Me.edUse.Properties.Items(0).Description
         Me.edAccount.Text = ret
     End Sub
@@ -71,7 +71,7 @@ Public Class DlgCashInput
     End Sub
 
     Private Sub edUse_SelectedIndexChanged(sender As Object, e As EventArgs) Handles edUse.SelectedIndexChanged
-        Dim ret As String = CSkrBusinessLogic.get_theSkrAccountByFunction(Me.edUse.EditValue)
+        Dim ret As String = CSkrBusinessLogic.theSkrAccountByFunction(Me.edUse.EditValue)
         Me.edAccount.Text = ret
         ' Overwrites any description the user typed, so changing the kind resets both account and
         ' description.

@@ -313,9 +313,9 @@ Public Class DlgKassieren
                                 Me.Wait.Refresh()
                                 Dim ret As CCashCardGeneric.ECode = CCTerminal.BookValue(ecAmount)
 
-                                ' Retries the booking until the terminal reports NO_ERROR or the
+                                ' Retries the booking until the terminal reports OK or the
                                 ' user picks Cancel.
-                                While ret <> CCashCardGeneric.ECode.NO_ERROR
+                                While ret <> CCashCardGeneric.ECode.OK
 
                                     Dim ret1 As Windows.Forms.DialogResult = MsgBox(CCTerminal.errMessage, vbExclamation + vbRetryCancel, "EC Kartenterminal")
                                     If ret1 = Windows.Forms.DialogResult.Cancel Then
@@ -326,7 +326,7 @@ Public Class DlgKassieren
 
                                 Me.Wait.Visible = False
 
-                                If ret <> CCashCardGeneric.ECode.NO_ERROR Then
+                                If ret <> CCashCardGeneric.ECode.OK Then
 
                                     '++++++ Anfang EC-Terminal manuelle Bezahlung ermöglichen ++++++++++++++++++++++++++++++++
                                     Dim ec_term As Windows.Forms.DialogResult = MsgBox("Es wurde keine EC Zahlung am Terminal durchgeführt. Möchten Sie manuell am Kartenterminal buchen?", vbYesNoCancel, "EC Karten Bezahlung")

@@ -99,7 +99,7 @@ Public Class DlgPremiumExchange
         ' Example: ticked rows of 50 and 30 points with surcharges 5.00 and 0.00 give 80 points
         ' and 5.00.
         For i As Integer = 0 To premiumGrid.RowCount - 1
-            If premiumGrid.GetRowChecked(i) Then
+            If premiumGrid.checked(i) Then
                 sum = sum + premiumGrid.GetRowColumnValue(i, "credits")
                 addPrice = addPrice + premiumGrid.GetRowColumnValue(i, "addPrice")
             End If

@@ -299,7 +299,7 @@ Public Class DlgTseSetup
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
       Else
-        If tseWrapperGermany.IsTseActive = TseOpsGermany.Status.TSE_ACTIVATED Then
+        If tseWrapperGermany.IsTseActive = CTseAPIBase.TseErrorCode.TSE_ERROR_NOERROR Then
           Dim result As Object = MsgBox("Die TSE ist bereits eingerichtet und aktiv. Möchten Sie es außer Betrieb nehmen und durch ein neues ersetzen?", vbYesNo)
           If result = vbYes Then
 

@@ -151,7 +151,7 @@ Public Class DlgUserLogin
             If PWPanel.Visible Then ' bei Geschäftsleitung
                 userList = CUser.Create().GetAllUsers(_withAdminUser)
             Else
-                userList = CEmployee.Create().GetAllEmployeesByActivityKind(CEmployeeData.WorkingActivityEnum.WorkingBefore)
+                userList = CEmployee.Create().GetAllEmployeesByActivityKind(CEmployee.EmployeeState.Active)
             End If
         Else
             ' Identify mode lists only users already logged in. Entries with no name found are

@@ -30,7 +30,7 @@ Public Class ExportTableGoDB(Of ExportType As {CDbSessionObject, New})
     Private Sub InsertXmlTableDescription(ByRef xmlParent As Chilkat.Xml, ByVal validFrom As Date, ByVal validTo As Date)
         Dim excludedColumns As List(Of String) = Nothing
         If Me.tablename <> "" Then
-            excludedColumns = Me.session.GetTableCols(Me.tablename())
+            excludedColumns = Me.session.GetTableCols(Me.tablename)
         End If
 
         xmlTable.NewChild("URL", Me.dataFileName)

@@ -424,6 +424,17 @@ Partial Public Class MdiTerminplaner
                 borderColorQuarter = aClr.DimTheColor(-30)
             End Set
         End Property
+        ''' <summary>
+        ''' Indexed by the minute of a cell's end: the border colour of BorderColor.
+        ''' </summary>
+        Default Public Property Item(ByVal minute As Integer) As Color
+            Get
+                Return BorderColor(minute)
+            End Get
+            Set(value As Color)
+                BorderColor(minute) = value
+            End Set
+        End Property
     End Class
     Public Enum ServiceState As Byte
         planned = 0

@@ -169,7 +169,7 @@ Partial Public Class MdiArtikelverwaltung
         ' The article grid follows the current master filter, so a group shows only those of its
         ' articles that pass it.
         artList = From article As CArticleData In FilteredArticleList
-                  Where article.iid = articleGroup
+                  Where article.groupid = articleGroup
 
         artGrid.FillData(artList)
 
@@ -179,7 +179,7 @@ Partial Public Class MdiArtikelverwaltung
 
         ' The order grid ignores the master filter and shows every article of the group.
         StockArticleList = From article As CArticleData In ArticleList
-                           Where article.iid = articleGroup
+                           Where article.groupid = articleGroup
 
         orderArtGrid.FillData(StockArticleList.Cast(Of CDbSessionObject)())
 
@@ -236,7 +236,7 @@ Partial Public Class MdiArtikelverwaltung
 
 
                     Dim filteredList = From artGr In ArticleGroupList
-                                       Where artGr.bezeichnung.ToUpper.Contains(s)
+                                       Where artGr.name.ToUpper.Contains(s)
 
                     ' The group ids are collected here. The article query below is deferred and
                     ' runs only when the caller enumerates the result.
@@ -247,7 +247,7 @@ Partial Public Class MdiArtikelverwaltung
                     Next
 
                     Dim result = From article As CArticleData In Me.ArticleListInternal
-                                 Where listGroupId.Contains(article.iid)
+                                 Where listGroupId.Contains(article.groupid)
 
                     Windows.Forms.Cursor.Current = Cursors.Default
 

@@ -10,10 +10,10 @@ Partial Public Class MdiKasse
     Private maxIndexX As Integer = 0
     Private maxIndexY As Integer = 0
     Private pinsert As Pen = New Pen(Brushes.Black, 1)
-    Private currentBonusPoints As Integer = 0
+    Friend currentBonusPoints As Integer = 0
     Private currentSumme As Decimal = 0
     Private onlyStandardPremium As Boolean = False
-    Private xChangedPremiumPoints As Integer = 0
+    Friend xChangedPremiumPoints As Integer = 0
 #End Region
 
 
@@ -488,7 +488,7 @@ Partial Public Class MdiKasse
                                                     ' Wenn Buchungskonto ein UST-Konto ist, können die BKs einfach übernommen werden
                                                     ' und es wird keine Änderung am Buchungskonto vorgenommen
                                                     If .containsVat Then
-                                                        vatValue = CVatBusinessLogic.LookupVAT(CVatBusinessLogic.EnumVAT.VAT16)
+                                                        vatValue = CVatBusinessLogic.LookupVAT(VatSetIndex.FULL)
                                                         creditorValue = ""
                                                     Else
                                                         ' wenn das Buchungskonto KEIN UST-Konto ist, muss eine Gegenbuchung für die Umbuchung des Zahlungsmittels erfolgen

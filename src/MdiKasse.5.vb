@@ -44,7 +44,7 @@ Partial Public Class MdiKasse
                         Else
                             MsgBox("Storno abgebrochen", MsgBoxStyle.OkOnly, "Hinweis")
                         End If
-                    ElseIf userCheck = DUserControl.ELoginResult.NoAcces Then
+                    Else
                         MsgBox("Sie haben keine Berechtigung für Storno.", MsgBoxStyle.OkOnly, "Information - Storno")
                     End If
                 End If
@@ -189,7 +189,7 @@ Partial Public Class MdiKasse
                         ' that only show a message.
                         Me.KassenbonTableAdapter.FillByDate(Me.Sms_pro_creditDataSet.kassenbon, GlobalCache.Today)
                     End If
-                ElseIf userCheck = DUserControl.ELoginResult.NoAcces Then
+                Else
                     MsgBox("Sie haben keine Berechtigung für die Umbuchung des Umsatzes auf einen anderen Mitarbeiter.", MsgBoxStyle.OkOnly, "Information - Umbuchung")
                 End If
             End If
@@ -251,9 +251,9 @@ Partial Public Class MdiKasse
                         Dim skipAskAndPrint As Boolean = CConfiguration.SysGetProfile("ShowBon", False, "")
                         'Beleg drucken
                         Dim stornoDoc As Boolean = Invoice.Summe < 0
-                        ' Only the AndereRechnung payment kind goes through PrintBill and honours
+                        ' Only the bank-transfer payment kind goes through PrintBill and honours
                         ' the ShowBon setting.
-                        Dim withBecarePrint As Boolean = (Invoice.PaymentKind = EPaymentKind.AndereRechnung)
+                        Dim withBecarePrint As Boolean = (Invoice.PaymentKind = CIncomeValue.ECashKindConst.BANK_TRANSFER)
                         ' Print errors are caught on their own so that the last-visit update and
                         ' the reset to a new invoice still run.
                         Try

@@ -464,10 +464,10 @@ Partial Public Class MdiKasse
                 dim d as CCouponData = x.CouponData
                 Dim description As String = String.Format("{0} - Wert: {1:c}", d.remark, d.billingValue)
 
-                ' VAT stays 0 unless the coupon contains VAT, and then the 19 % rate is used. The
+                ' VAT stays 0 unless the coupon contains VAT, and then the full rate is used. The
                 ' booking uses sellingValue, while the text shows billingValue.
                 Dim VATset As Object = 0
-                If d.containsVat Then VATset = CVatBusinessLogic.LookupVAT(EVat.VAT19)
+                If d.containsVat Then VATset = CVatBusinessLogic.LookupVAT(VatSetIndex.FULL)
                 Dim result As Boolean = BucheAuswahl(d.sellingValue, VATset, 1, description, 5, 0, "Gutschein", d.couponNumber, "")
                 ' If booking fails, the coupon record is removed, so no coupon exists without its
                 ' receipt line.
@@ -649,7 +649,7 @@ Partial Public Class MdiKasse
                 For rowIdx = 0 To premiumGrid.RowCount - 1
                     ean = premiumGrid.GetRowColumnValue(rowIdx, "ean")
                     idx = MyCreditList.FindRow(ean, 0, True)
-                    If idx >= 0 Then productListGrid.Item(rowIdx) = True
+                    If idx >= 0 Then productListGrid.checked(rowIdx) = True
                 Next
             End If
         End If

@@ -143,7 +143,7 @@ Partial Public Class MdiKassenbuch
 
                             Dim objIncome As CIncomeValue = myJ.GetIncome(receipt.incomeId)
                             If IsNothing(objIncome) Then
-                                Call CMsgbox.showWarningOK(Nothing, "Für die Kassenbuchung '{0}' konnten keine Einnahmedaten gefunden werden.", receipt.Beleg)
+                                Call CMsgbox.showWarningOK(Nothing, "Für die Kassenbuchung '{0}' konnten keine Einnahmedaten gefunden werden.", receipt.receiptNumber)
                                 ' A receipt whose income record is missing is reported and
                                 ' skipped, and the running balance does not change for it.
                                 Continue For
@@ -245,7 +245,7 @@ Partial Public Class MdiKassenbuch
 
                             Dim objIncome As CIncomeValue = myJ.GetIncome(receipt.incomeId)
                             If IsNothing(objIncome) Then
-                                Call CMsgbox.showWarningOK(Nothing, "Für die Kassenbuchung '{0}' konnten keine Einnahmedaten gefunden werden.", receipt.Beleg)
+                                Call CMsgbox.showWarningOK(Nothing, "Für die Kassenbuchung '{0}' konnten keine Einnahmedaten gefunden werden.", receipt.receiptNumber)
                                 Continue For
                             End If
                             cO.desciption = "Bar Rückgeld bei EC Zahlung"
@@ -269,7 +269,7 @@ Partial Public Class MdiKassenbuch
                         Dim cO As New CJournalData
                         Dim objExpense As CExpenseData = myJ.GetExpense(receipt.expenseId)
                         If IsNothing(objExpense) Then
-                            Call CMsgbox.showWarningOK(Nothing, "Für die Kassenbuchung '{0}' konnten keine Ausgabedaten gefunden werden.", receipt.Beleg)
+                            Call CMsgbox.showWarningOK(Nothing, "Für die Kassenbuchung '{0}' konnten keine Ausgabedaten gefunden werden.", receipt.receiptNumber)
                             Continue For
                         End If
 

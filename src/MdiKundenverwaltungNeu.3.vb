@@ -294,8 +294,8 @@ Partial Public Class MdiKundenverwaltungNeu
                 selectedRTFTemplateID = DlgRTF.RTFTemplates.SelectedRows(0).Cells("id").Value
                 Dim aRTFTemplate As New CRTFTemplate(selectedRTFTemplateID)
 
-                AsyncPrintThreadRTF.Message = aRTFTemplate.content()
-                AsyncPrintThreadRTF.subject = aRTFTemplate.subject()
+                AsyncPrintThreadRTF.Message = aRTFTemplate.content
+                AsyncPrintThreadRTF.subject = aRTFTemplate.subject
                 AsyncPrintThreadRTF.program = CSThread.wordProcessor.rtf
                 Control.CheckForIllegalCrossThreadCalls = False
                 AsyncPrintThreadRTF.aFrame = ApplicationFrame.Create

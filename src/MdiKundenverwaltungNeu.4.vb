@@ -482,8 +482,8 @@ Partial Public Class MdiKundenverwaltungNeu
                             lApp = "Ihre Planung ist wie folgt: " & vbNewLine
                             b.addLine(lApp, fontStandard)
                         End If
-                        Dim appLabel = appLabels.FirstOrDefault(Function(l) l.Id = app.CLId)
-                        Dim responsible = resources.FirstOrDefault(Function(r) r.id_PK = app.resourceId)
+                        Dim appLabel = appLabels.FirstOrDefault(Function(l) l.Id = app.label)
+                        Dim responsible = resources.FirstOrDefault(Function(r) r.resource_id = app.resource_id)
                         lApp = String.Format("     {0} ({1}) - {2}", _
                           appLabel.name, app.startDate.ToShortTimeString(), responsible.resource_name) & vbNewLine
 
@@ -581,7 +581,7 @@ Partial Public Class MdiKundenverwaltungNeu
 
                                     End If
                                     ' setze den Sendestatus auf versendet
-                                    CCustomer.Create().AddNewContact(customerID, state.subject, CCustomerContact.Medium.Brief, state.Message, GlobalCache.Today, " ")
+                                    CCustomer.Create().AddNewContact(customerID, state.subject, enumOfContactType.contact.letter, state.Message, GlobalCache.Today, " ")
                                 End If
                                 ' The value is a Double: 100 divided by the customer count, times
                                 ' the number of customers handled so far, rounded to an Integer

@@ -583,7 +583,7 @@ Partial Public Class MdiKundenverwaltungNeu
         If Not currentSelectedPhoto Is Nothing Then
 
             PanelPhotoData.Visible = True
-            dbPhotoDate.EditValue = currentSelectedPhoto.photoDate()
+            dbPhotoDate.EditValue = currentSelectedPhoto.photoDate
             dbPhotoRemark.Text = currentSelectedPhoto.remark
 
             cmdDelPhoto.Enabled = True
@@ -716,7 +716,7 @@ Partial Public Class MdiKundenverwaltungNeu
         If Not currentSelectedPhoto Is Nothing Then
 
             msg = New CMsgBox("Möchten Sie nur den Verweis auf das Foto oder auch das Foto auf der Festplatte löschen?",
-                                "Nur Verweis", "Verweis+Foto", "Abbruch", "Foto löschen", CMsgBox.Style.YesNoCancel)
+                                "Nur Verweis", "Verweis+Foto", "Abbruch", "Foto löschen", CMsgBox.DialogButtonType.YesNoCancel)
 
             ' Button1 drops only the database record and the control. Button2 also deletes the
             ' file. Cancel changes nothing.
@@ -853,7 +853,7 @@ Partial Public Class MdiKundenverwaltungNeu
             longpath = String.Format("{0}CustomerDsgvo\{1}", CApplicationManager.ImageDirectory, MyCurrentCustomer.dsgvoDoc)
 
             Dim msg As CMsgBox = New CMsgBox("Möchten Sie nur den Verweis auf das Dokument oder auch das Dokument auf der Festplatte löschen?",
-                                "Nur Verweis", "Verweis+Doc", "Abbruch", "Dokument löschen", CMsgBox.Style.YesNoCancel)
+                                "Nur Verweis", "Verweis+Doc", "Abbruch", "Dokument löschen", CMsgBox.DialogButtonType.YesNoCancel)
 
             Select Case msg.ShowMsg()
 

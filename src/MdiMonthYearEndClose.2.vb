@@ -60,7 +60,7 @@ Partial Public Class MdiMonthYearEndClose
                 companyID = cashAccountSD.companyID
             End If
             Dim companySD As New CCompanyData(companyID)
-            Dim sCompany As String = companySD.Adress(False, False)
+            Dim sCompany As String = companySD.Address(False, False)
             ' These parameter names must match the ones defined in RepMonthlyCloseN, or the lookup
             ' fails at run time.
             rpt.Parameters("MonthlyCloseID").Value = currentClose.id
@@ -89,7 +89,7 @@ Partial Public Class MdiMonthYearEndClose
                 companyID = cashAccountSD.companyID
             End If
             Dim companySD As New CCompanyData(companyID)
-            Dim sCompany As String = companySD.Adress(False, False)
+            Dim sCompany As String = companySD.Address(False, False)
             rpt.Parameters("MonthlyCloseID").Value = currentClose.id
             rpt.Parameters("MyCompany").Value = sCompany
             rpt.Parameters("CashAccountName").Value = cashAccountSD.name

@@ -549,7 +549,7 @@ Partial Public Class MdiTerminplaner
                     controller.CustomerBirthday = Nothing
                     controller.CustomerVIP = False
                     controller.CustomerBlocked = True
-                    controller.CustomerState = CResallocation.customerState.undefined
+                    controller.CustomerState = ServiceState.planned
 
                     controller.Subject = ""
 

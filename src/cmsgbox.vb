@@ -60,6 +60,16 @@ Public Class CMsgBox
         Return [this]
     End Function
 
+    ''' <summary>
+    ''' Shows a formatted warning with an OK button, in front of owner when one is given.
+    ''' </summary>
+    Public Shared Sub showWarningOK(ByVal owner As IWin32Window, ByVal format As String, ByVal ParamArray args() As Object)
+        Using box As New CMsgBox(String.Format(format, args), DialogButtonType.OkOnly, "Warnung")
+            If owner IsNot Nothing Then box.StartPosition = FormStartPosition.CenterParent
+            box.ShowMsg()
+        End Using
+    End Sub
+
     Private myresult As DialogResultType
     Public Function ShowMsg() As DialogResultType
         Button1.Text = _b1

@@ -46,7 +46,7 @@ Public Class dlgKassenstartbestand
                .transitSkrAccount = skr.account
                .insert()
             End With
-            Dim standardKasse As CCashAccount = CCashAccount.GetStandardCashAccount
+            Dim standardKasse As CCashAccountData = CCashAccount.GetStandardCashAccount
             CCashAccount.CurrentCashAccount = standardKasse
             ' Refill after the insert so the new main register shows up in the lookup.
             Me.KasseTableAdapter.Fill(Me.Sms_pro_creditDataSet.kasse)

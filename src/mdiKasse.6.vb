@@ -602,7 +602,7 @@ Partial Public Class MdiKasse
             If dlg.ShowDialog() = DialogResult.OK Then
                 ' Both dialog results end in NewInvoice, so the deposit pseudo-customer never
                 ' stays on the screen.
-                income = New CIncome(dlg.Value, GlobalCache.Now, , , , , currentCustomer, Invoice.currentCashAccount, , dlg.Account, dlg.Description)
+                CIncomeValue.CashContribution(dlg.Value, GlobalCache.Now, 0, "", currentCustomer, Invoice.currentCashAccount, dlg.Account, dlg.Description)
                 ' The shown cash balance grows by the deposit amount straight away.
                 Call CCashBalance.AddToBalance(dlg.Value)
                 NewInvoice()
@@ -641,7 +641,7 @@ Partial Public Class MdiKasse
 
                 ' The tip is booked to the account found for the function CashIncomeVATFull and is
                 ' added to the cash balance.
-                income = New CIncome(dlg.Value, GlobalCache.Now, , , , , currentCustomer, Invoice.currentCashAccount, , outcome, "Trinkgeld Unternehmer")
+                CIncomeValue.CashContribution(dlg.Value, GlobalCache.Now, 0, "", currentCustomer, Invoice.currentCashAccount, outcome, "Trinkgeld Unternehmer")
                 Call CCashBalance.AddToBalance(dlg.Value)
                 NewInvoice()
                 MyCreditList.focus()

@@ -117,7 +117,7 @@ Partial Public Class MdiKasse
                 Select Case thePremiumType
                     Case CPremium.EPremiumType.PremiumService
                         RabattAufDL += cpv.Sum
-                    Case CPremium.EPremiumType.PremiumTakeHomeProduct
+                    Case CPremium.EPremiumType.PremiumProduct
                         RabattAufTHP += cpv.Sum
                     Case Else
                         allgemeinerRabatt += cpv.Sum

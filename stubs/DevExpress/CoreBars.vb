@@ -99,6 +99,7 @@ Namespace DevExpress.XtraBars
         Public Property LargeImageIndex As Integer = -1
         Public Property Manager As BarManager
         Public Property CausesValidation As Boolean
+        Public Property ItemClickFireMode As BarItemEventFireMode
 
         Public Property Caption As String
             Get

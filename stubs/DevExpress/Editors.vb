@@ -57,17 +57,15 @@ Namespace DevExpress.XtraEditors
 
         Private Shared Function ButtonGlyph(kind As ButtonPredefines) As String
             Select Case kind
-                Case ButtonPredefines.Combo, ButtonPredefines.DropDown, ButtonPredefines.Down : Return "▾"
-                Case ButtonPredefines.Delete, ButtonPredefines.Close, ButtonPredefines.Clear : Return "×"
-                Case ButtonPredefines.Plus : Return "+"
-                Case ButtonPredefines.Minus : Return "-"
+                Case ButtonPredefines.Combo, ButtonPredefines.DropDown, ButtonPredefines.Down : Return "v"
+                Case ButtonPredefines.Delete, ButtonPredefines.Close, ButtonPredefines.Clear : Return "x"
+                Case ButtonPredefines.Plus, ButtonPredefines.SpinUp, ButtonPredefines.Up : Return "+"
+                Case ButtonPredefines.Minus, ButtonPredefines.SpinDown : Return "-"
                 Case ButtonPredefines.Search : Return "?"
-                Case ButtonPredefines.OK : Return "✓"
-                Case ButtonPredefines.SpinUp, ButtonPredefines.Up : Return "▴"
-                Case ButtonPredefines.SpinDown : Return "▾"
-                Case ButtonPredefines.Left, ButtonPredefines.SpinLeft : Return "◂"
-                Case ButtonPredefines.Right, ButtonPredefines.SpinRight : Return "▸"
-                Case Else : Return "…"
+                Case ButtonPredefines.OK : Return "OK"
+                Case ButtonPredefines.Left, ButtonPredefines.SpinLeft : Return "<"
+                Case ButtonPredefines.Right, ButtonPredefines.SpinRight : Return ">"
+                Case Else : Return "..."
             End Select
         End Function
 

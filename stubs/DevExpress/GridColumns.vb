@@ -85,6 +85,11 @@ Namespace DevExpress.XtraGrid
             MyBase.New(summaryType, fieldName, displayFormat)
             Me.ShowInGroupColumnFooter = showInGroupColumnFooter
         End Sub
+
+        Public Sub New(summaryType As SummaryItemType, fieldName As String, showInGroupColumnFooter As Columns.GridColumn, displayFormat As String, tag As Object)
+            Me.New(summaryType, fieldName, showInGroupColumnFooter, displayFormat)
+            Me.Tag = tag
+        End Sub
     End Class
 
     ''' <summary>A detail level (master-detail); the stand-in keeps it and shows only the main level.</summary>
@@ -132,11 +137,9 @@ Namespace DevExpress.XtraGrid.Columns
 
     Public Class OptionsColumn
         Public Property AllowEdit As Boolean = True
-        Public Property AllowFocus As Boolean = True
         Public Property AllowGroup As DefaultBoolean = DefaultBoolean.Default
         Public Property AllowSize As Boolean = True
         Public Property AllowSort As DefaultBoolean = DefaultBoolean.Default
-        Public Property AllowMove As Boolean = True
         Public Property FixedWidth As Boolean
         Public Property [ReadOnly] As Boolean
     End Class
@@ -300,13 +303,6 @@ Namespace DevExpress.XtraGrid.Columns
             End Get
         End Property
 
-        Public ReadOnly Property AbsoluteIndex As Integer
-            Get
-                If Owner Is Nothing Then Return -1
-                Return Owner.Columns.IndexOf(Me)
-            End Get
-        End Property
-
         Public Function GetCaption() As String
             If Not String.IsNullOrEmpty(Caption) Then Return Caption
             Return FieldName
@@ -378,23 +374,11 @@ Namespace DevExpress.XtraGrid.Columns
             Return ColumnByName(fieldName)
         End Function
 
-        Public Function ColumnByName(name As String) As GridColumn
+        Friend Function ColumnByName(name As String) As GridColumn
             For Each c In Me
                 If String.Equals(c.Name, name, StringComparison.OrdinalIgnoreCase) Then Return c
             Next
             Return Nothing
-        End Function
-
-        Public Overloads Function Add() As GridColumn
-            Dim c As New GridColumn()
-            Add(c)
-            Return c
-        End Function
-
-        Public Function AddField(fieldName As String) As GridColumn
-            Dim c As New GridColumn() With {.FieldName = fieldName}
-            Add(c)
-            Return c
         End Function
 
         Protected Overrides Sub InsertItem(index As Integer, item As GridColumn)

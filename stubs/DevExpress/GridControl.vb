@@ -128,12 +128,6 @@ Namespace DevExpress.XtraGrid
             End Get
         End Property
 
-        Public ReadOnly Property FocusedView As BaseView
-            Get
-                Return _mainView
-            End Get
-        End Property
-
         Public ReadOnly Property Views As ViewRepositoryCollection
             Get
                 Return ViewCollection
@@ -157,10 +151,6 @@ Namespace DevExpress.XtraGrid
 
         Public Sub RefreshDataSource()
             If _mainView IsNot Nothing Then _mainView.RefreshData()
-        End Sub
-
-        Public Sub ForceInitialize()
-            Rebind()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

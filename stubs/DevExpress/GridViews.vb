@@ -62,25 +62,14 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
     End Class
 
+
     Public Class CustomColumnSortEventArgs
         Inherits EventArgs
         Public ReadOnly Property Column As GridColumn
-        Public ReadOnly Property Value1 As Object
-        Public ReadOnly Property Value2 As Object
         Public ReadOnly Property ListSourceRowIndex1 As Integer
         Public ReadOnly Property ListSourceRowIndex2 As Integer
-        Public ReadOnly Property SortOrder As ColumnSortOrder
         Public Property Result As Integer
         Public Property Handled As Boolean
-
-        Public Sub New(column As GridColumn, value1 As Object, value2 As Object, index1 As Integer, index2 As Integer, sortOrder As ColumnSortOrder)
-            Me.Column = column
-            Me.Value1 = value1
-            Me.Value2 = value2
-            ListSourceRowIndex1 = index1
-            ListSourceRowIndex2 = index2
-            Me.SortOrder = sortOrder
-        End Sub
     End Class
 
     Public Class RowAllowEventArgs
@@ -220,7 +209,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Event CellValueChanged As EventHandler(Of CellValueChangedEventArgs)
         Public Event CellValueChanging As EventHandler(Of CellValueChangedEventArgs)
         Public Event CustomUnboundColumnData As EventHandler(Of CustomColumnDataEventArgs)
-        Public Event CustomColumnSort As EventHandler(Of CustomColumnSortEventArgs)
         Public Event BeforeLeaveRow As EventHandler(Of RowAllowEventArgs)
         Public Event ShowingEditor As CancelEventHandler
         Public Event SelectionChanged As EventHandler
@@ -270,14 +258,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Function IsValidRowHandle(rowHandle As Integer) As Boolean
             Return rowHandle >= 0 AndAlso rowHandle < Data.Rows.Count
-        End Function
-
-        Public Function IsGroupRow(rowHandle As Integer) As Boolean
-            Return False
-        End Function
-
-        Public Function IsDataRow(rowHandle As Integer) As Boolean
-            Return IsValidRowHandle(rowHandle)
         End Function
 
         Public Function GetDataSourceRowIndex(rowHandle As Integer) As Integer
@@ -358,10 +338,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return DisplayText(Columns.ColumnByFieldName(fieldName), GetRowCellValue(rowHandle, fieldName))
         End Function
 
-        Public Function GetFocusedDisplayText() As String
-            Return GetRowCellDisplayText(_focused, FocusedColumn)
-        End Function
-
         ''' <summary>The text a cell shows: a lookup editor's display member, else the column's display format.</summary>
         Friend Function DisplayText(col As GridColumn, value As Object) As String
             If value Is Nothing OrElse TypeOf value Is DBNull Then Return ""
@@ -412,14 +388,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             SetRowCellValue(rowHandle, col, value)
         End Sub
 
-        Public Sub SetFocusedRowCellValue(column As GridColumn, value As Object)
-            SetRowCellValue(_focused, column, value)
-        End Sub
-
-        Public Sub SetFocusedRowCellValue(fieldName As String, value As Object)
-            SetRowCellValue(_focused, fieldName, value)
-        End Sub
-
         Public Sub SetFocusedValue(value As Object)
             SetRowCellValue(_focused, FocusedColumn, value)
         End Sub
@@ -436,6 +404,15 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If tc.CanConvertFrom(v.GetType()) Then Return tc.ConvertFrom(v)
                 Throw
             End Try
+        End Function
+
+        ''' <summary>The first row handle from startRowHandle on whose column holds the value.</summary>
+        Public Function LocateByValue(startRowHandle As Integer, column As GridColumn, value As Object) As Integer
+            For h = Math.Max(0, startRowHandle) To Data.Rows.Count - 1
+                Dim v = GetRowCellValue(h, column)
+                If Object.Equals(v, value) OrElse (v IsNot Nothing AndAlso value IsNot Nothing AndAlso Convert.ToString(v) = Convert.ToString(value)) Then Return h
+            Next
+            Return XtraGrid.GridControl.InvalidRowHandle
         End Function
 
         Public Function LocateByValue(fieldName As String, value As Object) As Integer
@@ -475,20 +452,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             FocusedRowHandle = 0
         End Sub
 
-        Public Sub MoveLast()
-            FocusedRowHandle = Data.Rows.Count - 1
-        End Sub
-
         Public Sub MoveNext()
             If _focused < Data.Rows.Count - 1 Then FocusedRowHandle = _focused + 1
-        End Sub
-
-        Public Sub MovePrev()
-            If _focused > 0 Then FocusedRowHandle = _focused - 1
-        End Sub
-
-        Public Sub MoveBy(delta As Integer)
-            FocusedRowHandle = Math.Max(0, _focused + delta)
         End Sub
 
         Friend Overridable ReadOnly Property IsMultiSelect As Boolean
@@ -514,11 +479,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             ShowSelection()
         End Sub
 
-        Public Sub UnselectRow(rowHandle As Integer)
-            _selected.Remove(rowHandle)
-            ShowSelection()
-        End Sub
-
         Public Sub SelectAll()
             _selected.Clear()
             _selected.AddRange(Enumerable.Range(0, Data.Rows.Count))
@@ -541,10 +501,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             If Not GetSelectedRows().Contains(rowHandle) Then Return New GridColumn() {}
             Dim c = If(FocusedColumn, DisplayedColumns.FirstOrDefault())
             Return If(c Is Nothing, New GridColumn() {}, New GridColumn() {c})
-        End Function
-
-        Public Function IsRowSelected(rowHandle As Integer) As Boolean
-            Return _selected.Contains(rowHandle)
         End Function
 
         ' ---- changes of rows ----
@@ -623,14 +579,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return True
         End Function
 
-        Public Sub ShowEditor()
-            If GridControl IsNot Nothing AndAlso GridControl.Inner.CurrentCell IsNot Nothing Then GridControl.Inner.BeginEdit(True)
-        End Sub
-
-        Public Sub HideEditor()
-            If GridControl IsNot Nothing Then GridControl.Inner.CancelEdit()
-        End Sub
-
         Public Overrides Sub PopulateColumns()
             Columns.Clear()
             Reload()
@@ -644,7 +592,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Public Sub BestFitColumns()
-            If GridControl IsNot Nothing Then GridControl.Inner.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
+            If GridControl Is Nothing Then Return
+            Try
+                GridControl.Inner.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
+            Catch ex As InvalidOperationException
+            End Try
         End Sub
 
         ' ---- data: filter, sort ----
@@ -725,9 +677,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim cmp As Comparison(Of Integer) =
                 Function(a, b)
                     For k = 0 To sorted.Count - 1
-                        Dim e As New CustomColumnSortEventArgs(sorted(k), keys(a)(k), keys(b)(k), a, b, sorted(k).SortOrder)
-                        If sorted(k).SortMode = ColumnSortMode.Custom Then RaiseEvent CustomColumnSort(Me, e)
-                        Dim r = If(e.Handled, e.Result, CompareValues(keys(a)(k), keys(b)(k)))
+                        Dim r = CompareValues(keys(a)(k), keys(b)(k))
                         If sorted(k).SortOrder = ColumnSortOrder.Descending Then r = -r
                         If r <> 0 Then Return r
                     Next
@@ -1068,14 +1018,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Inherits MouseEventArgs
         Public ReadOnly Property RowHandle As Integer
         Public ReadOnly Property Column As GridColumn
-        Public ReadOnly Property CellValue As Object
         Public Property Handled As Boolean
 
-        Public Sub New(e As MouseEventArgs, rowHandle As Integer, column As GridColumn, cellValue As Object)
+        Public Sub New(e As MouseEventArgs, rowHandle As Integer, column As GridColumn)
             MyBase.New(e.Button, e.Clicks, e.X, e.Y, e.Delta)
             Me.RowHandle = rowHandle
             Me.Column = column
-            Me.CellValue = cellValue
         End Sub
     End Class
 
@@ -1086,10 +1034,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property CellValue As Object
         Public ReadOnly Property Appearance As New AppearanceObject()
 
-        Public Sub New(rowHandle As Integer, column As GridColumn, cellValue As Object)
+        Public Sub New(rowHandle As Integer, column As GridColumn)
             Me.RowHandle = rowHandle
             Me.Column = column
-            Me.CellValue = cellValue
         End Sub
     End Class
 
@@ -1097,7 +1044,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property AutoCalcPreviewLineCount As Boolean
         Public Property ColumnAutoWidth As Boolean = True
         Public Property EnableAppearanceEvenRow As Boolean
-        Public Property EnableAppearanceOddRow As Boolean
         Public Property NewItemRowPosition As NewItemRowPosition
         Public Property RowAutoHeight As Boolean
         Public Property ShowChildrenInGroupPanel As Boolean
@@ -1111,7 +1057,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property ShowIndicator As Boolean = True
         Public Property ShowPreviewLines As Boolean = True
         Public Property ShowVertLines As Boolean = True
-        Public Property ShowAutoFilterRow As Boolean
     End Class
 
     Public Class GridOptionsBehavior
@@ -1127,7 +1072,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property AllowGroup As Boolean = True
         Public Property AllowFilter As Boolean = True
         Public Property AllowSort As Boolean = True
-        Public Property AllowColumnMoving As Boolean = True
     End Class
 
     Public Class GridOptionsDetail
@@ -1160,15 +1104,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OddRow As New AppearanceObject()
         Public ReadOnly Property Row As New AppearanceObject()
         Public ReadOnly Property Preview As New AppearanceObject()
-        Public ReadOnly Property HeaderPanel As New AppearanceObject()
-        Public ReadOnly Property FocusedRow As New AppearanceObject()
-        Public ReadOnly Property SelectedRow As New AppearanceObject()
-        Public ReadOnly Property GroupRow As New AppearanceObject()
-        Public ReadOnly Property FooterPanel As New AppearanceObject()
     End Class
 
     Public Class GridGroupSummaryItemCollection
-        Inherits DXCollection(Of GridGroupSummaryItem)
+        Inherits DXCollection(Of GridSummaryItem)
     End Class
 
     ''' <summary>The table view of the grid.</summary>
@@ -1204,10 +1143,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
             GridControl = grid
         End Sub
 
-        Public ReadOnly Property GroupCount As Integer
+        ''' <summary>The number of grouped columns (the designer sets it after the columns' GroupIndex).</summary>
+        Public Property GroupCount As Integer
             Get
                 Return Columns.Where(Function(c) c.GroupIndex >= 0).Count()
             End Get
+            Set(value As Integer)
+            End Set
         End Property
 
         Public Property TopRowIndex As Integer
@@ -1270,7 +1212,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim c As GridColumn = Nothing
             If e.ColumnIndex >= 0 Then c = TryCast(GridControl.Inner.Columns(e.ColumnIndex).Tag, GridColumn)
             Dim me2 As New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, e.Delta)
-            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(me2, e.RowIndex, c, If(c Is Nothing, Nothing, GetRowCellValue(e.RowIndex, c))))
+            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(me2, e.RowIndex, c))
             RaiseEvent RowClick(Me, New RowClickEventArgs(me2, e.RowIndex))
         End Sub
 
@@ -1280,13 +1222,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If c Is Nothing Then Return
             Dim odd = (e.RowIndex Mod 2) = 1
             If OptionsView.EnableAppearanceEvenRow AndAlso Not odd AndAlso Appearance.EvenRow.Options.UseBackColor Then e.CellStyle.BackColor = Appearance.EvenRow.BackColor
-            If OptionsView.EnableAppearanceOddRow AndAlso odd AndAlso Appearance.OddRow.Options.UseBackColor Then e.CellStyle.BackColor = Appearance.OddRow.BackColor
+            If OptionsView.EnableAppearanceEvenRow AndAlso odd AndAlso Appearance.OddRow.Options.UseBackColor Then e.CellStyle.BackColor = Appearance.OddRow.BackColor
             ApplyAppearance(c.AppearanceCell, e.CellStyle)
             Select Case c.AppearanceCell.TextOptions.HAlignment
                 Case HorzAlignment.Far : e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 Case HorzAlignment.Center : e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
             End Select
-            Dim a As New RowCellStyleEventArgs(e.RowIndex, c, GetRowCellValue(e.RowIndex, c))
+            Dim a As New RowCellStyleEventArgs(e.RowIndex, c)
             RaiseEvent RowCellStyle(Me, a)
             ApplyAppearance(a.Appearance, e.CellStyle)
         End Sub

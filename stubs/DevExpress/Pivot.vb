@@ -52,7 +52,6 @@ Namespace DevExpress.XtraPivotGrid
         Public Property ShowCustomTotals As Boolean = True
         Public Property ShowGrandTotal As Boolean = True
         Public Property ShowTotals As Boolean = True
-        Public Property AllowDrag As DefaultBoolean = DefaultBoolean.Default
         Public Property AllowEdit As Boolean = True
     End Class
 
@@ -78,13 +77,11 @@ Namespace DevExpress.XtraPivotGrid
         Public Property TotalsVisibility As PivotTotalsVisibility
         Public Property SummaryDisplayType As DevExpress.Data.PivotGrid.PivotSummaryDisplayType
         Public Property Tag As Object
-        Public Property FieldEdit As RepositoryItem
         Public Property GrandTotalText As String = ""
         Public Property TopValueCount As Integer
         Public ReadOnly Property SortBySummaryInfo As New PivotGridFieldSortBySummaryInfo()
         Public ReadOnly Property CellFormat As New FormatInfo()
         Public ReadOnly Property ValueFormat As New FormatInfo()
-        Public ReadOnly Property TotalCellFormat As New FormatInfo()
         Public ReadOnly Property GrandTotalCellFormat As New FormatInfo()
         Public ReadOnly Property Options As New PivotGridFieldOptions()
         Public ReadOnly Property Appearance As New AppearanceObject()
@@ -144,9 +141,6 @@ Namespace DevExpress.XtraPivotGrid
         Public Property ShowFilterHeaders As Boolean = True
         Public Property ShowRowHeaders As Boolean = True
         Public Property ShowRowTotals As Boolean = True
-        Public Property ShowColumnTotals As Boolean = True
-        Public Property ShowRowGrandTotals As Boolean = True
-        Public Property ShowColumnGrandTotals As Boolean = True
     End Class
 
     Public Class PivotPageSettings

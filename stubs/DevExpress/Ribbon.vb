@@ -327,6 +327,11 @@ Namespace DevExpress.XtraBars.Ribbon
             If child Is Nothing OrElse child Is _mergedChild Then Return
             UnMergeRibbon()
             _mergedChild = child
+            Dim childForm = child.FindForm()
+            If childForm IsNot Nothing Then
+                RemoveHandler childForm.FormClosed, AddressOf MergedChildForm_FormClosed
+                AddHandler childForm.FormClosed, AddressOf MergedChildForm_FormClosed
+            End If
             MergedPages.AddRange(child.Pages.ToArray())
             child.Visible = False
             Rebuild()
@@ -344,6 +349,11 @@ Namespace DevExpress.XtraBars.Ribbon
             RaiseEvent UnMerge(Me, New RibbonMergeEventArgs(Me, child))
         End Sub
 
+        Private Sub MergedChildForm_FormClosed(sender As Object, e As FormClosedEventArgs)
+            RemoveHandler DirectCast(sender, Form).FormClosed, AddressOf MergedChildForm_FormClosed
+            If _mergedChild IsNot Nothing AndAlso _mergedChild.FindForm() Is sender Then UnMergeRibbon()
+        End Sub
+
         Protected Overrides Sub OnParentChanged(e As EventArgs)
             MyBase.OnParentChanged(e)
             Dim f = FindForm()
@@ -356,7 +366,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Private Sub HostForm_MdiChildActivate(sender As Object, e As EventArgs)
             If MdiMergeStyle = RibbonMdiMergeStyle.Never OrElse Not _hostForm.IsMdiContainer Then Return
             Dim child = TryCast(_hostForm.ActiveMdiChild, RibbonForm)
-            Dim childRibbon = If(child Is Nothing OrElse child.IsDisposed OrElse child.Disposing, Nothing, child.Ribbon)
+            Dim childRibbon = If(child Is Nothing OrElse child.IsDisposed OrElse child.Disposing OrElse Not child.Visible, Nothing, child.Ribbon)
             If childRibbon Is Nothing Then
                 UnMergeRibbon()
             Else

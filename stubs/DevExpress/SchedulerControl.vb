@@ -183,16 +183,8 @@ Namespace DevExpress.XtraScheduler
 
     Public Class SchedulerDragData
         Public ReadOnly Property Appointments As AppointmentBaseCollection
-        Public ReadOnly Property PrimaryAppointment As Appointment
-
-        Public Sub New(apt As Appointment)
-            PrimaryAppointment = apt
-            Appointments = New AppointmentBaseCollection({apt})
-        End Sub
-
-        Public Sub New(apts As AppointmentBaseCollection)
+        Public Sub New(apts As AppointmentBaseCollection, primaryIndex As Integer)
             Appointments = apts
-            If apts.Count > 0 Then PrimaryAppointment = apts(0)
         End Sub
     End Class
 
@@ -356,7 +348,6 @@ Namespace DevExpress.XtraScheduler
     Public Delegate Sub PreparePopupMenuEventHandler(sender As Object, e As PreparePopupMenuEventArgs)
     Public Delegate Sub InplaceEditorEventHandler(sender As Object, e As InplaceEditorEventArgs)
     Public Delegate Sub AppointmentEventHandler(sender As Object, e As AppointmentEventArgs)
-    Public Delegate Sub QueryWorkTimeEventHandler(sender As Object, e As QueryWorkTimeEventArgs)
 
     ''' <summary>The appointment book control.</summary>
     Partial Public Class SchedulerControl
@@ -396,19 +387,17 @@ Namespace DevExpress.XtraScheduler
         Public Event CustomDrawAppointmentBackground As CustomDrawObjectEventHandler
         Public Event CustomDrawDayHeader As CustomDrawObjectEventHandler
         Public Event CustomDrawTimeCell As CustomDrawObjectEventHandler
-        Public Event CustomDrawResourceHeader As CustomDrawObjectEventHandler
         Public Event PreparePopupMenu As PreparePopupMenuEventHandler
         Public Event InplaceEditorShowing As InplaceEditorEventHandler
         Public Event InitNewAppointment As AppointmentEventHandler
         Public Event SelectionChanged As EventHandler
         Public Event VisibleIntervalChanged As EventHandler
-        Public Event ActiveViewChanged As EventHandler
-        Public Event QueryWorkTime As QueryWorkTimeEventHandler
         Friend Event StorageDataChanged As EventHandler
 
         Public Sub New()
             Views = New SchedulerViewRepository(Me)
             DoubleBuffered = True
+            AllowDrop = True
             SetStyle(ControlStyles.Selectable Or ControlStyles.ResizeRedraw Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint, True)
             BackColor = Color.White
             InitPainter()
@@ -456,10 +445,7 @@ Namespace DevExpress.XtraScheduler
             Set(value As SchedulerViewType)
                 If value = _activeViewType Then Return
                 _activeViewType = value
-                If _initLock = 0 Then
-                    RaiseEvent ActiveViewChanged(Me, EventArgs.Empty)
-                    RaiseEvent VisibleIntervalChanged(Me, EventArgs.Empty)
-                End If
+                If _initLock = 0 Then RaiseEvent VisibleIntervalChanged(Me, EventArgs.Empty)
                 Invalidate()
             End Set
         End Property
@@ -576,7 +562,7 @@ Namespace DevExpress.XtraScheduler
         End Sub
 
         ''' <summary>Raises EditAppointmentFormShowing; the program opens its own form there and saves through its controller.</summary>
-        Public Sub ShowEditAppointmentForm(apt As Appointment)
+        Friend Sub ShowEditAppointmentForm(apt As Appointment)
             Dim e As New AppointmentFormEventArgs(apt)
             RaiseEvent EditAppointmentFormShowing(Me, e)
             If Not e.Handled Then
@@ -613,7 +599,8 @@ Namespace DevExpress.XtraScheduler
             Invalidate()
         End Sub
 
-        ''' <summary>Moves an appointment (drag and drop): AppointmentDrop decides; then the storage writes the row.</summary>
+        ''' <summary>Moves an appointment (drag and drop): AppointmentDrop may change the edited copy or refuse (Allow);
+        ''' then the source takes the copy's values and the storage writes its row.</summary>
         Friend Sub DropAppointment(apt As Appointment, newStart As DateTime, res As Resource)
             If Not CanDo(AllowAppointmentDragEvent, OptionsCustomization.AllowAppointmentDrag, apt) Then Return
             Dim edited = apt.Copy()
@@ -622,14 +609,39 @@ Namespace DevExpress.XtraScheduler
             Dim e As New AppointmentDragEventArgs(apt, edited, New TimeInterval(newStart, apt.Duration), res)
             RaiseEvent AppointmentDrag(Me, e)
             RaiseEvent AppointmentDrop(Me, e)
-            If Not e.Allow OrElse e.Handled Then
-                Invalidate()
-                Return
+            If e.Allow Then
+                apt.BeginUpdate()
+                apt.Assign(edited)
+                apt.EndUpdate()
             End If
-            apt.BeginUpdate()
-            apt.Start = edited.Start
-            apt.ResourceId = edited.ResourceId
-            apt.EndUpdate()
+            Invalidate()
+        End Sub
+
+        ''' <summary>Appointments dragged in from outside (SchedulerDragData) are added at the cell they are dropped on.</summary>
+        Protected Overrides Sub OnDragOver(e As DragEventArgs)
+            MyBase.OnDragOver(e)
+            If e.Data IsNot Nothing AndAlso e.Data.GetDataPresent(GetType(SchedulerDragData)) Then e.Effect = DragDropEffects.Copy
+        End Sub
+
+        Protected Overrides Sub OnDragEnter(e As DragEventArgs)
+            MyBase.OnDragEnter(e)
+            If e.Data IsNot Nothing AndAlso e.Data.GetDataPresent(GetType(SchedulerDragData)) Then e.Effect = DragDropEffects.Copy
+        End Sub
+
+        Protected Overrides Sub OnDragDrop(e As DragEventArgs)
+            MyBase.OnDragDrop(e)
+            Dim data = TryCast(e.Data.GetData(GetType(SchedulerDragData)), SchedulerDragData)
+            If data Is Nothing OrElse Storage Is Nothing Then Return
+            Dim st As DateTime, res As Resource = Nothing
+            If Not HitCellAt(PointToClient(New Point(e.X, e.Y)), st, res) Then Return
+            For Each a In data.Appointments
+                Dim edited = a.Copy()
+                edited.Start = st
+                If res IsNot Nothing AndAlso res IsNot ResourceEmpty.Resource Then edited.ResourceId = res.Id
+                Dim args As New AppointmentDragEventArgs(a, edited, New TimeInterval(st, a.Duration), res)
+                RaiseEvent AppointmentDrop(Me, args)
+                If args.Allow Then Storage.Appointments.Add(edited)
+            Next
             Invalidate()
         End Sub
 
@@ -700,11 +712,8 @@ Namespace DevExpress.XtraScheduler
         End Function
 
         Friend Function QueryWork(d As DateTime, res As Resource) As TimeOfDayInterval
-            Dim dv = DirectCast(ActiveView, SchedulerViewBase)
-            Dim wt = If(TypeOf dv Is DayView, DirectCast(dv, DayView).WorkTime, Views.DayView.WorkTime)
-            Dim e As New QueryWorkTimeEventArgs(New TimeInterval(d.Date, TimeSpan.FromDays(1)), res, New TimeOfDayInterval(wt.Start, wt.End))
-            RaiseEvent QueryWorkTime(Me, e)
-            Return e.WorkTime
+            Dim dv = TryCast(ActiveView, DayView)
+            Return If(dv, Views.DayView).WorkTime
         End Function
     End Class
 

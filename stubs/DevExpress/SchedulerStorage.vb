@@ -331,7 +331,7 @@ Namespace DevExpress.XtraScheduler
             If _lock = 0 Then Changed()
         End Sub
 
-        Public Sub CancelUpdate()
+        Friend Sub CancelUpdate()
             _lock = Math.Max(0, _lock - 1)
         End Sub
 
@@ -491,7 +491,7 @@ Namespace DevExpress.XtraScheduler
             Return Count - 1
         End Function
 
-        Public Function GetById(id As Integer) As AppointmentLabel
+        Friend Function GetById(id As Integer) As AppointmentLabel
             If id >= 0 AndAlso id < Count Then Return Me(id)
             Return Nothing
         End Function
@@ -529,8 +529,6 @@ Namespace DevExpress.XtraScheduler
         Public Property [End] As String = ""
         Public Property Label As String = ""
         Public Property Location As String = ""
-        Public Property RecurrenceInfo As String = ""
-        Public Property ReminderInfo As String = ""
         Public Property ResourceId As String = ""
         Public Property Start As String = ""
         Public Property Status As String = ""
@@ -672,6 +670,7 @@ Namespace DevExpress.XtraScheduler
                 If _list IsNot Nothing Then AddHandler _list.ListChanged, AddressOf OnListChanged
             End If
             If Owner Is Nothing OrElse Owner.Initializing Then Return
+            Dirty = False
             Loading = True
             Try
                 Load()
@@ -683,14 +682,35 @@ Namespace DevExpress.XtraScheduler
 
         Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
             If Loading OrElse (Owner IsNot Nothing AndAlso Owner.Writing) Then Return
-            If e.ListChangedType = ListChangedType.ItemChanged AndAlso RereadItem(e.NewIndex) Then
+            If e.ListChangedType = ListChangedType.ItemChanged AndAlso Not Dirty AndAlso RereadItem(e.NewIndex) Then
                 If Owner IsNot Nothing Then Owner.OnDataChanged()
                 Return
             End If
-            Reload()
+            ' Many changes come in a row (a table being filled): read the list again when next asked.
+            Dirty = True
+            If Owner IsNot Nothing Then
+                For Each c In Owner.Controls
+                    c.Invalidate()
+                Next
+            End If
         End Sub
 
         Friend MustOverride Sub Load()
+
+        Friend Dirty As Boolean
+
+        ''' <summary>Reads the list again when it changed since the last read.</summary>
+        Friend Sub EnsureLoaded()
+            If Not Dirty OrElse Loading OrElse Owner Is Nothing OrElse Owner.Initializing Then Return
+            Dirty = False
+            Loading = True
+            Try
+                Load()
+            Finally
+                Loading = False
+            End Try
+            Owner.OnDataChanged()
+        End Sub
 
         ''' <summary>Rereads the object of one changed row; False when a full reload is needed.</summary>
         Friend Overridable Function RereadItem(index As Integer) As Boolean
@@ -762,7 +782,14 @@ Namespace DevExpress.XtraScheduler
         Public ReadOnly Property CustomFieldMappings As New AppointmentCustomFieldMappingCollection()
         Public ReadOnly Property Labels As New AppointmentLabelCollection()
         Public ReadOnly Property Statuses As New AppointmentStatusCollection()
-        Public ReadOnly Property Items As New AppointmentCollection()
+        Private ReadOnly _items As New AppointmentCollection()
+
+        Public ReadOnly Property Items As AppointmentCollection
+            Get
+                EnsureLoaded()
+                Return _items
+            End Get
+        End Property
 
         Friend Sub New(owner As SchedulerStorage)
             MyBase.New(owner)
@@ -925,12 +952,6 @@ Namespace DevExpress.XtraScheduler
             Owner.RaiseChanged(a)
         End Sub
 
-        Public Function GetAppointmentById(id As Object) As Appointment
-            For Each a In Items
-                If Object.Equals(a.Id, id) OrElse (a.Id IsNot Nothing AndAlso Convert.ToString(a.Id) = Convert.ToString(id)) Then Return a
-            Next
-            Return Nothing
-        End Function
     End Class
 
     ''' <summary>The resources: one per row of the DataSource that passes Filter.</summary>
@@ -941,7 +962,14 @@ Namespace DevExpress.XtraScheduler
 
         Public ReadOnly Property Mappings As New ResourceMappingInfo()
         Public ReadOnly Property CustomFieldMappings As New ResourceCustomFieldMappingCollection()
-        Public ReadOnly Property Items As New ResourceCollection()
+        Private ReadOnly _items As New ResourceCollection()
+
+        Public ReadOnly Property Items As ResourceCollection
+            Get
+                EnsureLoaded()
+                Return _items
+            End Get
+        End Property
         Public Property ColorSaving As ColorSavingType
 
         Friend Sub New(owner As SchedulerStorage)

@@ -211,6 +211,10 @@ Namespace DevExpress.XtraScheduler
             Return Nothing
         End Function
 
+        Friend Function HitCellAt(p As Point, ByRef start As DateTime, ByRef res As Resource) As Boolean
+            Return HitCell(p, start, res)
+        End Function
+
         ''' <summary>The cell under a point: its start time and resource.</summary>
         Private Function HitCell(p As Point, ByRef start As DateTime, ByRef res As Resource) As Boolean
             Dim cols = Columns()
@@ -343,7 +347,6 @@ Namespace DevExpress.XtraScheduler
         Public Property ShowWeekNumbers As Boolean
         Public Property FirstDayOfWeek As DayOfWeek = DayOfWeek.Monday
 
-        Public Event EditDateModified As EventHandler
 
         Public Sub New()
             _cal.Dock = DockStyle.Fill
@@ -351,7 +354,6 @@ Namespace DevExpress.XtraScheduler
             Controls.Add(_cal)
             AddHandler _cal.DateSelected, Sub(s, e)
                                               If _scheduler IsNot Nothing Then _scheduler.GoToDate(e.Start)
-                                              RaiseEvent EditDateModified(Me, EventArgs.Empty)
                                           End Sub
             AddHandler _cal.DateChanged, Sub(s, e) OnDateChanged()
         End Sub

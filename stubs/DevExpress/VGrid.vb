@@ -33,10 +33,7 @@ Namespace DevExpress.XtraVerticalGrid
         Public ReadOnly Property Empty As New AppearanceObject()
         Public ReadOnly Property FocusedCell As New AppearanceObject()
         Public ReadOnly Property FocusedRecord As New AppearanceObject()
-        Public ReadOnly Property FocusedRow As New AppearanceObject()
         Public ReadOnly Property RecordValue As New AppearanceObject()
-        Public ReadOnly Property RowHeaderPanel As New AppearanceObject()
-        Public ReadOnly Property Category As New AppearanceObject()
     End Class
 
     Public Class VGridOptionsBehavior
@@ -74,7 +71,6 @@ Namespace DevExpress.XtraVerticalGrid
         Public Property RowHeaderWidth As Integer = 100
 
         Public Event FocusedRowChanged As EventHandler(Of Events.FocusedRowChangedEventArgs)
-        Public Event CellValueChanged As EventHandler(Of Events.CellValueChangedEventArgs)
 
         Public Sub New()
             Rows = New VGridRows(Me)
@@ -117,7 +113,7 @@ Namespace DevExpress.XtraVerticalGrid
             End Set
         End Property
 
-        Public ReadOnly Property RecordCount As Integer
+        Friend ReadOnly Property RecordCount As Integer
             Get
                 Return If(_list Is Nothing, 0, _list.Count)
             End Get
@@ -151,16 +147,6 @@ Namespace DevExpress.XtraVerticalGrid
             If row Is Nothing OrElse _list Is Nothing OrElse recordIndex < 0 OrElse recordIndex >= _list.Count Then Return Nothing
             Return ReadField(_list(recordIndex), row.Properties.FieldName)
         End Function
-
-        Public Sub SetCellValue(row As BaseRow, recordIndex As Integer, value As Object)
-            If row Is Nothing OrElse _list Is Nothing OrElse recordIndex < 0 OrElse recordIndex >= _list.Count Then Return
-            WriteField(_list(recordIndex), row.Properties.FieldName, value)
-            Rebuild()
-        End Sub
-
-        Public Sub RefreshDataSource()
-            Rebuild()
-        End Sub
 
         Private Shared Function ReadField(rec As Object, field As String) As Object
             If rec Is Nothing OrElse String.IsNullOrEmpty(field) Then Return Nothing
@@ -261,7 +247,6 @@ Namespace DevExpress.XtraVerticalGrid
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
-            RaiseEvent CellValueChanged(Me, New Events.CellValueChangedEventArgs(row, rec, v))
         End Sub
 
         Private Sub OnCurrentCell(sender As Object, e As EventArgs)
@@ -313,19 +298,6 @@ Namespace DevExpress.XtraVerticalGrid.Events
         Public Sub New(row As BaseRow, oldRow As BaseRow)
             Me.Row = row
             Me.OldRow = oldRow
-        End Sub
-    End Class
-
-    Public Class CellValueChangedEventArgs
-        Inherits EventArgs
-        Public ReadOnly Property Row As BaseRow
-        Public ReadOnly Property RecordIndex As Integer
-        Public ReadOnly Property Value As Object
-
-        Public Sub New(row As BaseRow, recordIndex As Integer, value As Object)
-            Me.Row = row
-            Me.RecordIndex = recordIndex
-            Me.Value = value
         End Sub
     End Class
 
@@ -406,7 +378,6 @@ Namespace DevExpress.XtraVerticalGrid.Rows
         Public Property Tag As Object
         Public Property Visible As Boolean = True
         Public Property Enabled As Boolean = True
-        Public Property Expanded As Boolean = True
         Public Property Height As Integer = -1
         Public ReadOnly Property Appearance As New AppearanceObject()
         Public ReadOnly Property ChildRows As New VGridRows(Nothing)

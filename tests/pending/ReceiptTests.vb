@@ -160,11 +160,13 @@ Public Class ReceiptTests
         Assert.AreEqual(original.Beleg, rio.receiptNumberCancelled)
         Assert.AreEqual(-80.9D, rio.total)
 
-        ' a cancelled sale leaves no turnover and no cash on that day
+        ' the cancelled sale counts no more as turnover; the money goes back on the day of the
+        ' cancellation
         Assert.AreEqual(0, CIncomeValue.TicketValues(day, day, 0).count)
         Assert.AreEqual(0D, CIncomeValue.GetIncomesByCategory(day, day, EProductKind.service, ECustomerType.all, 0))
-        Assert.AreEqual(0D, CIncomeValue.GetIncomesByPayment(day, day, 0).cash)
-        Assert.AreEqual(0D, CIncomeValue.GetVAT(day, day, 0))
+        Assert.AreEqual(80.9D, CIncomeValue.GetIncomesByPayment(day, day, 0).cash)
+        Assert.AreEqual(-80.9D, CIncomeValue.GetIncomesByPayment(back.IncomeDate, back.IncomeDate, 0).cash)
+        Assert.AreEqual(-10.9D, CIncomeValue.GetVAT(back.IncomeDate, back.IncomeDate, 0))
     End Sub
 
     <Test>
@@ -191,6 +193,8 @@ Public Class ReceiptTests
     <Test>
     Public Sub ReceiptPrintsToTheFilePrinterWithPositionsAndTotal()
         CConfiguration.SysSetProfile("Invoice Ticket Printer", "bon-test", "")
+        ' as at start: the TSE manager of the company (no TSE here)
+        CTseManager.Create(New CCompanyData())
         Dim inc As CIncomeValue = BookReceipt(New Date(2026, 3, 7, 16, 45, 0))
         Dim printData As New CPrintData
         Dim rio As New CReceiptIO
