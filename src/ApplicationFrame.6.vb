@@ -635,6 +635,76 @@ Partial Public Class ApplicationFrame
 
     End Sub
 
+    ''' <summary>
+    ''' Whether the logged-in user may see the dashboard figures; InitDashBoard starts it False.
+    ''' </summary>
+    Private dashboardAccess As Boolean
+
+    Private Sub AddColumn(ByVal table As DataTable, ByVal name As String, ByVal type As Type, ByVal ro As Boolean)
+        Dim column As New DataColumn(name, type)
+        column.Caption = name
+        column.ReadOnly = ro
+        table.Columns.Add(column)
+    End Sub
+
+    ''' <summary>
+    ''' The period chosen on the dashboard's date tabs: day, week (Monday to Sunday), month, year or free range.
+    ''' </summary>
+    Private Sub getDate(ByRef fromDate As Date, ByRef toDate As Date)
+        Select Case DBDateChooser.SelectedTabPageIndex
+            Case 1
+                Dim day As Date = CDate(DBDateWeek.EditValue).Date
+                fromDate = day.AddDays(-((day.DayOfWeek + 6) Mod 7))
+                toDate = fromDate.AddDays(6)
+            Case 2
+                fromDate = New Date(CInt(DBCalMonthYear.EditValue), CInt(DBDateMonth.EditValue), 1)
+                toDate = fromDate.AddMonths(1).AddDays(-1)
+            Case 3
+                fromDate = New Date(CInt(DBDateYear.EditValue), 1, 1)
+                toDate = New Date(fromDate.Year, 12, 31)
+            Case 4
+                fromDate = CDate(DBDateFrom.EditValue).Date
+                toDate = CDate(DBDateTo.EditValue).Date
+            Case Else
+                fromDate = CDate(DBDateDay.EditValue).Date
+                toDate = fromDate
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Fills a dashboard tab: the product groups of the kind in the chosen period into the grid, and the
+    ''' turnover of the kind per month of that year (with the running total) into the chart.
+    ''' </summary>
+    Private Sub modifyDashboardTabVisualize(ByVal gridControl As DevExpress.XtraGrid.GridControl, ByVal chart As DevExpress.XtraCharts.ChartControl,
+                                            ByVal kind As EProductKind, ByRef grid As CServiceGrid, ByVal anualData As DataTable)
+        If isBusy Then Return
+        Dim fromDate, toDate As Date
+        getDate(fromDate, toDate)
+        Dim groups As New List(Of CServiceSalesData)
+        Dim tops As List(Of CIncomeValue.CIncomeStat) = CIncomeValue.retrieveArtServGroupTops(fromDate, toDate, kind, 0)
+        If tops IsNot Nothing Then
+            For Each t As CIncomeValue.CIncomeStat In tops
+                groups.Add(New CServiceSalesData(t.productGroup, t.value, t.count, 0, 0, 0))
+            Next
+        End If
+        If grid Is Nothing Then grid = New CServiceGrid(gridControl)
+        grid.ClearGrid()
+        grid.FillData(groups)
+
+        anualData.Clear()
+        Dim runningTotal As Decimal = 0
+        For month As Integer = 1 To 12
+            Dim monthStart As New Date(fromDate.Year, month, 1)
+            Dim value As Decimal = CIncomeValue.GetIncomesByProductkind(monthStart, monthStart.AddMonths(1).AddDays(-1), kind, 0)
+            runningTotal += value
+            anualData.Rows.Add(New Object() {CShort(month), CShort(fromDate.Year), value, runningTotal})
+        Next
+        chart.Series.Clear()
+        chart.DataSource = anualData
+        chart.SeriesTemplate.ArgumentDataMember = "Month"
+        chart.SeriesTemplate.ValueDataMembers.AddRange(New String() {"Service"})
+    End Sub
+
 #End Region
 
 

@@ -441,7 +441,7 @@ Public Class CArticle
     ''' <param name="_staffId">staff id who will do the transfer</param>
     ''' <param name="_actionID">Goods Movement ID</param>
     ''' <param name="_remark">Remark</param>
-    Public Sub InwardGoodsMovement(ByVal art As CArticleData, ByVal _amount As Integer, ByVal _date As DateTime, ByVal _staffId As Integer, ByVal _actionID As Integer, ByVal _remark As String)
+    Public Overloads Sub InwardGoodsMovement(ByVal art As CArticleData, ByVal _amount As Integer, ByVal _date As DateTime, ByVal _staffId As Integer, ByVal _actionID As Integer, ByVal _remark As String)
         ' Same booking as the overload above, but for an article already loaded by the caller.
         ' art must not be Nothing.
         With art

@@ -2,7 +2,7 @@
 ''' Speichert den aktuellen (nicht abgerechneten) Kassenbestand
 ''' </summary>
 ''' <remarks></remarks>
-<ExportInfo("datum")>
+<ExportInfo("datum", "")>
 Public Class CBalance
     Inherits CDbSessionObject
 

@@ -363,7 +363,7 @@ Public Class CCosmeticPartlyTreatmentData
     ''' Use this overload when copying to another treatment, so the copy is attached to parentId
     ''' before it is inserted.
     ''' </summary>
-    Public Function clone(ByVal parentId As Integer) As CDbSessionObject
+    Public Overloads Function clone(ByVal parentId As Integer) As CDbSessionObject
         Dim result = CType(clone(), CCosmeticPartlyTreatmentData)
         result.cosmeticTreatmentId = parentId
         Return result

@@ -1166,7 +1166,7 @@ Public Class CInvoice
 
             ' A storage error, a missing id or an empty position list all end in the outer Catch.
             ' The user sees a message and the result is False.
-            If c.hasError() Then
+            If c.hasError Then
                 isOK = False
                 Throw New Exception(String.Format("Kassenbon wurde nicht gespeichert. Grund: {0}", c.errMessage))
             Else
@@ -1321,7 +1321,7 @@ Public Class CInvoice
             'Kassenbon in Protokoll schreiben
             Try
                 ' Protocol errors are ignored, so they never turn a saved receipt into a failure.
-                If CProtocol.enabled() AndAlso c IsNot Nothing Then
+                If CProtocol.enabled AndAlso c IsNot Nothing Then
                     CProtocol.write(c, Date.MinValue)
                 End If
             Catch e As Exception
@@ -1411,7 +1411,7 @@ Public Class CInvoice
             CParklistValue._session.Finish()
 
 
-            If c.hasError() Then
+            If c.hasError Then
                 Throw New Exception("Fehler beim Parken des Kassenbons. Grund:" + c.errMessage)
             End If
 

@@ -167,7 +167,7 @@ Public Class DlgExpensePrice
         End If
         'Code für das Setzen des zugehörigen VatSatzes in der KombiBox
         Dim v = GlobalCache.VatSkr.SkrTable.GetVATvalueFromAccount(edAccount.Text)
-        If Not v Is Nothing Then
+        If v <> 0 Then
             Dim data As CVatData = GlobalCache.VatSkr.vatDataByValue(v)
             VAT.Text = data.vatText
             VAT.ClosePopup()

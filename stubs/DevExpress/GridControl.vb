@@ -20,9 +20,7 @@ Namespace DevExpress.XtraGrid
         Inherits Control
         Implements ISupportInitialize, DevExpress.XtraPrinting.IPrintable
 
-        Public Const InvalidRowHandle As Integer = Integer.MinValue
-        Public Const NewItemRowHandle As Integer = Integer.MinValue + 1
-        Public Const AutoFilterRowHandle As Integer = Integer.MinValue + 2
+        Friend Const InvalidRowHandle As Integer = Integer.MinValue
 
         Friend ReadOnly Inner As New DataGridView()
         Private _dataSource As Object

@@ -213,6 +213,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Private _selectedPage As RibbonPage
         Private _initializing As Boolean
         Private _mergedChild As RibbonControl
+        Private _mergedForm As Form
         Private _hostForm As Form
 
         Public Sub New()
@@ -328,6 +329,7 @@ Namespace DevExpress.XtraBars.Ribbon
             UnMergeRibbon()
             _mergedChild = child
             Dim childForm = child.FindForm()
+            _mergedForm = childForm
             If childForm IsNot Nothing Then
                 RemoveHandler childForm.FormClosed, AddressOf MergedChildForm_FormClosed
                 AddHandler childForm.FormClosed, AddressOf MergedChildForm_FormClosed
@@ -351,7 +353,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Private Sub MergedChildForm_FormClosed(sender As Object, e As FormClosedEventArgs)
             RemoveHandler DirectCast(sender, Form).FormClosed, AddressOf MergedChildForm_FormClosed
-            If _mergedChild IsNot Nothing AndAlso _mergedChild.FindForm() Is sender Then UnMergeRibbon()
+            If _mergedChild IsNot Nothing AndAlso _mergedForm Is sender Then UnMergeRibbon()
         End Sub
 
         Protected Overrides Sub OnParentChanged(e As EventArgs)

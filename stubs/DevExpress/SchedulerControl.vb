@@ -489,11 +489,6 @@ Namespace DevExpress.XtraScheduler
             Start = d
         End Sub
 
-        Public Sub GoToDate(d As DateTime, viewType As SchedulerViewType)
-            ActiveViewType = viewType
-            Start = d
-        End Sub
-
         Public Sub GoToToday()
             Start = DateTime.Today
         End Sub

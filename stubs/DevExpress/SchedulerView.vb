@@ -344,8 +344,6 @@ Namespace DevExpress.XtraScheduler
 
         Public Property HotDate As Object
         Public Property ShowTodayButton As Boolean = True
-        Public Property ShowWeekNumbers As Boolean
-        Public Property FirstDayOfWeek As DayOfWeek = DayOfWeek.Monday
 
 
         Public Sub New()
@@ -394,14 +392,6 @@ Namespace DevExpress.XtraScheduler
             End Set
         End Property
 
-        Public Property DateTime As DateTime
-            Get
-                Return _cal.SelectionStart
-            End Get
-            Set(value As DateTime)
-                _cal.SetDate(value)
-            End Set
-        End Property
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
