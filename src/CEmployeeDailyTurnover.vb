@@ -38,8 +38,8 @@ Public Class CEmployeeDailyTurnover
                 StartTransaction()
                 ' Both figures are averages per counted workday, e.g. 1200 over 4 closings
                 ' gives 300.
-                Me.takehome = Decimal.Divide(CIncomeValue.GetIncomesByCategory(Me.employeeID, Me.dateFrom, Me.dateUntil, EProductKind.service, ECustomerType.all, 0), workdays)
-                Me.service = Decimal.Divide(CIncomeValue.GetIncomesByCategory(Me.employeeID, Me.dateFrom, Me.dateUntil, EProductKind.article, ECustomerType.all, 0), workdays)
+                Me.takehome = Decimal.Divide(CIncomeValue.GetIncomesByCategory(Me.employeeID, Me.dateFrom, Me.dateUntil, EProductKind.article, ECustomerType.all, 0), workdays)
+                Me.service = Decimal.Divide(CIncomeValue.GetIncomesByCategory(Me.employeeID, Me.dateFrom, Me.dateUntil, EProductKind.service, ECustomerType.all, 0), workdays)
                 Me.total = Decimal.Add(Me.takehome, Me.service)
                 CommitTransaction()
             End If

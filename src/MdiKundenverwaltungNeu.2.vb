@@ -32,7 +32,7 @@ Partial Public Class MdiKundenverwaltungNeu
     ''' keeps the window open.
     ''' </summary>
     Private Sub MdiKundenverwaltung_FormClosing(ByVal sender As System.Object,
-                                                ByVal e As System.Windows.Forms.FormClosingEventArgs)
+                                                ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If ValidateAndClose() Then
             e.Cancel = False
         Else

@@ -152,14 +152,17 @@ CREATE TABLE "monat" (
   "UST" CURRENCY,
   "mwst" CURRENCY,
   "kassen_id" LONG,
-  "svag" TEXT(255) COLLATE NOCASE,
+  "svag" SINGLE,
   "barloehne" CURRENCY,
   "loehne" CURRENCY,
   "ec" CURRENCY,
   "cash" CURRENCY,
   "einlage" CURRENCY,
   "kredit" CURRENCY,
-  "konto" TEXT(255) COLLATE NOCASE
+  "konto" CURRENCY,
+  "creditCard" CURRENCY,
+  "cashCard" CURRENCY,
+  "couponSelling" CURRENCY
 );
 CREATE TABLE "offene_position" (
   "premium_id" LONG,

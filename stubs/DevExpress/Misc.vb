@@ -15,6 +15,13 @@ Namespace DevExpress.XtraLayout
 
     Public MustInherit Class BaseLayoutItem
         Inherits Component
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Public Property Name As String = ""
         Public Property Text As String = ""
