@@ -281,6 +281,23 @@ Public Class CTicketPrinter
         Return False
     End Function
 
+    ''' <summary>
+    ''' Draws lines through nextLine from the top margin down until it reports that no line is left
+    ''' or the page is full. True while lines remain for another page.
+    ''' </summary>
+    Public Delegate Function PrintLineFunction(ByVal dc As Graphics, ByRef pos As PointF) As Boolean
+    Public Function PrintRTFDoc_ToDC(ByVal dc As Graphics, ByVal nextLine As PrintLineFunction) As Boolean
+        If templateDat Is Nothing Then templateDat = New CTicketTemplate
+        InitPensAndColors(dc)
+        Dim paper As SizeF = templateDat.Paper.size
+        Dim pageHeight As Single = If(paper.Height > 0, paper.Height, Single.MaxValue)
+        Dim pos As New PointF(templateDat.Margin.left, templateDat.Margin.top)
+        Do While pos.Y < pageHeight - templateDat.Margin.bottom
+            If Not nextLine(dc, pos) Then Return False
+        Loop
+        Return True
+    End Function
+
 #End Region
 
 #Region "page content"

@@ -228,9 +228,9 @@ Partial Public Class DlgRTFTemplate
                 If File.Exists(currentTemplate.content) Then
                     ' The test is case-sensitive: "letter.RTF" loads as plain text.
                     If currentTemplate.content.EndsWith(".rtf") Then
-                        Content.LoadDocument(currentTemplate.content, DocumentFormat.Rtf)
+                        Content.LoadDocument(currentTemplate.content, DevExpress.XtraRichEdit.DocumentFormat.Rtf)
                     Else
-                        Content.LoadDocument(currentTemplate.content, DocumentFormat.PlainText)
+                        Content.LoadDocument(currentTemplate.content, DevExpress.XtraRichEdit.DocumentFormat.PlainText)
                     End If
                 Else
                     ' A missing file only shows a message; the editor keeps the document it had
@@ -265,7 +265,7 @@ Partial Public Class DlgRTFTemplate
 
         If currentTemplate.content <> "" Then
             ' The body is always written as RTF, even when it was loaded as plain text.
-            Content.SaveDocument(Content.Options.DocumentSaveOptions.CurrentFileName, DocumentFormat.Rtf)
+            Content.SaveDocument(Content.Options.DocumentSaveOptions.CurrentFileName, DevExpress.XtraRichEdit.DocumentFormat.Rtf)
         Else
             ' A template without a file asks the user for a file name, and that name becomes the
             ' stored path below.

@@ -2239,78 +2239,6 @@ Partial Class MdiArtikelverwaltung
         Me.dbGebinde.Location = New System.Drawing.Point(170, 2000)
         Me.dbGebinde.Size = New System.Drawing.Size(260, 24)
         Me.TABArticles.Controls.Add(Me.dbGebinde)
-        Me.LabelControl8.Name = "LabelControl8"
-        Me.LabelControl8.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl8)
-        Me.LabelControl20.Name = "LabelControl20"
-        Me.LabelControl20.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl20)
-        Me.LabelControl19.Name = "LabelControl19"
-        Me.LabelControl19.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl19)
-        Me.LabelControl18.Name = "LabelControl18"
-        Me.LabelControl18.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl18)
-        Me.LabelControl17.Name = "LabelControl17"
-        Me.LabelControl17.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl17)
-        Me.LabelControl16.Name = "LabelControl16"
-        Me.LabelControl16.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl16)
-        Me.LabelControl15.Name = "LabelControl15"
-        Me.LabelControl15.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl15)
-        Me.LabelControl14.Name = "LabelControl14"
-        Me.LabelControl14.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl14)
-        Me.LabelControl26.Name = "LabelControl26"
-        Me.LabelControl26.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl26)
-        Me.LabelControl25.Name = "LabelControl25"
-        Me.LabelControl25.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl25)
-        Me.LabelControl24.Name = "LabelControl24"
-        Me.LabelControl24.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl24)
-        Me.LabelControl23.Name = "LabelControl23"
-        Me.LabelControl23.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl23)
-        Me.LabelControl22.Name = "LabelControl22"
-        Me.LabelControl22.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl22)
-        Me.LabelControl21.Name = "LabelControl21"
-        Me.LabelControl21.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl21)
-        Me.LabelControl28.Name = "LabelControl28"
-        Me.LabelControl28.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl28)
-        Me.LabelControl29.Name = "LabelControl29"
-        Me.LabelControl29.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl29)
-        Me.LabelControl27.Name = "LabelControl27"
-        Me.LabelControl27.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl27)
-        Me.LabelControl30.Name = "LabelControl30"
-        Me.LabelControl30.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl30)
-        Me.LabelControl32.Name = "LabelControl32"
-        Me.LabelControl32.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl32)
-        Me.LabelControl31.Name = "LabelControl31"
-        Me.LabelControl31.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl31)
-        Me.LabelControl34.Name = "LabelControl34"
-        Me.LabelControl34.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl34)
-        Me.LabelControl33.Name = "LabelControl33"
-        Me.LabelControl33.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl33)
-        Me.LabelControl9.Name = "LabelControl9"
-        Me.LabelControl9.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl9)
-        Me.LabelControl10.Name = "LabelControl10"
-        Me.LabelControl10.Visible = False
-        Me.TABArticles.Controls.Add(Me.LabelControl10)
         '
         'ButtonStockFilterArticlesAmountOrOrdered
         '
@@ -2323,6 +2251,11 @@ Partial Class MdiArtikelverwaltung
         'TextStockFilterName
         '
         Me.TextStockFilterName.Name = "TextStockFilterName"
+        Me.LabelControl8.Name = "LabelControl8"
+        Me.LabelControl8.Text = "Lager Filter Name"
+        Me.LabelControl8.Location = New System.Drawing.Point(10, 51)
+        Me.LabelControl8.Size = New System.Drawing.Size(150, 20)
+        Me.TABStock.Controls.Add(Me.LabelControl8)
         Me.TextStockFilterName.Location = New System.Drawing.Point(170, 48)
         Me.TextStockFilterName.Size = New System.Drawing.Size(260, 24)
         Me.TABStock.Controls.Add(Me.TextStockFilterName)
@@ -2382,6 +2315,11 @@ Partial Class MdiArtikelverwaltung
         'dbOrderDistributor
         '
         Me.dbOrderDistributor.Name = "dbOrderDistributor"
+        Me.LabelControl20.Name = "LabelControl20"
+        Me.LabelControl20.Text = "Bestellung Lieferant"
+        Me.LabelControl20.Location = New System.Drawing.Point(10, 549)
+        Me.LabelControl20.Size = New System.Drawing.Size(150, 20)
+        Me.TABOrder.Controls.Add(Me.LabelControl20)
         Me.dbOrderDistributor.Location = New System.Drawing.Point(170, 546)
         Me.dbOrderDistributor.Size = New System.Drawing.Size(260, 24)
         Me.TABOrder.Controls.Add(Me.dbOrderDistributor)
@@ -2403,6 +2341,11 @@ Partial Class MdiArtikelverwaltung
         'dbOrderEmail
         '
         Me.dbOrderEmail.Name = "dbOrderEmail"
+        Me.LabelControl19.Name = "LabelControl19"
+        Me.LabelControl19.Text = "Bestellung E-Mail"
+        Me.LabelControl19.Location = New System.Drawing.Point(10, 937)
+        Me.LabelControl19.Size = New System.Drawing.Size(150, 20)
+        Me.TABOrder.Controls.Add(Me.LabelControl19)
         Me.dbOrderEmail.Location = New System.Drawing.Point(170, 934)
         Me.dbOrderEmail.Size = New System.Drawing.Size(260, 24)
         Me.TABOrder.Controls.Add(Me.dbOrderEmail)
@@ -2426,6 +2369,11 @@ Partial Class MdiArtikelverwaltung
         'orderId1
         '
         Me.orderId1.Name = "orderId1"
+        Me.LabelControl18.Name = "LabelControl18"
+        Me.LabelControl18.Text = "Order Id 1"
+        Me.LabelControl18.Location = New System.Drawing.Point(10, 1007)
+        Me.LabelControl18.Size = New System.Drawing.Size(150, 20)
+        Me.TABOrder.Controls.Add(Me.LabelControl18)
         Me.orderId1.Location = New System.Drawing.Point(170, 1004)
         Me.orderId1.Size = New System.Drawing.Size(260, 24)
         Me.TABOrder.Controls.Add(Me.orderId1)
@@ -2433,6 +2381,11 @@ Partial Class MdiArtikelverwaltung
         'orderDate1
         '
         Me.orderDate1.Name = "orderDate1"
+        Me.LabelControl17.Name = "LabelControl17"
+        Me.LabelControl17.Text = "Order Date 1"
+        Me.LabelControl17.Location = New System.Drawing.Point(460, 1007)
+        Me.LabelControl17.Size = New System.Drawing.Size(150, 20)
+        Me.TABOrder.Controls.Add(Me.LabelControl17)
         Me.orderDate1.Location = New System.Drawing.Point(620, 1004)
         Me.orderDate1.Size = New System.Drawing.Size(260, 24)
         Me.TABOrder.Controls.Add(Me.orderDate1)
@@ -2440,6 +2393,11 @@ Partial Class MdiArtikelverwaltung
         'dbCustomerID
         '
         Me.dbCustomerID.Name = "dbCustomerID"
+        Me.LabelControl16.Name = "LabelControl16"
+        Me.LabelControl16.Text = "Customer ID"
+        Me.LabelControl16.Location = New System.Drawing.Point(10, 1039)
+        Me.LabelControl16.Size = New System.Drawing.Size(150, 20)
+        Me.TABOrder.Controls.Add(Me.LabelControl16)
         Me.dbCustomerID.Location = New System.Drawing.Point(170, 1036)
         Me.dbCustomerID.Size = New System.Drawing.Size(260, 24)
         Me.TABOrder.Controls.Add(Me.dbCustomerID)
@@ -2461,6 +2419,11 @@ Partial Class MdiArtikelverwaltung
         'dbDistOrt
         '
         Me.dbDistOrt.Name = "dbDistOrt"
+        Me.LabelControl15.Name = "LabelControl15"
+        Me.LabelControl15.Text = "Dist Ort"
+        Me.LabelControl15.Location = New System.Drawing.Point(10, 13)
+        Me.LabelControl15.Size = New System.Drawing.Size(150, 20)
+        Me.TABDistributor.Controls.Add(Me.LabelControl15)
         Me.dbDistOrt.Location = New System.Drawing.Point(170, 10)
         Me.dbDistOrt.Size = New System.Drawing.Size(260, 24)
         Me.TABDistributor.Controls.Add(Me.dbDistOrt)
@@ -2468,6 +2431,11 @@ Partial Class MdiArtikelverwaltung
         'dbDistPlz
         '
         Me.dbDistPlz.Name = "dbDistPlz"
+        Me.LabelControl14.Name = "LabelControl14"
+        Me.LabelControl14.Text = "Dist Plz"
+        Me.LabelControl14.Location = New System.Drawing.Point(460, 13)
+        Me.LabelControl14.Size = New System.Drawing.Size(150, 20)
+        Me.TABDistributor.Controls.Add(Me.LabelControl14)
         Me.dbDistPlz.Location = New System.Drawing.Point(620, 10)
         Me.dbDistPlz.Size = New System.Drawing.Size(260, 24)
         Me.TABDistributor.Controls.Add(Me.dbDistPlz)
@@ -2475,6 +2443,11 @@ Partial Class MdiArtikelverwaltung
         'dbDistStrasse
         '
         Me.dbDistStrasse.Name = "dbDistStrasse"
+        Me.LabelControl26.Name = "LabelControl26"
+        Me.LabelControl26.Text = "Dist Strasse"
+        Me.LabelControl26.Location = New System.Drawing.Point(10, 45)
+        Me.LabelControl26.Size = New System.Drawing.Size(150, 20)
+        Me.TABDistributor.Controls.Add(Me.LabelControl26)
         Me.dbDistStrasse.Location = New System.Drawing.Point(170, 42)
         Me.dbDistStrasse.Size = New System.Drawing.Size(260, 24)
         Me.TABDistributor.Controls.Add(Me.dbDistStrasse)
@@ -2482,6 +2455,11 @@ Partial Class MdiArtikelverwaltung
         'dbDistFirma
         '
         Me.dbDistFirma.Name = "dbDistFirma"
+        Me.LabelControl25.Name = "LabelControl25"
+        Me.LabelControl25.Text = "Dist Firma"
+        Me.LabelControl25.Location = New System.Drawing.Point(460, 45)
+        Me.LabelControl25.Size = New System.Drawing.Size(150, 20)
+        Me.TABDistributor.Controls.Add(Me.LabelControl25)
         Me.dbDistFirma.Location = New System.Drawing.Point(620, 42)
         Me.dbDistFirma.Size = New System.Drawing.Size(260, 24)
         Me.TABDistributor.Controls.Add(Me.dbDistFirma)
@@ -2489,6 +2467,11 @@ Partial Class MdiArtikelverwaltung
         'dbDistKundennummer
         '
         Me.dbDistKundennummer.Name = "dbDistKundennummer"
+        Me.LabelControl24.Name = "LabelControl24"
+        Me.LabelControl24.Text = "Dist Kundennummer"
+        Me.LabelControl24.Location = New System.Drawing.Point(10, 77)
+        Me.LabelControl24.Size = New System.Drawing.Size(150, 20)
+        Me.TABDistributor.Controls.Add(Me.LabelControl24)
         Me.dbDistKundennummer.Location = New System.Drawing.Point(170, 74)
         Me.dbDistKundennummer.Size = New System.Drawing.Size(260, 24)
         Me.TABDistributor.Controls.Add(Me.dbDistKundennummer)
@@ -2496,6 +2479,11 @@ Partial Class MdiArtikelverwaltung
         'dbDistTelefax
         '
         Me.dbDistTelefax.Name = "dbDistTelefax"
+        Me.LabelControl23.Name = "LabelControl23"
+        Me.LabelControl23.Text = "Dist Telefax"
+        Me.LabelControl23.Location = New System.Drawing.Point(460, 77)
+        Me.LabelControl23.Size = New System.Drawing.Size(150, 20)
+        Me.TABDistributor.Controls.Add(Me.LabelControl23)
         Me.dbDistTelefax.Location = New System.Drawing.Point(620, 74)
         Me.dbDistTelefax.Size = New System.Drawing.Size(260, 24)
         Me.TABDistributor.Controls.Add(Me.dbDistTelefax)
@@ -2503,6 +2491,11 @@ Partial Class MdiArtikelverwaltung
         'dbDistTelefon
         '
         Me.dbDistTelefon.Name = "dbDistTelefon"
+        Me.LabelControl22.Name = "LabelControl22"
+        Me.LabelControl22.Text = "Dist Telefon"
+        Me.LabelControl22.Location = New System.Drawing.Point(10, 109)
+        Me.LabelControl22.Size = New System.Drawing.Size(150, 20)
+        Me.TABDistributor.Controls.Add(Me.LabelControl22)
         Me.dbDistTelefon.Location = New System.Drawing.Point(170, 106)
         Me.dbDistTelefon.Size = New System.Drawing.Size(260, 24)
         Me.TABDistributor.Controls.Add(Me.dbDistTelefon)
@@ -2517,6 +2510,11 @@ Partial Class MdiArtikelverwaltung
         'dbDistBestellshop
         '
         Me.dbDistBestellshop.Name = "dbDistBestellshop"
+        Me.LabelControl21.Name = "LabelControl21"
+        Me.LabelControl21.Text = "Dist Bestellshop"
+        Me.LabelControl21.Location = New System.Drawing.Point(10, 229)
+        Me.LabelControl21.Size = New System.Drawing.Size(150, 20)
+        Me.TABDistributor.Controls.Add(Me.LabelControl21)
         Me.dbDistBestellshop.Location = New System.Drawing.Point(170, 226)
         Me.dbDistBestellshop.Size = New System.Drawing.Size(260, 24)
         Me.TABDistributor.Controls.Add(Me.dbDistBestellshop)
@@ -2524,6 +2522,11 @@ Partial Class MdiArtikelverwaltung
         'dbDistEmail
         '
         Me.dbDistEmail.Name = "dbDistEmail"
+        Me.LabelControl28.Name = "LabelControl28"
+        Me.LabelControl28.Text = "Dist E-Mail"
+        Me.LabelControl28.Location = New System.Drawing.Point(460, 229)
+        Me.LabelControl28.Size = New System.Drawing.Size(150, 20)
+        Me.TABDistributor.Controls.Add(Me.LabelControl28)
         Me.dbDistEmail.Location = New System.Drawing.Point(620, 226)
         Me.dbDistEmail.Size = New System.Drawing.Size(260, 24)
         Me.TABDistributor.Controls.Add(Me.dbDistEmail)
@@ -2531,6 +2534,11 @@ Partial Class MdiArtikelverwaltung
         'dbDistHomepage
         '
         Me.dbDistHomepage.Name = "dbDistHomepage"
+        Me.LabelControl29.Name = "LabelControl29"
+        Me.LabelControl29.Text = "Dist Homepage"
+        Me.LabelControl29.Location = New System.Drawing.Point(10, 261)
+        Me.LabelControl29.Size = New System.Drawing.Size(150, 20)
+        Me.TABDistributor.Controls.Add(Me.LabelControl29)
         Me.dbDistHomepage.Location = New System.Drawing.Point(170, 258)
         Me.dbDistHomepage.Size = New System.Drawing.Size(260, 24)
         Me.TABDistributor.Controls.Add(Me.dbDistHomepage)
@@ -2538,6 +2546,11 @@ Partial Class MdiArtikelverwaltung
         'dbDistTelefon_ansprechpartner
         '
         Me.dbDistTelefon_ansprechpartner.Name = "dbDistTelefon_ansprechpartner"
+        Me.LabelControl27.Name = "LabelControl27"
+        Me.LabelControl27.Text = "Dist Telefon ansprechpartner"
+        Me.LabelControl27.Location = New System.Drawing.Point(460, 261)
+        Me.LabelControl27.Size = New System.Drawing.Size(150, 20)
+        Me.TABDistributor.Controls.Add(Me.LabelControl27)
         Me.dbDistTelefon_ansprechpartner.Location = New System.Drawing.Point(620, 258)
         Me.dbDistTelefon_ansprechpartner.Size = New System.Drawing.Size(260, 24)
         Me.TABDistributor.Controls.Add(Me.dbDistTelefon_ansprechpartner)
@@ -2545,6 +2558,11 @@ Partial Class MdiArtikelverwaltung
         'dbDistAnsprechpartner
         '
         Me.dbDistAnsprechpartner.Name = "dbDistAnsprechpartner"
+        Me.LabelControl30.Name = "LabelControl30"
+        Me.LabelControl30.Text = "Dist Ansprechpartner"
+        Me.LabelControl30.Location = New System.Drawing.Point(10, 293)
+        Me.LabelControl30.Size = New System.Drawing.Size(150, 20)
+        Me.TABDistributor.Controls.Add(Me.LabelControl30)
         Me.dbDistAnsprechpartner.Location = New System.Drawing.Point(170, 290)
         Me.dbDistAnsprechpartner.Size = New System.Drawing.Size(260, 24)
         Me.TABDistributor.Controls.Add(Me.dbDistAnsprechpartner)
@@ -2620,6 +2638,11 @@ Partial Class MdiArtikelverwaltung
         'WareneingangDatum
         '
         Me.WareneingangDatum.Name = "WareneingangDatum"
+        Me.LabelControl32.Name = "LabelControl32"
+        Me.LabelControl32.Text = "Wareneingang Datum"
+        Me.LabelControl32.Location = New System.Drawing.Point(10, 882)
+        Me.LabelControl32.Size = New System.Drawing.Size(150, 20)
+        Me.TABStockentry.Controls.Add(Me.LabelControl32)
         Me.WareneingangDatum.Location = New System.Drawing.Point(170, 879)
         Me.WareneingangDatum.Size = New System.Drawing.Size(260, 24)
         Me.TABStockentry.Controls.Add(Me.WareneingangDatum)
@@ -2627,6 +2650,11 @@ Partial Class MdiArtikelverwaltung
         'WareneingangLieferant
         '
         Me.WareneingangLieferant.Name = "WareneingangLieferant"
+        Me.LabelControl31.Name = "LabelControl31"
+        Me.LabelControl31.Text = "Wareneingang Lieferant"
+        Me.LabelControl31.Location = New System.Drawing.Point(460, 882)
+        Me.LabelControl31.Size = New System.Drawing.Size(150, 20)
+        Me.TABStockentry.Controls.Add(Me.LabelControl31)
         Me.WareneingangLieferant.Location = New System.Drawing.Point(620, 879)
         Me.WareneingangLieferant.Size = New System.Drawing.Size(260, 24)
         Me.TABStockentry.Controls.Add(Me.WareneingangLieferant)
@@ -2634,6 +2662,11 @@ Partial Class MdiArtikelverwaltung
         'WareneingangMitarbeiter
         '
         Me.WareneingangMitarbeiter.Name = "WareneingangMitarbeiter"
+        Me.LabelControl34.Name = "LabelControl34"
+        Me.LabelControl34.Text = "Wareneingang Mitarbeiter"
+        Me.LabelControl34.Location = New System.Drawing.Point(10, 914)
+        Me.LabelControl34.Size = New System.Drawing.Size(150, 20)
+        Me.TABStockentry.Controls.Add(Me.LabelControl34)
         Me.WareneingangMitarbeiter.Location = New System.Drawing.Point(170, 911)
         Me.WareneingangMitarbeiter.Size = New System.Drawing.Size(260, 24)
         Me.TABStockentry.Controls.Add(Me.WareneingangMitarbeiter)
@@ -2641,6 +2674,11 @@ Partial Class MdiArtikelverwaltung
         'WareneingangLieferschein
         '
         Me.WareneingangLieferschein.Name = "WareneingangLieferschein"
+        Me.LabelControl33.Name = "LabelControl33"
+        Me.LabelControl33.Text = "Wareneingang Lieferschein"
+        Me.LabelControl33.Location = New System.Drawing.Point(460, 914)
+        Me.LabelControl33.Size = New System.Drawing.Size(150, 20)
+        Me.TABStockentry.Controls.Add(Me.LabelControl33)
         Me.WareneingangLieferschein.Location = New System.Drawing.Point(620, 911)
         Me.WareneingangLieferschein.Size = New System.Drawing.Size(260, 24)
         Me.TABStockentry.Controls.Add(Me.WareneingangLieferschein)
@@ -2685,6 +2723,11 @@ Partial Class MdiArtikelverwaltung
         'LookupDate
         '
         Me.LookupDate.Name = "LookupDate"
+        Me.LabelControl9.Name = "LabelControl9"
+        Me.LabelControl9.Text = "Lookup Date"
+        Me.LabelControl9.Location = New System.Drawing.Point(10, 13)
+        Me.LabelControl9.Size = New System.Drawing.Size(150, 20)
+        Me.TABArticleMove.Controls.Add(Me.LabelControl9)
         Me.LookupDate.Location = New System.Drawing.Point(170, 10)
         Me.LookupDate.Size = New System.Drawing.Size(260, 24)
         Me.TABArticleMove.Controls.Add(Me.LookupDate)
@@ -2713,6 +2756,11 @@ Partial Class MdiArtikelverwaltung
         'InvEmployee
         '
         Me.InvEmployee.Name = "InvEmployee"
+        Me.LabelControl10.Name = "LabelControl10"
+        Me.LabelControl10.Text = "Inv Mitarbeiter"
+        Me.LabelControl10.Location = New System.Drawing.Point(10, 281)
+        Me.LabelControl10.Size = New System.Drawing.Size(150, 20)
+        Me.TABInventory.Controls.Add(Me.LabelControl10)
         Me.InvEmployee.Location = New System.Drawing.Point(170, 278)
         Me.InvEmployee.Size = New System.Drawing.Size(260, 24)
         Me.TABInventory.Controls.Add(Me.InvEmployee)

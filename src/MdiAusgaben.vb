@@ -449,7 +449,7 @@ Public Class MdiAusgaben
         pd.numberOfCopies = 2
         pd.needsCashBackTicket = False
         If usePreview Then
-            Using dlg As DlgPrintReceipt = New DlgPrintReceipt(pd, usePreview)
+            Using dlg As DlgPrintReceipt = New DlgPrintReceipt(pd, usePreview, False)
                 If dlg.ShowDialog = DialogResult.OK Then
                 End If
             End Using

@@ -43,7 +43,7 @@ Partial Public Class MdiMitarbeiter
                 empl.oldVacation = 0
                 'neues Passwort erstellen
                 empl.internalPassport = Mid(System.Guid.NewGuid().ToString(), 1, 15)
-                empl.CalculatePassport()
+                empl.CalculatePassport(1)
 
                 empl.insert()
 
@@ -530,7 +530,7 @@ Partial Public Class MdiMitarbeiter
 
                 ' A mismatch between the weekly working time and the target time only warns; the
                 ' entry continues.
-                If (CEmployee.Create.GetWeekTime(empID) <> _currentEmployee.workTime) Then
+                If (CEmployee.Create.GetWeekTime(empID, True) <> _currentEmployee.workTime) Then
                     MsgBox("Die Sollarbeitszeit des Mitarbeiters und die eingetragene Arbeitszeit stimmen nicht überein. " & _
                         "Die Urlaubstage werden daher nicht korrekt berechnet.", MsgBoxStyle.OkOnly, "Achtung")
                 End If

@@ -503,14 +503,14 @@ Partial Public Class MdiSystemeinstellungen
 
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
 
-        Dim dlg As Form = New DlgLookupEdit("Art der Colorisation", "farbtyp_lu", Nothing, "bezeichnung")
+        Dim dlg As Form = New DlgLookupEdit("Art der Colorisation", "farbtyp_lu")
         dlg.ShowDialog()
 
     End Sub
 
     Private Sub SimpleButton4_Click(sender As Object, e As EventArgs) Handles SimpleButton4.Click
 
-        Dim dlg As Form = New DlgLookupEdit("Colorationstechnik", "farbtechnik_lu", Nothing, "bezeichnung")
+        Dim dlg As Form = New DlgLookupEdit("Colorationstechnik", "farbtechnik_lu")
         dlg.ShowDialog()
 
     End Sub

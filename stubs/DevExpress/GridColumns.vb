@@ -367,6 +367,12 @@ Namespace DevExpress.XtraGrid.Columns
             End Get
         End Property
 
+        Public Overloads Function Add() As GridColumn
+            Dim c As New GridColumn()
+            Add(c)
+            Return c
+        End Function
+
         Public Function ColumnByFieldName(fieldName As String) As GridColumn
             For Each c In Me
                 If String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase) Then Return c

@@ -157,12 +157,12 @@ Namespace DevExpress.XtraTab
         Friend Sub SyncPages()
             _syncing = True
             Try
-                Dim wanted = TabPages.Where(Function(p) p.PageVisible).ToList()
-                Dim current = _tabs.TabPages.Cast(Of TabPage)().ToList()
+                Dim wanted As List(Of TabPage) = TabPages.Where(Function(p) p IsNot Nothing AndAlso p.PageVisible).Cast(Of TabPage)().ToList()
+                Dim current As List(Of TabPage) = _tabs.TabPages.Cast(Of TabPage)().ToList()
                 If Not wanted.SequenceEqual(current) Then
                     _tabs.SuspendLayout()
                     For Each p In current
-                        If Not wanted.Contains(DirectCast(p, XtraTabPage)) Then _tabs.TabPages.Remove(p)
+                        If Not wanted.Contains(p) Then _tabs.TabPages.Remove(p)
                     Next
                     For i = 0 To wanted.Count - 1
                         Dim p = wanted(i)
