@@ -900,7 +900,7 @@ Partial Public Class MdiArtikelverwaltung
         MyDelivery.deliveryDate = GlobalCache.Today
         changedStockEntry = False
         currentStepnoIncomingGoods = 2
-        RibPgGrpStep2.Enabled = True
+        RibPgGrpStep2.Visible = True
     End Sub
 
     Private Sub RBarSaveStockEntry_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarSaveStockEntry.ItemClick
@@ -987,8 +987,8 @@ Partial Public Class MdiArtikelverwaltung
         End Using
         GridWareneingang.Rows.Clear()
         currentStepnoIncomingGoods = 2
-        RibPgGrpStep1.Enabled = False
-        RibPgGrpStep2.Enabled = True
+        RibPgGrpStep1.Visible = False
+        RibPgGrpStep2.Visible = True
         Artikeltab.SelectedTabPage = TABStockentry
     End Sub
 
@@ -1033,7 +1033,6 @@ Partial Public Class MdiArtikelverwaltung
     ''' </summary>
     Private Sub RBarScanWare_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarScanWare.ItemClick
         If Not IncomingStarted() Then Exit Sub
-        inmode = EIncomingMode.scan
         Using dlg As New barcodeErfassen(True)
             Do While dlg.ShowDialog() = DialogResult.OK
                 AddIncoming(New CArticleData(dlg.barcodenummer.Text, ESearchKind.byBARCODE), Math.Max(1, dlg.Amount))
@@ -1047,7 +1046,6 @@ Partial Public Class MdiArtikelverwaltung
     ''' </summary>
     Private Sub RBarManuelWare_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarManuelWare.ItemClick
         If Not IncomingStarted() Then Exit Sub
-        inmode = EIncomingMode.manual
         inMenge.ReadOnly = False
         listAppend_Click(sender, EventArgs.Empty)
     End Sub
@@ -1128,7 +1126,7 @@ Partial Public Class MdiArtikelverwaltung
         If orderId > 0 Then COrder.Create.MarkOrderAsDelivered(orderId, GlobalCache.Today)
         GridWareneingang.Rows.Clear()
         inMenge.ReadOnly = True
-        RibPgGrpStep1.Enabled = True
+        RibPgGrpStep1.Visible = True
         SetListMode()
     End Sub
 
@@ -1137,7 +1135,7 @@ Partial Public Class MdiArtikelverwaltung
         GridWareneingang.Rows.Clear()
         MyDelivery = New CDeliveryData
         inMenge.ReadOnly = True
-        RibPgGrpStep1.Enabled = True
+        RibPgGrpStep1.Visible = True
         SetListMode()
     End Sub
 

@@ -743,7 +743,6 @@ Partial Class RepMonthlyCloseN
         '
         'TopMargin
         '
-        Me.TopMargin.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel19, Me.XrLabel18})
         Me.TopMargin.HeightF = 160.0!
         Me.TopMargin.Name = "TopMargin"
         Me.TopMargin.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 5, 5, 100.0!)
@@ -770,7 +769,6 @@ Partial Class RepMonthlyCloseN
         '
         'ReportHeader
         '
-        Me.ReportHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel12})
         Me.ReportHeader.HeightF = 94.29166!
         Me.ReportHeader.Name = "ReportHeader"
         Me.ReportHeader.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 5, 5, 100.0!)
@@ -817,7 +815,6 @@ Partial Class RepMonthlyCloseN
         '
         'BottomMargin
         '
-        Me.BottomMargin.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPageInfo2, Me.XrPageInfo1})
         Me.BottomMargin.HeightF = 48.99999!
         Me.BottomMargin.Name = "BottomMargin"
         Me.BottomMargin.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 5, 5, 100.0!)
@@ -862,7 +859,6 @@ Partial Class RepMonthlyCloseN
         '
         'DetailReport
         '
-        Me.DetailReport.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail1})
         Me.DetailReport.DataMember = "monat"
         Me.DetailReport.Level = 0
         Me.DetailReport.Name = "DetailReport"
@@ -925,7 +921,6 @@ Partial Class RepMonthlyCloseN
         '
         'RepMonthlyCloseN
         '
-        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.PageHeader, Me.PageFooter, Me.TopMargin, Me.ReportHeader, Me.BottomMargin, Me.DetailReport})
         Me.DataMember = "monat"
         Me.DataSource = Me.Sms_pro_creditDataSet1
         Me.Font = New System.Drawing.Font("Arial", 9.75!)
@@ -933,9 +928,11 @@ Partial Class RepMonthlyCloseN
         Me.PageHeight = 1169
         Me.PageWidth = 826
         Me.PaperKind = System.Drawing.Printing.PaperKind.A4
-        Me.Parameters.AddRange(New DevExpress.XtraReports.Parameters.Parameter() {Me.MonthlyCloseID, Me.MyCompany, Me.CashAccountName, Me.ParFirst, Me.ParLast, Me.ParMonth, Me.ParYear})
         Me.ReportUnit = DevExpress.XtraReports.UI.ReportUnit.TenthsOfAMillimeter
         Me.Version = "10.2"
+        Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
+        Me.InitializeComponentPart4()
         CType(Me.XrTable2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.XrTable3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MitarbeiterBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

@@ -21,14 +21,14 @@ CREATE TABLE "artikel" (
   "artikeltyp" BYTE,
   "mwst_satz" LONG,
   "preis_erfragen" YESNO DEFAULT 0,
-  "foto" TEXT(255) COLLATE NOCASE,
+  "foto" TEXT(50) COLLATE NOCASE,
   "bonus_credits" LONG,
   "classification" TEXT(25) COLLATE NOCASE,
   "gebinde" LONG
 );
 CREATE TABLE "artikeltyp" (
   "bezeichnung" TEXT(255) COLLATE NOCASE,
-  "id" LONG
+  "id" BYTE
 );
 CREATE TABLE "bestellung" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,

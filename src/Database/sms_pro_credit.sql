@@ -15,7 +15,7 @@ CREATE TABLE "ausgabe" (
 );
 CREATE TABLE "ausgabe_position" (
   "ausgabe_id" LONG,
-  "beschreibung" TEXT(50) COLLATE NOCASE,
+  "beschreibung" TEXT(100) COLLATE NOCASE,
   "ust" SHORT,
   "brutto" CURRENCY,
   "konto" TEXT(50) COLLATE NOCASE,
@@ -29,9 +29,9 @@ CREATE TABLE "belegnummernkreis" (
 );
 CREATE TABLE "CostElementDefinitions" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
-  "bezeichnung" TEXT(50) COLLATE NOCASE,
+  "bezeichnung" TEXT(255) COLLATE NOCASE,
   "translation_id" LONG,
-  "translation_table" TEXT(20) COLLATE NOCASE
+  "translation_table" TEXT(50) COLLATE NOCASE
 );
 CREATE TABLE "ea_transit_konto" (
   "kassen_id" LONG,
@@ -118,9 +118,7 @@ CREATE TABLE "kassenbon" (
   "konto" CURRENCY,
   "couponSelling" CURRENCY,
   "enthaltene_mwst_abs" CURRENCY,
-  "iban" TEXT(34) COLLATE NOCASE,
-  "summe_mwst_satz1" TEXT(255) COLLATE NOCASE,
-  "summe_mwst_satz2" TEXT(255) COLLATE NOCASE
+  "iban" TEXT(34) COLLATE NOCASE
 );
 CREATE TABLE "monat" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -219,7 +217,7 @@ CREATE TABLE "position" (
   "produktgruppe" TEXT(50) COLLATE NOCASE,
   "mitarbeiter_id" LONG,
   "assistent_id" LONG,
-  "enthaltene_mwst_abs" DECIMAL(18,4)
+  "enthaltene_mwst_abs" CURRENCY
 );
 CREATE TABLE "produktart_lu" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -238,8 +236,8 @@ CREATE TABLE "ReceiptIO" (
   "runningTurnover" DOUBLE,
   "sumCash" DOUBLE,
   "sumNonCash" DOUBLE,
-  "transactionNumber" DECIMAL(18,4),
-  "signatureCount" DECIMAL(18,4),
+  "transactionNumber" DECIMAL(18,0),
+  "signatureCount" DECIMAL(18,0),
   "signatureValue" TEXT(255) COLLATE NOCASE,
   "transactionLogTime" DATETIME,
   "cashKind" LONG
@@ -257,8 +255,8 @@ CREATE TABLE "skr" (
   "konto" TEXT(255) COLLATE NOCASE,
   "kontoname" TEXT(255) COLLATE NOCASE,
   "beschreibung" TEXT(255) COLLATE NOCASE,
-  "kontentyp" DOUBLE,
-  "kontengruppe" DOUBLE,
+  "kontentyp" LONG,
+  "kontengruppe" LONG,
   "vat" DOUBLE,
   "einnahme" YESNO DEFAULT 0,
   "kontenrahmen" TEXT(255) COLLATE NOCASE,
@@ -277,18 +275,6 @@ CREATE TABLE "storno" (
   "mwst_satz2" CURRENCY,
   "bemerkung" TEXT(255) COLLATE NOCASE,
   "kassen_id" LONG
-);
-CREATE TABLE "TempCombiTable" (
-  "id" INTEGER PRIMARY KEY AUTOINCREMENT,
-  "incomeId" LONG,
-  "expenseId" LONG,
-  "receiptNumber" TEXT(20) COLLATE NOCASE,
-  "receiptDate" DATETIME,
-  "incomeOutputFlag" TEXT(1) COLLATE NOCASE,
-  "sumCash" DOUBLE,
-  "sumNonCash" DOUBLE,
-  "total" DOUBLE,
-  "cashKind" LONG
 );
 CREATE TABLE "vat_expense" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,

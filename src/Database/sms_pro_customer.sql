@@ -19,7 +19,7 @@ CREATE TABLE "behandlung" (
 CREATE TABLE "behandlung_artikel" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
   "behandlungs_id" LONG,
-  "artikel" TEXT(255) COLLATE NOCASE,
+  "artikel" TEXT(100) COLLATE NOCASE,
   "anzahl" SHORT,
   "preis" CURRENCY,
   "prod_type" BYTE
@@ -27,8 +27,8 @@ CREATE TABLE "behandlung_artikel" (
 CREATE TABLE "collection_farbton" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
   "bezeichnung" TEXT(50) COLLATE NOCASE,
-  "farbton_rezept" TEXT(50) COLLATE NOCASE,
-  "hersteller" TEXT(30) COLLATE NOCASE,
+  "farbton_rezept" TEXT(100) COLLATE NOCASE,
+  "hersteller" TEXT(60) COLLATE NOCASE,
   "entwickler" TEXT(25) COLLATE NOCASE,
   "ausgangstonhoehe" BYTE,
   "farbtongruppe" LONG
@@ -124,7 +124,7 @@ CREATE TABLE "kontakte" (
 );
 CREATE TABLE "kosmetik_beh_region_lu" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
-  "bezeichnung" TEXT(20) COLLATE NOCASE,
+  "bezeichnung" TEXT(30) COLLATE NOCASE,
   "lfd_nummer" TEXT(5) COLLATE NOCASE,
   "translation_id" LONG,
   "translation_table" TEXT(20) COLLATE NOCASE
@@ -140,7 +140,7 @@ CREATE TABLE "kosmetik_behandlung" (
 CREATE TABLE "kosmetik_teilbehandlung" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
   "kosmetik_behandlung_id" LONG,
-  "beschreibung" TEXT(255) COLLATE NOCASE,
+  "beschreibung" TEXT(100) COLLATE NOCASE,
   "region_id" LONG,
   "produkt" TEXT(60) COLLATE NOCASE,
   "technik_id" LONG,
@@ -148,13 +148,13 @@ CREATE TABLE "kosmetik_teilbehandlung" (
 );
 CREATE TABLE "kosmetiktechnik_lu" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
-  "bezeichnung" TEXT(20) COLLATE NOCASE,
+  "bezeichnung" TEXT(30) COLLATE NOCASE,
   "translation_id" LONG,
   "translation_table" TEXT(20) COLLATE NOCASE
 );
 CREATE TABLE "kosmetiktyp_lu" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
-  "bezeichnung" TEXT(20) COLLATE NOCASE,
+  "bezeichnung" TEXT(30) COLLATE NOCASE,
   "translation_id" LONG,
   "translation_table" TEXT(20) COLLATE NOCASE
 );
@@ -276,9 +276,9 @@ CREATE TABLE "rezeptur_teilfarben" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
   "rezeptur_id" LONG,
   "lfd_nummer" BYTE,
-  "farbmischung" TEXT(50) COLLATE NOCASE,
-  "entwickler" TEXT(30) COLLATE NOCASE,
-  "bemerkung" TEXT(30) COLLATE NOCASE
+  "farbmischung" MEMO COLLATE NOCASE,
+  "entwickler" TEXT(100) COLLATE NOCASE,
+  "bemerkung" TEXT(60) COLLATE NOCASE
 );
 CREATE TABLE "rezeptur_welle" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,

@@ -4,7 +4,7 @@
 CREATE TABLE "company" (
   "bezeichnung" TEXT(255) COLLATE NOCASE,
   "strasse" TEXT(255) COLLATE NOCASE,
-  "plz" TEXT(255) COLLATE NOCASE,
+  "plz" TEXT(8) COLLATE NOCASE,
   "ort" TEXT(255) COLLATE NOCASE,
   "land" TEXT(255) COLLATE NOCASE,
   "bundesland" LONG,

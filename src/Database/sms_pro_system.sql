@@ -26,7 +26,7 @@ CREATE TABLE "bonus_typ_lu" (
   "translation_table" TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE "bool_lu" (
-  "id" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "id" YESNO PRIMARY KEY,
   "bezeichnung" TEXT(10) COLLATE NOCASE
 );
 CREATE TABLE "bundesland_lu" (
@@ -157,10 +157,10 @@ CREATE TABLE "labels" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
   "anzeigename" TEXT(255) COLLATE NOCASE,
   "menuetext" TEXT(255) COLLATE NOCASE,
-  "farbe" TEXT(255) COLLATE NOCASE,
+  "farbe" LONG,
   "kurz" TEXT(255) COLLATE NOCASE,
-  "position" TEXT(255) COLLATE NOCASE,
-  "deletable" TEXT(255) COLLATE NOCASE
+  "position" LONG,
+  "deletable" YESNO DEFAULT 0
 );
 CREATE TABLE "ladengeschaeft" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -183,7 +183,7 @@ CREATE TABLE "ladengeschaeft" (
   "headquarter" YESNO DEFAULT 0
 );
 CREATE TABLE "land_lu" (
-  "id" INTEGER PRIMARY KEY AUTOINCREMENT,
+  "id" TEXT(3) COLLATE NOCASE PRIMARY KEY,
   "bezeichnung" TEXT(50) COLLATE NOCASE,
   "translation_id" LONG,
   "translation_table" TEXT(20) COLLATE NOCASE,
@@ -362,9 +362,9 @@ INSERT INTO "mwst_satz" ("id_intern", "bezeichnung", "value", "default", "Income
 INSERT INTO "mwst_satz" ("id_intern", "bezeichnung", "value", "default", "Income", "Expense", "accountframe", "incomeProduct", "expenseProduct") VALUES (0, '0 %', 0, 0, '4200', '', 'SKR04', '4200', '');
 INSERT INTO "mwst_satz" ("id_intern", "bezeichnung", "value", "default", "Income", "Expense", "accountframe", "incomeProduct", "expenseProduct") VALUES (1, '7 %', 7, 0, '4300', '1401', 'SKR04', '4300', '1401');
 INSERT INTO "mwst_satz" ("id_intern", "bezeichnung", "value", "default", "Income", "Expense", "accountframe", "incomeProduct", "expenseProduct") VALUES (2, '19 %', 19, 1, '4400', '1406', 'SKR04', '4400', '1406');
-INSERT INTO "land_lu" ("id", "bezeichnung", "currencyCode", "abbreviation") VALUES (49, 'Deutschland', 'EUR', 'DE');
-INSERT INTO "land_lu" ("id", "bezeichnung", "currencyCode", "abbreviation") VALUES (43, 'Österreich', 'EUR', 'AT');
-INSERT INTO "land_lu" ("id", "bezeichnung", "currencyCode", "abbreviation") VALUES (41, 'Schweiz', 'CHF', 'CH');
+INSERT INTO "land_lu" ("id", "bezeichnung", "currencyCode", "abbreviation") VALUES ('049', 'Deutschland', 'EUR', 'DE');
+INSERT INTO "land_lu" ("id", "bezeichnung", "currencyCode", "abbreviation") VALUES ('043', 'Österreich', 'EUR', 'AT');
+INSERT INTO "land_lu" ("id", "bezeichnung", "currencyCode", "abbreviation") VALUES ('041', 'Schweiz', 'CHF', 'CH');
 INSERT INTO "bundesland_lu" ("id", "bezeichnung", "code", "country", "abbr", "staat") VALUES (1, 'Baden-Württemberg', 1, '049', 'BW', 'Deutschland');
 INSERT INTO "bundesland_lu" ("id", "bezeichnung", "code", "country", "abbr", "staat") VALUES (2, 'Bayern', 2, '049', 'BY', 'Deutschland');
 INSERT INTO "bundesland_lu" ("id", "bezeichnung", "code", "country", "abbr", "staat") VALUES (3, 'Berlin', 3, '049', 'BE', 'Deutschland');
@@ -381,9 +381,10 @@ INSERT INTO "bundesland_lu" ("id", "bezeichnung", "code", "country", "abbr", "st
 INSERT INTO "bundesland_lu" ("id", "bezeichnung", "code", "country", "abbr", "staat") VALUES (14, 'Sachsen-Anhalt', 14, '049', 'ST', 'Deutschland');
 INSERT INTO "bundesland_lu" ("id", "bezeichnung", "code", "country", "abbr", "staat") VALUES (15, 'Schleswig-Holstein', 15, '049', 'SH', 'Deutschland');
 INSERT INTO "bundesland_lu" ("id", "bezeichnung", "code", "country", "abbr", "staat") VALUES (16, 'Thüringen', 16, '049', 'TH', 'Deutschland');
-INSERT INTO "geschlecht_lu" ("id", "beschreibung") VALUES (1, 'weiblich');
-INSERT INTO "geschlecht_lu" ("id", "beschreibung") VALUES (2, 'männlich');
+INSERT INTO "geschlecht_lu" ("id", "beschreibung") VALUES (1, 'männlich');
+INSERT INTO "geschlecht_lu" ("id", "beschreibung") VALUES (2, 'weiblich');
 INSERT INTO "geschlecht_lu" ("id", "beschreibung") VALUES (3, 'divers');
+INSERT INTO "geschlecht_lu" ("id", "beschreibung") VALUES (4, 'Familie');
 INSERT INTO "familienstand_lu" ("id", "beschreibung") VALUES (1, 'ledig');
 INSERT INTO "familienstand_lu" ("id", "beschreibung") VALUES (2, 'verheiratet');
 INSERT INTO "familienstand_lu" ("id", "beschreibung") VALUES (3, 'geschieden');

@@ -2,7 +2,7 @@
 -- the Access type names; the stand-in reads them back as the .NET types Access gives.
 
 CREATE TABLE "group" (
-  "bezeichnung" TEXT(255) COLLATE NOCASE,
+  "bezeichnung" TEXT(50) COLLATE NOCASE,
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
   "translation_id" TEXT(10) COLLATE NOCASE,
   "translation_table" TEXT(20) COLLATE NOCASE

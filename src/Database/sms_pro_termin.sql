@@ -31,7 +31,7 @@ CREATE TABLE "aufgaben_tag_mapping" (
 );
 CREATE TABLE "labels" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
-  "anzeigename" TEXT(30) COLLATE NOCASE,
+  "anzeigename" TEXT(50) COLLATE NOCASE,
   "menuetext" TEXT(25) COLLATE NOCASE,
   "farbe" LONG,
   "kurz" TEXT(10) COLLATE NOCASE,

@@ -403,6 +403,9 @@ Namespace DevExpress.XtraBars
         Public Property BeginGroup As Boolean
         Public Property Visible As Boolean = True
 
+        ''' <summary>The ribbon page group showing this link (its Enabled applies too).</summary>
+        Friend Group As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+
         Public ReadOnly Property Caption As String
             Get
                 Return Item.Caption
@@ -642,7 +645,7 @@ Namespace DevExpress.XtraBars
             Dim link = DirectCast(ti.Tag, BarItemLink)
             Dim item = link.Item
             ti.Available = item.IsShown AndAlso link.Visible
-            ti.Enabled = item.Enabled
+            ti.Enabled = item.Enabled AndAlso (link.Group Is Nothing OrElse link.Group.Enabled)
             If TypeOf ti Is ToolStripControlHost Then Return
             ti.Text = item.Caption
             Dim img = If(large, If(item.LargeGlyph, item.Glyph), If(item.Glyph, item.LargeGlyph))

@@ -83,6 +83,18 @@ Namespace DevExpress.XtraBars.Ribbon
                 Changed?.Invoke()
             End Set
         End Property
+
+        Private _enabled As Boolean = True
+
+        Public Property Enabled As Boolean
+            Get
+                Return _enabled
+            End Get
+            Set(value As Boolean)
+                _enabled = value
+                Changed?.Invoke()
+            End Set
+        End Property
     End Class
 
     Public Class RibbonPageGroupCollection
@@ -311,6 +323,7 @@ Namespace DevExpress.XtraBars.Ribbon
                     If _strip.Items.Count > 0 Then _strip.Items.Add(New ToolStripSeparator())
                     For Each l In g.ItemLinks
                         If l.BeginGroup AndAlso _strip.Items.Count > 0 Then _strip.Items.Add(New ToolStripSeparator())
+                        l.Group = g
                         _strip.Items.Add(BarRenderer.CreateItem(l, True))
                     Next
                 Next
