@@ -311,9 +311,10 @@ Partial Public Class MdiArtikelverwaltung
     End Sub
 
     Private Sub LockStockAmount()
+        Dim wasOpening As Boolean = openingForm
         openingForm = True
         dbLagermenge.EditValue = currentArticle.stockAmount
-        openingForm = False
+        openingForm = wasOpening
         dbLagermenge.Properties.ReadOnly = True
         dbLagermenge.BackColor = Color.Empty
     End Sub
@@ -553,6 +554,7 @@ Partial Public Class MdiArtikelverwaltung
 
     Private Sub FillDistributorList()
         Dim index As Integer = DistributorList.SelectedIndex
+        Dim wasOpening As Boolean = openingForm
         openingForm = True
         DistributorList.Items.Clear()
         Dim list As List(Of CDistributorData) = CDistributorData.retrieveList()
@@ -561,7 +563,7 @@ Partial Public Class MdiArtikelverwaltung
                 DistributorList.Items.Add(New ImageListBoxItem(d.id, d.company, -1))
             Next
         End If
-        openingForm = False
+        openingForm = wasOpening
         If DistributorList.ItemCount > 0 Then
             DistributorList.SelectedIndex = Math.Max(0, Math.Min(index, DistributorList.ItemCount - 1))
             prevSelectedDistributorIndex = -1
@@ -583,6 +585,7 @@ Partial Public Class MdiArtikelverwaltung
         If item Is Nothing OrElse item.Value Is Nothing Then Exit Sub
         prevSelectedDistributorIndex = DistributorList.SelectedIndex
         _currentDistributor = New CDistributorData(CInt(item.Value))
+        Dim wasOpening As Boolean = openingForm
         openingForm = True
         With _currentDistributor
             dbDistFirma.Text = .company
@@ -599,7 +602,7 @@ Partial Public Class MdiArtikelverwaltung
             dbDistBestellshop.Text = .shop
             dbDistBemerkungen.Text = .remark
         End With
-        openingForm = False
+        openingForm = wasOpening
         changedDistributor = False
     End Sub
 

@@ -35,7 +35,7 @@ Public Class MdiBonusSystem
     End Function
 
     Private Sub MdiBonusSystem_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        agencyUID = CCashAccount.CurrentCashAccount.companyID
+        agencyUID = If(CCashAccount.CurrentCashAccount Is Nothing, "", CCashAccount.CurrentCashAccount.companyID)
 
         bonusTable.Columns.Add("id", GetType(Integer))
         bonusTable.Columns.Add("name", GetType(String)).Caption = "Bezeichnung"

@@ -21,7 +21,7 @@ CREATE TABLE "artikel" (
   "artikeltyp" BYTE,
   "mwst_satz" LONG,
   "preis_erfragen" YESNO DEFAULT 0,
-  "foto" TEXT(50) COLLATE NOCASE,
+  "foto" TEXT(255) COLLATE NOCASE,
   "bonus_credits" LONG,
   "classification" TEXT(25) COLLATE NOCASE,
   "gebinde" LONG

@@ -29,9 +29,9 @@ CREATE TABLE "belegnummernkreis" (
 );
 CREATE TABLE "CostElementDefinitions" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
-  "bezeichnung" TEXT(255) COLLATE NOCASE,
+  "bezeichnung" TEXT(50) COLLATE NOCASE,
   "translation_id" LONG,
-  "translation_table" TEXT(50) COLLATE NOCASE
+  "translation_table" TEXT(20) COLLATE NOCASE
 );
 CREATE TABLE "ea_transit_konto" (
   "kassen_id" LONG,
@@ -255,8 +255,8 @@ CREATE TABLE "skr" (
   "konto" TEXT(255) COLLATE NOCASE,
   "kontoname" TEXT(255) COLLATE NOCASE,
   "beschreibung" TEXT(255) COLLATE NOCASE,
-  "kontentyp" LONG,
-  "kontengruppe" LONG,
+  "kontentyp" DOUBLE,
+  "kontengruppe" DOUBLE,
   "vat" DOUBLE,
   "einnahme" YESNO DEFAULT 0,
   "kontenrahmen" TEXT(255) COLLATE NOCASE,

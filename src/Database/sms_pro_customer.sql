@@ -124,7 +124,7 @@ CREATE TABLE "kontakte" (
 );
 CREATE TABLE "kosmetik_beh_region_lu" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
-  "bezeichnung" TEXT(30) COLLATE NOCASE,
+  "bezeichnung" TEXT(20) COLLATE NOCASE,
   "lfd_nummer" TEXT(5) COLLATE NOCASE,
   "translation_id" LONG,
   "translation_table" TEXT(20) COLLATE NOCASE
@@ -140,7 +140,7 @@ CREATE TABLE "kosmetik_behandlung" (
 CREATE TABLE "kosmetik_teilbehandlung" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
   "kosmetik_behandlung_id" LONG,
-  "beschreibung" TEXT(100) COLLATE NOCASE,
+  "beschreibung" TEXT(255) COLLATE NOCASE,
   "region_id" LONG,
   "produkt" TEXT(60) COLLATE NOCASE,
   "technik_id" LONG,
@@ -148,13 +148,13 @@ CREATE TABLE "kosmetik_teilbehandlung" (
 );
 CREATE TABLE "kosmetiktechnik_lu" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
-  "bezeichnung" TEXT(30) COLLATE NOCASE,
+  "bezeichnung" TEXT(20) COLLATE NOCASE,
   "translation_id" LONG,
   "translation_table" TEXT(20) COLLATE NOCASE
 );
 CREATE TABLE "kosmetiktyp_lu" (
   "id" INTEGER PRIMARY KEY AUTOINCREMENT,
-  "bezeichnung" TEXT(30) COLLATE NOCASE,
+  "bezeichnung" TEXT(20) COLLATE NOCASE,
   "translation_id" LONG,
   "translation_table" TEXT(20) COLLATE NOCASE
 );

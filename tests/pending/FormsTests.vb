@@ -1,0 +1,68 @@
+<TestFixture>
+Public Class FormsTests
+    ' The absence job: the dialog counts the employee's working days of the chosen period.
+    <Test>
+    Public Sub AbsenceDialogCountsWorkingDays()
+        Using dlg As New DlgFehlzeitEintragen(New CEmployeeData())
+            For wd As Integer = 1 To 5
+                dlg.t(0, wd) = 4D
+            Next
+            dlg.from = New Date(2026, 12, 28)
+            dlg.dbUntil.EditValue = New Date(2027, 1, 5)
+
+            ' Mon 28.12 to Tue 5.1 without the weekend: 7 working days, 4 of them before the year end.
+            Assert.AreEqual(7D, dlg.days)
+            Assert.AreEqual(4D, dlg.daysToSylvester)
+        End Using
+    End Sub
+
+    ' Days the employee does not work on do not count; without any working time Monday to Friday count.
+    <Test>
+    Public Sub AbsenceDialogSkipsDaysWithoutWorkingTime()
+        Using dlg As New DlgFehlzeitEintragen(New CEmployeeData())
+            dlg.t(1, 2) = 8D ' Tuesdays only
+            dlg.from = New Date(2026, 12, 1)
+            dlg.dbUntil.EditValue = New Date(2026, 12, 14)
+            Assert.AreEqual(2D, dlg.days)
+        End Using
+        Using dlg As New DlgFehlzeitEintragen(New CEmployeeData())
+            dlg.from = New Date(2026, 12, 1)
+            dlg.dbUntil.EditValue = New Date(2026, 12, 14)
+            Assert.AreEqual(10D, dlg.days)
+        End Using
+    End Sub
+
+    ' The cash journal report: the header sums income (E, ES) and expense (A) lines of the journal table.
+    <Test>
+    Public Sub JournalReportSumsIncomeAndExpenses()
+        Dim t As New DataTable("Journal")
+        t.Columns.Add("invoiceDate", GetType(Date))
+        t.Columns.Add("incomeExpenseFlag", GetType(String))
+        t.Columns.Add("value", GetType(Decimal))
+        t.Rows.Add(New Date(2026, 12, 1), "E", 30D)
+        t.Rows.Add(New Date(2026, 12, 1), "ES", -10D)
+        t.Rows.Add(New Date(2026, 12, 2), "A", 12.5D)
+        t.Rows.Add(New Date(2026, 12, 2), "-", 100D)
+
+        Dim rep As New RepJournal(New Date(2026, 12, 1), New Date(2026, 12, 31), "Kasse 1", 100D, 107.5D)
+        rep.DataSource = t
+        rep.CreateDocument()
+
+        Assert.AreEqual(Format(20D, "c2"), rep.LabelIncomeSum.Text)
+        Assert.AreEqual(Format(12.5D, "c2"), rep.LabelExpenseSum.Text)
+        Assert.AreEqual("Kasse 1", rep.LabelCashAccount.Text)
+    End Sub
+
+    ' The account dialog writes the edited fields back and reports whether anything changed.
+    <Test>
+    Public Sub SkrAccountDialogReturnsEditedAccount()
+        Dim skr As New CSkrData With {.account = "1000", .accountName = "Kasse", .vat = 0D}
+        Using dlg As New DlgSkrAccountEdit(False) With {.Value = skr}
+            dlg.dbAccountName.Text = "Hauptkasse"
+            dlg.Ok_Button.PerformClick()
+            Assert.IsTrue(dlg.IsDirty)
+            Assert.AreEqual("Hauptkasse", dlg.Value.accountName)
+            Assert.AreEqual("1000", dlg.Value.account)
+        End Using
+    End Sub
+End Class
