@@ -168,6 +168,7 @@ Partial Public Class ApplicationFrame
     End Sub
 
     Private Sub RBarCheckDashboard_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarCheckDashboard.CheckedChanged
+        If Not IsHandleCreated Then Exit Sub
         DashBoard.Visibility = If(RBarCheckDashboard.Checked, DockVisibility.AutoHide, DockVisibility.Hidden)
     End Sub
 
@@ -176,6 +177,7 @@ Partial Public Class ApplicationFrame
 #Region "News"
 
     Private Sub RBarRss_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarRss.CheckedChanged
+        If Not IsHandleCreated Then Exit Sub
         NewsDockPanel.Visibility = If(RBarRss.Checked, DockVisibility.AutoHide, DockVisibility.Hidden)
     End Sub
 

@@ -29,6 +29,8 @@ Public NotInheritable Class CCryptWrapper
     End Function
 
     Public Function DecryptData(ByVal encryptedtext As String) As String
+        ' The credentials the start decrypts are not in this source: empty stays empty.
+        If encryptedtext = "" Then Return ""
         Dim encryptedBytes() As Byte = Convert.FromBase64String(encryptedtext)
         Dim ms As New MemoryStream
         Dim decStream As New CryptoStream(ms, TripleDes.CreateDecryptor(), CryptoStreamMode.Write)

@@ -216,7 +216,7 @@ Partial Class DlgInstallationAssistent
         Me.Sms_pro_pabDataSet.DataSetName = "sms_pro_pabDataSet"
         Me.Sms_pro_systemDataSet.DataSetName = "sms_pro_systemDataSet"
         Me.LandLookUpEdit.Properties.DataSource = Me.LandluBindingSource
-        Me.LandLookUpEdit.Properties.DisplayMember = "bezeichnung"
+        Me.LandLookUpEdit.Properties.DisplayMember = "id"
         Me.LandLookUpEdit.Properties.ValueMember = "id"
         Me.BundeslandLookUpEdit.Properties.DataSource = Me.BundeslandluBindingSource
         Me.BundeslandLookUpEdit.Properties.DisplayMember = "bezeichnung"

@@ -132,22 +132,20 @@ Partial Class DlgRTFTemplate
         Me.RibGrpCommon.ItemLinks.Add(Me.RBarNew)
         Me.RibGrpCommon.ItemLinks.Add(Me.RBarDelete)
         Me.RibGrpCommon.ItemLinks.Add(Me.RBarCopy)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarAlignGroup)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarNrGroup)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarIntendGroup)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarColor)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarCommon)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarUndoRedo)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarFile)
         Me.RibGrpCommon.ItemLinks.Add(Me.BarButtonItem3)
+        Me.RibGrpCommon.ItemLinks.Add(Me.BarButtonItem1)
         Me.RibGrpCommon.ItemLinks.Add(Me.BarButtonItem2)
         Me.RibGrpCommon.ItemLinks.Add(Me.BarButtonItem4)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarAddress)
         Me.RibGrpCommon.Name = "RibGrpCommon"
         Me.RibGrpCommon.Text = "Allgemein"
         '
         'RibGrpFunctions
         '
+        Me.RibGrpFunctions.ItemLinks.Add(Me.FileNewItem1)
+        Me.RibGrpFunctions.ItemLinks.Add(Me.FileOpenItem1)
+        Me.RibGrpFunctions.ItemLinks.Add(Me.FileSaveItem1)
+        Me.RibGrpFunctions.ItemLinks.Add(Me.FileSaveAsItem1)
+        Me.RibGrpFunctions.ItemLinks.Add(Me.ChangeStyleItem1)
         Me.RibGrpFunctions.Name = "RibGrpFunctions"
         Me.RibGrpFunctions.Text = "Funktionen"
         '
@@ -155,8 +153,16 @@ Partial Class DlgRTFTemplate
         '
         Me.RibPgInsert.ItemLinks.Add(Me.RBarInsertAdress)
         Me.RibPgInsert.ItemLinks.Add(Me.RBarInsertDate)
+        Me.RibPgInsert.ItemLinks.Add(Me.RBarAlignGroup)
+        Me.RibPgInsert.ItemLinks.Add(Me.RBarNrGroup)
+        Me.RibPgInsert.ItemLinks.Add(Me.RBarIntendGroup)
+        Me.RibPgInsert.ItemLinks.Add(Me.RBarColor)
         Me.RibPgInsert.ItemLinks.Add(Me.InsertPageBreakItem1)
+        Me.RibPgInsert.ItemLinks.Add(Me.RBarCommon)
+        Me.RibPgInsert.ItemLinks.Add(Me.RBarFile)
+        Me.RibPgInsert.ItemLinks.Add(Me.RBarClipboard)
         Me.RibPgInsert.ItemLinks.Add(Me.RBarInsertPicture)
+        Me.RibPgInsert.ItemLinks.Add(Me.RBarAddress)
         Me.RibPgInsert.ItemLinks.Add(Me.RBarInsertName)
         Me.RibPgInsert.Name = "RibPgInsert"
         Me.RibPgInsert.Text = "Einfügen"
@@ -175,24 +181,6 @@ Partial Class DlgRTFTemplate
         Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.ToggleShowWhitespaceItem1)
         Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.ShowParagraphFormItem1)
         Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.RBarParagraph)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.FindItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.ReplaceItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.CutItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.CopyItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.PasteItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.FileNewItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.FileOpenItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.FileSaveItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.FileSaveAsItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.QuickPrintItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.PrintItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.PrintPreviewItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.UndoItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.RedoItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.ChangeStyleItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.ZoomOutItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.ZoomInItem1)
-        Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.BarButtonItem1)
         Me.ParagraphRibbonPageGroup1.Name = "ParagraphRibbonPageGroup1"
         Me.ParagraphRibbonPageGroup1.Text = "Paragraph Ribbon Page Gruppe 1"
         '
@@ -220,12 +208,20 @@ Partial Class DlgRTFTemplate
         '
         'ClipboardRibbonPageGroup1
         '
-        Me.ClipboardRibbonPageGroup1.ItemLinks.Add(Me.RBarClipboard)
+        Me.ClipboardRibbonPageGroup1.ItemLinks.Add(Me.CutItem1)
+        Me.ClipboardRibbonPageGroup1.ItemLinks.Add(Me.CopyItem1)
+        Me.ClipboardRibbonPageGroup1.ItemLinks.Add(Me.PasteItem1)
         Me.ClipboardRibbonPageGroup1.Name = "ClipboardRibbonPageGroup1"
         Me.ClipboardRibbonPageGroup1.Text = "Clipboard Ribbon Page Gruppe 1"
         '
         'CommonRibbonPageGroup1
         '
+        Me.CommonRibbonPageGroup1.ItemLinks.Add(Me.QuickPrintItem1)
+        Me.CommonRibbonPageGroup1.ItemLinks.Add(Me.PrintItem1)
+        Me.CommonRibbonPageGroup1.ItemLinks.Add(Me.PrintPreviewItem1)
+        Me.CommonRibbonPageGroup1.ItemLinks.Add(Me.UndoItem1)
+        Me.CommonRibbonPageGroup1.ItemLinks.Add(Me.RedoItem1)
+        Me.CommonRibbonPageGroup1.ItemLinks.Add(Me.RBarUndoRedo)
         Me.CommonRibbonPageGroup1.Name = "CommonRibbonPageGroup1"
         Me.CommonRibbonPageGroup1.Text = "Allgemein Ribbon Page Gruppe 1"
         '
@@ -236,6 +232,10 @@ Partial Class DlgRTFTemplate
         '
         'PagesRibbonPageGroup1
         '
+        Me.PagesRibbonPageGroup1.ItemLinks.Add(Me.FindItem1)
+        Me.PagesRibbonPageGroup1.ItemLinks.Add(Me.ReplaceItem1)
+        Me.PagesRibbonPageGroup1.ItemLinks.Add(Me.ZoomOutItem1)
+        Me.PagesRibbonPageGroup1.ItemLinks.Add(Me.ZoomInItem1)
         Me.PagesRibbonPageGroup1.Name = "PagesRibbonPageGroup1"
         Me.PagesRibbonPageGroup1.Text = "Pages Ribbon Page Gruppe 1"
         Me.RBarClose.Caption = "Schließen"

@@ -530,66 +530,70 @@ Partial Class MdiArtikelverwaltung
         '
         Me.RibPgGrpCommon.ItemLinks.Add(Me.RBarClose)
         Me.RibPgGrpCommon.ItemLinks.Add(Me.RBarSave)
-        Me.RibPgGrpCommon.ItemLinks.Add(Me.RBarNewDistributor)
-        Me.RibPgGrpCommon.ItemLinks.Add(Me.RBarRemoveDistributor)
-        Me.RibPgGrpCommon.ItemLinks.Add(Me.RBarServicePrintList)
-        Me.RibPgGrpCommon.ItemLinks.Add(Me.RBarSaveStockEntry)
-        Me.RibPgGrpCommon.ItemLinks.Add(Me.RBarOpenStockEntry)
-        Me.RibPgGrpCommon.ItemLinks.Add(Me.RBarDeliveryComplete)
-        Me.RibPgGrpCommon.ItemLinks.Add(Me.RBarExport)
-        Me.RibPgGrpCommon.ItemLinks.Add(Me.RBarImportCommon)
-        Me.RibPgGrpCommon.ItemLinks.Add(Me.RBarViewDelivery)
-        Me.RibPgGrpCommon.ItemLinks.Add(Me.RBarExportAll)
-        Me.RibPgGrpCommon.ItemLinks.Add(Me.RBarExportGroup)
         Me.RibPgGrpCommon.Name = "RibPgGrpCommon"
         Me.RibPgGrpCommon.Text = "Allgemein"
         '
         'RibPgGrpArtFunctions
         '
+        Me.RibPgGrpArtFunctions.ItemLinks.Add(Me.RBarNewArticle)
+        Me.RibPgGrpArtFunctions.ItemLinks.Add(Me.RBarRemoveArticle)
+        Me.RibPgGrpArtFunctions.ItemLinks.Add(Me.BarStaticItem1)
+        Me.RibPgGrpArtFunctions.ItemLinks.Add(Me.BarStaticItem2)
+        Me.RibPgGrpArtFunctions.ItemLinks.Add(Me.RBarAsNewArticle)
+        Me.RibPgGrpArtFunctions.ItemLinks.Add(Me.RBarCopyArticle)
+        Me.RibPgGrpArtFunctions.ItemLinks.Add(Me.RBarServicePrintList)
+        Me.RibPgGrpArtFunctions.ItemLinks.Add(Me.RBarPrintArticleList)
+        Me.RibPgGrpArtFunctions.ItemLinks.Add(Me.RBarSearchArticle)
         Me.RibPgGrpArtFunctions.Name = "RibPgGrpArtFunctions"
         Me.RibPgGrpArtFunctions.Text = "Art Funktionen"
         '
         'RibPgGrpDistibutor
         '
+        Me.RibPgGrpDistibutor.ItemLinks.Add(Me.RBarNewDistributor)
+        Me.RibPgGrpDistibutor.ItemLinks.Add(Me.RBarRemoveDistributor)
         Me.RibPgGrpDistibutor.Name = "RibPgGrpDistibutor"
         Me.RibPgGrpDistibutor.Text = "Distibutor"
         '
         'RibPgGoodsReceipt
         '
-        Me.RibPgGoodsReceipt.ItemLinks.Add(Me.BarButtonItem5)
-        Me.RibPgGoodsReceipt.ItemLinks.Add(Me.RBarScanWare)
-        Me.RibPgGoodsReceipt.ItemLinks.Add(Me.RBarManuelWare)
-        Me.RibPgGoodsReceipt.ItemLinks.Add(Me.RBarOK)
-        Me.RibPgGoodsReceipt.ItemLinks.Add(Me.RBarCancel)
-        Me.RibPgGoodsReceipt.ItemLinks.Add(Me.RBarUse)
         Me.RibPgGoodsReceipt.Name = "RibPgGoodsReceipt"
         Me.RibPgGoodsReceipt.Text = "Goods Receipt"
         '
         'RibPgGrpStep1
         '
-        Me.RibPgGrpStep1.ItemLinks.Add(Me.BarStaticItem1)
-        Me.RibPgGrpStep1.ItemLinks.Add(Me.BarButtonItem1)
+        Me.RibPgGrpStep1.ItemLinks.Add(Me.RBarStart)
+        Me.RibPgGrpStep1.ItemLinks.Add(Me.RBarOpenStockEntry)
+        Me.RibPgGrpStep1.ItemLinks.Add(Me.RBarViewDelivery)
         Me.RibPgGrpStep1.Name = "RibPgGrpStep1"
         Me.RibPgGrpStep1.Text = "Schritt 1"
         '
         'RibPgGrpStep2
         '
+        Me.RibPgGrpStep2.ItemLinks.Add(Me.BarButtonItem1)
         Me.RibPgGrpStep2.ItemLinks.Add(Me.BarButtonItem2)
-        Me.RibPgGrpStep2.ItemLinks.Add(Me.BarStaticItem2)
+        Me.RibPgGrpStep2.ItemLinks.Add(Me.BarButtonItem3)
+        Me.RibPgGrpStep2.ItemLinks.Add(Me.BarButtonItem4)
+        Me.RibPgGrpStep2.ItemLinks.Add(Me.BarButtonItem5)
+        Me.RibPgGrpStep2.ItemLinks.Add(Me.RBarScanWare)
+        Me.RibPgGrpStep2.ItemLinks.Add(Me.RBarManuelWare)
+        Me.RibPgGrpStep2.ItemLinks.Add(Me.RBarOK)
+        Me.RibPgGrpStep2.ItemLinks.Add(Me.RBarCancel)
+        Me.RibPgGrpStep2.ItemLinks.Add(Me.RBarUse)
+        Me.RibPgGrpStep2.ItemLinks.Add(Me.RBarRemoveList)
+        Me.RibPgGrpStep2.ItemLinks.Add(Me.RBarSaveStockEntry)
+        Me.RibPgGrpStep2.ItemLinks.Add(Me.RBarDeliveryComplete)
         Me.RibPgGrpStep2.Name = "RibPgGrpStep2"
         Me.RibPgGrpStep2.Text = "Schritt 2"
         '
         'RibPgGrpCommon2
         '
+        Me.RibPgGrpCommon2.ItemLinks.Add(Me.RBarClose4)
         Me.RibPgGrpCommon2.Name = "RibPgGrpCommon2"
         Me.RibPgGrpCommon2.Text = "Allgemein 2"
         '
         'RibPgGrpCommon3
         '
-        Me.RibPgGrpCommon3.ItemLinks.Add(Me.BarButtonItem3)
         Me.RibPgGrpCommon3.ItemLinks.Add(Me.RBarClose3)
-        Me.RibPgGrpCommon3.ItemLinks.Add(Me.BarButtonItem6)
-        Me.RibPgGrpCommon3.ItemLinks.Add(Me.BarButtonItem7)
         Me.RibPgGrpCommon3.Name = "RibPgGrpCommon3"
         Me.RibPgGrpCommon3.Text = "Allgemein 3"
         '
@@ -597,79 +601,75 @@ Partial Class MdiArtikelverwaltung
         '
         Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarEditOrder)
         Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarAutoOrder)
-        Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarScanOrder)
-        Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarCancelOrder)
-        Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarSaveOrder)
-        Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarEMailOrder)
-        Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarPrintOrder)
         Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarNewOrder)
-        Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarFinishOrder)
-        Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarOrderNotRegisteredArticle)
         Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarNewOrderAsCopy)
-        Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarOrderRemove)
-        Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarOrderPrint)
         Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarOrderNew)
-        Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarOrderEmail)
-        Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RButUseOrderList)
-        Me.RibPgGrpOrderStep1.ItemLinks.Add(Me.RBarSearchArticleForOrder)
         Me.RibPgGrpOrderStep1.Name = "RibPgGrpOrderStep1"
         Me.RibPgGrpOrderStep1.Text = "Bestellung Schritt 1"
         '
         'RibPgGrpOrderStep2
         '
+        Me.RibPgGrpOrderStep2.ItemLinks.Add(Me.RBarScanOrder)
+        Me.RibPgGrpOrderStep2.ItemLinks.Add(Me.RBarCancelOrder)
+        Me.RibPgGrpOrderStep2.ItemLinks.Add(Me.RBarSaveOrder)
+        Me.RibPgGrpOrderStep2.ItemLinks.Add(Me.RBarEMailOrder)
+        Me.RibPgGrpOrderStep2.ItemLinks.Add(Me.RBarPrintOrder)
+        Me.RibPgGrpOrderStep2.ItemLinks.Add(Me.BarButtonItem6)
+        Me.RibPgGrpOrderStep2.ItemLinks.Add(Me.BarButtonItem7)
+        Me.RibPgGrpOrderStep2.ItemLinks.Add(Me.RBarFinishOrder)
+        Me.RibPgGrpOrderStep2.ItemLinks.Add(Me.RBarOrderNotRegisteredArticle)
+        Me.RibPgGrpOrderStep2.ItemLinks.Add(Me.RBarOrderRemove)
+        Me.RibPgGrpOrderStep2.ItemLinks.Add(Me.RBarOrderPrint)
+        Me.RibPgGrpOrderStep2.ItemLinks.Add(Me.RBarOrderEmail)
+        Me.RibPgGrpOrderStep2.ItemLinks.Add(Me.RButUseOrderList)
+        Me.RibPgGrpOrderStep2.ItemLinks.Add(Me.RBarSearchArticleForOrder)
         Me.RibPgGrpOrderStep2.Name = "RibPgGrpOrderStep2"
         Me.RibPgGrpOrderStep2.Text = "Bestellung Schritt 2"
         '
         'RibPgGrpOrderFunctions
         '
-        Me.RibPgGrpOrderFunctions.ItemLinks.Add(Me.RBarRemoveList)
         Me.RibPgGrpOrderFunctions.Name = "RibPgGrpOrderFunctions"
         Me.RibPgGrpOrderFunctions.Text = "Bestellung Funktionen"
         '
         'RBarGrpArticleImport
         '
-        Me.RBarGrpArticleImport.ItemLinks.Add(Me.RBarNewArticle)
-        Me.RBarGrpArticleImport.ItemLinks.Add(Me.RBarRemoveArticle)
-        Me.RBarGrpArticleImport.ItemLinks.Add(Me.RBarAsNewArticle)
-        Me.RBarGrpArticleImport.ItemLinks.Add(Me.RBarCopyArticle)
-        Me.RBarGrpArticleImport.ItemLinks.Add(Me.RBarStart)
-        Me.RBarGrpArticleImport.ItemLinks.Add(Me.RBarClose5)
-        Me.RBarGrpArticleImport.ItemLinks.Add(Me.RBarPrintArticleList)
-        Me.RBarGrpArticleImport.ItemLinks.Add(Me.RBarSearchArticle)
+        Me.RBarGrpArticleImport.ItemLinks.Add(Me.RBarExport)
         Me.RBarGrpArticleImport.ItemLinks.Add(Me.RBarImport)
+        Me.RBarGrpArticleImport.ItemLinks.Add(Me.RBarImportCommon)
         Me.RBarGrpArticleImport.ItemLinks.Add(Me.RBarDownloadArticleData)
+        Me.RBarGrpArticleImport.ItemLinks.Add(Me.RBarExportAll)
+        Me.RBarGrpArticleImport.ItemLinks.Add(Me.RBarExportGroup)
         Me.RBarGrpArticleImport.Name = "RBarGrpArticleImport"
         Me.RBarGrpArticleImport.Text = "Grp Artikel Import"
         '
         'RibPgGrpCommon4
         '
-        Me.RibPgGrpCommon4.ItemLinks.Add(Me.BarButtonItem4)
-        Me.RibPgGrpCommon4.ItemLinks.Add(Me.RBarClose4)
+        Me.RibPgGrpCommon4.ItemLinks.Add(Me.RBarClose5)
         Me.RibPgGrpCommon4.Name = "RibPgGrpCommon4"
         Me.RibPgGrpCommon4.Text = "Allgemein 4"
         '
         'RibPgGrpInventoryStep1
         '
         Me.RibPgGrpInventoryStep1.ItemLinks.Add(Me.RBarInventoryStart)
-        Me.RibPgGrpInventoryStep1.ItemLinks.Add(Me.RBarInventoryListPrint)
         Me.RibPgGrpInventoryStep1.ItemLinks.Add(Me.RBarInventoryOpen)
-        Me.RibPgGrpInventoryStep1.ItemLinks.Add(Me.RBarInventorySave)
-        Me.RibPgGrpInventoryStep1.ItemLinks.Add(Me.RBarInventoryCancel)
-        Me.RibPgGrpInventoryStep1.ItemLinks.Add(Me.RBarInventoryFinish)
-        Me.RibPgGrpInventoryStep1.ItemLinks.Add(Me.RBarInventoryPrintResult)
-        Me.RibPgGrpInventoryStep1.ItemLinks.Add(Me.RBarInventoryReady)
-        Me.RibPgGrpInventoryStep1.ItemLinks.Add(Me.RBarInventoryAllOK)
         Me.RibPgGrpInventoryStep1.ItemLinks.Add(Me.RBarInventoryDelete)
         Me.RibPgGrpInventoryStep1.Name = "RibPgGrpInventoryStep1"
         Me.RibPgGrpInventoryStep1.Text = "Inventur Schritt 1"
         '
         'RibPgGrpInventoryStep2
         '
+        Me.RibPgGrpInventoryStep2.ItemLinks.Add(Me.RBarInventoryListPrint)
+        Me.RibPgGrpInventoryStep2.ItemLinks.Add(Me.RBarInventorySave)
+        Me.RibPgGrpInventoryStep2.ItemLinks.Add(Me.RBarInventoryCancel)
+        Me.RibPgGrpInventoryStep2.ItemLinks.Add(Me.RBarInventoryFinish)
+        Me.RibPgGrpInventoryStep2.ItemLinks.Add(Me.RBarInventoryAllOK)
         Me.RibPgGrpInventoryStep2.Name = "RibPgGrpInventoryStep2"
         Me.RibPgGrpInventoryStep2.Text = "Inventur Schritt 2"
         '
         'RibPgGrpInventoryStep3
         '
+        Me.RibPgGrpInventoryStep3.ItemLinks.Add(Me.RBarInventoryPrintResult)
+        Me.RibPgGrpInventoryStep3.ItemLinks.Add(Me.RBarInventoryReady)
         Me.RibPgGrpInventoryStep3.Name = "RibPgGrpInventoryStep3"
         Me.RibPgGrpInventoryStep3.Text = "Inventur Schritt 3"
         Me.RBarClose.Caption = "Schließen"
@@ -1409,19 +1409,19 @@ Partial Class MdiArtikelverwaltung
         Me.ContextMenuWarengruppe.Name = "ContextMenuWarengruppe"
         Me.Artikeltab.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.TABArticles, Me.TABStock, Me.TABStockentry, Me.TABOrder, Me.TABArticleMove, Me.TABInventory, Me.TABDistributor, Me.TABOrderView})
         Me.TABArticles.Name = "TABArticles"
-        Me.TABArticles.Text = "Articles"
+        Me.TABArticles.Text = "Artikel"
         Me.TABArticles.AutoScroll = True
         Me.TABStock.Name = "TABStock"
         Me.TABStock.Text = "Lager"
         Me.TABStock.AutoScroll = True
         Me.TABStockentry.Name = "TABStockentry"
-        Me.TABStockentry.Text = "Stockentry"
+        Me.TABStockentry.Text = "Wareneingang"
         Me.TABStockentry.AutoScroll = True
         Me.TABOrder.Name = "TABOrder"
         Me.TABOrder.Text = "Bestellung"
         Me.TABOrder.AutoScroll = True
         Me.TABArticleMove.Name = "TABArticleMove"
-        Me.TABArticleMove.Text = "Artikel Move"
+        Me.TABArticleMove.Text = "Artikel Bewegung"
         Me.TABArticleMove.AutoScroll = True
         Me.TABInventory.Name = "TABInventory"
         Me.TABInventory.Text = "Inventur"
@@ -1532,7 +1532,7 @@ Partial Class MdiArtikelverwaltung
         '
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.Label23.Name = "Label23"
-        Me.Label23.Text = "Date Time Picker 1"
+        Me.Label23.Text = "Date Picker 1"
         Me.Label23.Location = New System.Drawing.Point(460, 677)
         Me.Label23.Size = New System.Drawing.Size(150, 20)
         Me.TABArticles.Controls.Add(Me.Label23)
@@ -1579,7 +1579,7 @@ Partial Class MdiArtikelverwaltung
         'ButtonMasterFilterArticlesAmountOrOrdered
         '
         Me.ButtonMasterFilterArticlesAmountOrOrdered.Name = "ButtonMasterFilterArticlesAmountOrOrdered"
-        Me.ButtonMasterFilterArticlesAmountOrOrdered.Text = "Master Filter Articles Amount Or Ordered"
+        Me.ButtonMasterFilterArticlesAmountOrOrdered.Text = "Master Filter Artikel Amount Or Ordered"
         Me.ButtonMasterFilterArticlesAmountOrOrdered.Location = New System.Drawing.Point(10, 738)
         Me.ButtonMasterFilterArticlesAmountOrOrdered.Size = New System.Drawing.Size(130, 30)
         Me.TABArticles.Controls.Add(Me.ButtonMasterFilterArticlesAmountOrOrdered)
@@ -1587,7 +1587,7 @@ Partial Class MdiArtikelverwaltung
         'ButtonMasterFilterStockArticles
         '
         Me.ButtonMasterFilterStockArticles.Name = "ButtonMasterFilterStockArticles"
-        Me.ButtonMasterFilterStockArticles.Text = "Master Filter Lager Articles"
+        Me.ButtonMasterFilterStockArticles.Text = "Master Filter Lager Artikel"
         Me.ButtonMasterFilterStockArticles.Location = New System.Drawing.Point(150, 738)
         Me.ButtonMasterFilterStockArticles.Size = New System.Drawing.Size(130, 30)
         Me.TABArticles.Controls.Add(Me.ButtonMasterFilterStockArticles)
@@ -1595,7 +1595,7 @@ Partial Class MdiArtikelverwaltung
         'ButtonMasterAllArticles
         '
         Me.ButtonMasterAllArticles.Name = "ButtonMasterAllArticles"
-        Me.ButtonMasterAllArticles.Text = "Master Alle Articles"
+        Me.ButtonMasterAllArticles.Text = "Master Alle Artikel"
         Me.ButtonMasterAllArticles.Location = New System.Drawing.Point(290, 738)
         Me.ButtonMasterAllArticles.Size = New System.Drawing.Size(130, 30)
         Me.TABArticles.Controls.Add(Me.ButtonMasterAllArticles)
@@ -2243,7 +2243,7 @@ Partial Class MdiArtikelverwaltung
         'ButtonStockFilterArticlesAmountOrOrdered
         '
         Me.ButtonStockFilterArticlesAmountOrOrdered.Name = "ButtonStockFilterArticlesAmountOrOrdered"
-        Me.ButtonStockFilterArticlesAmountOrOrdered.Text = "Lager Filter Articles Amount Or Ordered"
+        Me.ButtonStockFilterArticlesAmountOrOrdered.Text = "Lager Filter Artikel Amount Or Ordered"
         Me.ButtonStockFilterArticlesAmountOrOrdered.Location = New System.Drawing.Point(10, 10)
         Me.ButtonStockFilterArticlesAmountOrOrdered.Size = New System.Drawing.Size(130, 30)
         Me.TABStock.Controls.Add(Me.ButtonStockFilterArticlesAmountOrOrdered)
@@ -2278,7 +2278,7 @@ Partial Class MdiArtikelverwaltung
         'ButtonStockFilterStockArticles
         '
         Me.ButtonStockFilterStockArticles.Name = "ButtonStockFilterStockArticles"
-        Me.ButtonStockFilterStockArticles.Text = "Lager Filter Lager Articles"
+        Me.ButtonStockFilterStockArticles.Text = "Lager Filter Lager Artikel"
         Me.ButtonStockFilterStockArticles.Location = New System.Drawing.Point(150, 80)
         Me.ButtonStockFilterStockArticles.Size = New System.Drawing.Size(130, 30)
         Me.TABStock.Controls.Add(Me.ButtonStockFilterStockArticles)
@@ -2286,7 +2286,7 @@ Partial Class MdiArtikelverwaltung
         'ButtonStockFilterAllArticles
         '
         Me.ButtonStockFilterAllArticles.Name = "ButtonStockFilterAllArticles"
-        Me.ButtonStockFilterAllArticles.Text = "Lager Filter Alle Articles"
+        Me.ButtonStockFilterAllArticles.Text = "Lager Filter Alle Artikel"
         Me.ButtonStockFilterAllArticles.Location = New System.Drawing.Point(290, 80)
         Me.ButtonStockFilterAllArticles.Size = New System.Drawing.Size(130, 30)
         Me.TABStock.Controls.Add(Me.ButtonStockFilterAllArticles)

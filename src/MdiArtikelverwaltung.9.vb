@@ -48,6 +48,9 @@ Partial Public Class MdiArtikelverwaltung
             changeOrderArticleGroup(True)
         End If
         If ListControlOrderArticleGroups.ItemCount > 0 Then ListControlOrderArticleGroups.SelectedIndex = 0
+        ' Values set while the controls were built are no edits.
+        changedArticle = False
+        changedDistributor = False
         TabChange()
     End Sub
 
@@ -91,7 +94,7 @@ Partial Public Class MdiArtikelverwaltung
     ''' Leaving a page with unsaved changes asks first; Cancel stays on the page.
     ''' </summary>
     Private Sub Artikeltab_SelectedPageChanging(sender As Object, e As DevExpress.XtraTab.TabPageChangingEventArgs) Handles Artikeltab.SelectedPageChanging
-        If openingForm Then Exit Sub
+        If openingForm OrElse Not IsHandleCreated Then Exit Sub
         Dim result As DialogResult = DialogResult.None
         If e.PrevPage Is TABArticles Then
             result = SpeicherAbfrage()
@@ -104,7 +107,7 @@ Partial Public Class MdiArtikelverwaltung
     End Sub
 
     Private Sub Artikeltab_SelectedPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles Artikeltab.SelectedPageChanged
-        If openingForm Then Exit Sub
+        If openingForm OrElse Not IsHandleCreated Then Exit Sub
         If e.Page Is TABStock Then
             FillStockGrid()
         ElseIf e.Page Is TABArticleMove Then
@@ -141,7 +144,7 @@ Partial Public Class MdiArtikelverwaltung
     End Sub
 
     Private Sub ArtSelectView_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles ArtSelectView.FocusedRowChanged
-        If openingForm Then Exit Sub
+        If openingForm OrElse artGrid Is Nothing Then Exit Sub
         Dim id As Integer = SelectedArticleID()
         If id <= 0 OrElse (currentArticle IsNot Nothing AndAlso currentArticle.id = id) Then Exit Sub
         LoadArticleToForm(id)
@@ -454,7 +457,7 @@ Partial Public Class MdiArtikelverwaltung
         Else
             filterModeArticle = FilterMode.ALL
         End If
-        If Not openingForm Then FillArtGrid(GetSelectedArticleGroupID())
+        If Not openingForm AndAlso IsHandleCreated Then FillArtGrid(GetSelectedArticleGroupID())
     End Sub
 
     Private Sub TextMasterFilterName_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextMasterFilterName.KeyPress
@@ -479,7 +482,7 @@ Partial Public Class MdiArtikelverwaltung
         Else
             filterModeStock = FilterMode.ALL
         End If
-        If Not openingForm Then FillStockGrid()
+        If Not openingForm AndAlso IsHandleCreated Then FillStockGrid()
     End Sub
 
     Private Sub TextStockFilterName_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextStockFilterName.KeyPress
@@ -536,7 +539,7 @@ Partial Public Class MdiArtikelverwaltung
     ''' Stock movements of the chosen day.
     ''' </summary>
     Private Sub LookupDate_EditValueChanged(sender As Object, e As EventArgs) Handles LookupDate.EditValueChanged
-        If Not openingForm Then FillArticleMoves()
+        If Not openingForm AndAlso IsHandleCreated Then FillArticleMoves()
     End Sub
 
     Private Sub FillArticleMoves()

@@ -287,6 +287,8 @@ Partial Public Class MdiKundenverwaltungNeu
     ''' Treatments, formulas, questionnaire, contacts and photos of the customer.
     ''' </summary>
     Private Sub FillSubLists(ByVal id As Integer)
+        ' Tab changes during InitializeComponent come before the lists exist.
+        If contactGrid Is Nothing Then Return
         If Sms_pro_customerDataSet.behandlung.Rows.Count = 0 Then BehandlungTableAdapter.FillSorted(Sms_pro_customerDataSet.behandlung)
         BehandlungBindingSource.Filter = "kunden_id = " & id.ToString()
         Rezeptur_farbeTableAdapter.FillByIdSorted(Sms_pro_customerDataSet.rezeptur_farbe, id)

@@ -354,25 +354,24 @@ Partial Class MdiMitarbeiter
         '
         Me.RibGrpCommon.ItemLinks.Add(Me.RBarSave)
         Me.RibGrpCommon.ItemLinks.Add(Me.RBarClose)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarEmployeeNew)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarEmployeeDelete)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarEmployeeSetInactive)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarPrintSubmenu)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarSubPrintPass)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarSync)
-        Me.RibGrpCommon.ItemLinks.Add(Me.BarButtonItem1)
-        Me.RibGrpCommon.ItemLinks.Add(Me.BarSubItem1)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarSyncSend1Employee)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarSyncRequest1Employee)
-        Me.RibGrpCommon.ItemLinks.Add(Me.BarSubItem2)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarSyncSendAllEmployees)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarSyncRequestAllEmployees)
-        Me.RibGrpCommon.ItemLinks.Add(Me.RBarPrintTurnaround)
         Me.RibGrpCommon.Name = "RibGrpCommon"
         Me.RibGrpCommon.Text = "Allgemein"
         '
         'RibGrpStaffdata
         '
+        Me.RibGrpStaffdata.ItemLinks.Add(Me.RBarEmployeeNew)
+        Me.RibGrpStaffdata.ItemLinks.Add(Me.RBarEmployeeDelete)
+        Me.RibGrpStaffdata.ItemLinks.Add(Me.RBarEmployeeSetInactive)
+        Me.RibGrpStaffdata.ItemLinks.Add(Me.RBarPrintSubmenu)
+        Me.RibGrpStaffdata.ItemLinks.Add(Me.RBarSubPrintPass)
+        Me.RibGrpStaffdata.ItemLinks.Add(Me.RBarSync)
+        Me.RibGrpStaffdata.ItemLinks.Add(Me.BarButtonItem1)
+        Me.RibGrpStaffdata.ItemLinks.Add(Me.BarSubItem1)
+        Me.RibGrpStaffdata.ItemLinks.Add(Me.RBarSyncSend1Employee)
+        Me.RibGrpStaffdata.ItemLinks.Add(Me.RBarSyncRequest1Employee)
+        Me.RibGrpStaffdata.ItemLinks.Add(Me.BarSubItem2)
+        Me.RibGrpStaffdata.ItemLinks.Add(Me.RBarSyncSendAllEmployees)
+        Me.RibGrpStaffdata.ItemLinks.Add(Me.RBarSyncRequestAllEmployees)
         Me.RibGrpStaffdata.Name = "RibGrpStaffdata"
         Me.RibGrpStaffdata.Text = "Staffdata"
         '
@@ -383,22 +382,22 @@ Partial Class MdiMitarbeiter
         Me.RibPGrpHoliday.ItemLinks.Add(Me.RBarPrintHolidays)
         Me.RibPGrpHoliday.ItemLinks.Add(Me.RBarChangeHoliday)
         Me.RibPGrpHoliday.ItemLinks.Add(Me.RBarHolidayTaken)
-        Me.RibPGrpHoliday.ItemLinks.Add(Me.RBarAbsenseNew)
-        Me.RibPGrpHoliday.ItemLinks.Add(Me.RBarAbsenseRemove)
-        Me.RibPGrpHoliday.ItemLinks.Add(Me.RBarAbsenseChange)
-        Me.RibPGrpHoliday.ItemLinks.Add(Me.RBarProvisionsRemoveAll)
-        Me.RibPGrpHoliday.ItemLinks.Add(Me.RBarAbsensePrint)
         Me.RibPGrpHoliday.Name = "RibPGrpHoliday"
         Me.RibPGrpHoliday.Text = "Urlaub"
         '
         'RibGrpAbsence
         '
+        Me.RibGrpAbsence.ItemLinks.Add(Me.RBarAbsenseNew)
+        Me.RibGrpAbsence.ItemLinks.Add(Me.RBarAbsenseRemove)
+        Me.RibGrpAbsence.ItemLinks.Add(Me.RBarAbsenseChange)
+        Me.RibGrpAbsence.ItemLinks.Add(Me.RBarAbsensePrint)
         Me.RibGrpAbsence.Name = "RibGrpAbsence"
         Me.RibGrpAbsence.Text = "Fehlzeit"
         '
         'RibGrpProvision
         '
         Me.RibGrpProvision.ItemLinks.Add(Me.RBarProvisionRemove)
+        Me.RibGrpProvision.ItemLinks.Add(Me.RBarProvisionsRemoveAll)
         Me.RibGrpProvision.ItemLinks.Add(Me.RBarProvisionAssistent)
         Me.RibGrpProvision.ItemLinks.Add(Me.RBarProvisionNew)
         Me.RibGrpProvision.ItemLinks.Add(Me.RBarProvisionNewP)
@@ -410,6 +409,7 @@ Partial Class MdiMitarbeiter
         'RibGrpSalery
         '
         Me.RibGrpSalery.ItemLinks.Add(Me.RBarMonthly)
+        Me.RibGrpSalery.ItemLinks.Add(Me.RBarPrintTurnaround)
         Me.RibGrpSalery.Name = "RibGrpSalery"
         Me.RibGrpSalery.Text = "Gehalt"
         Me.RBarSave.Caption = "Speichern"
@@ -448,13 +448,13 @@ Partial Class MdiMitarbeiter
         Me.RBarHolidayTaken.Caption = "Urlaub genommen"
         Me.RBarHolidayTaken.Id = 12
         Me.RBarHolidayTaken.Name = "RBarHolidayTaken"
-        Me.RBarAbsenseNew.Caption = "Fehlzeit Neu"
+        Me.RBarAbsenseNew.Caption = "Fehlzeiten Neu"
         Me.RBarAbsenseNew.Id = 13
         Me.RBarAbsenseNew.Name = "RBarAbsenseNew"
-        Me.RBarAbsenseRemove.Caption = "Fehlzeit Löschen"
+        Me.RBarAbsenseRemove.Caption = "Fehlzeiten Löschen"
         Me.RBarAbsenseRemove.Id = 14
         Me.RBarAbsenseRemove.Name = "RBarAbsenseRemove"
-        Me.RBarAbsenseChange.Caption = "Fehlzeit Ändern"
+        Me.RBarAbsenseChange.Caption = "Fehlzeiten Ändern"
         Me.RBarAbsenseChange.Id = 15
         Me.RBarAbsenseChange.Name = "RBarAbsenseChange"
         Me.RBarProvisionRemove.Caption = "Provision Löschen"
@@ -466,10 +466,10 @@ Partial Class MdiMitarbeiter
         Me.RBarProvisionAssistent.Caption = "Provision Assistent"
         Me.RBarProvisionAssistent.Id = 18
         Me.RBarProvisionAssistent.Name = "RBarProvisionAssistent"
-        Me.RBarAbsensePrint.Caption = "Fehlzeit Drucken"
+        Me.RBarAbsensePrint.Caption = "Fehlzeiten Drucken"
         Me.RBarAbsensePrint.Id = 19
         Me.RBarAbsensePrint.Name = "RBarAbsensePrint"
-        Me.RBarMonthly.Caption = "Monatlich"
+        Me.RBarMonthly.Caption = "Monatszahlen"
         Me.RBarMonthly.Id = 20
         Me.RBarMonthly.Name = "RBarMonthly"
         Me.RBarProvisionNew.Caption = "Provision Neu"
@@ -905,16 +905,16 @@ Partial Class MdiMitarbeiter
         Me.FehlzeitContextMenu.Name = "FehlzeitContextMenu"
         Me.MATab.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.MATabMonthly, Me.MATabCommon, Me.MATabInternal, Me.MATabWorkTime, Me.MATabProvision, Me.MATabHoliday, Me.MATabAbsense})
         Me.MATabMonthly.Name = "MATabMonthly"
-        Me.MATabMonthly.Text = "Monatlich"
+        Me.MATabMonthly.Text = "Monatszahlen"
         Me.MATabMonthly.AutoScroll = True
         Me.MATabCommon.Name = "MATabCommon"
         Me.MATabCommon.Text = "Allgemein"
         Me.MATabCommon.AutoScroll = True
         Me.MATabInternal.Name = "MATabInternal"
-        Me.MATabInternal.Text = "Internal"
+        Me.MATabInternal.Text = "Intern"
         Me.MATabInternal.AutoScroll = True
         Me.MATabWorkTime.Name = "MATabWorkTime"
-        Me.MATabWorkTime.Text = "Work Time"
+        Me.MATabWorkTime.Text = "Arbeitszeit"
         Me.MATabWorkTime.AutoScroll = True
         Me.MATabProvision.Name = "MATabProvision"
         Me.MATabProvision.Text = "Provision"
@@ -923,7 +923,7 @@ Partial Class MdiMitarbeiter
         Me.MATabHoliday.Text = "Urlaub"
         Me.MATabHoliday.AutoScroll = True
         Me.MATabAbsense.Name = "MATabAbsense"
-        Me.MATabAbsense.Text = "Fehlzeit"
+        Me.MATabAbsense.Text = "Fehlzeiten"
         Me.MATabAbsense.AutoScroll = True
         '
         'LookUpEdit1

@@ -94,14 +94,14 @@ Partial Public Class MdiMitarbeiter
 
     Private Sub UmsatzJahr_ValueChanged(sender As System.Object, e As System.EventArgs) Handles UmsatzJahr.ValueChanged
         ' The monthly figures are rebuilt only while their tab is the selected one.
-        If MATab.SelectedTabPage.Equals(MATabMonthly) Then
+        If MATab.SelectedTabPage Is MATabMonthly Then
             FillMonthlyTable(Convert.ToInt32(UmsatzJahr.Value))
             InitChart()
         End If
     End Sub
 
     Private Sub ComboPalette_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboPalette.SelectedIndexChanged
-        If ComboPalette.SelectedIndex < 0 Then Exit Sub
+        If ComboPalette.SelectedIndex < 0 OrElse Not IsHandleCreated Then Exit Sub
         setPalette(ComboPalette.Text)
         CConfiguration.SysSetProfile("Employee Chart Palette", ComboPalette.EditValue)
     End Sub

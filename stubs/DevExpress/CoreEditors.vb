@@ -121,9 +121,12 @@ Namespace DevExpress.XtraEditors
                 If refreshDisplay Then UpdateDisplay()
                 Return True
             End If
+            Dim loading = _properties.IsLoading OrElse Initializing
             Dim args As New ChangingEventArgs(_editValue, value)
-            RaiseEvent EditValueChanging(Me, args)
-            _properties.RaiseEditValueChanging(Me, args)
+            If Not loading Then
+                RaiseEvent EditValueChanging(Me, args)
+                _properties.RaiseEditValueChanging(Me, args)
+            End If
             If args.Cancel Then
                 UpdateDisplay()
                 Return False
@@ -132,7 +135,7 @@ Namespace DevExpress.XtraEditors
             _editValue = args.NewValue
             If Not refreshDisplay Then IsModified = True
             If refreshDisplay OrElse Not SameValue(value, args.NewValue) Then UpdateDisplay()
-            OnEditValueChanged()
+            If Not loading Then OnEditValueChanged()
             Return True
         End Function
 
@@ -480,6 +483,15 @@ Namespace DevExpress.XtraEditors.Controls
     Public Class EditorButtonCollection
         Inherits DXCollection(Of EditorButton)
         Friend Changed As Action
+
+        ''' <summary>True while the collection holds only the editor's default buttons; a designer's AddRange replaces them.</summary>
+        Friend DefaultsOnly As Boolean
+
+        Public Shadows Sub AddRange(items As EditorButton())
+            If DefaultsOnly Then Clear()
+            DefaultsOnly = False
+            MyBase.AddRange(items)
+        End Sub
 
         Public Sub New()
             ItemAdded = Sub(b)

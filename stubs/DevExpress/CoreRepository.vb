@@ -79,10 +79,15 @@ Namespace DevExpress.XtraEditors.Repository
             Return New TextEdit()
         End Function
 
+        ''' <summary>True between BeginInit and EndInit: the editor raises no value events meanwhile.</summary>
+        Friend IsLoading As Boolean
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            IsLoading = True
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            IsLoading = False
             OnPropertiesChanged()
         End Sub
     End Class
@@ -126,6 +131,7 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Sub New()
             Buttons.Add(New EditorButton())
+            Buttons.DefaultsOnly = True
         End Sub
 
         Public ReadOnly Property Buttons As New EditorButtonCollection()
@@ -146,6 +152,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Sub New()
             Buttons.Clear()
             Buttons.Add(New EditorButton(ButtonPredefines.Combo))
+            Buttons.DefaultsOnly = True
         End Sub
 
         Public Property PopupSizeable As Boolean = True
@@ -401,23 +408,18 @@ Namespace DevExpress.XtraEditors.Controls
         Public Sub New()
         End Sub
 
-        Public Sub New(fieldName As String)
-            Me.FieldName = fieldName
-            Caption = fieldName
-        End Sub
-
         Public Sub New(fieldName As String, caption As String)
             Me.FieldName = fieldName
             Me.Caption = caption
         End Sub
 
-        Public Sub New(fieldName As String, caption As String, width As Integer)
+        Public Sub New(fieldName As String, width As Integer, caption As String)
             Me.New(fieldName, caption)
             Me.Width = width
         End Sub
 
         Public Sub New(fieldName As String, caption As String, width As Integer, formatType As FormatType, formatString As String, visible As Boolean, alignment As HorzAlignment)
-            Me.New(fieldName, caption, width)
+            Me.New(fieldName, width, caption)
             Me.FormatType = formatType
             Me.FormatString = formatString
             Me.Visible = visible
@@ -427,10 +429,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Sub New(fieldName As String, caption As String, width As Integer, formatType As FormatType, formatString As String, visible As Boolean, alignment As HorzAlignment, sortOrder As DevExpress.Data.ColumnSortOrder)
             Me.New(fieldName, caption, width, formatType, formatString, visible, alignment)
             Me.SortOrder = sortOrder
-        End Sub
-
-        Public Sub New(fieldName As String, caption As String, width As Integer, formatType As FormatType, formatString As String, visible As Boolean, alignment As HorzAlignment, sortOrder As DevExpress.Data.ColumnSortOrder, allowSort As DefaultBoolean)
-            Me.New(fieldName, caption, width, formatType, formatString, visible, alignment, sortOrder)
         End Sub
 
         Public Property FieldName As String = ""

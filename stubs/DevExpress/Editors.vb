@@ -46,7 +46,7 @@ Namespace DevExpress.XtraEditors
             For Each b In Properties.Buttons
                 If Not b.Visible OrElse IsNativeButton(b) Then Continue For
                 Dim eb = b
-                Dim btn As New Button() With {.Width = If(b.Width > 0, b.Width, 20), .Height = 20, .Margin = Padding.Empty, .Enabled = b.Enabled, .TabStop = False, .FlatStyle = FlatStyle.Flat}
+                Dim btn As New Button() With {.Width = If(b.Width > 0, b.Width, 20), .Height = Math.Max(18, Height - 2), .Margin = Padding.Empty, .Padding = Padding.Empty, .Enabled = b.Enabled, .TabStop = False, .Font = New Font(SystemFonts.DefaultFont.FontFamily, 7.0F)}
                 btn.Text = If(b.Caption <> "", b.Caption, ButtonGlyph(b.Kind))
                 If b.Image IsNot Nothing Then btn.Image = b.Image : btn.Text = ""
                 If b.Caption <> "" Then btn.AutoSize = True
@@ -600,6 +600,11 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemBaseSpinEdit()
+        End Function
+
+        ''' <summary>The designer's plain buttons of a spin editor stand for its spin buttons: not shown again.</summary>
+        Protected Overrides Function IsNativeButton(b As EditorButton) As Boolean
+            Return b.Kind = ButtonPredefines.Combo OrElse b.Kind = ButtonPredefines.Ellipsis
         End Function
     End Class
 

@@ -1,5 +1,30 @@
-<TestFixture>
+Imports System.IO
+
+<TestFixture, NonParallelizable>
 Public Class FormsTests
+
+    Private _folder As String
+
+    <OneTimeSetUp>
+    Public Sub CreateDatabases()
+        _folder = Path.Combine(Path.GetTempPath(), "salonpilot_forms_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(_folder)
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", _folder)
+        CDatabaseManager.this = Nothing
+        CDatabaseManager.Create().InitConfig()
+        CDatabaseManager.Create().Init("", "")
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub RemoveFolder()
+        CDatabaseManager.this = Nothing
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
+        Try
+            Directory.Delete(_folder, True)
+        Catch
+        End Try
+    End Sub
+
     ' The absence job: the dialog counts the employee's working days of the chosen period.
     <Test>
     Public Sub AbsenceDialogCountsWorkingDays()
@@ -53,11 +78,50 @@ Public Class FormsTests
         Assert.AreEqual("Kasse 1", rep.LabelCashAccount.Text)
     End Sub
 
+    ' The money-bag report reads the transit account bookings of the period and sums money in and out.
+    <Test>
+    Public Sub TransferAccountReportSumsThePeriod()
+        Dim sess As New CDbSession("rechnung")
+        For Each b In {New Object() {New Date(2026, 11, 30), 50D, 0D}, New Object() {New Date(2026, 12, 3), 200D, 0D}, New Object() {New Date(2026, 12, 4), 0D, 80D}}
+            sess.PrepareSelect("INSERT INTO ea_transit_konto (kassen_id, konto, summeEin, summeAus, bestand, beschreibung, datum) VALUES (1, '1360', @p1, @p2, 0, 'Test', @p3)")
+            sess.AddParam("summeEin", b(1), DbType.Currency)
+            sess.AddParam("summeAus", b(2), DbType.Currency)
+            sess.AddParam("datum", b(0), DbType.DateTime)
+            sess.ExecuteSelect()
+            sess.FinishSelect()
+        Next
+
+        Using rep As New RepTransferAccount(New Date(2026, 12, 1), New Date(2026, 12, 31))
+            rep.CreateDocument()
+            Assert.AreEqual(Format(200D, "c2"), rep.LabelIncomeSum.Text)
+            Assert.AreEqual(Format(80D, "c2"), rep.LabelExpenseSum.Text)
+            Assert.AreEqual(2, CType(rep.DataSource, DataTable).Rows.Count)
+        End Using
+    End Sub
+
+    ' The customer file job: a customer is found in the list and shown with its data; refreshing keeps it.
+    <Test>
+    Public Sub CustomerFileShowsTheChosenCustomer()
+        Dim c As New CCustomerData() With {.vorname = "Erika", .nachname = "Muster", .ort = "Bonn", .strasse = "", .plz = "",
+                                           .email = "", .telefon = "", .mobil = "", .bemerkungen = "", .anrede = "Frau"}
+        c.insert()
+        Using f As New MdiKundenverwaltungNeu()
+            f.Show()
+            f.SetFilterOff(False)
+            f.SetCurrentCustomer(c.id, True)
+            Assert.AreEqual("Muster", Convert.ToString(f.dbNachname.EditValue))
+            Assert.AreEqual("Bonn", Convert.ToString(f.dbOrt.EditValue))
+            f.ActualizeData()
+            Assert.AreEqual("Muster", Convert.ToString(f.dbNachname.EditValue))
+        End Using
+    End Sub
+
     ' The account dialog writes the edited fields back and reports whether anything changed.
     <Test>
     Public Sub SkrAccountDialogReturnsEditedAccount()
         Dim skr As New CSkrData With {.account = "1000", .accountName = "Kasse", .vat = 0D}
         Using dlg As New DlgSkrAccountEdit(False) With {.Value = skr}
+            dlg.Show()
             dlg.dbAccountName.Text = "Hauptkasse"
             dlg.Ok_Button.PerformClick()
             Assert.IsTrue(dlg.IsDirty)
