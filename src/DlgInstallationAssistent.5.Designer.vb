@@ -227,39 +227,39 @@ Partial Class DlgInstallationAssistent
         Me.GridEmployees.MainView = Me.GridViewEmployees
         Me.GridEmployees.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridViewEmployees})
         Me.GridViewEmployees.GridControl = Me.GridEmployees
-        Me.InstallationAssistent.Pages.AddRange(New DevExpress.XtraWizard.BaseWizardPage() {Me.MiscPage, Me.SkinPage, Me.WelcomePage, Me.CompanyPage, Me.LastPage, Me.EmployeePage, Me.PrinterPage, Me.PrinterPage2, Me.ECCashPage, Me.BackupPage, Me.CashAccountPage})
+        Me.InstallationAssistent.Pages.AddRange(New DevExpress.XtraWizard.BaseWizardPage() {Me.WelcomePage, Me.CompanyPage, Me.EmployeePage, Me.PrinterPage, Me.PrinterPage2, Me.ECCashPage, Me.BackupPage, Me.CashAccountPage, Me.MiscPage, Me.SkinPage, Me.LastPage})
         Me.MiscPage.Name = "MiscPage"
-        Me.MiscPage.Text = "Misc Page"
+        Me.MiscPage.Text = "Sonstiges"
         Me.MiscPage.AutoScroll = True
         Me.SkinPage.Name = "SkinPage"
-        Me.SkinPage.Text = "Skin Page"
+        Me.SkinPage.Text = "Oberfläche"
         Me.SkinPage.AutoScroll = True
         Me.WelcomePage.Name = "WelcomePage"
-        Me.WelcomePage.Text = "Welcome Page"
+        Me.WelcomePage.Text = "Willkommen"
         Me.WelcomePage.AutoScroll = True
         Me.CompanyPage.Name = "CompanyPage"
-        Me.CompanyPage.Text = "Company Page"
+        Me.CompanyPage.Text = "Firma"
         Me.CompanyPage.AutoScroll = True
         Me.LastPage.Name = "LastPage"
-        Me.LastPage.Text = "Last Page"
+        Me.LastPage.Text = "Fertig"
         Me.LastPage.AutoScroll = True
         Me.EmployeePage.Name = "EmployeePage"
-        Me.EmployeePage.Text = "Mitarbeiter Page"
+        Me.EmployeePage.Text = "Mitarbeiter"
         Me.EmployeePage.AutoScroll = True
         Me.PrinterPage.Name = "PrinterPage"
-        Me.PrinterPage.Text = "Printer Page"
+        Me.PrinterPage.Text = "Bondrucker"
         Me.PrinterPage.AutoScroll = True
         Me.PrinterPage2.Name = "PrinterPage2"
-        Me.PrinterPage2.Text = "Printer Page 2"
+        Me.PrinterPage2.Text = "Bondrucker 2"
         Me.PrinterPage2.AutoScroll = True
         Me.ECCashPage.Name = "ECCashPage"
-        Me.ECCashPage.Text = "EC Cash Page"
+        Me.ECCashPage.Text = "EC Kasse"
         Me.ECCashPage.AutoScroll = True
         Me.BackupPage.Name = "BackupPage"
-        Me.BackupPage.Text = "Backup Page"
+        Me.BackupPage.Text = "Datensicherung"
         Me.BackupPage.AutoScroll = True
         Me.CashAccountPage.Name = "CashAccountPage"
-        Me.CashAccountPage.Text = "Cash Account Page"
+        Me.CashAccountPage.Text = "Kasse Account"
         Me.CashAccountPage.AutoScroll = True
         '
         'GroupControl11
@@ -383,7 +383,7 @@ Partial Class DlgInstallationAssistent
         '
         Me.BonPrinterType.Name = "BonPrinterType"
         Me.LabelControl10.Name = "LabelControl10"
-        Me.LabelControl10.Text = "Bon Printer Type"
+        Me.LabelControl10.Text = "Bon Bondrucker Type"
         Me.LabelControl10.Location = New System.Drawing.Point(10, 51)
         Me.LabelControl10.Size = New System.Drawing.Size(150, 20)
         Me.PrinterPage.Controls.Add(Me.LabelControl10)
@@ -407,7 +407,7 @@ Partial Class DlgInstallationAssistent
         '
         Me.BonPrinterName.Name = "BonPrinterName"
         Me.LabelControl12.Name = "LabelControl12"
-        Me.LabelControl12.Text = "Bon Printer Name"
+        Me.LabelControl12.Text = "Bon Bondrucker Name"
         Me.LabelControl12.Location = New System.Drawing.Point(10, 83)
         Me.LabelControl12.Size = New System.Drawing.Size(150, 20)
         Me.PrinterPage.Controls.Add(Me.LabelControl12)
@@ -720,7 +720,7 @@ Partial Class DlgInstallationAssistent
         '
         Me.CACompany.Name = "CACompany"
         Me.Label17.Name = "Label17"
-        Me.Label17.Text = "CA Company"
+        Me.Label17.Text = "CA Firma"
         Me.Label17.Location = New System.Drawing.Point(10, 45)
         Me.Label17.Size = New System.Drawing.Size(150, 20)
         Me.CashAccountPage.Controls.Add(Me.Label17)
@@ -1098,7 +1098,7 @@ Partial Class DlgInstallationAssistent
         '
         Me.BezeichnungTextEdit.Name = "BezeichnungTextEdit"
         Me.LabelControl9.Name = "LabelControl9"
-        Me.LabelControl9.Text = "Bezeichnung Text Bearbeiten"
+        Me.LabelControl9.Text = "Bezeichnung"
         Me.LabelControl9.Location = New System.Drawing.Point(460, 13)
         Me.LabelControl9.Size = New System.Drawing.Size(150, 20)
         Me.CompanyPage.Controls.Add(Me.LabelControl9)
@@ -1110,7 +1110,7 @@ Partial Class DlgInstallationAssistent
         '
         Me.WwwTextEdit.Name = "WwwTextEdit"
         Me.LabelControl21.Name = "LabelControl21"
-        Me.LabelControl21.Text = "Www Text Bearbeiten"
+        Me.LabelControl21.Text = "Www"
         Me.LabelControl21.Location = New System.Drawing.Point(10, 45)
         Me.LabelControl21.Size = New System.Drawing.Size(150, 20)
         Me.CompanyPage.Controls.Add(Me.LabelControl21)
@@ -1122,7 +1122,7 @@ Partial Class DlgInstallationAssistent
         '
         Me.StrasseTextEdit.Name = "StrasseTextEdit"
         Me.LabelControl20.Name = "LabelControl20"
-        Me.LabelControl20.Text = "Strasse Text Bearbeiten"
+        Me.LabelControl20.Text = "Strasse"
         Me.LabelControl20.Location = New System.Drawing.Point(460, 45)
         Me.LabelControl20.Size = New System.Drawing.Size(150, 20)
         Me.CompanyPage.Controls.Add(Me.LabelControl20)
@@ -1134,7 +1134,7 @@ Partial Class DlgInstallationAssistent
         '
         Me.EmailTextEdit.Name = "EmailTextEdit"
         Me.LabelControl52.Name = "LabelControl52"
-        Me.LabelControl52.Text = "E-Mail Text Bearbeiten"
+        Me.LabelControl52.Text = "E-Mail"
         Me.LabelControl52.Location = New System.Drawing.Point(10, 77)
         Me.LabelControl52.Size = New System.Drawing.Size(150, 20)
         Me.CompanyPage.Controls.Add(Me.LabelControl52)
@@ -1146,7 +1146,7 @@ Partial Class DlgInstallationAssistent
         '
         Me.PlzTextEdit.Name = "PlzTextEdit"
         Me.LabelControl54.Name = "LabelControl54"
-        Me.LabelControl54.Text = "Plz Text Bearbeiten"
+        Me.LabelControl54.Text = "Plz"
         Me.LabelControl54.Location = New System.Drawing.Point(460, 77)
         Me.LabelControl54.Size = New System.Drawing.Size(150, 20)
         Me.CompanyPage.Controls.Add(Me.LabelControl54)
@@ -1158,7 +1158,7 @@ Partial Class DlgInstallationAssistent
         '
         Me.FaxTextEdit.Name = "FaxTextEdit"
         Me.LabelControl53.Name = "LabelControl53"
-        Me.LabelControl53.Text = "Fax Text Bearbeiten"
+        Me.LabelControl53.Text = "Fax"
         Me.LabelControl53.Location = New System.Drawing.Point(10, 109)
         Me.LabelControl53.Size = New System.Drawing.Size(150, 20)
         Me.CompanyPage.Controls.Add(Me.LabelControl53)
@@ -1170,7 +1170,7 @@ Partial Class DlgInstallationAssistent
         '
         Me.OrtTextEdit.Name = "OrtTextEdit"
         Me.LabelControl51.Name = "LabelControl51"
-        Me.LabelControl51.Text = "Ort Text Bearbeiten"
+        Me.LabelControl51.Text = "Ort"
         Me.LabelControl51.Location = New System.Drawing.Point(460, 109)
         Me.LabelControl51.Size = New System.Drawing.Size(150, 20)
         Me.CompanyPage.Controls.Add(Me.LabelControl51)
@@ -1322,7 +1322,7 @@ Partial Class DlgInstallationAssistent
         'autoBackupToggle
         '
         Me.autoBackupToggle.Name = "autoBackupToggle"
-        Me.autoBackupToggle.Properties.Caption = "Auto Backup Toggle"
+        Me.autoBackupToggle.Properties.Caption = "Auto Datensicherung Toggle"
         Me.autoBackupToggle.Location = New System.Drawing.Point(170, 10)
         Me.autoBackupToggle.Size = New System.Drawing.Size(260, 22)
         Me.BackupPage.Controls.Add(Me.autoBackupToggle)

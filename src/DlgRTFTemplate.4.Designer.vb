@@ -123,7 +123,7 @@ Partial Class DlgRTFTemplate
         '
         Me.RibPageEMailTemplates.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.RibGrpCommon, Me.RibGrpFunctions, Me.RibPgInsert, Me.ParagraphRibbonPageGroup1, Me.FontRibbonPageGroup1, Me.ClipboardRibbonPageGroup1, Me.CommonRibbonPageGroup1, Me.RibbonPageGroup1, Me.PagesRibbonPageGroup1})
         Me.RibPageEMailTemplates.Name = "RibPageEMailTemplates"
-        Me.RibPageEMailTemplates.Text = "Page E Mail Vorlagen"
+        Me.RibPageEMailTemplates.Text = "E Mail Vorlagen"
         '
         'RibGrpCommon
         '
@@ -182,7 +182,7 @@ Partial Class DlgRTFTemplate
         Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.ShowParagraphFormItem1)
         Me.ParagraphRibbonPageGroup1.ItemLinks.Add(Me.RBarParagraph)
         Me.ParagraphRibbonPageGroup1.Name = "ParagraphRibbonPageGroup1"
-        Me.ParagraphRibbonPageGroup1.Text = "Paragraph Ribbon Page Gruppe 1"
+        Me.ParagraphRibbonPageGroup1.Text = "Paragraph Ribbon Gruppe 1"
         '
         'FontRibbonPageGroup1
         '
@@ -204,7 +204,7 @@ Partial Class DlgRTFTemplate
         Me.FontRibbonPageGroup1.ItemLinks.Add(Me.RBarFontAttributes)
         Me.FontRibbonPageGroup1.ItemLinks.Add(Me.RBarFontSize)
         Me.FontRibbonPageGroup1.Name = "FontRibbonPageGroup1"
-        Me.FontRibbonPageGroup1.Text = "Font Ribbon Page Gruppe 1"
+        Me.FontRibbonPageGroup1.Text = "Font Ribbon Gruppe 1"
         '
         'ClipboardRibbonPageGroup1
         '
@@ -212,7 +212,7 @@ Partial Class DlgRTFTemplate
         Me.ClipboardRibbonPageGroup1.ItemLinks.Add(Me.CopyItem1)
         Me.ClipboardRibbonPageGroup1.ItemLinks.Add(Me.PasteItem1)
         Me.ClipboardRibbonPageGroup1.Name = "ClipboardRibbonPageGroup1"
-        Me.ClipboardRibbonPageGroup1.Text = "Clipboard Ribbon Page Gruppe 1"
+        Me.ClipboardRibbonPageGroup1.Text = "Clipboard Ribbon Gruppe 1"
         '
         'CommonRibbonPageGroup1
         '
@@ -223,7 +223,7 @@ Partial Class DlgRTFTemplate
         Me.CommonRibbonPageGroup1.ItemLinks.Add(Me.RedoItem1)
         Me.CommonRibbonPageGroup1.ItemLinks.Add(Me.RBarUndoRedo)
         Me.CommonRibbonPageGroup1.Name = "CommonRibbonPageGroup1"
-        Me.CommonRibbonPageGroup1.Text = "Allgemein Ribbon Page Gruppe 1"
+        Me.CommonRibbonPageGroup1.Text = "Allgemein Ribbon Gruppe 1"
         '
         'RibbonPageGroup1
         '
@@ -237,7 +237,7 @@ Partial Class DlgRTFTemplate
         Me.PagesRibbonPageGroup1.ItemLinks.Add(Me.ZoomOutItem1)
         Me.PagesRibbonPageGroup1.ItemLinks.Add(Me.ZoomInItem1)
         Me.PagesRibbonPageGroup1.Name = "PagesRibbonPageGroup1"
-        Me.PagesRibbonPageGroup1.Text = "Pages Ribbon Page Gruppe 1"
+        Me.PagesRibbonPageGroup1.Text = "Pages Ribbon Gruppe 1"
         Me.RBarClose.Caption = "Schließen"
         Me.RBarClose.Id = 1
         Me.RBarClose.Name = "RBarClose"
@@ -409,7 +409,7 @@ Partial Class DlgRTFTemplate
         Me.ZoomInItem1.Caption = "Zoom In Item 1"
         Me.ZoomInItem1.Id = 57
         Me.ZoomInItem1.Name = "ZoomInItem1"
-        Me.InsertPageBreakItem1.Caption = "Einfügen Page Break Item 1"
+        Me.InsertPageBreakItem1.Caption = "Einfügen Break Item 1"
         Me.InsertPageBreakItem1.Id = 58
         Me.InsertPageBreakItem1.Name = "InsertPageBreakItem1"
         Me.RBarCommon.Caption = "Allgemein"

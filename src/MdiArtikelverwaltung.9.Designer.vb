@@ -1363,32 +1363,32 @@ Partial Class MdiArtikelverwaltung
         Me.einheit.Name = "einheit"
         Me.ContextMenuArtikel.Items.Add(Me.TestToolStripMenuItem)
         Me.TestToolStripMenuItem.Name = "TestToolStripMenuItem"
-        Me.TestToolStripMenuItem.Text = "Test Tool Strip Menu Item"
+        Me.TestToolStripMenuItem.Text = "Test"
         Me.ContextMenuArtikel.Items.Add(Me.SpeichernToolStripMenuItem)
         Me.SpeichernToolStripMenuItem.Name = "SpeichernToolStripMenuItem"
-        Me.SpeichernToolStripMenuItem.Text = "Speichern Tool Strip Menu Item"
+        Me.SpeichernToolStripMenuItem.Text = "Speichern"
         Me.ToolStrip1.Items.Add(Me.ToolStripMenuItem1)
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         Me.ContextMenuArtikel.Items.Add(Me.LoeschenToolStripMenuItem)
         Me.LoeschenToolStripMenuItem.Name = "LoeschenToolStripMenuItem"
-        Me.LoeschenToolStripMenuItem.Text = "Loeschen Tool Strip Menu Item"
+        Me.LoeschenToolStripMenuItem.Text = "Loeschen"
         Me.ContextMenuWarengruppe.Items.Add(Me.NeueWarengruppeToolStripMenuItem)
         Me.NeueWarengruppeToolStripMenuItem.Name = "NeueWarengruppeToolStripMenuItem"
-        Me.NeueWarengruppeToolStripMenuItem.Text = "Neue Warengruppe Tool Strip Menu Item"
+        Me.NeueWarengruppeToolStripMenuItem.Text = "Neue Warengruppe"
         Me.ToolStrip1.Items.Add(Me.ToolStripMenuItem2)
         Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
         Me.ContextMenuWarengruppe.Items.Add(Me.LoescheWarengruppeToolStripMenuItem)
         Me.LoescheWarengruppeToolStripMenuItem.Name = "LoescheWarengruppeToolStripMenuItem"
-        Me.LoescheWarengruppeToolStripMenuItem.Text = "Loesche Warengruppe Tool Strip Menu Item"
+        Me.LoescheWarengruppeToolStripMenuItem.Text = "Loesche Warengruppe"
         Me.ContextMenuWarengruppe.Items.Add(Me.UmbenennenToolStripMenuItem)
         Me.UmbenennenToolStripMenuItem.Name = "UmbenennenToolStripMenuItem"
-        Me.UmbenennenToolStripMenuItem.Text = "Umbenennen Tool Strip Menu Item"
+        Me.UmbenennenToolStripMenuItem.Text = "Umbenennen"
         Me.ContextMenuWarengruppe.Items.Add(Me.NeuAlsVarianteToolStripMenuItem)
         Me.NeuAlsVarianteToolStripMenuItem.Name = "NeuAlsVarianteToolStripMenuItem"
-        Me.NeuAlsVarianteToolStripMenuItem.Text = "Neu Als Variante Tool Strip Menu Item"
+        Me.NeuAlsVarianteToolStripMenuItem.Text = "Neu Als Variante"
         Me.ContextMenuWarengruppe.Items.Add(Me.ArtikelnummerBarcodeToolStripMenuItem)
         Me.ArtikelnummerBarcodeToolStripMenuItem.Name = "ArtikelnummerBarcodeToolStripMenuItem"
-        Me.ArtikelnummerBarcodeToolStripMenuItem.Text = "Artikelnummer Barcode Tool Strip Menu Item"
+        Me.ArtikelnummerBarcodeToolStripMenuItem.Text = "Artikelnummer Barcode"
         Me.ToolStrip1.Items.Add(Me.ToolStripSeparator2)
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         Me.ToolStrip1.Items.Add(Me.listInc)

@@ -348,7 +348,7 @@ Partial Class MdiMitarbeiter
         '
         Me.RibbonPageStaff.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.RibGrpCommon, Me.RibGrpStaffdata, Me.RibPGrpHoliday, Me.RibGrpAbsence, Me.RibGrpProvision, Me.RibGrpSalery})
         Me.RibbonPageStaff.Name = "RibbonPageStaff"
-        Me.RibbonPageStaff.Text = "Staff"
+        Me.RibbonPageStaff.Text = "Personal"
         '
         'RibGrpCommon
         '
@@ -872,38 +872,38 @@ Partial Class MdiMitarbeiter
         Me.ToolStripLabel1.Text = "Tool Strip Label 1"
         Me.UrlaubContextMenu.Items.Add(Me.UrlaubEintragenToolStripMenuItem)
         Me.UrlaubEintragenToolStripMenuItem.Name = "UrlaubEintragenToolStripMenuItem"
-        Me.UrlaubEintragenToolStripMenuItem.Text = "Urlaub Eintragen Tool Strip Menu Item"
+        Me.UrlaubEintragenToolStripMenuItem.Text = "Urlaub Eintragen"
         Me.UrlaubContextMenu.Items.Add(Me.UrlaubStreichenToolStripMenuItem)
         Me.UrlaubStreichenToolStripMenuItem.Name = "UrlaubStreichenToolStripMenuItem"
-        Me.UrlaubStreichenToolStripMenuItem.Text = "Urlaub Streichen Tool Strip Menu Item"
+        Me.UrlaubStreichenToolStripMenuItem.Text = "Urlaub Streichen"
         Me.UrlaubContextMenu.Items.Add(Me.UrlaubAendernToolStripMenuItem)
         Me.UrlaubAendernToolStripMenuItem.Name = "UrlaubAendernToolStripMenuItem"
-        Me.UrlaubAendernToolStripMenuItem.Text = "Urlaub Aendern Tool Strip Menu Item"
+        Me.UrlaubAendernToolStripMenuItem.Text = "Urlaub Aendern"
         Me.UrlaubContextMenu.Items.Add(Me.ToolStripMenuItem1)
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         Me.UrlaubContextMenu.Items.Add(Me.UrlaubslisteDruckenToolStripMenuItem)
         Me.UrlaubslisteDruckenToolStripMenuItem.Name = "UrlaubslisteDruckenToolStripMenuItem"
-        Me.UrlaubslisteDruckenToolStripMenuItem.Text = "Urlaubsliste Drucken Tool Strip Menu Item"
+        Me.UrlaubslisteDruckenToolStripMenuItem.Text = "Urlaubsliste Drucken"
         Me.UrlaubContextMenu.Items.Add(Me.UrlaubGenommenToolStripMenuItem)
         Me.UrlaubGenommenToolStripMenuItem.Name = "UrlaubGenommenToolStripMenuItem"
-        Me.UrlaubGenommenToolStripMenuItem.Text = "Urlaub Genommen Tool Strip Menu Item"
+        Me.UrlaubGenommenToolStripMenuItem.Text = "Urlaub Genommen"
         Me.FehlzeitContextMenu.Items.Add(Me.FehlzeitEintragenToolStripMenuItem)
         Me.FehlzeitEintragenToolStripMenuItem.Name = "FehlzeitEintragenToolStripMenuItem"
-        Me.FehlzeitEintragenToolStripMenuItem.Text = "Fehlzeit Eintragen Tool Strip Menu Item"
+        Me.FehlzeitEintragenToolStripMenuItem.Text = "Fehlzeit Eintragen"
         Me.FehlzeitContextMenu.Items.Add(Me.FehlzeitStreichenToolStripMenuItem)
         Me.FehlzeitStreichenToolStripMenuItem.Name = "FehlzeitStreichenToolStripMenuItem"
-        Me.FehlzeitStreichenToolStripMenuItem.Text = "Fehlzeit Streichen Tool Strip Menu Item"
+        Me.FehlzeitStreichenToolStripMenuItem.Text = "Fehlzeit Streichen"
         Me.FehlzeitContextMenu.Items.Add(Me.FehlzeitAendernToolStripMenuItem)
         Me.FehlzeitAendernToolStripMenuItem.Name = "FehlzeitAendernToolStripMenuItem"
-        Me.FehlzeitAendernToolStripMenuItem.Text = "Fehlzeit Aendern Tool Strip Menu Item"
+        Me.FehlzeitAendernToolStripMenuItem.Text = "Fehlzeit Aendern"
         Me.FehlzeitContextMenu.Items.Add(Me.ToolStripMenuItem2)
         Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
         Me.FehlzeitContextMenu.Items.Add(Me.FehlzeitlisteDruckenToolStripMenuItem)
         Me.FehlzeitlisteDruckenToolStripMenuItem.Name = "FehlzeitlisteDruckenToolStripMenuItem"
-        Me.FehlzeitlisteDruckenToolStripMenuItem.Text = "Fehlzeitliste Drucken Tool Strip Menu Item"
+        Me.FehlzeitlisteDruckenToolStripMenuItem.Text = "Fehlzeitliste Drucken"
         Me.UrlaubContextMenu.Name = "UrlaubContextMenu"
         Me.FehlzeitContextMenu.Name = "FehlzeitContextMenu"
-        Me.MATab.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.MATabMonthly, Me.MATabCommon, Me.MATabInternal, Me.MATabWorkTime, Me.MATabProvision, Me.MATabHoliday, Me.MATabAbsense})
+        Me.MATab.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.MATabCommon, Me.MATabMonthly, Me.MATabInternal, Me.MATabWorkTime, Me.MATabProvision, Me.MATabHoliday, Me.MATabAbsense})
         Me.MATabMonthly.Name = "MATabMonthly"
         Me.MATabMonthly.Text = "Monatszahlen"
         Me.MATabMonthly.AutoScroll = True
@@ -1577,7 +1577,7 @@ Partial Class MdiMitarbeiter
         '
         Me.PositionLookUpEdit.Name = "PositionLookUpEdit"
         Me.LabelControl19.Name = "LabelControl19"
-        Me.LabelControl19.Text = "Position Look Up Bearbeiten"
+        Me.LabelControl19.Text = "Position"
         Me.LabelControl19.Location = New System.Drawing.Point(10, 45)
         Me.LabelControl19.Size = New System.Drawing.Size(150, 20)
         Me.MATabInternal.Controls.Add(Me.LabelControl19)
@@ -1589,7 +1589,7 @@ Partial Class MdiMitarbeiter
         '
         Me.KrankenkasseTextEdit.Name = "KrankenkasseTextEdit"
         Me.Label1.Name = "Label1"
-        Me.Label1.Text = "Krankenkasse Text Bearbeiten"
+        Me.Label1.Text = "Krankenkasse"
         Me.Label1.Location = New System.Drawing.Point(460, 45)
         Me.Label1.Size = New System.Drawing.Size(150, 20)
         Me.MATabInternal.Controls.Add(Me.Label1)
@@ -1761,8 +1761,8 @@ Partial Class MdiMitarbeiter
         Me.dbProvisionGrid.Size = New System.Drawing.Size(880, 260)
         Me.MATabProvision.Controls.Add(Me.dbProvisionGrid)
         Me.FilterEmployees.Name = "FilterEmployees"
-        Me.FilterEmployees.Dock = System.Windows.Forms.DockStyle.Left
-        Me.FilterEmployees.Width = 200
+        Me.FilterEmployees.Dock = System.Windows.Forms.DockStyle.Top
+        Me.FilterEmployees.Height = 26
         Me.EmployeeList.Name = "EmployeeList"
         Me.EmployeeList.Dock = System.Windows.Forms.DockStyle.Left
         Me.EmployeeList.Width = 200

@@ -98,10 +98,6 @@ Namespace DevExpress.XtraEditors
                 Case HorzAlignment.Center : f = f Or TextFormatFlags.HorizontalCenter
                 Case HorzAlignment.Far : f = f Or TextFormatFlags.Right
             End Select
-            Select Case Appearance.TextOptions.VAlignment
-                Case VertAlignment.Center : f = f Or TextFormatFlags.VerticalCenter
-                Case VertAlignment.Bottom : f = f Or TextFormatFlags.Bottom
-            End Select
             If _autoSizeMode = LabelAutoSizeMode.Vertical OrElse _autoSizeMode = LabelAutoSizeMode.None OrElse Appearance.TextOptions.WordWrap = WordWrap.Wrap Then f = f Or TextFormatFlags.WordBreak
             Return f
         End Function
@@ -229,7 +225,6 @@ Namespace DevExpress.XtraEditors
         Public Property ImageList As Object
         Public Property ImageIndex As Integer = -1
         Public Property ButtonStyle As BorderStyles
-        Public Property AllowFocus As Boolean = True
 
         Public Property ImageLocation As ImageLocation
             Get
@@ -350,7 +345,6 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
         Public ReadOnly Property Appearance As New AppearanceObject()
-        Public Property ContentImage As Image
 
         Private _borderStyle As BorderStyles
 
@@ -397,7 +391,6 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property AppearanceCaption As New AppearanceObject()
         Public Property CaptionLocation As Locations
         Public Property UseDisabledStatePainter As Boolean = True
-        Public Property CaptionImage As Image
 
         Public Property ShowCaption As Boolean
             Get

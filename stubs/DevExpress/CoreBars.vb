@@ -96,7 +96,6 @@ Namespace DevExpress.XtraBars
         Public Property Alignment As BarItemLinkAlignment
         Public Property GlyphDisabled As Image
         Public Property ImageIndex As Integer = -1
-        Public Property LargeImageIndex As Integer = -1
         Public Property Manager As BarManager
         Public Property CausesValidation As Boolean
         Public Property ItemClickFireMode As BarItemEventFireMode
@@ -159,7 +158,6 @@ Namespace DevExpress.XtraBars
 
         Public Event ItemClick As ItemClickEventHandler
         Public Event ItemDoubleClick As ItemClickEventHandler
-        Public Event ItemPress As ItemClickEventHandler
 
         Protected Sub OnChanged()
             Changed?.Invoke(Me)
@@ -177,7 +175,6 @@ Namespace DevExpress.XtraBars
         Friend Overridable Sub OnClick(link As BarItemLink)
             If Not _enabled Then Return
             Dim e As New ItemClickEventArgs(Me, link)
-            RaiseEvent ItemPress(Me, e)
             RaiseEvent ItemClick(Me, e)
             If Manager IsNot Nothing Then Manager.RaiseItemClick(Me, e)
         End Sub
@@ -203,10 +200,6 @@ Namespace DevExpress.XtraBars
 
         Public Property ButtonStyle As BarButtonStyle
         Public Property GroupIndex As Integer
-        Public Property AllowAllUp As Boolean
-        Public Property ActAsDropDown As Boolean
-        Public Property DropDownControl As Object
-        Public Property DropDownEnabled As Boolean = True
 
         Public Property Down As Boolean
             Get
@@ -230,7 +223,7 @@ Namespace DevExpress.XtraBars
         Friend Overrides Sub OnClick(link As BarItemLink)
             If Not Enabled Then Return
             If ButtonStyle = BarButtonStyle.Check OrElse ButtonStyle = BarButtonStyle.CheckDropDown Then
-                If Down AndAlso GroupIndex <> 0 AndAlso Not AllowAllUp Then
+                If Down AndAlso GroupIndex <> 0 Then
                     ' stays down within its group
                 Else
                     Down = Not Down
@@ -246,7 +239,6 @@ Namespace DevExpress.XtraBars
         Private _checked As Boolean
 
         Public Property GroupIndex As Integer
-        Public Property CheckBoxVisibility As Integer
 
         Public Property Checked As Boolean
             Get
@@ -273,18 +265,7 @@ Namespace DevExpress.XtraBars
         Inherits BarItem
 
         Public Property TextAlignment As StringAlignment
-        Public Property AutoSize As BarStaticItemSize
-        Public Property Width As Integer
-        Public Property LeftIndent As Integer
-        Public Property RightIndent As Integer
-        Public ReadOnly Property Appearance As New AppearanceObject()
     End Class
-
-    Public Enum BarStaticItemSize
-        None = 0
-        Content = 1
-        Spring = 2
-    End Enum
 
     ''' <summary>A drop-down menu of bar items.</summary>
     Public Class BarSubItem
@@ -298,7 +279,6 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
         Public ReadOnly Property LinksPersistInfo As New LinksInfo()
         Public Property MenuDrawMode As MenuDrawMode
-        Public Property AllowDrawArrow As DefaultBoolean
 
         Public Function AddItem(item As BarItem) As BarItemLink
             Return ItemLinks.Add(item)
@@ -309,7 +289,6 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public Event Popup As EventHandler
-        Public Event CloseUp As EventHandler
 
         Friend Sub RaisePopup()
             RaiseEvent Popup(Me, EventArgs.Empty)
@@ -352,7 +331,6 @@ Namespace DevExpress.XtraBars
 
         Public Event EditValueChanged As EventHandler
         Public Event HiddenEditor As ItemClickEventHandler
-        Public Event ShownEditor As ItemClickEventHandler
 
         Friend ReadOnly Editors As New List(Of BaseEdit)
 
@@ -369,7 +347,6 @@ Namespace DevExpress.XtraBars
                                                  End If
                                              End Sub
             AddHandler ed.Leave, Sub(s, e) RaiseEvent HiddenEditor(Me, New ItemClickEventArgs(Me, Nothing))
-            AddHandler ed.Enter, Sub(s, e) RaiseEvent ShownEditor(Me, New ItemClickEventArgs(Me, Nothing))
             If _edit IsNot Nothing Then
                 AddHandler ed.EditValueChanged, Sub(s, e) _edit.RaiseEditValueChanged(s, e)
                 Dim be = TryCast(_edit, RepositoryItemButtonEdit)
@@ -484,49 +461,9 @@ Namespace DevExpress.XtraBars
         Inherits Control
 
         Public Property Manager As BarManager
-        Public Property CausesValidation2 As Boolean
     End Class
 
-    ''' <summary>A tool bar of the bar manager, shown as a ToolStrip.</summary>
-    Public Class Bar
-        Public Sub New()
-            LinksPersistInfo.Target = ItemLinks
-        End Sub
-
-        Public Property BarName As String = ""
-        Public Property Text As String = ""
-        Public Property DockCol As Integer
-        Public Property DockRow As Integer
-        Public Property DockStyle As BarDockStyle = BarDockStyle.Top
-        Public Property Visible As Boolean = True
-        Public ReadOnly Property ItemLinks As New BarItemLinkCollection()
-        Public ReadOnly Property LinksPersistInfo As New LinksInfo()
-        Public ReadOnly Property OptionsBar As New BarOptions()
-        Public Property Manager As BarManager
-    End Class
-
-    Public Class BarOptions
-        Public Property DrawDragBorder As Boolean = True
-        Public Property MultiLine As Boolean
-        Public Property UseWholeRow As Boolean
-        Public Property AllowQuickCustomization As Boolean = True
-        Public Property DrawSizeGrip As Boolean
-    End Class
-
-    Public Enum BarDockStyle
-        None = 0
-        Left = 1
-        Top = 2
-        Right = 3
-        Bottom = 4
-        Standalone = 5
-    End Enum
-
-    Public Class Bars
-        Inherits DXCollection(Of Bar)
-    End Class
-
-    ''' <summary>Holds the bar items of a form; shows its bars as ToolStrips on the form.</summary>
+    ''' <summary>Holds the bar items of a form.</summary>
     Public Class BarManager
         Inherits Component
         Implements ISupportInitialize
@@ -541,19 +478,11 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public ReadOnly Property Items As New BarItems()
-        Public ReadOnly Property Bars As New Bars()
         Public ReadOnly Property DockControls As New DXCollection(Of BarDockControl)
         Public ReadOnly Property RepositoryItems As New DXCollection(Of RepositoryItem)
         Public Property Form As Control
         Public Property MaxItemId As Integer
         Public Property Images As Object
-        Public Property LargeImages As Object
-        Public Property MainMenu As Bar
-        Public Property StatusBar As Bar
-        Public Property AllowCustomization As Boolean
-        Public Property AllowQuickCustomization As Boolean
-        Public Property AllowShowToolbarsPopup As Boolean
-        Public Property ShowFullMenus As Boolean
         Public Property ToolTipController As ToolTipController
 
         Public Event ItemClick As ItemClickEventHandler
@@ -572,21 +501,6 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
-            If Form Is Nothing Then Return
-            For Each b In Bars
-                If Not b.Visible Then Continue For
-                Dim ts As New ToolStrip()
-                Select Case b.DockStyle
-                    Case BarDockStyle.Bottom : ts.Dock = DockStyle.Bottom
-                    Case BarDockStyle.Left : ts.Dock = DockStyle.Left
-                    Case BarDockStyle.Right : ts.Dock = DockStyle.Right
-                    Case Else : ts.Dock = DockStyle.Top
-                End Select
-                BarRenderer.Fill(ts.Items, b.ItemLinks)
-                Dim bb = b
-                b.ItemLinks.Changed = Sub() BarRenderer.Fill(ts.Items, bb.ItemLinks)
-                Form.Controls.Add(ts)
-            Next
         End Sub
     End Class
 

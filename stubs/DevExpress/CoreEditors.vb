@@ -88,7 +88,6 @@ Namespace DevExpress.XtraEditors
         Public Event EditValueChanging As ChangingEventHandler
 
         Public Property OldEditValue As Object
-        Public Property ErrorText As String = ""
         Public Property IsModified As Boolean
 
         Public ReadOnly Property IsEditorActive As Boolean
@@ -144,10 +143,25 @@ Namespace DevExpress.XtraEditors
             _properties.RaiseEditValueChanged(Me, EventArgs.Empty)
         End Sub
 
+        ''' <summary>Equal values; numbers of different types (Short, Integer, Decimal...) compare by value.</summary>
         Friend Shared Function SameValue(a As Object, b As Object) As Boolean
             If a Is Nothing OrElse TypeOf a Is DBNull Then Return b Is Nothing OrElse TypeOf b Is DBNull
             If b Is Nothing OrElse TypeOf b Is DBNull Then Return False
-            Return a.Equals(b)
+            If a.Equals(b) Then Return True
+            If IsNumber(a) AndAlso IsNumber(b) Then Return Convert.ToDecimal(a) = Convert.ToDecimal(b)
+            Return False
+        End Function
+
+        Private Shared Function IsNumber(v As Object) As Boolean
+            Select Case Type.GetTypeCode(v.GetType())
+                Case TypeCode.Byte, TypeCode.SByte, TypeCode.Int16, TypeCode.UInt16, TypeCode.Int32, TypeCode.UInt32, TypeCode.Int64, TypeCode.UInt64, TypeCode.Decimal
+                    Return True
+                Case TypeCode.Single, TypeCode.Double
+                    Dim d = Convert.ToDouble(v)
+                    Return Not Double.IsNaN(d) AndAlso Not Double.IsInfinity(d) AndAlso Math.Abs(d) < 7.9E+28
+                Case Else
+                    Return False
+            End Select
         End Function
 
         ''' <summary>Shows the current EditValue in the native control.</summary>
@@ -173,9 +187,6 @@ Namespace DevExpress.XtraEditors
         Public Overridable Sub SelectAll()
         End Sub
 
-        Public Overridable Function DoValidate() As Boolean
-            Return True
-        End Function
     End Class
 
     ''' <summary>A one-line text editor over a native TextBox; masks and formats applied plainly.</summary>
@@ -448,10 +459,8 @@ Namespace DevExpress.XtraEditors.Controls
             Me.Width = width
             Me.Enabled = enabled
             Me.Visible = visible
-            Me.IsLeft = isLeft
             Me.ImageLocation = imageLocation
             Me.Image = image
-            Me.Shortcut = shortcut
             Me.ToolTip = toolTip
             Me.Tag = tag
             Me.SuperTip = superTip
@@ -462,10 +471,8 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Width As Integer = -1
         Public Property Enabled As Boolean = True
         Public Property Visible As Boolean = True
-        Public Property IsLeft As Boolean
         Public Property ImageLocation As ImageLocation
         Public Property Image As Image
-        Public Property Shortcut As KeyShortcut
         Public Property ToolTip As String = ""
         Public Property Tag As Object
         Public Property SuperTip As SuperToolTip
@@ -531,19 +538,6 @@ Namespace DevExpress.XtraEditors.Mask
         Public Property MaskType As MaskType = MaskType.None
         Public Property EditMask As String = ""
         Public Property UseMaskAsDisplayFormat As Boolean
-        Public Property IgnoreMaskBlank As Boolean = True
-        Public Property SaveLiteral As Boolean = True
-        Public Property ShowPlaceHolders As Boolean = True
-        Public Property AutoComplete As AutoCompleteType
-        Public Property BeepOnError As Boolean
-        Public Property PlaceHolder As Char = "_"c
     End Class
-
-    Public Enum AutoCompleteType
-        [Default] = 0
-        None = 1
-        Strong = 2
-        Optimistic = 3
-    End Enum
 
 End Namespace

@@ -75,9 +75,29 @@ Namespace DevExpress.XtraEditors.Repository
         End Function
 
         ''' <summary>A new editor using these settings (grid cells, bar edit items).</summary>
-        Friend Overridable Function CreateEditor() As BaseEdit
+        Friend Function CreateEditor() As BaseEdit
+            Dim e = NewEditor()
+            e.Properties.CopyFrom(Me)
+            e.ApplyProperties()
+            e.UpdateDisplay()
+            Return e
+        End Function
+
+        ''' <summary>A new editor of the kind these settings belong to.</summary>
+        Friend Overridable Function NewEditor() As BaseEdit
             Return New TextEdit()
         End Function
+
+        ''' <summary>Takes over the plain settings of another item of the same kind.</summary>
+        Friend Overridable Sub CopyFrom(source As RepositoryItem)
+            NullText = source.NullText
+            _readOnly = source.ReadOnly
+            AllowNullInput = source.AllowNullInput
+            DisplayFormat.FormatType = source.DisplayFormat.FormatType
+            DisplayFormat.FormatString = source.DisplayFormat.FormatString
+            EditFormat.FormatType = source.EditFormat.FormatType
+            EditFormat.FormatString = source.EditFormat.FormatString
+        End Sub
 
         ''' <summary>True between BeginInit and EndInit: the editor raises no value events meanwhile.</summary>
         Friend IsLoading As Boolean
@@ -98,10 +118,20 @@ Namespace DevExpress.XtraEditors.Repository
         Public ReadOnly Property Mask As New MaskProperties()
         Public Property MaxLength As Integer
         Public Property PasswordChar As Char = ControlChars.NullChar
-        Public Property UseSystemPasswordChar As Boolean
         Public Property CharacterCasing As CharacterCasing = CharacterCasing.Normal
         Public Property ValidateOnEnterKey As Boolean
         Public Property HideSelection As Boolean = True
+
+        Friend Overrides Sub CopyFrom(source As RepositoryItem)
+            MyBase.CopyFrom(source)
+            Dim t = TryCast(source, RepositoryItemTextEdit)
+            If t Is Nothing Then Return
+            Mask.MaskType = t.Mask.MaskType
+            Mask.EditMask = t.Mask.EditMask
+            Mask.UseMaskAsDisplayFormat = t.Mask.UseMaskAsDisplayFormat
+            MaxLength = t.MaxLength
+            PasswordChar = t.PasswordChar
+        End Sub
 
         Public Overrides Function GetDisplayText(editValue As Object) As String
             If editValue Is Nothing OrElse TypeOf editValue Is DBNull Then Return NullText
@@ -121,7 +151,7 @@ Namespace DevExpress.XtraEditors.Repository
             Return MyBase.GetDisplayText(editValue)
         End Function
 
-        Friend Overrides Function CreateEditor() As BaseEdit
+        Friend Overrides Function NewEditor() As BaseEdit
             Return New TextEdit()
         End Function
     End Class
@@ -135,7 +165,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
 
         Public ReadOnly Property Buttons As New EditorButtonCollection()
-        Public Property TextEditStyle As TextEditStyles = TextEditStyles.Standard
 
         Public Event ButtonClick As ButtonPressedEventHandler
         Public Event ButtonPressed As ButtonPressedEventHandler
@@ -158,7 +187,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property PopupSizeable As Boolean = True
         Public Property ShowPopupShadow As Boolean = True
         Public Property ImmediatePopup As Boolean
-        Public Property CloseOnOuterMouseClick As Boolean = True
     End Class
 
     Public Class RepositoryItemLookUpEditBase
@@ -241,11 +269,6 @@ Namespace DevExpress.XtraEditors.Repository
             Return Convert.ToString(GetField(r, If(DisplayMember <> "", DisplayMember, ValueMember)))
         End Function
 
-        Public Function GetDataSourceValue(fieldName As String, rowIndex As Integer) As Object
-            Dim rows = GetRows()
-            If rowIndex < 0 OrElse rowIndex >= rows.Count Then Return Nothing
-            Return GetField(rows(rowIndex), fieldName)
-        End Function
     End Class
 
     Public Class RepositoryItemLookUpEdit
@@ -258,10 +281,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DropDownRows As Integer = 7
         Public Property AutoSearchColumnIndex As Integer
         Public Property SortColumnIndex As Integer
-        Public Property SearchMode As SearchMode
-        Public Property BestFitMode As BestFitMode
 
-        Friend Overrides Function CreateEditor() As BaseEdit
+        Friend Overrides Function NewEditor() As BaseEdit
             Dim e As New LookUpEdit()
             e.Properties.Assign(Me)
             Return e
@@ -277,31 +298,29 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
     End Class
 
-    Public Enum SearchMode
-        OnlyInPopup = 0
-        AutoComplete = 1
-        AutoFilter = 2
-        AutoSearch = 3
-    End Enum
-
-    Public Enum BestFitMode
-        None = 0
-        BestFit = 1
-        BestFitResizePopup = 2
-    End Enum
-
     Public Class RepositoryItemCheckEdit
         Inherits RepositoryItem
 
         Public Property Caption As String = ""
-        Public Property ValueChecked As Object = True
-        Public Property ValueUnchecked As Object = False
-        Public Property ValueGrayed As Object
-        Public Property AllowGrayed As Boolean
+        Friend Property ValueChecked As Object = True
+        Friend Property ValueUnchecked As Object = False
+        Friend Property ValueGrayed As Object
+        Friend Property AllowGrayed As Boolean
         Public Property GlyphAlignment As HorzAlignment
         Public Property NullStyle As StyleIndeterminate
 
-        Friend Overrides Function CreateEditor() As BaseEdit
+        Friend Overrides Sub CopyFrom(source As RepositoryItem)
+            MyBase.CopyFrom(source)
+            Dim c = TryCast(source, RepositoryItemCheckEdit)
+            If c Is Nothing Then Return
+            Caption = c.Caption
+            ValueChecked = c.ValueChecked
+            ValueUnchecked = c.ValueUnchecked
+            ValueGrayed = c.ValueGrayed
+            AllowGrayed = c.AllowGrayed
+        End Sub
+
+        Friend Overrides Function NewEditor() As BaseEdit
             Return New CheckEdit()
         End Function
     End Class
@@ -319,7 +338,17 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property MinValue As Decimal
         Public Property SpinStyle As SpinStyles
 
-        Friend Overrides Function CreateEditor() As BaseEdit
+        Friend Overrides Sub CopyFrom(source As RepositoryItem)
+            MyBase.CopyFrom(source)
+            Dim s = TryCast(source, RepositoryItemSpinEdit)
+            If s Is Nothing Then Return
+            Increment = s.Increment
+            IsFloatValue = s.IsFloatValue
+            MaxValue = s.MaxValue
+            MinValue = s.MinValue
+        End Sub
+
+        Friend Overrides Function NewEditor() As BaseEdit
             Return New SpinEdit()
         End Function
     End Class
@@ -333,8 +362,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property VistaEditTime As DefaultBoolean
         Public Property MinValue As Date
         Public Property MaxValue As Date
-        Public Property ShowToday As Boolean = True
-        Public Property ShowClear As Boolean = True
         Public ReadOnly Property VistaTimeProperties As New RepositoryItemTimeEdit()
 
         Public Overrides Function GetDisplayText(editValue As Object) As String
@@ -344,7 +371,7 @@ Namespace DevExpress.XtraEditors.Repository
             Return MyBase.GetDisplayText(editValue)
         End Function
 
-        Friend Overrides Function CreateEditor() As BaseEdit
+        Friend Overrides Function NewEditor() As BaseEdit
             Return New DateEdit()
         End Function
     End Class
@@ -355,12 +382,10 @@ Namespace DevExpress.XtraEditors.Repository
         Public ReadOnly Property Items As New ComboBoxItemCollection()
         Public Property DropDownRows As Integer = 7
         Public Property Sorted As Boolean
-        Public Property CycleOnDblClick As Boolean = True
 
-        Friend Overrides Function CreateEditor() As BaseEdit
+        Friend Overrides Function NewEditor() As BaseEdit
             Dim e As New ComboBoxEdit()
             e.Properties.Items.AddRange(Items.ToArray())
-            e.Properties.TextEditStyle = TextEditStyle
             Return e
         End Function
     End Class
@@ -370,7 +395,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Shadows ReadOnly Property Items As New ImageComboBoxItemCollection()
         Public Property SmallImages As Object
-        Public Property LargeImages As Object
         Public Property GlyphAlignment As HorzAlignment
 
         Public Overrides Function GetDisplayText(editValue As Object) As String
@@ -380,7 +404,7 @@ Namespace DevExpress.XtraEditors.Repository
             Return MyBase.GetDisplayText(editValue)
         End Function
 
-        Friend Overrides Function CreateEditor() As BaseEdit
+        Friend Overrides Function NewEditor() As BaseEdit
             Dim e As New ImageComboBoxEdit()
             e.Properties.Items.AddRange(Items.ToArray())
             Return e
@@ -390,12 +414,6 @@ Namespace DevExpress.XtraEditors.Repository
 End Namespace
 
 Namespace DevExpress.XtraEditors.Controls
-
-    Public Enum TextEditStyles
-        Standard = 0
-        DisableTextEditor = 1
-        HideTextEditor = 2
-    End Enum
 
     Public Enum WeekNumberRule
         [Default] = 0
@@ -499,12 +517,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Sub New(description As String, value As Object)
             Me.New(description, value, -1)
         End Sub
-        Public Sub New(description As String, imageIndex As Integer)
-            Me.New(description, description, imageIndex)
-        End Sub
-        Public Sub New(value As Object)
-            Me.New(Convert.ToString(value), value, -1)
-        End Sub
         Public Property Description As String = ""
         Public Property ImageIndex As Integer = -1
         Public Overrides Function ToString() As String
@@ -528,9 +540,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Sub EndUpdate()
         End Sub
 
-        Public Function GetItem(value As Object) As ImageComboBoxItem
-            Return Me.FirstOrDefault(Function(i) BaseEdit.SameValue(i.Value, value))
-        End Function
     End Class
 
 End Namespace

@@ -18,13 +18,6 @@ Namespace DevExpress.Utils
         Far = 3
     End Enum
 
-    Public Enum VertAlignment
-        [Default] = 0
-        Top = 1
-        Center = 2
-        Bottom = 3
-    End Enum
-
     Public Enum WordWrap
         [Default] = 0
         Wrap = 1
@@ -130,7 +123,6 @@ Namespace DevExpress.Utils
 
     Public Class TextOptions
         Public Property HAlignment As HorzAlignment
-        Public Property VAlignment As VertAlignment
         Public Property WordWrap As WordWrap
         Public Property Trimming As Trimming
 
@@ -149,11 +141,7 @@ Namespace DevExpress.Utils
                 Case HorzAlignment.Far : sf.Alignment = StringAlignment.Far
                 Case Else : sf.Alignment = StringAlignment.Near
             End Select
-            Select Case VAlignment
-                Case VertAlignment.Top : sf.LineAlignment = StringAlignment.Near
-                Case VertAlignment.Bottom : sf.LineAlignment = StringAlignment.Far
-                Case Else : sf.LineAlignment = StringAlignment.Center
-            End Select
+            sf.LineAlignment = StringAlignment.Center
             If WordWrap = WordWrap.NoWrap Then sf.FormatFlags = sf.FormatFlags Or StringFormatFlags.NoWrap
             Return sf
         End Function
@@ -304,7 +292,6 @@ Namespace DevExpress.Utils
 
     Public Class SuperToolTip
         Public ReadOnly Property Items As New ToolTipItemCollection()
-        Public Property MaxWidth As Integer
 
         ''' <summary>The tooltip's plain text, lines joined.</summary>
         Friend Function ToText() As String
@@ -322,16 +309,9 @@ Namespace DevExpress.Utils
         Public Property ToolTip As String = ""
         Public Property Title As String = ""
         Public Property SuperTip As SuperToolTip
-        Public Property SelectedControl As Control
-        Public Property SelectedObject As Object
         Public Property Show As Boolean = True
         Public Property IconType As ToolTipIconType
-        Public Property ToolTipLocation As ToolTipLocation
     End Class
-
-    Public Enum ToolTipLocation
-        [Default] = 0
-    End Enum
 
     Public Class ToolTipController
         Inherits Component
@@ -344,14 +324,10 @@ Namespace DevExpress.Utils
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 
-        Public Shared ReadOnly Property DefaultController As New ToolTipController()
         Public Property Active As Boolean = True
-        Public Property AllowHtmlText As Boolean
         Public Property AutoPopDelay As Integer = 5000
-        Public Property InitialDelay As Integer = 500
         Public Property Rounded As Boolean
         Public Property ShowBeak As Boolean
-        Public Property ToolTipLocation As ToolTipLocation
         Public Property IconType As ToolTipIconType
         Public Property CloseOnClick As DefaultBoolean
         Public ReadOnly Property Appearance As New AppearanceObject()
@@ -368,18 +344,6 @@ Namespace DevExpress.Utils
             _tip.SetToolTip(c, If(tip Is Nothing, Nothing, tip.ToText()))
         End Sub
 
-        Public Sub ShowHint(text As String, location As Point)
-            _tip.Show(text, Form.ActiveForm, If(Form.ActiveForm Is Nothing, location, Form.ActiveForm.PointToClient(location)), AutoPopDelay)
-        End Sub
-
-        Public Sub ShowHint(args As ToolTipControllerShowEventArgs)
-            RaiseEvent BeforeShow(Me, args)
-            If args.Show AndAlso args.SelectedControl IsNot Nothing Then _tip.SetToolTip(args.SelectedControl, args.ToolTip)
-        End Sub
-
-        Public Sub HideHint()
-            If Form.ActiveForm IsNot Nothing Then _tip.Hide(Form.ActiveForm)
-        End Sub
     End Class
 
 End Namespace
@@ -439,12 +403,9 @@ Namespace DevExpress.LookAndFeel
             End Get
         End Property
 
-        Public Event StyleChanged As EventHandler
-
         Public Sub SetSkinStyle(skinName As String)
             Me.SkinName = skinName
             Style = LookAndFeelStyle.Skin
-            RaiseEvent StyleChanged(Me, EventArgs.Empty)
         End Sub
     End Class
 

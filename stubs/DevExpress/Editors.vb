@@ -34,7 +34,6 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Event ButtonClick As ButtonPressedEventHandler
-        Public Event ButtonPressed As ButtonPressedEventHandler
 
         ''' <summary>True for the button that opens the popup (a native drop-down arrow serves it where there is one).</summary>
         Protected Overridable Function IsNativeButton(b As EditorButton) As Boolean
@@ -71,15 +70,10 @@ Namespace DevExpress.XtraEditors
 
         Friend Overridable Sub PerformButtonClick(b As EditorButton)
             Dim args As New ButtonPressedEventArgs(b)
-            RaiseEvent ButtonPressed(Me, args)
             RaiseEvent ButtonClick(Me, args)
             Properties.RaiseButtonClick(Me, args)
         End Sub
 
-        Protected Friend Overrides Sub ApplyProperties()
-            MyBase.ApplyProperties()
-            If TextBox IsNot Nothing AndAlso Properties.TextEditStyle <> TextEditStyles.Standard Then TextBox.ReadOnly = True
-        End Sub
     End Class
 
     ''' <summary>A button editor with a popup (opened by the Combo button).</summary>
@@ -92,7 +86,6 @@ Namespace DevExpress.XtraEditors
 
         Public Event QueryPopUp As CancelEventHandler
         Public Event Popup As EventHandler
-        Public Event CloseUp As EventHandler
         Public Event Closed As EventHandler
 
         Public Overridable ReadOnly Property IsPopupOpen As Boolean
@@ -110,7 +103,6 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Sub OnPopupClosed()
-            RaiseEvent CloseUp(Me, EventArgs.Empty)
             RaiseEvent Closed(Me, EventArgs.Empty)
         End Sub
 
@@ -203,6 +195,9 @@ Namespace DevExpress.XtraEditors
     Public Class LookUpEdit
         Inherits LookUpEditBase
 
+        Private _boundList As IBindingList
+        Private _reloadPending As Boolean
+
         Public Sub New()
             Properties.DataChanged = Sub() ReloadRows()
             Combo.DrawMode = DrawMode.OwnerDrawFixed
@@ -222,10 +217,17 @@ Namespace DevExpress.XtraEditors
 
         ''' <summary>Refills the list from the data source and shows the current value.</summary>
         Friend Sub ReloadRows()
+            _reloadPending = False
             _updatingCombo = True
             Try
                 Combo.Items.Clear()
                 Dim p = Properties
+                Dim bl = TryCast(ListBindingHelper.GetList(p.DataSource, ""), IBindingList)
+                If bl IsNot _boundList Then
+                    If _boundList IsNot Nothing Then RemoveHandler _boundList.ListChanged, AddressOf BoundList_ListChanged
+                    _boundList = bl
+                    If _boundList IsNot Nothing Then AddHandler _boundList.ListChanged, AddressOf BoundList_ListChanged
+                End If
                 Dim dm = If(p.DisplayMember <> "", p.DisplayMember, p.ValueMember)
                 For Each r In p.GetRows()
                     Combo.Items.Add(New LookUpListRow() With {.Row = r, .Value = p.GetField(r, p.ValueMember), .Display = Convert.ToString(p.GetField(r, dm))})
@@ -243,7 +245,20 @@ Namespace DevExpress.XtraEditors
             UpdateDisplay()
         End Sub
 
+        ''' <summary>The rows changed: reloaded once the current change is over.</summary>
+        Private Sub BoundList_ListChanged(sender As Object, e As ListChangedEventArgs)
+            If _reloadPending Then Return
+            _reloadPending = True
+            If IsHandleCreated Then
+                BeginInvoke(New Action(Sub() If _reloadPending Then ReloadRows()))
+            End If
+        End Sub
+
         Protected Friend Overrides Sub UpdateDisplay()
+            If _reloadPending Then
+                ReloadRows()
+                Return
+            End If
             _updatingCombo = True
             Try
                 Dim idx = -1
@@ -377,7 +392,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Friend Overrides Sub ApplyProperties()
             MyBase.ApplyProperties()
-            Combo.DropDownStyle = If(Properties.TextEditStyle = TextEditStyles.Standard, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
+            Combo.DropDownStyle = ComboBoxStyle.DropDown
             Combo.Sorted = Properties.Sorted
             Combo.MaxDropDownItems = Math.Max(1, Properties.DropDownRows)
             ReloadItems()
@@ -754,7 +769,6 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Event CheckedChanged As EventHandler
-        Public Event CheckStateChanged As EventHandler
 
         Private Sub Box_Changed(sender As Object, e As EventArgs)
             If _updating Then Return
@@ -771,7 +785,6 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnEditValueChanged()
             MyBase.OnEditValueChanged()
             RaiseEvent CheckedChanged(Me, EventArgs.Empty)
-            RaiseEvent CheckStateChanged(Me, EventArgs.Empty)
         End Sub
 
         Public Property Checked As Boolean
@@ -843,7 +856,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AcceptsTab As Boolean
         Public Property LinesCount As Integer
 
-        Friend Overrides Function CreateEditor() As BaseEdit
+        Friend Overrides Function NewEditor() As BaseEdit
             Return New MemoEdit()
         End Function
     End Class

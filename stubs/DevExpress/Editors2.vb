@@ -271,9 +271,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Function GetItemText(index As Integer) As String
-            Return List.GetItemText(List.Items(index))
-        End Function
     End Class
 
     Public Class ListBoxControl
@@ -359,34 +356,7 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Function GetItemChecked(index As Integer) As Boolean
-            Return CheckedList.GetItemChecked(index)
-        End Function
 
-        Public Sub SetItemChecked(index As Integer, value As Boolean)
-            CheckedList.SetItemChecked(index, value)
-        End Sub
-
-        Public Function GetItemCheckState(index As Integer) As CheckState
-            Return CheckedList.GetItemCheckState(index)
-        End Function
-
-        Public Sub SetItemCheckState(index As Integer, value As CheckState)
-            CheckedList.SetItemCheckState(index, value)
-        End Sub
-
-
-        Public Sub CheckAll()
-            For i = 0 To List.Items.Count - 1
-                CheckedList.SetItemChecked(i, True)
-            Next
-        End Sub
-
-        Public Sub UnCheckAll()
-            For i = 0 To List.Items.Count - 1
-                CheckedList.SetItemChecked(i, False)
-            Next
-        End Sub
     End Class
 
     Public Class CheckedListBoxControl
@@ -497,9 +467,6 @@ Namespace DevExpress.XtraEditors
             Bar.Step = Math.Max(1, Properties.Step)
         End Sub
 
-        Public Sub PerformStep()
-            EditValue = Math.Min(Bar.Maximum, Bar.Value + Bar.Step)
-        End Sub
     End Class
 
     Public Class MarqueeProgressBarControl
@@ -706,12 +673,6 @@ Namespace DevExpress.XtraEditors
             If _dropDown IsNot Nothing Then _dropDown.Close()
         End Sub
 
-        Public Sub CheckAll()
-            For Each it In Properties.Items
-                it.CheckState = CheckState.Checked
-            Next
-            TakeChecks()
-        End Sub
     End Class
 
     ''' <summary>A number editor with a calculator button (a plain number editor here).</summary>
@@ -877,12 +838,6 @@ Namespace DevExpress.XtraEditors.Controls
             ItemRemoved = Sub(i) Changed?.Invoke()
         End Sub
 
-        Public Function GetItemIndexByValue(value As Object) As Integer
-            For i = 0 To Count - 1
-                If BaseEdit.SameValue(Me(i).Value, value) Then Return i
-            Next
-            Return -1
-        End Function
     End Class
 
     Public Class ListBoxItem
@@ -1146,7 +1101,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public ReadOnly Property Items As New RadioGroupItemCollection()
         Public Property Columns As Integer
-        Public Property EnableFocusRect As Boolean
     End Class
 
     Public Class RepositoryItemPictureEdit
@@ -1156,7 +1110,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property PictureAlignment As ContentAlignment = ContentAlignment.MiddleCenter
         Public Property PictureStoreMode As PictureStoreMode
         Public Property ShowMenu As Boolean = True
-        Public Property ShowZoomSubMenu As DefaultBoolean
     End Class
 
     Public Class RepositoryItemProgressBar
@@ -1166,10 +1119,9 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property Maximum As Integer = 100
         Public Property [Step] As Integer = 10
         Public Property ShowTitle As Boolean
-        Public Property PercentView As Boolean = True
         Public Property ProgressViewStyle As ProgressViewStyle
 
-        Friend Overrides Function CreateEditor() As BaseEdit
+        Friend Overrides Function NewEditor() As BaseEdit
             Dim e As New ProgressBarControl()
             e.Properties.Minimum = Minimum
             e.Properties.Maximum = Maximum
@@ -1181,7 +1133,7 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemTimeEdit
         Inherits RepositoryItemBaseSpinEdit
 
-        Friend Overrides Function CreateEditor() As BaseEdit
+        Friend Overrides Function NewEditor() As BaseEdit
             Return New TimeEdit()
         End Function
     End Class
@@ -1190,10 +1142,8 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemPopupBase
 
         Public Property StoreColorAsInteger As Boolean
-        Public Property ShowSystemColors As Boolean = True
-        Public Property ShowWebColors As Boolean = True
 
-        Friend Overrides Function CreateEditor() As BaseEdit
+        Friend Overrides Function NewEditor() As BaseEdit
             Return New ColorEdit()
         End Function
     End Class
@@ -1233,7 +1183,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property Maximum As Integer = 10
         Public Property TickFrequency As Integer = 1
         Public Property LargeChange As Integer = 5
-        Public Property SmallChange As Integer = 1
     End Class
 
     Public Class RepositoryItemGridLookUpEdit

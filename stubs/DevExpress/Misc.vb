@@ -32,7 +32,6 @@ Namespace DevExpress.XtraLayout
         Public Property TextLocation As Locations
         Public Property TextSize As Size
         Public Property Visibility As Integer
-        Public ReadOnly Property AppearanceItemCaption As New AppearanceObject()
     End Class
 
     Public Class LayoutControlItem
@@ -43,15 +42,12 @@ Namespace DevExpress.XtraLayout
         Public Property MinSize As Size
         Public Property SizeConstraintsType As SizeConstraintsType
         Public Property TextToControlDistance As Integer = 5
-        Public Property TextAlignMode As Integer
     End Class
 
     Public Class LayoutControlGroup
         Inherits BaseLayoutItem
 
         Public ReadOnly Property Items As New DXCollection(Of BaseLayoutItem)
-        Public Property EnableIndentsWithoutBorders As DefaultBoolean
-        Public Property GroupBordersVisible As Boolean = True
     End Class
 
     Public Class OptionsCustomizationForm
@@ -144,12 +140,9 @@ Namespace DevExpress.XtraBars.Docking
     Public Class DockPanelOptions
         Public Property AllowDockBottom As Boolean = True
         Public Property AllowDockFill As Boolean = True
-        Public Property AllowDockLeft As Boolean = True
         Public Property AllowDockRight As Boolean = True
         Public Property AllowDockTop As Boolean = True
-        Public Property AllowFloating As Boolean = True
         Public Property ShowAutoHideButton As Boolean = True
-        Public Property ShowCloseButton As Boolean = True
         Public Property ShowMaximizeButton As Boolean = True
     End Class
 
@@ -188,7 +181,6 @@ Namespace DevExpress.XtraBars.Docking
         Public Property SavedDock As DockingStyle
         Public Property SavedIndex As Integer
         Public Property ParentAutoHideContainer As AutoHideContainer
-        Public Property TabText As String = ""
 
         Public ReadOnly Property ControlContainer As ControlContainer
             Get
@@ -236,9 +228,6 @@ Namespace DevExpress.XtraBars.Docking
             End Set
         End Property
 
-        Public Sub Close()
-            Visibility = DockVisibility.Hidden
-        End Sub
     End Class
 
     Public Class DockManager
@@ -257,7 +246,6 @@ Namespace DevExpress.XtraBars.Docking
         Public ReadOnly Property TopZIndexControls As New List(Of String)
         Public ReadOnly Property HiddenPanels As New DXCollection(Of DockPanel)
         Public ReadOnly Property AutoHideContainers As New DXCollection(Of AutoHideContainer)
-        Public ReadOnly Property RootPanels As New DXCollection(Of DockPanel)
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -390,13 +378,10 @@ Namespace DevExpress.XtraBars.Alerter
         Public ReadOnly Property AppearanceHotTrackedText As New AppearanceObject()
         Public Property AutoFormDelay As Integer = 7000
         Public Property ShowPinButton As Boolean = True
-        Public Property ShowCloseButton As Boolean = True
-        Public Property AllowHotTrack As Boolean = True
 
         Public Event BeforeFormShow As AlertFormEventHandler
         Public Event FormClosing As AlertFormClosingEventHandler
         Public Event ButtonClick As AlertButtonClickEventHandler
-        Public Event AlertClick As EventHandler
 
         Friend Sub RaiseButtonClick(form As AlertForm, b As AlertButton)
             RaiseEvent ButtonClick(Me, New AlertButtonClickEventArgs(b, form.Info, form))

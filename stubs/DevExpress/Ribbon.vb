@@ -26,12 +26,8 @@ Namespace DevExpress.XtraBars.Ribbon
 
     Public Class RibbonMergeEventArgs
         Inherits EventArgs
-        Public Sub New(mergeOwner As RibbonControl, mergedChild As RibbonControl)
-            Me.MergeOwner = mergeOwner
-            Me.MergedChild = mergedChild
+        Friend Sub New()
         End Sub
-        Public ReadOnly Property MergeOwner As RibbonControl
-        Public ReadOnly Property MergedChild As RibbonControl
     End Class
 
     Public Delegate Sub RibbonMergeEventHandler(sender As Object, e As RibbonMergeEventArgs)
@@ -60,7 +56,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Name As String = ""
         Public Property Tag As Object
         Public Property ShowCaptionButton As Boolean = True
-        Public Property AllowTextClipping As Boolean = True
         Public Property Glyph As Image
         Public Property Page As RibbonPage
 
@@ -203,9 +198,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Name As String = ""
         Public Property Ribbon As RibbonControl
         Public Property MenuDrawMode As MenuDrawMode
-        Public Property BottomPaneControlContainer As Object
-        Public Property RightPaneControlContainer As Object
-        Public Property ShowRightPane As Boolean
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -260,7 +252,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ShowToolbarCustomizeItem As Boolean = True
         Public Property StatusBar As RibbonStatusBar
         Public Property Images As Object
-        Public Property LargeImages As Object
         Public Property ToolTipController As ToolTipController
 
         Public Event Merge As RibbonMergeEventHandler
@@ -350,7 +341,7 @@ Namespace DevExpress.XtraBars.Ribbon
             MergedPages.AddRange(child.Pages.ToArray())
             child.Visible = False
             Rebuild()
-            RaiseEvent Merge(Me, New RibbonMergeEventArgs(Me, child))
+            RaiseEvent Merge(Me, New RibbonMergeEventArgs())
             Rebuild()
         End Sub
 
@@ -361,7 +352,7 @@ Namespace DevExpress.XtraBars.Ribbon
             MergedPages.Clear()
             If Not child.IsDisposed Then child.Visible = True
             Rebuild()
-            RaiseEvent UnMerge(Me, New RibbonMergeEventArgs(Me, child))
+            RaiseEvent UnMerge(Me, New RibbonMergeEventArgs())
         End Sub
 
         Private Sub MergedChildForm_FormClosed(sender As Object, e As FormClosedEventArgs)
@@ -423,7 +414,6 @@ Namespace DevExpress.XtraBars.Ribbon
         End Property
 
         Public Property StatusBar As RibbonStatusBar
-        Public Property AllowFormGlass As DefaultBoolean
 
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
             Dim r = Ribbon

@@ -24,7 +24,6 @@ Namespace DevExpress.XtraTab
 
     Public Class PageAppearance
         Public ReadOnly Property Header As New AppearanceObject()
-        Public ReadOnly Property HeaderActive As New AppearanceObject()
         Public ReadOnly Property PageClient As New AppearanceObject()
     End Class
 
@@ -41,8 +40,6 @@ Namespace DevExpress.XtraTab
 
         Public Shadows ReadOnly Property Appearance As New PageAppearance()
         Public Property Image As Image
-        Public Property TabPageWidth As Integer
-        Public Property ShowCloseButton As DefaultBoolean
 
         Public Property PageVisible As Boolean
             Get
@@ -55,14 +52,6 @@ Namespace DevExpress.XtraTab
             End Set
         End Property
 
-        Public Property PageEnabled As Boolean
-            Get
-                Return Enabled
-            End Get
-            Set(value As Boolean)
-                Enabled = value
-            End Set
-        End Property
     End Class
 
     Public Class XtraTabPageCollection
@@ -127,9 +116,6 @@ Namespace DevExpress.XtraTab
         Public Property BorderStylePage As BorderStyles
         Public Property PaintStyleName As String = ""
         Public Property ShowHeaderFocus As DefaultBoolean
-        Public Property ClosePageButtonShowMode As Integer
-        Public Property HeaderAutoFill As DefaultBoolean
-        Public Property MultiLine As DefaultBoolean
 
         Private _headerLocation As TabHeaderLocation
 
@@ -186,11 +172,11 @@ Namespace DevExpress.XtraTab
             If now Is _selected Then Return
             Dim prev = _selected
             _selected = now
-            RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(prev, now))
+            If Not Initializing Then RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(prev, now))
         End Sub
 
         Private Sub Tabs_Selecting(sender As Object, e As TabControlCancelEventArgs)
-            If _syncing Then Return
+            If _syncing OrElse Initializing Then Return
             Dim args As New TabPageChangingEventArgs(_selected, TryCast(e.TabPage, XtraTabPage))
             RaiseEvent SelectedPageChanging(Me, args)
             If args.Cancel Then e.Cancel = True
@@ -231,11 +217,6 @@ Namespace DevExpress.XtraWizard
     Public Enum Direction
         Forward = 0
         Backward = 1
-    End Enum
-
-    Public Enum WizardStyle
-        Wizard97 = 0
-        WizardAero = 1
     End Enum
 
     ''' <summary>A page of a wizard.</summary>
@@ -391,23 +372,22 @@ Namespace DevExpress.XtraWizard
         Private ReadOnly _cancel As New Button() With {.Width = 85}
         Private ReadOnly _next As New Button() With {.Width = 85}
         Private ReadOnly _back As New Button() With {.Width = 85}
-        Private ReadOnly _help As New Button() With {.Width = 85, .Visible = False}
         Private _selected As BaseWizardPage
 
         Public Sub New()
             _header.Controls.Add(_desc)
             _header.Controls.Add(_title)
-            _footer.Controls.AddRange(New Control() {_cancel, _next, _back, _help})
+            _footer.Controls.AddRange(New Control() {_cancel, _next, _back})
             Controls.Add(_header)
             Controls.Add(_footer)
             AddHandler _next.Click, Sub(s, e) NextOrFinish()
             AddHandler _back.Click, Sub(s, e) GoBack()
             AddHandler _cancel.Click, Sub(s, e) DoCancel()
-            AddHandler _help.Click, Sub(s, e) RaiseEvent HelpClick(Me, New WizardButtonClickEventArgs(_selected))
             Pages.ItemAdded = Sub(p)
                                   p.Changed = AddressOf UpdateChrome
                                   If Not Controls.Contains(p) Then Controls.Add(p)
-                                  If _selected Is Nothing Then SelectedPage = p Else p.Visible = False
+                                  If _selected Is Nothing Then ShowPage(p) Else p.Visible = False
+                                  UpdateChrome()
                               End Sub
             Dock = DockStyle.Fill
         End Sub
@@ -423,16 +403,12 @@ Namespace DevExpress.XtraWizard
         Public Property ImageLayout As ImageLayout
         Public Property ImageWidth As Integer
         Public Property AllowPagePadding As Boolean = True
-        Public Property WizardStyle As WizardStyle
-        Public Property ShowHelpButton As Boolean
 
         Public Event SelectedPageChanging As WizardPageChangingEventHandler
         Public Event SelectedPageChanged As WizardPageChangedEventHandler
         Public Event NextClick As WizardCommandButtonClickEventHandler
-        Public Event PrevClick As WizardCommandButtonClickEventHandler
         Public Event FinishClick As CancelEventHandler
         Public Event CancelClick As CancelEventHandler
-        Public Event HelpClick As WizardButtonClickEventHandler
 
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
             MyBase.OnControlAdded(e)
@@ -456,15 +432,6 @@ Namespace DevExpress.XtraWizard
             End Set
         End Property
 
-        Public Property SelectedPageIndex As Integer
-            Get
-                Return Pages.IndexOf(_selected)
-            End Get
-            Set(value As Integer)
-                If value >= 0 AndAlso value < Pages.Count Then SelectedPage = Pages(value)
-            End Set
-        End Property
-
         Private Sub ShowPage(page As BaseWizardPage)
             _selected = page
             For Each p In Pages
@@ -481,8 +448,6 @@ Namespace DevExpress.XtraWizard
             Dim isLast = TypeOf p Is CompletionWizardPage OrElse idx = Pages.Count - 1
             _back.Text = PreviousText
             _cancel.Text = CancelText
-            _help.Text = HelpText
-            _help.Visible = ShowHelpButton
             _next.Text = If(isLast, FinishText, NextText)
             _back.Enabled = idx > 0 AndAlso (p Is Nothing OrElse p.AllowBack)
             _next.Enabled = p Is Nothing OrElse (If(isLast, p.AllowFinish, p.AllowNext))
@@ -517,9 +482,6 @@ Namespace DevExpress.XtraWizard
 
         Private Sub GoBack()
             Dim idx = Pages.IndexOf(_selected)
-            Dim pe As New WizardCommandButtonClickEventArgs(_selected)
-            RaiseEvent PrevClick(Me, pe)
-            If pe.Handled Then Return
             If idx > 0 Then MoveTo(Pages(idx - 1), Direction.Backward)
         End Sub
 
@@ -546,17 +508,6 @@ Namespace DevExpress.XtraWizard
             UpdateChrome()
         End Sub
     End Class
-
-    Public Class WizardButtonClickEventArgs
-        Inherits EventArgs
-        Public Sub New(page As BaseWizardPage)
-            Me.Page = page
-        End Sub
-        Public ReadOnly Property Page As BaseWizardPage
-        Public Property Handled As Boolean
-    End Class
-
-    Public Delegate Sub WizardButtonClickEventHandler(sender As Object, e As WizardButtonClickEventArgs)
 
 End Namespace
 
@@ -607,7 +558,12 @@ Namespace DevExpress.XtraTabbedMdi
             If _mdiParent Is Nothing Then Return
             Dim active = _mdiParent.ActiveMdiChild
             If active IsNot Nothing AndAlso active.WindowState <> FormWindowState.Maximized Then active.WindowState = FormWindowState.Maximized
-            If Not _mdiParent.Controls.Contains(_strip) Then _mdiParent.Controls.Add(_strip)
+            If Not _mdiParent.Controls.Contains(_strip) Then
+                ' Docked below the ribbon: just in front of it in z-order.
+                _mdiParent.Controls.Add(_strip)
+                Dim ribbon = _mdiParent.Controls.OfType(Of DevExpress.XtraBars.Ribbon.RibbonControl)().FirstOrDefault()
+                If ribbon IsNot Nothing Then _mdiParent.Controls.SetChildIndex(_strip, _mdiParent.Controls.GetChildIndex(ribbon))
+            End If
             _strip.Items.Clear()
             For Each child In _mdiParent.MdiChildren
                 If child.IsDisposed OrElse child.Disposing Then Continue For
