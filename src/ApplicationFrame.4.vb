@@ -31,7 +31,7 @@ Partial Public Class ApplicationFrame
             If app Is Nothing Then Throw New Exception("Es konnte keine Kasse angelegt werden. Bitte wenden Sie sich an Ihren Administrator, damit Sie genügend Schreibrechte erhalten.")
         Else
             CCashAccount.CurrentCashAccount = app
-            balance = CCashBalance.Balance(app.id)
+            balance = CCashBalance.GetBalance(app.id)
             If balance Is Nothing Then Throw New Exception("Kein Kassenstartbestand eingegeben")
         End If
 

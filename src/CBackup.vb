@@ -33,9 +33,9 @@ Public Class CBackup
         Dim zipName As String = ""
 
         If zipFileName = "" Then
-            ' The short time format contains ':' under common cultures, which Windows file names
-            ' do not allow, so it is replaced by '.'.
-            zipFileName = String.Format("Backup_{0:d}_{0:t}.zip", GlobalCache.Today()).Replace(":", ".")
+            ' The short time format contains ':' and some short date formats '/', which file names
+            ' do not allow, so both are replaced by '.'.
+            zipFileName = String.Format("Backup_{0:d}_{0:t}.zip", GlobalCache.Today()).Replace(":", ".").Replace("/", ".")
         End If
         ' Returns an empty string when no backup path is available or when compressing fails.
         If backupPath <> "" Then
@@ -88,7 +88,7 @@ Public Class CBackup
             dlg.Visible = False
             Dim dbs As List(Of CDatabase) = CDatabaseManager.Create.DbList
             ' Die alten eben noch sichern
-            Dim securitybackup As String = String.Format("Securitybackup_{0:d}_{0:t}.zip", GlobalCache.Today()).Replace(":", ".")
+            Dim securitybackup As String = String.Format("Securitybackup_{0:d}_{0:t}.zip", GlobalCache.Today()).Replace(":", ".").Replace("/", ".")
             Dim dbPath As String = CApplicationManager.DataDirectory
             BackupDBases(securitybackup)
 

@@ -494,8 +494,6 @@ Public Class CCouponData
 
                 .ExecuteSelect()
 
-                id = .GetId
-
                 .FinishSelect()
             Catch ex As Exception
                 .AbortSelect()

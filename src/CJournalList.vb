@@ -6,7 +6,8 @@ Public Class CJournalList
 
     ''' <summary>
     ''' The cash close the period's opening balance comes from: the one of the first day (sumOpen), else the
-    ''' last one before it (sumClose); without any, an empty close on the first day.
+    ''' last one before it (sumClose), else the first one within the period (sumOpen); without any, an empty
+    ''' close on the first day.
     ''' </summary>
     Public cashData As CCashCloseData
     Public receiptData As New List(Of CReceiptIO)
@@ -26,6 +27,7 @@ Public Class CJournalList
         Dim closes As List(Of CCashCloseData) = CCashCloseData.retrieveList(New Date(1900, 1, 1), cashAccountId, "datum")
         cashData = closes.FirstOrDefault(Function(c) c.billingDate.Date = from.Date)
         If cashData Is Nothing Then cashData = closes.LastOrDefault(Function(c) c.billingDate.Date < from.Date)
+        If cashData Is Nothing Then cashData = closes.FirstOrDefault(Function(c) c.billingDate.Date <= until.Date)
         If cashData Is Nothing Then cashData = New CCashCloseData With {.billingDate = from.Date, .cashAccountId = cashAccountId}
 
         incomes = CIncomeValue.retrieveList(from, until, cashAccountId)

@@ -59,6 +59,29 @@ Public Class CTicketPOSPrinter
             MsgBox(errorMsg, MsgBoxStyle.OkOnly, "Information")
             Return False
         End If
+        Return SendLines()
+    End Function
+
+    ''' <summary>
+    ''' A plain text (the test print) on the receipt printer: the header lines, the text and, with
+    ''' PrintTheFooter, the date of issue, sent raw like the receipt.
+    ''' </summary>
+    Public Overrides Sub PrintSimpleText(ByVal text As String)
+        If templateDat Is Nothing Then templateDat = New CTicketTemplate
+        cpl = Math.Max(20, CConfiguration.SysGetProfile(Of Integer)("Invoice POS Printer Cpl", 42, ""))
+        lines.Clear()
+        If templateDat.HeaderText <> "" Then AddCentered(templateDat.HeaderText)
+        lines.AddRange(If(text, "").Replace(vbCrLf, vbLf).Split(CChar(vbLf)))
+        If PrintTheFooter Then lines.Add(IssueDate.ToString("dd.MM.yyyy HH:mm"))
+        If templateDat.PrinterName = "" Then
+            errorMsg = "Es ist kein Belegdrucker eingestellt."
+            MsgBox(errorMsg, MsgBoxStyle.OkOnly, "Information")
+            Return
+        End If
+        SendLines()
+    End Sub
+
+    Private Function SendLines() As Boolean
         Dim data As New List(Of Byte)
         data.AddRange(New Byte() {27, 64, 27, 116, 16})
         data.AddRange(CodePage1252().GetBytes(String.Join(vbLf, lines) & vbLf & vbLf & vbLf & vbLf))

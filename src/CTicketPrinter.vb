@@ -238,7 +238,7 @@ Public Class CTicketPrinter
     ''' <summary>
     ''' Prints a plain text, page by page, through PrintSimpleDoc_ToDC.
     ''' </summary>
-    Public Sub PrintSimpleText(ByVal text As String)
+    Public Overridable Sub PrintSimpleText(ByVal text As String)
         Try
             simpleLines = If(text, "").Replace(vbCrLf, vbLf).Split(CChar(vbLf))
             simpleLineNo = 0

@@ -313,7 +313,8 @@ Partial Public Class DlgInstallationAssistent
             CADescription.EditValue = _currentCashAccountData.description
             CAName.EditValue = _currentCashAccountData.name
             Dim balanceRecord As CBalance = CBalance.retrieveBalance(_currentCashAccountData.id)
-            bestand.EditValue = balanceRecord.Balance
+            ' The seeded register 1 has no balance row yet.
+            If balanceRecord IsNot Nothing Then bestand.EditValue = balanceRecord.Balance
             ' Once an opening balance above 0 exists, the field is locked against later edits.
             If bestand.EditValue > 0 Then bestand.Enabled = False
         End If

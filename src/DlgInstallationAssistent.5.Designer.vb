@@ -224,6 +224,15 @@ Partial Class DlgInstallationAssistent
         Me.PositionLookUpEdit.Properties.DataSource = Me.PositionluBindingSource
         Me.PositionLookUpEdit.Properties.DisplayMember = "beschreibung"
         Me.PositionLookUpEdit.Properties.ValueMember = "id"
+        Me.CAAccountFrame.Properties.DataSource = Me.SkraccountframeluBindingSource
+        Me.CAAccountFrame.Properties.DisplayMember = "bezeichnung"
+        Me.CAAccountFrame.Properties.ValueMember = "id"
+        Me.CACompany.Properties.DataSource = Me.CompanyBindingSource
+        Me.CACompany.Properties.DisplayMember = "bezeichnung"
+        Me.CACompany.Properties.ValueMember = "UID"
+        Me.DefaultEmployeeDiscountType.Properties.DataSource = Me.PersdiscountluBindingSource
+        Me.DefaultEmployeeDiscountType.Properties.DisplayMember = "beschreibung"
+        Me.DefaultEmployeeDiscountType.Properties.ValueMember = "id"
         Me.GridEmployees.MainView = Me.GridViewEmployees
         Me.GridEmployees.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridViewEmployees})
         Me.GridViewEmployees.GridControl = Me.GridEmployees
@@ -676,6 +685,14 @@ Partial Class DlgInstallationAssistent
         Me.cmdEmtpy.Location = New System.Drawing.Point(10, 144)
         Me.cmdEmtpy.Size = New System.Drawing.Size(130, 30)
         Me.SkinPage.Controls.Add(Me.cmdEmtpy)
+        '
+        'SkinList
+        '
+        Me.SkinList = New DevExpress.XtraEditors.ListBoxControl()
+        Me.SkinList.Name = "SkinList"
+        Me.SkinList.Location = New System.Drawing.Point(10, 184)
+        Me.SkinList.Size = New System.Drawing.Size(420, 200)
+        Me.SkinPage.Controls.Add(Me.SkinList)
         '
         'donotshowagain
         '

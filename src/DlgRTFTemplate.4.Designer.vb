@@ -450,6 +450,7 @@ Partial Class DlgRTFTemplate
         Me.RTFBindingSource.DataMember = "RTF"
         Me.RTFBindingSource.DataSource = Me.Sms_pro_templatesDataSet
         Me.Sms_pro_templatesDataSet.DataSetName = "sms_pro_templatesDataSet"
+        Me.RTFTemplateGrid.DataSource = Me.RTFBindingSource
         Me.RTFTemplateGrid.MainView = Me.EmailTemplateGridView
         Me.RTFTemplateGrid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.EmailTemplateGridView})
         Me.EmailTemplateGridView.GridControl = Me.RTFTemplateGrid

@@ -60,14 +60,14 @@ Public Class DlgSendFeedback
         With mess
             If edAttachment.Items.Count > 0 Then
                 For i = 0 To edAttachment.Items.Count - 1
-                    .Attachment.Add(edAttachment.Items(i))
+                    .AddFileAttachment(edAttachment.Items(i))
                 Next i
             End If
             If (edDatabase.Checked = True) Then
                 'Hier muss die letzte Sicherung geholt werden
                 Datenbank = getLastBackup()
                 ' An empty path from getLastBackup means no backup file is attached.
-                If Datenbank <> "" Then .Attachment.Add(Datenbank)
+                If Datenbank <> "" Then .AddFileAttachment(Datenbank)
             End If
 
             Body = String.Format("Allgemeines{0}{0}Name:  {1}{0}Computer:  {2}{0}OS:{3}{0}Version:  {4}{0}{0}Thema{0}{0}ReportTyp:  {5}{0}Module:  {6}{0}Subject:  {7}{0}{0}{8}", _

@@ -222,27 +222,30 @@ Partial Public Class MdiArtikelverwaltung
     Private Function SaveQuestionDistributor() As DialogResult
         If Not changedDistributor Then Return DialogResult.None
         Dim result As DialogResult = CType(MsgBox("Der Lieferant wurde geändert. Möchten Sie die Änderungen speichern?", MsgBoxStyle.YesNoCancel, "Lieferant"), DialogResult)
-        If result = DialogResult.Yes Then
-            With _currentDistributor
-                .company = dbDistFirma.Text
-                .street = dbDistStrasse.Text
-                .zip = dbDistPlz.Text
-                .city = dbDistOrt.Text
-                .fon = dbDistTelefon.Text
-                .fax = dbDistTelefax.Text
-                .customerNo = dbDistKundennummer.Text
-                .contactPerson = dbDistAnsprechpartner.Text
-                .contactPersonFon = dbDistTelefon_ansprechpartner.Text
-                .email = dbDistEmail.Text
-                .homepage = dbDistHomepage.Text
-                .shop = dbDistBestellshop.Text
-                .remark = dbDistBemerkungen.Text
-                If .id = 0 Then .insert() Else .update()
-            End With
-        End If
+        If result = DialogResult.Yes Then SaveDistributor()
         If result <> DialogResult.Cancel Then changedDistributor = False
         Return result
     End Function
+
+    Private Sub SaveDistributor()
+        With _currentDistributor
+            .company = dbDistFirma.Text
+            .street = dbDistStrasse.Text
+            .zip = dbDistPlz.Text
+            .city = dbDistOrt.Text
+            .fon = dbDistTelefon.Text
+            .fax = dbDistTelefax.Text
+            .customerNo = dbDistKundennummer.Text
+            .contactPerson = dbDistAnsprechpartner.Text
+            .contactPersonFon = dbDistTelefon_ansprechpartner.Text
+            .email = dbDistEmail.Text
+            .homepage = dbDistHomepage.Text
+            .shop = dbDistBestellshop.Text
+            .remark = dbDistBemerkungen.Text
+            If .id = 0 Then .insert() Else .update()
+        End With
+        changedDistributor = False
+    End Sub
 #End Region
 
 #Region "Goods receipt"

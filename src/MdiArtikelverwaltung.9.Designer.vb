@@ -941,6 +941,7 @@ Partial Class MdiArtikelverwaltung
         Me.DeliveryOrderListGridView.GridControl = Me.DeliveryOrderPosGrid
         Me.DeliveryOrderPosGridView.GridControl = Me.DeliveryOrderPosGrid
         Me.InventoryPositionsGrid.MainView = Me.InventoryPositionsGridView
+        Me.InventoryPositionsGrid.DataSource = Me.InventurpositionBindingSource
         Me.InventoryPositionsGrid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.InventoryPositionsGridView})
         Me.InventoryPositionsGridView.GridControl = Me.InventoryPositionsGrid
         Me.ArtSelect.MainView = Me.ArtSelectView

@@ -196,6 +196,42 @@ Partial Public Class MdiArtikelverwaltung
         ShowNewArticle(art)
     End Sub
 
+    Private Sub RBarNewArticle_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarNewArticle.ItemClick
+        If SpeicherAbfrage() = DialogResult.Cancel Then Exit Sub
+        Dim art As New CArticleData("Neuer Artikel", GetSelectedArticleGroupID())
+        art.insert()
+        ShowNewArticle(art)
+    End Sub
+
+    ''' <summary>
+    ''' Saves what the shown tab edits: the supplier, the stock list or the article.
+    ''' </summary>
+    Private Sub RBarSave_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarSave.ItemClick
+        If Artikeltab.SelectedTabPage Is TABDistributor Then
+            SaveDistributor()
+            FillDistributorList()
+        ElseIf Artikeltab.SelectedTabPage Is TABStock Then
+            For Each id As Integer In changedArticleList
+                Dim art As CArticleData = ArticleList.FirstOrDefault(Function(a) a.id = id)
+                If art IsNot Nothing Then art.update()
+            Next
+            changedArticleList.Clear()
+        ElseIf currentArticle IsNot Nothing Then
+            SaveArticleFromForm()
+            ShowNewArticle(currentArticle)
+        End If
+    End Sub
+
+    Private Sub RBarRemoveArticle_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarRemoveArticle.ItemClick
+        If currentArticle Is Nothing Then Exit Sub
+        If MsgBox(String.Format("Möchten Sie den Artikel {0} wirklich löschen?", currentArticle.name), MsgBoxStyle.YesNo, "Löschen") <> MsgBoxResult.Yes Then Exit Sub
+        CArticleData.remove(currentArticle.id)
+        ClearArticle()
+        LoadArticleList()
+        FillArtGrid(GetSelectedArticleGroupID())
+        RibbonButtonVisibility()
+    End Sub
+
     Private Sub ShowNewArticle(ByVal art As CArticleData)
         If art.hasError Then
             MsgBox(art.errMessage, MsgBoxStyle.OkOnly, "Artikel")
@@ -616,6 +652,15 @@ Partial Public Class MdiArtikelverwaltung
             dbDistStrasse.EditValueChanged, dbDistTelefax.EditValueChanged, dbDistTelefon.EditValueChanged, _
             dbDistTelefon_ansprechpartner.EditValueChanged
         If Not openingForm Then changedDistributor = True
+    End Sub
+
+    Private Sub RBarNewDistributor_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarNewDistributor.ItemClick
+        If SaveQuestionDistributor() = DialogResult.Cancel Then Exit Sub
+        _currentDistributor = New CDistributorData With {.company = "Neuer Lieferant"}
+        _currentDistributor.insert()
+        LieferantTableAdapter.Fill(sms_pro_artikelDataSet.lieferant)
+        FillDistributorList()
+        DistributorList.SelectedIndex = DistributorList.FindStringExact(_currentDistributor.company)
     End Sub
 
     Private Sub RBarRemoveDistributor_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarRemoveDistributor.ItemClick

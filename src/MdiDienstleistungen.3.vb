@@ -155,7 +155,7 @@ Partial Public Class MdiDienstleistungen
     Private Sub RBarExportServiceList_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarExportServiceList.ItemClick
         Dim exportManger As New TableExportManager
 
-        Dim directoryStr As String = "D:\"
+        Dim directoryStr As String = CApplicationManager.UserDataDirectory
 
         Dim success As Boolean
         ' Nothing is exported without a passed password check.

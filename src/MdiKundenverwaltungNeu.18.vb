@@ -115,7 +115,7 @@ Partial Public Class MdiKundenverwaltungNeu
         filterYesNo.Add(New CLookup(0, "nein"))
 
         filterSex.Clear()
-        Dim sexes As List(Of CLookup) = New CDbSession("system").GetLookupList("geschlecht_lu", "id", "bezeichnung", "")
+        Dim sexes As List(Of CLookup) = New CDbSession("system").GetLookupList("geschlecht_lu", "id", "beschreibung", "")
         If sexes IsNot Nothing Then filterSex.AddRange(sexes)
 
         filterStylist.Clear()

@@ -529,7 +529,7 @@ Partial Public Class MdiKundenverwaltungNeu
                 img.Height = PhotoControl.Height
 
                 ' photoPath is stored relative to the Customer folder below the image directory.
-                img.Image = System.Drawing.Image.FromFile(String.Format("{0}\Customer\{1}", CApplicationManager.ImageDirectory, photo.photoPath))
+                img.Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(String.Format("{0}\Customer\{1}", CApplicationManager.ImageDirectory, photo.photoPath))))
                 ' Keeps the aspect ratio at the strip height. Height 120 with an 800 x 600 image
                 ' gives 120 / 600 * 800 = 160.
                 img.Width = img.Height / img.Image.Height * img.Image.Width

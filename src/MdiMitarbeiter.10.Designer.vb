@@ -565,6 +565,54 @@ Partial Class MdiMitarbeiter
         Me.dbProvisionsmodell.Properties.DataSource = Me.ProvisionsmodellluBindingSource
         Me.dbProvisionsmodell.Properties.DisplayMember = "bezeichnung"
         Me.dbProvisionsmodell.Properties.ValueMember = "id"
+        Me.dbMitarbeiterState.Properties.DataSource = Me.MitarbeiterstatusluBindingSource
+        Me.dbMitarbeiterState.Properties.DisplayMember = "bezeichnung"
+        Me.dbMitarbeiterState.Properties.ValueMember = "id"
+        Me.dbFiliale.Properties.DataSource = Me.CompanyBindingSource
+        Me.dbFiliale.Properties.DisplayMember = "bezeichnung"
+        Me.dbFiliale.Properties.ValueMember = "id"
+        Me.LookUpEdit1.Properties.DataSource = Me.PreislisteluBindingSource
+        Me.LookUpEdit1.Properties.DisplayMember = "bezeichnung"
+        Me.LookUpEdit1.Properties.ValueMember = "id"
+        Me.dbKonfessionHelper.Properties.DataSource = Me.ConfessionluBindingSource
+        Me.dbKonfessionHelper.Properties.DisplayMember = "bezeichnung"
+        Me.dbKonfessionHelper.Properties.ValueMember = "id"
+        ' The editors' Tag names the employee field that FillControl and Field_EditValueChanged read and write.
+        Me.dbID.Tag = "id"
+        Me.dbVorname.Tag = "vorname"
+        Me.dbNachname.Tag = "nachname"
+        Me.dbKuerzel.Tag = "kuerzel"
+        Me.dbGeburtsdatum.Tag = "geburtsdatum"
+        Me.dbEinstellungsdatum.Tag = "einstellungsdatum"
+        Me.dbAusscheidungsdatum.Tag = "ausscheidungsdatum"
+        Me.dbStrasse.Tag = "strasse"
+        Me.dbPlz.Tag = "plz"
+        Me.dbOrt.Tag = "ort"
+        Me.dbTelefon.Tag = "telefon"
+        Me.dbMobil.Tag = "mobil"
+        Me.dbFamilienstand.Tag = "familienstand"
+        Me.dbKinder.Tag = "kinder"
+        Me.BemerkungenMemoEdit.Tag = "bemerkungen"
+        Me.dbAusweisnummer.Tag = "personalnummer"
+        Me.dbPassportSerial.Tag = "serie"
+        Me.dbFiliale.Tag = "arbeitsstaette"
+        Me.PositionLookUpEdit.Tag = "position"
+        Me.KrankenkasseTextEdit.Tag = "krankenkasse"
+        Me.SozialversicherungsnummerTextEdit.Tag = "sozialversicherungsnummer"
+        Me.Kdnr_krankenkasseTextEdit.Tag = "kdnr_krankenkasse"
+        Me.SollarbeitszeitID.Tag = "sollarbeitszeit"
+        Me.GehaltsmodellLookUpEdit.Tag = "gehaltsmodell"
+        Me.SteuerklasseSpinEdit.Tag = "steuerklasse"
+        Me.dbGehalt.Tag = "gehalt"
+        Me.BankverbindungTextEdit.Tag = "bankverbindung"
+        Me.KontoTextEdit.Tag = "konto"
+        Me.BlzTextEdit.Tag = "blz"
+        Me.dbProvisionsmodell.Tag = "provisionsmodell"
+        Me.LookUpEdit1.Tag = "preisliste"
+        Me.CpickPanel.Tag = "appointmentColor"
+        Me.dbCurrentAnualVacation.Tag = "jahresurlaub"
+        Me.dbKonfessionHelper.Tag = "konfession"
+        Me.dbMitarbeiterState.Tag = "mitarbeiter_status"
         Me.Fehlzeit_mitarbeiterGridControl.MainView = Me.Fehlzeit_mitarbeiterGridView
         Me.Fehlzeit_mitarbeiterGridControl.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.Fehlzeit_mitarbeiterGridView})
         Me.Fehlzeit_mitarbeiterGridView.GridControl = Me.Fehlzeit_mitarbeiterGridControl
@@ -573,6 +621,8 @@ Partial Class MdiMitarbeiter
         Me.UrlaubGridControl.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.UrlaubGridView})
         Me.UrlaubGridView.GridControl = Me.UrlaubGridControl
         Me.UrlaubGridControl.DataSource = Me.UrlaubBindingSource
+        Me.PrintableComponentLinkUrlaub.SetDataObject(Me.UrlaubGridControl)
+        Me.PrintableComponentLinkFehlzeit.SetDataObject(Me.Fehlzeit_mitarbeiterGridControl)
         Me.dbArbeitszeit.MainView = Me.dbArbeitszeitView
         Me.dbArbeitszeit.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.dbArbeitszeitView})
         Me.dbArbeitszeitView.GridControl = Me.dbArbeitszeit
@@ -1761,6 +1811,7 @@ Partial Class MdiMitarbeiter
         Me.dbProvisionGrid.Size = New System.Drawing.Size(880, 260)
         Me.MATabProvision.Controls.Add(Me.dbProvisionGrid)
         Me.FilterEmployees.Name = "FilterEmployees"
+        Me.FilterEmployees.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.ImageComboBoxItem() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Alle Mitarbeiter", -1, -1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Aktive Mitarbeiter", 0, -1)})
         Me.FilterEmployees.Dock = System.Windows.Forms.DockStyle.Top
         Me.FilterEmployees.Height = 26
         Me.EmployeeList.Name = "EmployeeList"

@@ -410,6 +410,8 @@ Partial Class MdiSystemeinstellungen
         Me.XtraTabPageMisc = New DevExpress.XtraTab.XtraTabPage()
         Me.XtraScrollableControl2 = New DevExpress.XtraEditors.XtraScrollableControl()
         Me.AutoUpdateGroup = New DevExpress.XtraEditors.GroupControl()
+        Me.SysCalrodexFtpServer = New DevExpress.XtraEditors.TextEdit()
+        Me.LSysCalrodexFtpServer = New DevExpress.XtraEditors.LabelControl()
         Me.SysSalonpilotFtpServer = New DevExpress.XtraEditors.TextEdit()
         Me.LSysSalonpilotFtpServer = New DevExpress.XtraEditors.LabelControl()
         Me.AutoUpdate = New DevExpress.XtraEditors.CheckEdit()

@@ -39,7 +39,7 @@ Partial Public Class MdiTerminplaner
     Private activeDay As DateTime                                    ' aktiver Tag
     Private defaultScheduleSync As String                            ' Default Terminabgleichsmodus
     Private contextMenuPayCustomer As ToolStripItem                  ' Menuitem
-    Private reminderList As List(Of CReminder)                       ' Liste der Reminder
+    Private reminderList As New List(Of CReminder)                   ' Liste der Reminder
     Private worktimeBrightness As Single                             ' Farbhelligkeit für Arbeitszeit
     Private worktimeSaturation As Single                             ' Farbsättigung für Arbeitszeit
     Private holidayoftheyear As CPublicHolidaysOfAYear               ' Feiertage des aktuellen Jahres
@@ -63,21 +63,21 @@ Partial Public Class MdiTerminplaner
     Private blocked As Boolean
     Private mousex, mousey As Integer
     Private isAlreadyDeletedByPreview As Boolean
-    Private alreadyProtocoled As List(Of Integer)
+    Private alreadyProtocoled As New List(Of Integer)
     ''' <summary>
     ''' Declared Friend, so other classes in this assembly can read and replace the list. Any code
     ''' that changes it must run on the UI thread if it touches the dialogs.
     ''' </summary>
-    Friend remList As List(Of DlgTaskReminder)
+    Friend remList As New List(Of DlgTaskReminder)
     Private prevStart As Date
     Private vacyear As Integer
     ''' <summary>
     ''' Dictionary.Add throws on a duplicate Integer key, so each key holds exactly one list, and
     ''' entries for a key go into that list.
     ''' </summary>
-    Private vacationDict As Dictionary(Of Integer, List(Of CDbSessionObject))
+    Private vacationDict As New Dictionary(Of Integer, List(Of CDbSessionObject))
     Private prevBorderColor As Color
-    Private prevResource As CSchedEmployee
+    Private prevResource As New CSchedEmployee
 #End Region
 
 End Class

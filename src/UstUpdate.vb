@@ -28,7 +28,13 @@ Public Class UstUpdate
         ' Dieser Aufruf ist für den Designer erforderlich.
         InitializeComponent()
 
-        InitiaIize_Component()
+        ' The credentials are not in this source (their cipher texts are placeholders): without them
+        ' the databases open as at the start.
+        Try
+            InitiaIize_Component()
+        Catch ex As FormatException
+        Catch ex As System.Security.Cryptography.CryptographicException
+        End Try
 
         ' Hinzufügen von Initialisierungen nach dem Aufruf von InitializeComponent()
 

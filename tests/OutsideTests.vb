@@ -24,6 +24,7 @@ Public Class OutsideTests
         Environment.SetEnvironmentVariable("SALONPILOT_DRIVES", Path.Combine(_folder, "drives"))
         Environment.SetEnvironmentVariable("SALONPILOT_PRINT_DIR", Path.Combine(_folder, "print"))
         CDatabaseManager.this = Nothing
+        CDatabaseManager.Create().InitConfig()
         CDatabaseManager.Create().Init("", "")
         CApplicationManager.UserDataDirectory = Path.Combine(_folder, "user")
         Directory.CreateDirectory(CApplicationManager.UserDataDirectory)
@@ -168,7 +169,7 @@ Public Class OutsideTests
 
 #Region "Backup"
 
-    <Test, Ignore("not yet passing in the whole run")>
+    <Test>
     Public Sub BackupMakesAPasswordZipThatTheRestoreBringsBack()
         Dim dataDir As String = Environment.GetEnvironmentVariable("SALONPILOT_DATA")
         CApplicationManager.DataDirectory = dataDir & "/"
@@ -295,13 +296,16 @@ Public Class OutsideTests
         Return c
     End Function
 
+    ''' <summary>A cash receipt as the register makes it from its income.</summary>
     Private Function Receipt(total As Decimal) As CReceiptIO
-        Dim r As New CReceiptIO()
-        r.receiptNumber = "1001"
-        r.receiptDate = Date.Now
-        r.total = total
-        r.SumCash = total
-        Return r
+        Dim c As New CIncomeValue
+        c.Beleg = "1001"
+        c.IncomeDate = Date.Today
+        c.IncomeTime = Date.Now.TimeOfDay
+        c.CashKind = CIncomeValue.ECashKindConst.CASH
+        c.Sum = total
+        c.byCash = total
+        Return New CReceiptIO(c, Nothing)
     End Function
 
     <Test>
@@ -311,7 +315,7 @@ Public Class OutsideTests
         Assert.IsFalse(tse.IsAvailable)
     End Sub
 
-    <Test, Ignore("not yet passing in the whole run")>
+    <Test>
     Public Sub SetUpTseSignsReceiptsWithRisingCountersAndExports()
         Dim drive As String = Path.Combine(_folder, "drives", "E")
         Directory.CreateDirectory(drive)
@@ -323,8 +327,11 @@ Public Class OutsideTests
         Assert.IsNotEmpty(tse.GetPublicKey())
 
         Dim err As String = ""
+        ' the register signs in the current cash account, whose frame gives the VAT rates
+        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
         Dim first As CTseAPIBase.TransactionEssentialData = tse.RecordAndSignBon(Receipt(12.5D), err)
         Dim second As CTseAPIBase.TransactionEssentialData = tse.RecordAndSignBon(Receipt(30D), err)
+        CCashAccount.CurrentCashAccount = Nothing
         Assert.AreEqual("", err)
         Assert.AreEqual(first.TransactionNumber + 1, second.TransactionNumber)
         Assert.That(second.SignatureCounter, Iz.GreaterThan(first.SignatureCounter))
@@ -360,7 +367,7 @@ Public Class OutsideTests
         Assert.IsTrue(card.hasError)
     End Sub
 
-    <Test, Ignore("not yet passing in the whole run")>
+    <Test>
     Public Sub CardPaymentIsApprovedOrDeclinedAndTheDayIsClosed()
         ' the profile as the program writes it, naming the simulated terminal and the amount it declines
         Dim ini As String = Path.Combine(ProgramFolder, "cardterm.ini")
@@ -372,7 +379,8 @@ Public Class OutsideTests
         Try
             Assert.AreEqual(CCashCardGeneric.ECode.OK, card.BookValue(12.5D))
             Assert.AreEqual(CCashCardGeneric.ECode.ABORTED, card.BookValue(13.13D))
-            Assert.IsTrue(card.hasError)
+            ' the checkout shows this message (the logoff after each booking clears hasError)
+            Assert.AreEqual("Abbruch des Vorgangs am Terminal", card.errMessage)
             Assert.AreEqual(CCashCardGeneric.ECode.OK, card.TerminalCashClose())
             StringAssert.Contains("Anzahl: 1" & vbLf & "Summe: 12,50 EUR", IO.File.ReadAllText(journal))
         Finally
@@ -396,7 +404,7 @@ Public Class OutsideTests
     ''' A small SMTP and POP3 server on 127.0.0.1 sharing one mailbox (for the tests only): SMTP
     ''' AUTH LOGIN with one password, POP3 with UIDL and deletion committed by QUIT.
     ''' </summary>
-    Private NotInheritable Class LocalMailServer
+    Friend NotInheritable Class LocalMailServer
         Implements IDisposable
 
         Public ReadOnly Mails As New List(Of String)

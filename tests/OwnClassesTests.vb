@@ -1,7 +1,29 @@
 Imports System.IO
 
-<TestFixture>
+<TestFixture, NonParallelizable>
 Public Class OwnClassesTests
+
+    Private _folder As String
+
+    ' CWorkTimeData opens its session to the databases when the class is first used.
+    <OneTimeSetUp>
+    Public Sub CreateDatabases()
+        _folder = Path.Combine(Path.GetTempPath(), "salonpilot_own_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(_folder)
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", _folder)
+        CDatabaseManager.this = Nothing
+        CDatabaseManager.Create().Init("", "")
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub RemoveFolder()
+        CDatabaseManager.this = Nothing
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
+        Try
+            Directory.Delete(_folder, True)
+        Catch
+        End Try
+    End Sub
 
     <Test>
     Public Sub BarCodeCompletesAndCorrectsTheEan13CheckDigit()
@@ -91,7 +113,7 @@ Public Class OwnClassesTests
         Assert.AreEqual(3, mixed.UpperRight)
     End Sub
 
-    <Test, Ignore("not yet passing in the whole run")>
+    <Test>
     Public Sub WorkdayHoursAreSpanLessPause()
         Dim wt As New CWorkTimeData With {.from = #9:00:00 AM#, .until = #6:00:00 PM#, .pauseFrom = #12:00:00 PM#, .pauseUntil = #1:00:00 PM#}
         Assert.AreEqual(8.0, wt.HoursPerDay(), 0.0001)

@@ -54,3 +54,10 @@ INSERT INTO "rights" ("id", "bezeichnung", "gruppe", "intern") VALUES (8, 'Diens
 INSERT INTO "rights" ("id", "bezeichnung", "gruppe", "intern") VALUES (9, 'Mitarbeiter', 2, 'staff');
 INSERT INTO "rights" ("id", "bezeichnung", "gruppe", "intern") VALUES (10, 'Marketing', 3, 'marketing');
 INSERT INTO "rights" ("id", "bezeichnung", "gruppe", "intern") VALUES (11, 'Bonussystem', 3, 'bonus');
+-- What the user-data updates add (CUserUpdater): the free-access group 99 and the rights read by name
+INSERT INTO "group" ("id", "bezeichnung") VALUES (99, 'Freier Zugang');
+INSERT INTO "rights" ("id", "bezeichnung", "gruppe", "intern") VALUES (12, 'Protokoll', 3, 'protocol');
+INSERT INTO "rights" ("id", "bezeichnung", "gruppe", "intern") VALUES (13, 'E-Mail', 99, 'email');
+INSERT INTO "rights" ("id", "bezeichnung", "gruppe", "intern") VALUES (14, 'Auswertungen', 2, 'statistics');
+INSERT INTO "rights" ("id", "bezeichnung", "gruppe", "intern") VALUES (15, 'Listen', 2, 'lists');
+INSERT INTO "rights" ("id", "bezeichnung", "gruppe", "intern") VALUES (16, 'Geldtasche', 2, 'transferaccount');

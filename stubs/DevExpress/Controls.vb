@@ -184,12 +184,13 @@ Namespace DevExpress.XtraEditors
             OnClick(EventArgs.Empty)
         End Sub
 
+        ''' <summary>The form takes the button's DialogResult before the Click handlers run, so a handler can change it.</summary>
         Protected Overrides Sub OnClick(e As EventArgs)
-            MyBase.OnClick(e)
             If DialogResult <> DialogResult.None Then
                 Dim f = FindForm()
                 If f IsNot Nothing Then f.DialogResult = DialogResult
             End If
+            MyBase.OnClick(e)
         End Sub
 
         Public Overrides Property Text As String

@@ -558,7 +558,15 @@ Namespace DevExpress.XtraBars
         Friend Shared Sub Apply(ti As ToolStripItem, large As Boolean)
             Dim link = DirectCast(ti.Tag, BarItemLink)
             Dim item = link.Item
-            ti.Available = item.IsShown AndAlso link.Visible
+            Dim shown = item.IsShown AndAlso link.Visible
+            If ti.Available <> shown Then
+                ti.Available = shown
+                ' Mono neither lays the strip out again nor repaints it by itself.
+                If ti.Owner IsNot Nothing Then
+                    ti.Owner.PerformLayout()
+                    ti.Owner.Invalidate()
+                End If
+            End If
             ti.Enabled = item.Enabled AndAlso (link.Group Is Nothing OrElse link.Group.Enabled)
             If TypeOf ti Is ToolStripControlHost Then Return
             ti.Text = item.Caption

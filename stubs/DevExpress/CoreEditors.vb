@@ -236,9 +236,11 @@ Namespace DevExpress.XtraEditors
 
         Public Overrides Property Text As String
             Get
+                If Inner Is Nothing Then Return MyBase.Text
                 Return Inner.Text
             End Get
             Set(value As String)
+                If Inner Is Nothing Then MyBase.Text = value : Return
                 Inner.Text = value
             End Set
         End Property

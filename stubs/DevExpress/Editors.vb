@@ -314,6 +314,7 @@ Namespace DevExpress.XtraEditors
 
         Public Overrides Property Text As String
             Get
+                If Properties Is Nothing Then Return MyBase.Text
                 Return Properties.GetDisplayText(EditValue)
             End Get
             Set(value As String)
@@ -420,10 +421,23 @@ Namespace DevExpress.XtraEditors
             Return item
         End Function
 
+        Private _selecting As Boolean
+
         Protected Overrides Sub OnComboSelected()
-            If Combo.SelectedIndex >= 0 Then SetEditValue(ValueOfItem(Combo.SelectedItem), False)
+            _selecting = True
+            Try
+                If Combo.SelectedIndex >= 0 Then SetEditValue(ValueOfItem(Combo.SelectedItem), False)
+            Finally
+                _selecting = False
+            End Try
             RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
             RaiseEvent SelectedValueChanged(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>An EditValue set in code that selects an item raises SelectedIndexChanged too.</summary>
+        Protected Overrides Sub OnEditValueChanged()
+            MyBase.OnEditValueChanged()
+            If Not _selecting AndAlso Combo.SelectedIndex >= 0 Then RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
         End Sub
 
         Public Property SelectedIndex As Integer
@@ -431,11 +445,16 @@ Namespace DevExpress.XtraEditors
                 Return Combo.SelectedIndex
             End Get
             Set(value As Integer)
-                If value >= 0 AndAlso value < Combo.Items.Count Then
-                    EditValue = ValueOfItem(Combo.Items(value))
-                Else
-                    EditValue = Nothing
-                End If
+                _selecting = True
+                Try
+                    If value >= 0 AndAlso value < Combo.Items.Count Then
+                        EditValue = ValueOfItem(Combo.Items(value))
+                    Else
+                        EditValue = Nothing
+                    End If
+                Finally
+                    _selecting = False
+                End Try
                 RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
             End Set
         End Property
@@ -453,6 +472,7 @@ Namespace DevExpress.XtraEditors
 
         Public Overrides Property Text As String
             Get
+                If Combo Is Nothing Then Return MyBase.Text
                 Return Combo.Text
             End Get
             Set(value As String)
@@ -835,6 +855,7 @@ Namespace DevExpress.XtraEditors
 
         Public Overrides Property Text As String
             Get
+                If Properties Is Nothing Then Return MyBase.Text
                 Return Properties.Caption
             End Get
             Set(value As String)

@@ -188,6 +188,16 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>The text of the selected item (DlgEmployeeIdentification.SelectedEmployee reads it).</summary>
+        Public Overrides Property Text As String
+            Get
+                Return If(List.SelectedItem Is Nothing, "", List.GetItemText(List.SelectedItem))
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+
         Public Property SelectedValue As Object
             Get
                 If List.DataSource Is Nothing Then

@@ -129,6 +129,8 @@ Namespace DevExpress.XtraScheduler
     Public Class CustomFieldCollection
         Private ReadOnly _values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
         Friend Changed As Action(Of String)
+        ''' <summary>The value types of the storage's custom field mappings; an assigned value is held as its mapping's type.</summary>
+        Friend Types As Func(Of String, FieldValueType)
 
         Default Public Property Item(name As String) As Object
             Get
@@ -137,10 +139,28 @@ Namespace DevExpress.XtraScheduler
                 Return Nothing
             End Get
             Set(value As Object)
-                _values(name) = value
+                _values(name) = AsMappedType(name, value)
                 Changed?.Invoke(name)
             End Set
         End Property
+
+        ''' <summary>An empty text for a number, date or yes/no field is no value (DBNull); other texts are converted.</summary>
+        Private Function AsMappedType(name As String, value As Object) As Object
+            If Types Is Nothing OrElse Not TypeOf value Is String Then Return value
+            Dim tp As Type
+            Select Case Types(name)
+                Case FieldValueType.Integer : tp = GetType(Integer)
+                Case FieldValueType.Boolean : tp = GetType(Boolean)
+                Case FieldValueType.DateTime : tp = GetType(DateTime)
+                Case Else : Return value
+            End Select
+            If CStr(value).Trim() = "" Then Return DBNull.Value
+            Try
+                Return Convert.ChangeType(value, tp)
+            Catch ex As FormatException
+                Return value
+            End Try
+        End Function
 
         Friend Sub SetSilent(name As String, value As Object)
             _values(name) = value
@@ -356,6 +376,7 @@ Namespace DevExpress.XtraScheduler
             _statusId = src._statusId
             _resourceId = src._resourceId
             Location = src.Location
+            CustomFields.Types = src.CustomFields.Types
             CustomFields.CopyFrom(src.CustomFields)
             Changed()
         End Sub
@@ -821,7 +842,7 @@ Namespace DevExpress.XtraScheduler
             If l Is Nothing Then Return
             For Each row In l
                 Dim a As Appointment = Nothing
-                If Not old.TryGetValue(RowKey(row), a) Then a = New Appointment()
+                If Not old.TryGetValue(RowKey(row), a) Then a = New Appointment() : a.CustomFields.Types = AddressOf CustomFieldType
                 ReadRow(a, row)
                 a.Row = row
                 a.Storage = Me
@@ -858,6 +879,11 @@ Namespace DevExpress.XtraScheduler
                 a.CustomFields.SetSilent(m.Name, If(GetField(row, m.Member), DBNull.Value))
             Next
         End Sub
+
+        Friend Function CustomFieldType(name As String) As FieldValueType
+            Dim m = CustomFieldMappings.FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase))
+            Return If(m Is Nothing, FieldValueType.Object, m.ValueType)
+        End Function
 
         Friend Sub WriteRow(a As Appointment, row As Object)
             Owner.Writing = True
@@ -1142,11 +1168,13 @@ Namespace DevExpress.XtraScheduler
         End Sub
 
         Public Function CreateAppointment(type As AppointmentType) As Appointment
-            Return New Appointment(type)
+            Dim a As New Appointment(type)
+            a.CustomFields.Types = AddressOf Appointments.CustomFieldType
+            Return a
         End Function
 
         Public Function CreateAppointment(type As AppointmentType, start As DateTime, duration As TimeSpan) As Appointment
-            Dim a As New Appointment(type)
+            Dim a = CreateAppointment(type)
             a.Start = start
             a.Duration = duration
             Return a

@@ -150,7 +150,7 @@ Namespace DevExpress.XtraScheduler.UI
         Private Sub ReloadItems()
             Dim now = If(_scheduler Is Nothing OrElse _scheduler.Storage Is Nothing, "",
                          String.Join("|", _scheduler.Storage.Resources.Items.Select(Function(r) Convert.ToString(r.Id) & ":" & r.Caption)))
-            If now = _shown AndAlso Items.Count = _scheduler.Storage.Resources.Items.Count Then
+            If _scheduler IsNot Nothing AndAlso _scheduler.Storage IsNot Nothing AndAlso now = _shown AndAlso Items.Count = _scheduler.Storage.Resources.Items.Count Then
                 For i = 0 To Items.Count - 1
                     Dim it = TryCast(Items(i), ResourceCheckedListBoxItem)
                     If it IsNot Nothing Then it.Rebind(_scheduler.Storage.Resources.Items(i))

@@ -1,0 +1,265 @@
+Imports System.IO
+Imports System.Reflection
+Imports DevExpress.XtraScheduler
+
+''' <summary>
+''' The appointment book on a fresh data folder with two active employees (AB, CD) and two
+''' customers: an appointment made the way the edit form makes it (EditAppointmentController) is
+''' saved to the termin table and shown in the employee's column after a restart; moving it,
+''' marking the customer here and deleting it are saved; a booking on a day off asks first; the day
+''' plan; the activity types; a task due in one minute raises its reminder.
+''' </summary>
+<TestFixture, NonParallelizable>
+Public Class AppointmentJobTests
+
+    Private _folder As String
+    Private _oldDir As String
+    Private _employees As New List(Of Integer)
+    Private _customer As CCustomerData
+    Private ReadOnly _tomorrow As Date = Today.AddDays(1)
+    Private ReadOnly _messages As New List(Of String)
+    Private _dismiss As Timer
+
+    <OneTimeSetUp>
+    Public Sub CreateSalon()
+        _oldDir = Environment.CurrentDirectory
+        _folder = Path.Combine(Path.GetTempPath(), "salonpilot_termin_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(_folder)
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", _folder)
+        Environment.SetEnvironmentVariable("SALONPILOT_PRINT_DIR", Path.Combine(_folder, "print"))
+        CDatabaseManager.this = Nothing
+        CDatabaseManager.Create().InitConfig()
+        CDatabaseManager.Create().Init("", "")
+        ' The calendar looks for its texts in Languages\ beside the running program (here the test
+        ' runner) and says so in a message box; the messages shown are closed and kept.
+        _dismiss = New Timer With {.Interval = 100}
+        AddHandler _dismiss.Tick, AddressOf DismissMessages
+        _dismiss.Start()
+        Try
+            ApplicationFrame.Create()
+        Catch ex As InvalidOperationException
+        End Try
+        ' employees as the installation assistant creates them: employee, work week, calendar resource
+        For Each n In {"AB", "CD"}
+            Dim emp As New CEmployeeData With {.christianName = "Vor" & n, .familyName = "Nach" & n, .nickname = n,
+                                               .birthday = New Date(1990, 1, 1), .entryDate = New Date(2020, 1, 1), .position = 1,
+                                               .appointmentColor = Color.LightBlue, .companyID = 1, .personnelNumber = "P" & n}
+            emp.insert()
+            emp.insertWorkWeek()
+            CResourceData.newByRID(emp.id).AssignResource(emp)
+            _employees.Add(emp.id)
+        Next
+        For Each n In {"Muster", "Beispiel"}
+            Dim c As New CCustomerData() With {.vorname = "Anna", .nachname = n, .ort = "", .strasse = "", .plz = "",
+                                               .email = "", .telefon = "", .mobil = "", .bemerkungen = "", .anrede = "Frau"}
+            c.insert()
+            If _customer Is Nothing Then _customer = c
+        Next
+    End Sub
+
+    Private Sub DismissMessages(sender As Object, e As EventArgs)
+        For Each frm In Application.OpenForms.Cast(Of Form)().ToList()
+            If frm.GetType().Name = "MessageBoxForm" Then
+                Dim f = frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                _messages.Add(If(f Is Nothing, frm.Text, Convert.ToString(f.GetValue(frm))))
+                frm.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Messages other than the missing language file.</summary>
+    Private Function OtherMessages() As String
+        Return String.Join(" | ", _messages.Where(Function(m) Not m.StartsWith("Language files")))
+    End Function
+
+    <SetUp>
+    Public Sub ClearMessages()
+        _messages.Clear()
+    End Sub
+
+    <TearDown>
+    Public Sub NoOtherMessage()
+        Assert.AreEqual("", OtherMessages())
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub RemoveFolder()
+        _dismiss.Stop()
+        _dismiss.Dispose()
+        CProtocol.enabled = False
+        CDatabaseManager.this = Nothing
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
+        Environment.SetEnvironmentVariable("SALONPILOT_PRINT_DIR", Nothing)
+        Environment.CurrentDirectory = _oldDir
+        GetType(ApplicationFrame).GetField("_this", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
+        Try
+            Directory.Delete(_folder, True)
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>The appointment book, shown on its own (the main window is not shown in tests).</summary>
+    Private Shared Function OpenBook() As MdiTerminplaner
+        Dim f As New MdiTerminplaner()
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>The book closes as a child of the main window (its Dispose tells the main window).</summary>
+    Private Shared Sub CloseBook(f As MdiTerminplaner)
+        f.Hide()
+        f.MdiParent = ApplicationFrame.Create()
+        f.Close()
+    End Sub
+
+    Private Shared Sub Invoke(f As MdiTerminplaner, name As String, ParamArray args As Object())
+        GetType(MdiTerminplaner).GetMethods(BindingFlags.NonPublic Or BindingFlags.Instance).
+            First(Function(m) m.Name = name AndAlso m.GetParameters().Length = args.Length).Invoke(f, args)
+    End Sub
+
+    ''' <summary>What MyAppointmentEditForm does on OK: the controller takes the values and applies them.</summary>
+    Private Function MakeAppointment(f As MdiTerminplaner, start As Date, minutes As Integer, employee As Integer, subject As String) As Appointment
+        Dim apt As Appointment = f.MySchedulerStorage.CreateAppointment(AppointmentType.Normal)
+        apt.Start = start
+        apt.Duration = TimeSpan.FromMinutes(minutes)
+        apt.ResourceId = employee
+        Dim controller As New EditAppointmentController(f.dbTerminplaner, apt)
+        controller.CustomerID = CStr(_customer.id)
+        controller.CustomerName = _customer.nachname & ", " & _customer.vorname
+        controller.Subject = subject
+        controller.CustomerState = MdiTerminplaner.ServiceState.planned
+        controller.ApplyChanges()
+        Return apt
+    End Function
+
+    Private Shared Function StoredAppointments() As List(Of CAppointmentData)
+        Return If(CAppointmentData.retrieveList(""), New List(Of CAppointmentData))
+    End Function
+
+    Private Shared Sub RemoveAll()
+        For Each a As CAppointmentData In StoredAppointments()
+            a.delete()
+        Next
+    End Sub
+
+    ' Job 46: tomorrow 10:00 for 45 minutes with AB is saved and is in AB's column after a restart.
+    <Test>
+    Public Sub AppointmentIsSavedAndShownAfterRestart()
+        RemoveAll()
+        Dim f = OpenBook()
+        MakeAppointment(f, _tomorrow.AddHours(10), 45, _employees(0), "Schnitt")
+        CloseBook(f)
+
+        Dim g = OpenBook()
+        Try
+            Dim apts = g.MySchedulerStorage.GetAppointments(_tomorrow, _tomorrow.AddDays(1))
+            Assert.AreEqual(1, apts.Count)
+            Assert.AreEqual(_tomorrow.AddHours(10), apts(0).Start)
+            Assert.AreEqual(TimeSpan.FromMinutes(45), apts(0).Duration)
+            Assert.AreEqual(_employees(0), CInt(apts(0).ResourceId))
+            Assert.AreEqual(_customer.id, CInt(apts(0).CustomFields("KundenID")))
+            Assert.AreEqual(2, g.MySchedulerStorage.Resources.Items.Count)
+        Finally
+            CloseBook(g)
+        End Try
+    End Sub
+
+    ' Job 46/48: moving it to 11:00 and marking the customer here are saved; deleting removes the row.
+    <Test>
+    Public Sub MoveHereAndDeleteAreSaved()
+        RemoveAll()
+        Dim f = OpenBook()
+        Try
+            Dim apt = MakeAppointment(f, _tomorrow.AddHours(10), 45, _employees(1), "Farbe")
+            apt.Start = _tomorrow.AddHours(11)
+            f.dbTerminplaner.SelectedAppointments.Clear()
+            f.dbTerminplaner.SelectedAppointments.Add(apt)
+            Invoke(f, "setServiceState", MdiTerminplaner.ServiceState.here)
+            Dim stored = StoredAppointments()(0)
+            Assert.AreEqual(_tomorrow.AddHours(11), stored.startDate)
+            Assert.AreEqual(CInt(MdiTerminplaner.ServiceState.here), stored.seviceStatus)
+
+            Invoke(f, "DeleteSelectedAppointments")
+            Assert.AreEqual(0, StoredAppointments().Count)
+        Finally
+            CloseBook(f)
+        End Try
+    End Sub
+
+    ' Job 46: with the absence check on, a booking on an employee's day off (Sunday) asks first;
+    ' without "yes" nothing is booked.
+    <Test>
+    Public Sub DayOffAsksBeforeBooking()
+        CConfiguration.SysSetProfile("SchedulerCheckForHoliday", 1)
+        Dim f = OpenBook()
+        Try
+            Dim sunday = _tomorrow
+            While sunday.DayOfWeek <> DayOfWeek.Sunday
+                sunday = sunday.AddDays(1)
+            End While
+            f.dbTerminplaner.GoToDate(sunday)
+            ' the cell the user clicks in CD's column
+            GetType(SchedulerControl).GetMethod("SelectCell", BindingFlags.NonPublic Or BindingFlags.Instance).
+                Invoke(f.dbTerminplaner, New Object() {sunday.AddHours(10), TimeSpan.FromMinutes(45), f.MySchedulerStorage.Resources.Items(1)})
+            Dim before = StoredAppointments().Count
+            Invoke(f, "CreateNewAppointment")
+            Dim question = _messages.FirstOrDefault(Function(m) m.StartsWith("CD ist an diesem Tag nicht im Salon"))
+            Assert.IsNotNull(question, String.Join(" | ", _messages))
+            _messages.Remove(question)
+            Assert.AreEqual(before, StoredAppointments().Count)
+        Finally
+            CConfiguration.SysSetProfile("SchedulerCheckForHoliday", 0)
+            CloseBook(f)
+        End Try
+    End Sub
+
+    ' Job 49: the day plan holds both appointments of the day with their employees.
+    <Test>
+    Public Sub DayPlanListsTheAppointmentsOfTheDay()
+        RemoveAll()
+        Dim f = OpenBook()
+        Try
+            MakeAppointment(f, _tomorrow.AddHours(10), 45, _employees(0), "Schnitt")
+            MakeAppointment(f, _tomorrow.AddHours(10).AddMinutes(45), 30, _employees(0), "Föhnen")
+        Finally
+            CloseBook(f)
+        End Try
+        Using rep As New RepTerminList(_tomorrow, _tomorrow.AddHours(23).AddMinutes(55))
+            Dim t = CType(rep.DataSource, DataTable)
+            Assert.AreEqual(2, t.Rows.Count)
+            Assert.AreEqual("AB", t.Rows(0)("mitarbeiter"))
+        End Using
+    End Sub
+
+    ' Job 45: the activity types are the calendar's labels.
+    <Test>
+    Public Sub ActivityTypesAreTheCalendarLabels()
+        Dim f = OpenBook()
+        Try
+            Dim labels = CSchedule.Create.GetLabels()
+            Assert.That(labels.Count, [Is].GreaterThanOrEqualTo(6))
+            Assert.AreEqual(labels.Count, f.MySchedulerStorage.Appointments.Labels.Count)
+        Finally
+            CloseBook(f)
+        End Try
+    End Sub
+
+    ' Job 50: a task due in one minute with a reminder raises its reminder window.
+    <Test>
+    Public Sub TaskDueInOneMinuteRaisesItsReminder()
+        Dim task As New CTaskData With {.subject = "Rückruf", .remark = "", .tags = "", .employee = _employees(0),
+                                        .day = Today, .time = Now.AddMinutes(1), .reminder = 5}
+        task.insert()
+        Assert.IsFalse(task.hasError, task.errMessage)
+        Dim f = OpenBook()
+        Try
+            Invoke(f, "TimerReminder_Tick", Nothing, EventArgs.Empty)
+            Assert.AreEqual(1, f.remList.Count)
+            Assert.AreEqual(task.id, f.remList(0).TaskID)
+            f.remList(0).Close()
+        Finally
+            CloseBook(f)
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,344 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' Cash register jobs on a fresh data folder, through the register's own classes: the receipt
+''' built in MdiKasse's position list and booked by its CInvoice (the step after DlgKassieren),
+''' parking, return mode, coupons, the storno steps after DlgStornotext and the daily close
+''' dialog's figures.
+''' </summary>
+<TestFixture, NonParallelizable>
+Public Class CashJobTests
+
+    Private _folder As String
+    Private _printDir As String
+    Private _dir As String
+    Private _kasse As MdiKasse
+    Private _invoice As CInvoice
+
+    <OneTimeSetUp>
+    Public Sub CreateDatabases()
+        _dir = Environment.CurrentDirectory
+        _folder = Path.Combine(Path.GetTempPath(), "salonpilot_cash_" & Guid.NewGuid().ToString("N"))
+        _printDir = Path.Combine(_folder, "print")
+        Directory.CreateDirectory(_folder)
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", _folder)
+        Environment.SetEnvironmentVariable("SALONPILOT_PRINT_DIR", _printDir)
+        CDatabaseManager.this = Nothing
+        CDatabaseManager.Create().InitConfig()
+        CDatabaseManager.Create().Init("", "")
+        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CTseManager.Create(New CCompanyData())
+        ' the cash day opened with 100.00 (AskForCashBalance's bookings after dlgKassenstartbestand)
+        Dim start As New CBalance With {.Balance = 100D, .CashAccountId = 1, .BalanceDate = GlobalCache.Today}
+        start.insert()
+        CCashCloseData.openCashClose(GlobalCache.Today, 1, 100D)
+        CCurrencyControl.OpenNewCurrency(CCashAccount.CurrentCashAccount)
+        ' as at start (ApplicationFrame): stock bookings go through the object manager
+        CDbObjectManager.Create().Add(New CArticle(CDatabaseManager.Create().GetConnection("artikel", ""), Nothing))
+        CConfiguration.SysSetProfile("Invoice Printer Type", 2, "")
+        CConfiguration.SysSetProfile("Invoice Ticket Printer", "bon-kasse", "")
+        _kasse = New MdiKasse()
+        _kasse.MyCreditList = New CReceiptPositionController(_kasse.CreditListNew)
+        _invoice = CType(Member("Invoice").GetValue(_kasse), CInvoice)
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub RemoveFolder()
+        Try
+            _kasse.Dispose()
+        Catch
+        End Try
+        CCashAccount.CurrentCashAccount = Nothing
+        CDatabaseManager.this = Nothing
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
+        Environment.SetEnvironmentVariable("SALONPILOT_PRINT_DIR", Nothing)
+        Environment.CurrentDirectory = _dir
+        Try
+            Directory.Delete(_folder, True)
+        Catch
+        End Try
+    End Sub
+
+    Private Shared Function Member(name As String) As FieldInfo
+        Return GetType(MdiKasse).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance)
+    End Function
+
+    ''' <summary>An article as the article form stores it: vat is the index of the VAT set (1 = 7 %, 2 = 19 %).</summary>
+    Private Shared Function Article(ean As String, price As Decimal, vat As Integer, stock As Integer) As CArticleData
+        Dim a As New CArticleData() With {.name = "Pflege " & ean, .ean = ean, .price = price, .vat = vat, .stockAmount = stock}
+        a.insert()
+        Assert.IsFalse(a.hasError, a.errMessage)
+        Return a
+    End Function
+
+    Private Shared Function Position(ean As String, text As String, amount As Integer, price As Decimal, vat As Decimal, kind As EProductKind) As CIncomePositionValue
+        Dim p As New CIncomePositionValue
+        p.ArticleNo = ean
+        p.Description = text
+        p.Amount = amount
+        p.Price = price
+        p.Vat = vat
+        p.ProductKind = kind
+        p.ProductGroup = If(kind = EProductKind.service, "Schnitt", "Pflege")
+        p.Employee = "AB"
+        p.EmployeeId = 7
+        p.calculateSum()
+        Return p
+    End Function
+
+    ''' <summary>A chance customer at the register, as SetChanceCustomer leaves it.</summary>
+    Private Sub ChanceCustomer()
+        ' as NewInvoice starts a receipt
+        _invoice.clear()
+        _invoice.currentCashAccount = CCashAccount.CurrentCashAccount
+        _kasse.MyCreditList.RemoveAll()
+        _invoice.Kundennummer = "999999"
+        _invoice.Nachname = "Laufkunde"
+        _invoice.currentCustomer = New CCustomerData() With {.id = 999999, .nachname = "Laufkunde"}
+        _invoice.SetInvoiceTypeByCustomerNumber()
+    End Sub
+
+    ''' <summary>CInvoice.Kassieren's booking step with the values DlgKassieren hands over.</summary>
+    Private Function Pay(kind As Integer, bar As Decimal, ec As Decimal, given As Decimal, Optional coupon As Decimal = 0, Optional couponNo As String = "") As Boolean
+        Dim save As MethodInfo = GetType(CInvoice).GetMethod("SaveCreditList", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Return CBool(save.Invoke(_invoice, New Object() {coupon, 0D, kind, bar, ec, 0D, 0D, 0D, given, couponNo, ""}))
+    End Function
+
+    <Test>
+    Public Sub SaleOfAServiceAndTwoArticlesInCashStoresTotalsVatLowersStockAndPrints()
+        Dim a7 As CArticleData = Article("K-07", 10.7D, 1, 4)
+        Article("K-19", 11.9D, 2, 4)
+        Dim balanceBefore As Decimal = CCashBalance.Balance(1)
+        ChanceCustomer()
+        _invoice.AddProductToCreditlist(Position("D-1", "Haarschnitt", 1, 59.5D, 19D, EProductKind.service), True)
+        _invoice.AddProductToCreditlist(Position("K-07", "Pflege K-07", 1, 10.7D, 7D, EProductKind.article), True)
+        _invoice.AddProductToCreditlist(Position("K-19", "Pflege K-19", 1, 11.9D, 19D, EProductKind.article), True)
+        Assert.AreEqual(82.1D, _invoice.Summe)
+
+        Assert.IsTrue(Pay(CIncomeValue.ECashKindConst.CASH, 82.1D, 0D, 100D))
+
+        Dim inc As New CIncomeValue(_invoice.InvoiceID)
+        Assert.AreEqual(82.1D, inc.Sum)
+        Assert.AreEqual(82.1D, inc.byCash)
+        Assert.AreEqual(100D, inc.Given)
+        Assert.AreEqual(3, inc.positionListData.Count)
+        Assert.AreEqual(71.4D, inc.sumOfVatSet(19D))
+        Assert.AreEqual(10.7D, inc.sumOfVatSet(7D))
+        Assert.AreEqual(12.1D, inc.vatSum)
+        Assert.AreEqual(balanceBefore + 82.1D, CCashBalance.Balance(1))
+        Dim back As New CArticleData()
+        back.retrieveByEAN("K-07")
+        Assert.AreEqual(3, back.stockAmount)
+
+        _invoice.Print(inc.id, False)
+        Dim text As String = System.Text.Encoding.GetEncoding(1252).GetString(File.ReadAllBytes(Path.Combine(_printDir, "bon-kasse")))
+        StringAssert.Contains(inc.Beleg, text)
+        StringAssert.Contains("Haarschnitt", text)
+        StringAssert.Contains(Format(82.1D, "C"), text)
+    End Sub
+
+    <Test>
+    Public Sub EcAndMixedPaymentsBookTheirPaymentKinds()
+        ChanceCustomer()
+        _invoice.AddProductToCreditlist(Position("D-2", "Föhnen", 1, 30D, 19D, EProductKind.service), True)
+        Assert.IsTrue(Pay(CIncomeValue.ECashKindConst.EC, 0D, 30D, 0D))
+        Dim ec As New CIncomeValue(_invoice.InvoiceID)
+        Assert.AreEqual(CIncomeValue.ECashKindConst.EC, ec.CashKind)
+        Assert.AreEqual(30D, ec.byEC)
+        Assert.AreEqual(0D, ec.byCash)
+
+        ChanceCustomer()
+        _invoice.AddProductToCreditlist(Position("D-3", "Färben", 1, 50D, 19D, EProductKind.service), True)
+        Assert.IsTrue(Pay(CIncomeValue.ECashKindConst.EC, 20D, 30D, 20D))
+        Dim mixed As New CIncomeValue(_invoice.InvoiceID)
+        Assert.AreEqual(30D, mixed.byEC)
+        Assert.AreEqual(20D, mixed.byCash)
+    End Sub
+
+    <Test>
+    Public Sub ParkedReceiptComesBackAndIsPaid()
+        ChanceCustomer()
+        _invoice.AddProductToCreditlist(Position("D-4", "Waschen", 1, 12D, 19D, EProductKind.service), True)
+        Assert.IsTrue(_invoice.ParkCreditList())
+        _invoice.clear(True)
+        Dim parked = CParklistValue.retrieveList(1)
+        Assert.AreEqual(1, parked.Count)
+
+        ' back to the register as transferOffenerBon does, then paid
+        Dim park As New CParklistValue(parked(0).id)
+        ChanceCustomer()
+        For Each pv As CParkListPosition In park.positions
+            _invoice.AddProductToCreditlist(pv)
+        Next
+        Assert.AreEqual(12D, _invoice.Summe)
+        Assert.IsTrue(Pay(CIncomeValue.ECashKindConst.CASH, 12D, 0D, 20D))
+        Assert.AreEqual(12D, New CIncomeValue(_invoice.InvoiceID).Sum)
+    End Sub
+
+    <Test>
+    Public Sub ReturnModeBooksANegativeReceiptAndRaisesTheStock()
+        Dim returned As CArticleData = Article("K-RT", 8D, 2, 2)
+        ChanceCustomer()
+        _invoice.BookingState = EnumStateBooking.withdraw
+        Try
+            _invoice.AddProductToCreditlist(returned)
+        Finally
+            _invoice.BookingState = EnumStateBooking.normal
+        End Try
+        Assert.AreEqual(-8D, _invoice.Summe)
+        Assert.IsTrue(Pay(CIncomeValue.ECashKindConst.CASH, -8D, 0D, 0D))
+        Dim inc As New CIncomeValue(_invoice.InvoiceID)
+        Assert.AreEqual(-8D, inc.Sum)
+        Assert.AreEqual(-8D, inc.sumOfVatSet(19D))
+        Dim back As New CArticleData()
+        back.retrieveByEAN("K-RT")
+        Assert.AreEqual(3, back.stockAmount)
+    End Sub
+
+    <Test>
+    Public Sub CouponSoldForFiftyPaysTwentyAndKeepsThirty()
+        Dim coupon As New CCouponData() With {.couponNumber = "G-5000", ._sellingValue = 50D, .remainingValue = 50D,
+                                              .sellingDate = Date.Today, .validDate = Date.Today.AddYears(1)}
+        coupon.insert()
+        Assert.IsFalse(coupon.hasError, coupon.errMessage)
+
+        ChanceCustomer()
+        _invoice.AddProductToCreditlist(Position("D-5", "Schneiden", 1, 45D, 19D, EProductKind.service), True)
+        Assert.IsTrue(Pay(CIncomeValue.ECashKindConst.CASH, 25D, 0D, 25D, 20D, "G-5000"))
+        Dim inc As New CIncomeValue(_invoice.InvoiceID)
+        Assert.AreEqual(25D, inc.Sum)
+        Assert.AreEqual(20D, inc.Coupon)
+        Dim after As New CCouponData("G-5000")
+        Assert.AreEqual(30D, after.remainingValue)
+        Assert.IsFalse(after.encashed)
+    End Sub
+
+    <Test>
+    Public Sub CouponWhoseNameIsSavedAsFavouriteIsStillStored()
+        ' DlgCoupon.OK_Click: the name goes to the favourites first, then a coupon without id is inserted
+        Dim coupon As New CCouponData() With {.couponNumber = "G-FAV", .remark = "Geburtstag", ._sellingValue = 25D, .remainingValue = 25D,
+                                              .validDate = Date.Today.AddYears(2)}
+        coupon.addNameToLookup()
+        Assert.AreEqual(0, coupon.id)
+        coupon.insert()
+        Assert.That(New CCouponData("G-FAV").id, Iz.GreaterThan(0))
+    End Sub
+
+    ''' <summary>The storno steps CancellationOfIncome takes once DlgStornotext gave a reason.</summary>
+    Private Class StornoIncome
+        Inherits CIncome
+        Public Sub New()
+            MyBase.New(CDatabaseManager.Create().GetConnection("rechnung", ""))
+        End Sub
+        Public Function Cancel(id As Integer, employee As Integer, reason As String) As CIncomeValue
+            Dim bon As New CIncomeValue(id)
+            Dim info As New CStorno With {.Reason = reason, .Cashback = True}
+            Dim sess As CDbSession = CIncomeValue._session
+            sess.Begin()
+            bon.storno = True
+            bon.update()
+            Dim negative As CIncomeValue = bon.negativeCloneForStorno(employee, info.Reason)
+            WriteStorno(sess, bon, negative, employee, info)
+            negative.insertWithPositionsAndStornoReference(bon.Beleg)
+            CCashBalance.SubFromBalance(Decimal.Negate(negative.byCash), 0)
+            sess.Finish()
+            Return negative
+        End Function
+    End Class
+
+    <Test>
+    Public Sub StornoWithAReasonWritesTheStornoRowAndReturnsTheGoods()
+        Article("K-ST", 5D, 1, 4)
+        ChanceCustomer()
+        _invoice.AddProductToCreditlist(Position("K-ST", "Pflege K-ST", 2, 5D, 7D, EProductKind.article), True)
+        Assert.IsTrue(Pay(CIncomeValue.ECashKindConst.CASH, 10D, 0D, 10D))
+        Dim sale As New CIncomeValue(_invoice.InvoiceID)
+        Dim balance As Decimal = CCashBalance.Balance(1)
+
+        Dim protocolWas As Boolean = CProtocol.enabled
+        CProtocol.enabled = True
+        Dim negative As CIncomeValue
+        Try
+            negative = New StornoIncome().Cancel(sale.id, 7, "Falsch boniert")
+        Finally
+            CProtocol.enabled = protocolWas
+        End Try
+        Assert.AreEqual(-10D, New CIncomeValue(negative.id).Sum)
+        Assert.AreEqual(balance - 10D, CCashBalance.Balance(1))
+        Dim back As New CArticleData()
+        back.retrieveByEAN("K-ST")
+        Assert.AreEqual(4, back.stockAmount)
+        Dim rows As Integer = 0
+        With CStornoData._session
+            .PrepareSelect("SELECT * FROM storno WHERE bemerkung = @p1")
+            .AddParam("p1", "Falsch boniert")
+            If .ExecuteSelect() Then
+                While .Read()
+                    rows += 1
+                End While
+            End If
+            .FinishSelect()
+        End With
+        Assert.AreEqual(1, rows)
+        ' listed in the protocol with its reason
+        rows = 0
+        Dim prot As New CDbSession("protocol")
+        prot.PrepareSelect("SELECT * FROM protocol WHERE remark LIKE @p1")
+        prot.AddParam("p1", "Falsch boniert%")
+        If prot.ExecuteSelect() Then
+            While prot.Read()
+                rows += 1
+            End While
+        End If
+        prot.FinishSelect()
+        Assert.AreEqual(1, rows)
+    End Sub
+
+    <Test>
+    Public Sub DailyCloseShowsTheExpectedCashAndBooksADeficitOfOneFifty()
+        Dim day As Date = GlobalCache.Today
+        ChanceCustomer()
+        _invoice.AddProductToCreditlist(Position("D-6", "Pony", 1, 9.5D, 19D, EProductKind.service), True)
+        Assert.IsTrue(Pay(CIncomeValue.ECashKindConst.CASH, 9.5D, 0D, 10D))
+        CCashCloseData.openCashClose(day, 1, 100D)
+        Dim close As CCashCloseData = CCashAccount.Create.GetCashClose(day, 1)
+        Dim cash As Decimal = CIncomeValue.retrieveSumByInterval(day, day, 1).incomeCash
+        Dim expenses As Decimal = CExpense.Create().GetExpenseSumsOfTheDay(1, day)
+
+        Using dlg As New DlgCashCloseDaily(close, CCashBalance.GetBalance(1), False, CCashAccount.CurrentCashAccount)
+            dlg.Show()
+            Dim expected As Decimal = 100D + cash - expenses
+            Assert.AreEqual(expected, CDec(dlg.k_summe.EditValue))
+            dlg.Summe_bar.EditValue = expected - 1.5D
+            Assert.AreEqual(-1.5D, CDec(dlg.difference_bar.EditValue))
+            GetType(DlgCashCloseDaily).GetMethod("BookDeficit_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dlg, New Object() {dlg.BookDeficit, EventArgs.Empty})
+            Assert.AreEqual(expenses + 1.5D, CExpense.Create().GetExpenseSumsOfTheDay(1, day))
+            Assert.AreEqual(0D, CDec(dlg.difference_bar.EditValue))
+
+            ' CloseAccount's booking with nothing taken to the bank
+            Dim data As CCashCloseData = dlg.cashCloseData
+            data.sumClose = expected - 1.5D
+            Assert.IsTrue(data.close())
+        End Using
+
+        Dim stored As CCashCloseData = CCashAccount.Create.GetCashClose(day, 1)
+        Assert.IsTrue(stored.ok)
+        Assert.AreEqual(cash, stored.incomeCash)
+        Assert.AreEqual(expenses + 1.5D, stored.expenseCash)
+        Assert.AreEqual(100D + cash - expenses - 1.5D, stored.balanceCounted)
+        ' a second close of the day finds the same, closed record (cashClose opens the dialog on it again)
+        Assert.AreEqual(stored.id, CCashAccount.Create.GetCashClose(day, 1).id)
+
+        ' the reprint for the date (RBarPrintDailyCashClose) finds the same closed figures; the A4 report as PDF
+        Dim reprint As CCashCloseData = CCashCloseData.findStartCashCloseForInterval(day, day, 1)
+        Assert.IsTrue(reprint.ok)
+        Assert.AreEqual(stored.balanceCounted, reprint.balanceCounted)
+        Dim pdf As String = Path.Combine(_folder, "close.pdf")
+        Dim report As New RepDailyCashClose(day, 1)
+        report.CreateDocument()
+        report.PrintingSystem.ExportToPdf(pdf)
+        Assert.That(New FileInfo(pdf).Length, Iz.GreaterThan(0))
+    End Sub
+
+End Class

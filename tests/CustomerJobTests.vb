@@ -1,0 +1,543 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' The customer file (MdiKundenverwaltungNeu) and the letters and mails sent from it, run on a
+''' fresh data folder through the module's own handlers and the classes they call.
+''' </summary>
+<TestFixture, NonParallelizable>
+Public Class CustomerJobTests
+
+    Private Const Instance As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+    Private _folder As String
+    Private _printDir As String
+    Private _currentDir As String
+
+    <OneTimeSetUp>
+    Public Sub CreateDatabases()
+        _currentDir = Environment.CurrentDirectory
+        _folder = Path.Combine(Path.GetTempPath(), "salonpilot_customer_" & Guid.NewGuid().ToString("N"))
+        _printDir = Path.Combine(_folder, "print")
+        Directory.CreateDirectory(_folder)
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", _folder)
+        Environment.SetEnvironmentVariable("SALONPILOT_PRINT_DIR", _printDir)
+        CDatabaseManager.this = Nothing
+        CDatabaseManager.Create().InitConfig()
+        CDatabaseManager.Create().Init("", "")
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub RemoveFolder()
+        ForgetMainWindow()
+        GetType(CApplicationManager).GetField("_ImageDirectory", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
+        CDatabaseManager.this = Nothing
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
+        Environment.SetEnvironmentVariable("SALONPILOT_PRINT_DIR", Nothing)
+        Environment.CurrentDirectory = _currentDir
+        Try
+            Directory.Delete(_folder, True)
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>No main window, and none of the global switches its constructor registers.</summary>
+    Private Shared Sub ForgetMainWindow()
+        GetType(ApplicationFrame).GetField("_this", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
+        For Each name As String In {"CashCheckWithPwd", "OpenDailyIncomeWithPwd", "TicketsVisible", "TicketsWithPwd", "OpenDrawerWithPwd"}
+            CGlobalVariables.Remove(name)
+        Next
+    End Sub
+
+    Private Shared Sub Invoke(frm As Object, name As String, ParamArray args() As Object)
+        Dim m As MethodInfo = frm.GetType().GetMethods(Instance Or BindingFlags.Public).First(Function(x) x.Name = name AndAlso x.GetParameters().Length = args.Length)
+        m.Invoke(frm, args)
+    End Sub
+
+    ''' <summary>A customer entered in DlgNewCustomer and stored as RBarNewCustomer stores it.</summary>
+    Private Shared Function NewCustomer(name As String, phone As String) As CCustomerData
+        Using dlg As New DlgNewCustomer(name)
+            dlg.dlgPhone.Text = phone
+            Dim c As CCustomerData = dlg.getCustomerData
+            c.insert()
+            Assert.IsFalse(c.hasError, c.errMessage)
+            Return c
+        End Using
+    End Function
+
+    ''' <summary>The user types into a field of the customer and leaves it.</summary>
+    Private Shared Sub Enter(frm As MdiKundenverwaltungNeu, field As DevExpress.XtraEditors.BaseEdit, value As Object)
+        Invoke(frm, "dbField_Enter", field, EventArgs.Empty)
+        field.EditValue = value
+        Invoke(frm, "dbField_Leave", field, EventArgs.Empty)
+    End Sub
+
+    Private Shared Function Listed(frm As MdiKundenverwaltungNeu) As List(Of String)
+        Dim names As New List(Of String)
+        For h As Integer = 0 To frm.customerListGridView.RowCount - 1
+            names.Add(CStr(frm.customerListGridView.GetRowCellValue(h, "Nachname")))
+        Next
+        Return names
+    End Function
+
+    ' Job 31/32: customers entered, listed, found by the first letters of the name, edited, saved
+    ' and one deleted.
+    <Test>
+    Public Sub CustomersAreCreatedFoundEditedSavedAndDeleted()
+        Dim anna As CCustomerData = NewCustomer("Kaufmann, Anna", "0431 1111")
+        Dim bert As CCustomerData = NewCustomer("Bert Kolbe", "0431 2222")
+        Dim frm As New MdiKundenverwaltungNeu()
+        frm.Show()
+        frm.SetCurrentCustomer(bert.id, True)
+        CollectionAssert.IsSubsetOf({"Kaufmann", "Kolbe"}, Listed(frm))
+
+        frm.strRegister.Text = "kol"
+        Invoke(frm, "strRegister_KeyPress", frm.strRegister, New KeyPressEventArgs(ControlChars.Cr))
+        Assert.AreEqual("Bert", frm.dbVorname.Text)
+
+        Enter(frm, frm.dbOrt, "Kiel")
+        Enter(frm, frm.dbGeburtstag, New Date(1980, 5, 17))
+        frm.ActiveControl = frm.dbOrt
+        frm.RBarSave.PerformClick()
+        Dim saved As New CCustomerData(bert.id)
+        Assert.AreEqual("Kiel", saved.ort)
+        Assert.AreEqual(New Date(1980, 5, 17), saved.geburtstag)
+
+        anna.delete()
+        frm.ActualizeData()
+        CollectionAssert.DoesNotContain(Listed(frm), "Kaufmann")
+        frm.Close()
+    End Sub
+
+    ' Job 33: the filter by town shows only the customers of that town.
+    <Test>
+    Public Sub FilterByTownShowsOnlyItsCustomers()
+        Dim c1 As CCustomerData = NewCustomer("Ortmann, Olga", "1")
+        c1.ort = "Husum" : c1.update()
+        NewCustomer("Platt, Paul", "2")
+        Dim frm As New MdiKundenverwaltungNeu()
+        frm.Show()
+        frm.RBarFilterTyp.EditValue = 3
+        frm.RBarFilterText.EditValue = "Hus"
+        frm.RBarFilterOn.PerformClick()
+        CollectionAssert.AreEqual({"Ortmann"}, Listed(frm))
+        frm.RBarFilterOff.PerformClick()
+        CollectionAssert.Contains(Listed(frm), "Platt")
+        frm.Close()
+    End Sub
+
+    ' Job 34: the mark set on the found list reaches every customer shown, and only those.
+    <Test>
+    Public Sub MarkSetOnTheFoundCustomersOnly()
+        Dim c1 As CCustomerData = NewCustomer("Marx, Mia", "1")
+        c1.ort = "Marne" : c1.update()
+        Dim other As CCustomerData = NewCustomer("Nolte, Nina", "2")
+        Dim frm As New MdiKundenverwaltungNeu()
+        frm.Show()
+        frm.RBarFilterTyp.EditValue = 3
+        frm.RBarFilterText.EditValue = "Marne"
+        frm.RBarFilterOn.PerformClick()
+        frm.RBarSet_Marked.PerformClick()
+        Assert.IsTrue(New CCustomerData(c1.id).markiert)
+        Assert.IsFalse(New CCustomerData(other.id).markiert)
+        frm.RBarUnsetMarked.PerformClick()
+        Assert.IsFalse(New CCustomerData(c1.id).markiert)
+        frm.Close()
+    End Sub
+
+    ''' <summary>A click on the control, as the user gives it.</summary>
+    Private Shared Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Function PrintedText() As String
+        Dim f As String = Path.Combine(_printDir, "bon-kunde")
+        If Not File.Exists(f) Then Return ""
+        Return System.Text.Encoding.GetEncoding(1252).GetString(File.ReadAllBytes(f))
+    End Function
+
+    ''' <summary>Texts go to the receipt printer, here the file printer "bon-kunde".</summary>
+    Private Shared Sub UseReceiptPrinter()
+        CConfiguration.SysSetProfile("Invoice Printer Type", 2, "")
+        CConfiguration.SysSetProfile("Invoice Ticket Printer", "bon-kunde", "")
+    End Sub
+
+    Private Function OpenCustomer(c As CCustomerData) As MdiKundenverwaltungNeu
+        Dim frm As New MdiKundenverwaltungNeu()
+        frm.Show()
+        frm.SetCurrentCustomer(c.id, True)
+        Assert.AreEqual(c.nachname, frm.dbNachname.Text)
+        Return frm
+    End Function
+
+    ' Job 37: a colour formula with two tones entered in DlgFormularColor is stored for the
+    ' customer (as cmdNewColorFormula stores it), shown again and printed.
+    <Test>
+    Public Sub ColourFormulaWithTwoTonesIsSavedReopenedAndPrinted()
+        UseReceiptPrinter()
+        Dim c As CCustomerData = NewCustomer("Farbig, Fiona", "3")
+        Dim frm As MdiKundenverwaltungNeu = OpenCustomer(c)
+        Dim value As New CColorTreatment.CFormColorValue
+        value.treatmentDate = Date.Today
+        Using dlg As New DlgFormularColor
+            dlg.colorTreatment = value
+            dlg.Show()
+            Click(dlg.cmdNewColor)
+            Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(dlg.colorUsageGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            Assert.AreEqual(2, view.RowCount)
+            view.SetRowCellValue(0, "col", "7/1")
+            view.SetRowCellValue(0, "oxy", "6%")
+            view.SetRowCellValue(1, "col", "9/0")
+            view.SetRowCellValue(1, "oxy", "3%")
+            dlg.dlgRemark.Text = "Ansatz"
+            value = dlg.colorTreatment
+        End Using
+        value.customerID = c.id
+        Assert.Greater(CColorTreatment.Create.AddColorTreatment(value), 0)
+
+        frm.SetCurrentCustomer(c.id, False)
+        Assert.AreEqual(1, frm.ColorFormularListView.RowCount)
+        frm.ColorFormularListView.FocusedRowHandle = 0
+        frm.ColorFormularListView.SelectRow(0)
+        StringAssert.Contains("7/1", frm.currentColorFormula.Text)
+        StringAssert.Contains("9/0", frm.currentColorFormula.Text)
+
+        Click(frm.cmdPrintColorFormula)
+        StringAssert.Contains("9/0", PrintedText())
+        frm.Close()
+    End Sub
+
+    ' Job 38: a cosmetic treatment with one part entered in DlgFormularCosmetic is saved as
+    ' cmdNewCosmeticTreatment saves it, reopened from the list and printed.
+    <Test>
+    Public Sub CosmeticTreatmentIsSavedReopenedAndPrinted()
+        UseReceiptPrinter()
+        Dim c As CCustomerData = NewCustomer("Schoen, Sina", "4")
+        Dim frm As MdiKundenverwaltungNeu = OpenCustomer(c)
+        Dim treatment As New CCosmeticTreatmentData()
+        treatment.treatmentDate = Date.Today
+        Using dlg As New DlgFormularCosmetic()
+            dlg.cosmeticTreatment = treatment
+            dlg.Show()
+            Click(dlg.cmdNewPartlyTreatment)
+            Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(dlg.cosmeticPartlyTreatmentGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            view.SetRowCellValue(0, "beschreibung", "Gesichtsmaske")
+            view.SetRowCellValue(0, "produkt", "Aloe")
+            dlg.dlgRemark.Text = "empfindliche Haut"
+            dlg.cmdOK.Checked = True
+            treatment = dlg.cosmeticTreatment
+        End Using
+        treatment.customerId = c.id
+        Assert.IsTrue(treatment.SaveWithChildren())
+
+        frm.SetCurrentCustomer(c.id, False)
+        Assert.AreEqual(1, frm.GridViewCosmetic.RowCount)
+        frm.GridViewCosmetic.FocusedRowHandle = 0
+        Dim reopened As New CCosmeticTreatmentData(CInt(frm.GridViewCosmetic.GetRowCellValue(0, "id")))
+        Assert.AreEqual("empfindliche Haut", reopened.remark)
+        Assert.AreEqual("Gesichtsmaske", CType(reopened.PartlyTreatments(0), CCosmeticPartlyTreatmentData).description)
+
+        Click(frm.cmdPrintCosmeticTreatment)
+        StringAssert.Contains("Schoen", PrintedText())
+        frm.Close()
+    End Sub
+
+    ' Visits tab: a visit entered in DlgTreatmentEdit is stored and listed for the customer.
+    <Test>
+    Public Sub VisitEnteredInItsDialogIsListed()
+        Dim c As CCustomerData = NewCustomer("Besuch, Berta", "5")
+        Dim frm As MdiKundenverwaltungNeu = OpenCustomer(c)
+        Dim visit As New CTreatmentData()
+        visit.CustomerID = c.id
+        visit.TreatmentDate = Date.Today
+        Using dlg As New DlgTreatmentEdit(visit)
+            dlg.customerID = c.id
+            dlg.Show()
+            dlg.dlgDescription.Text = "Schnitt und Föhnen"
+            Click(dlg.cmdOK)
+            Assert.IsFalse(dlg.hasError, dlg.errMessage)
+        End Using
+        frm.BehandlungTableAdapter.FillSorted(frm.Sms_pro_customerDataSet.behandlung)
+        frm.SetCurrentCustomer(c.id, False)
+        Assert.AreEqual(1, frm.TreatmentListView.RowCount)
+        frm.TreatmentListView.FocusedRowHandle = 0
+        Assert.AreEqual("Schnitt und Föhnen", New CTreatmentData(CInt(frm.TreatmentListView.GetRowCellValue(0, "id"))).Remark)
+        frm.Close()
+    End Sub
+
+    ' Contacts tab: a contact logged for the customer is changed in DlgContactEdit and shown.
+    <Test>
+    Public Sub ContactEditedInItsDialogIsSaved()
+        Dim c As CCustomerData = NewCustomer("Kontakt, Karla", "6")
+        CCustomer.Create().AddNewContact(c.id, "Einladung", enumOfContactType.contact.letter, "Text", Date.Today, " ")
+        Dim frm As MdiKundenverwaltungNeu = OpenCustomer(c)
+        Assert.AreEqual(1, frm.contactListGridView.RowCount)
+        Dim id As Integer = CInt(frm.contactListGridView.GetRowCellValue(0, "id"))
+        Using dlg As New DlgContactEdit()
+            dlg.contact = New CContactData(id)
+            dlg.Show()
+            dlg.dlgComment.Text = "angerufen"
+            dlg.contact.update()
+        End Using
+        Assert.AreEqual("angerufen", New CContactData(id).comment)
+        frm.Close()
+    End Sub
+
+    ' Job 39: a photo put into the customer's image folder and stored (as cmdNewPhoto does) is
+    ' shown in the photo strip.
+    <Test>
+    Public Sub PhotoIsAttachedAndShown()
+        Dim c As CCustomerData = NewCustomer("Foto, Frida", "7")
+        CApplicationManager.ImageDirectory = Path.Combine(_folder, "Media") & "\"
+        Directory.CreateDirectory(CApplicationManager.ImageDirectory & "Customer")
+        Using bmp As New Drawing.Bitmap(40, 30), ms As New MemoryStream()
+            bmp.Save(ms, Drawing.Imaging.ImageFormat.Png)
+            File.WriteAllBytes(CApplicationManager.ImageDirectory & "Customer\frida.png", ms.ToArray())
+        End Using
+        Dim photo As New CCustomerPhoto With {.customerID = c.id, .photoPath = "frida.png", .photoDate = Date.Today, .remark = " "}
+        photo.insert()
+        Dim frm As MdiKundenverwaltungNeu = OpenCustomer(c)
+        Assert.AreEqual(1, frm.PhotoControl.Controls.Count)
+        Assert.IsNotNull(CType(frm.PhotoControl.Controls(0), DevExpress.XtraEditors.PictureEdit).Image)
+        frm.Close()
+    End Sub
+
+    ' Job 35: a CSV of two customers is read by CImporter, its columns assigned in
+    ' DlgImportAssistent (by name, then the two Next steps) and both customers imported.
+    <Test>
+    Public Sub CsvOfTwoCustomersIsImported()
+        ' The main window (status bar and progress of the import), built as the program builds it once.
+        If GetType(ApplicationFrame).GetField("_this", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing) Is Nothing Then
+            ForgetMainWindow()
+            Try
+                ApplicationFrame.Create()
+            Catch ex As InvalidOperationException
+            End Try
+        End If
+        Dim file As String = Path.Combine(_folder, "kunden.csv")
+        IO.File.WriteAllLines(file, {"Nachname;Vorname;Ort", "Importa;Ida;Eutin", "Importb;Ilse;Plön"}, Text.Encoding.GetEncoding(850))
+        Dim importer As CImporter = CImporter.CreateInstance()
+        ' What ImportText does with the file chosen in ImportCustomer's file dialog.
+        GetType(CImporter).GetField("importfile", Instance).SetValue(importer, file)
+        GetType(CImporter).GetField("dbColumnNames", Instance).SetValue(importer, CCustomer.Create().GetTableColumns())
+        GetType(CImporter).GetField("importFileAsStringList", Instance).SetValue(importer, importer.ReadCSV(New FileInfo(file)))
+        Dim d As New DlgImportAssistent(importer)
+        GetType(CImporter).GetField("d", Instance).SetValue(importer, d)
+        d.FillDatabaseList()
+        d.FillImportList()
+        d.Show()
+        Click(d.NextStep)
+        Click(d.NextStep)
+        Assert.AreEqual(DialogResult.OK, d.DialogResult)
+        GetType(CImporter).GetMethod("Import", Instance).Invoke(importer, Nothing)
+
+        Dim found As List(Of CCustomerData) = New CCustomerDataList().retrieveByAttribute("nachname", "Import%")
+        CollectionAssert.AreEquivalent({"Importa", "Importb"}, found.Select(Function(c) c.nachname))
+        Assert.AreEqual("Plön", found.First(Function(c) c.nachname = "Importb").ort)
+    End Sub
+
+    ' Job 35: the export writes the found customers into the CSV and each one into the
+    ' data-protection protocol (RBarExport after its password, reason and file dialogs).
+    <Test>
+    Public Sub ExportWritesTheCsvAndTheProtocol()
+        Dim c As CCustomerData = NewCustomer("Export, Erna", "0461 99")
+        c.ort = "Flensburg" : c.update()
+        Dim file As String = Path.Combine(_folder, "export.csv")
+        CProtocol.enabled = True
+        Try
+            Dim frm As MdiKundenverwaltungNeu = OpenCustomer(c)
+            frm.RBarFilterTyp.EditValue = 3
+            frm.RBarFilterText.EditValue = "Flensburg"
+            frm.RBarFilterOn.PerformClick()
+            Assert.AreEqual(1, frm.customerListGridView.RowCount)
+            Dim felder As New List(Of String) From {"anrede", "vorname", "nachname", "strasse", "plz", "ort", "telefon", "mobil", "geburtstag", "letzter_besuch", "email"}
+            CProtocol.write(CProtocol.Modul.customer, CProtocol.Action.exported, 0, "Export von 1 Kundenadressen", Nothing)
+            Using sw As New StreamWriter(file, False, Text.Encoding.Unicode)
+                CCustomerData.initexport()
+                CCustomerData.exportHeader(sw, felder)
+                Dim ob As New CCustomerData
+                ob.id = CInt(frm.customerListGridView.GetRowCellValue(0, "id"))
+                ob.retrieve()
+                ob.exportLine(sw, felder)
+                CProtocol.write(ob, CProtocol.Action.exported, Nothing)
+            End Using
+            frm.Close()
+        Finally
+            CProtocol.enabled = False
+        End Try
+        Dim lines() As String = IO.File.ReadAllLines(file, Text.Encoding.Unicode)
+        Assert.AreEqual(2, lines.Length)
+        StringAssert.Contains("Export", lines(1))
+        StringAssert.Contains("Flensburg", lines(1))
+        Dim s As New CDbSession("protocol")
+        s.PrepareSelect("SELECT remark FROM protocol WHERE actionID = @p1")
+        s.AddParam("p1", CInt(CProtocol.Action.exported), DbType.Int32)
+        Dim remarks As New List(Of String)
+        If s.ExecuteSelect() Then
+            While s.Read()
+                remarks.Add(CStr(s.Value("remark", DbType.AnsiString)))
+            End While
+        End If
+        s.FinishSelect()
+        CollectionAssert.Contains(remarks, "Kunde:Erna Export - Stylist: unbekannt")
+    End Sub
+
+    ' Job 36: the customer card (RepCustomerData) is made for the customer chosen by its parameter.
+    <Test>
+    Public Sub CustomerCardShowsTheCustomer()
+        Dim c As CCustomerData = NewCustomer("Karte, Klara", "0451 12")
+        NewCustomer("Andere, Anna", "0451 13")
+        Using rep As New RepCustomerData()
+            rep.customerID.Value = c.id
+            Dim pdf As String = Path.Combine(_folder, "karte.pdf")
+            rep.ExportToPdf(pdf)
+            Assert.IsTrue(IO.File.Exists(pdf))
+            Dim shown As DataRow() = CType(rep.DataSource, DataTable).Select("id = " & c.id.ToString())
+            Assert.AreEqual("Karte", shown(0)("nachname"))
+        End Using
+    End Sub
+
+    ' Job 40/44: an RTF template made in DlgRTFTemplate with the name placeholders gives the
+    ' letter for the customer with her name in place; the letter is logged as a contact.
+    <Test>
+    Public Sub RtfTemplateGivesTheLetterWithTheNameAndAContact()
+        Dim c As CCustomerData = NewCustomer("Brief, Britta", "0481 1")
+        Dim rtfFile As String = Path.Combine(_folder, "einladung.rtf")
+        IO.File.WriteAllText(rtfFile, "{\rtf1\ansi Liebe %vorname% %nachname%,\par wir laden Sie ein.}")
+        Dim tmpl As New DlgRTFTemplate()
+        tmpl.Show()
+        tmpl.RBarNew.PerformClick()
+        Assert.AreEqual(1, tmpl.EmailTemplateGridView.RowCount)
+        tmpl.Content.LoadDocument(rtfFile, DevExpress.XtraRichEdit.DocumentFormat.Rtf)
+        tmpl.Description.Text = "Einladung"
+        tmpl.Subject.Text = "Einladung"
+        tmpl.RBarSave.PerformClick()
+        Dim t As CRTFTemplate = CRTFTemplate.retrieveList().First(Function(x) x.description = "Einladung")
+        Assert.AreEqual(rtfFile, t.content)
+
+        ' What DlgRTFLetter does with the chosen template.
+        Using letter As New CSerialRTFLetter()
+            letter.Message = t.content
+            letter.Open(False)
+            letter.ClearPlaceholders()
+            letter.AddPlaceholder("%vorname%", c.vorname)
+            letter.AddPlaceholder("%nachname%", c.nachname)
+            letter.Edit()
+            StringAssert.Contains("Liebe Britta Brief", letter.rtfText)
+        End Using
+        Dim frm As MdiKundenverwaltungNeu = OpenCustomer(c)
+        CCustomer.Create().AddNewContact(CInt(frm.IdKunde.Text), " ", enumOfContactType.contact.rtfLetter, " ", GlobalCache.Now(), " ")
+        frm.SetCurrentCustomer(c.id, False)
+        Assert.AreEqual(1, frm.contactListGridView.RowCount)
+        frm.Close()
+    End Sub
+
+    ''' <summary>The salon's mail settings, stored as the settings page stores them, pointing at the test server.</summary>
+    Private Shared Sub MailSettings(server As OutsideTests.LocalMailServer)
+        Dim data As New CEmailSendConnectionData("127.0.0.1", "salon", "geheim", "Salon Muster", "salon@example.de", "",
+                                                 CEmailSendConnectionData.E_AUTHMODE.LOGIN, server.SmtpPort)
+        data.Save()
+    End Sub
+
+    ' Job 41: an e-mail to one customer reaches the SMTP server with subject, text and attachment
+    ' and is logged as a contact (the steps of RBarEmail after DlgSerialEmailSend).
+    <Test>
+    Public Sub EmailToOneCustomerReachesTheServer()
+        Using server As New OutsideTests.LocalMailServer("geheim")
+            MailSettings(server)
+            Dim c As CCustomerData = NewCustomer("Mail, Mia", "0481 2")
+            c.email = "mia@example.de" : c.update()
+            Dim attachment As String = Path.Combine(_folder, "Gutschein.txt")
+            IO.File.WriteAllText(attachment, "Gutschein 10 Euro")
+            Dim cdsc As New CEmailSendConnectionData
+            Dim msg As New CEmailMessage
+            msg.recipient = c.email
+            Assert.IsTrue(msg.isValidEmail)
+            msg.Subject = "Ihr Gutschein"
+            msg.text = "Liebe Mia, anbei Ihr Gutschein."
+            msg.Attachment = New List(Of String) From {attachment}
+            msg.From = cdsc.SenderEmailAdr
+            msg.FromName = cdsc.SenderName
+            Using mailSender As New CEmailSender(cdsc)
+                mailSender.SendMail(msg)
+                Assert.IsFalse(mailSender.hasErrors, mailSender.errMessage)
+            End Using
+            CCustomer.Create().AddNewContact(c.id, msg.Subject, enumOfContactType.contact.email, msg.text, GlobalCache.Now(), " ")
+
+            Assert.AreEqual(1, server.Mails.Count)
+            StringAssert.Contains("Subject: Ihr Gutschein", server.Mails(0))
+            StringAssert.Contains("mia@example.de", server.Mails(0))
+            StringAssert.Contains("Gutschein.txt", server.Mails(0))
+            Assert.AreEqual(1, CContactData.retrieveList(c.id, "versanddatum DESC").Count)
+        End Using
+    End Sub
+
+    ' Job 40: a Word template gives the letter (DlgWordLetter's "new letter": CSerialWordLetter
+    ' over CWord) as a .docx with the placeholders replaced.
+    <Test>
+    Public Sub WordTemplateGivesADocxWithThePlaceholdersReplaced()
+        Dim template As String = Path.Combine(_folder, "Einladung.dotx")
+        Using doc = DocumentFormat.OpenXml.Packaging.WordprocessingDocument.Create(template, DocumentFormat.OpenXml.WordprocessingDocumentType.Template)
+            doc.AddMainDocumentPart().Document = New DocumentFormat.OpenXml.Wordprocessing.Document(
+                New DocumentFormat.OpenXml.Wordprocessing.Body(
+                    New DocumentFormat.OpenXml.Wordprocessing.Paragraph(New DocumentFormat.OpenXml.Wordprocessing.Run(New DocumentFormat.OpenXml.Wordprocessing.Text("%anrede%,"))),
+                    New DocumentFormat.OpenXml.Wordprocessing.Paragraph(New DocumentFormat.OpenXml.Wordprocessing.Run(New DocumentFormat.OpenXml.Wordprocessing.Text("%brieftext%")))))
+        End Using
+        Dim before As New HashSet(Of String)(Directory.GetFiles(Path.GetTempPath(), "Brief_*.docx"))
+        Dim letter As New CSerialWordLetter()
+        Assert.IsTrue(letter.Open(False))
+        Assert.IsTrue(letter.editLetter("Wilma Wort", "15.12.2026", "Liebe Frau Wort", "Einladung", "wir laden Sie ein.", template))
+        ' Closing hands the open letter to the desktop as a .docx.
+        letter.Close()
+        Dim made As List(Of String) = Directory.GetFiles(Path.GetTempPath(), "Brief_*.docx").Where(Function(f) Not before.Contains(f)).ToList()
+        Assert.AreEqual(1, made.Count)
+        Try
+            Using doc = DocumentFormat.OpenXml.Packaging.WordprocessingDocument.Open(made(0), False)
+                Assert.AreEqual("Liebe Frau Wort,wir laden Sie ein.", doc.MainDocumentPart.Document.Body.InnerText)
+            End Using
+        Finally
+            IO.File.Delete(made(0))
+        End Try
+    End Sub
+
+    ' Job 43: the serial e-mail stores one mail per found customer with an address in the outbox
+    ' (the steps of EmailThread_DoWork for each customer); one without address gets none.
+    <Test>
+    Public Sub SerialEmailPutsOneMailPerFoundCustomerIntoTheOutbox()
+        Dim oldUserData As Object = CApplicationManager.UserDataDirectory
+        CApplicationManager.UserDataDirectory = Path.Combine(_folder, "user")
+        Try
+            Dim ids As New List(Of Integer)
+            For Each name As String In {"Serie, Sara", "Serie, Susi", "Serie, Sonja", "Serie, Ohne"}
+                Dim c As CCustomerData = NewCustomer(name, "1")
+                If c.vorname <> "Ohne" Then c.email = c.vorname.ToLower() & "@example.de"
+                c.update()
+                ids.Add(c.id)
+            Next
+            Dim sending As New CEmailSendConnectionData
+            Dim errors As New List(Of String)
+            Using emailSender As New CEmailSender(sending)
+                Dim customer As New CCustomerData
+                For Each id As Integer In ids
+                    customer.clear()
+                    customer.id = id
+                    customer.retrieve()
+                    If customer.email Is Nothing OrElse customer.email = "" Then
+                        errors.Add(customer.vorname)
+                        Continue For
+                    End If
+                    Dim m As New CEmailMessage
+                    m.recipient = customer.email
+                    Assert.IsTrue(m.isValidEmail)
+                    m.Subject = "Neue Öffnungszeiten"
+                    m.text = "Liebe %vorname%".Replace("%vorname%", customer.vorname)
+                    Assert.AreNotEqual("", emailSender.Save(m, ""))
+                Next
+            End Using
+            Assert.AreEqual(3, Directory.GetFiles(Path.Combine(CStr(CApplicationManager.UserDataDirectory), "Outbox")).Length)
+            CollectionAssert.AreEqual({"Ohne"}, errors)
+        Finally
+            CApplicationManager.UserDataDirectory = oldUserData
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,517 @@
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Text
+Imports System.Threading
+Imports calrodex.TSE
+
+''' <summary>
+''' The device and data-safety jobs on a fresh data folder: the TSE set up as DlgTseSetup does it, its
+''' status and a sale signed on it (and the offline path without it), the card terminal as the
+''' settings tab and the checkout use it, backup and restore, the outbox sender, the branch sync
+''' round trip, archiving old appointments, the feedback mail and the about box; mail servers are
+''' small local ones on 127.0.0.1.
+''' </summary>
+<TestFixture, NonParallelizable>
+Public Class DeviceJobTests
+
+    Private _folder As String
+
+    <OneTimeSetUp>
+    Public Sub CreateDatabases()
+        _folder = Path.Combine(Path.GetTempPath(), "salonpilot_devices_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(_folder)
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", Path.Combine(_folder, "data"))
+        Environment.SetEnvironmentVariable("SALONPILOT_DRIVES", Path.Combine(_folder, "drives"))
+        CDatabaseManager.this = Nothing
+        CDatabaseManager.Create().InitConfig()
+        CDatabaseManager.Create().Init("", "")
+        CApplicationManager.UserDataDirectory = Path.Combine(_folder, "user")
+        Directory.CreateDirectory(CApplicationManager.UserDataDirectory)
+        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub RemoveFolder()
+        CTseManager.SetTSEInvalid()
+        CCashAccount.CurrentCashAccount = Nothing
+        Directory.SetCurrentDirectory(TestContext.CurrentContext.WorkDirectory)
+        CDatabaseManager.this = Nothing
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
+        Environment.SetEnvironmentVariable("SALONPILOT_DRIVES", Nothing)
+        Try
+            Directory.Delete(_folder, True)
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs work with a main window of its own (the program makes one per run, so the global
+    ''' variables it registers are cleared around it).
+    ''' </summary>
+    Private Shared Sub WithFrame(work As Action(Of ApplicationFrame))
+        Dim globals As IDictionary = CType(GetType(CGlobalVariables).GetField("variableList", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), IDictionary)
+        globals.Clear()
+        Try
+            ApplicationFrame.Create()
+        Catch ex As InvalidOperationException
+        End Try
+        Try
+            work(ApplicationFrame.this)
+        Finally
+            GetType(ApplicationFrame).GetField("_this", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Nothing)
+            globals.Clear()
+        End Try
+    End Sub
+
+    Private Shared Function Sale(total As Decimal) As CReceiptIO
+        Dim c As New CIncomeValue
+        c.Beleg = CInvoiceUID.Create.NewBelegnummer()
+        c.IncomeDate = Date.Today
+        c.IncomeTime = Date.Now.TimeOfDay
+        c.CashKind = CIncomeValue.ECashKindConst.CASH
+        c.Sum = total
+        c.byCash = total
+        Dim r As New CReceiptIO(c, GlobalCache.LatestReceiptIO)
+        r.insert()
+        Assert.IsFalse(r.hasError, r.errMessage)
+        Return r
+    End Function
+
+    <Test>
+    Public Sub TseSetUpWithPinAndPukSignsTheSaleAndWithoutItsFolderTheSaleRunsOffline()
+        Dim drive As String = Path.Combine(_folder, "drives", "E")
+        Directory.CreateDirectory(drive)
+        ' the steps of DlgTseSetup's OK: save the entries, create the manager, self test, set up
+        Dim config As TseProfileValues = TseProfileValues.GetFromConfig()
+        config.Manufacturer = "SWISSBIT"
+        config.TseDrive = "E"c
+        config.Pin = "12345"
+        config.Puk = "123456"
+        config.ClientId = "KASSE1"
+        TseProfileValues.WriteToConfig(config)
+        Dim company As New CCompanyData With {.name = "Salon Kasse"}
+        company.insert()
+        CConfiguration.SysSetProfile(Of Integer)("Subsidiary WhoAmI", company.id, "")
+        CTseManager.Create(CCompanyData.WhoAmI)
+        Try
+            CTseManager.Manager.TseWrapper.InitTseModule()
+            Dim wrapper As CTseWrapperGermany = CType(CTseManager.Manager.TseWrapper, CTseWrapperGermany)
+            Dim selfTest As Integer = wrapper.RunSelfTest()
+            Assert.That(selfTest = 0 OrElse selfTest = CTseAPIBase.TseErrorCode.TSE_ERROR_CLIENT_NOT_REGISTERED, selfTest.ToString())
+            Assert.IsTrue(wrapper.SetupTse(config))
+            config.Successful = True
+            TseProfileValues.WriteToConfig(config)
+
+            ' the status bar item and DlgTseInfo (RBarTseInfo_ItemClick)
+            Assert.AreEqual(TseAvailability.Online, CTseManager.CheckTseAvailability())
+            WithFrame(Sub(frame)
+                          ApplicationFrame.TseOnlineFlag = CTseManager.IsTseAvailable()
+                          Assert.IsTrue(frame.RBarTSEAvailable.Enabled)
+                          Using info As New DlgTseInfo("Swissbit", wrapper.GetSerialNumber(), wrapper.GetCertificateId(), wrapper.GetCertificateExpirationDate(), "")
+                              Assert.AreEqual("Die TSE ist ONLINE", info.OnlineText.Text)
+                              StringAssert.IsMatch("^[0-9A-F]{64}$", CStr(info.edSerial.EditValue))
+                              Assert.IsFalse(info.CertText.Visible)
+                          End Using
+                      End Sub)
+
+            Dim signed As CReceiptIO = Sale(25.5D)
+            Assert.That(signed.TransactionNumber, Iz.GreaterThan(0))
+            Assert.That(signed.SignatureCount, Iz.GreaterThan(0))
+            Dim stored As New CReceiptIO(signed.id)
+            Assert.AreEqual(signed.TransactionNumber, stored.TransactionNumber)
+            Assert.AreEqual(signed.SignatureCount, stored.SignatureCount)
+            Assert.IsTrue(stored.CheckTseValues())
+            StringAssert.Contains(";" & signed.SignatureValue & ";", CTseManager.Manager.GetQrCodeValue(stored))
+
+            ' the TSE is pulled out: offline, and the next sale is booked without signature
+            Directory.Delete(drive, True)
+            Assert.IsFalse(CTseManager.IsTseAvailable())
+            Assert.AreEqual(TseAvailability.NoTse, CTseManager.CheckTseAvailability())
+            WithFrame(Sub(frame)
+                          ApplicationFrame.TseOnlineFlag = CTseManager.IsTseAvailable()
+                          Assert.IsFalse(frame.RBarTSEAvailable.Enabled)
+                      End Sub)
+            Dim unsigned As CReceiptIO = Sale(10D)
+            Assert.AreEqual(0, CInt(unsigned.TransactionNumber))
+            Assert.AreEqual(0, CInt(New CReceiptIO(unsigned.id).SignatureCount))
+        Finally
+            CTseManager.SetTSEInvalid()
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub CardTerminalAnswersTheTestTakesAPaymentAndClosesTheDay()
+        ' the settings tab "EC Cash Einstellung" saves the terminal and switches card payment on
+        Dim saved As CCashCardGeneric = CCashCardTerminalFabric.SetTerminalProvider("TeleCash")
+        saved.CCProvider = "TeleCash"
+        saved.CCCurrencyID = "0978"
+        saved.CCConnection = "1"
+        saved.CCTerminalID = "1"
+        saved.CCManufacturer = ""
+        saved.CCDevice = "SIMULATOR:13,13"
+        saved.CCPass = "0000"
+        saved.WriteRegistry()
+        CConfiguration.SysSetProfile("CC System OnOff", True, "")
+        ' at start the frame sets up the terminal from the settings
+        Assert.IsTrue(CConfiguration.SysGetProfile(Of Boolean)("CC System OnOff", False, ""))
+        Dim terminal As CCashCardGeneric = CCashCardTerminalFabric.SetTerminalProvider(CConfiguration.SysGetProfile("CC System Provider", ""))
+        terminal.ReadRegistry()
+        Assert.AreEqual("0000", terminal.CCPass)
+        ' the terminal's profile beside its library, with the keys WriteTerminalProfile writes
+        Dim programFolder As String = Path.GetDirectoryName(GetType(CCashCardTeleCash).Assembly.Location)
+        Dim ini As String = Path.Combine(programFolder, "cardterm.ini")
+        Dim journal As String = Path.Combine(_folder, "cardterm.prn")
+        IO.File.WriteAllText(ini, "[Port]" & vbCrLf & "ComPort=" & terminal.CCConnection & vbCrLf & "[Haendler]" & vbCrLf &
+                             "Terminal-ID=" & terminal.CCTerminalID & vbCrLf & "Terminal=" & terminal.CCDevice & vbCrLf &
+                             "[Printing]" & vbCrLf & "Printfile=" & journal & vbCrLf)
+        IO.File.Delete(Path.Combine(programFolder, "cardterm_sim.txt"))
+        Try
+            ' "Testverbindung"
+            Assert.AreEqual(CCashCardGeneric.ECode.OK, terminal.Connect())
+            Assert.AreEqual(CCashCardGeneric.ECode.OK, terminal.Disconnect())
+            ' checkout: paid, and a declined card leaves the payment open
+            Assert.AreEqual(CCashCardGeneric.ECode.OK, terminal.BookValue(42D))
+            Assert.AreEqual(CCashCardGeneric.ECode.ABORTED, terminal.BookValue(13.13D))
+            ' "Kassenschnitt"
+            Assert.AreEqual(CCashCardGeneric.ECode.OK, terminal.TerminalCashClose())
+            StringAssert.Contains("Anzahl: 1" & vbLf & "Summe: 42,00 EUR", IO.File.ReadAllText(journal))
+        Finally
+            CConfiguration.SysSetProfile("CC System OnOff", False, "")
+            terminal.Clear()
+            IO.File.Delete(ini)
+            IO.File.Delete(Path.Combine(programFolder, "cardterm_sim.txt"))
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub RestoringTheBackupBringsBackADeletedCustomer()
+        Dim dataDir As String = Environment.GetEnvironmentVariable("SALONPILOT_DATA")
+        CApplicationManager.DataDirectory = dataDir & "/"
+        CApplicationManager.BackupDirectory = Path.Combine(_folder, "backup") & "/"
+        CConfiguration.SysSetProfile("BackupP", New CCryptWrapper("SMS Pro").EncryptData("Geheim!7"), "")
+        Dim c As New CCustomerData()
+        c.vorname = "Erika"
+        c.nachname = "Sicherung"
+        c.insert()
+        Dim id As Integer = c.id
+        Assert.That(id, Iz.GreaterThan(0))
+
+        Dim zip As String = CBackup.BackupDBases()
+        Assert.IsTrue(IO.File.Exists(zip.Replace("\", "/")), zip)
+        Using archive As New ICSharpCode.SharpZipLib.Zip.ZipFile(zip.Replace("\", "/"))
+            Assert.IsTrue(archive(0).IsCrypted)
+        End Using
+
+        c.delete()
+        Assert.AreEqual(0, New CCustomerData(id).id)
+        Assert.AreEqual("", CBackup.RecoverDBases(zip))
+        Assert.AreEqual("Sicherung", New CCustomerData(id).nachname)
+    End Sub
+
+    <Test>
+    Public Sub OutboxSendsItsMailsAndKeepsTheRefusedOneForTheErrorList()
+        Using server As New SmtpServer("geheim")
+            CEmailSendConnectionData.SaveConnectionData("127.0.0.1", "salon", "geheim", "Salon", "salon@example.de", "",
+                                                        CEmailSendConnectionData.E_AUTHMODE.LOGIN, False, server.Port, False)
+            ' two mails saved to the outbox as the program saves them
+            Using s As New CEmailSender(New CEmailSendConnectionData())
+                For Each subject As String In {"Termin Montag", "Termin Dienstag"}
+                    Dim m As New CEmailMessage()
+                    m.recipient = "kundin@example.de"
+                    m.subject = subject
+                    m.text = "Bis bald."
+                    s.Save(m, "")
+                Next
+            End Using
+            ' EmailSyncService_DoWork
+            Using s As New CEmailSender(New CEmailSendConnectionData())
+                s.SendMailFromOutbox("")
+                Assert.IsFalse(s.hasErrors, s.errMessage)
+            End Using
+            Assert.AreEqual(2, server.Mails.Count)
+            Dim outbox As String = Path.Combine(CStr(CApplicationManager.UserDataDirectory), "Outbox")
+            Assert.AreEqual(0, Directory.GetFiles(outbox).Length)
+
+            ' a server that refuses the login: the mail stays and is listed
+            CEmailSendConnectionData.SaveConnectionData("127.0.0.1", "salon", "falsch", "Salon", "salon@example.de", "",
+                                                        CEmailSendConnectionData.E_AUTHMODE.LOGIN, False, server.Port, False)
+            Using s As New CEmailSender(New CEmailSendConnectionData())
+                Dim m As New CEmailMessage()
+                m.recipient = "kunde@example.de"
+                m.subject = "Bleibt liegen"
+                m.text = "-"
+                s.Save(m, "")
+                s.SendMailFromOutbox("")
+                Assert.IsTrue(s.hasErrors)
+                Using errList As New DlgErrlist()
+                    For Each errString As String In s.errMessList
+                        errList.ErrorList.Items.Add(errString)
+                    Next
+                    Assert.AreEqual(1, errList.ErrorList.Items.Count)
+                End Using
+            End Using
+            Assert.AreEqual(1, Directory.GetFiles(Path.Combine(outbox, "Error")).Length)
+            Assert.AreEqual(2, server.Mails.Count)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub ArchivingWritesOldAppointmentsToCsvAndDeletesThem()
+        Dim subjects As String() = {"Alt Schnitt", "Alt Farbe", "Neu Schnitt"}
+        Dim starts As Date() = {New Date(2020, 3, 2, 9, 0, 0), New Date(2020, 3, 3, 10, 0, 0), Date.Today.AddDays(2).AddHours(9)}
+        For i As Integer = 0 To 2
+            Dim a As New CAppointmentData()
+            a.subject = subjects(i)
+            a.startDate = starts(i)
+            a.endDate = starts(i).AddMinutes(30)
+            a.customerName = "Archiv, Anna"
+            a.insert()
+            Assert.IsFalse(a.hasError, a.errMessage)
+        Next
+        ' CmdStartArchiving_Click with the file chosen and "delete" ticked
+        Dim untilDate As New Date(2021, 1, 1)
+        Dim location As String = Path.Combine(_folder, "archiv.csv")
+        Dim lAppointments As List(Of CDbSessionObject) = CAppointmentData.retrieveListForAchive(untilDate)
+        Dim exportFile As New CExport(Of CAppointmentData)
+        exportFile.Colnames = New List(Of String) From {"id", "kunden_id", "kundenname", "resource_id", "typ", "start_datum", "ende_datum", "ganzer_tag", "betreff", "beschreibung", "status", "label", "UID", "birthday", "vip", "blocked", "dl_status", "agency"}
+        ' the export shows its progress in the main window's status bar
+        WithFrame(Sub(frame) exportFile.ExportAll(location, lAppointments.Cast(Of CAppointmentData), True))
+        CAppointmentData.deleteUntilDate(untilDate)
+
+        Dim csv As String = IO.File.ReadAllText(location)
+        StringAssert.Contains("Alt Schnitt", csv)
+        StringAssert.Contains("Alt Farbe", csv)
+        StringAssert.DoesNotContain("Neu Schnitt", csv)
+        Dim left As List(Of String) = Appointments().Select(Function(a) a.subject).ToList()
+        CollectionAssert.DoesNotContain(left, "Alt Schnitt")
+        CollectionAssert.Contains(left, "Neu Schnitt")
+    End Sub
+
+    Private Shared Function Appointments() As List(Of CAppointmentData)
+        Return If(CAppointmentData.retrieveList(""), New List(Of CAppointmentData))
+    End Function
+
+    <Test>
+    Public Sub ChangedAppointmentArrivesInTheOtherBranchThroughTheMailRoundTrip()
+        Dim branchA As String = Environment.GetEnvironmentVariable("SALONPILOT_DATA")
+        Dim branchB As String = Path.Combine(_folder, "filiale2")
+        Using server As New SmtpServer("geheim")
+            CEmailSendConnectionData.SaveConnectionData("127.0.0.1", "salon", "geheim", "Salon", "salon@example.de", "",
+                                                        CEmailSendConnectionData.E_AUTHMODE.LOGIN, False, server.Port, False)
+            ' branch A: an appointment is changed; SendChangedAppointmentsAsEmail and EmailThread_DoWork
+            ' put its sync message into the outbox, the outbox sender mails it
+            Dim a As New CAppointmentData()
+            a.subject = "Filialtermin Strähnen"
+            a.startDate = Date.Today.AddDays(3).AddHours(11)
+            a.endDate = a.startDate.AddHours(1)
+            a.customerName = "Sync, Susi"
+            a.insert()
+            Dim changed As New CAppointmentData(a.UID)
+            Dim sync As New CSyncInfo(a.UID, CSyncMethod.Updated)
+            Dim message As New CEmailMessage()
+            message.recipient = "filiale2@example.de"
+            message.Subject = "Sync Schedule " & GlobalCache.Now.ToString
+            message.text = changed.GetSyncData(";", False) & ";ACTION=" & sync.Action_ToString
+            Using s As New CEmailSender(New CEmailSendConnectionData())
+                s.Save(message, "")
+                s.SendMailFromOutbox("")
+                Assert.IsFalse(s.hasErrors, s.errMessage)
+            End Using
+            Assert.AreEqual(1, server.Mails.Count)
+
+            ' branch B, its own data folder: CommandServiceBW_DoWork fetches the mail by POP3
+            Environment.SetEnvironmentVariable("SALONPILOT_DATA", branchB)
+            CDatabaseManager.this = Nothing
+            CDatabaseManager.Create().InitConfig()
+            CDatabaseManager.Create().Init("", "")
+            Try
+                Assert.IsFalse(Appointments().Any(Function(x) x.subject = a.subject))
+                Dim encrypted As String = New CCryptWrapper("sync" & "127.0.0.1").EncryptData("geheim")
+                Using r As New CEmailReceiver("127.0.0.1", "sync", encrypted, server.Pop3Port, False)
+                    Assert.IsTrue(r.ReceiveMail(False))
+                    For i As Integer = 0 To r.ReceivedMailList.Count - 1
+                        If r.ReceivedMailList.Item(i).Subject.Contains(CSyncAppointment.SyncSubject) Then
+                            Using syncObject As New CSyncAppointment(r.ReceivedMailList.Item(i).text, "", Nothing)
+                                syncObject.Synchronize()
+                            End Using
+                        End If
+                    Next
+                End Using
+                Dim arrived As CAppointmentData = Appointments().FirstOrDefault(Function(x) x.subject = a.subject)
+                Assert.IsNotNull(arrived)
+                Assert.AreEqual(a.startDate, arrived.startDate)
+                Assert.AreEqual("Sync, Susi", arrived.customerName)
+            Finally
+                Environment.SetEnvironmentVariable("SALONPILOT_DATA", branchA)
+                CDatabaseManager.this = Nothing
+                CDatabaseManager.Create().InitConfig()
+                CDatabaseManager.Create().Init("", "")
+            End Try
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub FeedbackMailArrivesWithTheDatabaseBackupAttached()
+        CApplicationManager.DataDirectory = Environment.GetEnvironmentVariable("SALONPILOT_DATA") & "/"
+        CApplicationManager.BackupDirectory = Path.Combine(_folder, "backup") & "/"
+        Using server As New SmtpServer("geheim")
+            CEmailSendConnectionData.SaveConnectionData("127.0.0.1", "salon", "geheim", "Salon", "salon@example.de", "",
+                                                        CEmailSendConnectionData.E_AUTHMODE.LOGIN, False, server.Port, False)
+            CConfiguration.SysSetProfile("FeedbackTo", "hilfe@example.de", "")
+            ' RBarFeedback: the dialog, filled in and sent with the database ticked
+            Using dlg As New DlgSendFeedback()
+                dlg.MailSubject = "Kasse hakt"
+                dlg.edContent.Text = "Beim Kassieren bleibt das Fenster stehen."
+                dlg.edDatabase.Checked = True
+                GetType(DlgSendFeedback).GetMethod("Send_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dlg, {Nothing, EventArgs.Empty})
+            End Using
+            Assert.AreEqual(1, server.Mails.Count)
+            Dim mime As String = server.Mails(0)
+            StringAssert.Contains("hilfe@example.de", mime)
+            StringAssert.Contains("Subject: Kasse hakt", mime)
+            StringAssert.Contains("Beim Kassieren bleibt das Fenster stehen.", mime)
+            StringAssert.IsMatch("filename=""?Backup_[^""\r\n]*\.zip", mime)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub AboutBoxShowsVersionAndLicence()
+        ' BarButtonItem5: the licence kind, then the box (no licence here: the demo)
+        Using about As New ApplicationInfo()
+            about.LicenseLabel.Text = DravaNia.SalonPilot.MyApplication.LicenseTypeText()
+            about.Show()
+            StringAssert.IsMatch("^Version \d+\.\d+\.\d+\.\d+$", about.Version.Text)
+            Assert.AreEqual("DEMO", about.LicenseLabel.Text)
+            StringAssert.StartsWith("S/N: ", about.SerialNo.Text)
+            about.Close()
+        End Using
+    End Sub
+
+    ''' <summary>An SMTP server on 127.0.0.1 with AUTH LOGIN and one password (for the tests only).</summary>
+    Private NotInheritable Class SmtpServer
+        Implements IDisposable
+
+        Public ReadOnly Mails As New List(Of String)
+        Private ReadOnly _password As String
+        Private ReadOnly _listener As New TcpListener(IPAddress.Loopback, 0)
+        Private ReadOnly _pop3 As New TcpListener(IPAddress.Loopback, 0)
+
+        Public Sub New(password As String)
+            _password = password
+            _listener.Start()
+            _pop3.Start()
+            Dim t As New Thread(Sub() Serve(_listener, AddressOf Session)) With {.IsBackground = True}
+            t.Start()
+            Dim t2 As New Thread(Sub() Serve(_pop3, AddressOf Pop3)) With {.IsBackground = True}
+            t2.Start()
+        End Sub
+
+        Public ReadOnly Property Pop3Port As Integer
+            Get
+                Return CType(_pop3.LocalEndpoint, IPEndPoint).Port
+            End Get
+        End Property
+
+        Public ReadOnly Property Port As Integer
+            Get
+                Return CType(_listener.LocalEndpoint, IPEndPoint).Port
+            End Get
+        End Property
+
+        Private Sub Serve(listener As TcpListener, talk As Action(Of StreamReader, StreamWriter))
+            Try
+                While True
+                    Using client As TcpClient = listener.AcceptTcpClient()
+                        Dim stream As NetworkStream = client.GetStream()
+                        Dim reader As New StreamReader(stream, Encoding.UTF8)
+                        Dim writer As New StreamWriter(stream, New UTF8Encoding(False)) With {.NewLine = vbCrLf, .AutoFlush = True}
+                        Try
+                            talk(reader, writer)
+                        Catch ex As IOException
+                        End Try
+                    End Using
+                End While
+            Catch ex As SocketException
+            Catch ex As ObjectDisposedException
+            End Try
+        End Sub
+
+        Private Sub Session(reader As StreamReader, writer As StreamWriter)
+            writer.WriteLine("220 localhost ready")
+            Do
+                Dim line As String = reader.ReadLine()
+                If line Is Nothing Then Return
+                Dim cmd As String = line.ToUpperInvariant()
+                If cmd.StartsWith("EHLO") Then
+                    writer.WriteLine("250-localhost") : writer.WriteLine("250 AUTH LOGIN")
+                ElseIf cmd.StartsWith("AUTH LOGIN") Then
+                    writer.WriteLine("334 VXNlcm5hbWU6") : reader.ReadLine()
+                    writer.WriteLine("334 UGFzc3dvcmQ6")
+                    Dim pass As String = Encoding.UTF8.GetString(Convert.FromBase64String(reader.ReadLine()))
+                    writer.WriteLine(If(pass = _password, "235 authenticated", "535 authentication failed"))
+                ElseIf cmd = "DATA" Then
+                    writer.WriteLine("354 go ahead")
+                    Dim mime As New StringBuilder()
+                    Do
+                        Dim l As String = reader.ReadLine()
+                        If l Is Nothing OrElse l = "." Then Exit Do
+                        mime.Append(l).Append(vbCrLf)
+                    Loop
+                    SyncLock Mails
+                        Mails.Add(mime.ToString())
+                    End SyncLock
+                    writer.WriteLine("250 queued")
+                ElseIf cmd = "QUIT" Then
+                    writer.WriteLine("221 bye")
+                    Return
+                Else
+                    writer.WriteLine("250 OK")
+                End If
+            Loop
+        End Sub
+
+
+        Private Sub Pop3(reader As StreamReader, writer As StreamWriter)
+            Dim box As List(Of String)
+            SyncLock Mails
+                box = New List(Of String)(Mails)
+            End SyncLock
+            writer.WriteLine("+OK ready")
+            Do
+                Dim line As String = reader.ReadLine()
+                If line Is Nothing Then Return
+                Dim parts As String() = line.Split(" "c)
+                Select Case parts(0).ToUpperInvariant()
+                    Case "CAPA"
+                        writer.WriteLine("+OK") : writer.WriteLine("USER") : writer.WriteLine("UIDL") : writer.WriteLine(".")
+                    Case "STAT"
+                        writer.WriteLine(String.Format("+OK {0} {1}", box.Count, box.Sum(Function(m) m.Length)))
+                    Case "LIST", "UIDL"
+                        writer.WriteLine("+OK")
+                        For i As Integer = 0 To box.Count - 1
+                            writer.WriteLine(String.Format("{0} {1}", i + 1, If(parts(0).ToUpperInvariant() = "LIST", box(i).Length.ToString(), "m" & i.ToString())))
+                        Next
+                        writer.WriteLine(".")
+                    Case "RETR"
+                        writer.WriteLine("+OK")
+                        For Each l As String In box(CInt(parts(1)) - 1).Split({vbCrLf}, StringSplitOptions.None)
+                            writer.WriteLine(If(l.StartsWith("."), "." & l, l))
+                        Next
+                        writer.WriteLine(".")
+                    Case "QUIT"
+                        writer.WriteLine("+OK bye")
+                        Return
+                    Case Else
+                        writer.WriteLine("+OK")
+                End Select
+            Loop
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            _listener.Stop()
+            _pop3.Stop()
+        End Sub
+    End Class
+
+End Class

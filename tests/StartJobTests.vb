@@ -1,0 +1,138 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' The start jobs on a fresh data folder: the licence text of the title, the installation
+''' assistant's save path (company, first employee, cash account with start balance), the staff
+''' password check and the work time stored at login and logout.
+''' </summary>
+<TestFixture, NonParallelizable>
+Public Class StartJobTests
+
+    Private Const Instance As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+    Private _folder As String
+    Private _dir As String
+
+    <OneTimeSetUp>
+    Public Sub CreateDatabases()
+        _dir = Environment.CurrentDirectory
+        _folder = Path.Combine(Path.GetTempPath(), "salonpilot_start_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(_folder)
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", _folder)
+        CDatabaseManager.this = Nothing
+        CDatabaseManager.Create().InitConfig()
+        CDatabaseManager.Create().Init("", "")
+        ResetUser()
+    End Sub
+
+    ''' <summary>CUser keeps one instance on the connection of the data folder it was made for.</summary>
+    Private Shared Sub ResetUser()
+        GetType(CUser).GetField("this", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub RemoveFolder()
+        CCashAccount.CurrentCashAccount = Nothing
+        ResetUser()
+        CDatabaseManager.this = Nothing
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
+        Environment.CurrentDirectory = _dir
+        Try
+            Directory.Delete(_folder, True)
+        Catch
+        End Try
+    End Sub
+
+    Private Shared Function Invoke(target As Object, name As String, ParamArray args() As Object) As Object
+        Return target.GetType().GetMethod(name, Instance).Invoke(target, args)
+    End Function
+
+    ''' <summary>The assistant after its Load, with the company page filled and saved.</summary>
+    Private Shared Function AssistantWithCompany(name As String) As DlgInstallationAssistent
+        Dim dlg As New DlgInstallationAssistent()
+        Invoke(dlg, "DlgInstallationAssistent_Load", dlg, EventArgs.Empty)
+        dlg.BezeichnungTextEdit.Text = name
+        dlg.StrasseTextEdit.Text = "Hauptstr. 1"
+        dlg.PlzTextEdit.Text = "12345"
+        dlg.OrtTextEdit.Text = "Berlin"
+        Invoke(dlg, "SaveCompanyData")
+        Return dlg
+    End Function
+
+    <Test>
+    Public Sub LicenceWithoutKeyIsDemo()
+        Assert.AreEqual("DEMO", DravaNia.SalonPilot.MyApplication.LicenseTypeText())
+    End Sub
+
+    <Test>
+    Public Sub AssistantStoresCompanyEmployeeAndCashAccount()
+        Using dlg = AssistantWithCompany("Salon Test")
+            dlg.dbVorname.Text = "Test"
+            dlg.dbNachname.Text = "Eins"
+            dlg.dbKuerzel.Text = "TE"
+            dlg.dbGeburtsdatum.EditValue = New Date(1990, 1, 1)
+            dlg.PositionLookUpEdit.EditValue = 1
+            dlg.CpickPanel.EditValue = Color.Red
+            Assert.IsTrue(CBool(Invoke(dlg, "CreateEmployee")))
+
+            dlg.CAAccountFrame.EditValue = 1
+            dlg.CAAccount.EditValue = "1000"
+            dlg.CADescription.EditValue = "Hauptkasse Salon Test"
+            dlg.CAName.EditValue = "Kasse Salon"
+            dlg.bestand.EditValue = 150D
+            Invoke(dlg, "saveCashAccount")
+        End Using
+
+        Dim company = CCompanyData.retrieveList("").Cast(Of CCompanyData)().Single(Function(c) c.name = "Salon Test")
+        Assert.AreEqual("Berlin", company.city)
+        Dim empl = CEmployeeData.retrieveList("").Cast(Of CEmployeeData)().Single(Function(e) e.nickname = "TE")
+        Assert.AreEqual("Test", empl.christianName)
+        Assert.AreEqual(company.id, empl.companyID)
+        Dim account = CCashAccountData.retrieveList("").Cast(Of CCashAccountData)().Single(Function(a) a.name = "Kasse Salon")
+        Assert.AreEqual("SKR03", account.accountFrame)
+        Assert.AreEqual(150D, CBalance.retrieveBalance(account.id).Balance)
+    End Sub
+
+    <Test>
+    Public Sub StaffPasswordIsCheckedAgainstTheStoredOne()
+        Dim user = CUser.Create()
+        Dim ud As New CUser.CUserData With {.name = "Test Eins", .user = "4711", .group = 1}
+        Dim id = user.SaveUser(ud)
+        Assert.Greater(id, 0)
+        user.SetPasswordOfUser("geheim", CStr(id), "4711")
+        Assert.IsTrue(user.UserAdministrationActivated())
+        Assert.IsFalse(user.FirstTimeLoginByName("Test Eins"))
+        Dim stored = CStr(GetType(CUser).GetMethod("GetColumnById", Instance).Invoke(user, {CStr(id), "pwd"}))
+        Dim encrypt = GetType(CUser).GetMethod("Encrypt", Instance)
+        Assert.AreEqual(stored, CStr(encrypt.Invoke(user, {"4711", "geheim"})))
+        Assert.AreNotEqual(stored, CStr(encrypt.Invoke(user, {"4711", "falsch"})))
+        user.RemoveUser(id)
+        Assert.IsFalse(user.UserAdministrationActivated())
+    End Sub
+
+    <Test>
+    Public Sub AdminModeStaysOffWithoutUserAdministration()
+        Dim user = CUser.Create()
+        Assert.IsFalse(user.UserAdministrationActivated())
+        user.AdminMode = True
+        Assert.IsFalse(user.AdminMode)
+    End Sub
+
+    <Test>
+    Public Sub LoginAndLogoutStoreTheWorkTime()
+        Dim day = Today.Date
+        Using come As New DlgWorkTimeRecording(day, day.AddHours(8), 77, True)
+            Invoke(come, "Ok_Button_Click", come, EventArgs.Empty)
+        End Using
+        CConfiguration.SysSetProfile("WorkTimeRecordingLunchBreak", 30, "")
+        Using go As New DlgWorkTimeRecording(day, day.AddHours(17), 77, False)
+            Invoke(go, "DlgWorkTimeRecording_Load", go, EventArgs.Empty)
+            Invoke(go, "Ok_Button_Click", go, EventArgs.Empty)
+        End Using
+        Dim rec = CWorkTimeRecording.retrieveByEmployeeAndDay(77, day)
+        Assert.AreEqual(New TimeSpan(8, 0, 0), rec.enter)
+        Assert.AreEqual(New TimeSpan(17, 0, 0), rec.leave)
+        Assert.AreEqual(New TimeSpan(8, 30, 0), rec.work_time)
+    End Sub
+
+End Class
