@@ -19,6 +19,11 @@ Public Class OfficeJobTests
     Private Shared _employeeId As Integer
     Private _settings As Dictionary(Of String, Object)
 
+    ''' <summary>The global variables the main window registers in its constructor.</summary>
+    Private Shared Function GlobalVariables() As IDictionary
+        Return CType(GetType(CGlobalVariables).GetField("variableList", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), IDictionary)
+    End Function
+
     Private Shared Function SettingsProperties() As IEnumerable(Of PropertyInfo)
         Return calrodex.My.MySettingsProperty.Settings.GetType().GetProperties().Where(Function(pi) pi.CanWrite AndAlso pi.Name.EndsWith("ConnectionString"))
     End Function
@@ -38,6 +43,7 @@ Public Class OfficeJobTests
         ' as far as its constructor gets without a splash screen (it sets the connection settings: they
         ' are put back afterwards)
         _settings = SettingsProperties().ToDictionary(Function(pi) pi.Name, Function(pi) pi.GetValue(calrodex.My.MySettingsProperty.Settings))
+        GlobalVariables().Clear()
         Try
             ApplicationFrame.Create()
         Catch ex As InvalidOperationException
@@ -81,6 +87,7 @@ Public Class OfficeJobTests
         For Each pi In SettingsProperties()
             pi.SetValue(calrodex.My.MySettingsProperty.Settings, _settings(pi.Name))
         Next
+        GlobalVariables().Clear()
         Try
             Directory.Delete(_folder, True)
         Catch

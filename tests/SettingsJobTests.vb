@@ -211,6 +211,24 @@ Public Class SettingsJobTests
         Assert.AreEqual(-111, users.CheckModulAccess("email"))
     End Sub
 
+    ' 78: "Passwort zurücksetzen": an empty password again, the wrong one is refused.
+    <Test>
+    Public Sub ResetPasswordEmptiesItAndAWrongOneIsRefused()
+        Dim users As CUser = CUser.CreateInstance()
+        Dim name As String = "B" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim id As Integer = users.SaveUser(New CUser.CUserData With {.name = "Bea " & name, .user = name, .group = 3})
+        users.SetPasswordOfUser("alt", id, name)
+        Using answers As New DialogAnswers()
+            answers.Confirm()
+            users.ResetPassword(id, name)
+        End Using
+        Using answers As New DialogAnswers()
+            answers.Answer(Of DlgUserLogin)(Sub(d) Login(d, "Bea " & name, "alt")).Confirm()
+            Assert.AreEqual(0, users.LoginUser())
+            Assert.AreEqual("Passwort falsch", answers.Messages.LastOrDefault())
+        End Using
+    End Sub
+
     ' 78: the storno password is reset (SimpleButton10 -> CUser.ResetStorno).
     <Test>
     Public Sub StornoPasswordIsReset()

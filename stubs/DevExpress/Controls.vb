@@ -184,13 +184,14 @@ Namespace DevExpress.XtraEditors
             OnClick(EventArgs.Empty)
         End Sub
 
-        ''' <summary>The form takes the button's DialogResult before the Click handlers run, so a handler can change it.</summary>
+        ''' <summary>Runs the Click handlers, then gives the form the button's DialogResult unless a handler set one
+        ''' (Mono closes a modal form as soon as its DialogResult is set, so it can't be set before them).</summary>
         Protected Overrides Sub OnClick(e As EventArgs)
+            MyBase.OnClick(e)
             If DialogResult <> DialogResult.None Then
                 Dim f = FindForm()
-                If f IsNot Nothing Then f.DialogResult = DialogResult
+                If f IsNot Nothing AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult
             End If
-            MyBase.OnClick(e)
         End Sub
 
         Public Overrides Property Text As String
