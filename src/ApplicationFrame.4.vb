@@ -166,7 +166,7 @@ Partial Public Class ApplicationFrame
                 If account Is Nothing Then Throw New Exception("Es konnte keine Kasse angelegt werden. Bitte wenden Sie sich an Ihren Administrator, damit Sie genügend Schreibrechte erhalten.")
             Else
                 CCashAccount.CurrentCashAccount = account
-                Dim balance As CBalance = CCashBalance.Balance(account.id)
+                Dim balance As CBalance = CCashBalance.GetBalance(account.id)
                 If balance Is Nothing Then Throw New Exception("Kein Kassenstartbestand eingegeben")
             End If
 

@@ -27,9 +27,9 @@ Public Class CApplicationManager
     Private Shared _BackupDirectory As String
     ''' <summary>
     ''' The directory defaults below are built from this path, so it has to be set before any of
-    ''' them is first read.
+    ''' them is first read. Outside Windows (no drive letters) it is the database engine's data folder.
     ''' </summary>
-    Public Shared Property CommonAppDataPath As String = "C:\Contoso\SalonPilot"
+    Public Shared Property CommonAppDataPath As String = If(Environment.OSVersion.Platform = PlatformID.Unix, System.Data.OleDb.OleDbStore.DataFolder(), "C:\Contoso\SalonPilot")
 
     Private Shared Function CompletePath(Path As String) As String
         ' Appends one trailing backslash when missing, e.g. "C:\Data" becomes "C:\Data\", so
@@ -51,7 +51,7 @@ Public Class CApplicationManager
     Public Shared Property DataDirectory()
         Get
             If String.IsNullOrEmpty(_DataDirectory) Then _
-                _DataDirectory = CConfiguration.SysGetProfile(Of String)("DataDirectory", _CommonAppDataPath & "\DB\", "")
+                _DataDirectory = CConfiguration.SysGetProfile(Of String)("DataDirectory", _CommonAppDataPath & If(Environment.OSVersion.Platform = PlatformID.Unix, "", "\DB\"), "")
             Return CompletePath(_DataDirectory)
         End Get
         Set(ByVal value)
@@ -168,7 +168,7 @@ Public Class CApplicationManager
         Try
 
             ' Set first because every default directory is derived from it.
-            CommonAppDataPath = "C:\Contoso\SalonPilot"
+            CommonAppDataPath = If(Environment.OSVersion.Platform = PlatformID.Unix, System.Data.OleDb.OleDbStore.DataFolder(), "C:\Contoso\SalonPilot")
 
             If Not IO.Directory.Exists(ImportDirectory) Then IO.Directory.CreateDirectory(ImportDirectory)
             If Not IO.Directory.Exists(ExportDirectory) Then IO.Directory.CreateDirectory(ExportDirectory)

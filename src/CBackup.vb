@@ -6,8 +6,10 @@ Imports DevExpress.Utils
 Public Class CBackup
 
     Friend Shared Function BackupDBasesAuto() As String
-        ' cleanBackupAutoDir removes older files from this same Auto\ folder.
-        Return BackupDBases(CApplicationManager.BackupDirectory + "Auto\")
+        ' cleanBackupAutoDir removes older files from this same Auto\ folder; the zip is named
+        ' as BackupDBases names it, under Auto\ of the backup folder.
+        IO.Directory.CreateDirectory(CApplicationManager.BackupDirectory + "Auto\")
+        Return BackupDBases("Auto\" & String.Format("Backup_{0:d}_{0:t}.zip", GlobalCache.Today()).Replace(":", ".").Replace("/", "."))
     End Function
     Private Shared Function GetZipPasswort() As String
         Dim result As String = ""

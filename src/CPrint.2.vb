@@ -371,7 +371,10 @@ Public Class CPrinterHelper
             dwCount = szString.Length()
             ' Assume that the printer is expecting ANSI text, and then convert
             ' the string to ANSI text.
-            pBytes = Marshal.StringToCoTaskMemAnsi(szString)
+            ' Mono's ANSI is UTF-8; the printer takes the Windows code page, one byte a character (Chr(250) = 250).
+            Dim raw As Byte() = System.Text.Encoding.GetEncoding(1252).GetBytes(szString)
+            pBytes = Marshal.AllocCoTaskMem(raw.Length)
+            Marshal.Copy(raw, 0, pBytes, raw.Length)
             ' Send the converted ANSI string to the printer.
             SendBytesToPrinter(szPrinterName, pBytes, dwCount)
             Marshal.FreeCoTaskMem(pBytes)

@@ -46,6 +46,8 @@ Public Class CPrintRTFText
             Me.printer.PrintTheFooter = _PrintTheFooter
 
             printer.IssueDate = GlobalCache.Now
+            ' The raw POS printer takes the lines as text; the others draw them in PrintDocument_PrintPage.
+            If TypeOf printer Is CTicketPOSPrinter Then args(0) &= String.Concat(textlist.Select(Function(t) t.text & vbLf))
             Me.printer.PrintSimpleText(args(0))
         End If
     End Sub

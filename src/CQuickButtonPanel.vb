@@ -193,7 +193,8 @@ Public Class CQuickButtonPanel
         If qalist IsNot Nothing Then
             For Each qa As CQuickAccess In qalist
                 If qa.button Is aButton Then
-                    qa.delete() : Exit For
+                    ' out of the list too, so the panel rebuilt from it and the next Save leave it out
+                    qa.delete() : qalist.Remove(qa) : Exit For
                 End If
             Next
         End If

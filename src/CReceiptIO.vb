@@ -602,6 +602,7 @@ Public Class CReceiptIO
                 End While
             End If
             sess.FinishSelect()
+            sess.Finish()
 
         Catch ex As Exception
             sess.AbortSelect()
@@ -674,6 +675,7 @@ Public Class CReceiptIO
                 End While
             End If
             sess.FinishSelect()
+            sess.Finish()
 
         Catch ex As Exception
             sess.AbortSelect()
@@ -788,6 +790,7 @@ Public Class CReceiptIO
                 End While
             End If
             sess.FinishSelect()
+            sess.Finish()
 
 
         Catch ex As Exception

@@ -132,6 +132,8 @@ Public Class DlgDiscount
 
     Private Sub DlgPreis_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Hinzugefügt, um den Mandanten zu filtern
+        ' Mono drops the designer's DataMember while the outer binding source has no data source yet
+        Me.MwstsatzBindingSource.DataMember = "mwst_satz"
         Me.Mwst_satzTableAdapter.FillByAccountFrame(Me.Sms_pro_systemDataSet.mwst_satz, CCashAccount.CurrentCashAccount.accountFrame)
 
         VAT.EditValue = myVATvalue

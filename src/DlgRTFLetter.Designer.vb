@@ -64,6 +64,8 @@ Partial Class DlgRTFLetter
         Me.RTFTemplates.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.id, Me.BeschreibungDataGridViewTextBoxColumn, Me.betreff, Me.datum})
         Me.RTFTemplates.DataSource = Me.RTFBindingSource
         Me.RTFTemplates.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        ' A pick list: without the new-row line the native grid shows the rows filled after binding (Mono)
+        Me.RTFTemplates.AllowUserToAddRows = False
         Me.RTFTemplates.GridColor = System.Drawing.SystemColors.Window
         Me.RTFTemplates.Location = New System.Drawing.Point(22, 16)
         Me.RTFTemplates.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)

@@ -68,6 +68,8 @@ Partial Class DlgWordLetter
         Me.WordTemplates.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.BriefBeschreibung, Me.BriefWordtemplate, Me.BriefText, Me.betreff, Me.id})
         Me.WordTemplates.DataSource = Me.WordBindingSource
         Me.WordTemplates.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
+        ' A pick list: without the new-row line the native grid shows the rows filled after binding (Mono)
+        Me.WordTemplates.AllowUserToAddRows = False
         Me.WordTemplates.GridColor = System.Drawing.SystemColors.Window
         Me.WordTemplates.Location = New System.Drawing.Point(22, 56)
         Me.WordTemplates.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
@@ -119,7 +121,8 @@ Partial Class DlgWordLetter
         'WordBindingSource
         '
         Me.WordBindingSource.DataMember = "Word"
-        Me.WordBindingSource.DataSource = Me.SmsprotemplatesDataSetBindingSource
+        ' Bound to the data set itself: under Mono a binding source over a binding source set later keeps an empty list
+        Me.WordBindingSource.DataSource = Me.Sms_pro_templatesDataSet
         '
         'SmsprotemplatesDataSetBindingSource
         '

@@ -143,7 +143,8 @@ Public Class EditAppointmentAssistent
         End If
         ' Clearing the items also drops every check made so far.
         PlannedServices.Items.Clear()
-        If Not listPlannedServices.Count = 0 Then
+        ' retrieveList gives Nothing when no plan service is defined yet.
+        If listPlannedServices IsNot Nothing AndAlso Not listPlannedServices.Count = 0 Then
             Dim plannedService As CPlanServiceData
             For Each plannedService In listPlannedServices
                 PlannedServices.Items.Add(plannedService.id, plannedService.ToString)

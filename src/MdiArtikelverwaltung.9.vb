@@ -19,7 +19,7 @@ Partial Public Class MdiArtikelverwaltung
             HerstellerTableAdapter.Fill(sms_pro_artikelDataSet.hersteller)
             LieferantTableAdapter.Fill(sms_pro_artikelDataSet.lieferant)
             ArtikeltypTableAdapter.Fill(sms_pro_artikelDataSet.artikeltyp)
-            Mwst_satzTableAdapter.Fill(Sms_pro_systemDataSet.mwst_satz)
+            Mwst_satzTableAdapter.FillByAccountFrame(Sms_pro_systemDataSet.mwst_satz, CCashAccount.CurrentCashAccount?.accountFrame)
             MitarbeiterTableAdapter.Fill(Sms_pro_employeeDataSet.mitarbeiter)
 
             orderPos = New COrderPositions(OrderPositionsGridControl)
@@ -209,6 +209,7 @@ Partial Public Class MdiArtikelverwaltung
     Private Sub RBarSave_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarSave.ItemClick
         If Artikeltab.SelectedTabPage Is TABDistributor Then
             SaveDistributor()
+            LieferantTableAdapter.Fill(sms_pro_artikelDataSet.lieferant)
             FillDistributorList()
         ElseIf Artikeltab.SelectedTabPage Is TABStock Then
             For Each id As Integer In changedArticleList
@@ -967,6 +968,8 @@ Partial Public Class MdiArtikelverwaltung
         If MsgBox("Ist die Lieferung vollständig? Die gelieferten Mengen werden in das Lager gebucht.", MsgBoxStyle.YesNo, "Wareneingang") <> MsgBoxResult.Yes Then Exit Sub
         SaveStockEntry()
 
+        ' BookDelivery starts a new MyDelivery, so the order id is kept for marking it delivered.
+        Dim orderId As Integer = MyDelivery.orderId
         Dim positions As New List(Of CDeliveryPosition)
         For Each row As DataRow In sms_pro_artikelDataSet.bestellung_position.Select("bestelllisten_id = " & MyDelivery.orderId.ToString())
             Dim pos As New CDeliveryPosition
@@ -981,7 +984,7 @@ Partial Public Class MdiArtikelverwaltung
             positions.Add(pos)
         Next
         BookDelivery(positions, String.Format("Lieferung zur Bestellung {0}", MyDelivery.orderId))
-        COrder.Create.MarkOrderAsDelivered(MyDelivery.orderId, GlobalCache.Today)
+        COrder.Create.MarkOrderAsDelivered(orderId, GlobalCache.Today)
         DeliveryOrderPosGrid.DataSource = Nothing
         SetListMode()
     End Sub

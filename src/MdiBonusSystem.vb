@@ -119,7 +119,7 @@ Public Class MdiBonusSystem
 #Region "Bonus actions"
     Private Sub FillBonusActionTree(Optional ByVal selectId As Integer = 0)
         BonusActionTree.Nodes.Clear()
-        Dim list As List(Of CDbSessionObject) = CBonusAction.retrieveList(agencyUID, "name")
+        Dim list As List(Of CDbSessionObject) = CBonusAction.retrieveList(agencyUID, "bezeichnung")
         If list IsNot Nothing Then
             For Each a As CBonusAction In list
                 Dim n As New TreeNode(a.ToString()) With {.Tag = a}
@@ -260,7 +260,7 @@ Public Class MdiBonusSystem
 #Region "Premium actions"
     Private Sub FillPremiumActionTree(Optional ByVal selectId As Integer = 0)
         PremiumActionTree.Nodes.Clear()
-        Dim list As List(Of CDbSessionObject) = CPremiumAction.retrieveList(agencyUID, "name")
+        Dim list As List(Of CDbSessionObject) = CPremiumAction.retrieveList(agencyUID, "bezeichnung")
         If list IsNot Nothing Then
             For Each a As CPremiumAction In list
                 Dim n As New TreeNode(a.name) With {.Tag = a}

@@ -286,12 +286,11 @@ Partial Public Class MdiKassenbuch
                                 cO.contraAccount = po.contraAccount
                                 cO.accountName = skr.getAccountName(po.contraAccount)
                                 cO.desciption = objExpense.description & " - " & po.description
-                                ' The Boolean passed to AddVat is False for a negative
-                                ' cancellation and True otherwise. The same rule applies to the
-                                ' multi-position row.
+                                ' The VAT is negated like the amount, also for a cancellation
+                                ' (its VAT rows are negative), as on the multi-position row.
                                 If objExpense.storno AndAlso objExpense.sum < 0.0D Then
                                     cO.incomeExpenseFlag = "AS"
-                                    cO.AddVat(objExpense.vatList, False)
+                                    cO.AddVat(objExpense.vatList, True)
                                 Else
                                     cO.incomeExpenseFlag = "A"
                                     cO.AddVat(objExpense.vatList, True)

@@ -275,6 +275,8 @@ Partial Public Class MdiKundenverwaltungNeu
                 End If
             Next
             IdKunde.EditValue = MyCurrentCustomer.id
+            strNachnameGross.Text = MyCurrentCustomer.nachname
+            strVornameGross.Text = MyCurrentCustomer.vorname
             FillSubLists(MyCurrentCustomer.id)
         Finally
             loading = False

@@ -18,7 +18,7 @@ Public Class RepJournal
     Private Sub ReportHeader_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles ReportHeader.BeforePrint
         Dim table As DataTable = TryCast(Me.DataSource, DataTable)
         LabelIncomeSum.Text = Format(SumOf(table, "value", "incomeExpenseFlag LIKE 'E*'"), "c2")
-        LabelExpenseSum.Text = Format(SumOf(table, "value", "incomeExpenseFlag = 'A'"), "c2")
+        LabelExpenseSum.Text = Format(SumOf(table, "value", "incomeExpenseFlag IN ('A', 'AS')"), "c2")
     End Sub
 
 End Class

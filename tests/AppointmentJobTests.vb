@@ -51,7 +51,7 @@ Public Class AppointmentJobTests
         Next
         For Each n In {"Muster", "Beispiel"}
             Dim c As New CCustomerData() With {.vorname = "Anna", .nachname = n, .ort = "", .strasse = "", .plz = "",
-                                               .email = "", .telefon = "", .mobil = "", .bemerkungen = "", .anrede = "Frau"}
+                                               .email = "", .telefon = "", .mobil = "", .bemerkungen = "", .anrede = "Frau", .geschlecht = 2}
             c.insert()
             If _customer Is Nothing Then _customer = c
         Next
@@ -87,6 +87,9 @@ Public Class AppointmentJobTests
         _dismiss.Stop()
         _dismiss.Dispose()
         CProtocol.enabled = False
+        CCashAccount.CurrentCashAccount = Nothing
+        ' the currencies the register and the main window opened (registered once per process)
+        CType(GetType(CCurrencyControl).GetField("control", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), IDictionary).Clear()
         CDatabaseManager.this = Nothing
         Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
         Environment.SetEnvironmentVariable("SALONPILOT_PRINT_DIR", Nothing)
@@ -210,6 +213,122 @@ Public Class AppointmentJobTests
             Assert.AreEqual(before, StoredAppointments().Count)
         Finally
             CConfiguration.SysSetProfile("SchedulerCheckForHoliday", 0)
+            CloseBook(f)
+        End Try
+    End Sub
+
+    Private Shared Sub Press(obj As Object, name As String, ParamArray args As Object())
+        obj.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(obj, args)
+    End Sub
+
+    ''' <summary>Drops the planner panel's first step on a cell, as dragging it there does.</summary>
+    Private Sub DropFirstStep(f As MdiTerminplaner, start As Date, employee As Integer)
+        Dim sc = f.dbTerminplaner
+        Dim hit = GetType(SchedulerControl).GetMethod("HitCellAt", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim target As Point = Point.Empty
+        For x = 0 To sc.Width Step 10
+            Dim args As Object() = {New Point(x, 2000), Nothing, Nothing}
+            If CBool(hit.Invoke(sc, args)) AndAlso CInt(CType(args(2), Resource).Id) = employee Then
+                For y = 0 To 4000
+                    args = {New Point(x, y), Nothing, Nothing}
+                    If CBool(hit.Invoke(sc, args)) AndAlso CDate(args(1)) = start Then target = New Point(x, y) : Exit For
+                Next
+                Exit For
+            End If
+        Next
+        Assert.AreNotEqual(Point.Empty, target)
+        f.PlannedDetailList.SelectedIndex = 0
+        Dim item = CType(f.PlannedDetailList.SelectedItem, DevExpress.XtraEditors.Controls.ImageListBoxItem)
+        GetType(MdiTerminplaner).GetField("dragFromAssistent", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, True)
+        Dim data = GetType(MdiTerminplaner).GetMethod("GetDragData", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New CTaskPlanningData(item.ImageIndex)})
+        Dim p = sc.PointToScreen(target)
+        Press(sc, "OnDragDrop", New DragEventArgs(New DataObject(data), 0, p.X, p.Y, DragDropEffects.All, DragDropEffects.Copy))
+    End Sub
+
+    ' Job 47: the assistant plans two services for a customer; their steps, dragged from the planner
+    ' panel into CD's column one after another, are booked back to back for that customer.
+    <Test>
+    Public Sub AssistantPlansTwoServicesBackToBack()
+        RemoveAll()
+        ' plan services as DlgPlanserviceEdit stores them (one session on Finish)
+        Dim session As CDbSession = CPlanServiceData._session
+        CTaskPlanningData.ConnectToSession(session)
+        session.Begin()
+        For Each s In {"Schnitt", "Farbe"}
+            Dim ps As New CPlanServiceData With {.name = s, .description = "", .targetGroup = 2}
+            ps.insert()
+            Dim task As New CTaskPlanningData With {.serviceId = ps.id, .comment = s, .duration = If(s = "Schnitt", 45, 30), .appLabelId = 1}
+            task.insert()
+        Next
+        session.Finish()
+        CTaskPlanningData.DisconnectFromSession()
+        Dim f = OpenBook()
+        Try
+            f.dbTerminplaner.GoToDate(_tomorrow)
+            Using dlg As New EditAppointmentAssistent()
+                dlg.Show()
+                Dim wizard = dlg.AppointmentAssistent
+                Press(wizard, "NextOrFinish")
+                dlg.Familyname.Text = _customer.nachname
+                dlg.CustomerFound.Checked = True
+                Press(wizard, "NextOrFinish")
+                Assert.AreEqual(2, dlg.PlannedServices.Items.Count)
+                For i = 0 To 1
+                    ' the user's tick in the list
+                    dlg.PlannedServices.Controls.OfType(Of CheckedListBox)().Single().SetItemChecked(i, True)
+                    Application.DoEvents()
+                Next
+                Assert.AreEqual(2, dlg.Tasks.Items.Count)
+                Press(wizard, "NextOrFinish")
+                Press(wizard, "NextOrFinish")
+            End Using
+            Assert.AreEqual(_customer.nachname, f.planWinCustomerName.Text)
+            Assert.AreEqual(2, f.PlannedDetailList.Items.Count)
+
+            DropFirstStep(f, _tomorrow.AddHours(10), _employees(1))
+            Dim first = StoredAppointments().Single()
+            DropFirstStep(f, first.endDate, _employees(1))
+            Dim booked = StoredAppointments().OrderBy(Function(a) a.startDate).ToList()
+            Assert.AreEqual(2, booked.Count)
+            Assert.AreEqual(_tomorrow.AddHours(10), booked(0).startDate)
+            Assert.AreEqual(booked(0).endDate, booked(1).startDate)
+            Assert.IsTrue(booked.All(Function(a) a.customer_id = _customer.id AndAlso a.resource_id = _employees(1)))
+            Assert.AreEqual(0, f.PlannedDetailList.Items.Count)
+        Finally
+            CloseBook(f)
+        End Try
+    End Sub
+
+    ' Job 48: "pay" on an appointment of today opens the register with that customer and the
+    ' appointment's employee, and marks all the customer's appointments of the day as left.
+    <Test>
+    Public Sub PayOpensTheRegisterWithCustomerAndEmployee()
+        RemoveAll()
+        ' the cash day opened (as after dlgKassenstartbestand) and AB logged in at the register
+        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CTseManager.Create(New CCompanyData())
+        Dim start As New CBalance With {.Balance = 100D, .CashAccountId = 1, .BalanceDate = GlobalCache.Today}
+        start.insert()
+        CCashCloseData.openCashClose(GlobalCache.Today, 1, 100D)
+        Dim passport = CEmployee.Create().GetEmployeePassportNoById(_employees(0))
+        GetType(CUser).GetMethod("LoggedAdd", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(CUser.Create(), {passport})
+        Dim f = OpenBook()
+        Try
+            Dim apt = MakeAppointment(f, Today.AddHours(10), 45, _employees(0), "Schnitt")
+            MakeAppointment(f, Today.AddHours(10).AddMinutes(45), 30, _employees(0), "Föhnen")
+            f.dbTerminplaner.SelectedAppointments.Clear()
+            f.dbTerminplaner.SelectedAppointments.Add(apt)
+            ' the register as its Load leaves it (the main window is not shown in tests)
+            Dim kasse = ApplicationFrame.Create().OpenCash()
+            Assert.IsNotNull(kasse)
+            Press(kasse, "OnLoad", EventArgs.Empty)
+            Invoke(f, "payCustomerMdi_Click", Nothing, EventArgs.Empty)
+            Dim invoice = CType(GetType(MdiKasse).GetField("Invoice", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(kasse), CInvoice)
+            Assert.AreEqual(_customer.id, invoice.currentCustomer.id)
+            Assert.AreEqual(_employees(0), invoice.Mitarbeiter_id)
+            Assert.IsTrue(StoredAppointments().All(Function(a) a.seviceStatus = CInt(MdiTerminplaner.ServiceState.left)))
+            kasse.Close()
+        Finally
             CloseBook(f)
         End Try
     End Sub

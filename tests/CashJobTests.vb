@@ -49,6 +49,8 @@ Public Class CashJobTests
             _kasse.Dispose()
         Catch
         End Try
+        ' the currency opened in the setup is shared by all fixtures
+        CCurrencyControl.RemoveCurrency(CCashAccount.CurrentCashAccount)
         CCashAccount.CurrentCashAccount = Nothing
         CDatabaseManager.this = Nothing
         Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
@@ -339,6 +341,155 @@ Public Class CashJobTests
         report.CreateDocument()
         report.PrintingSystem.ExportToPdf(pdf)
         Assert.That(New FileInfo(pdf).Length, Iz.GreaterThan(0))
+    End Sub
+
+    Private Function PrintedText() As String
+        Return System.Text.Encoding.GetEncoding(1252).GetString(File.ReadAllBytes(Path.Combine(_printDir, "bon-kasse")))
+    End Function
+
+    <Test>
+    Public Sub OpeningBalanceDialogListsTheRegisters()
+        If Not CCashAccountData.existsAny() Then
+            ' as the dialog's own "create a register" answer stores it
+            Dim acc As New CCashAccountData With {.name = "Hauptkasse", .description = "Hauptkasse", .standard = True, .accountFrame = "SKR03", .companyID = ""}
+            acc.insert()
+        End If
+        Dim id As Integer = CCashAccount.GetStandardCashAccount().id
+        Using dlg As New dlgKassenstartbestand
+            dlg.kassenid.EditValue = id
+            dlg.Show()
+            ' the user picks the register from the list
+            dlg.kassenid.ItemIndex = 0
+            Assert.AreEqual(id, CInt(dlg.kassenid.EditValue))
+            Assert.AreEqual(CCashAccount.GetStandardCashAccount().name, dlg.kassenid.Text)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub QuickButtonsAreAddedReorderedAndDeleted()
+        Dim panel As New CQuickButtonPanel(New DevExpress.XtraEditors.XtraScrollableControl())
+        Dim first As CQuickAccess = panel.createAndAppendQuickAccess("Föhnen", "D-QB1", "", Drawing.Color.Empty)
+        Dim second As CQuickAccess = panel.createAndAppendQuickAccess("Farbe", "D-QB2", "", Drawing.Color.Empty)
+        first.button = New DevExpress.XtraEditors.SimpleButton()
+        second.button = New DevExpress.XtraEditors.SimpleButton()
+        ' dragged to the front (favButton_MouseDown/MouseUp), then "Fertig"
+        panel.quickAccessList.Remove(second)
+        panel.quickAccessList.Insert(0, second)
+        panel.Save()
+        Dim stored = CQuickAccess.retrieveList("[position]").Where(Function(q) q.barcode.StartsWith("D-QB")).ToList()
+        Assert.AreEqual({"D-QB2", "D-QB1"}, stored.Select(Function(q) q.barcode).ToArray())
+
+        ' "Schnelltaste löschen" on the first button, then "Fertig": gone from the panel and the table
+        panel.removeQuickAccess(second.button)
+        panel.Save()
+        Assert.AreEqual({"D-QB1"}, panel.quickAccessList.Select(Function(q) q.barcode).ToArray())
+        Assert.AreEqual({"D-QB1"}, CQuickAccess.retrieveList("[position]").Where(Function(q) q.barcode.StartsWith("D-QB")).Select(Function(q) q.barcode).ToArray())
+    End Sub
+
+    <Test>
+    Public Sub PriceCheckShowsTheArticleByItsBarcode()
+        Dim a As New CArticleData() With {.name = "Shampoo Mild", .ean = "A-PC", .bnc = "4006381333931", .price = 10.7D, .vat = 1, .stockAmount = 4}
+        a.insert()
+        Using dlg As New DlgCheckArticlePrice()
+            GetType(DlgCheckArticlePrice).GetMethod("checkID", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dlg, New Object() {"4006381333931"})
+            Assert.AreEqual("Shampoo Mild", dlg.prodName.Text)
+            Assert.AreEqual(10.7D, CDec(dlg.prodPrice.EditValue))
+            Assert.AreEqual(4D, CDec(dlg.prodAmount.EditValue))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub OpeningTheDrawerSendsTheDrawerPulseToTheReceiptPrinter()
+        CTicketPrinter.OpenTheDrawer()
+        Dim bytes As Byte() = File.ReadAllBytes(Path.Combine(_printDir, "bon-kasse"))
+        Assert.AreEqual(New Byte() {27, 112, 0, 25, 250}, bytes.Skip(bytes.Length - 5).ToArray())
+    End Sub
+
+    <Test>
+    Public Sub RedeemedBonusPointsBecomeADiscountLineOfTheirValue()
+        Dim customer As New CCustomerData() With {.id = 4711, .nachname = "Treu", .bonus_credits = 120}
+        Dim ps As New CPremiumSystem() With {.bonusPointsPerEuro = 10, .standardPremium = 1}
+        ChanceCustomer()
+        _invoice.AddProductToCreditlist(Position("D-7", "Strähnen", 1, 40D, 19D, EProductKind.service), True)
+        Using dlg As New DlgPremiumStandard(customer, ps)
+            dlg.Show()
+            dlg.xChangeCredits = 50
+            Assert.AreEqual(120, dlg.bonusCreditsAvailable)
+            Assert.AreEqual(5D, dlg.valueOfPremium)
+            ' AskAndProcessPremiumDiscount's booking of the confirmed dialog
+            Dim book As MethodInfo = GetType(MdiKasse).GetMethod("BucheBonus", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing,
+                New Type() {GetType(Decimal), GetType(Decimal), GetType(Decimal), GetType(String), GetType(Integer), GetType(Integer), GetType(Integer), GetType(String), GetType(Integer)}, Nothing)
+            book.Invoke(_kasse, New Object() {-Math.Round(dlg.valueOfPremium, 2), 19D, 1D, "Gutschrift Treuepunkte", 2, dlg.xChangeCredits, 0, "", 0})
+        End Using
+        Assert.AreEqual(35D, _invoice.Summe)
+        ' SaveCreditList books these points off the customer (bonus_credits -= calcBonusCredits)
+        Assert.AreEqual(50, _invoice.calcBonusCredits())
+    End Sub
+
+    <Test>
+    Public Sub CashToEcChangeMovesTheAmountBetweenTheSums()
+        Dim day As Date = GlobalCache.Today
+        ChanceCustomer()
+        _invoice.AddProductToCreditlist(Position("D-8", "Kur", 1, 24D, 19D, EProductKind.service), True)
+        Assert.IsTrue(Pay(CIncomeValue.ECashKindConst.CASH, 24D, 0D, 24D))
+        Dim before = CIncomeValue.retrieveSumByInterval(day, day, 1)
+        Dim balance As Decimal = CCashBalance.Balance(1)
+
+        ' CashECChange_Click with the receipt selected: a receipt with its TSE record is cancelled
+        ' and booked again with the other payment kind
+        Dim bon As New CIncomeValue(_invoice.InvoiceID)
+        Dim change As New CIncomeValue(bon)
+        Assert.AreEqual(0, change.changeCashEc())
+        CIncomeValue._session.Begin()
+        CBalance.ConnectToSession(CIncomeValue._session)
+        Dim negative As CIncomeValue = bon.negativeCloneForStorno(7, "Wechsel des Zahlungsmittels bei Kassenbon Nr {0}")
+        bon.storno = True
+        bon.update()
+        negative.insertWithPositionsAndStornoReference(bon.Beleg)
+        change.insertWithPositions()
+        Dim b As CBalance = CCashBalance.GetBalance(change.CashAccountId)
+        If change.byCash > 0 Then b.Balance += change.byCash Else b.Balance -= change.byEC
+        b.Update()
+        CIncomeValue._session.Finish()
+        CBalance.DisconnectFromSession()
+
+        Dim after = CIncomeValue.retrieveSumByInterval(day, day, 1)
+        Assert.AreEqual(before.incomeCash - 24D, after.incomeCash)
+        Assert.AreEqual(before.incomeCard + 24D, after.incomeCard)
+        Assert.AreEqual(balance - 24D, CCashBalance.Balance(1))
+        Assert.AreEqual(CIncomeValue.ECashKindConst.EC, New CIncomeValue(change.id).CashKind)
+        Assert.AreEqual(24D, New CIncomeValue(change.id).byEC)
+    End Sub
+
+    <Test>
+    Public Sub DailyClosePrintsOnTheReceiptPrinter()
+        Dim day As Date = GlobalCache.Today
+        CCashCloseData.openCashClose(day, 1, 100D)
+        Dim close As CCashCloseData = CCashAccount.Create.GetCashClose(day, 1)
+        Dim seller As New CEmployeeData With {.christianName = "Anna", .familyName = "Berg", .nickname = "AB", .entryDate = day.AddYears(-1)}
+        seller.insert()
+        ' the receipt-printer close (also the reprint for a date: printCashClose)
+        Assert.IsTrue(New CPrintCashClose(close).printCashCloseOnBon(day))
+        Dim text As String = PrintedText()
+        StringAssert.Contains("Kassenabschluss", text)
+        StringAssert.Contains(String.Format("Kasseninhalt Tagesbeginn: {0:c2}", close.sumOpen), text)
+        StringAssert.Contains("Mitarbeiterumsätze", text)
+    End Sub
+
+    <Test>
+    Public Sub CashCountPrintsOnTheReceiptPrinter()
+        Dim day As Date = GlobalCache.Today
+        CCashCloseData.openCashClose(day, 1, 100D)
+        Dim close As CCashCloseData = CCashAccount.Create.GetCashClose(day, 1)
+        Dim text As String
+        Using dlg As New DlgCashCloseDaily(close, CCashBalance.GetBalance(1), True, CCashAccount.CurrentCashAccount)
+            dlg.Show()
+            dlg.Summe_bar.EditValue = 123.45D
+            GetType(DlgCashCloseDaily).GetMethod("Print_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dlg, New Object() {dlg.Print, EventArgs.Empty})
+        End Using
+        text = PrintedText()
+        StringAssert.Contains("Kassensturz vom", text)
+        StringAssert.Contains(String.Format("Gezählte Kassensumme: {0:c2}", 123.45D), text)
     End Sub
 
 End Class

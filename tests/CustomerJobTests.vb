@@ -144,6 +144,97 @@ Public Class CustomerJobTests
         frm.Close()
     End Sub
 
+    ''' <summary>
+    ''' Runs the action while the program's message boxes are answered with their first button
+    ''' (Yes/OK) and DlgEingabetext with the given text; returns the texts of the messages.
+    ''' </summary>
+    Private Shared Function Answering(text As String, action As Action) As List(Of String)
+        Dim messages As New List(Of String)
+        Using t As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If Not f.Visible OrElse "answered".Equals(f.Tag) Then Continue For
+                                       If f.GetType().Name = "MessageBoxForm" Then
+                                           f.Tag = "answered"
+                                           Dim msg As FieldInfo = f.GetType().GetField("msgbox_text", Instance)
+                                           messages.Add(If(msg Is Nothing, f.Text, Convert.ToString(msg.GetValue(f))))
+                                           f.Controls.OfType(Of Button)().First().PerformClick()
+                                       ElseIf TypeOf f Is DlgEingabetext Then
+                                           f.Tag = "answered"
+                                           CType(f, DlgEingabetext).Eingabe.Text = text
+                                           Click(CType(f, DlgEingabetext).Ok_Button)
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+        End Using
+        Return messages
+    End Function
+
+    ' Job 31: a new customer without a last name is refused with the program's message.
+    <Test>
+    Public Sub NewCustomerWithoutLastNameIsRefused()
+        Using dlg As New DlgNewCustomer("")
+            dlg.dlgPhone.Text = "0431 4444"
+            dlg.Show()
+            Dim messages As List(Of String) = Answering("", Sub() Click(dlg.cmdOK))
+            CollectionAssert.AreEqual({"Bitte füllen Sie alle durch * gekennzeichnete Felder aus!"}, messages)
+            Assert.AreEqual(DialogResult.None, dlg.DialogResult)
+        End Using
+    End Sub
+
+    ' Job 33: a free filter made in DlgFreeFilter (criterion "Geschlecht" switched on by a double
+    ' click and filled in) is stored and, chosen in the filter group, shows only its customers.
+    <Test>
+    Public Sub FreeFilterMadeInItsDialogShowsOnlyItsCustomers()
+        Dim c1 As CCustomerData = NewCustomer("Frei, Frida", "1")
+        c1.geschlecht = 3 : c1.update()
+        NewCustomer("Fremd, Fritz", "2")
+        Using dlg As New DlgFreeFilter(0)
+            dlg.Show()
+            dlg.filterName.Text = "Diverse"
+            dlg.FilterGrid.FocusedRow = dlg.sex
+            Invoke(dlg, "FilterGrid_DoubleClick", dlg.FilterGrid, EventArgs.Empty)
+            Assert.IsTrue(dlg.sex.Enabled)
+            ' The value typed into the criterion's cell lands in the alternative's record.
+            dlg.Sms_pro_customerDataSet.filter_details(0)("sex") = 3
+            Click(dlg.Ok_Button)
+            Assert.AreEqual(DialogResult.OK, dlg.DialogResult)
+        End Using
+        Dim frm As New MdiKundenverwaltungNeu()
+        frm.Show()
+        Dim filter As DataRow = frm.Sms_pro_customerDataSet.filter.Select("name = 'Diverse'").Single()
+        frm.RBarFilterTyp.EditValue = 19
+        frm.RBarFreeFilterCombo.EditValue = filter("id")
+        frm.RBarFilterOn.PerformClick()
+        CollectionAssert.AreEqual({"Frei"}, Listed(frm))
+        frm.Close()
+    End Sub
+
+    ' Job 34: the action named in DlgEingabetext is set on the found customers only, and "delete
+    ' all found" removes exactly the found ones once the question is answered.
+    <Test>
+    Public Sub ActionAndDeleteAllReachOnlyTheFoundCustomers()
+        Dim c1 As CCustomerData = NewCustomer("Aktiv, Alma", "1")
+        c1.ort = "Laboe" : c1.update()
+        Dim other As CCustomerData = NewCustomer("Anders, Arne", "2")
+        Dim frm As New MdiKundenverwaltungNeu()
+        frm.Show()
+        frm.RBarFilterTyp.EditValue = 3
+        frm.RBarFilterText.EditValue = "Laboe"
+        frm.RBarFilterOn.PerformClick()
+        Answering("Herbst", Sub() frm.RBarAction1Set.PerformClick())
+        Assert.AreEqual("Herbst", New CCustomerData(c1.id).aktion_1)
+        Assert.AreEqual("", Convert.ToString(New CCustomerData(other.id).aktion_1))
+
+        Dim messages As List(Of String) = Answering("", Sub() frm.RBarDeleteAllCustomers.PerformClick())
+        StringAssert.Contains("alle aufgelisteten 1 Kunden", messages.Single())
+        Assert.AreEqual(0, New CCustomerDataList().retrieveByAttribute("nachname", "Aktiv").Count)
+        Assert.AreEqual(1, New CCustomerDataList().retrieveByAttribute("nachname", "Anders").Count)
+        frm.Close()
+    End Sub
+
     ''' <summary>A click on the control, as the user gives it.</summary>
     Private Shared Sub Click(c As Control)
         GetType(Control).GetMethod("OnClick", Instance).Invoke(c, {EventArgs.Empty})

@@ -37,3 +37,68 @@ Public Class CustomerListGridTests
         Assert.AreEqual("B", view.GetRowCellValue(0, "Nachname"))
     End Sub
 End Class
+
+''' <summary>The service list and the bonus rules grid on a fresh data folder, opened as the program opens them.</summary>
+<TestFixture, NonParallelizable>
+Public Class ListJobTests
+
+    Private _folder As String
+    Private _currentDir As String
+
+    <OneTimeSetUp>
+    Public Sub CreateDatabases()
+        _currentDir = Environment.CurrentDirectory
+        _folder = IO.Path.Combine(IO.Path.GetTempPath(), "salonpilot_lists_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(_folder)
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", _folder)
+        CDatabaseManager.this = Nothing
+        CDatabaseManager.Create().InitConfig()
+        CDatabaseManager.Create().Init("", "")
+        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub RemoveFolder()
+        CCashAccount.CurrentCashAccount = Nothing
+        CDatabaseManager.this = Nothing
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
+        Environment.CurrentDirectory = _currentDir
+        Try
+            IO.Directory.Delete(_folder, True)
+        Catch
+        End Try
+    End Sub
+
+    ' The service module opens on the first group of its sorted list and lists that group's services.
+    <Test>
+    Public Sub ServiceModuleListsTheServicesOfTheFirstGroup()
+        Dim groupId As Integer = CService.Create().AddNewServiceGroup("Aaa Damen")
+        For Each n As String In {"Schnitt", "Waschen"}
+            Dim svc As New CServiceData(n, groupId)
+            svc.price = 30D
+            svc.insert()
+        Next
+        ' (the module is not disposed here: its Dispose tells its MDI parent, which a test has not)
+        Dim frm As New MdiDienstleistungen()
+        frm.Show()
+        Assert.AreEqual(groupId, CInt(frm.ServiceGroupList.SelectedValue))
+        Assert.AreEqual(2, frm.Dienstleistungen.ItemCount)
+        frm.Hide()
+    End Sub
+
+    ' The points of a bonus rule edited in the rules grid are stored by the module's save.
+    <Test>
+    Public Sub BonusPointsEditedInTheGridAreSaved()
+        Dim a As New CBonusAction() With {.name = "Herbst", .agencyUID = CCashAccount.CurrentCashAccount.companyID, .validFrom = Today}
+        a.insert()
+        Dim rule As New CBonus() With {.name = "Schnitt", .typ = bonusType.bonusOnServiceSum, .credits = 5, .value = 1D, .bonusActionID = a.id}
+        rule.insert()
+        Using frm As New MdiBonusSystem()
+            frm.Show()
+            Assert.AreEqual(1, frm.BonusGridView.RowCount)
+            frm.BonusGridView.SetRowCellValue(0, frm.BonusGridView.Columns("credits"), 12)
+            frm.RBarSave.PerformClick()
+        End Using
+        Assert.AreEqual(12, New CBonus(rule.id).credits)
+    End Sub
+End Class

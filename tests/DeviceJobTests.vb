@@ -64,6 +64,19 @@ Public Class DeviceJobTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A program start on this data folder with no folder settings (Program.Main runs
+    ''' CApplicationManager.Initizalize before any folder is read), so every folder takes its default.
+    ''' </summary>
+    Private Shared Sub StartWithoutFolderSettings()
+        For Each name As String In {"_DataDirectory", "_BackupDirectory", "_GoBDDirectory", "_ImportDirectory", "_ExportDirectory"}
+            GetType(CApplicationManager).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Nothing)
+        Next
+        Dim user As String = CApplicationManager.UserDataDirectory
+        CApplicationManager.Initizalize()
+        CApplicationManager.UserDataDirectory = user
+    End Sub
+
     Private Shared Function Sale(total As Decimal) As CReceiptIO
         Dim c As New CIncomeValue
         c.Beleg = CInvoiceUID.Create.NewBelegnummer()
@@ -387,6 +400,133 @@ Public Class DeviceJobTests
             about.Close()
         End Using
     End Sub
+
+    <Test>
+    Public Sub AutomaticBackupTimerWritesAZipIntoTheAutoFolder()
+        StartWithoutFolderSettings()
+        WithFrame(Sub(frame)
+                      ' setBackupTimer (AutoBackupOn at start, or the assistant), then its Tick
+                      frame.setBackupTimer(0)
+                      GetType(ApplicationFrame).GetMethod("autoBackupTimer_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frame, {Nothing, EventArgs.Empty})
+                      frame.stopBackupTimer()
+                  End Sub)
+        Dim zips As String() = Directory.GetFiles(Path.Combine(Environment.GetEnvironmentVariable("SALONPILOT_DATA"), "Backup", "Auto"), "Backup_*.zip")
+        Assert.AreEqual(1, zips.Length)
+        Using archive As New ICSharpCode.SharpZipLib.Zip.ZipFile(zips(0))
+            Assert.IsNotNull(archive.GetEntry("sms_pro_customer.accdb"))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub ClosingTheProgramWritesTheBackupAndTheMonthsExport()
+        StartWithoutFolderSettings()
+        Dim data As String = Environment.GetEnvironmentVariable("SALONPILOT_DATA")
+        Dim closed As Boolean
+        WithFrame(Sub(frame) closed = CBool(GetType(ApplicationFrame).GetMethod("CloseApplication", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frame, Nothing)))
+        Assert.IsTrue(closed)
+        Using archive As New ICSharpCode.SharpZipLib.Zip.ZipFile(Directory.GetFiles(Path.Combine(data, "Backup"), "Backup_*.zip").Single())
+            Assert.AreEqual(CDatabaseManager.Create().DbList.Count, CInt(archive.Count))
+        End Using
+        Dim month As String = Path.Combine(data, "GoBD", String.Format("{0}_{1}", GlobalCache.Now.Month, GlobalCache.Now.Year))
+        Assert.IsTrue(File.Exists(Path.Combine(month, "kassenbon.csv")), month)
+    End Sub
+
+    <Test>
+    Public Sub UpdateCheckReportsANewerVersionAndNoUpdateForTheSameOne()
+        ' The program reads its own version beside the starting program (Application.StartupPath);
+        ' under NUnit that is the runner's folder, so the program file stands there for this test.
+        Dim beside As String = Path.Combine(Windows.Forms.Application.StartupPath, "salonpilot.exe")
+        Dim copied As Boolean = Not File.Exists(beside)
+        If copied Then File.Copy(GetType(CUpdateSalonpilot).Assembly.Location, beside)
+        Dim version As String = FileVersionInfo.GetVersionInfo(beside).ProductVersion
+        Try
+            Using server As New FtpServer()
+                CConfiguration.SysSetProfile("SalonpilotFtpHost", "127.0.0.1:" & server.Port.ToString(), "")
+                ' checkForUpdates: the count from the update info file, then the dialog that reports it
+                server.Info = "Name;Software;Version;Date;Needed Installation;Comments" & vbCrLf & "Setup SalonPilot.msi;salonpilot;9.0.0.0;2026-12-01;;Neue Kasse"
+                Dim count As Integer = CUpdateSalonpilot.CountAvailable()
+                Assert.IsFalse(CUpdateSalonpilot.hasError, CUpdateSalonpilot.errMessage)
+                Assert.AreEqual(1, count)
+                Assert.AreEqual("9.0.0.0", CUpdateSalonpilot.NewUpdates(0).version)
+                Using dlg As New DlgUpdateSalonpilot(count)
+                    StringAssert.StartsWith("1 Updates", dlg.LabelText.Text)
+                End Using
+                server.Info = server.Info.Replace("9.0.0.0", version)
+                Assert.AreEqual(0, CUpdateSalonpilot.CountAvailable())
+            End Using
+        Finally
+            If copied Then File.Delete(beside)
+        End Try
+    End Sub
+
+    ''' <summary>An FTP server on 127.0.0.1 that serves one file, the update information (for the tests only).</summary>
+    Private NotInheritable Class FtpServer
+        Implements IDisposable
+
+        Public Info As String = ""
+        Private ReadOnly _listener As New TcpListener(IPAddress.Loopback, 0)
+
+        Public Sub New()
+            _listener.Start()
+            Dim t As New Thread(AddressOf Serve) With {.IsBackground = True}
+            t.Start()
+        End Sub
+
+        Public ReadOnly Property Port As Integer
+            Get
+                Return CType(_listener.LocalEndpoint, IPEndPoint).Port
+            End Get
+        End Property
+
+        Private Sub Serve()
+            Try
+                While True
+                    Using client As TcpClient = _listener.AcceptTcpClient()
+                        Dim reader As New StreamReader(client.GetStream(), Encoding.ASCII)
+                        Dim writer As New StreamWriter(client.GetStream(), New UTF8Encoding(False)) With {.NewLine = vbCrLf, .AutoFlush = True}
+                        Dim data As TcpListener = Nothing
+                        writer.WriteLine("220 ready")
+                        Do
+                            Dim line As String = reader.ReadLine()
+                            If line Is Nothing Then Exit Do
+                            Dim bytes As Byte() = Encoding.UTF8.GetBytes(Info)
+                            Select Case line.Split(" "c)(0).ToUpperInvariant()
+                                Case "USER" : writer.WriteLine("331 password")
+                                Case "PASS" : writer.WriteLine("230 logged in")
+                                Case "PWD" : writer.WriteLine("257 ""/""")
+                                Case "TYPE", "OPTS" : writer.WriteLine("200 OK")
+                                Case "SYST" : writer.WriteLine("215 UNIX")
+                                Case "SIZE" : writer.WriteLine("213 " & bytes.Length.ToString())
+                                Case "PASV"
+                                    data = New TcpListener(IPAddress.Loopback, 0)
+                                    data.Start()
+                                    Dim p As Integer = CType(data.LocalEndpoint, IPEndPoint).Port
+                                    writer.WriteLine(String.Format("227 Entering Passive Mode (127,0,0,1,{0},{1})", p \ 256, p Mod 256))
+                                Case "RETR"
+                                    writer.WriteLine("150 sending")
+                                    Using conn As TcpClient = data.AcceptTcpClient()
+                                        conn.GetStream().Write(bytes, 0, bytes.Length)
+                                    End Using
+                                    data.Stop()
+                                    writer.WriteLine("226 done")
+                                Case "QUIT"
+                                    writer.WriteLine("221 bye")
+                                    Exit Do
+                                Case Else : writer.WriteLine("502 not implemented")
+                            End Select
+                        Loop
+                    End Using
+                End While
+            Catch ex As SocketException
+            Catch ex As ObjectDisposedException
+            Catch ex As IOException
+            End Try
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            _listener.Stop()
+        End Sub
+    End Class
 
     ''' <summary>An SMTP server on 127.0.0.1 with AUTH LOGIN and one password (for the tests only).</summary>
     Private NotInheritable Class SmtpServer

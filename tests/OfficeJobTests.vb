@@ -289,4 +289,126 @@ Public Class OfficeJobTests
         Assert.AreEqual(0, window.ExpenseView.RowCount)
     End Sub
 
+    Private Shared Function Member(target As Object, name As String) As Object
+        Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+        Dim pi As PropertyInfo = target.GetType().GetProperty(name, flags)
+        Return If(pi IsNot Nothing, pi.GetValue(target), target.GetType().GetField(name, flags).GetValue(target))
+    End Function
+
+    ''' <summary>DlgBookTransfer with the amount entered and OK pressed, as MdiBank opens it.</summary>
+    Private Shared Sub BookTransfer(kind As EXfer, account As String, text As String, amount As Decimal)
+        Using dlg As New DlgBookTransfer(kind, account, text, 0)
+            dlg.edSum.EditValue = amount
+            CallPrivate(dlg, "OK_Button_Click", dlg, EventArgs.Empty)
+        End Using
+    End Sub
+
+    ' Job: the money bag takes 200 from the bank, gives 50 to the bank and 30 into the till; MdiBank lists
+    ' the month with the running content, RepTransferAccount sums it and is exported as PDF, the grid as Excel.
+    <Test>
+    Public Sub MoneyBagBooksFromBankToBankAndToCash()
+        If CBalance.retrieveBalance(1) Is Nothing Then
+            Dim first As New CBalance With {.CashAccountId = 1, .Balance = 100D, .BalanceDate = GlobalCache.Today}
+            first.insert()
+        End If
+        Dim till As Decimal = CBalance.retrieveBalance(1).Balance
+        BookTransfer(EXfer.fromBank, CSkrBusinessLogic.theSkrAccountByFunction(ESkrFunction.Bank), "Geldtransfer von Bank", 200D)
+        BookTransfer(EXfer.toBank, CSkrBusinessLogic.theSkrAccountByFunction(ESkrFunction.Bank), "Geldtransfer zur Bank", 50D)
+        BookTransfer(EXfer.toCash, CSkrBusinessLogic.theSkrAccountByFunction(ESkrFunction.MainCash), "Kasseneinlage", 30D)
+        Assert.AreEqual(till + 30D, CBalance.retrieveBalance(1).Balance)
+
+        ' (not disposed: the window's Dispose expects its main frame)
+        Dim bank As New MdiBank()
+        CallPrivate(bank, "MdiBank_Load", bank, EventArgs.Empty)
+        Dim rows = bank.Sms_pro_creditDataSet.ea_transit_konto.Rows.Cast(Of DataRow)().ToList()
+        CollectionAssert.AreEqual(New Decimal() {200D, 150D, 120D}, rows.Select(Function(r) CDec(r("bestand"))).ToArray())
+        Assert.AreEqual("Kasseneinlage", rows(2)("beschreibung"))
+
+        Dim monthStart As New Date(Today.Year, Today.Month, 1)
+        Dim report As New RepTransferAccount(monthStart, monthStart.AddMonths(1).AddDays(-1))
+        Assert.AreEqual(Format(200D, "c2"), report.LabelIncomeSum.Text)
+        Assert.AreEqual(Format(80D, "c2"), report.LabelExpenseSum.Text)
+        Dim pdf As String = Path.Combine(_folder, "export", "geldtransfer.pdf")
+        Directory.CreateDirectory(Path.GetDirectoryName(pdf))
+        report.CreateDocument()
+        report.ExportToPdf(pdf)
+        Assert.AreEqual("%PDF", System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(pdf), 0, 4))
+        Dim xlsx As String = Path.Combine(_folder, "export", "geldtransfer.xlsx")
+        bank.GeldTransferGrid.ExportToXlsx(xlsx)
+        Using doc = DocumentFormat.OpenXml.Packaging.SpreadsheetDocument.Open(xlsx, False)
+            Assert.AreEqual(4, doc.WorkbookPart.WorksheetParts.First().Worksheet.Descendants(Of DocumentFormat.OpenXml.Spreadsheet.Row)().Count())
+        End Using
+    End Sub
+
+    ' Job: the stored monthly close prints RepMonthlyCloseN with its figures (as MdiMonthYearEndClose.RBarPrint
+    ' fills it) and exports the PDF.
+    <Test>
+    Public Sub MonthlyClosePrintsItsFiguresAndExportsThePdf()
+        Dim close As New CMonthEndClosing()
+        close.clearNullable()
+        close.retrieveMonth(2026, 2, 1)
+        If close.id = 0 Then
+            Assert.IsTrue(close.Evaluation(), close.errMessage)
+            close.insert()
+            Assert.IsFalse(close.hasError, close.errMessage)
+        End If
+        Dim rpt As New RepMonthlyCloseN()
+        rpt.Parameters("MonthlyCloseID").Value = close.id
+        rpt.Parameters("MyCompany").Value = ""
+        rpt.Parameters("CashAccountName").Value = New CCashAccountData(1).name
+        rpt.Parameters("ParMonth").Value = close.month
+        rpt.Parameters("ParYear").Value = close.year
+        rpt.Parameters("ParFirst").Value = close.first
+        rpt.Parameters("ParLast").Value = close.last
+        rpt.CreateDocument()
+        ' cash 161.80 less expenses 27.95; VAT 2.95 - 21.80
+        Assert.AreEqual(String.Format("{0:C}", 161.8D), rpt.SumIncome.Text)
+        Assert.AreEqual(String.Format("{0:C}", -27.95D), rpt.ExpenseSum.Text)
+        Assert.AreEqual(String.Format("{0:C}", 133.85D), rpt.SumBrutto.Text)
+        Assert.AreEqual(String.Format("{0:C}", -18.85D), rpt.VATSum.Text)
+        Dim pdf As String = Path.Combine(_folder, "export", "monatsabschluss.pdf")
+        Directory.CreateDirectory(Path.GetDirectoryName(pdf))
+        rpt.ExportToPdf(pdf)
+        Assert.AreEqual("%PDF", System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(pdf), 0, 4))
+    End Sub
+
+    ' Job: the cash book of a day with an expense cancelled on it reverses amount and VAT; its report sums add up
+    ' to the end balance and go out as PDF through DlgSendNewEmail to the SMTP server on 127.0.0.1.
+    <Test>
+    Public Sub CashBookReportWithACancellationIsMailedAsPdf()
+        If CCashCloseData.findStartCashCloseForInterval(GlobalCache.Today, GlobalCache.Today, 1) Is Nothing Then CCashCloseData.openCashClose(GlobalCache.Today, 1, 100D)
+        Dim form As New MdiKassenbuch()
+        CallPrivate(form, "MdiKassenbuch_Load", form, EventArgs.Empty)
+        Dim lines = CType(CallPrivate(form, "RetrieveData", GlobalCache.Today, GlobalCache.Today.AddDays(1).AddSeconds(-1)), List(Of CJournalData))
+        Dim reversal As CJournalData = lines.Single(Function(l) l.incomeExpenseFlag = "AS")
+        Assert.AreEqual(5.35D, reversal.value)
+        Assert.AreEqual(0.35D, reversal.AllVatValues)
+
+        Dim grid = CType(Member(form, "myJournalGrid"), CJournalPositions)
+        grid.FillData(lines)
+        Dim rep As New RepJournal(GlobalCache.Today, GlobalCache.Today, "Kasse", CDec(form.labelKasseStart.EditValue), CDec(form.labelKasseEnde.EditValue))
+        rep.DataSource = grid.dataTab
+        rep.CreateDocument()
+        Dim income As Decimal = Decimal.Parse(rep.LabelIncomeSum.Text, Globalization.NumberStyles.Currency)
+        Dim expense As Decimal = Decimal.Parse(rep.LabelExpenseSum.Text, Globalization.NumberStyles.Currency)
+        Assert.AreEqual(CDec(form.labelKasseEnde.EditValue), lines(0).cash + income + expense)
+        Dim pdf As String = Path.Combine(_folder, "Kassenbuch heute.pdf")
+        rep.ExportToPdf(pdf)
+
+        Using server As New OutsideTests.LocalMailServer("geheim")
+            CEmailSendConnectionData.SaveConnectionData("127.0.0.1", "salon", "geheim", "Salon", "salon@example.de", "",
+                                                        CEmailSendConnectionData.E_AUTHMODE.LOGIN, False, server.SmtpPort, False)
+            Using dlg As New DlgSendNewEmail()
+                dlg.AddAttachmentToMail(pdf)
+                dlg.MailSubject = "Kassenbuch heute"
+                dlg.AdrTO = "steuer@example.de"
+                dlg.SendMail()
+                Assert.AreEqual(DialogResult.OK, dlg.DialogResult)
+            End Using
+            Assert.AreEqual(1, server.Mails.Count)
+            StringAssert.Contains("Kassenbuch heute", server.Mails(0))
+            StringAssert.Contains("application/pdf", server.Mails(0))
+        End Using
+    End Sub
+
 End Class

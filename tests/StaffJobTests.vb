@@ -148,6 +148,8 @@ Public Class StaffJobTests
     Public Sub IdCardBarcodeEncodesTheCardNumber()
         Dim empl As CEmployeeData = NewEmployee("Cora", "Lind")
         Dim frm As MdiMitarbeiter = EmployeeModule(empl)
+        ' the stored card number, loaded with the employee, is already shown as barcode
+        Assert.AreEqual(New CBarCode(frm.dbAusweisnummer.Text & frm.dbPassportSerial.Text).GetCode128(), frm.labelBarCode.Text)
         Dim number As String = CStr(Invoke(frm, "CalculatePassport"))
         StringAssert.StartsWith(empl.id.ToString("0000") & "CL05031990", number)
 

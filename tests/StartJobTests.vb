@@ -81,7 +81,11 @@ Public Class StartJobTests
             dlg.CAName.EditValue = "Kasse Salon"
             dlg.bestand.EditValue = 150D
             Invoke(dlg, "saveCashAccount")
+            ' the other settings page as a new install shows it, saved unchanged
+            Invoke(dlg, "FillMisc")
+            Invoke(dlg, "SaveMisc")
         End Using
+        Assert.AreEqual(0, CConfiguration.SysGetProfile(Of Integer)("DefaultEmployeeDiscountType", -1, ""))
 
         Dim company = CCompanyData.retrieveList("").Cast(Of CCompanyData)().Single(Function(c) c.name = "Salon Test")
         Assert.AreEqual("Berlin", company.city)

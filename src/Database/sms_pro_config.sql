@@ -40,3 +40,6 @@ INSERT INTO "configType" ("id", "typeCaption") VALUES (1, 'Int32');
 INSERT INTO "configType" ("id", "typeCaption") VALUES (2, 'Double');
 INSERT INTO "configType" ("id", "typeCaption") VALUES (3, 'Boolean');
 INSERT INTO "configType" ("id", "typeCaption") VALUES (4, 'String');
+
+-- Settings a new install starts with (the installation assistant stores them back as they are)
+INSERT INTO "configuration" ("key", "group_name", "type_id", "value_int") VALUES ('DefaultEmployeeDiscountType', '', 1, 0);

@@ -37,3 +37,6 @@ CREATE TABLE "version" (
 );
 
 INSERT INTO "version" (main, major, minor, patch) VALUES (1, 0, 0, 0);
+-- the names the protocol list shows for CProtocol.Modul and CProtocol.Action
+INSERT INTO "module" (ID, bez) VALUES (1, 'Terminplaner'), (2, 'Kasse'), (3, 'Ausgaben'), (4, 'Kunden'), (5, 'Artikel'), (6, 'Dienstleistungen'), (7, 'Mitarbeiter'), (8, 'Systemsteuerung'), (9, 'Storno Kasse'), (10, 'Storno Ausgaben'), (11, 'Inventur'), (12, 'Bestellung'), (13, 'Lieferung'), (99, 'Sonstiges');
+INSERT INTO "actions" (ID, bez) VALUES (1, 'angelegt'), (2, 'gelöscht'), (3, 'geändert'), (4, 'exportiert'), (5, 'importiert'), (6, 'sonstiges');

@@ -543,3 +543,5 @@ INSERT INTO "skr_auswahl" ("konto", "bezeichung", "bemerkung") VALUES ('3200', '
 INSERT INTO "skr_auswahl" ("konto", "bezeichung", "bemerkung") VALUES ('4930', 'Bürobedarf', '');
 INSERT INTO "skr_auswahl" ("konto", "bezeichung", "bemerkung") VALUES ('4910', 'Porto', '');
 INSERT INTO "skr_auswahl" ("konto", "bezeichung", "bemerkung") VALUES ('4250', 'Reinigung', '');
+INSERT INTO "bonus_system_lu" ("id", "bezeichnung") VALUES (1, 'feste Rabatte');
+INSERT INTO "bonus_system_lu" ("id", "bezeichnung") VALUES (2, 'Treuepunkte für Bonus/Prämiensystem');

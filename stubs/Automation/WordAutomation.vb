@@ -108,10 +108,19 @@ Namespace Automation
             Return found
         End Function
 
-        ''' <summary>Prints through LibreOffice on the default printer; without it printing is not possible.</summary>
+        ''' <summary>Prints through LibreOffice on the default printer (without it printing is not possible); with no printer installed, to the file printer folder.</summary>
         Public Function Print(doc As Object, app As Object, background As Boolean) As Boolean
             Dim d As WordDoc = TryCast(doc, WordDoc)
             If d Is Nothing Then Return False
+            If System.Drawing.Printing.PrinterSettings.InstalledPrinters.Count = 0 Then
+                ' No printer installed: the document goes to the file printer folder, as the spooler stand-in does.
+                Dim dir As String = Environment.GetEnvironmentVariable("SALONPILOT_PRINT_DIR")
+                If String.IsNullOrEmpty(dir) Then dir = "/tmp/salonpilot-print"
+                Directory.CreateDirectory(dir)
+                Dim target As String = Path.Combine(dir, "Brief_" & Guid.NewGuid().ToString("N") & ".docx")
+                If d.Package IsNot Nothing Then SaveTo(d, target) Else System.IO.File.Copy(d.FilePath, target, True)
+                Return True
+            End If
             Dim soffice As String = FindSoffice()
             If soffice Is Nothing Then
                 Throw New Exception("Drucken nicht möglich: LibreOffice (soffice) ist nicht installiert.")

@@ -35,9 +35,12 @@ Namespace Chilkat
             End Set
         End Property
 
+        ''' <summary>A HostName of the form "host:port" (the SalonpilotFtpHost setting) reaches a server on another port than 21.</summary>
         Public Function Connect() As Boolean
             Return Attempt(Sub()
-                               _client = New FtpClient(HostName, Username, Password)
+                               Dim parts As String() = HostName.Split(":"c)
+                               _client = New FtpClient(parts(0), Username, Password)
+                               If parts.Length = 2 Then _client.Port = CInt(parts(1))
                                _client.Config.ConnectTimeout = ConnectTimeout * 1000
                                _client.Connect()
                                _listing = Nothing
@@ -70,7 +73,9 @@ Namespace Chilkat
             Return _listing(index).Modified
         End Function
 
+        ''' <summary>Downloads into localPath (Windows separators as the program writes them); a missing local folder is made.</summary>
         Public Function GetFile(remotePath As String, localPath As String) As Boolean
+            localPath = localPath.Replace("\"c, IO.Path.DirectorySeparatorChar)
             Return Attempt(Sub()
                                Dim status As FtpStatus = _client.DownloadFile(localPath, remotePath, FtpLocalExists.Overwrite)
                                If status <> FtpStatus.Success Then Throw New Exception("Download failed: " & remotePath)

@@ -310,11 +310,12 @@ Namespace DevExpress.XtraCharts
                 Return _dataSource
             End Get
             Set(value As Object)
-                Dim oldList = TryCast(ListOf(_dataSource), IBindingList)
+                ' a binding source tells of changes itself (its list is replaced when its data source is set later)
+                Dim oldList = If(TryCast(_dataSource, IBindingList), TryCast(ListOf(_dataSource), IBindingList))
                 If oldList IsNot Nothing Then RemoveHandler oldList.ListChanged, AddressOf DataChanged
                 _dataSource = value
                 _dirty = True
-                Dim newList = TryCast(ListOf(value), IBindingList)
+                Dim newList = If(TryCast(value, IBindingList), TryCast(ListOf(value), IBindingList))
                 If newList IsNot Nothing Then AddHandler newList.ListChanged, AddressOf DataChanged
                 Invalidate()
             End Set

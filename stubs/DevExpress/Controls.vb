@@ -505,7 +505,7 @@ Namespace DevExpress.XtraEditors
             Controls.Add(_split)
             _split.Panel1.Controls.Add(Panel1)
             _split.Panel2.Controls.Add(Panel2)
-            AddHandler _split.SplitterMoved, Sub(s, e) If Not Initializing Then ReadPosition()
+            AddHandler _split.SplitterMoved, Sub(s, e) If Not Initializing AndAlso Control.MouseButtons <> MouseButtons.None Then ReadPosition()
             Size = New Size(400, 300)
         End Sub
 
@@ -602,6 +602,13 @@ Namespace DevExpress.XtraEditors
 
         Public Overrides Sub EndInit()
             MyBase.EndInit()
+            ApplyLayout()
+        End Sub
+
+        ''' <summary>Under Mono a designer's ResumeLayout(False) leaves the inner split at its first size: laid out once created.</summary>
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            PerformLayout()
             ApplyLayout()
         End Sub
     End Class

@@ -175,7 +175,8 @@ Namespace DevExpress.XtraBars
         Friend Overridable Sub OnClick(link As BarItemLink)
             If Not _enabled Then Return
             Dim e As New ItemClickEventArgs(Me, link)
-            RaiseEvent ItemClick(Me, e)
+            ' the sender is the item's bar manager (the handlers cast it), the item is e.Item
+            RaiseEvent ItemClick(If(CObj(Manager), Me), e)
             If Manager IsNot Nothing Then Manager.RaiseItemClick(Me, e)
         End Sub
 
@@ -325,6 +326,9 @@ Namespace DevExpress.XtraBars
                 For Each ed In Editors
                     ed.EditValue = value
                 Next
+                ' a value set while its ribbon is being initialised (the designer's) raises no event
+                Dim rm = TryCast(Manager, Ribbon.RibbonBarManager)
+                If rm IsNot Nothing AndAlso rm.Ribbon.IsLoading Then Return
                 RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
@@ -561,6 +565,12 @@ Namespace DevExpress.XtraBars
             Dim shown = item.IsShown AndAlso link.Visible
             If ti.Available <> shown Then
                 ti.Available = shown
+                ' Mono leaves a hidden host's control on the strip, and sizes it only while shown.
+                If TypeOf ti Is ToolStripControlHost Then
+                    Dim c = DirectCast(ti, ToolStripControlHost).Control
+                    c.Visible = shown
+                    If shown Then c.Size = c.PreferredSize
+                End If
                 ' Mono neither lays the strip out again nor repaints it by itself.
                 If ti.Owner IsNot Nothing Then
                     ti.Owner.PerformLayout()

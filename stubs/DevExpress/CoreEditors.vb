@@ -322,12 +322,15 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Friend Overrides Sub UpdateDisplay()
+            Dim before = Inner.Text
             _updating = True
             Try
                 Inner.Text = FormatValue(EditValue, Inner.Focused)
             Finally
                 _updating = False
             End Try
+            ' A new value shows a new text: TextChanged as when typed.
+            If Inner.Text <> before Then OnTextChanged(EventArgs.Empty)
         End Sub
 
         Protected Friend Overrides Sub ApplyProperties()

@@ -166,6 +166,13 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public ReadOnly Property Buttons As New EditorButtonCollection()
 
+        ''' <summary>An editor made from these settings (a bar's editor) shows the designer's buttons too.</summary>
+        Friend Overrides Sub CopyFrom(source As RepositoryItem)
+            MyBase.CopyFrom(source)
+            Dim b = TryCast(source, RepositoryItemButtonEdit)
+            If b IsNot Nothing AndAlso Not b.Buttons.DefaultsOnly Then Buttons.AddRange(b.Buttons.ToArray())
+        End Sub
+
         Public Event ButtonClick As ButtonPressedEventHandler
         Public Event ButtonPressed As ButtonPressedEventHandler
 

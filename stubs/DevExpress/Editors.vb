@@ -332,7 +332,7 @@ Namespace DevExpress.XtraEditors
                 Return Combo.SelectedIndex
             End Get
             Set(value As Integer)
-                If Combo.Items.Count = 0 Then ReloadRows()
+                If Combo.Items.Count = 0 OrElse _reloadPending Then ReloadRows()
                 If value >= 0 AndAlso value < Combo.Items.Count Then
                     EditValue = DirectCast(Combo.Items(value), LookUpListRow).Value
                 Else

@@ -120,7 +120,23 @@ Namespace DevExpress.XtraEditors
             AddHandler List.MouseUp, Sub(s, e) OnMouseUp(e)
             AddHandler List.Enter, Sub(s, e) OnEnter(e)
             AddHandler List.Leave, Sub(s, e) OnLeave(e)
+            AddHandler List.BindingContextChanged, Sub(s, e) HookCurrency()
             Size = New Size(120, 95)
+        End Sub
+
+        Private _cm As CurrencyManager
+
+        ' A bound list selects the current row of its source once rows come in (the native list stays at -1 under Mono).
+        Private Sub HookCurrency()
+            If _cm IsNot Nothing Then RemoveHandler _cm.ListChanged, AddressOf OnSourceListChanged
+            _cm = Nothing
+            If List.DataSource Is Nothing OrElse List.BindingContext Is Nothing Then Return
+            _cm = TryCast(List.BindingContext(List.DataSource), CurrencyManager)
+            If _cm IsNot Nothing Then AddHandler _cm.ListChanged, AddressOf OnSourceListChanged
+        End Sub
+
+        Private Sub OnSourceListChanged(sender As Object, e As ListChangedEventArgs)
+            If List.SelectedIndex < 0 AndAlso _cm.Position >= 0 AndAlso _cm.Position < List.Items.Count Then List.SelectedIndex = _cm.Position
         End Sub
 
         Protected Overridable Function CreateList() As ListBox
@@ -149,6 +165,7 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Object)
                 List.DataSource = value
+                HookCurrency()
             End Set
         End Property
 
@@ -191,7 +208,7 @@ Namespace DevExpress.XtraEditors
         ''' <summary>The text of the selected item (DlgEmployeeIdentification.SelectedEmployee reads it).</summary>
         Public Overrides Property Text As String
             Get
-                Return If(List.SelectedItem Is Nothing, "", List.GetItemText(List.SelectedItem))
+                Return If(List Is Nothing OrElse List.SelectedItem Is Nothing, "", List.GetItemText(List.SelectedItem))
             End Get
             Set(value As String)
                 MyBase.Text = value

@@ -300,6 +300,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim row = Data.List(sourceIndex)
             Dim pd = Data.FindProperty(col.FieldName)
             If pd IsNot Nothing AndAlso col.UnboundType = UnboundColumnType.Bound Then Return pd.GetValue(row)
+            If col.UnboundExpression <> "" Then Return Global.DevExpress.XtraGrid.Columns.UnboundExpression.Evaluate(col.UnboundExpression, Function(n) Data.FindProperty(n)?.GetValue(row))
             Dim e As New CustomColumnDataEventArgs(col, sourceIndex, row, Nothing, True)
             Dim h = Data.Rows.IndexOf(sourceIndex)
             If h >= 0 Then e.RowHandle = h
@@ -584,9 +585,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             Reload()
             If Data.Props Is Nothing Then Return
             Dim i = 0
+            Dim table = GridCriteria.TableOf(Data.List)
             For Each pd As PropertyDescriptor In Data.Props
                 If GetType(IList).IsAssignableFrom(pd.PropertyType) Then Continue For
-                Columns.Add(New GridColumn() With {.FieldName = pd.Name, .Caption = pd.DisplayName, .Name = "col" & pd.Name, .VisibleIndex = i})
+                ' A table's columns bring their captions.
+                Dim caption = If(table IsNot Nothing AndAlso table.Columns.Contains(pd.Name), table.Columns(pd.Name).Caption, pd.DisplayName)
+                Columns.Add(New GridColumn() With {.FieldName = pd.Name, .Caption = caption, .Name = "col" & pd.Name, .VisibleIndex = i})
                 i += 1
             Next
         End Sub
@@ -1199,7 +1203,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             g.CellBorderStyle = If(OptionsView.ShowHorzLines AndAlso OptionsView.ShowVertLines, DataGridViewCellBorderStyle.Single,
                                  If(OptionsView.ShowHorzLines, DataGridViewCellBorderStyle.SingleHorizontal,
                                     If(OptionsView.ShowVertLines, DataGridViewCellBorderStyle.SingleVertical, DataGridViewCellBorderStyle.None)))
-            If RowHeight > 0 Then g.RowTemplate.Height = RowHeight
+            ' A row lower than the font plus the cell's padding shows no text at all in the DataGridView under Mono.
+            If RowHeight > 0 Then g.RowTemplate.Height = Math.Max(RowHeight, g.Font.Height + 5)
             If OptionsView.ColumnAutoWidth Then
                 For Each dc As DataGridViewColumn In g.Columns
                     dc.FillWeight = Math.Max(1, dc.Width)

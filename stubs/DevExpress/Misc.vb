@@ -181,6 +181,7 @@ Namespace DevExpress.XtraBars.Docking
         Public Property SavedDock As DockingStyle
         Public Property SavedIndex As Integer
         Public Property ParentAutoHideContainer As AutoHideContainer
+        Friend Manager As DockManager
 
         Public ReadOnly Property ControlContainer As ControlContainer
             Get
@@ -224,6 +225,12 @@ Namespace DevExpress.XtraBars.Docking
             End Get
             Set(value As DockVisibility)
                 _visibility = value
+                ' A floating panel kept among the manager's hidden panels has no parent yet: it floats over the manager's form.
+                If value <> DockVisibility.Hidden AndAlso _dock = DockingStyle.Float AndAlso Parent Is Nothing AndAlso Manager IsNot Nothing AndAlso Manager.Form IsNot Nothing Then
+                    Bounds = New Rectangle(FloatLocation, FloatSize)
+                    Manager.Form.Controls.Add(Me)
+                    BringToFront()
+                End If
                 Visible = value <> DockVisibility.Hidden
             End Set
         End Property
@@ -252,6 +259,7 @@ Namespace DevExpress.XtraBars.Docking
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             For Each p In HiddenPanels
+                p.Manager = Me
                 p.Visibility = DockVisibility.Hidden
             Next
         End Sub

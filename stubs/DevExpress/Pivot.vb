@@ -324,7 +324,14 @@ Namespace DevExpress.XtraPivotGrid
                 Next
             Next
             rowKeys = SortKeys(rowKeys, rowFields)
-            If rowFields.Count > 0 Then rowKeys = SortBySummary(rowKeys, rowFields(0), dataFields, sums, colKeys)
+            ' a field ranked by a summary (e.g. the top products within their area) is ranked inside the groups of the fields before it
+            Dim ranked = rowFields.FirstOrDefault(Function(f) f.SortBySummaryInfo.Field IsNot Nothing)
+            Dim j = If(ranked Is Nothing, 0, rowFields.IndexOf(ranked))
+            If j > 0 Then
+                rowKeys = rowKeys.GroupBy(Function(k) String.Join("|", k.Take(j).Select(Function(o) Convert.ToString(o)))).SelectMany(Function(g) SortBySummary(g.ToList(), ranked, dataFields, sums, colKeys)).ToList()
+            ElseIf rowFields.Count > 0 Then
+                rowKeys = SortBySummary(rowKeys, rowFields(0), dataFields, sums, colKeys)
+            End If
             colKeys = SortKeys(colKeys, colFields)
             For Each f In rowFields
                 _grid.Columns.Add(New DataGridViewTextBoxColumn With {.HeaderText = f.ToString(), .Width = f.Width})
@@ -363,7 +370,15 @@ Namespace DevExpress.XtraPivotGrid
                 Next
                 If showTotals Then
                     For i = 0 To dataFields.Count - 1
-                        cells.Add(dataFields(i).CellFormat.GetDisplayText(rowTotal(i)))
+                        If dataFields(i).SummaryDisplayType = DevExpress.Data.PivotGrid.PivotSummaryDisplayType.PercentOfColumn Then
+                            Dim all = 0D
+                            For Each s In sums.Values
+                                all += s(i)
+                            Next
+                            cells.Add(If(all = 0, "", (rowTotal(i) / all).ToString("P2")))
+                        Else
+                            cells.Add(dataFields(i).CellFormat.GetDisplayText(rowTotal(i)))
+                        End If
                     Next
                 End If
                 _grid.Rows.Add(cells.ToArray())
@@ -383,12 +398,12 @@ Namespace DevExpress.XtraPivotGrid
                             If sums.TryGetValue(rk.Concat({"|"}).Concat(ck).ToArray(), s) Then t += s(i)
                         Next
                         grand(i) += t
-                        cells.Add(dataFields(i).GrandTotalCellFormat.GetDisplayText(t))
+                        cells.Add(If(dataFields(i).SummaryDisplayType = DevExpress.Data.PivotGrid.PivotSummaryDisplayType.PercentOfColumn, 1D.ToString("P2"), dataFields(i).GrandTotalCellFormat.GetDisplayText(t)))
                     Next
                 Next
                 If showTotals Then
                     For i = 0 To dataFields.Count - 1
-                        cells.Add(dataFields(i).GrandTotalCellFormat.GetDisplayText(grand(i)))
+                        cells.Add(If(dataFields(i).SummaryDisplayType = DevExpress.Data.PivotGrid.PivotSummaryDisplayType.PercentOfColumn, 1D.ToString("P2"), dataFields(i).GrandTotalCellFormat.GetDisplayText(grand(i))))
                     Next
                 End If
                 Dim idx = _grid.Rows.Add(cells.ToArray())

@@ -384,6 +384,12 @@ Namespace DevExpress.XtraBars.Ribbon
             _initializing = True
         End Sub
 
+        Friend ReadOnly Property IsLoading As Boolean
+            Get
+                Return _initializing
+            End Get
+        End Property
+
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             _initializing = False
             For Each p In Pages

@@ -131,8 +131,15 @@ Namespace DevExpress.XtraRichEdit
             Return pd
         End Function
 
-        ''' <summary>Prints the text on the default printer.</summary>
+        ''' <summary>Prints the text on the default printer; with no printer installed, on the file printer as the spooler stand-in does.</summary>
         Public Overloads Sub Print()
+            If PrinterSettings.InstalledPrinters.Count = 0 Then
+                Dim dir = Environment.GetEnvironmentVariable("SALONPILOT_PRINT_DIR")
+                If String.IsNullOrEmpty(dir) Then dir = "/tmp/salonpilot-print"
+                IO.Directory.CreateDirectory(dir)
+                IO.File.AppendAllText(IO.Path.Combine(dir, "default"), Text & vbFormFeed)
+                Return
+            End If
             Using pd = CreatePrintDocument()
                 pd.Print()
             End Using

@@ -581,6 +581,12 @@ Namespace DevExpress.XtraScheduler
         Friend Sub SelectAppointment(a As Appointment, add As Boolean)
             If Not add Then SelectedAppointments.Clear()
             If a IsNot Nothing AndAlso Not SelectedAppointments.Contains(a) Then SelectedAppointments.Add(a)
+            ' A click on an appointment also selects its time and its resource.
+            If a IsNot Nothing AndAlso _storage IsNot Nothing Then
+                SelectedInterval.Start = a.Start
+                SelectedInterval.Duration = a.Duration
+                _selectedResource = If(_storage.Resources.Items.GetResourceById(a.ResourceId), ResourceEmpty.Resource)
+            End If
             RaiseEvent SelectionChanged(Me, EventArgs.Empty)
             Invalidate()
         End Sub

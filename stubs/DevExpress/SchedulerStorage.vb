@@ -206,7 +206,7 @@ Namespace DevExpress.XtraScheduler
         Private _labelId As Integer
         Private _statusId As Integer
         Private _resourceId As Object = Nothing
-        Private _lock As Integer
+        Friend _lock As Integer
         Friend Storage As AppointmentStorage
         Friend Row As Object
 
@@ -865,6 +865,8 @@ Namespace DevExpress.XtraScheduler
         End Function
 
         Private Sub ReadRow(a As Appointment, row As Object)
+            ' An appointment between BeginUpdate and EndUpdate keeps its pending values; EndUpdate writes them.
+            If a._lock > 0 Then Return
             Dim st = GetField(row, Mappings.Start)
             Dim en = GetField(row, Mappings.End)
             Dim s = If(st Is Nothing, DateTime.Today, Convert.ToDateTime(st))

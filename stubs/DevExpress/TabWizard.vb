@@ -507,6 +507,12 @@ Namespace DevExpress.XtraWizard
             If _selected Is Nothing AndAlso Pages.Count > 0 Then ShowPage(Pages(0))
             UpdateChrome()
         End Sub
+
+        ''' <summary>A designer that resumes its layout without performing it leaves the pages unplaced until now.</summary>
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            PerformLayout()
+        End Sub
     End Class
 
 End Namespace

@@ -91,6 +91,37 @@ Namespace DevExpress.XtraVerticalGrid
             AddHandler _grid.KeyDown, Sub(s, e) OnKeyDown(e)
             AddHandler _grid.MouseDown, Sub(s, e) OnMouseDown(e)
             AddHandler _grid.MouseUp, Sub(s, e) OnMouseUp(e)
+            AddHandler _grid.CellBeginEdit, Sub(s, e) e.Cancel = Not RowAt(e.RowIndex).Enabled
+            AddHandler _grid.CellFormatting, AddressOf OnCellFormatting
+            AddHandler _grid.CellContentClick, AddressOf OnCellButton
+        End Sub
+
+        Private Function RowAt(index As Integer) As BaseRow
+            Return DirectCast(_grid.Rows(index).Tag, BaseRow)
+        End Function
+
+        ''' <summary>A row's colour as it is now (the program colours enabled and disabled rows).</summary>
+        Private Sub OnCellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 1 Then Return
+            Dim row = RowAt(e.RowIndex)
+            If row.Appearance.Options.UseBackColor Then e.CellStyle.BackColor = row.Appearance.BackColor
+        End Sub
+
+        ''' <summary>The button of a button-editor row: its ButtonClick gets an editor with the cell's text, whose text then goes into the cell.</summary>
+        Private Sub OnCellButton(sender As Object, e As DataGridViewCellEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 1 OrElse Not TypeOf _grid.Rows(e.RowIndex).Cells(e.ColumnIndex) Is DataGridViewButtonCell Then Return
+            Dim row = RowAt(e.RowIndex)
+            If Not row.Enabled Then Return
+            Dim item = DirectCast(row.Properties.RowEdit, RepositoryItemButtonEdit)
+            Using ed = item.CreateEditor()
+                ed.Text = Convert.ToString(_grid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
+                item.RaiseButtonClick(ed, New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(item.Buttons(0)))
+                _grid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = ed.Text
+            End Using
+        End Sub
+
+        Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
+            If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.ItemAdded OrElse e.ListChangedType = ListChangedType.ItemDeleted Then Rebuild()
         End Sub
 
         Public Property DataSource As Object
@@ -171,6 +202,7 @@ Namespace DevExpress.XtraVerticalGrid
 
         Friend Sub Rebuild()
             If _init > 0 Then Return
+            If TypeOf _list Is IBindingList Then RemoveHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
             _list = Nothing
             If _dataSource IsNot Nothing Then
                 Try
@@ -178,6 +210,8 @@ Namespace DevExpress.XtraVerticalGrid
                 Catch ex As Exception
                 End Try
             End If
+            ' Records filled in later (a table adapter's Fill) show up.
+            If TypeOf _list Is IBindingList Then AddHandler DirectCast(_list, IBindingList).ListChanged, AddressOf OnListChanged
             _filling = True
             Try
                 _grid.Rows.Clear()
@@ -219,6 +253,7 @@ Namespace DevExpress.XtraVerticalGrid
                     gr.Cells(r + 1) = New DataGridViewCheckBoxCell()
                     gr.Cells(r + 1).Value = TypeOf v Is Boolean AndAlso CBool(v)
                 Else
+                    If TypeOf edit Is RepositoryItemButtonEdit AndAlso Not TypeOf edit Is RepositoryItemPopupBase Then gr.Cells(r + 1) = New DataGridViewButtonCell()
                     Dim text As String
                     If edit IsNot Nothing Then
                         text = edit.GetDisplayText(v)
@@ -229,8 +264,7 @@ Namespace DevExpress.XtraVerticalGrid
                     End If
                     gr.Cells(r + 1).Value = text
                 End If
-                gr.Cells(r + 1).ReadOnly = Not OptionsBehavior.Editable OrElse Not row.Enabled OrElse row.Properties.ReadOnly OrElse RecordCount = 0
-                If row.Appearance.Options.UseBackColor Then gr.Cells(r + 1).Style.BackColor = row.Appearance.BackColor
+                gr.Cells(r + 1).ReadOnly = Not OptionsBehavior.Editable OrElse row.Properties.ReadOnly OrElse RecordCount = 0
             Next
         End Sub
 

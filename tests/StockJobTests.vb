@@ -1,0 +1,184 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' The supplier order, the service price list and the manufacturer article download, run on a
+''' fresh data folder through the handlers of the article and service modules. Message boxes and
+''' the dialogs the handlers open are answered by a timer, as the user would answer them.
+''' </summary>
+<TestFixture, NonParallelizable>
+Public Class StockJobTests
+
+    Private Const Instance As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+    Private _folder As String
+    Private _dir As String
+    Private _answer As Timer
+    Private ReadOnly _messages As New List(Of String)
+    Private ReadOnly _dialogs As New Dictionary(Of Type, Action(Of Form))
+
+    <OneTimeSetUp>
+    Public Sub CreateDatabases()
+        _dir = Environment.CurrentDirectory
+        _folder = Path.Combine(Path.GetTempPath(), "salonpilot_stock_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(_folder)
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", _folder)
+        Environment.SetEnvironmentVariable("SALONPILOT_PRINT_DIR", Path.Combine(_folder, "print"))
+        CDatabaseManager.this = Nothing
+        CDatabaseManager.Create().InitConfig()
+        CDatabaseManager.Create().Init("", "")
+        ' The service module reads the VAT rates of the current cash account's chart of accounts.
+        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        _answer = New Timer With {.Interval = 100}
+        AddHandler _answer.Tick, AddressOf Answer
+        _answer.Start()
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub RemoveFolder()
+        _answer.Dispose()
+        CCashAccount.CurrentCashAccount = Nothing
+        CDatabaseManager.this = Nothing
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
+        Environment.SetEnvironmentVariable("SALONPILOT_PRINT_DIR", Nothing)
+        Environment.CurrentDirectory = _dir
+        Try
+            Directory.Delete(_folder, True)
+        Catch
+        End Try
+    End Sub
+
+    <SetUp>
+    Public Sub ClearAnswers()
+        _messages.Clear()
+        _dialogs.Clear()
+    End Sub
+
+    ''' <summary>A message box is answered Yes (or OK) and its text kept; a dialog as the test says.</summary>
+    Private Sub Answer(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible OrElse Object.Equals(f.Tag, "answered") Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                f.Tag = "answered"
+                Dim text As FieldInfo = f.GetType().GetField("msgbox_text", Instance)
+                _messages.Add(If(text Is Nothing, f.Text, Convert.ToString(text.GetValue(f))))
+                ' Mono's message box: Yes (or OK) is its first button.
+                f.Controls.OfType(Of Button)().First().PerformClick()
+            ElseIf _dialogs.ContainsKey(f.GetType()) Then
+                f.Tag = "answered"
+                _dialogs(f.GetType()).Invoke(f)
+            End If
+        Next
+    End Sub
+
+    Private Shared Function Invoke(target As Object, name As String, ParamArray args() As Object) As Object
+        Return target.GetType().GetMethod(name, Instance).Invoke(target, args)
+    End Function
+
+    Private Shared Function PreviewOpen() As Boolean
+        Dim previews As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Text = "Vorschau").ToList()
+        previews.ForEach(Sub(f) f.Close())
+        Return previews.Count > 0
+    End Function
+
+    ' Job 63/64: an order of 5 pieces from a supplier is printed and finished; its goods receipt
+    ' (the open order chosen, 5 delivered, "Lieferung vollständig") raises the stock from 10 to 15
+    ' and marks the order delivered.
+    <Test>
+    Public Sub OrderOfFiveIsPrintedAndReceivedIntoStock()
+        Dim supplier As New CDistributorData With {.company = "Friseurbedarf GmbH", .email = "bestellung@friseurbedarf.test"}
+        supplier.insert()
+        Dim art As New CArticleData("Haarkur Bestellung", 0) With {.ean = "4006000333111", .price = 9.9D, .vat = 19D, .stockAmount = 10}
+        art.insert()
+
+        Dim frm As New MdiArtikelverwaltung()
+        frm.Show()
+        frm.dbOrderDistributor.EditValue = supplier.id
+        frm.RBarNewOrder.PerformClick()
+        Dim orderPos As COrderPositions = CType(GetType(MdiArtikelverwaltung).GetField("orderPos", Instance).GetValue(frm), COrderPositions)
+        Assert.IsTrue(orderPos.AddToList(art.ean, 5))
+        frm.RBarOrderPrint.PerformClick()
+        Assert.IsTrue(PreviewOpen())
+        frm.RBarFinishOrder.PerformClick()
+        Assert.AreEqual(5, New CArticleData(art.id).amountOrdered)
+
+        ' Goods receipt: the open (not yet delivered) orders are listed and the order taken.
+        _dialogs(GetType(DlgOpenOrder)) = Sub(f)
+                                              CType(f, DlgOpenOrder).ShowMode.SelectedIndex = 1
+                                              f.DialogResult = DialogResult.OK
+                                          End Sub
+        frm.RBarOpenStockEntry.PerformClick()
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = frm.DeliveryOrderPosGridView
+        Assert.AreEqual(1, view.RowCount)
+        Dim orderId As Integer = CInt(view.GetRowCellValue(0, "bestelllisten_id"))
+        view.SetRowCellValue(0, "gelieferte_menge", 5)
+        frm.RBarDeliveryComplete.PerformClick()
+
+        Dim stored As New CArticleData(art.id)
+        Assert.AreEqual(15, stored.stockAmount)
+        Assert.AreEqual(0, stored.amountOrdered)
+        Assert.IsNotNull(COrder.Create.GetOrder(orderId).deliveryDate)
+    End Sub
+
+    ' Job 57: a new price list "Premium" (price list dialog) and a copy of "Schnitt" into it at
+    ' 35.00 (copy dialog): the register, filtered by price list, offers Schnitt at 35.00 there.
+    <Test>
+    Public Sub PriceListGivesTheServiceItsOwnPrice()
+        Dim groupId As Integer = CService.Create().AddNewServiceGroup("Herren Preisliste")
+        Dim svc As New CServiceData("Schnitt", groupId) With {.price = 30D, .vat = 2}
+        svc.insert()
+        Using dlg As New DlgPriceList()
+            dlg.NewPriceList.Text = "Premium"
+            Invoke(dlg, "NewButton_Click", dlg.NewButton, EventArgs.Empty)
+        End Using
+        Dim premium As Integer = CService.Create.GetLookupWithBez("preisliste_lu").First(Function(l) l.description = "Premium").id
+
+        Dim frm As New MdiDienstleistungen()
+        frm.Show()
+        frm.SetServiceGroup(groupId)
+        frm.SetCurrentService(svc.id)
+        ' the user's pick in the service list loads it
+        Invoke(frm, "Dienstleistungen_SelectedIndexChanged", frm.Dienstleistungen, EventArgs.Empty)
+        _dialogs(GetType(DlgCopyService)) = Sub(f)
+                                                Dim d As DlgCopyService = CType(f, DlgCopyService)
+                                                d.edPrice.EditValue = 35D
+                                                d.edPricelist.EditValue = premium
+                                                f.DialogResult = DialogResult.OK
+                                            End Sub
+        frm.RButCopyService.PerformClick()
+
+        Dim inPremium As List(Of CServiceData) = CServiceData.retrieveListByGroup(groupId, premium).Cast(Of CServiceData)().ToList()
+        Assert.AreEqual(1, inPremium.Count)
+        Assert.AreEqual("Schnitt", inPremium(0).name)
+        Assert.AreEqual(35D, inPremium(0).price)
+        Assert.AreEqual(2, CServiceData.retrieveListByGroup(groupId).Count)
+    End Sub
+
+    ' Issue 10 / job 62: the articles a manufacturer plug-in downloads are taken over: a new one is
+    ' added with its group, manufacturer and supplier, a known one (same internal number) updated,
+    ' and the program says how many were taken.
+    <Test>
+    Public Sub DownloadedArticleDataAddsAndUpdatesArticles()
+        Dim known As New CArticleData("Alter Name", 0) With {.ean = "4000000000990", .price = 1D}
+        known.insert()
+        Dim download As New List(Of SalonpilotPluginInterface.CArticleImportData) From {
+            New SalonpilotPluginInterface.CArticleImportData With {.ean = "4000000000990", .name = "Demo Shampoo 250 ml", .groupname = "Shampoo",
+                .price = 8.9D, .vat = 19D, .manufacturer = "Demo-Hersteller", .distributor = "Demo-Hersteller"},
+            New SalonpilotPluginInterface.CArticleImportData With {.ean = "4000000000991", .name = "Demo Stylinggel 150 ml", .groupname = "Styling Demo",
+                .price = 7.5D, .vat = 19D, .manufacturer = "Demo-Hersteller", .distributor = "Demo-Hersteller"}}
+
+        MdiArtikelverwaltung.Import3rdPartyArticleList(download)
+
+        Assert.AreEqual({"2 Artikel wurden übernommen."}, _messages.ToArray())
+        Dim updated As New CArticleData("4000000000990", ESearchKind.byEAN)
+        Assert.AreEqual(known.id, updated.id)
+        Assert.AreEqual("Demo Shampoo 250 ml", updated.name)
+        Assert.AreEqual(8.9D, updated.price)
+        Dim added As New CArticleData("4000000000991", ESearchKind.byEAN)
+        Assert.Greater(added.id, 0)
+        Assert.AreEqual(7.5D, added.price)
+        Assert.AreEqual("Styling Demo", CArticle.Create.GetGroupnameById(added.groupid))
+        Assert.Greater(added.manufacturer, 0)
+        Assert.Greater(added.distributor, 0)
+    End Sub
+
+End Class
