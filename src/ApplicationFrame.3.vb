@@ -331,14 +331,17 @@ Partial Public Class ApplicationFrame
     End Sub
 
     ''' <summary>
-    ''' The start panel returns only when one child is left, which is taken to be the window now
-    ''' closing.
+    ''' The start panel returns only when no child is left once the closing window is gone (checked
+    ''' after the close: under Mono the window has already left MdiChildren when its Dispose runs).
     ''' </summary>
     Private Sub unregisterMdi()
-        If Me.MdiChildren.Length = 1 Then
-            Me.ClientPanel.Visible = True
-            SetLastDefaultRibbon()
-        End If
+        If Me.IsDisposed OrElse Not Me.IsHandleCreated Then Return
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                             If Not Me.IsDisposed AndAlso Me.MdiChildren.Length = 0 Then
+                                                 Me.ClientPanel.Visible = True
+                                                 SetLastDefaultRibbon()
+                                             End If
+                                         End Sub))
     End Sub
 
     ''' <summary>

@@ -302,6 +302,8 @@ Partial Public Class ApplicationFrame
                 kundenVerwN = MdiKundenverwaltungNeu.Open(Me)
                 If Not kundenVerwN Is Nothing Then
                     registerMdi()
+                    ' nothing else clears the field: the next click opens a new window
+                    AddHandler kundenVerwN.Disposed, Sub(s, a) disposeKundenverwaltungNeu()
                 End If
             End If
 

@@ -297,9 +297,9 @@ Partial Public Class MdiKasse
                                 Dim loggedinId As Integer = ApplicationFrame.Create.LoginAndRegisterUser(userid)
                                 If loggedinId > 0 Then
                                     If loggedinId <> userid Then
-                                        pc = CUser.Create.GetUsernameById(loggedinId)
+                                        pc = CUser.Create.GetUserById(loggedinId)
                                         ApplicationFrame.Create._register(pc)
-                                        DbMitarbeiterID.EditValue = CUser.Create.GetNameById(loggedinId)
+                                        DbMitarbeiterID.EditValue = CUser.Create.GetNameByUsername(pc)
                                     Else
                                         ApplicationFrame.Create._register(pc)
                                         DbMitarbeiterID.EditValue = CEmployee.Create.GetEmployeeShortNameById(userid)

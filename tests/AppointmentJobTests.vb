@@ -19,6 +19,8 @@ Public Class AppointmentJobTests
     Private ReadOnly _tomorrow As Date = Today.AddDays(1)
     Private ReadOnly _messages As New List(Of String)
     Private _dismiss As Timer
+    ''' <summary>The reason given in the delete dialog.</summary>
+    Private _reason As String
 
     <OneTimeSetUp>
     Public Sub CreateSalon()
@@ -59,6 +61,12 @@ Public Class AppointmentJobTests
 
     Private Sub DismissMessages(sender As Object, e As EventArgs)
         For Each frm In Application.OpenForms.Cast(Of Form)().ToList()
+            Dim ask = TryCast(frm, DlgEingabeReasonDeleteAppointment)
+            If ask IsNot Nothing AndAlso ask.Visible Then
+                ask.edReasons.SelectedIndex = 1
+                _reason = ask.Value
+                ask.Ok_Button.PerformClick()
+            End If
             If frm.GetType().Name = "MessageBoxForm" Then
                 Dim f = frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 _messages.Add(If(f Is Nothing, frm.Text, Convert.ToString(f.GetValue(frm))))
@@ -186,6 +194,38 @@ Public Class AppointmentJobTests
             Invoke(f, "DeleteSelectedAppointments")
             Assert.AreEqual(0, StoredAppointments().Count)
         Finally
+            CloseBook(f)
+        End Try
+    End Sub
+
+    ' Job 46: with the protocol on, deleting asks for the reason (the dialog is answered with its
+    ' second reason) and stores it with the appointment in the protocol.
+    <Test>
+    Public Sub DeleteAsksForTheReasonAndStoresIt()
+        RemoveAll()
+        Dim f = OpenBook()
+        CProtocol.enabled = True
+        Try
+            Dim apt = MakeAppointment(f, _tomorrow.AddHours(11), 45, _employees(0), "Strähnen")
+            f.dbTerminplaner.SelectedAppointments.Clear()
+            f.dbTerminplaner.SelectedAppointments.Add(apt)
+            _reason = Nothing
+            Invoke(f, "DeleteSelectedAppointments")
+            Assert.IsNotNull(_reason, "no reason was asked")
+            Assert.AreEqual(0, StoredAppointments().Count)
+            Dim remarks As New List(Of String)
+            Dim s As New CDbSession("protocol")
+            s.PrepareSelect("SELECT remark FROM protocol WHERE actionID = @p1")
+            s.AddParam("p1", CInt(CProtocol.Action.deleted))
+            If s.ExecuteSelect() Then
+                While s.Read()
+                    remarks.Add(CStr(s.Value("remark", DbType.AnsiString)))
+                End While
+            End If
+            s.FinishSelect()
+            Assert.IsTrue(remarks.Any(Function(r) r.Contains("Strähnen") AndAlso r.EndsWith("," & _reason)), String.Join(" | ", remarks))
+        Finally
+            CProtocol.enabled = False
             CloseBook(f)
         End Try
     End Sub

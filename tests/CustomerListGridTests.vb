@@ -86,6 +86,27 @@ Public Class ListJobTests
         frm.Hide()
     End Sub
 
+    ' The receipt list ("Kassenbons") names each receipt's payment kind through its lookup column.
+    <Test>
+    Public Sub ReceiptListNamesThePaymentKind()
+        Dim p As New CIncomePositionValue With {.PositionNo = 1, .Description = "Schnitt", .Amount = 1, .Price = 30D, .Vat = 19D, .ProductKind = EProductKind.service, .Account = "8400"}
+        p.calculateSum()
+        Dim r As New CIncomeValue With {.Beleg = CInvoiceUID.Create.NewBelegnummer(), .IncomeDate = Today, .IncomeTime = New TimeSpan(10, 0, 0), .CustomerId = 999999,
+                                        .CashKind = CIncomeValue.ECashKindConst.CASH, .Sum = 30D, .Given = 30D, .byCash = 30D, .CashAccountId = 1}
+        r.SetCustomerName("", "Laufkunde")
+        r.insertWithPositions(New List(Of CDbSessionObject) From {p}, "")
+        Dim m As IStatisticModule = ModStatisticsTicketlistNew.Create(1)
+        ' (not disposed: its Dispose tells the main window, which a test has not)
+        Dim host As New MdiStatisticsMain(1, m, m.ModuleName)
+        host.Show()
+        m.DateFrom = Today : m.DateUntil = Today
+        m.TimespanChanged()
+        Dim view = CType(m, ModStatisticsTicketlistNew).kassenbonView
+        Assert.AreEqual(1, view.RowCount)
+        Assert.AreEqual("Bar", view.GetRowCellDisplayText(0, view.Columns.ColumnByFieldName("CashKind")))
+        host.Hide()
+    End Sub
+
     ' The points of a bonus rule edited in the rules grid are stored by the module's save.
     <Test>
     Public Sub BonusPointsEditedInTheGridAreSaved()

@@ -125,6 +125,25 @@ Public Class LetterJobTests
         CollectionAssert.AreEqual({"Sara Serie: wir laden Sie ein", "Susi Serie: wir laden Sie ein"}, texts)
     End Sub
 
+    ' The pick lists the serial letter items open list the stored templates with the cells the job reads.
+    <Test>
+    Public Sub LetterDialogsListTheStoredTemplates()
+        Dim rtf As New CRTFTemplate() With {.description = "Liste", .content = "liste.rtf", .subject = "Betreff"}
+        rtf.insert()
+        Dim word As New CWordTemplate() With {.description = "Liste", .subject = "Betreff", .content = "Text", .wordTemplate = "liste.dotx"}
+        word.insert()
+        Using dlg As New DlgRTFLetter()
+            dlg.Show()
+            Assert.AreEqual(rtf.id, CInt(dlg.RTFTemplates.Rows.Cast(Of DataGridViewRow)().Last().Cells("id").Value))
+        End Using
+        Using dlg As New DlgWordLetter()
+            dlg.Show()
+            Dim row As DataGridViewRow = dlg.WordTemplates.Rows.Cast(Of DataGridViewRow)().Last()
+            Assert.AreEqual("liste.dotx", row.Cells("BriefWordtemplate").Value)
+            Assert.AreEqual("Text", row.Cells("BriefText").Value)
+        End Using
+    End Sub
+
     ' The cancel item: a cancel asked for before the work starts prints nothing and logs nothing.
     <Test>
     Public Sub CancelledSerialLetterPrintsNothing()

@@ -223,11 +223,11 @@ Public Class OfficeJobTests
         Next
         Assert.IsTrue(File.Exists(Path.Combine(target, "gdpdu-01-09-2004.dtd")))
         StringAssert.Contains("<!ELEMENT DataSet", File.ReadAllText(Path.Combine(target, "gdpdu-01-09-2004.dtd")))
-        ' the month's expenses, one line each (the columns are described in index.xml)
+        ' the month's expenses, one line each (the columns are described in index.xml; amounts with the German decimal comma, the GDPdU default)
         Dim expenses = File.ReadAllLines(Path.Combine(target, "ausgabe.csv")).Where(Function(l) l.Trim() <> "").ToList()
         Assert.AreEqual(2, expenses.Count)
-        StringAssert.Contains(";Einkauf Großhandel;22.6;", expenses(0))
-        StringAssert.Contains(";Blumen;5.35;", expenses(1))
+        StringAssert.Contains(";Einkauf Großhandel;22,6;", expenses(0))
+        StringAssert.Contains(";Blumen;5,35;", expenses(1))
         Assert.AreEqual(2, File.ReadAllLines(Path.Combine(target, "kassenbon.csv")).Count(Function(l) l.Trim() <> ""))
         Assert.IsTrue(File.Exists(Path.Combine(target, "gdpdu_20260201-20260228.zip")))
     End Sub

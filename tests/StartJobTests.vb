@@ -139,4 +139,57 @@ Public Class StartJobTests
         Assert.AreEqual(New TimeSpan(8, 30, 0), rec.work_time)
     End Sub
 
+    ' Staff login at the register's prompt ("pay" from the appointment book with the appointment's
+    ' employee not logged in): without user administration another employee may log in there and
+    ' becomes the register's stylist.
+    <Test>
+    Public Sub AnotherEmployeeLogsInAtTheRegisterPrompt()
+        Dim ids As New List(Of Integer)
+        For Each n In {"Test Eins E1", "Zweite Mitarbeiterin Z2"}
+            Dim emp As New CEmployeeData With {.christianName = n.Split(" "c)(0), .familyName = n.Split(" "c)(1), .nickname = n.Split(" "c)(2),
+                                               .birthday = New Date(1990, 1, 1), .entryDate = New Date(2020, 1, 1), .position = 1, .companyID = 1}
+            emp.CalculatePassport(1)
+            emp.insert()
+            emp.insertWorkWeek()
+            ids.Add(emp.id)
+        Next
+        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CTseManager.Create(New CCompanyData())
+        Dim start As New CBalance With {.Balance = 100D, .CashAccountId = 1, .BalanceDate = GlobalCache.Today}
+        start.insert()
+        CCashCloseData.openCashClose(GlobalCache.Today, 1, 100D)
+        Dim globals = CType(GetType(CGlobalVariables).GetField("variableList", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), IDictionary)
+        globals.Clear()
+        Try
+            ApplicationFrame.Create()
+        Catch ex As InvalidOperationException
+        End Try
+        ' the prompt is answered as "Zweite"; any other dialog is cancelled
+        Dim answer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler answer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                        Dim login = TryCast(f, DlgUserLogin)
+                                        If login Is Nothing Then f.DialogResult = DialogResult.Cancel : Continue For
+                                        login.MA.Text = "Z2"
+                                        login.OK_Button.PerformClick()
+                                    Next
+                                End Sub
+        answer.Start()
+        Dim kasse = ApplicationFrame.Create().OpenCash()
+        Try
+            Invoke(kasse, "OnLoad", EventArgs.Empty)
+            Assert.IsTrue(kasse.setUser(ids(0), True))
+            Assert.AreEqual("Z2", kasse.DbMitarbeiterID.EditValue)
+            Assert.IsTrue(CUser.Create().IsUserLoggedIn(CEmployee.Create().GetEmployeePassportNoById(ids(1))))
+        Finally
+            kasse.Close()
+            answer.Stop()
+            answer.Dispose()
+            CType(GetType(CCurrencyControl).GetField("control", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), IDictionary).Clear()
+            GetType(ApplicationFrame).GetField("_this", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
+            globals.Clear()
+            ResetUser()
+        End Try
+    End Sub
+
 End Class

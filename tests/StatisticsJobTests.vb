@@ -182,6 +182,25 @@ Public Class StatisticsJobTests
         End Using
     End Function
 
+    ' The period buttons of every statistics window: the year, then a month of it, then a quarter give the module its range.
+    <Test>
+    Public Sub PeriodButtonsGiveTheWindowsRange()
+        Dim m As IStatisticModule = ModStatisticsTicketlistNew.Create(1)
+        Dim host As New MdiStatisticsMain(1, m, "Periode")
+        GetType(MdiStatisticsMain).GetMethod("XtraForm1_Load", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(host, {host, EventArgs.Empty})
+        Assert.AreEqual(GlobalCache.Today, m.DateFrom)
+        host.RButYear.PerformClick()
+        host.RDateYear.EditValue = 2025
+        Assert.AreEqual({New Date(2025, 1, 1), New Date(2025, 12, 31)}, {m.DateFrom, m.DateUntil})
+        host.RButMonth.PerformClick()
+        Assert.IsFalse(host.RButYear.Down)
+        host.RDateMonth.EditValue = 2
+        Assert.AreEqual({New Date(2025, 2, 1), New Date(2025, 2, 28)}, {m.DateFrom, m.DateUntil})
+        host.RButQuarter.PerformClick()
+        host.RDateQuarter.EditValue = "Q3"
+        Assert.AreEqual({New Date(2025, 7, 1), New Date(2025, 9, 30)}, {m.DateFrom, m.DateUntil})
+    End Sub
+
     ' Job 67: the receipt list shows the period's receipts and exports them; DlgChangeSeller moves a receipt to another seller.
     <Test>
     Public Sub ReceiptListShowsThePeriodAndTheChangedSeller()
@@ -315,6 +334,21 @@ Public Class StatisticsJobTests
         StringAssert.StartsWith("Verkauf;Shampoo;28;", rows(2))
         EmptyPeriod(zone)
         Assert.AreEqual(1, Export(zone, "persoenlich_leer").Count)
+    End Sub
+
+    ' Job 74: without a plug-in the "Zusätzliche Auswertungen" menu is hidden; a plug-in report is handed each
+    ' employee's figures of the period from the bookings (ReportEmployeeRanking_FillData, the window's fillData).
+    <Test>
+    Public Sub PluginReportMenuIsHiddenWithoutPluginAndGetsTheEmployeeFigures()
+        Dim frame = CType(GetType(ApplicationFrame).GetField("_this", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), ApplicationFrame)
+        GetType(ApplicationFrame).GetMethod("InitManufacturerReports", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frame, Nothing)
+        Assert.AreEqual(DevExpress.XtraBars.BarItemVisibility.Never, frame.RBarSubPMPluginReports.Visibility)
+
+        Dim figures = frame.ReportEmployeeRanking_FillData(_from, _until).Cast(Of SalonpilotPluginInterface.CEmployeeReportData)().ToDictionary(Function(d) d.employeeAlias)
+        Assert.AreEqual(560D, figures("AB").customerTotal.serviceSales)
+        Assert.AreEqual(280D, figures("AB").customerTotal.productSales)
+        Assert.AreEqual(14, figures("AB").customerTotal.customerAmount)
+        Assert.AreEqual(429D, figures("BC").customerTotal.serviceSales + figures("BC").customerTotal.productSales)
     End Sub
 
     ' Job 75: the statistics pack (DlgSendStatistics' choice after OK) goes out as one mail with the five tables;

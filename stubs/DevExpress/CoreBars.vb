@@ -210,7 +210,10 @@ Namespace DevExpress.XtraBars
                 If _down = value Then Return
                 _down = value
                 If value AndAlso GroupIndex <> 0 AndAlso Manager IsNot Nothing Then
-                    For Each other In Manager.Items.OfType(Of BarButtonItem)()
+                    ' a ribbon's items are the ribbon's, not its manager's
+                    Dim rm = TryCast(Manager, Ribbon.RibbonBarManager)
+                    Dim items As IEnumerable(Of BarItem) = If(rm?.Ribbon Is Nothing, Manager.Items, Manager.Items.Concat(rm.Ribbon.Items))
+                    For Each other In items.OfType(Of BarButtonItem)()
                         If other IsNot Me AndAlso other.GroupIndex = GroupIndex Then other.Down = False
                     Next
                 End If
@@ -350,7 +353,10 @@ Namespace DevExpress.XtraBars
                                                      RaiseEvent EditValueChanged(Me, EventArgs.Empty)
                                                  End If
                                              End Sub
-            AddHandler ed.Leave, Sub(s, e) RaiseEvent HiddenEditor(Me, New ItemClickEventArgs(Me, Nothing))
+            ' Mono raises no Leave for an editor hosted in the ribbon's strip: its inner control's LostFocus does
+            Dim te = TryCast(ed, TextEdit)
+            Dim focused As Control = If(te IsNot Nothing, te.Inner, ed)
+            AddHandler focused.LostFocus, Sub(s, e) RaiseEvent HiddenEditor(Me, New ItemClickEventArgs(Me, Nothing))
             If _edit IsNot Nothing Then
                 AddHandler ed.EditValueChanged, Sub(s, e) _edit.RaiseEditValueChanged(s, e)
                 Dim be = TryCast(_edit, RepositoryItemButtonEdit)
@@ -551,6 +557,12 @@ Namespace DevExpress.XtraBars
             handler = Sub(bItem)
                           Dim t = TryCast(weak.Target, ToolStripItem)
                           If t Is Nothing OrElse t.IsDisposed Then Return
+                          ' A change made on a worker thread (a serial job's progress) is shown on the strip's thread:
+                          ' under Mono a control first shown from another thread can no longer be used from its own.
+                          If t.Owner IsNot Nothing AndAlso t.Owner.IsHandleCreated AndAlso t.Owner.InvokeRequired Then
+                              t.Owner.BeginInvoke(New Action(Sub() If Not t.IsDisposed Then Apply(t, large)))
+                              Return
+                          End If
                           Apply(t, large)
                       End Sub
             item.Changed = DirectCast([Delegate].Combine(item.Changed, handler), Action(Of BarItem))

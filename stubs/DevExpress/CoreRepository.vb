@@ -202,6 +202,7 @@ Namespace DevExpress.XtraEditors.Repository
         Private _dataSource As Object
         Private _valueMember As String = ""
         Private _displayMember As String = ""
+        Private _member As String = ""
 
         Public Property DataSource As Object
             Get
@@ -209,6 +210,13 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
             Set(value As Object)
                 _dataSource = value
+                ' Mono's BindingSource forgets its DataMember when its DataSource is set after it (the designer's
+                ' order): the name is kept here and set again when the rows are read (GetRows)
+                Dim bs = TryCast(value, BindingSource)
+                If bs IsNot Nothing Then
+                    _member = bs.DataMember
+                    AddHandler bs.DataMemberChanged, Sub(s, e) If bs Is _dataSource AndAlso bs.DataMember <> "" Then _member = bs.DataMember
+                End If
                 OnDataChanged()
             End Set
         End Property
@@ -244,6 +252,9 @@ Namespace DevExpress.XtraEditors.Repository
         ''' <summary>The rows of the data source.</summary>
         Friend Function GetRows() As IList
             If _dataSource Is Nothing Then Return New ArrayList()
+            Dim bs = TryCast(_dataSource, BindingSource)
+            If bs IsNot Nothing AndAlso bs.DataMember = "" AndAlso _member <> "" AndAlso bs.DataSource IsNot Nothing AndAlso
+               ListBindingHelper.GetListItemProperties(bs.DataSource).Find(_member, False) IsNot Nothing Then bs.DataMember = _member
             Dim l = TryCast(ListBindingHelper.GetList(_dataSource, ""), IList)
             Return If(l, New ArrayList())
         End Function
@@ -262,6 +273,8 @@ Namespace DevExpress.XtraEditors.Repository
         ''' <summary>The row whose ValueMember equals the value, or Nothing.</summary>
         Friend Function FindRow(value As Object) As Object
             If value Is Nothing OrElse TypeOf value Is DBNull Then Return Nothing
+            ' An enum value (a field typed with the program's enum) finds the row of its number.
+            If value.GetType().IsEnum Then value = Convert.ToInt64(value)
             For Each r In GetRows()
                 Dim v = GetField(r, ValueMember)
                 If v IsNot Nothing AndAlso Not TypeOf v Is DBNull AndAlso (v.Equals(value) OrElse Convert.ToString(v) = Convert.ToString(value)) Then Return r

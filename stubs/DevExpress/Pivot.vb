@@ -487,7 +487,7 @@ Namespace DevExpress.XtraPivotGrid
                 For c = 0 To line.Length - 1
                     Dim s = Convert.ToString(line(c))
                     Dim d As Decimal
-                    If rowNo > 1 AndAlso Decimal.TryParse(s, Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture, d) Then
+                    If rowNo > 1 AndAlso Decimal.TryParse(s, Globalization.NumberStyles.AllowLeadingSign Or Globalization.NumberStyles.AllowDecimalPoint, Globalization.CultureInfo.CurrentCulture, d) Then
                         row.CreateCell(c).SetCellValue(CDbl(d))
                     Else
                         row.CreateCell(c).SetCellValue(s)

@@ -213,10 +213,12 @@ Namespace DevExpress.XtraBars.Ribbon
         Implements ISupportInitialize
 
         Private ReadOnly _tabs As New ToolStrip() With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .RenderMode = ToolStripRenderMode.System}
-        Private ReadOnly _strip As New ToolStrip() With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden, .ImageScalingSize = New Size(32, 32), .AutoSize = False}
+        ' Flow: groups too wide for one row wrap to a second row instead of ending in the overflow arrow
+        Private ReadOnly _strip As New ToolStrip() With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden, .ImageScalingSize = New Size(32, 32), .AutoSize = False, .LayoutStyle = ToolStripLayoutStyle.Flow}
         Private _selectedPage As RibbonPage
         Private _initializing As Boolean
         Private _mergedChild As RibbonControl
+        Private _mergedInto As RibbonControl
         Private _mergedForm As Form
         Private _hostForm As Form
 
@@ -280,6 +282,8 @@ Namespace DevExpress.XtraBars.Ribbon
         ''' <summary>Redraws the page strip and the selected page's groups.</summary>
         Friend Sub Rebuild()
             If _initializing Then Return
+            ' a merged page's group shown or hidden by code shows at once in the parent's ribbon
+            If _mergedInto IsNot Nothing Then _mergedInto.Rebuild()
             Dim shown = ShownPages.ToList()
             If _selectedPage Is Nothing OrElse Not shown.Contains(_selectedPage) Then
                 _selectedPage = shown.FirstOrDefault()
@@ -332,6 +336,7 @@ Namespace DevExpress.XtraBars.Ribbon
             If child Is Nothing OrElse child Is _mergedChild Then Return
             UnMergeRibbon()
             _mergedChild = child
+            child._mergedInto = Me
             Dim childForm = child.FindForm()
             _mergedForm = childForm
             If childForm IsNot Nothing Then
@@ -349,6 +354,7 @@ Namespace DevExpress.XtraBars.Ribbon
             If _mergedChild Is Nothing Then Return
             Dim child = _mergedChild
             _mergedChild = Nothing
+            child._mergedInto = Nothing
             MergedPages.Clear()
             If Not child.IsDisposed Then child.Visible = True
             Rebuild()

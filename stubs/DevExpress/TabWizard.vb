@@ -572,13 +572,24 @@ Namespace DevExpress.XtraTabbedMdi
             End If
             _strip.Items.Clear()
             For Each child In _mdiParent.MdiChildren
-                If child.IsDisposed OrElse child.Disposing Then Continue For
+                ' a child's page goes when it closes (Mono raises no activation for the last one)
+                RemoveHandler child.FormClosed, AddressOf Child_FormClosed
+                AddHandler child.FormClosed, AddressOf Child_FormClosed
+                If child.IsDisposed OrElse child.Disposing OrElse child Is _closing Then Continue For
                 Dim f = child
                 Dim b As New ToolStripButton(f.Text) With {.Checked = f Is active}
                 AddHandler b.Click, Sub(s, a) f.Activate()
                 _strip.Items.Add(b)
             Next
             _strip.Visible = _strip.Items.Count > 0
+        End Sub
+
+        Private _closing As Form
+
+        Private Sub Child_FormClosed(sender As Object, e As FormClosedEventArgs)
+            _closing = DirectCast(sender, Form)
+            Parent_MdiChildActivate(sender, e)
+            _closing = Nothing
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
