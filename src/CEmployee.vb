@@ -846,15 +846,13 @@ Public Class CEmployee
         Dim result As CEmployeeData = Nothing
         Try
             ' On a miss, the returned object is never Nothing. Check id > 0 to tell whether a row
-            ' was found. It is not cached by nickname, so the next lookup of the same nickname
-            ' queries again.
+            ' was found.
             result = emplDictByNickname.Item(_nickname)
         Catch
             result = New CEmployeeData
             result.retrieveBy("kuerzel", System.Data.DbType.AnsiString, _nickname)
             If (result.id > 0) Then
-                emplDictByPassport.Add(result.personnelNumber, result)
-                emplDictByID.Add(result.id, result)
+                emplDictByNickname.Add(_nickname, result)
             End If
         End Try
         Return result

@@ -72,7 +72,6 @@ Partial Class DlgNewEmployee
         'cmdOK
         '
         Me.cmdOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.cmdOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdOK.Image = CType(resources.GetObject("cmdOK.Image"), System.Drawing.Image)
         Me.cmdOK.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleLeft
         Me.cmdOK.Location = New System.Drawing.Point(270, 417)

@@ -333,6 +333,8 @@ Public Class AppointmentJobTests
             Assert.AreEqual(_tomorrow.AddHours(10), booked(0).startDate)
             Assert.AreEqual(booked(0).endDate, booked(1).startDate)
             Assert.IsTrue(booked.All(Function(a) a.customer_id = _customer.id AndAlso a.resource_id = _employees(1)))
+            ' the plan service's activity type (its colour) is stored with the appointment
+            Assert.IsTrue(booked.All(Function(a) a.label = 1))
             Assert.AreEqual(0, f.PlannedDetailList.Items.Count)
         Finally
             CloseBook(f)

@@ -52,6 +52,8 @@ Public Class CashJobTests
         ' the currency opened in the setup is shared by all fixtures
         CCurrencyControl.RemoveCurrency(CCashAccount.CurrentCashAccount)
         CCashAccount.CurrentCashAccount = Nothing
+        ' the register's customer lookups keep their connection to this folder
+        GetType(CCustomer).GetField("this", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
         CDatabaseManager.this = Nothing
         Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
         Environment.SetEnvironmentVariable("SALONPILOT_PRINT_DIR", Nothing)
@@ -406,10 +408,16 @@ Public Class CashJobTests
     End Sub
 
     <Test>
-    Public Sub RedeemedBonusPointsBecomeADiscountLineOfTheirValue()
-        Dim customer As New CCustomerData() With {.id = 4711, .nachname = "Treu", .bonus_credits = 120}
+    Public Sub RedeemedBonusPointsBecomeADiscountLineAndAreBookedOffTheCustomer()
+        Dim customer As New CCustomerData() With {.vorname = "Tina", .nachname = "Treu", .bonus_system = EBonusSystems.PointsSystem, .bonus_credits = 120}
+        customer.insert()
+        Assert.IsFalse(customer.hasError, customer.errMessage)
         Dim ps As New CPremiumSystem() With {.bonusPointsPerEuro = 10, .standardPremium = 1}
         ChanceCustomer()
+        ' the customer chosen at the register, as SetCustomer leaves the invoice
+        _invoice.Kundennummer = customer.id.ToString()
+        _invoice.InvoiceType = CInvoice.EnumInvoiceType.Customer
+        _invoice.currentCustomer = New CCustomerData(customer.id)
         _invoice.AddProductToCreditlist(Position("D-7", "Strähnen", 1, 40D, 19D, EProductKind.service), True)
         Using dlg As New DlgPremiumStandard(customer, ps)
             dlg.Show()
@@ -422,8 +430,23 @@ Public Class CashJobTests
             book.Invoke(_kasse, New Object() {-Math.Round(dlg.valueOfPremium, 2), 19D, 1D, "Gutschrift Treuepunkte", 2, dlg.xChangeCredits, 0, "", 0})
         End Using
         Assert.AreEqual(35D, _invoice.Summe)
-        ' SaveCreditList books these points off the customer (bonus_credits -= calcBonusCredits)
         Assert.AreEqual(50, _invoice.calcBonusCredits())
+
+        ' paid in cash; the treatment dialog SaveCreditList shows for a customer is cancelled
+        Dim answer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler answer.Tick, Sub()
+                                    For Each f In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(x) x.Modal).ToList()
+                                        f.DialogResult = Windows.Forms.DialogResult.Cancel
+                                    Next
+                                End Sub
+        answer.Start()
+        Try
+            Assert.IsTrue(Pay(CIncomeValue.ECashKindConst.CASH, 35D, 0D, 35D))
+        Finally
+            answer.Dispose()
+        End Try
+        Assert.AreEqual(-50, New CIncomeValue(_invoice.InvoiceID).bonusCredits)
+        Assert.AreEqual(70, New CCustomerData(customer.id).bonus_credits)
     End Sub
 
     <Test>

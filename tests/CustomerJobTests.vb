@@ -581,13 +581,10 @@ Public Class CustomerJobTests
         letter.Close()
         Dim made As List(Of String) = Directory.GetFiles(Path.GetTempPath(), "Brief_*.docx").Where(Function(f) Not before.Contains(f)).ToList()
         Assert.AreEqual(1, made.Count)
-        Try
-            Using doc = DocumentFormat.OpenXml.Packaging.WordprocessingDocument.Open(made(0), False)
-                Assert.AreEqual("Liebe Frau Wort,wir laden Sie ein.", doc.MainDocumentPart.Document.Body.InnerText)
-            End Using
-        Finally
-            IO.File.Delete(made(0))
-        End Try
+        ' The desktop (xdg-open) opens the file after this returns, so it stays: it goes with the run's temp folder (test.sh).
+        Using doc = DocumentFormat.OpenXml.Packaging.WordprocessingDocument.Open(made(0), False)
+            Assert.AreEqual("Liebe Frau Wort,wir laden Sie ein.", doc.MainDocumentPart.Document.Body.InnerText)
+        End Using
     End Sub
 
     ' Job 43: the serial e-mail stores one mail per found customer with an address in the outbox

@@ -16,6 +16,10 @@ Imports calrodex.TSE
 Public Class DeviceJobTests
 
     Private _folder As String
+    Private _userData As Object
+    Private _commonData As String
+    Private ReadOnly _downloadField As Reflection.FieldInfo = GetType(CUpdateSalonpilot).GetField("_importPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+    Private _download As Object
 
     <OneTimeSetUp>
     Public Sub CreateDatabases()
@@ -26,7 +30,14 @@ Public Class DeviceJobTests
         CDatabaseManager.this = Nothing
         CDatabaseManager.Create().InitConfig()
         CDatabaseManager.Create().Init("", "")
+        _userData = CApplicationManager.UserDataDirectory
         CApplicationManager.UserDataDirectory = Path.Combine(_folder, "user")
+        ' The program's folders (and the update check's download folder) derive from this one.
+        _commonData = CApplicationManager.CommonAppDataPath
+        CApplicationManager.CommonAppDataPath = Path.Combine(_folder, "data")
+        ' The update check keeps the download folder of the data folder it was first used on.
+        _download = _downloadField.GetValue(Nothing)
+        _downloadField.SetValue(Nothing, CApplicationManager.CommonAppDataPath & "\Download\")
         Directory.CreateDirectory(CApplicationManager.UserDataDirectory)
         CCashAccount.CurrentCashAccount = New CCashAccountData(1)
     End Sub
@@ -35,6 +46,10 @@ Public Class DeviceJobTests
     Public Sub RemoveFolder()
         CTseManager.SetTSEInvalid()
         CCashAccount.CurrentCashAccount = Nothing
+        CApplicationManager.UserDataDirectory = _userData
+        CApplicationManager.CommonAppDataPath = _commonData
+        _downloadField.SetValue(Nothing, _download)
+        ForgetFolders()
         Directory.SetCurrentDirectory(TestContext.CurrentContext.WorkDirectory)
         CDatabaseManager.this = Nothing
         Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
@@ -69,12 +84,17 @@ Public Class DeviceJobTests
     ''' CApplicationManager.Initizalize before any folder is read), so every folder takes its default.
     ''' </summary>
     Private Shared Sub StartWithoutFolderSettings()
-        For Each name As String In {"_DataDirectory", "_BackupDirectory", "_GoBDDirectory", "_ImportDirectory", "_ExportDirectory"}
-            GetType(CApplicationManager).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Nothing)
-        Next
+        ForgetFolders()
         Dim user As String = CApplicationManager.UserDataDirectory
         CApplicationManager.Initizalize()
         CApplicationManager.UserDataDirectory = user
+    End Sub
+
+    ''' <summary>The folders the program has read (and keeps) are read anew from the next data folder.</summary>
+    Private Shared Sub ForgetFolders()
+        For Each name As String In {"_DataDirectory", "_BackupDirectory", "_GoBDDirectory", "_ImportDirectory", "_ExportDirectory"}
+            GetType(CApplicationManager).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Nothing)
+        Next
     End Sub
 
     Private Shared Function Sale(total As Decimal) As CReceiptIO

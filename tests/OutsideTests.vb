@@ -15,6 +15,7 @@ Public Class OutsideTests
 
     Private _folder As String
     Private _server As LocalMailServer
+    Private _userData As Object
 
     <OneTimeSetUp>
     Public Sub Prepare()
@@ -26,6 +27,7 @@ Public Class OutsideTests
         CDatabaseManager.this = Nothing
         CDatabaseManager.Create().InitConfig()
         CDatabaseManager.Create().Init("", "")
+        _userData = CApplicationManager.UserDataDirectory
         CApplicationManager.UserDataDirectory = Path.Combine(_folder, "user")
         Directory.CreateDirectory(CApplicationManager.UserDataDirectory)
         _server = New LocalMailServer("geheim")
@@ -34,6 +36,7 @@ Public Class OutsideTests
     <OneTimeTearDown>
     Public Sub CleanUp()
         _server.Dispose()
+        CApplicationManager.UserDataDirectory = _userData
         ' the backup changes into the data folder that is deleted here
         Directory.SetCurrentDirectory(TestContext.CurrentContext.WorkDirectory)
         CDatabaseManager.this = Nothing

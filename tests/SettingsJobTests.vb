@@ -10,6 +10,7 @@ Public Class SettingsJobTests
 
     Private _folder As String
     Private _printDir As String
+    Private _userData As Object
 
     <OneTimeSetUp>
     Public Sub CreateDatabases()
@@ -18,6 +19,9 @@ Public Class SettingsJobTests
         Directory.CreateDirectory(_folder)
         Environment.SetEnvironmentVariable("SALONPILOT_DATA", _folder)
         Environment.SetEnvironmentVariable("SALONPILOT_PRINT_DIR", _printDir)
+        ' The mail test receives into the user's data folder (the VAT dialog's start sets it anew).
+        _userData = CApplicationManager.UserDataDirectory
+        CApplicationManager.UserDataDirectory = _folder
         StartProgramData()
     End Sub
 
@@ -25,6 +29,7 @@ Public Class SettingsJobTests
     Public Sub RemoveFolder()
         CCashAccount.CurrentCashAccount = Nothing
         CSerialEmail.this = Nothing
+        CApplicationManager.UserDataDirectory = _userData
         CDatabaseManager.this = Nothing
         Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
         Environment.SetEnvironmentVariable("SALONPILOT_PRINT_DIR", Nothing)

@@ -71,4 +71,18 @@ Public Class ShellJobTests
         second.Close()
     End Sub
 
+    ' The daily takings (Tageseinnahmen): the buttons anchored in the split's lower panel stay inside it
+    ' once the window is shown, so Drucken, E-Mail and OK can be clicked.
+    <Test>
+    Public Sub DailyIncomeButtonsStayInsideTheirPanel()
+        Using dlg As New DlgDailyIncomes()
+            dlg.Show()
+            For Each name As String In {"OK_Button", "PrintButton", "EMailButton"}
+                Dim b = CType(GetType(DlgDailyIncomes).GetProperty(name, Instance).GetValue(dlg), Control)
+                Assert.IsTrue(b.Parent.ClientRectangle.Contains(b.Bounds), name & " at " & b.Bounds.ToString())
+            Next
+            dlg.Close()
+        End Using
+    End Sub
+
 End Class

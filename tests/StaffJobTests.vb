@@ -11,6 +11,7 @@ Public Class StaffJobTests
     Private Const Instance As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
     Private _folder As String
     Private _dir As String
+    Private _userData As Object
 
     <OneTimeSetUp>
     Public Sub CreateDatabases()
@@ -22,6 +23,9 @@ Public Class StaffJobTests
         CDatabaseManager.Create().InitConfig()
         CDatabaseManager.Create().Init("", "")
         CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        ' Mails to the branches are queued in the outbox of the user's data folder.
+        _userData = CApplicationManager.UserDataDirectory
+        CApplicationManager.UserDataDirectory = _folder
     End Sub
 
     <OneTimeTearDown>
@@ -29,7 +33,7 @@ Public Class StaffJobTests
         CCashAccount.CurrentCashAccount = Nothing
         ' The module's save renames user accounts: CUser keeps its instance on this data folder.
         GetType(CUser).GetField("this", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
-        CApplicationManager.UserDataDirectory = Nothing
+        CApplicationManager.UserDataDirectory = _userData
         CDatabaseManager.this = Nothing
         Environment.SetEnvironmentVariable("SALONPILOT_DATA", Nothing)
         Environment.CurrentDirectory = _dir

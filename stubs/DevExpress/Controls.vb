@@ -600,9 +600,21 @@ Namespace DevExpress.XtraEditors
             ApplyLayout()
         End Sub
 
+        ''' <summary>The panels keep their children as placed until the split has its designer size (anchors count from that size).</summary>
+        Public Overrides Sub BeginInit()
+            MyBase.BeginInit()
+            Panel1.SuspendLayout()
+            Panel2.SuspendLayout()
+        End Sub
+
         Public Overrides Sub EndInit()
             MyBase.EndInit()
+            _split.Bounds = DisplayRectangle
             ApplyLayout()
+            For Each p In {Panel1, Panel2}
+                p.ResumeLayout(False)
+                p.PerformLayout()
+            Next
         End Sub
 
         ''' <summary>Under Mono a designer's ResumeLayout(False) leaves the inner split at its first size: laid out once created.</summary>

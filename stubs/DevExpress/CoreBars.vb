@@ -539,10 +539,16 @@ Namespace DevExpress.XtraBars
                 ti = dd
             ElseIf TypeOf item Is BarEditItem Then
                 Dim ed = DirectCast(item, BarEditItem).CreateLinkEditor()
-                Dim pnl As New FlowLayoutPanel() With {.AutoSize = True, .WrapContents = False, .BackColor = Color.Transparent}
+                Dim pnl As New FlowLayoutPanel() With {.AutoSize = True, .WrapContents = False}
                 If item.Caption <> "" Then pnl.Controls.Add(New Label() With {.Text = item.Caption, .AutoSize = True, .Anchor = AnchorStyles.Left, .Padding = New Padding(0, 4, 0, 0)})
                 pnl.Controls.Add(ed)
-                ti = New ToolStripControlHost(pnl)
+                ' Mono sizes an AutoSize panel only through its parent: it grows here when its label takes the strip's font
+                Dim te = TryCast(ed, TextEdit)
+                AddHandler pnl.Layout, Sub(s, e)
+                                           If te IsNot Nothing Then te.Height = Math.Max(te.Height, Math.Max(te.Inner.Height, te.Inner.PreferredSize.Height))
+                                           pnl.Size = pnl.PreferredSize
+                                       End Sub
+                ti = New ToolStripControlHost(pnl) With {.ControlAlign = ContentAlignment.MiddleLeft}
             ElseIf TypeOf item Is BarStaticItem Then
                 ti = New ToolStripLabel()
             Else

@@ -116,7 +116,8 @@ Namespace DevExpress.XtraEditors
 
         ''' <summary>Sets the value, raising EditValueChanging (cancellable) and EditValueChanged; refreshes the display if asked.</summary>
         Protected Friend Function SetEditValue(value As Object, refreshDisplay As Boolean) As Boolean
-            If SameValue(_editValue, value) Then
+            ' A number of another type (Byte 1 for Integer 1) counts as a change.
+            If SameValue(_editValue, value) AndAlso (_editValue Is Nothing OrElse value Is Nothing OrElse _editValue.GetType() Is value.GetType()) Then
                 If refreshDisplay Then UpdateDisplay()
                 Return True
             End If

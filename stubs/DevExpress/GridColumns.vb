@@ -136,7 +136,19 @@ Namespace DevExpress.XtraGrid.Columns
     End Class
 
     Public Class OptionsColumn
-        Public Property AllowEdit As Boolean = True
+        Friend Column As GridColumn
+        Private _allowEdit As Boolean = True
+
+        ''' <summary>A change rebuilds the shown columns, so a column made editable later can be edited.</summary>
+        Public Property AllowEdit As Boolean
+            Get
+                Return _allowEdit
+            End Get
+            Set(value As Boolean)
+                _allowEdit = value
+                If Column IsNot Nothing Then Column.Changed()
+            End Set
+        End Property
         Public Property AllowGroup As DefaultBoolean = DefaultBoolean.Default
         Public Property AllowSize As Boolean = True
         Public Property AllowSort As DefaultBoolean = DefaultBoolean.Default
@@ -166,7 +178,17 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property Tag As Object
         Public Property ToolTip As String = ""
         Public Property CustomizationCaption As String = ""
+        Private _columnEdit As RepositoryItem
+
         Public Property ColumnEdit As RepositoryItem
+            Get
+                Return _columnEdit
+            End Get
+            Set(value As RepositoryItem)
+                _columnEdit = value
+                Changed()
+            End Set
+        End Property
         Public Property UnboundType As UnboundColumnType = UnboundColumnType.Bound
         Public Property UnboundExpression As String = ""
         Public Property SortMode As ColumnSortMode = ColumnSortMode.Default
@@ -194,6 +216,7 @@ Namespace DevExpress.XtraGrid.Columns
 
         Public Sub New()
             SummaryItem.Column = Me
+            OptionsColumn.Column = Me
         End Sub
 
         Public Property Caption As String
@@ -312,7 +335,7 @@ Namespace DevExpress.XtraGrid.Columns
             Return GetCaption()
         End Function
 
-        Private Sub Changed()
+        Friend Sub Changed()
             If Owner IsNot Nothing Then Owner.OnColumnsChanged()
         End Sub
 

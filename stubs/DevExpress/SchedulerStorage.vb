@@ -902,8 +902,10 @@ Namespace DevExpress.XtraScheduler
                 SetField(row, Mappings.ResourceId, a.ResourceId)
                 SetField(row, Mappings.Type, CInt(a.Type))
                 For Each m In CustomFieldMappings
-                    If m.Member = Mappings.Label OrElse m.Member = Mappings.Status Then Continue For
+                    If m.Member = Mappings.Status Then Continue For
                     Dim v = a.CustomFields(m.Name)
+                    ' A custom field on the label column (the activity type id the code sets) wins over LabelId.
+                    If m.Member = Mappings.Label AndAlso (v Is Nothing OrElse TypeOf v Is DBNull) Then Continue For
                     If v IsNot Nothing Then SetField(row, m.Member, v)
                 Next
                 If drv IsNot Nothing Then drv.EndEdit()
