@@ -388,6 +388,32 @@ Public Class CashJobTests
         Assert.AreEqual({"D-QB1"}, CQuickAccess.retrieveList("[position]").Where(Function(q) q.barcode.StartsWith("D-QB")).Select(Function(q) q.barcode).ToArray())
     End Sub
 
+    ' Job 4, employee by code: the short code typed into the stylist field (F5) and the field left
+    ' (DbMitarbeiterID_HiddenEditor) makes the logged-in employee the stylist and opens the customer step.
+    <Test>
+    Public Sub TypedShortCodeOfALoggedInEmployeeOpensTheCustomerStep()
+        Dim emp As New CEmployeeData With {.christianName = "Karin", .familyName = "Beck", .nickname = "KB",
+                                           .birthday = New Date(1990, 1, 1), .entryDate = New Date(2020, 1, 1), .position = 1, .companyID = 1}
+        emp.CalculatePassport(1)
+        emp.insert()
+        Dim user As FieldInfo = GetType(CUser).GetField("this", BindingFlags.NonPublic Or BindingFlags.Static)
+        GetType(CUser).GetMethod("LoggedAdd", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(CUser.Create(), {CEmployee.Create().GetEmployeePassportNoById(emp.id)})
+        ' without the frame as MDI parent the register can't be disposed (its Dispose needs it)
+        Dim kasse As New MdiKasse()
+        GC.SuppressFinalize(kasse)
+        Try
+            GetType(MdiKasse).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kasse, {EventArgs.Empty})
+            Assert.IsFalse(kasse.RBarChanceCustomer.Enabled)
+            kasse.DbMitarbeiterID.EditValue = "KB"
+            GetType(MdiKasse).GetMethod("DbMitarbeiterID_HiddenEditor", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kasse, {kasse.DbMitarbeiterID, Nothing})
+            Assert.AreEqual(2, CInt(Member("_stepnumber").GetValue(kasse)))
+            Assert.IsTrue(kasse.RBarChanceCustomer.Enabled)
+            Assert.IsTrue(kasse.RBarFindCustomer.Enabled)
+        Finally
+            user.SetValue(Nothing, Nothing)
+        End Try
+    End Sub
+
     <Test>
     Public Sub PriceCheckShowsTheArticleByItsBarcode()
         Dim a As New CArticleData() With {.name = "Shampoo Mild", .ean = "A-PC", .bnc = "4006381333931", .price = 10.7D, .vat = 1, .stockAmount = 4}

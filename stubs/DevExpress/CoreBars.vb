@@ -356,7 +356,17 @@ Namespace DevExpress.XtraBars
             ' Mono raises no Leave for an editor hosted in the ribbon's strip: its inner control's LostFocus does
             Dim te = TryCast(ed, TextEdit)
             Dim focused As Control = If(te IsNot Nothing, te.Inner, ed)
-            AddHandler focused.LostFocus, Sub(s, e) RaiseEvent HiddenEditor(Me, New ItemClickEventArgs(Me, Nothing))
+            ' Enter and Tab close it too (the strip keeps the focus in it); the focus leaving after that closes nothing more
+            Dim closedByKey As Boolean
+            AddHandler focused.LostFocus, Sub(s, e)
+                                              If Not closedByKey Then RaiseEvent HiddenEditor(Me, New ItemClickEventArgs(Me, Nothing))
+                                              closedByKey = False
+                                          End Sub
+            AddHandler focused.PreviewKeyDown, Sub(s, e)
+                                                   Dim wasClosed = closedByKey
+                                                   closedByKey = e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.Tab
+                                                   If closedByKey AndAlso Not wasClosed Then RaiseEvent HiddenEditor(Me, New ItemClickEventArgs(Me, Nothing))
+                                               End Sub
             If _edit IsNot Nothing Then
                 AddHandler ed.EditValueChanged, Sub(s, e) _edit.RaiseEditValueChanged(s, e)
                 Dim be = TryCast(_edit, RepositoryItemButtonEdit)
@@ -542,7 +552,7 @@ Namespace DevExpress.XtraBars
                 Dim pnl As New FlowLayoutPanel() With {.AutoSize = True, .WrapContents = False}
                 If item.Caption <> "" Then pnl.Controls.Add(New Label() With {.Text = item.Caption, .AutoSize = True, .Anchor = AnchorStyles.Left, .Padding = New Padding(0, 4, 0, 0)})
                 pnl.Controls.Add(ed)
-                ' Mono sizes an AutoSize panel only through its parent: it grows here when its label takes the strip's font
+                ' Mono sizes an AutoSize panel only through its parent: panel and editor grow here once they take the strip's font
                 Dim te = TryCast(ed, TextEdit)
                 AddHandler pnl.Layout, Sub(s, e)
                                            If te IsNot Nothing Then te.Height = Math.Max(te.Height, Math.Max(te.Inner.Height, te.Inner.PreferredSize.Height))
