@@ -29,7 +29,11 @@ Public Class CApplicationManager
     ''' The directory defaults below are built from this path, so it has to be set before any of
     ''' them is first read. Outside Windows (no drive letters) it is the database engine's data folder.
     ''' </summary>
-    Public Shared Property CommonAppDataPath As String = If(Environment.OSVersion.Platform = PlatformID.Unix, System.Data.OleDb.OleDbStore.DataFolder(), "C:\Contoso\SalonPilot")
+    Public Shared Property CommonAppDataPath As String = DefaultCommonAppDataPath()
+
+    Private Shared Function DefaultCommonAppDataPath() As String
+        Return If(Environment.OSVersion.Platform = PlatformID.Unix, System.Data.OleDb.OleDbStore.DataFolder(), "C:\Contoso\SalonPilot")
+    End Function
 
     Private Shared Function CompletePath(Path As String) As String
         ' Appends one trailing backslash when missing, e.g. "C:\Data" becomes "C:\Data\", so
@@ -168,7 +172,7 @@ Public Class CApplicationManager
         Try
 
             ' Set first because every default directory is derived from it.
-            CommonAppDataPath = If(Environment.OSVersion.Platform = PlatformID.Unix, System.Data.OleDb.OleDbStore.DataFolder(), "C:\Contoso\SalonPilot")
+            CommonAppDataPath = DefaultCommonAppDataPath()
 
             If Not IO.Directory.Exists(ImportDirectory) Then IO.Directory.CreateDirectory(ImportDirectory)
             If Not IO.Directory.Exists(ExportDirectory) Then IO.Directory.CreateDirectory(ExportDirectory)

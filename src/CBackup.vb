@@ -9,7 +9,15 @@ Public Class CBackup
         ' cleanBackupAutoDir removes older files from this same Auto\ folder; the zip is named
         ' as BackupDBases names it, under Auto\ of the backup folder.
         IO.Directory.CreateDirectory(CApplicationManager.BackupDirectory + "Auto\")
-        Return BackupDBases("Auto\" & String.Format("Backup_{0:d}_{0:t}.zip", GlobalCache.Today()).Replace(":", ".").Replace("/", "."))
+        Return BackupDBases("Auto\" & DefaultZipFileName())
+    End Function
+
+    ''' <summary>
+    ''' The short time format contains ':' and some short date formats '/', which file names
+    ''' do not allow, so both are replaced by '.'.
+    ''' </summary>
+    Private Shared Function DefaultZipFileName() As String
+        Return String.Format("Backup_{0:d}_{0:t}.zip", GlobalCache.Today()).Replace(":", ".").Replace("/", ".")
     End Function
     Private Shared Function GetZipPasswort() As String
         Dim result As String = ""
@@ -35,9 +43,7 @@ Public Class CBackup
         Dim zipName As String = ""
 
         If zipFileName = "" Then
-            ' The short time format contains ':' and some short date formats '/', which file names
-            ' do not allow, so both are replaced by '.'.
-            zipFileName = String.Format("Backup_{0:d}_{0:t}.zip", GlobalCache.Today()).Replace(":", ".").Replace("/", ".")
+            zipFileName = DefaultZipFileName()
         End If
         ' Returns an empty string when no backup path is available or when compressing fails.
         If backupPath <> "" Then

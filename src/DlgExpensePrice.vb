@@ -76,8 +76,6 @@ Public Class DlgExpensePrice
 
     Private Sub DlgPreis_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SkrTableAdapter1.FillByAccountFrameAndChosen(Sms_pro_creditDataSet1.skr, CCashAccount.CurrentCashAccount.accountFrame, False)
-        ' Mono drops the designer's DataMember while the outer binding source has no data source yet
-        MwstsatzBindingSource.DataMember = "mwst_satz"
 
         Mwst_satzTableAdapter.FillByAccountFrame(Sms_pro_systemDataSet.mwst_satz, CCashAccount.CurrentCashAccount.accountFrame)
 

@@ -69,15 +69,15 @@ Partial Class DlgInactivateStaff
         Me.Eingabe.Size = New System.Drawing.Size(294, 26)
         Me.Eingabe.TabIndex = 0
         '
+        'MitarbeiterstatusluBindingSource
+        '
+        Me.MitarbeiterstatusluBindingSource.DataMember = "mitarbeiterstatus_lu"
+        Me.MitarbeiterstatusluBindingSource.DataSource = Me.SmsprosystemDataSetBindingSource
+        '
         'SmsprosystemDataSetBindingSource
         '
         Me.SmsprosystemDataSetBindingSource.DataSource = Me.Sms_pro_systemDataSet
         Me.SmsprosystemDataSetBindingSource.Position = 0
-        '
-        'MitarbeiterstatusluBindingSource
-        '
-        Me.MitarbeiterstatusluBindingSource.DataSource = Me.SmsprosystemDataSetBindingSource
-        Me.MitarbeiterstatusluBindingSource.DataMember = "mitarbeiterstatus_lu"
         '
         'Sms_pro_systemDataSet
         '

@@ -22,8 +22,6 @@ Public Class dlgKassenstartbestand
 
    Private Sub dlgKassenstartbestand_Load(sender As Object, e As EventArgs) Handles MyBase.Load
       Me.CompanyTableAdapter.Fill(Me.Sms_pro_pabDataSet.company)
-      ' Mono drops the designer's DataMember while the outer binding source has no data source yet
-      Me.KasseBindingSource.DataMember = "kasse"
       Me.KasseTableAdapter.Fill(Me.Sms_pro_creditDataSet.kasse)
       If Not (CCashAccountData.existsAny()) Then
          If MsgBox("Es ist noch keine Kasse angelegt. Möchten Sie das nun tun?", MsgBoxStyle.YesNo, "Kassenbestand") = vbYes Then
