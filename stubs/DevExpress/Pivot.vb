@@ -353,6 +353,14 @@ Namespace DevExpress.XtraPivotGrid
             Next
             If _grid.Columns.Count = 0 Then Return
             Dim colTotals As New Dictionary(Of Object(), Decimal())(kc)
+            ' a data field shown as a share of its column: its totals are parts of the field's whole
+            Dim percent = Function(f As PivotGridField) f.SummaryDisplayType = DevExpress.Data.PivotGrid.PivotSummaryDisplayType.PercentOfColumn
+            Dim whole = New Decimal(dataFields.Count - 1) {}
+            For Each s In sums.Values
+                For i = 0 To dataFields.Count - 1
+                    whole(i) += s(i)
+                Next
+            Next
             For Each rk In rowKeys
                 Dim cells As New List(Of Object)
                 For i = 0 To rowFields.Count - 1
@@ -370,12 +378,8 @@ Namespace DevExpress.XtraPivotGrid
                 Next
                 If showTotals Then
                     For i = 0 To dataFields.Count - 1
-                        If dataFields(i).SummaryDisplayType = DevExpress.Data.PivotGrid.PivotSummaryDisplayType.PercentOfColumn Then
-                            Dim all = 0D
-                            For Each s In sums.Values
-                                all += s(i)
-                            Next
-                            cells.Add(If(all = 0, "", (rowTotal(i) / all).ToString("P2")))
+                        If percent(dataFields(i)) Then
+                            cells.Add(If(whole(i) = 0, "", (rowTotal(i) / whole(i)).ToString("P2")))
                         Else
                             cells.Add(dataFields(i).CellFormat.GetDisplayText(rowTotal(i)))
                         End If
@@ -398,12 +402,12 @@ Namespace DevExpress.XtraPivotGrid
                             If sums.TryGetValue(rk.Concat({"|"}).Concat(ck).ToArray(), s) Then t += s(i)
                         Next
                         grand(i) += t
-                        cells.Add(If(dataFields(i).SummaryDisplayType = DevExpress.Data.PivotGrid.PivotSummaryDisplayType.PercentOfColumn, 1D.ToString("P2"), dataFields(i).GrandTotalCellFormat.GetDisplayText(t)))
+                        cells.Add(If(percent(dataFields(i)), 1D.ToString("P2"), dataFields(i).GrandTotalCellFormat.GetDisplayText(t)))
                     Next
                 Next
                 If showTotals Then
                     For i = 0 To dataFields.Count - 1
-                        cells.Add(If(dataFields(i).SummaryDisplayType = DevExpress.Data.PivotGrid.PivotSummaryDisplayType.PercentOfColumn, 1D.ToString("P2"), dataFields(i).GrandTotalCellFormat.GetDisplayText(grand(i))))
+                        cells.Add(If(percent(dataFields(i)), 1D.ToString("P2"), dataFields(i).GrandTotalCellFormat.GetDisplayText(grand(i))))
                     Next
                 End If
                 Dim idx = _grid.Rows.Add(cells.ToArray())
