@@ -47,6 +47,7 @@ Public Class DlgCashInput
         ' Zero and negative amounts are refused here.
         If Me.edPrice.EditValue < 0.01 Then
             MsgBox("Es muss mindestens ein Cent eingegeben werden.", MsgBoxStyle.OkOnly, "Hinweis")
+            Me.DialogResult = DialogResult.None
             Exit Sub
         End If
         If Me.edAccount.Text <> "" Then
@@ -57,9 +58,11 @@ Public Class DlgCashInput
                 Me.Close()
             Else
                 MsgBox("Das Konto muss einen gültigen Eintrag besitzen!", MsgBoxStyle.OkOnly, "Hinweis")
+                Me.DialogResult = DialogResult.None
             End If
         Else
             MsgBox("Das Konto muss einen gültigen Eintrag besitzen!", MsgBoxStyle.OkOnly, "Hinweis")
+            Me.DialogResult = DialogResult.None
         End If
 
     End Sub

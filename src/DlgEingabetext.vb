@@ -44,6 +44,7 @@ Public Class DlgEingabetext
             Me.Close()
         Else
             MsgBox("Die Eingabe eines Textes ist Pflicht.")
+            Me.DialogResult = System.Windows.Forms.DialogResult.None
         End If
     End Sub
 

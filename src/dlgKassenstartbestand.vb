@@ -4,11 +4,13 @@ Public Class dlgKassenstartbestand
       ' Zero is accepted; only a negative opening balance is rejected. The field starts at 0.00.
       If bestand.EditValue < 0 Then
          MsgBox("Der Starbestand der Kasse darf nicht negativ sein!", MsgBoxStyle.OkOnly, "ACHTUNG")
+         Me.DialogResult = Windows.Forms.DialogResult.None
          Return
       End If
       ' The lookup holds Nothing until a register row is picked, then that row's id.
       If kassenid.EditValue Is Nothing Then
          MsgBox("Bitte wählen Sie eine Kasse aus.", MsgBoxStyle.OkOnly, "ACHTUNG")
+         Me.DialogResult = Windows.Forms.DialogResult.None
          Return
       End If
       Me.DialogResult = Windows.Forms.DialogResult.OK

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 
 <TestFixture, NonParallelizable>
 Public Class FormsTests
@@ -129,4 +130,63 @@ Public Class FormsTests
             Assert.AreEqual("1000", dlg.Value.account)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Shows the dialog modally, as the program does, and clicks OK; then fills it in and clicks OK again.
+    ''' Returns whether it stayed open after the first click. One timer closes the message boxes it shows
+    ''' (their texts go to messages), another clicks: a timer of Mono does not tick again while its own
+    ''' Tick waits in a message box.
+    ''' </summary>
+    Private Shared Function StaysOpenUntilFilled(dlg As Form, ok As IButtonControl, fill As Action, messages As List(Of String)) As Boolean
+        Dim clicks As Integer
+        Dim stayedOpen As Boolean
+        Using answer As New Timer With {.Interval = 100}, stepper As New Timer With {.Interval = 300}
+            AddHandler answer.Tick, Sub()
+                                        Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                                        If box Is Nothing Then Return
+                                        Dim text As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                        messages.Add(If(text Is Nothing, box.Text, Convert.ToString(text.GetValue(box))))
+                                        box.Close()
+                                    End Sub
+            AddHandler stepper.Tick, Sub()
+                                         clicks += 1
+                                         If clicks = 2 Then
+                                             stayedOpen = dlg.Visible
+                                             fill()
+                                         End If
+                                         If clicks <= 2 Then ok.PerformClick() Else dlg.Close()
+                                     End Sub
+            answer.Start()
+            stepper.Start()
+            dlg.ShowDialog()
+        End Using
+        Return stayedOpen
+    End Function
+
+    ' An OK handler that refuses the entry by setting DialogResult None keeps the modal dialog open,
+    ' though its OK button carries DialogResult OK; the right entry then closes it with OK.
+    <Test>
+    Public Sub AccountDialogWithoutNumberStaysOpenUntilOneIsGiven()
+        Dim messages As New List(Of String)
+        Using dlg As New DlgSkrAccountEdit(False) With {.Value = New CSkrData With {.account = "", .accountName = "Porto"}}
+            Assert.IsTrue(StaysOpenUntilFilled(dlg, dlg.Ok_Button, Sub() dlg.dbAccount.Text = "4910", messages))
+            Assert.AreEqual(DialogResult.OK, dlg.DialogResult)
+            Assert.AreEqual("4910", dlg.Value.account)
+        End Using
+        CollectionAssert.AreEqual({"Bitte geben Sie eine Kontonummer ein."}, messages)
+    End Sub
+
+    ' The text prompt (action names, service kinds, coupon numbers...) refuses an empty text and stays
+    ' open; a text closes it with OK.
+    <Test>
+    Public Sub TextDialogRefusesAnEmptyTextAndStaysOpen()
+        Dim messages As New List(Of String)
+        Using dlg As New DlgEingabetext("Aktionsname setzen", "Geben Sie einen Namen für die Aktion 3 an", 15)
+            Assert.IsTrue(StaysOpenUntilFilled(dlg, dlg.Ok_Button, Sub() dlg.Eingabe.Text = "Herbst", messages))
+            Assert.AreEqual(DialogResult.OK, dlg.DialogResult)
+            Assert.AreEqual("Herbst", dlg.Value)
+        End Using
+        CollectionAssert.AreEqual({"Die Eingabe eines Textes ist Pflicht."}, messages)
+    End Sub
+
 End Class

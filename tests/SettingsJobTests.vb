@@ -216,7 +216,8 @@ Public Class SettingsJobTests
         Assert.AreEqual(-111, users.CheckModulAccess("email"))
     End Sub
 
-    ' 78: "Passwort zurücksetzen": an empty password again, the wrong one is refused.
+    ' 78: "Passwort zurücksetzen": an empty password again, so the next login is a first login that asks
+    ' for the new password twice; the old one alone is refused, the dialog stays open, nobody logs in.
     <Test>
     Public Sub ResetPasswordEmptiesItAndAWrongOneIsRefused()
         Dim users As CUser = CUser.CreateInstance()
@@ -227,11 +228,17 @@ Public Class SettingsJobTests
             answers.Confirm()
             users.ResetPassword(id, name)
         End Using
+        Dim refusedAndOpen As Boolean
         Using answers As New DialogAnswers()
-            answers.Answer(Of DlgUserLogin)(Sub(d) Login(d, "Bea " & name, "alt")).Confirm()
-            Assert.AreEqual(0, users.LoginUser())
-            Assert.AreEqual("Passwort falsch", answers.Messages.LastOrDefault())
+            answers.Answer(Of DlgUserLogin)(Sub(d)
+                                                Login(d, "Bea " & name, "alt")
+                                                refusedAndOpen = d.Visible AndAlso d.PWPanelWdh.Visible
+                                                d.Cancel_Button.PerformClick()
+                                            End Sub)
+            Assert.AreEqual(-99, users.LoginUser())
         End Using
+        Assert.IsTrue(refusedAndOpen)
+        Assert.IsTrue(users.FirstTimeLoginByName("Bea " & name))
     End Sub
 
     ' 78: the storno password is reset (SimpleButton10 -> CUser.ResetStorno).

@@ -184,13 +184,15 @@ Namespace DevExpress.XtraEditors
             OnClick(EventArgs.Empty)
         End Sub
 
-        ''' <summary>Runs the Click handlers, then gives the form the button's DialogResult unless a handler set one
-        ''' (Mono closes a modal form as soon as its DialogResult is set, so it can't be set before them).</summary>
+        ''' <summary>Runs the Click handlers, then gives the form the button's DialogResult unless a handler set one, None
+        ''' too (Mono closes a modal form as soon as its DialogResult is set, so it can't be set before them).</summary>
         Protected Overrides Sub OnClick(e As EventArgs)
+            Dim xf = TryCast(FindForm(), XtraForm)
+            Dim assigned = If(xf Is Nothing, 0, xf.DialogResultAssignments)
             MyBase.OnClick(e)
             If DialogResult <> DialogResult.None Then
                 Dim f = FindForm()
-                If f IsNot Nothing AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult
+                If f IsNot Nothing AndAlso f.DialogResult = DialogResult.None AndAlso (xf Is Nothing OrElse xf.DialogResultAssignments = assigned) Then f.DialogResult = DialogResult
             End If
         End Sub
 

@@ -373,6 +373,19 @@ Namespace DevExpress.XtraEditors
 
         Private ReadOnly _lookAndFeel As New UserLookAndFeel()
 
+        ''' <summary>Counts the assignments of DialogResult, so a button can tell whether its Click handlers set one.</summary>
+        Friend DialogResultAssignments As Integer
+
+        Public Shadows Property DialogResult As DialogResult
+            Get
+                Return MyBase.DialogResult
+            End Get
+            Set(value As DialogResult)
+                DialogResultAssignments += 1
+                MyBase.DialogResult = value
+            End Set
+        End Property
+
         Public ReadOnly Property LookAndFeel As UserLookAndFeel
             Get
                 Return _lookAndFeel
