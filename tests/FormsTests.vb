@@ -189,4 +189,17 @@ Public Class FormsTests
         CollectionAssert.AreEqual({"Die Eingabe eines Textes ist Pflicht."}, messages)
     End Sub
 
+    ' The storno reason dialog: every kind of cancellation shows its caption, its button as high as its text.
+    <Test>
+    Public Sub StornoReasonsShowEveryCaption()
+        Using dlg As New DlgStornotext()
+            dlg.Show()
+            Dim buttons As List(Of RadioButton) = dlg.Controls.Find("CashbackStorno", True)(0).Controls(0).Controls.OfType(Of RadioButton)().ToList()
+            Assert.AreEqual(6, buttons.Count)
+            For Each b As RadioButton In buttons
+                Assert.GreaterOrEqual(b.Height, TextRenderer.MeasureText(b.Text, b.Font).Height, b.Text)
+            Next
+            dlg.Close()
+        End Using
+    End Sub
 End Class

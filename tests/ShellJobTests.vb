@@ -44,16 +44,20 @@ Public Class ShellJobTests
         Next
     End Sub
 
+    ''' <summary>The main window, made by the first test that needs it.</summary>
+    Private Shared Function MainWindow() As ApplicationFrame
+        Try
+            Return ApplicationFrame.Create()
+        Catch ex As InvalidOperationException
+            Return CType(GetType(ApplicationFrame).GetField("_this", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), ApplicationFrame)
+        End Try
+    End Function
+
     ' The customer file (Kundenkartei) closed by the user: the next click on its ribbon button opens a
     ' new window instead of showing the disposed one.
     <Test>
     Public Sub CustomerFileOpensAgainAfterClose()
-        Dim frame As ApplicationFrame = Nothing
-        Try
-            frame = ApplicationFrame.Create()
-        Catch ex As InvalidOperationException
-            frame = CType(GetType(ApplicationFrame).GetField("_this", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), ApplicationFrame)
-        End Try
+        Dim frame As ApplicationFrame = MainWindow()
         Dim click As MethodInfo = GetType(ApplicationFrame).GetMethod("RibBarCustomer_ItemClick", Instance)
         Dim opened As FieldInfo = GetType(ApplicationFrame).GetField("kundenVerwN", Instance)
 
@@ -69,6 +73,27 @@ Public Class ShellJobTests
         Assert.AreNotSame(first, second)
         Assert.IsFalse(second.IsDisposed)
         second.Close()
+    End Sub
+
+    ' The start page's news feeds: the stored source and, after "Hole News", its headlines fill the lists.
+    <Test>
+    Public Sub NewsFeedListsShowTheStoredSourceAndItsHeadlines()
+        Dim feed As String = Path.Combine(_folder, "news.xml")
+        File.WriteAllText(feed, "<feed xmlns=""http://www.w3.org/2005/Atom"">" &
+                          "<entry><title>Neue Farbtrends im Winter</title><link href=""http://127.0.0.1/farbtrends""/><updated>14.12.2026</updated></entry>" &
+                          "<entry><title>Messe für Haarpflege in Köln</title><link href=""http://127.0.0.1/messe""/><updated>13.12.2026</updated></entry></feed>")
+        ' as ApplicationFrame.InitRSS stores a plug-in's source
+        Dim source As New RSSItem(0, 0) With {.URL = feed, .Select = "/feed/entry", .Title = "title", .Link = "link",
+                                               .Description = "summary", .ChangeDate = "updated", .Name = "Friseur-Nachrichten", .Source = 7}
+        source.insert()
+        Dim frame As ApplicationFrame = MainWindow()
+        frame.WebNewsSourceTableAdapter.Fill(frame.Sms_pro_rssDataSet.WebNewsSource)
+        GetType(ApplicationFrame).GetMethod("cmdGetRSS_Click", Instance).Invoke(frame, {frame.cmdGetRSS, EventArgs.Empty})
+
+        Assert.AreEqual(1, frame.RSSFeedSourcesView.RowCount)
+        Assert.AreEqual("Friseur-Nachrichten", frame.RSSFeedSourcesView.GetRowCellValue(0, "FeedName"))
+        Dim titles = Enumerable.Range(0, frame.RSSFeedHeadlinesView.RowCount).Select(Function(i) frame.RSSFeedHeadlinesView.GetRowCellValue(i, "Title"))
+        CollectionAssert.AreEquivalent({"Neue Farbtrends im Winter", "Messe für Haarpflege in Köln"}, titles)
     End Sub
 
     ' The daily takings (Tageseinnahmen): the buttons anchored in the split's lower panel stay inside it

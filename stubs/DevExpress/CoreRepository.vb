@@ -196,13 +196,40 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ImmediatePopup As Boolean
     End Class
 
+    ''' <summary>
+    ''' The DataMember of a BindingSource given to a control as its DataSource. Mono's BindingSource forgets it when
+    ''' its DataSource is set after it (the designer's order) or, over another BindingSource, at EndInit: the name is
+    ''' kept here, and Restore sets it again before the rows are read.
+    ''' </summary>
+    Friend NotInheritable Class KeptDataMember
+        Private ReadOnly _bs As BindingSource
+        Private _member As String
+
+        Private Sub New(bs As BindingSource)
+            _bs = bs
+            _member = bs.DataMember
+            AddHandler bs.DataMemberChanged, Sub(s, e) If bs.DataMember <> "" Then _member = bs.DataMember
+        End Sub
+
+        ''' <summary>The kept member of a BindingSource, or Nothing for any other data source.</summary>
+        Friend Shared Function [Of](dataSource As Object) As KeptDataMember
+            Dim bs = TryCast(dataSource, BindingSource)
+            Return If(bs Is Nothing, Nothing, New KeptDataMember(bs))
+        End Function
+
+        Friend Sub Restore()
+            If _bs.DataMember = "" AndAlso _member <> "" AndAlso _bs.DataSource IsNot Nothing AndAlso
+               ListBindingHelper.GetListItemProperties(_bs.DataSource).Find(_member, False) IsNot Nothing Then _bs.DataMember = _member
+        End Sub
+    End Class
+
     Public Class RepositoryItemLookUpEditBase
         Inherits RepositoryItemPopupBase
 
         Private _dataSource As Object
         Private _valueMember As String = ""
         Private _displayMember As String = ""
-        Private _member As String = ""
+        Private _member As KeptDataMember
 
         Public Property DataSource As Object
             Get
@@ -210,13 +237,7 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
             Set(value As Object)
                 _dataSource = value
-                ' Mono's BindingSource forgets its DataMember when its DataSource is set after it (the designer's
-                ' order): the name is kept here and set again when the rows are read (GetRows)
-                Dim bs = TryCast(value, BindingSource)
-                If bs IsNot Nothing Then
-                    _member = bs.DataMember
-                    AddHandler bs.DataMemberChanged, Sub(s, e) If bs Is _dataSource AndAlso bs.DataMember <> "" Then _member = bs.DataMember
-                End If
+                _member = KeptDataMember.Of(value)
                 OnDataChanged()
             End Set
         End Property
@@ -252,9 +273,7 @@ Namespace DevExpress.XtraEditors.Repository
         ''' <summary>The rows of the data source.</summary>
         Friend Function GetRows() As IList
             If _dataSource Is Nothing Then Return New ArrayList()
-            Dim bs = TryCast(_dataSource, BindingSource)
-            If bs IsNot Nothing AndAlso bs.DataMember = "" AndAlso _member <> "" AndAlso bs.DataSource IsNot Nothing AndAlso
-               ListBindingHelper.GetListItemProperties(bs.DataSource).Find(_member, False) IsNot Nothing Then bs.DataMember = _member
+            _member?.Restore()
             Dim l = TryCast(ListBindingHelper.GetList(_dataSource, ""), IList)
             Return If(l, New ArrayList())
         End Function

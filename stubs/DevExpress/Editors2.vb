@@ -35,18 +35,31 @@ Namespace DevExpress.XtraEditors
 
         Public Event SelectedIndexChanged As EventHandler
 
+        ''' <summary>The given Columns, else as many as it takes to show every item in the rows that fit the height.</summary>
+        Private Function LayoutColumns() As Integer
+            If Properties.Columns > 0 Then Return Properties.Columns
+            Dim rowsFit = Math.Max(1, Height \ (Font.Height + 2))
+            Return Math.Max(1, CInt(Math.Ceiling(Properties.Items.Count / rowsFit)))
+        End Function
+
+        ' The designers set the size after the items: the rows and columns follow it.
+        Protected Overrides Sub OnResize(e As EventArgs)
+            MyBase.OnResize(e)
+            If _panel.ColumnCount <> LayoutColumns() Then Rebuild()
+        End Sub
+
         Private Sub Rebuild()
             _panel.SuspendLayout()
             _panel.Controls.Clear()
             _panel.ColumnStyles.Clear()
             _panel.RowStyles.Clear()
             Dim n = Properties.Items.Count
-            Dim cols = If(Properties.Columns > 0, Properties.Columns, If(Width > Height * 2 AndAlso n > 0, n, 1))
+            Dim cols = LayoutColumns()
             Dim rows = Math.Max(1, CInt(Math.Ceiling(n / cols)))
             _panel.ColumnCount = cols
             _panel.RowCount = rows
             For i = 0 To cols - 1
-                _panel.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0F / cols))
+                _panel.ColumnStyles.Add(New ColumnStyle(SizeType.AutoSize))
             Next
             For i = 0 To rows - 1
                 _panel.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0F / rows))
@@ -54,7 +67,8 @@ Namespace DevExpress.XtraEditors
             For i = 0 To n - 1
                 Dim idx = i
                 Dim it = Properties.Items(i)
-                Dim rb As New RadioButton() With {.Text = it.Description, .AutoSize = True, .Enabled = it.Enabled, .Anchor = AnchorStyles.Left}
+                ' no margin above and below: a caption taller than what is left of its row is not drawn at all under Mono
+                Dim rb As New RadioButton() With {.Text = it.Description, .AutoSize = True, .Enabled = it.Enabled, .Anchor = AnchorStyles.Left, .Margin = New Padding(0, 0, 6, 0)}
                 AddHandler rb.CheckedChanged, Sub(s, e)
                                                   If _updating OrElse Not rb.Checked Then Return
                                                   SetEditValue(Properties.Items(idx).Value, False)

@@ -25,6 +25,7 @@ Namespace DevExpress.XtraGrid
         Friend ReadOnly Inner As New DataGridView()
         Private _dataSource As Object
         Private _dataMember As String = ""
+        Private _keptMember As KeptDataMember
         Private _mainView As BaseView
         Private _init As Integer
 
@@ -92,6 +93,7 @@ Namespace DevExpress.XtraGrid
             End Get
             Set(value As Object)
                 _dataSource = value
+                _keptMember = KeptDataMember.Of(value)
                 Rebind()
             End Set
         End Property
@@ -136,6 +138,7 @@ Namespace DevExpress.XtraGrid
         Friend Function ResolveList() As IList
             If _dataSource Is Nothing Then Return Nothing
             Try
+                _keptMember?.Restore()
                 Return TryCast(ListBindingHelper.GetList(_dataSource, _dataMember), IList)
             Catch ex As Exception
                 Return Nothing
