@@ -96,11 +96,18 @@ Partial Public Class ApplicationFrame
     End Sub
 
     ''' <summary>
-    ''' Calendar week and year set the Monday of that week as the week's day.
+    ''' Calendar week and year set the Monday of that ISO week (week 1 holds 4 January) as the week's
+    ''' day, and the span beside them.
     ''' </summary>
     Private Sub DBCalWeek_EditValueChanged(sender As Object, e As EventArgs) Handles DBCalWeek.EditValueChanged, DBCalWeekYear.EditValueChanged
         If weekSync OrElse DBCalWeek.Value < 1 OrElse DBCalWeekYear.Value < 1 Then Exit Sub
-        DBDateWeek.EditValue = CMyDate.Startdate(CLng(DBCalWeek.Value), CLng(DBCalWeekYear.Value))
+        Dim jan4 As New Date(CInt(DBCalWeekYear.Value), 1, 4)
+        Dim monday As Date = jan4.AddDays(7 * (CInt(DBCalWeek.Value) - 1) - (jan4.DayOfWeek + 6) Mod 7)
+        weekSync = True
+        DBDateWeek.EditValue = monday
+        weekSync = False
+        DBCalWeekSpan.Text = String.Format("{0:dd.MM.} - {1:dd.MM.yyyy}", monday, monday.AddDays(6))
+        RefreshDashboard()
     End Sub
 
     Private Sub SetNow_Click(sender As Object, e As EventArgs) Handles SetNow.Click

@@ -868,6 +868,15 @@ Public Class CIncomeValue
         s.AddParam("storno", False, DbType.Boolean, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
     End Sub
 
+    ''' <summary>
+    ''' Leaves out the receipts CashContribution books (deposits, tips): they are no sales.
+    ''' </summary>
+    Private Const SalesWhere As String = " AND NOT EXISTS (SELECT * FROM [position] WHERE [position].id_kassenbon=kassenbon.id AND [position].produktart=@c1)"
+
+    Private Shared Sub AddSalesParam(ByVal s As CDbSession)
+        s.AddParam("produktart", EProductKind.cashContribution, DbType.Byte, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
+    End Sub
+
     Private Shared Sub MonthRange(ByVal year As Integer, ByVal month As Integer, ByRef first As Date, ByRef last As Date)
         first = New Date(year, month, 1)
         last = first.AddMonths(1).AddDays(-1)
@@ -938,16 +947,17 @@ Public Class CIncomeValue
     End Function
 
     ''' <summary>
-    ''' Number of receipts the employee booked for customers of the given type.
+    ''' Number of sales receipts the employee (employeeId 0: every employee) booked for customers of the given type.
     ''' </summary>
     Public Shared Function GetAmountCustomers(ByVal employeeId As Integer, ByVal from As Date, ByVal until As Date, ByVal customerType As ECustomerType, ByVal cashAccountId As Integer) As Integer
         Dim sql As String = "SELECT COUNT(*) AS cval, 0 AS sval FROM kassenbon WHERE " & RangeWhere(cashAccountId) &
-            " AND (kassenbon.storno=@s1) AND (kassenbon.mitarbeiter_id=@m1)" &
+            " AND (kassenbon.storno=@s1)" & SalesWhere & If(employeeId > 0, " AND (kassenbon.mitarbeiter_id=@m1)", "") &
             If(customerType <> ECustomerType.all, " AND (kassenbon.kundentyp=@t1)", "")
         Return QueryStat(sql, Sub(s)
                                   AddRangeParams(s, from, until, cashAccountId)
                                   AddNoStornoParam(s)
-                                  s.AddParam("mitarbeiter_id", employeeId, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
+                                  AddSalesParam(s)
+                                  If employeeId > 0 Then s.AddParam("mitarbeiter_id", employeeId, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                                   If customerType <> ECustomerType.all Then s.AddParam("kundentyp", CInt(customerType), DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                               End Sub).count
     End Function
@@ -959,7 +969,7 @@ Public Class CIncomeValue
     End Function
 
     ''' <summary>
-    ''' Turnover (value) and number (count) of the receipts of a period.
+    ''' Turnover (value) and number (count) of the sales receipts of a period.
     ''' </summary>
     Public Shared Function TicketValues(ByVal from As Date, ByVal until As Date, ByVal cashAccountId As Integer) As CIncomeStat
         Return TicketValuesMA(from, until, 0, cashAccountId)
@@ -972,14 +982,15 @@ Public Class CIncomeValue
     End Function
 
     ''' <summary>
-    ''' Turnover and number of the receipts one employee booked (employeeId 0: every employee).
+    ''' Turnover and number of the sales receipts one employee booked (employeeId 0: every employee).
     ''' </summary>
     Public Shared Function TicketValuesMA(ByVal from As Date, ByVal until As Date, ByVal employeeId As Integer, ByVal cashAccountId As Integer) As CIncomeStat
         Dim sql As String = "SELECT SUM(kassenbon.summe) AS sval, COUNT(*) AS cval FROM kassenbon WHERE " & RangeWhere(cashAccountId) &
-            " AND (kassenbon.storno=@s1)" & If(employeeId > 0, " AND (kassenbon.mitarbeiter_id=@m1)", "")
+            " AND (kassenbon.storno=@s1)" & SalesWhere & If(employeeId > 0, " AND (kassenbon.mitarbeiter_id=@m1)", "")
         Return QueryStat(sql, Sub(s)
                                   AddRangeParams(s, from, until, cashAccountId)
                                   AddNoStornoParam(s)
+                                  AddSalesParam(s)
                                   If employeeId > 0 Then s.AddParam("mitarbeiter_id", employeeId, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                               End Sub)
     End Function

@@ -129,13 +129,13 @@ Partial Public Class ModStatisticsEmployeeZone
     End Sub
 
     ''' <summary>
-    ''' Loads the employee's positions of the period, the monthly figures and the vacation of the
-    ''' year of DateFrom.
+    ''' Loads the employee's service, article and discount positions of the period, the monthly figures
+    ''' and the vacation of the year of DateFrom.
     ''' </summary>
     Public Sub TimespanChanged() Implements IStatisticModule.TimespanChanged
         actYear = DateFrom.Year
         DailyPositionsTableAdapter.Connection.ConnectionString = CDatabaseManager.this.GetConnectionString("rechnung", "")
-        DailyPositionsTableAdapter.FillByTimespanAndEmployee(Sms_pro_creditDataSet1.dailyPositions, DateFrom, DateUntil, _acc, _employee)
+        DailyPositionsTableAdapter.FillByTimespanAndEmployeeArtServ(Sms_pro_creditDataSet1.dailyPositions, DateFrom, DateUntil, _acc, _employee)
 
         MonatTableAdapter.Fill(Sms_pro_employeeDataSet.monat)
         MonatBindingSource.Filter = String.Format("mitarbeiter_id={0} AND jahr={1}", _employeeId, actYear)

@@ -336,6 +336,56 @@ Public Class StatisticsJobTests
         Assert.AreEqual(1, Export(zone, "persoenlich_leer").Count)
     End Sub
 
+    ' The start page's dashboard (LogonButton, the day tab, the employee page), the employee statistics and the
+    ' personal figures on a day that opened with a cash deposit: they count the two sales alone.
+    <Test>
+    Public Sub DashboardAndEmployeeFiguresLeaveTheCashDepositOut()
+        Dim day As New Date(2026, 4, 6)
+        CIncomeValue.CashContribution(100D, day.AddHours(8), _anna, "AB", New CCustomerData With {.id = 999995, .nachname = "Bareinlage"}, CCashAccount.CurrentCashAccount, "", "")
+        BookReceipt(day.AddHours(10), _anna, 2, Position(1, "Haarschnitt", 1, 42.5D, 19D, EProductKind.service, _anna, "AB"))
+        BookReceipt(day.AddHours(11), _ben, 1, Position(1, "Herrenschnitt", 1, 25D, 19D, EProductKind.service, _ben, "BC"),
+                    Position(2, "Wachs", 1, 8D, 19D, EProductKind.article, _ben, "BC"))
+        Dim frame = CType(GetType(ApplicationFrame).GetField("_this", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), ApplicationFrame)
+        ' as the window's Load prepares the dashboard
+        GetType(ApplicationFrame).GetMethod("InitDashBoard", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frame, Nothing)
+        frame.DBDateDay.EditValue = day
+        GetType(ApplicationFrame).GetMethod("LogonButton_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frame, {frame.LogonButton, EventArgs.Empty})
+        frame.DashboardTimer.Stop()
+        Assert.AreEqual(2, Convert.ToInt32(frame.DBTicketCount.EditValue))
+        Assert.AreEqual(String.Format("{0:c}", 75.5D), frame.DBAbs.EditValue)
+        Assert.AreEqual(2, Convert.ToInt32(frame.DBClientCountS.EditValue))
+        frame.DBDashboardGRID.SelectedTabPage = frame.DBTabEmployee
+        Dim anna = CType(frame.DBEmployeeGRID.DataSource, DataTable).Rows.Cast(Of DataRow)().Single(Function(r) CStr(r(0)) = "AB")
+        Assert.AreEqual({42.5D, 1}, {CDec(anna(3)), CInt(anna(4))})
+        frame.DBDashboardGRID.SelectedTabPage = frame.DBTabStatistics
+
+        Dim success = Open(Of ModStatisticsEmployeeSuccess)(AddressOf ModStatisticsEmployeeSuccess.Create)
+        success.DateFrom = day
+        success.DateUntil = day
+        success.TimespanChanged()
+        StringAssert.StartsWith("Anna Berg;0;1;0;1;", Export(success, "mitarbeiter_einlage")(1))
+        Dim zone = Open(Of ModStatisticsEmployeeZone)(AddressOf ModStatisticsEmployeeZone.Create, "AB")
+        zone.DateFrom = day
+        zone.DateUntil = day
+        zone.TimespanChanged()
+        CollectionAssert.AreEqual({"Haarschnitt"}, zone.Sms_pro_creditDataSet1.dailyPositions.Select(Function(r) r.bezeichnung).ToArray())
+    End Sub
+
+    ' The dashboard's week tab: a typed calendar week and year give that ISO week's Monday to Sunday.
+    <Test>
+    Public Sub TypedCalendarWeekGivesItsIsoMondayToSunday()
+        Dim frame = CType(GetType(ApplicationFrame).GetField("_this", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), ApplicationFrame)
+        frame.DBDateChooser.SelectedTabPageIndex = 1
+        frame.DBCalWeekYear.EditValue = 2026D
+        For Each w In {New With {.no = 1D, .monday = New Date(2025, 12, 29), .span = "29.12. - 04.01.2026"},
+                       New With {.no = 51D, .monday = New Date(2026, 12, 14), .span = "14.12. - 20.12.2026"}}
+            frame.DBCalWeek.EditValue = w.no
+            Assert.AreEqual(w.monday, CDate(frame.DBDateWeek.EditValue))
+            Assert.AreEqual(w.span, frame.DBCalWeekSpan.Text)
+            Assert.AreEqual(w.no, CDec(frame.DBCalWeek.EditValue))
+        Next
+    End Sub
+
     ' Job 74: without a plug-in the "Zusätzliche Auswertungen" menu is hidden; a plug-in report is handed each
     ' employee's figures of the period from the bookings (ReportEmployeeRanking_FillData, the window's fillData).
     <Test>
