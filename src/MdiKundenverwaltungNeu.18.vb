@@ -286,7 +286,7 @@ Partial Public Class MdiKundenverwaltungNeu
     End Sub
 
     ''' <summary>
-    ''' Treatments, formulas, questionnaire, contacts and photos of the customer.
+    ''' Treatments, formulas, questionnaire, next appointments, contacts and photos of the customer.
     ''' </summary>
     Private Sub FillSubLists(ByVal id As Integer)
         ' Tab changes during InitializeComponent come before the lists exist.
@@ -297,6 +297,7 @@ Partial Public Class MdiKundenverwaltungNeu
         Rezeptur_welleTableAdapter.FillByIdSorted(Sms_pro_customerDataSet.rezeptur_welle, id)
         Kosmetik_behandlungTableAdapter.FillByIdSorted(Sms_pro_customerDataSet.kosmetik_behandlung, id)
         Neukunden_fragebogenBindingSource.Filter = "id = " & id.ToString()
+        CAppointmentDataBindingSource.DataSource = CAppointmentData.retrieveNextCustomerAppointments(GlobalCache.Today(), id)
         FillContactList()
         FillFotos()
     End Sub

@@ -231,6 +231,7 @@ Partial Public Class MdiKundenverwaltungNeu
         cmdEditContact.Enabled = has
         cmdDelContact.Enabled = has
         cmdSendReplay.Enabled = has
+        KontaktTextBox.Text = Convert.ToString(contactGrid.GetSelectedRowColumnValue("inhalt"))
     End Sub
 
     Private Sub cmdEditContact_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdEditContact.Click, contactListGrid.DoubleClick

@@ -727,11 +727,13 @@ Partial Public Class MdiKundenverwaltungNeu
 
                 Case CMsgBox.DialogResultType.Button2
                     p = String.Format("{0}Customer\{1}", CApplicationManager.ImageDirectory, currentSelectedPhoto.photoPath)
+                    RemoveCurrentPhotoFromControl()
                     'geladenes Bild freigeben, damit die Datei nicht mehr gesperrt ist
-                    If selectedImg IsNot Nothing AndAlso selectedImg.Image IsNot Nothing Then selectedImg.Image.Dispose()
+                    ' The control taken away may still get a pending paint, so it lets go of the image first.
+                    Dim shown As System.Drawing.Image = If(selectedImg Is Nothing, Nothing, selectedImg.Image)
+                    If shown IsNot Nothing Then selectedImg.Image = Nothing : shown.Dispose()
                     ' Deletes the file only if it exists. The record is removed either way.
                     If System.IO.File.Exists(p) Then System.IO.File.Delete(p)
-                    RemoveCurrentPhotoFromControl()
 
                 Case CMsgBox.DialogResultType.Cancel
             End Select

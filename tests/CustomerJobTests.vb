@@ -373,22 +373,86 @@ Public Class CustomerJobTests
         frm.Close()
     End Sub
 
-    ' Job 39: a photo put into the customer's image folder and stored (as cmdNewPhoto does) is
-    ' shown in the photo strip.
+    ' Contacts tab: selecting each of two contacts shows its own text under "Details zum ausgewählten Kontakt".
     <Test>
-    Public Sub PhotoIsAttachedAndShown()
+    Public Sub SelectedContactShowsItsText()
+        Dim c As CCustomerData = NewCustomer("Kontakt, Kurt", "9")
+        CCustomer.Create().AddNewContact(c.id, "Einladung", enumOfContactType.contact.email, "Wir laden Sie ein.", Date.Today.AddDays(-2), " ")
+        CCustomer.Create().AddNewContact(c.id, "Dank", enumOfContactType.contact.email, "Danke für Ihren Besuch.", Date.Today, " ")
+        Dim frm As MdiKundenverwaltungNeu = OpenCustomer(c)
+        Assert.AreEqual(2, frm.contactListGridView.RowCount)
+        frm.contactListGridView.FocusedRowHandle = 1
+        Assert.AreEqual("Wir laden Sie ein.", frm.KontaktTextBox.Text)
+        frm.contactListGridView.FocusedRowHandle = 0
+        Assert.AreEqual("Danke für Ihren Besuch.", frm.KontaktTextBox.Text)
+        frm.Close()
+    End Sub
+
+    ' Job 36: the customer's appointments from today on are listed under "Nächste Termine" and printed
+    ' (cmdPrintAppointments); yesterday's is left out.
+    <Test>
+    Public Sub NextAppointmentsAreListedAndPrinted()
+        UseReceiptPrinter()
+        Dim c As CCustomerData = NewCustomer("Termin, Tina", "8")
+        Dim stylist As New CResourceData With {.resource_id = 41, .resource_name = "Tanja", .valid = True}
+        stylist.insert()
+        For Each d As Integer In {7, 1, -1}
+            Dim a As New CAppointmentData With {.customer_id = c.id, .resource_id = 41, .label = 1, .startDate = Date.Today.AddDays(d).AddHours(10),
+                                                .endDate = Date.Today.AddDays(d).AddHours(11), .subject = "Schnitt", .description = "", .customerName = c.nachname}
+            a.insert()
+            Assert.IsFalse(a.hasError, a.errMessage)
+        Next
+        Dim frm As MdiKundenverwaltungNeu = OpenCustomer(c)
+        Dim listed = frm.CAppointmentDataBindingSource.List.Cast(Of CAppointmentData)().Select(Function(a) a.startDate.Date).ToArray()
+        CollectionAssert.AreEqual({Date.Today.AddDays(1), Date.Today.AddDays(7)}, listed)
+        Click(frm.cmdPrintAppointments)
+        Dim text As String = PrintedText()
+        StringAssert.Contains(String.Format("{0:D} um", Date.Today.AddDays(1)), text)
+        StringAssert.Contains(String.Format("{0:D} um", Date.Today.AddDays(7)), text)
+        StringAssert.DoesNotContain(String.Format("{0:D} um", Date.Today.AddDays(-1)), text)
+        StringAssert.Contains("Tanja", text)
+        frm.Close()
+    End Sub
+
+    ' Job 39: a photo put into the customer's image folder and stored (as cmdNewPhoto does) is
+    ' shown in the photo strip; deleted with its file (cmdDelPhoto, "Verweis+Foto") it is gone, and the
+    ' control taken away holds no disposed image a pending paint would draw.
+    <Test>
+    Public Sub PhotoIsAttachedShownAndDeletedWithItsFile()
         Dim c As CCustomerData = NewCustomer("Foto, Frida", "7")
         CApplicationManager.ImageDirectory = Path.Combine(_folder, "Media") & "\"
         Directory.CreateDirectory(CApplicationManager.ImageDirectory & "Customer")
+        Dim stored As String = CApplicationManager.ImageDirectory & "Customer\frida.png"
         Using bmp As New Drawing.Bitmap(40, 30), ms As New MemoryStream()
             bmp.Save(ms, Drawing.Imaging.ImageFormat.Png)
-            File.WriteAllBytes(CApplicationManager.ImageDirectory & "Customer\frida.png", ms.ToArray())
+            IO.File.WriteAllBytes(stored, ms.ToArray())
         End Using
         Dim photo As New CCustomerPhoto With {.customerID = c.id, .photoPath = "frida.png", .photoDate = Date.Today, .remark = " "}
         photo.insert()
         Dim frm As MdiKundenverwaltungNeu = OpenCustomer(c)
         Assert.AreEqual(1, frm.PhotoControl.Controls.Count)
-        Assert.IsNotNull(CType(frm.PhotoControl.Controls(0), DevExpress.XtraEditors.PictureEdit).Image)
+        Dim pic = CType(frm.PhotoControl.Controls(0), DevExpress.XtraEditors.PictureEdit)
+        Assert.IsNotNull(pic.Image)
+
+        Invoke(frm, "Photo_Click", pic, EventArgs.Empty)
+        Using t As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f As CMsgBox In Application.OpenForms.OfType(Of CMsgBox)().ToList()
+                                       Click(f.Button2)
+                                   Next
+                               End Sub
+            t.Start()
+            Invoke(frm, "cmdDelPhoto_Click", frm.cmdDelPhoto, EventArgs.Empty)
+        End Using
+        Assert.AreEqual(0, frm.PhotoControl.Controls.Count)
+        Assert.IsFalse(IO.File.Exists(stored))
+        frm.SetCurrentCustomer(c.id, False)
+        Assert.AreEqual(0, frm.PhotoControl.Controls.Count)
+        Using bmp As New Drawing.Bitmap(pic.Width, pic.Height)
+            For Each box As Control In pic.Controls
+                box.DrawToBitmap(bmp, New Drawing.Rectangle(0, 0, pic.Width, pic.Height))
+            Next
+        End Using
         frm.Close()
     End Sub
 
