@@ -96,6 +96,24 @@ Public Class ShellJobTests
         CollectionAssert.AreEquivalent({"Neue Farbtrends im Winter", "Messe für Haarpflege in Köln"}, titles)
     End Sub
 
+    ' The start page's auto-hide panels: pointing at the dashboard's tab in the bottom strip (tabs News,
+    ' Umsatz Tachometer) slides the dashboard out above the strip at its own height, raising its MouseEnter
+    ' as the dashboard's log-on relies on; the news panel stays in the strip.
+    <Test>
+    Public Sub PointingAtTheDashboardTabOpensTheDashboard()
+        Dim frame As ApplicationFrame = MainWindow()
+        Dim strip = frame.hideContainerBottom
+        Dim height As Integer = frame.DashBoard.Height
+        Dim entered As New List(Of Object)
+        AddHandler frame.DashBoard.MouseEnter, Sub(s, e) entered.Add(s)
+        AddHandler frame.NewsDockPanel.MouseEnter, Sub(s, e) entered.Add(s)
+        strip.GetType().GetMethod("OnMouseMove", Instance).Invoke(strip, {New MouseEventArgs(MouseButtons.None, 0, 240, 10, 0)})
+
+        CollectionAssert.AreEqual({frame.DashBoard}, entered)
+        Assert.AreSame(frame, frame.DashBoard.Parent)
+        Assert.AreEqual(New Rectangle(strip.Left, strip.Top - height, strip.Width, height), frame.DashBoard.Bounds)
+    End Sub
+
     ' The daily takings (Tageseinnahmen): the buttons anchored in the split's lower panel stay inside it
     ' once the window is shown, so Drucken, E-Mail and OK can be clicked.
     <Test>

@@ -150,15 +150,64 @@ Namespace DevExpress.XtraBars.Docking
         Inherits Panel
     End Class
 
+    ''' <summary>The strip of auto-hide panels, one tab each: pointing at a tab slides its panel out until the mouse leaves both.</summary>
     Public Class AutoHideContainer
         Inherits Panel
+
+        Private Const TabWidth As Integer = 160
+        Private ReadOnly _panels As New List(Of DockPanel)
+        Private WithEvents _closer As New Timer() With {.Interval = 300}
 
         Public Sub New()
             Width = 0
         End Sub
+
+        Private ReadOnly Property Tabs As List(Of DockPanel)
+            Get
+                Return _panels.Where(Function(p) p.Visibility = DockVisibility.AutoHide).ToList()
+            End Get
+        End Property
+
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            Dim p = TryCast(e.Control, DockPanel)
+            If p Is Nothing Then Return
+            _panels.Add(p)
+            p.ParentAutoHideContainer = Me
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            For i = 0 To Tabs.Count - 1
+                Dim r As New Rectangle(i * TabWidth, 0, TabWidth - 2, Height - 1)
+                e.Graphics.DrawRectangle(SystemPens.ControlDark, r)
+                TextRenderer.DrawText(e.Graphics, Tabs(i).Text, Font, r, ForeColor)
+            Next
+        End Sub
+
+        Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
+            MyBase.OnMouseMove(e)
+            Dim i = e.X \ TabWidth
+            If i >= Tabs.Count OrElse Tabs(i).Visible Then Return
+            _panels.FirstOrDefault(Function(p) p.Visible)?.SlideBack()
+            Tabs(i).SlideOut()
+            _closer.Start()
+        End Sub
+
+        Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles _closer.Tick
+            Dim shown = _panels.FirstOrDefault(Function(p) p.Visible)
+            If shown IsNot Nothing AndAlso (ClientRectangle.Contains(PointToClient(Cursor.Position)) OrElse shown.ClientRectangle.Contains(shown.PointToClient(Cursor.Position))) Then Return
+            _closer.Stop()
+            shown?.SlideBack()
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            _closer.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
     End Class
 
-    ''' <summary>A docked panel with a caption; Visibility Hidden hides it.</summary>
+    ''' <summary>A docked panel with a caption; Visibility Hidden hides it, AutoHide leaves a tab in its container's strip.</summary>
     Public Class DockPanel
         Inherits Panel
 
@@ -231,9 +280,27 @@ Namespace DevExpress.XtraBars.Docking
                     Manager.Form.Controls.Add(Me)
                     BringToFront()
                 End If
-                Visible = value <> DockVisibility.Hidden
+                ' An auto-hide panel shows as a tab of its container until pointed at.
+                Visible = value = DockVisibility.Visible OrElse (value = DockVisibility.AutoHide AndAlso ParentAutoHideContainer Is Nothing)
+                ParentAutoHideContainer?.Invalidate()
             End Set
         End Property
+
+        ''' <summary>Shows an auto-hide panel over its form above its container's strip; MouseEnter fires as it slides out, MouseLeave as it slides back.</summary>
+        Friend Sub SlideOut()
+            Dim strip = ParentAutoHideContainer
+            MyBase.Dock = System.Windows.Forms.DockStyle.None
+            Parent = strip.Parent
+            Bounds = New Rectangle(strip.Left, strip.Top - Height, strip.Width, Height)
+            Visible = True
+            BringToFront()
+            OnMouseEnter(EventArgs.Empty)
+        End Sub
+
+        Friend Sub SlideBack()
+            Visible = False
+            OnMouseLeave(EventArgs.Empty)
+        End Sub
 
     End Class
 
