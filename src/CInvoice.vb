@@ -802,14 +802,15 @@ Public Class CInvoice
     End Function
 
     ''' <summary>
-    ''' The value comes from the positions, whose prices are already 0. Mode -1 books no cash.
+    ''' The value comes from the positions, whose prices are already 0. Mode 0 (no payment kind)
+    ''' books no cash.
     ''' </summary>
     Public Function TransferToCabinet() As Boolean
-        Return SaveCreditList(0, 0, -1, 0, 0, 0, 0, 0, 0, "", "")
+        Return SaveCreditList(0, 0, 0, 0, 0, 0, 0, 0, 0, "", "")
     End Function
 
     Public Function NonpaidPickingGood() As Boolean
-        Return SaveCreditList(0, 0, -1, 0, 0, 0, 0, 0, 0, "", "")
+        Return SaveCreditList(0, 0, 0, 0, 0, 0, 0, 0, 0, "", "")
     End Function
 
     ''' <summary>

@@ -159,7 +159,8 @@ Public Class CPrintData
         Dim obj As CIncomePositionValue
         Dim position As CPrintDataPosition
 
-        For Each x As CDbSessionObject In posList
+        ' A receipt without positions (Nullbon) reads back Nothing and prints no lines.
+        For Each x As CDbSessionObject In If(posList, New List(Of CDbSessionObject))
             ' Every session object must be a CIncomePositionValue. Any other type throws on this
             ' conversion.
             obj = x

@@ -245,7 +245,7 @@ Partial Public Class MdiKasse
             End If
 
             If price.ShowDialog() = DialogResult.OK Then
-                BucheAuswahl(price.Brutto, price.VATpercent, price.Amount, price.Description, 4, price.Productgroup, price.ProductgroupName, "-", price.Account)
+                BucheAuswahl(price.Brutto, price.VATpercent, price.Amount, price.Description, price.Productkind, price.Productgroup, price.ProductgroupName, "-", price.Account)
             End If
         End Using
     End Sub

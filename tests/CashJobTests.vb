@@ -4,7 +4,7 @@ Imports System.Reflection
 ''' <summary>
 ''' Cash register jobs on a fresh data folder, through the register's own classes: the receipt
 ''' built in MdiKasse's position list and booked by its CInvoice (the step after DlgKassieren),
-''' parking, return mode, coupons, the storno steps after DlgStornotext and the daily close
+''' parking, return mode, coupons, the storno with DlgStornotext answered and the daily close
 ''' dialog's figures.
 ''' </summary>
 <TestFixture, NonParallelizable>
@@ -109,6 +109,30 @@ Public Class CashJobTests
         Return CBool(save.Invoke(_invoice, New Object() {coupon, 0D, kind, bar, ec, 0D, 0D, 0D, given, couponNo, ""}))
     End Function
 
+    ''' <summary>
+    ''' Runs a register job that opens modal dialogs: answer fills in and confirms the ones the job
+    ''' expects; any other modal form (a message) is closed and its caption listed.
+    ''' </summary>
+    Private Shared Function Answering(answer As Func(Of Windows.Forms.Form, Boolean), job As Action) As List(Of String)
+        Dim others As New List(Of String)
+        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                       If Not answer(f) Then
+                                           others.Add(f.Text)
+                                           f.DialogResult = Windows.Forms.DialogResult.OK
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            job()
+        Finally
+            timer.Dispose()
+        End Try
+        Return others
+    End Function
+
     <Test>
     Public Sub SaleOfAServiceAndTwoArticlesInCashStoresTotalsVatLowersStockAndPrints()
         Dim a7 As CArticleData = Article("K-07", 10.7D, 1, 4)
@@ -158,6 +182,60 @@ Public Class CashJobTests
         Dim mixed As New CIncomeValue(_invoice.InvoiceID)
         Assert.AreEqual(30D, mixed.byEC)
         Assert.AreEqual(20D, mixed.byCash)
+    End Sub
+
+    <Test>
+    Public Sub FreeBookingOfTwelveAsAnArticleIsPaidInCash()
+        ChanceCustomer()
+        ' RBarFreeBooking; DlgFreePrice filled in as a product sale of 12,00
+        Dim messages As List(Of String) = Answering(
+            Function(f)
+                Dim price = TryCast(f, DlgFreePrice)
+                If price Is Nothing Then Return False
+                price.edProductKind.EditValue = 1
+                price.dbArticleGroup.EditValue = 1
+                price.dbPrice.EditValue = 12D
+                price.Ok_Button.PerformClick()
+                Return True
+            End Function,
+            Sub()
+                GetType(MdiKasse).GetMethod("RBarFreeBooking_ItemClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(_kasse, {Nothing, Nothing})
+                Assert.IsTrue(Pay(CIncomeValue.ECashKindConst.CASH, 12D, 0D, 12D))
+            End Sub)
+        CollectionAssert.IsEmpty(messages)
+        Dim inc As New CIncomeValue(_invoice.InvoiceID)
+        Assert.AreEqual(12D, inc.byCash)
+        Assert.AreEqual(12D, inc.TakeHomeVol)
+        Assert.AreEqual(EProductKind.article, inc.positionListData(0).ProductKind)
+    End Sub
+
+    <Test>
+    Public Sub CabinUseAndPrivateWithdrawalStoreAndPrintAReceiptWithoutCash()
+        Article("K-KB", 11.9D, 2, 5)
+        Dim balance As Decimal = CCashBalance.Balance(1)
+        ' RBarCabinUse and RBarPresentPrivate: their customer numbers set the invoice type
+        For Each customer As String In {"999997", "999996"}
+            ChanceCustomer()
+            _invoice.Kundennummer = customer
+            _invoice.SetInvoiceTypeByCustomerNumber()
+            _invoice.AddProductToCreditlist(Position("K-KB", "Pflege K-KB", 1, 11.9D, 19D, EProductKind.article), True)
+            Dim saved As Boolean
+            ' Kassieren's step for these types (no payment dialog)
+            CollectionAssert.IsEmpty(Answering(Function(f) False, Sub() saved = If(customer = "999997", _invoice.TransferToCabinet(), _invoice.NonpaidPickingGood())), customer)
+            Assert.IsTrue(saved, customer)
+            Dim inc As New CIncomeValue(_invoice.InvoiceID)
+            Assert.AreEqual(1, inc.positionListData.Count, customer)
+            _invoice.Print(inc.id, False)
+            StringAssert.Contains(inc.Beleg, PrintedText(), customer)
+        Next
+        Assert.AreEqual(balance, CCashBalance.Balance(1))
+    End Sub
+
+    <Test>
+    Public Sub NullbonIsStoredAndPrinted()
+        Dim before As Integer = If(File.Exists(Path.Combine(_printDir, "bon-kasse")), PrintedText().Length, 0)
+        CollectionAssert.IsEmpty(Answering(Function(f) False, Sub() CInvoice.CreateAndPrintNullBon()))
+        StringAssert.Contains("Beleg-Nr.", PrintedText().Substring(before))
     End Sub
 
     <Test>
@@ -229,28 +307,6 @@ Public Class CashJobTests
         Assert.That(New CCouponData("G-FAV").id, Iz.GreaterThan(0))
     End Sub
 
-    ''' <summary>The storno steps CancellationOfIncome takes once DlgStornotext gave a reason.</summary>
-    Private Class StornoIncome
-        Inherits CIncome
-        Public Sub New()
-            MyBase.New(CDatabaseManager.Create().GetConnection("rechnung", ""))
-        End Sub
-        Public Function Cancel(id As Integer, employee As Integer, reason As String) As CIncomeValue
-            Dim bon As New CIncomeValue(id)
-            Dim info As New CStorno With {.Reason = reason, .Cashback = True}
-            Dim sess As CDbSession = CIncomeValue._session
-            sess.Begin()
-            bon.storno = True
-            bon.update()
-            Dim negative As CIncomeValue = bon.negativeCloneForStorno(employee, info.Reason)
-            WriteStorno(sess, bon, negative, employee, info)
-            negative.insertWithPositionsAndStornoReference(bon.Beleg)
-            CCashBalance.SubFromBalance(Decimal.Negate(negative.byCash), 0)
-            sess.Finish()
-            Return negative
-        End Function
-    End Class
-
     <Test>
     Public Sub StornoWithAReasonWritesTheStornoRowAndReturnsTheGoods()
         Article("K-ST", 5D, 1, 4)
@@ -262,9 +318,17 @@ Public Class CashJobTests
 
         Dim protocolWas As Boolean = CProtocol.enabled
         CProtocol.enabled = True
-        Dim negative As CIncomeValue
+        ' StornoButton_Click's cancellation; DlgStornotext is answered with a reason (cash back)
+        Dim negative As CIncomeValue = Nothing
         Try
-            negative = New StornoIncome().Cancel(sale.id, 7, "Falsch boniert")
+            CollectionAssert.IsEmpty(Answering(
+                Function(f)
+                    If Not TypeOf f Is DlgStornotext Then Return False
+                    f.Controls.Find("Eingabe", True)(0).Text = "Falsch boniert"
+                    f.DialogResult = Windows.Forms.DialogResult.OK
+                    Return True
+                End Function,
+                Sub() negative = New CIncomeValue(CIncome.CreateInstance().CancellationOfIncome(sale.id, 7))))
         Finally
             CProtocol.enabled = protocolWas
         End Try
@@ -273,30 +337,31 @@ Public Class CashJobTests
         Dim back As New CArticleData()
         back.retrieveByEAN("K-ST")
         Assert.AreEqual(4, back.stockAmount)
-        Dim rows As Integer = 0
+        ' the storno row names the cancelled receipt and the storno receipt
+        Dim rows As New List(Of String)
         With CStornoData._session
             .PrepareSelect("SELECT * FROM storno WHERE bemerkung = @p1")
             .AddParam("p1", "Falsch boniert")
             If .ExecuteSelect() Then
                 While .Read()
-                    rows += 1
+                    rows.Add(.Value("belegnummer") & "/" & .Value("nummerStornierterBeleg"))
                 End While
             End If
             .FinishSelect()
         End With
-        Assert.AreEqual(1, rows)
+        CollectionAssert.AreEqual({sale.Beleg & "/" & negative.Beleg}, rows)
         ' listed in the protocol with its reason
-        rows = 0
+        Dim listed As Integer = 0
         Dim prot As New CDbSession("protocol")
         prot.PrepareSelect("SELECT * FROM protocol WHERE remark LIKE @p1")
         prot.AddParam("p1", "Falsch boniert%")
         If prot.ExecuteSelect() Then
             While prot.Read()
-                rows += 1
+                listed += 1
             End While
         End If
         prot.FinishSelect()
-        Assert.AreEqual(1, rows)
+        Assert.AreEqual(1, listed)
     End Sub
 
     <Test>
