@@ -289,7 +289,7 @@ Public Class CImportArticles
                                 Dim s(2) As String
                                 Dim idx As Integer = 0
                                 For Each VatRecord As CVatData In GlobalCache.VatSkr.VatTable.vatValueList
-                                    If VatRecord.accountFrame IsNot Nothing Then
+                                    If VatRecord.accountFrame <> "" Then
                                         s(idx) = VatRecord.vatValue
                                         idx += 1
                                     End If

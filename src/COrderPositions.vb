@@ -174,8 +174,8 @@ Friend Class COrderPositions
     End Sub
 
     ''' <summary>
-    ''' Returns the new id for an order whose orderId is 0, otherwise the existing id. With an empty
-    ''' grid, orderList stays Nothing.
+    ''' Returns the new id for an order whose orderId is 0, otherwise the existing id. An empty grid
+    ''' gives an empty orderList, so the stored positions are removed.
     ''' </summary>
     Friend Function Save(orderData As COrder.COrderValue) As Integer
         Dim orderId As Integer = 0
@@ -183,11 +183,9 @@ Friend Class COrderPositions
         Dim posData As COrder.COPosValue
 
         Dim ord As COrder = COrder.Create
-        Dim orderList As List(Of COrder.COPosValue) = Nothing
+        Dim orderList As New List(Of COrder.COPosValue)
 
         If Me.data.Rows.Count > 0 Then
-            orderList = New List(Of COrder.COPosValue)
-
             Dim maxRows As Integer = data.Rows.Count - 1
 
             For idx As Integer = 0 To maxRows

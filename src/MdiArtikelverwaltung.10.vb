@@ -114,7 +114,7 @@ Partial Public Class MdiArtikelverwaltung
             artPhoto.Image = Nothing
             If Not String.IsNullOrEmpty(foto) Then
                 Dim path As String = If(foto.Contains(":\"), foto, CApplicationManager.ImageDirectory & "Artikel\" & foto)
-                If System.IO.File.Exists(path) Then artPhoto.Image = Image.FromFile(path)
+                If System.IO.File.Exists(path) Then artPhoto.Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(path)))
             End If
         Finally
             openingForm = False

@@ -906,6 +906,7 @@ Partial Class MdiArtikelverwaltung
         Me.dbHersteller.Properties.DataSource = Me.HerstellerBindingSource
         Me.dbHersteller.Properties.DisplayMember = "herstellername"
         Me.dbHersteller.Properties.ValueMember = "id"
+        Me.dbHersteller.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo), New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Plus)})
         Me.dbWarengruppe.Properties.DataSource = Me.WarengruppeBindingSource
         Me.dbWarengruppe.Properties.DisplayMember = "bezeichnung"
         Me.dbWarengruppe.Properties.ValueMember = "id"
@@ -917,7 +918,7 @@ Partial Class MdiArtikelverwaltung
         Me.dbLieferant.Properties.ValueMember = "id"
         Me.dbMwst_satz.Properties.DataSource = Me.MwstsatzBindingSource
         Me.dbMwst_satz.Properties.DisplayMember = "bezeichnung"
-        Me.dbMwst_satz.Properties.ValueMember = "value"
+        Me.dbMwst_satz.Properties.ValueMember = "id_intern"
         Me.OrderArtSelect.MainView = Me.OrderArtSelectView
         Me.OrderArtSelect.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.OrderArtSelectView})
         Me.OrderArtSelectView.GridControl = Me.OrderArtSelect
@@ -2808,6 +2809,7 @@ Partial Class MdiArtikelverwaltung
         Me.Ribbon = Me.RibbonControlArticle
         Me.ClientSize = New System.Drawing.Size(1200, 800)
         Me.Name = "MdiArtikelverwaltung"
+        Me.Text = "Artikelverwaltung"
 
     End Sub
 

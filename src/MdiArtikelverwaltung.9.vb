@@ -192,6 +192,8 @@ Partial Public Class MdiArtikelverwaltung
             Exit Sub
         End If
         currentArticle = art
+        dbArtikelnummer.EditValue = art.ean
+        dbBnc_nummer.EditValue = art.bnc
         SaveArticleFromForm()
         ShowNewArticle(art)
     End Sub
@@ -434,7 +436,7 @@ Partial Public Class MdiArtikelverwaltung
         If Not System.IO.Directory.Exists(folder) Then System.IO.Directory.CreateDirectory(folder)
         Dim name As String = System.IO.Path.GetFileName(OpenFileDialog.FileName)
         System.IO.File.Copy(OpenFileDialog.FileName, folder & name, True)
-        artPhoto.Image = Image.FromFile(folder & name)
+        artPhoto.Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(folder & name)))
         foto = name
         currentArticle.foto = name
         changedArticle = True
@@ -657,11 +659,13 @@ Partial Public Class MdiArtikelverwaltung
 
     Private Sub RBarNewDistributor_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarNewDistributor.ItemClick
         If SaveQuestionDistributor() = DialogResult.Cancel Then Exit Sub
-        _currentDistributor = New CDistributorData With {.company = "Neuer Lieferant"}
-        _currentDistributor.insert()
+        Dim newDistributor As New CDistributorData With {.company = "Neuer Lieferant"}
+        newDistributor.insert()
         LieferantTableAdapter.Fill(sms_pro_artikelDataSet.lieferant)
         FillDistributorList()
-        DistributorList.SelectedIndex = DistributorList.FindStringExact(_currentDistributor.company)
+        For i As Integer = 0 To DistributorList.ItemCount - 1
+            If CInt(DistributorList.Items(i).Value) = newDistributor.id Then DistributorList.SelectedIndex = i
+        Next
     End Sub
 
     Private Sub RBarRemoveDistributor_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarRemoveDistributor.ItemClick

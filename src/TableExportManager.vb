@@ -9,7 +9,7 @@ Public Class TableExportManager
     End Sub
 
     Public Overridable Sub AddExportTable(Of ExportType As {New, CDbSessionObject})(dbname As String, tablename As String, Optional description As String = "", Optional excludedColumns As List(Of String) = Nothing)
-        exportTableList.Add(New TableExporter(Of ExportType)(dbname, tablename, description))
+        exportTableList.Add(New TableExporter(Of ExportType)(dbname, tablename, description, excludedColumns))
     End Sub
 
     ''' <summary>

@@ -336,9 +336,9 @@ Public Class TableExporter(Of ExportType As {New, CDbSessionObject})
                     sql &= String.Format(", [{0}].[bezeichnung] AS {1}", lup.Key, shortalias)
                 Next
 
-                ' This gives one opening parenthesis per join, each closed after its INNER JOIN,
-                ' as Access/Jet SQL requires for chained joins. With two lookups: FROM (([t] INNER
-                ' JOIN [a] ON ...) INNER JOIN [b] ON ...).
+                ' This gives one opening parenthesis per join, each closed after its LEFT JOIN,
+                ' as Access/Jet SQL requires for chained joins. With two lookups: FROM (([t] LEFT
+                ' JOIN [a] ON ...) LEFT JOIN [b] ON ...).
                 Dim BracketText As String = ""
                 For bracket As Integer = 1 To lookupTables.Count
                     BracketText &= "("
@@ -346,7 +346,7 @@ Public Class TableExporter(Of ExportType As {New, CDbSessionObject})
                 sql &= String.Format(" FROM {0}[{1}] ", BracketText, tablename)
 
                 For Each lup As KeyValuePair(Of String, String) In lookupTables
-                    sql &= String.Format("INNER JOIN [{1}] ON [{0}].[{2}]=[{1}].[id]) ", tablename, lup.Key, lup.Value)
+                    sql &= String.Format("LEFT JOIN [{1}] ON [{0}].[{2}]=[{1}].[id]) ", tablename, lup.Key, lup.Value)
                 Next
 
                 If Not String.IsNullOrEmpty(orderBy) Then

@@ -35,6 +35,20 @@ Public Class ModuleHandlerTests
         GetType(Control).GetMethod("OnClick", Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Runs the action while each modal dialog the program opens is handed to answer once.</summary>
+    Private Shared Sub Answering(answer As Action(Of Form), action As Action)
+        Using t As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.Modal AndAlso Not "answered".Equals(x.Tag)).ToList()
+                                       f.Tag = "answered"
+                                       answer(f)
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+        End Using
+    End Sub
+
     ' The module windows are MDI children of the main window in the program; their Dispose reports to
     ' it, so the tests leave them undisposed.
     Private Shared Function NewEmployeeModule(employeeId As Integer) As MdiMitarbeiter
@@ -163,6 +177,12 @@ Public Class ModuleHandlerTests
         End If
         s.FinishSelect()
         CollectionAssert.AreEqual({"A-701"}, found)
+
+        ' all positions removed (the question answered Yes) and the order saved again: none is left
+        Answering(Sub(f) f.DialogResult = DialogResult.Yes, Sub() frm.RBarRemoveList.PerformClick())
+        frm.RBarSaveOrder.PerformClick()
+        Dim order As COrder.COrderValue = CType(GetType(MdiArtikelverwaltung).GetField("currentOrder", Instance).GetValue(frm), COrder.COrderValue)
+        CollectionAssert.IsEmpty(COrder.Create.GetPositions(order.orderId))
     End Sub
 
     ' Copying an article stores a copy in the same group, without its stock and article number.
@@ -184,6 +204,86 @@ Public Class ModuleHandlerTests
         Assert.AreEqual(1, copies.Count)
         Assert.AreEqual(0, copies(0).stockAmount)
         Assert.AreNotEqual("S-100", copies(0).ean)
+    End Sub
+
+    ' "As new" stores what the fields show as a new article, with numbers of its own.
+    <Test>
+    Public Sub AsNewArticleKeepsNumbersOfItsOwn()
+        Dim grp As New CArticleGroupData() With {.name = "Aab Kuren"}
+        grp.insert()
+        Dim art As New CArticleData() With {.name = "Kur", .ean = "K-100", .bnc = "4006000400015", .groupid = grp.id}
+        art.insert()
+
+        Dim frm As New MdiArtikelverwaltung()
+        frm.Show()
+        SelectGroup(frm.ListControlArticleGroups, grp.id)
+        frm.dbBezeichnung.EditValue = "Kur Intensiv"
+        frm.RBarAsNewArticle.PerformClick()
+
+        Dim copy As CArticleData = CArticleData.retrieveListByGroup(grp.id).Cast(Of CArticleData)().Single(Function(a) a.name = "Kur Intensiv")
+        Assert.AreNotEqual("K-100", copy.ean)
+        Assert.AreEqual("", copy.bnc)
+        Assert.AreEqual("K-100", New CArticleData(art.id).ean)
+    End Sub
+
+    ' Two suppliers made one after the other are both stored with what was typed for them.
+    <Test>
+    Public Sub TwoNewSuppliersAreStoredWithTheirOwnData()
+        Dim frm As New MdiArtikelverwaltung()
+        frm.Show()
+        frm.Artikeltab.SelectedTabPage = frm.TABDistributor
+        For Each name As String In {"Haarprofi GmbH", "Kamm & Co"}
+            frm.RBarNewDistributor.PerformClick()
+            frm.dbDistFirma.Text = name
+            frm.RBarSave.PerformClick()
+        Next
+
+        Dim names As List(Of String) = CDistributorData.retrieveList().Select(Function(d) d.company).ToList()
+        CollectionAssert.IsSubsetOf({"Haarprofi GmbH", "Kamm & Co"}, names)
+        CollectionAssert.DoesNotContain(names, "Neuer Lieferant")
+    End Sub
+
+    ' A manufacturer added through the manufacturer editor's button can be chosen for the article.
+    <Test>
+    Public Sub ManufacturerAddedThroughTheEditorsButtonCanBeChosen()
+        Dim frm As New MdiArtikelverwaltung()
+        frm.Show()
+        Dim button As Button = frm.dbHersteller.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of Button)()).Last()
+        Answering(Sub(f)
+                      Dim dlg As DlgManufacturer = CType(f, DlgManufacturer)
+                      dlg.NewManufacturer.Text = "Wella"
+                      Click(dlg.NewButton)
+                      Click(dlg.OKButton)
+                  End Sub, Sub() button.PerformClick())
+
+        Dim row As DataRow = frm.sms_pro_artikelDataSet.hersteller.Select("herstellername = 'Wella'").Single()
+        frm.dbHersteller.EditValue = row("id")
+        Assert.AreEqual("Wella", frm.dbHersteller.Text)
+    End Sub
+
+    ' The photo of an article in the image folder's Artikel folder shows when the article is selected.
+    <Test>
+    Public Sub ArticlePhotoShowsWhenTheArticleIsSelected()
+        Directory.CreateDirectory(Path.Combine(_folder, "Artikel"))
+        Using bmp As New Bitmap(40, 30)
+            bmp.Save(Path.Combine(_folder, "Artikel", "foto.jpg"), Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim grp As New CArticleGroupData() With {.name = "Aac Fotos"}
+        grp.insert()
+        Dim art As New CArticleData() With {.name = "Haarband", .ean = "F-100", .groupid = grp.id, .foto = "foto.jpg"}
+        art.insert()
+        Dim imageDir As FieldInfo = GetType(CApplicationManager).GetField("_ImageDirectory", BindingFlags.NonPublic Or BindingFlags.Static)
+        Dim before As Object = imageDir.GetValue(Nothing)
+        imageDir.SetValue(Nothing, _folder)
+        Try
+            Dim frm As New MdiArtikelverwaltung()
+            frm.Show()
+            SelectGroup(frm.ListControlArticleGroups, grp.id)
+            Assert.AreEqual("Haarband", frm.dbBezeichnung.Text)
+            Assert.IsNotNull(frm.artPhoto.Image)
+        Finally
+            imageDir.SetValue(Nothing, before)
+        End Try
     End Sub
 
 End Class

@@ -302,9 +302,10 @@ Public Class StaffJobTests
     Public Sub ServiceListIsExportedToTheUserDataFolder()
         Dim grp As New CServiceGroupData() With {.name = "Export"}
         grp.insert()
+        ' as the module makes it: in no price list; haarvariante is one of the columns left out
         Dim svc As New CServiceData("Färben", grp.id)
         svc.price = 45D
-        svc.pricelist = 1
+        svc.hairVariant = 7777
         svc.insert()
         CApplicationManager.UserDataDirectory = _folder
 
@@ -323,7 +324,23 @@ Public Class StaffJobTests
         exportManger.ExportTables(CStr(CApplicationManager.UserDataDirectory))
 
         thisField.SetValue(Nothing, Nothing)
-        StringAssert.Contains("Färben", File.ReadAllText(Path.Combine(_folder, "dienstleistung.csv")))
+        Dim csv As String = File.ReadAllText(Path.Combine(_folder, "dienstleistung.csv"))
+        StringAssert.Contains("Färben", csv)
+        StringAssert.DoesNotContain("7777", csv)
+    End Sub
+
+    ' A task of a planned service takes the type and the performer chosen in its dialog.
+    <Test>
+    Public Sub PlanningTaskTakesTheTypeAndPerformerChosen()
+        Using dlg As New DlgPlanningDetail()
+            dlg.data = New CTaskPlanningData()
+            dlg.Show()
+            dlg.edTyp.Text = "Einwirkzeit"
+            dlg.edWho.Text = "Auszubildende/r"
+            Dim task As CTaskPlanningData = dlg.data
+            Assert.AreEqual(2, task.type)
+            Assert.AreEqual(2, task.who)
+        End Using
     End Sub
 
     Private Shared Sub SelectGroup(list As DevExpress.XtraEditors.ImageListBoxControl, groupId As Integer)
@@ -342,7 +359,7 @@ Public Class StaffJobTests
         frm.dbBezeichnung.EditValue = "Haaröl " & ean
         frm.dbArtikelnummer.EditValue = ean
         frm.dbPreisVK.EditValue = 12.5D
-        frm.dbMwst_satz.EditValue = 19D
+        frm.dbMwst_satz.Text = "19 %"
         frm.dbLagerhaltung.Checked = True
         frm.RBarSave.PerformClick()
         ' A double click opens the stock amount; Enter books the typed amount.
@@ -353,7 +370,7 @@ Public Class StaffJobTests
     End Function
 
     ' Job 60: an article with EAN, price, VAT and stock 10 entered in the module is saved and found
-    ' by its EAN.
+    ' by its EAN; the VAT chosen is stored as its index in the VAT set, as the register reads it.
     <Test>
     Public Sub NewArticleIsSavedAndFoundByEan()
         Dim frm As New MdiArtikelverwaltung()
@@ -362,7 +379,8 @@ Public Class StaffJobTests
         Assert.Greater(art.id, 0)
         Assert.AreEqual("Haaröl 4006000111222", art.name)
         Assert.AreEqual(12.5D, art.price)
-        Assert.AreEqual(19D, art.vat)
+        Assert.AreEqual(2D, art.vat)
+        Assert.AreEqual(19D, art.vatValue)
         Assert.AreEqual(10, art.stockAmount)
         Assert.IsTrue(art.onStock)
     End Sub
@@ -436,6 +454,36 @@ Public Class StaffJobTests
         Assert.AreEqual("Kur Import", a.name)
         Assert.AreEqual(12.4D, a.price)
         Assert.Greater(New CArticleData("4006000222111", ESearchKind.byEAN).id, 0)
+    End Sub
+
+    ' A CSV without a VAT column: the VAT rates of the VAT set are offered, the one chosen is taken
+    ' and both articles are imported.
+    <Test>
+    Public Sub CsvWithoutVatColumnImportsBothWithTheRateChosen()
+        Dim csv As String = Path.Combine(_folder, "ohne_mwst.csv")
+        File.WriteAllLines(csv, {"4006000333111;Gel Import", "4006000333222;Wachs Import"}, Text.Encoding.Default)
+        Dim importer As New CImportArticles(New DevExpress.XtraEditors.ProgressBarControl(), New DevExpress.XtraEditors.LabelControl())
+        importer.importfile = csv
+        Assert.AreEqual(0, importer.ImportArticles().Count)
+        importer.RedimMapping(2)
+        importer.SetMapping(0, "interne_artikel_nr")
+        importer.SetMapping(1, "bezeichnung")
+        Dim offered As New List(Of String)
+        Using t As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each dlg As DlgEingabeAuswahl In Application.OpenForms.OfType(Of DlgEingabeAuswahl)().Where(Function(f) f.Visible).ToList()
+                                       offered.AddRange(dlg.Eingabe.Properties.Items.Cast(Of Object)().Select(Function(o) CStr(o)))
+                                       dlg.Eingabe.Text = "7"
+                                       dlg.Ok_Button.PerformClick()
+                                   Next
+                               End Sub
+            t.Start()
+            importer.Import(False, {";"c}, False, "interne_artikel_nr", 3)
+        End Using
+
+        CollectionAssert.AreEqual({"0", "7", "19"}, offered)
+        Assert.AreEqual(2, importer.NewArticles)
+        Assert.AreEqual(7D, New CArticleData("4006000333222", ESearchKind.byEAN).vat)
     End Sub
 
     ' Job 66: a bonus system of one point per euro, set in the bonus module, gives 30 points for a

@@ -467,6 +467,10 @@ INSERT INTO "premiumsystemstandard_typ_lu" ("id", "bezeichnung") VALUES (2, 'Die
 INSERT INTO "premiumsystemstandard_typ_lu" ("id", "bezeichnung") VALUES (3, 'Umsatz Take-Home Produkte');
 INSERT INTO "welle_typ_lu" ("id", "bezeichnung") VALUES (1, 'Dauerwelle');
 INSERT INTO "welle_typ_lu" ("id", "bezeichnung") VALUES (2, 'Volumenwelle');
+INSERT INTO "service_task_typ" ("id", "bezeichnung") VALUES (1, 'Behandlung');
+INSERT INTO "service_task_typ" ("id", "bezeichnung") VALUES (2, 'Einwirkzeit');
+INSERT INTO "service_task_perform_lu" ("id", "bezeichnung") VALUES (1, 'Friseur/in');
+INSERT INTO "service_task_perform_lu" ("id", "bezeichnung") VALUES (2, 'Auszubildende/r');
 INSERT INTO "farbtyp_lu" ("id", "bezeichnung") VALUES (1, 'Oxidationsfarbe');
 INSERT INTO "farbtyp_lu" ("id", "bezeichnung") VALUES (2, 'Intensivtönung');
 INSERT INTO "farbtyp_lu" ("id", "bezeichnung") VALUES (3, 'Blondierung');
