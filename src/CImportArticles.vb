@@ -307,6 +307,8 @@ Public Class CImportArticles
                             generalVatValue = a.vat
                         End If
                     End If
+                    ' artikel.mwst_satz holds the index of the VAT set, the file and the dialog give the rate
+                    a.vat = If(GlobalCache.VatSkr.vatDataByValue(a.vat)?.id_intern, 0)
                     a.insert()
                     ' An id still at 0 or below after insert means creation failed; the lookup
                     ' below only serves to explain why in the error file.
@@ -364,6 +366,7 @@ Public Class CImportArticles
                 ElseIf myAction = EMyAction.ImportNewArticles Then
                     ' do nothing
                 Else
+                    a.vat = If(GlobalCache.VatSkr.vatDataByValue(a.vat)?.id_intern, 0)
                     a.update(preserveArticleGroups)
                     If a.hasError Then
                         cntr2 = cntr2 + 1

@@ -453,6 +453,7 @@ Public Class StaffJobTests
         Dim a As New CArticleData("4006000222222", ESearchKind.byEAN)
         Assert.AreEqual("Kur Import", a.name)
         Assert.AreEqual(12.4D, a.price)
+        Assert.AreEqual(19D, a.vatValue)
         Assert.Greater(New CArticleData("4006000222111", ESearchKind.byEAN).id, 0)
     End Sub
 
@@ -483,7 +484,7 @@ Public Class StaffJobTests
 
         CollectionAssert.AreEqual({"0", "7", "19"}, offered)
         Assert.AreEqual(2, importer.NewArticles)
-        Assert.AreEqual(7D, New CArticleData("4006000333222", ESearchKind.byEAN).vat)
+        Assert.AreEqual(7D, New CArticleData("4006000333222", ESearchKind.byEAN).vatValue)
     End Sub
 
     ' Job 66: a bonus system of one point per euro, set in the bonus module, gives 30 points for a
