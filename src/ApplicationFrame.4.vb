@@ -656,7 +656,7 @@ Partial Public Class ApplicationFrame
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
         closeViaMenu = True
         If CloseApplication() Then
-            Application.Exit()
+            Close()
         End If
     End Sub
 

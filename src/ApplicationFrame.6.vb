@@ -374,7 +374,6 @@ Partial Public Class ApplicationFrame
         Dim server As String = CConfiguration.SysGetProfile("EmailReceiveServerName", "")
         Dim userName As String = CConfiguration.SysGetProfile("EmailReceiveScheduleSyncUser", "")
         Dim password As String = CConfiguration.SysGetProfile("EmailReceiveScheduleSyncPwd", "")
-        Dim tls As Boolean = CConfiguration.SysGetProfile("EmailReceiveScheduleSyncPwd", "")
 
         If (server <> "" And userName <> "") Then
             If Not CommandServiceBW.IsBusy Then
@@ -422,10 +421,11 @@ Partial Public Class ApplicationFrame
                 syncThread.aFrame.RBarSynchronizing.Visibility = BarItemVisibility.Always
                 syncThread.aFrame.ApplicationStatusBar.Refresh()
                 If syncThread IsNot Nothing Then
-                    If syncThread.eMailReceiver.ReceiveMail(False) Then
+                    If syncThread.eMailReceiver.ReceiveMail(True) Then
                         With syncThread.emailList
                             For i As Integer = 0 To .Count - 1
                                 Try
+                                    .Item(i).Decrypt("SYNC_ENCRYPTION_KEY")
                                     If .Item(i).Subject.Contains(CSyncAppointment.SyncSubject) Then
                                         syncObject = New CSyncAppointment(.Item(i).text, "", Nothing)
                                     ElseIf .Item(i).Subject.Contains(CSyncEmployee.SyncSubject) Then

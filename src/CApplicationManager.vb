@@ -176,6 +176,7 @@ Public Class CApplicationManager
 
             If Not IO.Directory.Exists(ImportDirectory) Then IO.Directory.CreateDirectory(ImportDirectory)
             If Not IO.Directory.Exists(ExportDirectory) Then IO.Directory.CreateDirectory(ExportDirectory)
+            If Not IO.Directory.Exists(SystemDataDirectory) Then IO.Directory.CreateDirectory(SystemDataDirectory)
 
             UserDataDirectory = System.Windows.Forms.Application.LocalUserAppDataPath
 

@@ -99,6 +99,7 @@ Partial Public Class MdiTerminplaner
                                         message.cc = ""
                                         message.Subject = .Subject
                                         message.text = constemail.Message
+                                        message.Encrypt("SYNC_ENCRYPTION_KEY")
                                         message.From = senddata.SenderEmailAdr
                                         message.FromName = senddata.SenderName
                                         emailSend.Save(message, "")
@@ -180,6 +181,7 @@ Partial Public Class MdiTerminplaner
                         With constThreadVar.emailList
                             For i As Integer = 0 To .Count - 1
                                 If .Item(i).Subject.Contains(constThreadVar.SubjectKeyword) Then
+                                    .Item(i).Decrypt("SYNC_ENCRYPTION_KEY")
                                     Using syncappointmentObj As New CSyncAppointment(.Item(i).text, "", Nothing)
                                         syncappointmentObj.Synchronize()
                                     End Using

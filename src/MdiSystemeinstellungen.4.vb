@@ -403,7 +403,7 @@ Partial Public Class MdiSystemeinstellungen
 
                 CConfiguration.SysSetProfile("CheckForUpdates", AutoUpdate.Checked, "")
 
-                CConfiguration.SysSetProfile("CalrodexFtpHost", SysCalrodexFtpServer.Text, "")
+                CConfiguration.SysSetProfile("SalonpilotFtpHost", SysCalrodexFtpServer.Text, "")
 
                 CConfiguration.SysSetProfile("AutoStatisticsSendTo", StatisticsSendEmailTo.Text, "")
                 CConfiguration.SysSetProfile("AutoStatisticsSentInterval", CInt(SendStatisticDate.EditValue), "")

@@ -256,7 +256,7 @@ Partial Public Class MdiSystemeinstellungen
                 Dim smsProHost = CConfiguration.SysGetProfile("SalonpilotFtpHost", "")
                 ' An empty or missing host keeps the text already in the control.
                 If Not String.IsNullOrEmpty(smsProHost) Then
-                    SysSalonpilotFtpServer.Text = smsProHost
+                    SysCalrodexFtpServer.Text = smsProHost
                 End If
 
                 StatisticsSendEmailTo.EditValue = CConfiguration.SysGetProfile(Of String)("AutoStatisticsSendTo", "", "")

@@ -80,7 +80,7 @@ Partial Public Class MdiSystemeinstellungen
         ' Clearing first keeps files from the main and the Auto directory from mixing when
         ' AutoBckFlag is toggled.
         backupFiles.Clear()
-        Dim dir As String = CConfiguration.SysGetProfile("BackupDirectory", "")
+        Dim dir As String = CApplicationManager.BackupDirectory
         If AutoBckFlag.Checked Then
             dir += "\Auto\"
         End If

@@ -7,7 +7,8 @@ Imports DevExpress.XtraScheduler
 ''' customers: an appointment made the way the edit form makes it (EditAppointmentController) is
 ''' saved to the termin table and shown in the employee's column after a restart; moving it,
 ''' marking the customer here and deleting it are saved; a booking on a day off asks first; the day
-''' plan; the activity types; a task due in one minute raises its reminder.
+''' plan; the activity types; a task due in one minute raises its reminder; a moved appointment
+''' reaches the other branch's book through the sync mail (local SMTP and POP3 on 127.0.0.1).
 ''' </summary>
 <TestFixture, NonParallelizable>
 Public Class AppointmentJobTests
@@ -422,5 +423,79 @@ Public Class AppointmentJobTests
         Finally
             CloseBook(f)
         End Try
+    End Sub
+
+    ' Job 86: an appointment moved in the book goes out through the outbox as an encrypted "Sync
+    ' Schedule" mail; in the other branch (its own data folder) the receive timer's step fetches it
+    ' from the POP3 box, applies it to that book and deletes it from the box.
+    <Test>
+    Public Sub MovedAppointmentArrivesInTheOtherBranchAndLeavesTheBox()
+        RemoveAll()
+        Dim user As Object = CApplicationManager.UserDataDirectory
+        CApplicationManager.UserDataDirectory = Path.Combine(_folder, "user")
+        Dim outbox As String = Path.Combine(_folder, "user", "Outbox")
+        Using server As New OutsideTests.LocalMailServer("geheim")
+            CEmailSendConnectionData.SaveConnectionData("127.0.0.1", "salon", "geheim", "Salon", "salon@example.de", "",
+                                                        CEmailSendConnectionData.E_AUTHMODE.LOGIN, False, server.SmtpPort, False)
+            Dim f = OpenBook()
+            Try
+                ' an appointment with its GUID (the assistant's appointments carry one), moved with sending on
+                Dim apt = MakeAppointment(f, _tomorrow.AddHours(10), 45, _employees(0), "Straehnen")
+                apt.CustomFields("GUID") = "A-" & Guid.NewGuid().ToString()
+                CConfiguration.SysSetProfile("SubsidiarySync SendMode", 3, "")
+                CConfiguration.SysSetProfile("SubsidiarySync SendToEmailAddress", "filiale2@example.de", "")
+                apt.Start = _tomorrow.AddHours(12)
+                ' EmailThread saves the mail into the outbox in the background
+                Dim waited = Stopwatch.StartNew()
+                While (Not Directory.Exists(outbox) OrElse Directory.GetFiles(outbox, "*.msg").Length = 0) AndAlso waited.ElapsedMilliseconds < 10000
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                End While
+            Finally
+                CConfiguration.SysSetProfile("SubsidiarySync SendMode", 0, "")
+                CloseBook(f)
+            End Try
+            Using sender As New CEmailSender(New CEmailSendConnectionData())
+                sender.SendMailFromOutbox("")
+            End Using
+            Assert.AreEqual(1, server.Mails.Count)
+            StringAssert.Contains("Subject: Sync Schedule", server.Mails(0))
+            StringAssert.DoesNotContain("Straehnen", server.Mails(0))
+
+            Environment.SetEnvironmentVariable("SALONPILOT_DATA", Path.Combine(_folder, "filiale2"))
+            CDatabaseManager.this = Nothing
+            CDatabaseManager.Create().InitConfig()
+            CDatabaseManager.Create().Init("", "")
+            CConfiguration.InitConfigCache()
+            Dim reader As FieldInfo = GetType(ApplicationFrame).GetField("AsyncEmailReaderObject", BindingFlags.NonPublic Or BindingFlags.Static)
+            Try
+                ' the sync box as the e-mail tab saves it; the receiver on the server's port (the program's is 110)
+                Dim password As String = New CCryptWrapper("sync" & "127.0.0.1").EncryptData("geheim")
+                CConfiguration.SysSetProfile("EmailReceiveServerName", "127.0.0.1", "")
+                CConfiguration.SysSetProfile("EmailReceiveScheduleSyncUser", "sync", "")
+                CConfiguration.SysSetProfile("EmailReceiveScheduleSyncPwd", password, "")
+                reader.SetValue(Nothing, New CThreadSimpleEmailReceiver With {.eMailReceiver = New CEmailReceiver("127.0.0.1", "sync", password, server.Pop3Port, False)})
+                ' CommandServiceTimer_Tick
+                Dim frame = ApplicationFrame.Create()
+                frame.ReceiveCommandsAsEmail()
+                Dim waited = Stopwatch.StartNew()
+                While frame.CommandServiceBW.IsBusy AndAlso waited.ElapsedMilliseconds < 10000
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                End While
+                Dim arrived As CAppointmentData = StoredAppointments().Single()
+                Assert.AreEqual("Straehnen", arrived.subject)
+                Assert.AreEqual(_tomorrow.AddHours(12), arrived.startDate)
+                Assert.AreEqual(0, server.Mails.Count)
+            Finally
+                reader.SetValue(Nothing, Nothing)
+                Environment.SetEnvironmentVariable("SALONPILOT_DATA", _folder)
+                CDatabaseManager.this = Nothing
+                CDatabaseManager.Create().InitConfig()
+                CDatabaseManager.Create().Init("", "")
+                CConfiguration.InitConfigCache()
+                CApplicationManager.UserDataDirectory = user
+            End Try
+        End Using
     End Sub
 End Class

@@ -8,9 +8,9 @@ Imports calrodex.TSE
 ''' <summary>
 ''' The device and data-safety jobs on a fresh data folder: the TSE set up as DlgTseSetup does it, its
 ''' status and a sale signed on it (and the offline path without it), the card terminal as the
-''' settings tab and the checkout use it, backup and restore, the outbox sender, the branch sync
-''' round trip, archiving old appointments, the feedback mail and the about box; mail servers are
-''' small local ones on 127.0.0.1.
+''' settings tab and the checkout use it, backup and restore, the outbox sender, archiving old
+''' appointments, the feedback mail and the about box; mail servers are small local ones on
+''' 127.0.0.1.
 ''' </summary>
 <TestFixture, NonParallelizable>
 Public Class DeviceJobTests
@@ -64,7 +64,7 @@ Public Class DeviceJobTests
     ''' Runs work with a main window of its own (the program makes one per run, so the global
     ''' variables it registers are cleared around it).
     ''' </summary>
-    Private Shared Sub WithFrame(work As Action(Of ApplicationFrame))
+    Friend Shared Sub WithFrame(work As Action(Of ApplicationFrame))
         Dim globals As IDictionary = CType(GetType(CGlobalVariables).GetField("variableList", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), IDictionary)
         globals.Clear()
         Try
@@ -92,7 +92,7 @@ Public Class DeviceJobTests
 
     ''' <summary>The folders the program has read (and keeps) are read anew from the next data folder.</summary>
     Private Shared Sub ForgetFolders()
-        For Each name As String In {"_DataDirectory", "_BackupDirectory", "_GoBDDirectory", "_ImportDirectory", "_ExportDirectory"}
+        For Each name As String In {"_DataDirectory", "_BackupDirectory", "_GoBDDirectory", "_ImportDirectory", "_ExportDirectory", "_SystemDataDirectory"}
             GetType(CApplicationManager).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Nothing)
         Next
     End Sub
@@ -194,7 +194,9 @@ Public Class DeviceJobTests
         ' the terminal's profile beside its library, with the keys WriteTerminalProfile writes
         Dim programFolder As String = Path.GetDirectoryName(GetType(CCashCardTeleCash).Assembly.Location)
         Dim ini As String = Path.Combine(programFolder, "cardterm.ini")
-        Dim journal As String = Path.Combine(_folder, "cardterm.prn")
+        ' the journal in the System folder of the data folder, as WriteTerminalProfile names it
+        StartWithoutFolderSettings()
+        Dim journal As String = CApplicationManager.SystemDataDirectory & "\cardterm.prn"
         IO.File.WriteAllText(ini, "[Port]" & vbCrLf & "ComPort=" & terminal.CCConnection & vbCrLf & "[Haendler]" & vbCrLf &
                              "Terminal-ID=" & terminal.CCTerminalID & vbCrLf & "Terminal=" & terminal.CCDevice & vbCrLf &
                              "[Printing]" & vbCrLf & "Printfile=" & journal & vbCrLf)
@@ -240,6 +242,33 @@ Public Class DeviceJobTests
         Assert.AreEqual(0, New CCustomerData(id).id)
         Assert.AreEqual("", CBackup.RecoverDBases(zip))
         Assert.AreEqual("Sicherung", New CCustomerData(id).nachname)
+    End Sub
+
+    ' A fresh install (no backup folder set): a day chosen under "Daten wiederherstellen" lists the
+    ' backup "Datensicherung jetzt durchführen" wrote.
+    <Test>
+    Public Sub FreshInstallListsTheBackupOfTheChosenDay()
+        Environment.SetEnvironmentVariable("SALONPILOT_DATA", Path.Combine(_folder, "neu"))
+        CDatabaseManager.this = Nothing
+        CDatabaseManager.Create().InitConfig()
+        CDatabaseManager.Create().Init("", "")
+        CConfiguration.InitConfigCache()
+        Try
+            StartWithoutFolderSettings()
+            Assert.AreNotEqual("", CBackup.BackupDBases(""))
+            Dim form As New MdiSystemeinstellungen()
+            GC.SuppressFinalize(form)
+            form.XtraTabControlSystem.SelectedTabPage = form.XtraTabPageBackup
+            form.DayOfBackup.EditValue = Date.Today
+            Assert.AreEqual(1, form.TimeOfBackup.Items.Count)
+        Finally
+            Environment.SetEnvironmentVariable("SALONPILOT_DATA", Path.Combine(_folder, "data"))
+            CDatabaseManager.this = Nothing
+            CDatabaseManager.Create().InitConfig()
+            CDatabaseManager.Create().Init("", "")
+            CConfiguration.InitConfigCache()
+            StartWithoutFolderSettings()
+        End Try
     End Sub
 
     <Test>
@@ -324,65 +353,6 @@ Public Class DeviceJobTests
     Private Shared Function Appointments() As List(Of CAppointmentData)
         Return If(CAppointmentData.retrieveList(""), New List(Of CAppointmentData))
     End Function
-
-    <Test>
-    Public Sub ChangedAppointmentArrivesInTheOtherBranchThroughTheMailRoundTrip()
-        Dim branchA As String = Environment.GetEnvironmentVariable("SALONPILOT_DATA")
-        Dim branchB As String = Path.Combine(_folder, "filiale2")
-        Using server As New SmtpServer("geheim")
-            CEmailSendConnectionData.SaveConnectionData("127.0.0.1", "salon", "geheim", "Salon", "salon@example.de", "",
-                                                        CEmailSendConnectionData.E_AUTHMODE.LOGIN, False, server.Port, False)
-            ' branch A: an appointment is changed; SendChangedAppointmentsAsEmail and EmailThread_DoWork
-            ' put its sync message into the outbox, the outbox sender mails it
-            Dim a As New CAppointmentData()
-            a.subject = "Filialtermin Strähnen"
-            a.startDate = Date.Today.AddDays(3).AddHours(11)
-            a.endDate = a.startDate.AddHours(1)
-            a.customerName = "Sync, Susi"
-            a.insert()
-            Dim changed As New CAppointmentData(a.UID)
-            Dim sync As New CSyncInfo(a.UID, CSyncMethod.Updated)
-            Dim message As New CEmailMessage()
-            message.recipient = "filiale2@example.de"
-            message.Subject = "Sync Schedule " & GlobalCache.Now.ToString
-            message.text = changed.GetSyncData(";", False) & ";ACTION=" & sync.Action_ToString
-            Using s As New CEmailSender(New CEmailSendConnectionData())
-                s.Save(message, "")
-                s.SendMailFromOutbox("")
-                Assert.IsFalse(s.hasErrors, s.errMessage)
-            End Using
-            Assert.AreEqual(1, server.Mails.Count)
-
-            ' branch B, its own data folder: CommandServiceBW_DoWork fetches the mail by POP3
-            Environment.SetEnvironmentVariable("SALONPILOT_DATA", branchB)
-            CDatabaseManager.this = Nothing
-            CDatabaseManager.Create().InitConfig()
-            CDatabaseManager.Create().Init("", "")
-            Try
-                Assert.IsFalse(Appointments().Any(Function(x) x.subject = a.subject))
-                Dim encrypted As String = New CCryptWrapper("sync" & "127.0.0.1").EncryptData("geheim")
-                Using r As New CEmailReceiver("127.0.0.1", "sync", encrypted, server.Pop3Port, False)
-                    Assert.IsTrue(r.ReceiveMail(False))
-                    For i As Integer = 0 To r.ReceivedMailList.Count - 1
-                        If r.ReceivedMailList.Item(i).Subject.Contains(CSyncAppointment.SyncSubject) Then
-                            Using syncObject As New CSyncAppointment(r.ReceivedMailList.Item(i).text, "", Nothing)
-                                syncObject.Synchronize()
-                            End Using
-                        End If
-                    Next
-                End Using
-                Dim arrived As CAppointmentData = Appointments().FirstOrDefault(Function(x) x.subject = a.subject)
-                Assert.IsNotNull(arrived)
-                Assert.AreEqual(a.startDate, arrived.startDate)
-                Assert.AreEqual("Sync, Susi", arrived.customerName)
-            Finally
-                Environment.SetEnvironmentVariable("SALONPILOT_DATA", branchA)
-                CDatabaseManager.this = Nothing
-                CDatabaseManager.Create().InitConfig()
-                CDatabaseManager.Create().Init("", "")
-            End Try
-        End Using
-    End Sub
 
     <Test>
     Public Sub FeedbackMailArrivesWithTheDatabaseBackupAttached()
@@ -555,23 +525,13 @@ Public Class DeviceJobTests
         Public ReadOnly Mails As New List(Of String)
         Private ReadOnly _password As String
         Private ReadOnly _listener As New TcpListener(IPAddress.Loopback, 0)
-        Private ReadOnly _pop3 As New TcpListener(IPAddress.Loopback, 0)
 
         Public Sub New(password As String)
             _password = password
             _listener.Start()
-            _pop3.Start()
             Dim t As New Thread(Sub() Serve(_listener, AddressOf Session)) With {.IsBackground = True}
             t.Start()
-            Dim t2 As New Thread(Sub() Serve(_pop3, AddressOf Pop3)) With {.IsBackground = True}
-            t2.Start()
         End Sub
-
-        Public ReadOnly Property Pop3Port As Integer
-            Get
-                Return CType(_pop3.LocalEndpoint, IPEndPoint).Port
-            End Get
-        End Property
 
         Public ReadOnly Property Port As Integer
             Get
@@ -631,46 +591,8 @@ Public Class DeviceJobTests
             Loop
         End Sub
 
-
-        Private Sub Pop3(reader As StreamReader, writer As StreamWriter)
-            Dim box As List(Of String)
-            SyncLock Mails
-                box = New List(Of String)(Mails)
-            End SyncLock
-            writer.WriteLine("+OK ready")
-            Do
-                Dim line As String = reader.ReadLine()
-                If line Is Nothing Then Return
-                Dim parts As String() = line.Split(" "c)
-                Select Case parts(0).ToUpperInvariant()
-                    Case "CAPA"
-                        writer.WriteLine("+OK") : writer.WriteLine("USER") : writer.WriteLine("UIDL") : writer.WriteLine(".")
-                    Case "STAT"
-                        writer.WriteLine(String.Format("+OK {0} {1}", box.Count, box.Sum(Function(m) m.Length)))
-                    Case "LIST", "UIDL"
-                        writer.WriteLine("+OK")
-                        For i As Integer = 0 To box.Count - 1
-                            writer.WriteLine(String.Format("{0} {1}", i + 1, If(parts(0).ToUpperInvariant() = "LIST", box(i).Length.ToString(), "m" & i.ToString())))
-                        Next
-                        writer.WriteLine(".")
-                    Case "RETR"
-                        writer.WriteLine("+OK")
-                        For Each l As String In box(CInt(parts(1)) - 1).Split({vbCrLf}, StringSplitOptions.None)
-                            writer.WriteLine(If(l.StartsWith("."), "." & l, l))
-                        Next
-                        writer.WriteLine(".")
-                    Case "QUIT"
-                        writer.WriteLine("+OK bye")
-                        Return
-                    Case Else
-                        writer.WriteLine("+OK")
-                End Select
-            Loop
-        End Sub
-
         Public Sub Dispose() Implements IDisposable.Dispose
             _listener.Stop()
-            _pop3.Stop()
         End Sub
     End Class
 

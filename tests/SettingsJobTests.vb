@@ -324,6 +324,34 @@ Public Class SettingsJobTests
         Assert.AreEqual("/srv/sicherung", CConfiguration.SysGetProfile(Of String)("BackupDirectory", "", ""))
     End Sub
 
+    ' 82: "Wichtige Einstellungen": the FTP host typed in the field a double-click on the update group
+    ' shows is saved (RBarSave) under the name the update check reads, and shown on the next visit.
+    <Test>
+    Public Sub FtpHostTypedInTheSettingsIsTheOneTheUpdateCheckReads()
+        Dim form As New MdiSystemeinstellungen()
+        GC.SuppressFinalize(form)
+        Dim host = CType(GetType(MdiSystemeinstellungen).GetField("_SysCalrodexFtpServer", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), DevExpress.XtraEditors.TextEdit)
+        ' the save switches the main window's bank button and sets up the TSE anew (the main window
+        ' is made without its update check at start)
+        CConfiguration.SysSetProfile("CheckForUpdates", False, "")
+        CTseManager.Create(New CCompanyData())
+        DeviceJobTests.WithFrame(Sub(frame)
+                                     Using answers As New DialogAnswers()
+                                         form.XtraTabControlSystem.SelectedTabPage = form.XtraTabPageMisc
+                                         CallPrivate(form, GetType(MdiSystemeinstellungen), "AutoUpdateGroup_DoubleClick", Nothing, EventArgs.Empty)
+                                         host.Text = "127.0.0.1:2121"
+                                         CallPrivate(form, GetType(MdiSystemeinstellungen), "RBarSave_ItemClick", Nothing, Nothing)
+                                     End Using
+                                 End Sub)
+        CTseManager.SetTSEInvalid()
+        ' CUpdateSalonpilot.DownloadData connects to this host
+        Assert.AreEqual("127.0.0.1:2121", CConfiguration.SysGetProfile("SalonpilotFtpHost", ""))
+        host.Text = ""
+        form.XtraTabControlSystem.SelectedTabPage = form.XtraTabPageBackup
+        form.XtraTabControlSystem.SelectedTabPage = form.XtraTabPageMisc
+        Assert.AreEqual("127.0.0.1:2121", host.Text)
+    End Sub
+
     ' 83: RBarRepairCashAccount with a wrong support password: refused, no repair asked for.
     <Test>
     Public Sub WrongSupportPasswordIsRefused()
