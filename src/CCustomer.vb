@@ -105,7 +105,7 @@ Public Class CCustomer
         Return retval
     End Function
     Public Function GetCustomerById(ByVal id As String) As CCustomerData
-        Dim cls As New CCustomerData(id)
+        Dim cls As New CCustomerData(CInt(id))
 
         If cls.hasError Then
             Return Nothing

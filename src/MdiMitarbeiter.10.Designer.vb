@@ -626,9 +626,11 @@ Partial Class MdiMitarbeiter
         Me.dbArbeitszeit.MainView = Me.dbArbeitszeitView
         Me.dbArbeitszeit.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.dbArbeitszeitView})
         Me.dbArbeitszeitView.GridControl = Me.dbArbeitszeit
+        Me.dbArbeitszeit.DataSource = Me.ArbeitstagBindingSource
         Me.dbProvisionGrid.MainView = Me.dbProvisionGridView
         Me.dbProvisionGrid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.dbProvisionGridView})
         Me.dbProvisionGridView.GridControl = Me.dbProvisionGrid
+        Me.dbProvisionGrid.DataSource = Me.ProvisionBindingSource
         Me.Fehlzeit_mitarbeiterGridView.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colid2, Me.colmitarbeiter_id1, Me.colgrund, Me.colabwesend_von, Me.colabwesend_bis, Me.coltage_abwesend})
         Me.colid2.FieldName = "id"
         Me.colid2.Caption = "id"
@@ -1547,6 +1549,7 @@ Partial Class MdiMitarbeiter
         Me.MonthlyDataVGrid.Name = "MonthlyDataVGrid"
         Me.MonthlyDataVGrid.Location = New System.Drawing.Point(10, 42)
         Me.MonthlyDataVGrid.Size = New System.Drawing.Size(880, 260)
+        Me.MonthlyDataVGrid.DataSource = Me.MonatBindingSource
         Me.MATabMonthly.Controls.Add(Me.MonthlyDataVGrid)
         '
         'MonthlyChart
@@ -1597,6 +1600,7 @@ Partial Class MdiMitarbeiter
         Me.MATabMonthly.Controls.Add(Me.LabelControl7)
         Me.ComboPalette.Location = New System.Drawing.Point(170, 616)
         Me.ComboPalette.Size = New System.Drawing.Size(260, 24)
+        Me.ComboPalette.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.ImageComboBoxItem() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Nature Colors", 0, -1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Pastel Kit", 1, -1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("In A Fog", 2, -1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Northern Lights", 3, -1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Chameleon", 4, -1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Grayscale", 5, -1)})
         Me.MATabMonthly.Controls.Add(Me.ComboPalette)
         '
         'dbPassportSerial

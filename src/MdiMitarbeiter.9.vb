@@ -34,12 +34,14 @@ Partial Public Class MdiMitarbeiter
 
 #Region "Provision"
     ''' <summary>
-    ''' The commission tiers are shown only for an employee with a commission model; the factor
-    ''' column belongs to model 1 (base salary plus commission) only.
+    ''' The commission tab enables its ribbon items. The commission tiers are shown only for an
+    ''' employee with a commission model; the factor column belongs to model 1 (base salary plus
+    ''' commission) only.
     ''' </summary>
     Private Sub displayProvisionGroups()
         Dim model As Integer = 0
         If dbProvisionsmodell.EditValue IsNot Nothing AndAlso Not IsDBNull(dbProvisionsmodell.EditValue) Then model = CInt(dbProvisionsmodell.EditValue)
+        RibbonGroupEnable(RibGrpProvision, True)
         ProvisionGroup.Visible = model <> 0
         dbProvisionGrid.Visible = model <> 0
         If dbProvisionGridView.Columns("faktor_ab") IsNot Nothing Then dbProvisionGridView.Columns("faktor_ab").Visible = (model = 1)

@@ -21,6 +21,7 @@ Partial Class MyAppointmentEditForm
     Private Sub InitializeComponent()
         Me.LabelCustomer = New DevExpress.XtraEditors.LabelControl()
         Me.txCustomerName = New DevExpress.XtraEditors.TextEdit()
+        Me.cmdFindCustomer = New DevExpress.XtraEditors.SimpleButton()
         Me.LabelSubject = New DevExpress.XtraEditors.LabelControl()
         Me.txSubject = New DevExpress.XtraEditors.TextEdit()
         Me.LabelResource = New DevExpress.XtraEditors.LabelControl()
@@ -60,7 +61,14 @@ Partial Class MyAppointmentEditForm
         '
         Me.txCustomerName.Location = New System.Drawing.Point(130, 15)
         Me.txCustomerName.Name = "txCustomerName"
-        Me.txCustomerName.Size = New System.Drawing.Size(330, 26)
+        Me.txCustomerName.Size = New System.Drawing.Size(235, 26)
+        '
+        'cmdFindCustomer
+        '
+        Me.cmdFindCustomer.Location = New System.Drawing.Point(370, 14)
+        Me.cmdFindCustomer.Name = "cmdFindCustomer"
+        Me.cmdFindCustomer.Size = New System.Drawing.Size(90, 28)
+        Me.cmdFindCustomer.Text = "Suchen..."
         '
         'LabelSubject
         '
@@ -188,6 +196,7 @@ Partial Class MyAppointmentEditForm
         Me.Text = "Termin"
         Me.Controls.Add(Me.LabelCustomer)
         Me.Controls.Add(Me.txCustomerName)
+        Me.Controls.Add(Me.cmdFindCustomer)
         Me.Controls.Add(Me.LabelSubject)
         Me.Controls.Add(Me.txSubject)
         Me.Controls.Add(Me.LabelResource)
@@ -220,6 +229,7 @@ Partial Class MyAppointmentEditForm
     End Sub
     Friend WithEvents LabelCustomer As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txCustomerName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmdFindCustomer As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents LabelSubject As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txSubject As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelResource As DevExpress.XtraEditors.LabelControl

@@ -8,6 +8,8 @@ Public Class MyAppointmentEditForm
 
     Private ReadOnly controller As EditAppointmentController
     Private _labels As List(Of CSchedule.CScheduleLabel)
+    ''' <summary>The name that goes with the customer id of the appointment or of the customer chosen.</summary>
+    Private customerName As String
 
     Public Sub New(ByVal control As SchedulerControl, ByVal apt As Appointment, ByVal isNew As Boolean)
         InitializeComponent()
@@ -29,6 +31,24 @@ Public Class MyAppointmentEditForm
             dtEnd.EditValue = .End.Date
             timeEnd.EditValue = .End
         End With
+        customerName = controller.CustomerName
+    End Sub
+
+    ''' <summary>
+    ''' Chooses the customer in the customer search. Without a chosen file the names typed there
+    ''' stand for the walk-in customer (999999), as in the appointment assistant.
+    ''' </summary>
+    Private Sub cmdFindCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFindCustomer.Click
+        Using customerSearch As New DlgKundensuche(Me)
+            customerSearch.familyName = Trim(Split(txCustomerName.Text, ",")(0))
+            If customerSearch.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Return
+            Dim customer As CCustomerData = customerSearch.customerData
+            controller.CustomerID = CStr(If(customer.id > 0, customer.id, 999999))
+            controller.CustomerVIP = customer.vip
+            controller.CustomerBirthday = customer.geburtstag
+            customerName = Trim(customer.nachname) & ", " & Trim(customer.vorname)
+            txCustomerName.Text = customerName
+        End Using
     End Sub
 
     ''' <summary>
@@ -66,7 +86,14 @@ Public Class MyAppointmentEditForm
         End If
 
         With controller
+            ' A name typed here rather than chosen in the search is the walk-in customer.
+            If txCustomerName.Text <> customerName OrElse .CustomerID = "" Then
+                .CustomerID = "999999"
+                .CustomerVIP = False
+                .CustomerBirthday = Nothing
+            End If
             .CustomerName = txCustomerName.Text
+            If String.IsNullOrEmpty(.AppointmentGUID) Then .AppointmentGUID = "A-" & Guid.NewGuid.ToString
             .Subject = txSubject.Text
             .Description = txDescription.Text
             .AllDay = False

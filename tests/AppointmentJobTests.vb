@@ -21,6 +21,8 @@ Public Class AppointmentJobTests
     Private _dismiss As Timer
     ''' <summary>The reason given in the delete dialog.</summary>
     Private _reason As String
+    ''' <summary>The family name typed into the customer search, which then takes its first hit.</summary>
+    Private _searchFor As String
 
     <OneTimeSetUp>
     Public Sub CreateSalon()
@@ -66,6 +68,11 @@ Public Class AppointmentJobTests
                 ask.edReasons.SelectedIndex = 1
                 _reason = ask.Value
                 ask.Ok_Button.PerformClick()
+            End If
+            Dim search = TryCast(frm, DlgKundensuche)
+            If search IsNot Nothing AndAlso search.Visible AndAlso _searchFor IsNot Nothing Then
+                search.edFamilyName.Text = _searchFor
+                search.accept.PerformClick()
             End If
             If frm.GetType().Name = "MessageBoxForm" Then
                 Dim f = frm.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -173,6 +180,52 @@ Public Class AppointmentJobTests
             Assert.AreEqual(2, g.MySchedulerStorage.Resources.Items.Count)
         Finally
             CloseBook(g)
+        End Try
+    End Sub
+
+    ''' <summary>A new appointment of tomorrow in the edit form, as a double click on AB's 10:00 opens it.</summary>
+    Private Function EditForm(f As MdiTerminplaner) As MyAppointmentEditForm
+        Dim apt As Appointment = f.MySchedulerStorage.CreateAppointment(AppointmentType.Normal)
+        apt.Start = _tomorrow.AddHours(10)
+        apt.Duration = TimeSpan.FromMinutes(45)
+        apt.ResourceId = _employees(0)
+        Dim form As New MyAppointmentEditForm(f.dbTerminplaner, apt, True)
+        form.Show()
+        Return form
+    End Function
+
+    ' Job 46/48: an appointment made in the edit form for a customer chosen in its customer search
+    ' is stored with the customer's id and a GUID, and "customer here" marks it; a name only typed in
+    ' the form is stored as the walk-in customer.
+    <Test>
+    Public Sub EditFormStoresTheChosenCustomer()
+        RemoveAll()
+        Dim f = OpenBook()
+        Try
+            Using form = EditForm(f)
+                _searchFor = _customer.nachname
+                form.cmdFindCustomer.PerformClick()
+                _searchFor = Nothing
+                Assert.AreEqual(_customer.nachname & ", " & _customer.vorname, form.txCustomerName.Text)
+                form.Ok_Button.PerformClick()
+            End Using
+            Dim stored = StoredAppointments().Single()
+            Assert.AreEqual(_customer.id, stored.customer_id)
+            StringAssert.StartsWith("A-", stored.UID)
+            Dim apt = f.MySchedulerStorage.GetAppointments(_tomorrow, _tomorrow.AddDays(1)).Single()
+            f.dbTerminplaner.SelectedAppointments.Clear()
+            f.dbTerminplaner.SelectedAppointments.Add(apt)
+            Invoke(f, "setServiceState", MdiTerminplaner.ServiceState.here)
+            Assert.AreEqual(CInt(MdiTerminplaner.ServiceState.here), StoredAppointments().Single().seviceStatus)
+
+            RemoveAll()
+            Using form = EditForm(f)
+                form.txCustomerName.Text = "Lauf, Eva"
+                form.Ok_Button.PerformClick()
+            End Using
+            Assert.AreEqual(999999, StoredAppointments().Single().customer_id)
+        Finally
+            CloseBook(f)
         End Try
     End Sub
 
@@ -393,6 +446,27 @@ Public Class AppointmentJobTests
         End Using
     End Sub
 
+    ' Job 49: the reminder slip of a customer's appointment goes to the receipt printer with the
+    ' customer's name and the time.
+    <Test>
+    Public Sub ReminderSlipNamesTheCustomerAndTheTime()
+        RemoveAll()
+        CConfiguration.SysSetProfile("Invoice Printer Type", 2, "")
+        CConfiguration.SysSetProfile("Invoice Ticket Printer", "bon-termin", "")
+        Dim f = OpenBook()
+        Try
+            Dim apt = MakeAppointment(f, _tomorrow.AddHours(10), 45, _employees(0), "Schnitt")
+            f.dbTerminplaner.SelectedAppointments.Clear()
+            f.dbTerminplaner.SelectedAppointments.Add(apt)
+            Invoke(f, "printAppointment")
+        Finally
+            CloseBook(f)
+        End Try
+        Dim slip = File.ReadAllText(Path.Combine(_folder, "print", "bon-termin"))
+        StringAssert.Contains(_customer.vorname & " " & _customer.nachname, slip)
+        StringAssert.Contains("um 10:00", slip)
+    End Sub
+
     ' Job 45: the activity types are the calendar's labels.
     <Test>
     Public Sub ActivityTypesAreTheCalendarLabels()
@@ -401,6 +475,51 @@ Public Class AppointmentJobTests
             Dim labels = CSchedule.Create.GetLabels()
             Assert.That(labels.Count, [Is].GreaterThanOrEqualTo(6))
             Assert.AreEqual(labels.Count, f.MySchedulerStorage.Appointments.Labels.Count)
+        Finally
+            CloseBook(f)
+        End Try
+    End Sub
+
+    ' Job 50: a task for tonight with a reminder of 15 minutes chosen in the task dialog is saved by OK.
+    <Test>
+    Public Sub TaskDialogSavesTheTaskWithItsReminder()
+        Using dlg As New DlgEditTask(Today, Today.AddHours(23))
+            dlg.Show()
+            dlg.edSubject.Text = "Farbe bestellen"
+            dlg.edTags.EditValue = "Einkauf"
+            dlg.edReminderOn.Checked = True
+            dlg.edReminder.SelectedIndex = 2
+            dlg.cmdOK.PerformClick()
+        End Using
+        Dim task = CTaskData.retrieveListOpenToday(Today, "startzeit").Single(Function(t) t.subject = "Farbe bestellen")
+        Assert.AreEqual(15, task.reminder)
+    End Sub
+
+    ' Job 45: "hide all others" in the employee list hides the other employee's column and stores it
+    ' as hidden, "show all" shows and stores it again; moving CD up puts CD first in the list and the
+    ' columns.
+    <Test>
+    Public Sub EmployeeListHidesShowsAndMovesEmployees()
+        Dim f = OpenBook()
+        Try
+            Dim resources = f.MySchedulerStorage.Resources
+            f.ResourceList.SelectedIndex = 1
+            f.UncheckOthersToolStripMenuItem.PerformClick()
+            Application.DoEvents()
+            Assert.AreEqual({False, True}, resources.Items.Select(Function(r) r.Visible).ToArray())
+            Assert.IsFalse(CResourceData.newByRID(_employees(0)).valid)
+            f.CheckAllToolStripMenuItem.PerformClick()
+            Application.DoEvents()
+            Assert.AreEqual({True, True}, resources.Items.Select(Function(r) r.Visible).ToArray())
+            Assert.IsTrue(CResourceData.newByRID(_employees(0)).valid)
+
+            f.ResourceList.SelectedIndex = 1
+            f.NachObenToolStripMenuItem.PerformClick()
+            Assert.AreEqual("CD", resources.Items(0).Caption)
+            Assert.AreEqual("CD", f.ResourceList.Items(0).ToString())
+            ' the order as before for the other tests
+            f.NachUntenToolStripMenuItem.PerformClick()
+            Assert.AreEqual("AB", resources.Items(0).Caption)
         Finally
             CloseBook(f)
         End Try

@@ -120,6 +120,32 @@ Public Class StaffJobTests
         Assert.IsTrue(CResourceData.newByRID(empl.id).valid)
     End Sub
 
+    ' Job 51: a new employee's empty week shows in the working-time grid; Monday to Friday of the even
+    ' week typed in as 9-17 with a pause 12-13 count 7 hours a day, the copy button gives the odd week
+    ' the same days, and both are saved.
+    <Test>
+    Public Sub WorkingWeekIsEditedInTheGridAndCopied()
+        Dim empl As CEmployeeData = NewEmployee("Clara", "Neu")
+        Dim frm As MdiMitarbeiter = EmployeeModule(empl)
+        frm.MATab.SelectedTabPage = frm.MATabWorkTime
+        Dim view = frm.dbArbeitszeitView
+        Assert.AreEqual(14, view.RowCount)
+        For h = 0 To view.RowCount - 1
+            If CInt(view.GetRowCellValue(h, "evenodd")) = KW.even AndAlso CInt(view.GetRowCellValue(h, "wochentag")) <= 5 Then
+                view.SetRowCellValue(h, "arbeitstag", True)
+                view.SetRowCellValue(h, "von", New Date(1899, 12, 30, 9, 0, 0))
+                view.SetRowCellValue(h, "bis", New Date(1899, 12, 30, 17, 0, 0))
+                view.SetRowCellValue(h, "pause_von", New Date(1899, 12, 30, 12, 0, 0))
+                view.SetRowCellValue(h, "pause_bis", New Date(1899, 12, 30, 13, 0, 0))
+            End If
+        Next
+        frm.CopyEvenToOdd.PerformClick()
+        frm.RBarSave.PerformClick()
+
+        Assert.AreEqual(35D, CEmployee.Create.GetHoursOfTheWeek(empl.id, KW.even))
+        Assert.AreEqual(35D, CEmployee.Create.GetHoursOfTheWeek(empl.id, KW.odd))
+    End Sub
+
     ' A deactivated employee (the state the dialog names) leaves the appointment book on saving.
     <Test>
     Public Sub DeactivatedEmployeeLeavesTheAppointmentBook()
@@ -227,7 +253,9 @@ Public Class StaffJobTests
     End Sub
 
     ' Job 55: a 10 % service commission (model: base salary plus commission) gives 3.00 on a 30.00
-    ' service sold by the employee in the month's overview.
+    ' service sold by the employee in the month's overview. In the module the commission tab offers
+    ' its ribbon items and lists the rule; the monthly figures tab shows the month, and a palette is
+    ' chosen for its chart.
     <Test>
     Public Sub ServiceCommissionOfTenPercentInTheMonthlyOverview()
         Dim empl As CEmployeeData = NewEmployee("Gina", "Roth")
@@ -261,6 +289,15 @@ Public Class StaffJobTests
         Dim month As CMonthlyTurnover = empl.GetTurnover(Today.Year, Today.Month)
         Assert.IsTrue(month.Evaluation(empl), month.errMessage)
         Assert.AreEqual(3D, month.provision)
+
+        Dim frm As MdiMitarbeiter = EmployeeModule(empl)
+        frm.MATab.SelectedTabPage = frm.MATabProvision
+        Assert.IsTrue(frm.RBarProvisionNewS.Enabled)
+        Assert.AreEqual(10D, CDec(frm.dbProvisionGridView.GetRowCellValue(0, "provision_prozent")))
+        frm.MATab.SelectedTabPage = frm.MATabMonthly
+        Assert.AreEqual(3D, CDec(frm.MonthlyDataVGrid.GetCellValue(frm.rowprovision, 0)))
+        frm.ComboPalette.SelectedIndex = frm.ComboPalette.Properties.Items.Count - 1
+        Assert.AreEqual("Grayscale", frm.MonthlyChart.PaletteName)
     End Sub
 
     ' Job 56: sending an employee to a branch puts the sync message into the outbox.

@@ -73,6 +73,10 @@ Namespace sms_pro_terminDataSetTableAdapters
         Public Sub New()
             MyBase.New("resource", My.MySettings.Default.sms_pro_terminConnectionString)
         End Sub
+        
+        Public Overrides Function Fill(ByVal dataTable As sms_pro_terminDataSet.resourceDataTable) As Integer
+            Return Me.FillWhere(dataTable, "ORDER BY resource_order")
+        End Function
     End Class
     
     '''<summary>

@@ -925,16 +925,16 @@ Namespace DevExpress.XtraEditors.Controls
         End Sub
         Public Property Description As String
         Public Property Enabled As Boolean = True
-        Friend StateChanged As Action(Of CheckedListBoxItem)
+        Friend StateChanged As Action(Of CheckedListBoxItem, CheckState)
         Private _checkState As CheckState
 
+        ''' <summary>Set in code on an item of a list, the list takes it and raises ItemChecking and ItemCheck.</summary>
         Public Property CheckState As CheckState
             Get
                 Return _checkState
             End Get
             Set(value As CheckState)
-                _checkState = value
-                StateChanged?.Invoke(Me)
+                If StateChanged Is Nothing Then _checkState = value Else StateChanged(Me, value)
             End Set
         End Property
 
@@ -1103,19 +1103,18 @@ Namespace DevExpress.XtraEditors.Controls
         Protected Overrides Sub OnItemPlaced(index As Integer)
             Dim it = TryCast(Native.Items(index), CheckedListBoxItem)
             If it Is Nothing Then Return
-            it.StateChanged = AddressOf ShowState
-            ShowState(it)
-        End Sub
-
-        Private Sub ShowState(it As CheckedListBoxItem)
-            Dim idx = Native.Items.IndexOf(it)
-            If idx < 0 Then Return
+            it.StateChanged = AddressOf SetState
             Syncing = True
             Try
-                DirectCast(Native, CheckedListBox).SetItemCheckState(idx, it.CheckState)
+                DirectCast(Native, CheckedListBox).SetItemCheckState(index, it.CheckState)
             Finally
                 Syncing = False
             End Try
+        End Sub
+
+        Private Sub SetState(it As CheckedListBoxItem, value As CheckState)
+            Dim idx = Native.Items.IndexOf(it)
+            If idx < 0 Then it.SetStateQuietly(value) Else DirectCast(Native, CheckedListBox).SetItemCheckState(idx, value)
         End Sub
     End Class
 

@@ -26,8 +26,15 @@ Namespace DevExpress.XtraScheduler.UI
         Inherits RepositoryItemComboBox
     End Class
 
+    ''' <summary>A duration: its value is a TimeSpan, chosen from the list or typed.</summary>
     Public Class DurationEdit
         Inherits ComboBoxEdit
+
+        Protected Overrides Function ParseText(text As String) As Object
+            Dim span As TimeSpan
+            If TimeSpan.TryParse(text, span) Then Return span
+            Return MyBase.ParseText(text)
+        End Function
     End Class
 
     ''' <summary>Picks one of the storage's labels (the value is the label's index).</summary>
@@ -158,11 +165,14 @@ Namespace DevExpress.XtraScheduler.UI
                 Return
             End If
             _shown = now
+            ' As the suite does, the list filled anew keeps the index of its selected entry.
+            Dim selected = SelectedIndex
             Items.Clear()
             If _scheduler Is Nothing OrElse _scheduler.Storage Is Nothing Then Return
             For Each r In _scheduler.Storage.Resources.Items
                 Items.Add(New ResourceCheckedListBoxItem(r))
             Next
+            If selected < Items.Count Then SelectedIndex = selected
         End Sub
     End Class
 
