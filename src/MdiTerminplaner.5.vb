@@ -483,7 +483,8 @@ Partial Public Class MdiTerminplaner
             ResourceList.Refresh()
             If myResources.Count > 0 Then
                 For i = 0 To ResourceList.ItemCount - 1
-                    Dim checked As Integer = ResourceList.Items(i).CheckState = CInt(myResources(i).valid)
+                    ' each resource shows as its stored valid flag says (written by ResourceList_ItemChecking)
+                    ResourceList.Items(i).CheckState = If(CResourceData.newByRID(CType(ResourceList.Items(i), DevExpress.XtraEditors.Controls.ListBoxItem).Value.Resource.Id).valid, CheckState.Checked, CheckState.Unchecked)
                 Next
             End If
 

@@ -509,6 +509,11 @@ Public Class AppointmentJobTests
             Application.DoEvents()
             Assert.AreEqual({False, True}, resources.Items.Select(Function(r) r.Visible).ToArray())
             Assert.IsFalse(CResourceData.newByRID(_employees(0)).valid)
+            ' the book opened anew shows the stored hidden state
+            CloseBook(f)
+            f = OpenBook()
+            resources = f.MySchedulerStorage.Resources
+            Assert.AreEqual({False, True}, resources.Items.Select(Function(r) r.Visible).ToArray())
             f.CheckAllToolStripMenuItem.PerformClick()
             Application.DoEvents()
             Assert.AreEqual({True, True}, resources.Items.Select(Function(r) r.Visible).ToArray())

@@ -1055,11 +1055,20 @@ Namespace DevExpress.XtraScheduler
                 Next
                 Items.Add(r)
             Next
-            If Not String.IsNullOrWhiteSpace(_filter) Then
-                Dim keep = FilterResources()
-                If keep IsNot Nothing Then Items.RemoveAll(Function(r) Not keep.Contains(r))
-            End If
+            ' As in the suite, the storage keeps every resource; Filter only decides which are shown.
+            Dim keep = If(String.IsNullOrWhiteSpace(_filter), Nothing, FilterResources())
+            _filtered = If(keep Is Nothing, _items.ToList(), _items.Where(Function(r) keep.Contains(r)).ToList())
         End Sub
+
+        Private _filtered As New List(Of Resource)
+
+        ''' <summary>The resources that pass Filter, in storage order: the ones views and the resource list show.</summary>
+        Friend ReadOnly Property FilteredItems As List(Of Resource)
+            Get
+                EnsureLoaded()
+                Return _filtered
+            End Get
+        End Property
 
         ''' <summary>Applies Filter ([custom field] = 'x' And ...) to the resources through a table of their fields.</summary>
         Private Function FilterResources() As HashSet(Of Resource)

@@ -156,11 +156,11 @@ Namespace DevExpress.XtraScheduler.UI
 
         Private Sub ReloadItems()
             Dim now = If(_scheduler Is Nothing OrElse _scheduler.Storage Is Nothing, "",
-                         String.Join("|", _scheduler.Storage.Resources.Items.Select(Function(r) Convert.ToString(r.Id) & ":" & r.Caption)))
-            If _scheduler IsNot Nothing AndAlso _scheduler.Storage IsNot Nothing AndAlso now = _shown AndAlso Items.Count = _scheduler.Storage.Resources.Items.Count Then
+                         String.Join("|", _scheduler.Storage.Resources.FilteredItems.Select(Function(r) Convert.ToString(r.Id) & ":" & r.Caption)))
+            If _scheduler IsNot Nothing AndAlso _scheduler.Storage IsNot Nothing AndAlso now = _shown AndAlso Items.Count = _scheduler.Storage.Resources.FilteredItems.Count Then
                 For i = 0 To Items.Count - 1
                     Dim it = TryCast(Items(i), ResourceCheckedListBoxItem)
-                    If it IsNot Nothing Then it.Rebind(_scheduler.Storage.Resources.Items(i))
+                    If it IsNot Nothing Then it.Rebind(_scheduler.Storage.Resources.FilteredItems(i))
                 Next
                 Return
             End If
@@ -169,7 +169,7 @@ Namespace DevExpress.XtraScheduler.UI
             Dim selected = SelectedIndex
             Items.Clear()
             If _scheduler Is Nothing OrElse _scheduler.Storage Is Nothing Then Return
-            For Each r In _scheduler.Storage.Resources.Items
+            For Each r In _scheduler.Storage.Resources.FilteredItems
                 Items.Add(New ResourceCheckedListBoxItem(r))
             Next
             If selected < Items.Count Then SelectedIndex = selected

@@ -42,7 +42,7 @@ Namespace DevExpress.XtraScheduler
         ''' <summary>The visible resources (the storage's filtered resources; one column each when grouped by resource).</summary>
         Friend Function VisibleResources() As List(Of Resource)
             Dim res As New List(Of Resource)
-            If Storage IsNot Nothing Then res.AddRange(Storage.Resources.Items.Where(Function(r) r.Visible))
+            If Storage IsNot Nothing Then res.AddRange(Storage.Resources.FilteredItems.Where(Function(r) r.Visible))
             If res.Count = 0 OrElse GroupType = SchedulerGroupType.None Then
                 res.Clear()
                 res.Add(ResourceEmpty.Resource)
