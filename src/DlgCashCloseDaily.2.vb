@@ -201,6 +201,7 @@ Partial Public Class DlgCashCloseDaily
                     If bookWithdrawelToTransferAccount = True Then Call CTransitAccount.newIncome(transferText, cashAccount.skrAccount, data.sum, cashClose.cashAccountId)
                 End If
                 With cashClose
+                    .balanceCounted = CType(Summe_bar.EditValue, Decimal)
                     .bank = data.sum
                     .ok = True
                     .close()
@@ -383,6 +384,7 @@ Partial Public Class DlgCashCloseDaily
             c.nachname = "Bareinlage Kasse"
             ' This fixed customer record carries every surplus booked from the cash close.
             c.id = "999995"
+            cashClose.deficiency = CType(difference_bar.EditValue, Decimal)
             CIncomeValue.CashContribution(difference_bar.EditValue, day, 0, "", c, _cashAccount, skr, "Sonstiger Ertrag aus Kassenabschluss")
             CCashBalance.AddToBalance(difference_bar.EditValue, 0)
             Me.InitDialog()

@@ -313,7 +313,7 @@ Partial Public Class DlgInstallationAssistent
             CADescription.EditValue = _currentCashAccountData.description
             CAName.EditValue = _currentCashAccountData.name
             Dim balanceRecord As CBalance = CBalance.retrieveBalance(_currentCashAccountData.id)
-            ' The seeded register 1 has no balance row yet.
+            ' A register stored without a balance row leaves the field as it is.
             If balanceRecord IsNot Nothing Then bestand.EditValue = balanceRecord.Balance
             ' Once an opening balance above 0 exists, the field is locked against later edits.
             If bestand.EditValue > 0 Then bestand.Enabled = False

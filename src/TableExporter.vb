@@ -217,9 +217,9 @@ Public Class TableExporter(Of ExportType As {New, CDbSessionObject})
                 Dim expInfo As ExportInfo = GetExportInfo(GetType(ExportType))
 
                 If expInfo IsNot Nothing Then
-                    .PrepareSelect(String.Format("SELECT * FROM [{0}] where {1}>=@p1 and {1}<=@p2", tablename, expInfo.GetDateField))
+                    .PrepareSelect(String.Format("SELECT * FROM [{0}] where {1}>=@p1 and {1}<@p2", tablename, expInfo.GetDateField))
                     .AddParam("p1", fromDate, DbType.Date, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, CByte(2))
-                    .AddParam("p2", untilDate, DbType.Date, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, CByte(2))
+                    .AddParam("p2", untilDate.AddDays(1), DbType.Date, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, CByte(2))
                 Else
                     .PrepareSelect(String.Format("SELECT * FROM [{0}]", tablename))
                 End If
@@ -253,9 +253,9 @@ Public Class TableExporter(Of ExportType As {New, CDbSessionObject})
 
                 If expInfo IsNot Nothing Then
                     ' Child rows are matched on their foreign key equal to the parent's id.
-                    .PrepareSelect(String.Format("SELECT [{0}].* FROM [{0}] INNER JOIN {2} ON [{0}].{3}={2}.id WHERE {2}.{1}>=@p1 and {2}.{1}<=@p2", tablename, expInfo.GetDateField, parentTable, ForeignKeyToParent))
+                    .PrepareSelect(String.Format("SELECT [{0}].* FROM [{0}] INNER JOIN {2} ON [{0}].{3}={2}.id WHERE {2}.{1}>=@p1 and {2}.{1}<@p2", tablename, expInfo.GetDateField, parentTable, ForeignKeyToParent))
                     .AddParam("p1", fromDate, DbType.Date, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, CByte(2))
-                    .AddParam("p2", untilDate, DbType.Date, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, CByte(2))
+                    .AddParam("p2", untilDate.AddDays(1), DbType.Date, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, CByte(2))
                 Else
                     .PrepareSelect(String.Format("SELECT * FROM [{0}]", tablename))
                 End If

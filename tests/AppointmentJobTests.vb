@@ -347,7 +347,7 @@ Public Class AppointmentJobTests
     Public Sub PayOpensTheRegisterWithCustomerAndEmployee()
         RemoveAll()
         ' the cash day opened (as after dlgKassenstartbestand) and AB logged in at the register
-        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CCashAccount.CurrentCashAccount = StartJobTests.StandardRegister()
         CTseManager.Create(New CCompanyData())
         Dim start As New CBalance With {.Balance = 100D, .CashAccountId = 1, .BalanceDate = GlobalCache.Today}
         start.insert()

@@ -27,7 +27,7 @@ Public Class CashJobTests
         CDatabaseManager.this = Nothing
         CDatabaseManager.Create().InitConfig()
         CDatabaseManager.Create().Init("", "")
-        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CCashAccount.CurrentCashAccount = StartJobTests.StandardRegister()
         CTseManager.Create(New CCompanyData())
         ' the cash day opened with 100.00 (AskForCashBalance's bookings after dlgKassenstartbestand)
         Dim start As New CBalance With {.Balance = 100D, .CashAccountId = 1, .BalanceDate = GlobalCache.Today}
@@ -320,10 +320,7 @@ Public Class CashJobTests
             Assert.AreEqual(expenses + 1.5D, CExpense.Create().GetExpenseSumsOfTheDay(1, day))
             Assert.AreEqual(0D, CDec(dlg.difference_bar.EditValue))
 
-            ' CloseAccount's booking with nothing taken to the bank
-            Dim data As CCashCloseData = dlg.cashCloseData
-            data.sumClose = expected - 1.5D
-            Assert.IsTrue(data.close())
+            Assert.IsTrue(CloseWithoutBankTransfer(dlg))
         End Using
 
         Dim stored As CCashCloseData = CCashAccount.Create.GetCashClose(day, 1)
@@ -331,6 +328,7 @@ Public Class CashJobTests
         Assert.AreEqual(cash, stored.incomeCash)
         Assert.AreEqual(expenses + 1.5D, stored.expenseCash)
         Assert.AreEqual(100D + cash - expenses - 1.5D, stored.balanceCounted)
+        Assert.AreEqual(-1.5D, stored.deficiency)
         ' a second close of the day finds the same, closed record (cashClose opens the dialog on it again)
         Assert.AreEqual(stored.id, CCashAccount.Create.GetCashClose(day, 1).id)
 
@@ -344,6 +342,41 @@ Public Class CashJobTests
         report.PrintingSystem.ExportToPdf(pdf)
         Assert.That(New FileInfo(pdf).Length, Iz.GreaterThan(0))
     End Sub
+
+    ' Job: a daily close counted with a surplus books it; the counted cash and the difference are stored.
+    <Test>
+    Public Sub DailyCloseWithASurplusStoresTheCountedCash()
+        Dim day As Date = GlobalCache.Today.AddDays(-1)
+        CCashCloseData.openCashClose(day, 1, 100D)
+        Dim counted As Decimal
+        Using dlg As New DlgCashCloseDaily(CCashAccount.Create.GetCashClose(day, 1), CCashBalance.GetBalance(1), False, CCashAccount.CurrentCashAccount)
+            dlg.Show()
+            counted = CDec(dlg.k_summe.EditValue) + 2D
+            dlg.Summe_bar.EditValue = counted
+            GetType(DlgCashCloseDaily).GetMethod("BookDeficit_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dlg, New Object() {dlg.BookDeficit, EventArgs.Empty})
+            Assert.AreEqual(0D, CDec(dlg.difference_bar.EditValue))
+            Assert.IsTrue(CloseWithoutBankTransfer(dlg))
+        End Using
+        Dim stored As CCashCloseData = CCashAccount.Create.GetCashClose(day, 1)
+        Assert.AreEqual(counted, stored.balanceCounted)
+        Assert.AreEqual(2D, stored.deficiency)
+    End Sub
+
+    ''' <summary>CloseAccount as OK runs it once the count matches, with nothing taken to the bank.</summary>
+    Private Shared Function CloseWithoutBankTransfer(dlg As DlgCashCloseDaily) As Boolean
+        Dim answer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler answer.Tick, Sub()
+                                    For Each f In Windows.Forms.Application.OpenForms.OfType(Of DlgEasyDailyTransferToBank)().Where(Function(x) x.Visible).ToList()
+                                        f.OK.PerformClick()
+                                    Next
+                                End Sub
+        answer.Start()
+        Try
+            Return CBool(GetType(DlgCashCloseDaily).GetMethod("CloseAccount", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dlg, Nothing))
+        Finally
+            answer.Dispose()
+        End Try
+    End Function
 
     Private Function PrintedText() As String
         Return System.Text.Encoding.GetEncoding(1252).GetString(File.ReadAllBytes(Path.Combine(_printDir, "bon-kasse")))

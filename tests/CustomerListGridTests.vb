@@ -54,7 +54,7 @@ Public Class ListJobTests
         CDatabaseManager.this = Nothing
         CDatabaseManager.Create().InitConfig()
         CDatabaseManager.Create().Init("", "")
-        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CCashAccount.CurrentCashAccount = StartJobTests.StandardRegister()
     End Sub
 
     <OneTimeTearDown>

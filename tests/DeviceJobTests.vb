@@ -39,7 +39,7 @@ Public Class DeviceJobTests
         _download = _downloadField.GetValue(Nothing)
         _downloadField.SetValue(Nothing, CApplicationManager.CommonAppDataPath & "\Download\")
         Directory.CreateDirectory(CApplicationManager.UserDataDirectory)
-        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CCashAccount.CurrentCashAccount = StartJobTests.StandardRegister()
     End Sub
 
     <OneTimeTearDown>

@@ -38,7 +38,7 @@ Public Class OfficeJobTests
         CDatabaseManager.this = Nothing
         CDatabaseManager.Create().InitConfig()
         CDatabaseManager.Create().Init("", "")
-        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CCashAccount.CurrentCashAccount = StartJobTests.StandardRegister()
         ' the office windows run inside the main window (status bar, progress, wait cursor); it is built
         ' as far as its constructor gets without a splash screen (it sets the connection settings: they
         ' are put back afterwards)
@@ -140,6 +140,19 @@ Public Class OfficeJobTests
         Assert.AreEqual(-5.35D, CExpenseData.GetTimeSpanExpenses(GlobalCache.Today, GlobalCache.Today.AddDays(1), 1))
     End Sub
 
+    ' Job: a new expense position (DlgExpensePrice) takes the VAT rate of its account; a credit voucher's
+    ' position starts on the input tax account of the VAT table.
+    <Test>
+    Public Sub ExpensePositionTakesTheVatOfItsAccount()
+        Using dlg As New DlgExpensePrice
+            dlg.Show()
+            dlg.contraAccount = "4250"
+            Assert.AreEqual(19D, dlg.VATpercent)
+            dlg.contraAccount = CVatBusinessLogic.ExpenseAccount(2)
+            Assert.AreEqual("1576", dlg.contraAccount)
+        End Using
+    End Sub
+
     ' Job: the voucher of a credit booked in MdiAusgaben prints (PrintVoucher) with its lines and the negative total.
     <Test>
     Public Sub ExpenseVoucherPrintsToTheTicketPrinter()
@@ -230,6 +243,13 @@ Public Class OfficeJobTests
         StringAssert.Contains(";Blumen;5,35;", expenses(1))
         Assert.AreEqual(2, File.ReadAllLines(Path.Combine(target, "kassenbon.csv")).Count(Function(l) l.Trim() <> ""))
         Assert.IsTrue(File.Exists(Path.Combine(target, "gdpdu_20260201-20260228.zip")))
+
+        ' one day: its expense, booked with a time of day, and the expense's positions are in
+        Dim dayTarget As String = Path.Combine(_folder, "gobd-day") & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(dayTarget)
+        GoBDExporter.ExecuteCashAccountExport(_day2.Date, _day2.Date, dayTarget)
+        StringAssert.Contains(";Blumen;5,35;", File.ReadAllText(Path.Combine(dayTarget, "ausgabe.csv")))
+        StringAssert.Contains(";Strauß;", File.ReadAllText(Path.Combine(dayTarget, "ausgabe_position.csv")))
     End Sub
 
     ' Job: the monthly close of the month holds the turnover, VAT and expense figures and stores them.

@@ -331,7 +331,7 @@ Public Class OutsideTests
 
         Dim err As String = ""
         ' the register signs in the current cash account, whose frame gives the VAT rates
-        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CCashAccount.CurrentCashAccount = StartJobTests.StandardRegister()
         Dim first As CTseAPIBase.TransactionEssentialData = tse.RecordAndSignBon(Receipt(12.5D), err)
         Dim second As CTseAPIBase.TransactionEssentialData = tse.RecordAndSignBon(Receipt(30D), err)
         CCashAccount.CurrentCashAccount = Nothing

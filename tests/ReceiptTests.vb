@@ -21,7 +21,7 @@ Public Class ReceiptTests
         Environment.SetEnvironmentVariable("SALONPILOT_PRINT_DIR", _printDir)
         CDatabaseManager.this = Nothing
         CDatabaseManager.Create().Init("", "")
-        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CCashAccount.CurrentCashAccount = StartJobTests.StandardRegister()
     End Sub
 
     <OneTimeTearDown>

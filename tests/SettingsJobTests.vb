@@ -45,7 +45,7 @@ Public Class SettingsJobTests
         CDatabaseManager.Create().InitConfig()
         CDatabaseManager.Create().Init("", "")
         CConfiguration.InitConfigCache()
-        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CCashAccount.CurrentCashAccount = StartJobTests.StandardRegister()
     End Sub
 
     Private Shared Function Scalar(session As CDbSession, column As String, sql As String, ParamArray values() As Object) As Object

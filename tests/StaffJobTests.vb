@@ -22,7 +22,7 @@ Public Class StaffJobTests
         CDatabaseManager.this = Nothing
         CDatabaseManager.Create().InitConfig()
         CDatabaseManager.Create().Init("", "")
-        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CCashAccount.CurrentCashAccount = StartJobTests.StandardRegister()
         ' Mails to the branches are queued in the outbox of the user's data folder.
         _userData = CApplicationManager.UserDataDirectory
         CApplicationManager.UserDataDirectory = _folder

@@ -30,6 +30,19 @@ Public Class StartJobTests
         GetType(CUser).GetField("this", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
     End Sub
 
+    ''' <summary>
+    ''' The standard register the fixtures book on, register 1 of their fresh folder: a new install
+    ''' has none until the installation assistant adds the salon's.
+    ''' </summary>
+    Friend Shared Function StandardRegister() As CCashAccountData
+        If Not CCashAccountData.existsAny() Then
+            Dim acc As New CCashAccountData With {.name = "Kasse 1", .description = "Hauptkasse", .standard = True, .skrAccount = "1000",
+                                                 .accountFrame = "SKR03", .transitSkrAccount = "1360", .AES256Key = ""}
+            acc.insert()
+        End If
+        Return CCashAccount.GetStandardCashAccount()
+    End Function
+
     <OneTimeTearDown>
     Public Sub RemoveFolder()
         CCashAccount.CurrentCashAccount = Nothing
@@ -47,15 +60,16 @@ Public Class StartJobTests
         Return target.GetType().GetMethod(name, Instance).Invoke(target, args)
     End Function
 
-    ''' <summary>The assistant after its Load, with the company page filled and saved.</summary>
+    ''' <summary>The assistant after its Load, with the company page entered, filled and left.</summary>
     Private Shared Function AssistantWithCompany(name As String) As DlgInstallationAssistent
         Dim dlg As New DlgInstallationAssistent()
         Invoke(dlg, "DlgInstallationAssistent_Load", dlg, EventArgs.Empty)
+        dlg.InstallationAssistent.SelectedPage = dlg.CompanyPage
         dlg.BezeichnungTextEdit.Text = name
         dlg.StrasseTextEdit.Text = "Hauptstr. 1"
         dlg.PlzTextEdit.Text = "12345"
         dlg.OrtTextEdit.Text = "Berlin"
-        Invoke(dlg, "SaveCompanyData")
+        dlg.InstallationAssistent.SelectedPage = dlg.EmployeePage
         Return dlg
     End Function
 
@@ -64,7 +78,8 @@ Public Class StartJobTests
         Assert.AreEqual("DEMO", DravaNia.SalonPilot.MyApplication.LicenseTypeText())
     End Sub
 
-    <Test>
+    ' Runs first, on the fresh folder as a new install has it.
+    <Test, Order(1)>
     Public Sub AssistantStoresCompanyEmployeeAndCashAccount()
         Using dlg = AssistantWithCompany("Salon Test")
             dlg.dbVorname.Text = "Test"
@@ -75,14 +90,14 @@ Public Class StartJobTests
             dlg.CpickPanel.EditValue = Color.Red
             Assert.IsTrue(CBool(Invoke(dlg, "CreateEmployee")))
 
+            dlg.InstallationAssistent.SelectedPage = dlg.CashAccountPage
             dlg.CAAccountFrame.EditValue = 1
             dlg.CAAccount.EditValue = "1000"
             dlg.CADescription.EditValue = "Hauptkasse Salon Test"
             dlg.CAName.EditValue = "Kasse Salon"
             dlg.bestand.EditValue = 150D
-            Invoke(dlg, "saveCashAccount")
             ' the other settings page as a new install shows it, saved unchanged
-            Invoke(dlg, "FillMisc")
+            dlg.InstallationAssistent.SelectedPage = dlg.MiscPage
             Invoke(dlg, "SaveMisc")
         End Using
         Assert.AreEqual(0, CConfiguration.SysGetProfile(Of Integer)("DefaultEmployeeDiscountType", -1, ""))
@@ -92,9 +107,13 @@ Public Class StartJobTests
         Dim empl = CEmployeeData.retrieveList("").Cast(Of CEmployeeData)().Single(Function(e) e.nickname = "TE")
         Assert.AreEqual("Test", empl.christianName)
         Assert.AreEqual(company.id, empl.companyID)
-        Dim account = CCashAccountData.retrieveList("").Cast(Of CCashAccountData)().Single(Function(a) a.name = "Kasse Salon")
+        ' one standard register, the salon's, edited by the cash page and booked on by the register
+        Dim account = CCashAccountData.retrieveList("").Cast(Of CCashAccountData)().Single()
+        Assert.AreEqual("Kasse Salon", account.name)
+        Assert.AreEqual(company.UID, account.companyID)
         Assert.AreEqual("SKR03", account.accountFrame)
         Assert.AreEqual(150D, CBalance.retrieveBalance(account.id).Balance)
+        Assert.AreEqual(account.id, CCashAccount.GetStandardCashAccount().id)
     End Sub
 
     <Test>
@@ -153,7 +172,7 @@ Public Class StartJobTests
             emp.insertWorkWeek()
             ids.Add(emp.id)
         Next
-        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CCashAccount.CurrentCashAccount = StandardRegister()
         CTseManager.Create(New CCompanyData())
         Dim start As New CBalance With {.Balance = 100D, .CashAccountId = 1, .BalanceDate = GlobalCache.Today}
         start.insert()

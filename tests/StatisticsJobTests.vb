@@ -34,7 +34,7 @@ Public Class StatisticsJobTests
         CDatabaseManager.this = Nothing
         CDatabaseManager.Create().InitConfig()
         CDatabaseManager.Create().Init("", "")
-        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CCashAccount.CurrentCashAccount = StartJobTests.StandardRegister()
         _settings = SettingsProperties().ToDictionary(Function(pi) pi.Name, Function(pi) pi.GetValue(calrodex.My.MySettingsProperty.Settings))
         GlobalVariables().Clear()
         Try

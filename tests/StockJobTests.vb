@@ -27,7 +27,7 @@ Public Class StockJobTests
         CDatabaseManager.Create().InitConfig()
         CDatabaseManager.Create().Init("", "")
         ' The service module reads the VAT rates of the current cash account's chart of accounts.
-        CCashAccount.CurrentCashAccount = New CCashAccountData(1)
+        CCashAccount.CurrentCashAccount = StartJobTests.StandardRegister()
         _answer = New Timer With {.Interval = 100}
         AddHandler _answer.Tick, AddressOf Answer
         _answer.Start()

@@ -302,7 +302,7 @@ CREATE TABLE "version" (
 
 INSERT INTO "version" (main, major, minor, patch) VALUES (2, 0, 0, 1);
 
--- Payment kinds, product kinds, the first cash account and the accounts the cash jobs book to
+-- Payment kinds, product kinds and the accounts the cash jobs book to (the installation assistant adds the salon's register)
 INSERT INTO zahlungsart (id, zahlungsart) VALUES (1, 'Bar');
 INSERT INTO zahlungsart (id, zahlungsart) VALUES (2, 'EC-Karte');
 INSERT INTO zahlungsart (id, zahlungsart) VALUES (3, 'Gutschein');
@@ -320,7 +320,6 @@ INSERT INTO produktart_lu (produktart, bezeichnung) VALUES (5, 'Gutscheinverkauf
 INSERT INTO produktart_lu (produktart, bezeichnung) VALUES (6, 'Sondereinnahmen');
 INSERT INTO produktart_lu (produktart, bezeichnung) VALUES (7, 'Einlagen');
 INSERT INTO produktart_lu (produktart, bezeichnung) VALUES (8, 'Miete');
-INSERT INTO kasse (id, bezeichnung, beschreibung, standardkasse, konto, company_id, kontenrahmen, geldtransitkonto, AES256Key) VALUES (1, 'Kasse 1', 'Hauptkasse', 1, '1000', '', 'SKR03', '1360', '');
 INSERT INTO CostElementDefinitions (bezeichnung) VALUES ('Wareneinkauf');
 INSERT INTO CostElementDefinitions (bezeichnung) VALUES ('Bürobedarf');
 INSERT INTO CostElementDefinitions (bezeichnung) VALUES ('Porto');
@@ -331,10 +330,10 @@ CREATE VIEW "closeCashAccount" AS SELECT kassenabschluss.datum, kassenabschluss.
 CREATE VIEW "dailyPositions" AS SELECT kassenbon.kassen_id, kassenbon.datum, [position].bezeichnung, [position].artikelnummer, [position].anzahl, [position].mitarbeiter, [position].summe, [position].produktart, produktart_lu.bezeichnung AS bereich, [position].produktgruppe, kassenbon.kundentyp, kassenbon.belegnummer, kassenbon.storno, kassenbon.geschlecht FROM ([position] INNER JOIN kassenbon ON [position].id_kassenbon = kassenbon.id) INNER JOIN produktart_lu ON [position].produktart = produktart_lu.produktart;
 CREATE VIEW "positionSums" AS SELECT Sum([position].summe) AS sval, Sum([position].anzahl) AS cval, [position].produktgruppe, kassenbon.datum, [position].produktart, [position].konto FROM kassenbon INNER JOIN [position] ON kassenbon.id = [position].id_kassenbon GROUP BY [position].produktgruppe, kassenbon.datum, [position].produktart, [position].konto HAVING (Sum([position].summe) > 0);
 
-INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('8400', 'Erlöse 19 % USt', 'Erlöse 19 % USt', 0, 0, 2, 1, 'SKR03', 0, 1);
-INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('4400', 'Erlöse 19 % USt', 'Erlöse 19 % USt', 0, 0, 2, 1, 'SKR04', 0, 1);
-INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('8300', 'Erlöse 7 % USt', 'Erlöse 7 % USt', 0, 0, 1, 1, 'SKR03', 0, 2);
-INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('4300', 'Erlöse 7 % USt', 'Erlöse 7 % USt', 0, 0, 1, 1, 'SKR04', 0, 2);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('8400', 'Erlöse 19 % USt', 'Erlöse 19 % USt', 0, 0, 19, 1, 'SKR03', 0, 1);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('4400', 'Erlöse 19 % USt', 'Erlöse 19 % USt', 0, 0, 19, 1, 'SKR04', 0, 1);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('8300', 'Erlöse 7 % USt', 'Erlöse 7 % USt', 0, 0, 7, 1, 'SKR03', 0, 2);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('4300', 'Erlöse 7 % USt', 'Erlöse 7 % USt', 0, 0, 7, 1, 'SKR04', 0, 2);
 INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('8200', 'Erlöse steuerfrei', 'Erlöse steuerfrei', 0, 0, 0, 1, 'SKR03', 0, 15);
 INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('4200', 'Erlöse steuerfrei', 'Erlöse steuerfrei', 0, 0, 0, 1, 'SKR04', 0, 15);
 INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('1000', 'Kasse', 'Kasse', 0, 0, 0, 0, 'SKR03', 0, 5);
@@ -351,17 +350,21 @@ INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengru
 INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('3720', 'Verbindlichkeiten aus Lohn und Gehalt', 'Verbindlichkeiten aus Lohn und Gehalt', 0, 0, 0, 0, 'SKR04', 1, 7);
 INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('1590', 'Durchlaufende Posten (Gutscheine)', 'Durchlaufende Posten (Gutscheine)', 0, 0, 0, 1, 'SKR03', 0, 14);
 INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('1370', 'Durchlaufende Posten (Gutscheine)', 'Durchlaufende Posten (Gutscheine)', 0, 0, 0, 1, 'SKR04', 0, 14);
-INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('8700', 'Erlösschmälerungen', 'Erlösschmälerungen', 0, 0, 2, 0, 'SKR03', 0, 16);
-INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('4700', 'Erlösschmälerungen', 'Erlösschmälerungen', 0, 0, 2, 0, 'SKR04', 0, 16);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('8700', 'Erlösschmälerungen', 'Erlösschmälerungen', 0, 0, 19, 0, 'SKR03', 0, 16);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('4700', 'Erlösschmälerungen', 'Erlösschmälerungen', 0, 0, 19, 0, 'SKR04', 0, 16);
 INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('2700', 'Sonstige Erträge (Kassendifferenz)', 'Sonstige Erträge (Kassendifferenz)', 0, 0, 0, 1, 'SKR03', 0, 17);
 INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('4830', 'Sonstige Erträge (Kassendifferenz)', 'Sonstige Erträge (Kassendifferenz)', 0, 0, 0, 1, 'SKR04', 0, 17);
 INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('4900', 'Sonstige Aufwendungen (Kassendifferenz)', 'Sonstige Aufwendungen (Kassendifferenz)', 0, 0, 0, 0, 'SKR03', 0, 18);
 INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('6300', 'Sonstige Aufwendungen (Kassendifferenz)', 'Sonstige Aufwendungen (Kassendifferenz)', 0, 0, 0, 0, 'SKR04', 0, 18);
-INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('3200', 'Wareneingang', 'Wareneingang', 0, 0, 2, 0, 'SKR03', 1, 0);
-INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('5200', 'Wareneingang', 'Wareneingang', 0, 0, 2, 0, 'SKR04', 1, 0);
-INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('4930', 'Bürobedarf', 'Bürobedarf', 0, 0, 2, 0, 'SKR03', 1, 0);
-INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('6815', 'Bürobedarf', 'Bürobedarf', 0, 0, 2, 0, 'SKR04', 1, 0);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('3200', 'Wareneingang', 'Wareneingang', 0, 0, 19, 0, 'SKR03', 1, 0);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('5200', 'Wareneingang', 'Wareneingang', 0, 0, 19, 0, 'SKR04', 1, 0);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('4930', 'Bürobedarf', 'Bürobedarf', 0, 0, 19, 0, 'SKR03', 1, 0);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('6815', 'Bürobedarf', 'Bürobedarf', 0, 0, 19, 0, 'SKR04', 1, 0);
 INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('4910', 'Porto', 'Porto', 0, 0, 0, 0, 'SKR03', 1, 0);
 INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('6800', 'Porto', 'Porto', 0, 0, 0, 0, 'SKR04', 1, 0);
-INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('4250', 'Reinigung', 'Reinigung', 0, 0, 2, 0, 'SKR03', 1, 0);
-INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('6330', 'Reinigung', 'Reinigung', 0, 0, 2, 0, 'SKR04', 1, 0);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('4250', 'Reinigung', 'Reinigung', 0, 0, 19, 0, 'SKR03', 1, 0);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('6330', 'Reinigung', 'Reinigung', 0, 0, 19, 0, 'SKR04', 1, 0);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('1571', 'Abziehbare Vorsteuer 7 %', 'Abziehbare Vorsteuer 7 %', 0, 0, 7, 0, 'SKR03', 0, 0);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('1576', 'Abziehbare Vorsteuer 19 %', 'Abziehbare Vorsteuer 19 %', 0, 0, 19, 0, 'SKR03', 0, 0);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('1401', 'Abziehbare Vorsteuer 7 %', 'Abziehbare Vorsteuer 7 %', 0, 0, 7, 0, 'SKR04', 0, 0);
+INSERT INTO "skr" ("konto", "kontoname", "beschreibung", "kontentyp", "kontengruppe", "vat", "einnahme", "kontenrahmen", "auswahl", "funktion") VALUES ('1406', 'Abziehbare Vorsteuer 19 %', 'Abziehbare Vorsteuer 19 %', 0, 0, 19, 0, 'SKR04', 0, 0);
