@@ -482,9 +482,11 @@ Partial Public Class MdiTerminplaner
             End If
             ResourceList.Refresh()
             If myResources.Count > 0 Then
+                ' each resource shows as its stored valid flag says (written by ResourceList_ItemChecking)
+                Dim shown As List(Of CResourceData) = CResourceData.retrieveList(True)
                 For i = 0 To ResourceList.ItemCount - 1
-                    ' each resource shows as its stored valid flag says (written by ResourceList_ItemChecking)
-                    ResourceList.Items(i).CheckState = If(CResourceData.newByRID(CType(ResourceList.Items(i), DevExpress.XtraEditors.Controls.ListBoxItem).Value.Resource.Id).valid, CheckState.Checked, CheckState.Unchecked)
+                    Dim rid As Integer = CType(ResourceList.Items(i), DevExpress.XtraEditors.Controls.ListBoxItem).Value.Resource.Id
+                    ResourceList.Items(i).CheckState = If(shown.Exists(Function(r) r.resource_id = rid), CheckState.Checked, CheckState.Unchecked)
                 Next
             End If
 

@@ -187,11 +187,11 @@ Namespace DevExpress.XtraEditors
         ''' <summary>Runs the Click handlers, then gives the form the button's DialogResult unless a handler set one, None
         ''' too (Mono closes a modal form as soon as its DialogResult is set, so it can't be set before them).</summary>
         Protected Overrides Sub OnClick(e As EventArgs)
-            Dim xf = TryCast(FindForm(), XtraForm)
+            Dim f = FindForm()
+            Dim xf = TryCast(f, XtraForm)
             Dim assigned = If(xf Is Nothing, 0, xf.DialogResultAssignments)
             MyBase.OnClick(e)
             If DialogResult <> DialogResult.None Then
-                Dim f = FindForm()
                 If f IsNot Nothing AndAlso f.DialogResult = DialogResult.None AndAlso (xf Is Nothing OrElse xf.DialogResultAssignments = assigned) Then f.DialogResult = DialogResult
             End If
         End Sub

@@ -178,19 +178,21 @@ Namespace DevExpress.XtraBars.Docking
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
-            For i = 0 To Tabs.Count - 1
+            Dim tabPanels = Tabs
+            For i = 0 To tabPanels.Count - 1
                 Dim r As New Rectangle(i * TabWidth, 0, TabWidth - 2, Height - 1)
                 e.Graphics.DrawRectangle(SystemPens.ControlDark, r)
-                TextRenderer.DrawText(e.Graphics, Tabs(i).Text, Font, r, ForeColor)
+                TextRenderer.DrawText(e.Graphics, tabPanels(i).Text, Font, r, ForeColor)
             Next
         End Sub
 
         Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
             MyBase.OnMouseMove(e)
             Dim i = e.X \ TabWidth
-            If i >= Tabs.Count OrElse Tabs(i).Visible Then Return
+            Dim tabPanels = Tabs
+            If i >= tabPanels.Count OrElse tabPanels(i).Visible Then Return
             _panels.FirstOrDefault(Function(p) p.Visible)?.SlideBack()
-            Tabs(i).SlideOut()
+            tabPanels(i).SlideOut()
             _closer.Start()
         End Sub
 
