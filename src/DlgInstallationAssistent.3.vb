@@ -34,6 +34,8 @@ Partial Public Class DlgInstallationAssistent
                     Else
                         comp = New CCompanyData
                         comp.name = "<Ihr Salon>"
+                        ' The new salon starts in Germany, the country whose states Load has filled.
+                        comp.country = "049"
                         comp.insert()
                         CConfiguration.SysSetProfile(Of Integer)("Subsidiary WhoAmI", comp.id, "")
                         FillCompanyData()

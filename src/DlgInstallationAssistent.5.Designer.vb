@@ -216,7 +216,7 @@ Partial Class DlgInstallationAssistent
         Me.Sms_pro_pabDataSet.DataSetName = "sms_pro_pabDataSet"
         Me.Sms_pro_systemDataSet.DataSetName = "sms_pro_systemDataSet"
         Me.LandLookUpEdit.Properties.DataSource = Me.LandluBindingSource
-        Me.LandLookUpEdit.Properties.DisplayMember = "id"
+        Me.LandLookUpEdit.Properties.DisplayMember = "bezeichnung"
         Me.LandLookUpEdit.Properties.ValueMember = "id"
         Me.BundeslandLookUpEdit.Properties.DataSource = Me.BundeslandluBindingSource
         Me.BundeslandLookUpEdit.Properties.DisplayMember = "bezeichnung"
@@ -1198,6 +1198,12 @@ Partial Class DlgInstallationAssistent
         'TelefonTextEdit
         '
         Me.TelefonTextEdit.Name = "TelefonTextEdit"
+        Dim TelefonLabel As New DevExpress.XtraEditors.LabelControl()
+        TelefonLabel.Name = "TelefonLabel"
+        TelefonLabel.Text = "Telefon"
+        TelefonLabel.Location = New System.Drawing.Point(10, 141)
+        TelefonLabel.Size = New System.Drawing.Size(150, 20)
+        Me.CompanyPage.Controls.Add(TelefonLabel)
         Me.TelefonTextEdit.Location = New System.Drawing.Point(170, 138)
         Me.TelefonTextEdit.Size = New System.Drawing.Size(260, 24)
         Me.CompanyPage.Controls.Add(Me.TelefonTextEdit)
@@ -1205,6 +1211,12 @@ Partial Class DlgInstallationAssistent
         'LandLookUpEdit
         '
         Me.LandLookUpEdit.Name = "LandLookUpEdit"
+        Dim LandLabel As New DevExpress.XtraEditors.LabelControl()
+        LandLabel.Name = "LandLabel"
+        LandLabel.Text = "Staat"
+        LandLabel.Location = New System.Drawing.Point(460, 141)
+        LandLabel.Size = New System.Drawing.Size(150, 20)
+        Me.CompanyPage.Controls.Add(LandLabel)
         Me.LandLookUpEdit.Location = New System.Drawing.Point(620, 138)
         Me.LandLookUpEdit.Size = New System.Drawing.Size(260, 24)
         Me.CompanyPage.Controls.Add(Me.LandLookUpEdit)
@@ -1212,6 +1224,12 @@ Partial Class DlgInstallationAssistent
         'BundeslandLookUpEdit
         '
         Me.BundeslandLookUpEdit.Name = "BundeslandLookUpEdit"
+        Dim BundeslandLabel As New DevExpress.XtraEditors.LabelControl()
+        BundeslandLabel.Name = "BundeslandLabel"
+        BundeslandLabel.Text = "Bundesland"
+        BundeslandLabel.Location = New System.Drawing.Point(10, 173)
+        BundeslandLabel.Size = New System.Drawing.Size(150, 20)
+        Me.CompanyPage.Controls.Add(BundeslandLabel)
         Me.BundeslandLookUpEdit.Location = New System.Drawing.Point(170, 170)
         Me.BundeslandLookUpEdit.Size = New System.Drawing.Size(260, 24)
         Me.CompanyPage.Controls.Add(Me.BundeslandLookUpEdit)
@@ -1226,6 +1244,12 @@ Partial Class DlgInstallationAssistent
         'Inhaber_nameTextEdit
         '
         Me.Inhaber_nameTextEdit.Name = "Inhaber_nameTextEdit"
+        Dim Inhaber_nameLabel As New DevExpress.XtraEditors.LabelControl()
+        Inhaber_nameLabel.Name = "Inhaber_nameLabel"
+        Inhaber_nameLabel.Text = "Inhaber Nachname"
+        Inhaber_nameLabel.Location = New System.Drawing.Point(460, 173)
+        Inhaber_nameLabel.Size = New System.Drawing.Size(150, 20)
+        Me.CompanyPage.Controls.Add(Inhaber_nameLabel)
         Me.Inhaber_nameTextEdit.Location = New System.Drawing.Point(620, 170)
         Me.Inhaber_nameTextEdit.Size = New System.Drawing.Size(260, 24)
         Me.CompanyPage.Controls.Add(Me.Inhaber_nameTextEdit)
@@ -1233,6 +1257,12 @@ Partial Class DlgInstallationAssistent
         'Inhaber_vornameTextEdit
         '
         Me.Inhaber_vornameTextEdit.Name = "Inhaber_vornameTextEdit"
+        Dim Inhaber_vornameLabel As New DevExpress.XtraEditors.LabelControl()
+        Inhaber_vornameLabel.Name = "Inhaber_vornameLabel"
+        Inhaber_vornameLabel.Text = "Inhaber Vorname"
+        Inhaber_vornameLabel.Location = New System.Drawing.Point(10, 205)
+        Inhaber_vornameLabel.Size = New System.Drawing.Size(150, 20)
+        Me.CompanyPage.Controls.Add(Inhaber_vornameLabel)
         Me.Inhaber_vornameTextEdit.Location = New System.Drawing.Point(170, 202)
         Me.Inhaber_vornameTextEdit.Size = New System.Drawing.Size(260, 24)
         Me.CompanyPage.Controls.Add(Me.Inhaber_vornameTextEdit)
@@ -1247,6 +1277,12 @@ Partial Class DlgInstallationAssistent
         'SteuernummerTextEdit
         '
         Me.SteuernummerTextEdit.Name = "SteuernummerTextEdit"
+        Dim SteuernummerLabel As New DevExpress.XtraEditors.LabelControl()
+        SteuernummerLabel.Name = "SteuernummerLabel"
+        SteuernummerLabel.Text = "Steuernummer"
+        SteuernummerLabel.Location = New System.Drawing.Point(460, 205)
+        SteuernummerLabel.Size = New System.Drawing.Size(150, 20)
+        Me.CompanyPage.Controls.Add(SteuernummerLabel)
         Me.SteuernummerTextEdit.Location = New System.Drawing.Point(620, 202)
         Me.SteuernummerTextEdit.Size = New System.Drawing.Size(260, 24)
         Me.CompanyPage.Controls.Add(Me.SteuernummerTextEdit)
@@ -1254,6 +1290,12 @@ Partial Class DlgInstallationAssistent
         'BetriebsnummerTextEdit
         '
         Me.BetriebsnummerTextEdit.Name = "BetriebsnummerTextEdit"
+        Dim BetriebsnummerLabel As New DevExpress.XtraEditors.LabelControl()
+        BetriebsnummerLabel.Name = "BetriebsnummerLabel"
+        BetriebsnummerLabel.Text = "Betriebsnummer"
+        BetriebsnummerLabel.Location = New System.Drawing.Point(10, 237)
+        BetriebsnummerLabel.Size = New System.Drawing.Size(150, 20)
+        Me.CompanyPage.Controls.Add(BetriebsnummerLabel)
         Me.BetriebsnummerTextEdit.Location = New System.Drawing.Point(170, 234)
         Me.BetriebsnummerTextEdit.Size = New System.Drawing.Size(260, 24)
         Me.CompanyPage.Controls.Add(Me.BetriebsnummerTextEdit)

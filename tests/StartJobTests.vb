@@ -114,6 +114,11 @@ Public Class StartJobTests
         Assert.AreEqual("SKR03", account.accountFrame)
         Assert.AreEqual(150D, CBalance.retrieveBalance(account.id).Balance)
         Assert.AreEqual(account.id, CCashAccount.GetStandardCashAccount().id)
+        ' the country left as the assistant starts it: Germany, whose notes the register opens
+        Assert.AreEqual("049", company.country)
+        CCurrencyControl.OpenNewCurrency(account)
+        Assert.AreEqual(500D, CCurrencyControl.maxBillValue(account))
+        CCurrencyControl.RemoveCurrency(account)
     End Sub
 
     <Test>
