@@ -654,8 +654,8 @@ Partial Public Class ApplicationFrame
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
-        closeViaMenu = True
-        If CloseApplication() Then
+        closeViaMenu = CloseApplication()
+        If closeViaMenu Then
             Close()
         End If
     End Sub

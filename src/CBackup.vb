@@ -17,7 +17,7 @@ Public Class CBackup
     ''' do not allow, so both are replaced by '.'.
     ''' </summary>
     Private Shared Function DefaultZipFileName() As String
-        Return String.Format("Backup_{0:d}_{0:t}.zip", GlobalCache.Today()).Replace(":", ".").Replace("/", ".")
+        Return String.Format("Backup_{0:d}_{0:t}.zip", GlobalCache.Now()).Replace(":", ".").Replace("/", ".")
     End Function
     Private Shared Function GetZipPasswort() As String
         Dim result As String = ""
@@ -96,7 +96,7 @@ Public Class CBackup
             dlg.Visible = False
             Dim dbs As List(Of CDatabase) = CDatabaseManager.Create.DbList
             ' Die alten eben noch sichern
-            Dim securitybackup As String = String.Format("Securitybackup_{0:d}_{0:t}.zip", GlobalCache.Today()).Replace(":", ".").Replace("/", ".")
+            Dim securitybackup As String = String.Format("Securitybackup_{0:d}_{0:t}.zip", GlobalCache.Now()).Replace(":", ".").Replace("/", ".")
             Dim dbPath As String = CApplicationManager.DataDirectory
             BackupDBases(securitybackup)
 

@@ -219,6 +219,15 @@ Public Class DeviceJobTests
         End Try
     End Sub
 
+    ' Each backup is named with the time it is made, so two backups of one day keep their own files.
+    <Test>
+    Public Sub BackupsOfOneDayAreNamedByTheirTime()
+        Dim before As Date = GlobalCache.Now()
+        Dim zip As String = CBackup.BackupDBases("")
+        File.Delete(zip.Replace("\", "/"))
+        Assert.That(zip, Does.EndWith(Format(before, "t").Replace(":", ".") & ".zip").Or.EndWith(Format(GlobalCache.Now(), "t").Replace(":", ".") & ".zip"))
+    End Sub
+
     <Test>
     Public Sub RestoringTheBackupBringsBackADeletedCustomer()
         Dim dataDir As String = Environment.GetEnvironmentVariable("SALONPILOT_DATA")
@@ -419,6 +428,40 @@ Public Class DeviceJobTests
         End Using
         Dim month As String = Path.Combine(data, "GoBD", String.Format("{0}_{1}", GlobalCache.Now.Month, GlobalCache.Now.Year))
         Assert.IsTrue(File.Exists(Path.Combine(month, "kassenbon.csv")), month)
+    End Sub
+
+    ' Menu exit with a receipt begun, answered "Abbrechen", then the close box: the program still
+    ' writes the backup and the month's export.
+    <Test>
+    Public Sub TheCloseBoxAfterACancelledMenuExitWritesTheBackupAndTheExport()
+        StartWithoutFolderSettings()
+        Dim start As Date = Date.Now
+        Dim answer As DialogResult = DialogResult.Cancel
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Using t As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                       f.DialogResult = answer
+                                   Next
+                               End Sub
+            t.Start()
+            WithFrame(Sub(frame)
+                          Dim kasse As New MdiKasse()
+                          GC.SuppressFinalize(kasse)
+                          kasse.MyCreditList = New CReceiptPositionController(kasse.CreditListNew)
+                          kasse.MyCreditList.FillData(New List(Of CDbSessionObject))
+                          kasse.MyCreditList.AddToList(New CIncomePositionValue With {.Description = "Haarschnitt", .Amount = 1, .Price = 20D})
+                          GetType(ApplicationFrame).GetField("kasse", flags).SetValue(frame, kasse)
+                          frame.BarButtonItem1.PerformClick()
+                          answer = DialogResult.OK
+                          Dim closing As New FormClosingEventArgs(CloseReason.UserClosing, False)
+                          GetType(ApplicationFrame).GetMethod("ApplicationFrame_FormClosing", flags).Invoke(frame, {frame, closing})
+                          Assert.IsFalse(closing.Cancel)
+                      End Sub)
+        End Using
+        Dim written As Func(Of String, Boolean) = Function(f) File.GetLastWriteTime(f) >= start
+        Assert.IsTrue(Directory.GetFiles(CStr(CApplicationManager.BackupDirectory).Replace("\", "/"), "Backup_*.zip").Any(written))
+        Assert.IsTrue(written(Path.Combine(CStr(CApplicationManager.GoBDDirectory).Replace("\", "/"), String.Format("{0}_{1}", start.Month, start.Year), "kassenbon.csv")))
     End Sub
 
     <Test>
