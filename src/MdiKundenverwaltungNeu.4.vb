@@ -485,7 +485,7 @@ Partial Public Class MdiKundenverwaltungNeu
                         Dim appLabel = appLabels.FirstOrDefault(Function(l) l.Id = app.label)
                         Dim responsible = resources.FirstOrDefault(Function(r) r.resource_id = app.resource_id)
                         lApp = String.Format("     {0} ({1}) - {2}", _
-                          appLabel.name, app.startDate.ToShortTimeString(), responsible.resource_name) & vbNewLine
+                          If(appLabel IsNot Nothing, appLabel.name, "Allgemein"), app.startDate.ToShortTimeString(), responsible.resource_name) & vbNewLine
 
                         b.addLine(lApp, fontStandard)
                         notPrintedDate = app.startDate

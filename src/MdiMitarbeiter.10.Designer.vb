@@ -698,7 +698,7 @@ Partial Class MdiMitarbeiter
         Me.colangetreten.Name = "colangetreten"
         Me.colangetreten.Visible = True
         Me.colangetreten.VisibleIndex = 6
-        Me.dbArbeitszeitView.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colid, Me.colmitarbeiterId, Me.colevenodd, Me.colwochentag, Me.colvon, Me.colbis, Me.colpause_von, Me.colpause_bis, Me.colstunden})
+        Me.dbArbeitszeitView.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colid, Me.colmitarbeiterId, Me.colevenodd, Me.colwochentag, Me.colvon, Me.colbis, Me.colpause_von, Me.colpause_bis, Me.colstunden, Me.colarbeitstag, Me.colbemerkung})
         Me.colid.FieldName = "id"
         Me.colid.Caption = "id"
         Me.colid.Name = "colid"
@@ -744,17 +744,17 @@ Partial Class MdiMitarbeiter
         Me.colstunden.Name = "colstunden"
         Me.colstunden.Visible = True
         Me.colstunden.VisibleIndex = 8
-        Me.dbProvisionGridView.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colarbeitstag, Me.colbemerkung, Me.colid1, Me.colmitarbeiter_id, Me.colfaktor_ab, Me.colabsolut_ab, Me.colprovision_prozent, Me.colprovisionsart, Me.colpayedprovision})
+        Me.dbProvisionGridView.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colid1, Me.colmitarbeiter_id, Me.colfaktor_ab, Me.colabsolut_ab, Me.colprovision_prozent, Me.colprovisionsart, Me.colpayedprovision})
         Me.colarbeitstag.FieldName = "arbeitstag"
         Me.colarbeitstag.Caption = "arbeitstag"
         Me.colarbeitstag.Name = "colarbeitstag"
         Me.colarbeitstag.Visible = True
-        Me.colarbeitstag.VisibleIndex = 0
+        Me.colarbeitstag.VisibleIndex = 9
         Me.colbemerkung.FieldName = "bemerkung"
         Me.colbemerkung.Caption = "bemerkung"
         Me.colbemerkung.Name = "colbemerkung"
         Me.colbemerkung.Visible = True
-        Me.colbemerkung.VisibleIndex = 1
+        Me.colbemerkung.VisibleIndex = 10
         Me.colid1.FieldName = "id"
         Me.colid1.Caption = "id"
         Me.colid1.Name = "colid1"

@@ -114,6 +114,7 @@ dbKonfessionHelper.EditValueChanged
         ' change, including while the form is opening, so the object always mirrors the
         ' editors.
         _currentEmployee.SetValue(CType(sender, DevExpress.XtraEditors.BaseEdit).Tag, CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue, False)
+        If sender Is dbProvisionsmodell AndAlso MATab.SelectedTabPage Is MATabProvision Then TabChanged()
 
     End Sub
 

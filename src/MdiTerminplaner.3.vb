@@ -428,8 +428,8 @@ Partial Public Class MdiTerminplaner
             End If
 
             myRID = CType(ResourceList.Items(e.Index), DevExpress.XtraEditors.Controls.ListBoxItem).Value.Resource.Id
-            ' Only resources with a positive id are written back.
-            If myRID > 0 Then
+            ' Only resources with a positive id are written back, and only a change not refused above.
+            If myRID > 0 AndAlso Not e.Cancel Then
                 CResourceData._session.Begin()
                 With CResourceData.newByRID(myRID)
                     ' The check state is stored as the valid flag, so visibility persists in the

@@ -531,6 +531,21 @@ Public Class AppointmentJobTests
         End Try
     End Sub
 
+    ' Unchecking the only shown employee is refused and not stored.
+    <Test>
+    Public Sub LastShownEmployeeStaysShown()
+        Dim f = OpenBook()
+        Try
+            f.ResourceList.SelectedIndex = 1
+            f.UncheckOthersToolStripMenuItem.PerformClick()
+            f.ResourceList.Items(1).CheckState = CheckState.Unchecked
+            Assert.IsTrue(CResourceData.newByRID(_employees(1)).valid)
+            f.CheckAllToolStripMenuItem.PerformClick()
+        Finally
+            CloseBook(f)
+        End Try
+    End Sub
+
     ' Job 50: a task due in one minute with a reminder raises its reminder window.
     <Test>
     Public Sub TaskDueInOneMinuteRaisesItsReminder()

@@ -414,6 +414,20 @@ Public Class CustomerJobTests
         frm.Close()
     End Sub
 
+    ' An appointment made without an activity (label 0, as the edit form stores it) is printed as "Allgemein".
+    <Test>
+    Public Sub AppointmentWithoutActivityIsPrintedAsAllgemein()
+        UseReceiptPrinter()
+        Dim c As CCustomerData = NewCustomer("Ohne, Olga", "9")
+        Call New CResourceData With {.resource_id = 42, .resource_name = "Timo", .valid = True}.insert()
+        Call New CAppointmentData With {.customer_id = c.id, .resource_id = 42, .label = 0, .startDate = Date.Today.AddDays(2).AddHours(9),
+                                        .endDate = Date.Today.AddDays(2).AddHours(10), .subject = "", .description = "", .customerName = c.nachname}.insert()
+        Dim frm As MdiKundenverwaltungNeu = OpenCustomer(c)
+        Click(frm.cmdPrintAppointments)
+        StringAssert.Contains("Allgemein (", PrintedText())
+        frm.Close()
+    End Sub
+
     ' Job 39: a photo put into the customer's image folder and stored (as cmdNewPhoto does) is
     ' shown in the photo strip; deleted with its file (cmdDelPhoto, "Verweis+Foto") it is gone, and the
     ' control taken away holds no disposed image a pending paint would draw.

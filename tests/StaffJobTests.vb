@@ -300,6 +300,28 @@ Public Class StaffJobTests
         Assert.AreEqual("Grayscale", frm.MonthlyChart.PaletteName)
     End Sub
 
+    ' A commission model chosen on the commission tab shows the rule list at once.
+    <Test>
+    Public Sub ChosenCommissionModelShowsTheRules()
+        Dim frm As MdiMitarbeiter = EmployeeModule(NewEmployee("Ina", "Kurz"))
+        frm.MATab.SelectedTabPage = frm.MATabProvision
+        Assert.IsFalse(frm.dbProvisionGrid.Visible)
+        frm.dbProvisionsmodell.EditValue = 1
+        Assert.IsTrue(frm.dbProvisionGrid.Visible)
+    End Sub
+
+    ' A day marked as working day in the working-time grid's column is saved and shown again.
+    <Test>
+    Public Sub WorkingDayMarkedInTheGridIsSaved()
+        Dim empl As CEmployeeData = NewEmployee("Ida", "Tag")
+        Dim frm As MdiMitarbeiter = EmployeeModule(empl)
+        frm.MATab.SelectedTabPage = frm.MATabWorkTime
+        frm.dbArbeitszeit.Controls.OfType(Of DataGridView)().Single().Rows(0).Cells("colarbeitstag").Value = True
+        frm.RBarSave.PerformClick()
+        Dim again As MdiMitarbeiter = EmployeeModule(empl)
+        Assert.AreEqual(1, again.sms_pro_employeeDataSet.arbeitstag.Select("arbeitstag = True").Length)
+    End Sub
+
     ' Job 56: sending an employee to a branch puts the sync message into the outbox.
     <Test>
     Public Sub EmployeeIsSentToTheBranchOutbox()

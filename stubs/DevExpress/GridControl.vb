@@ -57,6 +57,8 @@ Namespace DevExpress.XtraGrid
             AddHandler Inner.CellMouseClick, Sub(s, e) If ColumnMain IsNot Nothing Then ColumnMain.OnGridCellClick(e)
             AddHandler Inner.CellFormatting, Sub(s, e) If ColumnMain IsNot Nothing Then ColumnMain.OnGridCellFormatting(e)
             AddHandler Inner.CurrentCellDirtyStateChanged, AddressOf OnDirtyState
+            ' Mono toggles a check box cell on its content click without telling it dirty: the click ends the edit.
+            AddHandler Inner.CellContentClick, Sub(s, e) If TypeOf Inner.CurrentCell Is DataGridViewCheckBoxCell AndAlso Inner.IsCurrentCellInEditMode Then Inner.EndEdit()
             AddHandler Inner.ColumnHeaderMouseClick, AddressOf OnHeaderClick
             AddHandler Inner.DataError, Sub(s, e) e.ThrowException = False
             AddHandler Inner.Click, Sub(s, e)
