@@ -65,6 +65,8 @@ Partial Public Class ApplicationFrame
 
         DBTicketCountS.EditValue = tickets.count
         DBClientCountS.EditValue = customers
+        DBServiceCountS.EditValue = CIncomeValue.TicketValuesOnly(fromDate, toDate, True, 0).count
+        DBTakeHomeCountS.EditValue = CIncomeValue.TicketValuesOnly(fromDate, toDate, False, 0).count
         playButton.Image = dotimages.Images.Item("green")
     End Sub
 

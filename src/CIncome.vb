@@ -298,14 +298,15 @@ Partial Public Class CIncome
                         ' davon ein negatives Spiegelbild erzeugen und mit den Positionen in
                         ' die Kasse schreiben
                         _stornoIncome = _income.negativeCloneForStorno(_userId, _storno.Reason)
-
-                        ' Inserted before WriteStorno, so the storno row names the number it
-                        ' draws. A terminal void that fails or is cancelled throws afterwards,
-                        ' and the session's abort takes the cancellation receipt back.
-                        _stornoIncome.insertWithPositionsAndStornoReference(_income.Beleg)
-
+                        ' The number is drawn first, as a sale draws it, so the storno row names it
+                        ' while nothing is signed yet.
+                        _stornoIncome.Beleg = CInvoiceUID.Create().NewBelegnummer()
                         ' Zugriffe in _session lt. init
                         Me.WriteStorno(sess, _income, _stornoIncome, _userId, _storno)
+
+                        ' Inserted after WriteStorno, so a terminal void that fails or is
+                        ' cancelled throws before the cancellation receipt is written.
+                        _stornoIncome.insertWithPositionsAndStornoReference(_income.Beleg)
 
                         ' Storno Abhebung: Wenn ein Geldbetrag aus der Kasse abgehoben wird um das Wechselgelddepot
                         ' anzupassen, dann muss noch mal das Kassendepot mit angepasst werden.

@@ -869,12 +869,14 @@ Public Class CIncomeValue
     End Sub
 
     ''' <summary>
-    ''' Leaves out the receipts CashContribution books (deposits, tips): they are no sales.
+    ''' Leaves out the receipts CashContribution books (deposits, tips) and those with no payment
+    ''' kind (cabin use, private withdrawal): they are no sales.
     ''' </summary>
-    Private Const SalesWhere As String = " AND NOT EXISTS (SELECT * FROM [position] WHERE [position].id_kassenbon=kassenbon.id AND [position].produktart=@c1)"
+    Private Const SalesWhere As String = " AND NOT EXISTS (SELECT * FROM [position] WHERE [position].id_kassenbon=kassenbon.id AND [position].produktart=@c1) AND (kassenbon.zahlungsart<>@z1)"
 
     Private Shared Sub AddSalesParam(ByVal s As CDbSession)
         s.AddParam("produktart", EProductKind.cashContribution, DbType.Byte, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
+        s.AddParam("zahlungsart", 0, DbType.Byte, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
     End Sub
 
     Private Shared Sub MonthRange(ByVal year As Integer, ByVal month As Integer, ByRef first As Date, ByRef last As Date)
@@ -992,6 +994,22 @@ Public Class CIncomeValue
                                   AddNoStornoParam(s)
                                   AddSalesParam(s)
                                   If employeeId > 0 Then s.AddParam("mitarbeiter_id", employeeId, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
+                              End Sub)
+    End Function
+
+    ''' <summary>
+    ''' Turnover and number of the sales receipts that hold services and no articles (onlyService),
+    ''' or articles and no services.
+    ''' </summary>
+    Public Shared Function TicketValuesOnly(ByVal from As Date, ByVal until As Date, ByVal onlyService As Boolean, ByVal cashAccountId As Integer) As CIncomeStat
+        Dim sql As String = "SELECT SUM(kassenbon.summe) AS sval, COUNT(*) AS cval FROM kassenbon WHERE " & RangeWhere(cashAccountId) &
+            " AND (kassenbon.storno=@s1)" & SalesWhere & If(onlyService, " AND (kassenbon.service_cnt<>@n1) AND (kassenbon.takehome_cnt=@n2)", " AND (kassenbon.takehome_cnt<>@n1) AND (kassenbon.service_cnt=@n2)")
+        Return QueryStat(sql, Sub(s)
+                                  AddRangeParams(s, from, until, cashAccountId)
+                                  AddNoStornoParam(s)
+                                  AddSalesParam(s)
+                                  s.AddParam("n1", 0, DbType.Int16, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
+                                  s.AddParam("n2", 0, DbType.Int16, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                               End Sub)
     End Function
 

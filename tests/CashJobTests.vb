@@ -364,6 +364,34 @@ Public Class CashJobTests
         Assert.AreEqual(1, listed)
     End Sub
 
+    ' A mixed-paid receipt cancelled with "EC-Kartenstorno bei Gemischtbezahlung" while the terminal is away:
+    ' the retry is cancelled ("Stornoabbruch") and no cancellation receipt is journalled.
+    <Test>
+    Public Sub StornoWhoseCardVoidFailsJournalsNoReceipt()
+        ChanceCustomer()
+        _invoice.AddProductToCreditlist(Position("D-9", "Farbe", 1, 30D, 19D, EProductKind.service), True)
+        Assert.IsTrue(Pay(CIncomeValue.ECashKindConst.CASH_AND_EC, 10D, 20D, 30D))
+        Dim latest As CReceiptIO = GlobalCache.LatestReceiptIO
+        CCashCardTerminalFabric.SetTerminalProvider("TeleCash")
+        Try
+            CollectionAssert.AreEqual({"Achtung"}, Answering(
+                Function(f)
+                    If TypeOf f Is DlgStornotext Then
+                        f.Controls.Find("Eingabe", True)(0).Text = "Karte"
+                        CType(f.Controls.Find("CashbackStorno", True)(0), DevExpress.XtraEditors.RadioGroup).EditValue = 4
+                    ElseIf Not TypeOf f Is DlgEingabetext AndAlso f.Text <> "Kartenterminal" Then
+                        Return False
+                    End If
+                    f.DialogResult = If(f.Text = "Kartenterminal", Windows.Forms.DialogResult.Cancel, Windows.Forms.DialogResult.OK)
+                    Return True
+                End Function,
+                Sub() Assert.AreEqual(0, CIncome.CreateInstance().CancellationOfIncome(_invoice.InvoiceID, 7))))
+        Finally
+            CCashCardTerminalFabric.Terminal = Nothing
+        End Try
+        Assert.AreSame(latest, GlobalCache.LatestReceiptIO)
+    End Sub
+
     <Test>
     Public Sub DailyCloseShowsTheExpectedCashAndBooksADeficitOfOneFifty()
         Dim day As Date = GlobalCache.Today

@@ -336,12 +336,18 @@ Public Class StatisticsJobTests
         Assert.AreEqual(1, Export(zone, "persoenlich_leer").Count)
     End Sub
 
-    ' The start page's dashboard (LogonButton, the day tab, the employee page), the employee statistics and the
-    ' personal figures on a day that opened with a cash deposit: they count the two sales alone.
+    ' The start page's dashboard (LogonButton, the day tab, the employee page), the employee statistics, the
+    ' personal figures and the monthly close on a day that opened with a cash deposit and has a cabin use and a
+    ' private withdrawal: they count the two sales alone.
     <Test>
-    Public Sub DashboardAndEmployeeFiguresLeaveTheCashDepositOut()
+    Public Sub DashboardAndEmployeeFiguresLeaveTheCashDepositCabinUseAndWithdrawalOut()
         Dim day As New Date(2026, 4, 6)
         CIncomeValue.CashContribution(100D, day.AddHours(8), _anna, "AB", New CCustomerData With {.id = 999995, .nachname = "Bareinlage"}, CCashAccount.CurrentCashAccount, "", "")
+        ' as TransferToCabinet and NonpaidPickingGood store them: no payment kind, a regular customer's receipt
+        For Each customer As Integer In {999997, 999996}
+            Dim c As New CIncomeValue With {.IncomeDate = day, .IncomeTime = New TimeSpan(9, 0, 0), .CustomerId = customer, .EmployeeId = _anna, .CashKind = 0, .CustomerState = 0, .CashAccountId = 1, .TakeHomeCount = 1}
+            c.insertWithPositions(New List(Of CDbSessionObject) From {Position(1, "Pflege", 1, 0D, 19D, EProductKind.article, _anna, "AB")}, "")
+        Next
         BookReceipt(day.AddHours(10), _anna, 2, Position(1, "Haarschnitt", 1, 42.5D, 19D, EProductKind.service, _anna, "AB"))
         BookReceipt(day.AddHours(11), _ben, 1, Position(1, "Herrenschnitt", 1, 25D, 19D, EProductKind.service, _ben, "BC"),
                     Position(2, "Wachs", 1, 8D, 19D, EProductKind.article, _ben, "BC"))
@@ -369,6 +375,25 @@ Public Class StatisticsJobTests
         zone.DateUntil = day
         zone.TimespanChanged()
         CollectionAssert.AreEqual({"Haarschnitt"}, zone.Sms_pro_creditDataSet1.dailyPositions.Select(Function(r) r.bezeichnung).ToArray())
+        Dim month As New CMonthlyTurnover(_anna, 2026, 4)
+        Assert.IsTrue(month.Evaluation())
+        Assert.AreEqual({1, 0}, {month.customerTotal.customerAmount, month.customerRegular.customerAmount})
+    End Sub
+
+    ' The dashboard's "Nur Service" and "Nur Take Home": the sales receipts holding only services or only articles.
+    <Test>
+    Public Sub DashboardCountsTheServiceOnlyAndTakeHomeOnlyReceipts()
+        Dim day As New Date(2026, 5, 8)
+        BookReceipt(day.AddHours(10), _anna, 2, Position(1, "Haarschnitt", 1, 40D, 19D, EProductKind.service, _anna, "AB"))
+        BookReceipt(day.AddHours(11), _anna, 2, Position(1, "Shampoo", 1, 10D, 19D, EProductKind.article, _anna, "AB"))
+        BookReceipt(day.AddHours(12), _ben, 1, Position(1, "Herrenschnitt", 1, 25D, 19D, EProductKind.service, _ben, "BC"),
+                    Position(2, "Wachs", 1, 8D, 19D, EProductKind.article, _ben, "BC"))
+        Dim frame = CType(GetType(ApplicationFrame).GetField("_this", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), ApplicationFrame)
+        GetType(ApplicationFrame).GetMethod("InitDashBoard", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frame, Nothing)
+        frame.DBDateDay.EditValue = day
+        GetType(ApplicationFrame).GetMethod("LogonButton_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frame, {frame.LogonButton, EventArgs.Empty})
+        frame.DashboardTimer.Stop()
+        Assert.AreEqual({1, 1, 3}, {Convert.ToInt32(frame.DBServiceCountS.EditValue), Convert.ToInt32(frame.DBTakeHomeCountS.EditValue), Convert.ToInt32(frame.DBTicketCountS.EditValue)})
     End Sub
 
     ' The dashboard's week tab: a typed calendar week and year give that ISO week's Monday to Sunday.
