@@ -535,6 +535,7 @@ Partial Class DlgInstallationAssistent
         'CCCurrencyID
         '
         Me.CCCurrencyID.Name = "CCCurrencyID"
+        Me.CCCurrencyID.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.ImageComboBoxItem() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("EURO", "0978", -1)})
         Me.LabelControl7.Name = "LabelControl7"
         Me.LabelControl7.Text = "CC Currency ID"
         Me.LabelControl7.Location = New System.Drawing.Point(460, 45)
@@ -547,6 +548,7 @@ Partial Class DlgInstallationAssistent
         'CCConnection
         '
         Me.CCConnection.Name = "CCConnection"
+        Me.CCConnection.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.ImageComboBoxItem() {New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Manuelle Eingabe", 0, -1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("USB", 1, -1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("Serielle Schnittstelle", 2, -1), New DevExpress.XtraEditors.Controls.ImageComboBoxItem("LAN", 3, -1)})
         Me.LabelControl6.Name = "LabelControl6"
         Me.LabelControl6.Text = "CC Connection"
         Me.LabelControl6.Location = New System.Drawing.Point(10, 77)
@@ -586,6 +588,7 @@ Partial Class DlgInstallationAssistent
         'CCProvider
         '
         Me.CCProvider.Name = "CCProvider"
+        Me.CCProvider.Properties.Items.AddRange(New Object() {"TeleCash"})
         Me.LabelControl2.Name = "LabelControl2"
         Me.LabelControl2.Text = "CC Provider"
         Me.LabelControl2.Location = New System.Drawing.Point(460, 147)
