@@ -280,8 +280,8 @@ Public Class CArticleData
                     End Try
                 End If
             End If
-            ' A rate of 0 in the import keeps the current rate.
-            If .vat <> 0 Then vat = .vat
+            ' A rate of 0 in the import keeps the current VAT set; a rate is stored as the index of its VAT set.
+            If .vat <> 0 Then vat = If(GlobalCache.VatSkr.vatDataByValue(.vat)?.id_intern, 0)
             If .photo <> "" Then foto = .photo
             If .classification <> "" Then classification = .classification
         End With

@@ -366,7 +366,8 @@ Public Class CImportArticles
                 ElseIf myAction = EMyAction.ImportNewArticles Then
                     ' do nothing
                 Else
-                    a.vat = If(GlobalCache.VatSkr.vatDataByValue(a.vat)?.id_intern, 0)
+                    ' Only a rate from the file is turned into the index; a value still the stored one is already the index
+                    If a.vat <> updateArticle.vat Then a.vat = If(GlobalCache.VatSkr.vatDataByValue(a.vat)?.id_intern, 0)
                     a.update(preserveArticleGroups)
                     If a.hasError Then
                         cntr2 = cntr2 + 1

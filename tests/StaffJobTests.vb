@@ -495,11 +495,13 @@ Public Class StaffJobTests
     End Sub
 
     ' A CSV without a VAT column: the VAT rates of the VAT set are offered, the one chosen is taken
-    ' and both articles are imported.
+    ' and both new articles are imported; an article already there keeps its 19 % (issue 47).
     <Test>
     Public Sub CsvWithoutVatColumnImportsBothWithTheRateChosen()
+        Dim known As New CArticleData("Spray Bestand", 0) With {.ean = "4006000333100", .vat = 2}
+        known.insert()
         Dim csv As String = Path.Combine(_folder, "ohne_mwst.csv")
-        File.WriteAllLines(csv, {"4006000333111;Gel Import", "4006000333222;Wachs Import"}, Text.Encoding.Default)
+        File.WriteAllLines(csv, {"4006000333100;Spray A-100", "4006000333111;Gel Import", "4006000333222;Wachs Import"}, Text.Encoding.Default)
         Dim importer As New CImportArticles(New DevExpress.XtraEditors.ProgressBarControl(), New DevExpress.XtraEditors.LabelControl())
         importer.importfile = csv
         Assert.AreEqual(0, importer.ImportArticles().Count)
@@ -522,6 +524,7 @@ Public Class StaffJobTests
         CollectionAssert.AreEqual({"0", "7", "19"}, offered)
         Assert.AreEqual(2, importer.NewArticles)
         Assert.AreEqual(7D, New CArticleData("4006000333222", ESearchKind.byEAN).vatValue)
+        Assert.AreEqual(19D, New CArticleData(known.id).vatValue)
     End Sub
 
     ' Job 66: a bonus system of one point per euro, set in the bonus module, gives 30 points for a

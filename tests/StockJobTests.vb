@@ -155,7 +155,7 @@ Public Class StockJobTests
 
     ' Issue 10 / job 62: the articles a manufacturer plug-in downloads are taken over: a new one is
     ' added with its group, manufacturer and supplier, a known one (same internal number) updated,
-    ' and the program says how many were taken.
+    ' and the program says how many were taken; the rate 19 is stored as the VAT set (issue 47).
     <Test>
     Public Sub DownloadedArticleDataAddsAndUpdatesArticles()
         Dim known As New CArticleData("Alter Name", 0) With {.ean = "4000000000990", .price = 1D}
@@ -176,6 +176,7 @@ Public Class StockJobTests
         Dim added As New CArticleData("4000000000991", ESearchKind.byEAN)
         Assert.Greater(added.id, 0)
         Assert.AreEqual(7.5D, added.price)
+        Assert.AreEqual(19D, added.vatValue)
         Assert.AreEqual("Styling Demo", CArticle.Create.GetGroupnameById(added.groupid))
         Assert.Greater(added.manufacturer, 0)
         Assert.Greater(added.distributor, 0)
