@@ -427,9 +427,8 @@ Partial Public Class DlgInstallationAssistent
 
     Private Sub CCPaymentOnOff_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CCPaymentOnOff.SelectedIndexChanged
         PanelECControl.Visible = CCPaymentOnOff.EditValue
-        If CCPaymentOnOff.EditValue Then
-            FillECCash()
-        End If
+        CCSetupPanel.Enabled = CCPaymentOnOff.EditValue
+        CCProviderPanel.Enabled = CCPaymentOnOff.EditValue
     End Sub
 
     Private Sub SimpleButton11_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles SimpleButton11.Click

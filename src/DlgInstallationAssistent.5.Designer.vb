@@ -492,6 +492,7 @@ Partial Class DlgInstallationAssistent
         'CCPaymentOnOff
         '
         Me.CCPaymentOnOff.Name = "CCPaymentOnOff"
+        Me.CCPaymentOnOff.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(True, "ein"), New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "aus")})
         Me.Label18.Name = "Label18"
         Me.Label18.Text = "CC Payment On Off"
         Me.Label18.Location = New System.Drawing.Point(10, 13)

@@ -114,11 +114,42 @@ Public Class StartJobTests
         Assert.AreEqual("SKR03", account.accountFrame)
         Assert.AreEqual(150D, CBalance.retrieveBalance(account.id).Balance)
         Assert.AreEqual(account.id, CCashAccount.GetStandardCashAccount().id)
-        ' the country left as the assistant starts it: Germany, whose notes the register opens
+        ' the country left as the assistant starts it: Germany; it and each other country the company
+        ' page offers open the notes of the daily close's counting aid and the coupon maximum
         Assert.AreEqual("049", company.country)
-        CCurrencyControl.OpenNewCurrency(account)
-        Assert.AreEqual(500D, CCurrencyControl.maxBillValue(account))
-        CCurrencyControl.RemoveCurrency(account)
+        Using dlg As New DlgInstallationAssistent()
+            Invoke(dlg, "DlgInstallationAssistent_Load", dlg, EventArgs.Empty)
+            For Each land As DataRowView In dlg.LandluBindingSource
+                dlg.InstallationAssistent.SelectedPage = dlg.CompanyPage
+                dlg.LandLookUpEdit.EditValue = land("id")
+                dlg.InstallationAssistent.SelectedPage = dlg.EmployeePage
+                CCurrencyControl.OpenNewCurrency(account)
+                Assert.AreEqual(500D, CCurrencyControl.maxBillValue(account), CStr(land("bezeichnung")))
+                CCurrencyControl.RemoveCurrency(account)
+            Next
+        End Using
+    End Sub
+
+    ' The card page switched on ("ein") stays on, and leaving it stores the terminal filled in there.
+    <Test>
+    Public Sub CardPageSwitchedOnStoresTheTerminal()
+        Using dlg = AssistantWithCompany("Salon Test")
+            dlg.InstallationAssistent.SelectedPage = dlg.ECCashPage
+            dlg.CCPaymentOnOff.SelectedIndex = 0
+            dlg.CCProvider.Text = "TeleCash"
+            dlg.CCCurrencyID.EditValue = "0978"
+            dlg.CCConnection.EditValue = 1
+            dlg.CCTerminalID.Text = "4711"
+            dlg.CCDevice.Text = "SIMULATOR"
+            Try
+                DeviceJobTests.WithFrame(Sub(frame) dlg.InstallationAssistent.SelectedPage = dlg.BackupPage)
+            Finally
+                File.Delete(Path.Combine(CApplicationManager.ProgramDirectory, "cardterm.ini"))
+            End Try
+        End Using
+        Assert.IsTrue(CConfiguration.SysGetProfile(Of Boolean)("CC System OnOff", False, ""))
+        Assert.AreEqual("4711", CConfiguration.SysGetProfile(Of String)("CC System Terminal ID", "", ""))
+        Assert.AreEqual("SIMULATOR", CConfiguration.SysGetProfile(Of String)("CC Terminal Type", "", ""))
     End Sub
 
     <Test>

@@ -364,7 +364,6 @@ INSERT INTO "mwst_satz" ("id_intern", "bezeichnung", "value", "default", "Income
 INSERT INTO "mwst_satz" ("id_intern", "bezeichnung", "value", "default", "Income", "Expense", "accountframe", "incomeProduct", "expenseProduct") VALUES (2, '19 %', 19, 1, '4400', '1406', 'SKR04', '4400', '1406');
 INSERT INTO "land_lu" ("id", "bezeichnung", "currencyCode", "abbreviation") VALUES ('049', 'Deutschland', 'EUR', 'DE');
 INSERT INTO "land_lu" ("id", "bezeichnung", "currencyCode", "abbreviation") VALUES ('043', 'Österreich', 'EUR', 'AT');
-INSERT INTO "land_lu" ("id", "bezeichnung", "currencyCode", "abbreviation") VALUES ('041', 'Schweiz', 'CHF', 'CH');
 INSERT INTO "currencies_lu" ("country", "bill", "mainEntity", "currencyValue", "visualNumber") VALUES ('EUR', 1, 1, 5, '5€');
 INSERT INTO "currencies_lu" ("country", "bill", "mainEntity", "currencyValue", "visualNumber") VALUES ('EUR', 1, 1, 10, '10€');
 INSERT INTO "currencies_lu" ("country", "bill", "mainEntity", "currencyValue", "visualNumber") VALUES ('EUR', 1, 1, 20, '20€');
