@@ -869,14 +869,15 @@ Public Class CIncomeValue
     End Sub
 
     ''' <summary>
-    ''' Leaves out the receipts CashContribution books (deposits, tips) and those with no payment
-    ''' kind (cabin use, private withdrawal): they are no sales.
+    ''' Leaves out the receipts CashContribution books (deposits, tips), those with no payment
+    ''' kind (cabin use, private withdrawal) and the Nullbon (customer 999990): they are no sales.
     ''' </summary>
-    Private Const SalesWhere As String = " AND NOT EXISTS (SELECT * FROM [position] WHERE [position].id_kassenbon=kassenbon.id AND [position].produktart=@c1) AND (kassenbon.zahlungsart<>@z1)"
+    Private Const SalesWhere As String = " AND NOT EXISTS (SELECT * FROM [position] WHERE [position].id_kassenbon=kassenbon.id AND [position].produktart=@c1) AND (kassenbon.zahlungsart<>@z1) AND (kassenbon.kunden_id<>@z2)"
 
     Private Shared Sub AddSalesParam(ByVal s As CDbSession)
         s.AddParam("produktart", EProductKind.cashContribution, DbType.Byte, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
         s.AddParam("zahlungsart", 0, DbType.Byte, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
+        s.AddParam("kunden_id", 999990, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
     End Sub
 
     Private Shared Sub MonthRange(ByVal year As Integer, ByVal month As Integer, ByRef first As Date, ByRef last As Date)
@@ -908,16 +909,17 @@ Public Class CIncomeValue
     End Function
 
     ''' <summary>
-    ''' Sum and amount of positions of one kind, optionally of one employee and customer type.
+    ''' Sum and amount of positions of one kind on sales receipts, optionally of one employee and customer type.
     ''' </summary>
     Private Shared Function PositionStat(ByVal from As Date, ByVal until As Date, ByVal kind As EProductKind, ByVal employeeId As Integer, ByVal customerType As ECustomerType, ByVal cashAccountId As Integer) As CIncomeStat
         Dim sql As String = "SELECT SUM([position].summe) AS sval, SUM([position].anzahl) AS cval FROM kassenbon INNER JOIN [position] ON kassenbon.id=[position].id_kassenbon WHERE " &
-            RangeWhere(cashAccountId) & " AND (kassenbon.storno=@s1) AND ([position].produktart=@a1)" &
+            RangeWhere(cashAccountId) & " AND (kassenbon.storno=@s1)" & SalesWhere & " AND ([position].produktart=@a1)" &
             If(employeeId > 0, " AND ([position].mitarbeiter_id=@m1)", "") &
             If(customerType <> ECustomerType.all, " AND (kassenbon.kundentyp=@t1)", "")
         Return QueryStat(sql, Sub(s)
                                   AddRangeParams(s, from, until, cashAccountId)
                                   AddNoStornoParam(s)
+                                  AddSalesParam(s)
                                   s.AddParam("produktart", kind, DbType.Byte, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                                   If employeeId > 0 Then s.AddParam("mitarbeiter_id", employeeId, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                                   If customerType <> ECustomerType.all Then s.AddParam("kundentyp", CInt(customerType), DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)

@@ -337,10 +337,10 @@ Public Class StatisticsJobTests
     End Sub
 
     ' The start page's dashboard (LogonButton, the day tab, the employee page), the employee statistics, the
-    ' personal figures and the monthly close on a day that opened with a cash deposit and has a cabin use and a
-    ' private withdrawal: they count the two sales alone.
+    ' personal figures and the monthly close on a day that opened with a cash deposit and has a cabin use, a
+    ' private withdrawal and a Nullbon: they count the two sales and their products alone.
     <Test>
-    Public Sub DashboardAndEmployeeFiguresLeaveTheCashDepositCabinUseAndWithdrawalOut()
+    Public Sub DashboardAndEmployeeFiguresLeaveTheCashDepositCabinUseWithdrawalAndNullbonOut()
         Dim day As New Date(2026, 4, 6)
         CIncomeValue.CashContribution(100D, day.AddHours(8), _anna, "AB", New CCustomerData With {.id = 999995, .nachname = "Bareinlage"}, CCashAccount.CurrentCashAccount, "", "")
         ' as TransferToCabinet and NonpaidPickingGood store them: no payment kind, a regular customer's receipt
@@ -348,6 +348,9 @@ Public Class StatisticsJobTests
             Dim c As New CIncomeValue With {.IncomeDate = day, .IncomeTime = New TimeSpan(9, 0, 0), .CustomerId = customer, .EmployeeId = _anna, .CashKind = 0, .CustomerState = 0, .CashAccountId = 1, .TakeHomeCount = 1}
             c.insertWithPositions(New List(Of CDbSessionObject) From {Position(1, "Pflege", 1, 0D, 19D, EProductKind.article, _anna, "AB")}, "")
         Next
+        ' as CreateAndPrintNullBon stores it
+        Dim nullbon As New CIncomeValue With {.IncomeDate = day, .IncomeTime = New TimeSpan(9, 30, 0), .CustomerId = 999990, .CustomerName = "Nullbon", .CashKind = CIncomeValue.ECashKindConst.CASH, .CashAccountId = 1}
+        nullbon.insertNullbon()
         BookReceipt(day.AddHours(10), _anna, 2, Position(1, "Haarschnitt", 1, 42.5D, 19D, EProductKind.service, _anna, "AB"))
         BookReceipt(day.AddHours(11), _ben, 1, Position(1, "Herrenschnitt", 1, 25D, 19D, EProductKind.service, _ben, "BC"),
                     Position(2, "Wachs", 1, 8D, 19D, EProductKind.article, _ben, "BC"))
@@ -359,7 +362,7 @@ Public Class StatisticsJobTests
         frame.DashboardTimer.Stop()
         Assert.AreEqual(2, Convert.ToInt32(frame.DBTicketCount.EditValue))
         Assert.AreEqual(String.Format("{0:c}", 75.5D), frame.DBAbs.EditValue)
-        Assert.AreEqual(2, Convert.ToInt32(frame.DBClientCountS.EditValue))
+        Assert.AreEqual({2, 1}, {Convert.ToInt32(frame.DBClientCountS.EditValue), Convert.ToInt32(frame.DBTakeHomePcs.EditValue)})
         frame.DBDashboardGRID.SelectedTabPage = frame.DBTabEmployee
         Dim anna = CType(frame.DBEmployeeGRID.DataSource, DataTable).Rows.Cast(Of DataRow)().Single(Function(r) CStr(r(0)) = "AB")
         Assert.AreEqual({42.5D, 1}, {CDec(anna(3)), CInt(anna(4))})
@@ -369,7 +372,7 @@ Public Class StatisticsJobTests
         success.DateFrom = day
         success.DateUntil = day
         success.TimespanChanged()
-        StringAssert.StartsWith("Anna Berg;0;1;0;1;", Export(success, "mitarbeiter_einlage")(1))
+        StringAssert.StartsWith("Anna Berg;0;1;0;1;1;42.5;0;", Export(success, "mitarbeiter_einlage")(1))
         Dim zone = Open(Of ModStatisticsEmployeeZone)(AddressOf ModStatisticsEmployeeZone.Create, "AB")
         zone.DateFrom = day
         zone.DateUntil = day
@@ -377,7 +380,7 @@ Public Class StatisticsJobTests
         CollectionAssert.AreEqual({"Haarschnitt"}, zone.Sms_pro_creditDataSet1.dailyPositions.Select(Function(r) r.bezeichnung).ToArray())
         Dim month As New CMonthlyTurnover(_anna, 2026, 4)
         Assert.IsTrue(month.Evaluation())
-        Assert.AreEqual({1, 0}, {month.customerTotal.customerAmount, month.customerRegular.customerAmount})
+        Assert.AreEqual({1, 0, 0}, {month.customerTotal.customerAmount, month.customerRegular.customerAmount, month.customerTotal.productAmount})
     End Sub
 
     ' The dashboard's "Nur Service" and "Nur Take Home": the sales receipts holding only services or only articles.
