@@ -341,7 +341,7 @@ Partial Class MdiMitarbeiter
         '
         Me.RibbonControlStaff.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.RBarSave, Me.RBarClose, Me.RBarEmployeeNew, Me.RBarEmployeeDelete, Me.RBarEmployeeSetInactive, Me.RBarPrintSubmenu, Me.RBarSubPrintPass, Me.RBarNewHoliday, Me.RBarRemoveHoliday, Me.RBarPrintHolidays, Me.RBarChangeHoliday, Me.RBarHolidayTaken, Me.RBarAbsenseNew, Me.RBarAbsenseRemove, Me.RBarAbsenseChange, Me.RBarProvisionRemove, Me.RBarProvisionsRemoveAll, Me.RBarProvisionAssistent, Me.RBarAbsensePrint, Me.RBarMonthly, Me.RBarProvisionNew, Me.RBarProvisionNewP, Me.RBarProvisionNewS, Me.RBarProvisionNewT, Me.RBarSync, Me.BarButtonItem1, Me.BarSubItem1, Me.RBarSyncSend1Employee, Me.RBarSyncRequest1Employee, Me.BarSubItem2, Me.RBarSyncSendAllEmployees, Me.RBarSyncRequestAllEmployees, Me.RBarPrintTurnaround})
         Me.RibbonControlStaff.Pages.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPage() {Me.RibbonPageStaff})
-        Me.RibbonControlStaff.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemLookUpEdit5, Me.RepositoryItemCheckEdit1, Me.RepositoryItemLookUpEdit1, Me.RepositoryItemTimeEdit1, Me.RepositoryItemComboBox1, Me.RepositoryItemLookUpEdit2, Me.RepositoryItemLookUpEdit3, Me.RepositoryItemLookUpEdit4, Me.RepositoryItemMonth2})
+        Me.RibbonControlStaff.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemLookUpEdit5, Me.RepositoryItemCheckEdit1, Me.RepositoryItemLookUpEdit1, Me.RepositoryItemComboBox1, Me.RepositoryItemLookUpEdit2, Me.RepositoryItemLookUpEdit3, Me.RepositoryItemLookUpEdit4, Me.RepositoryItemMonth2})
         Me.RibbonControlStaff.Name = "RibbonControlStaff"
         '
         'RibbonPageStaff
@@ -627,6 +627,7 @@ Partial Class MdiMitarbeiter
         Me.dbArbeitszeit.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.dbArbeitszeitView})
         Me.dbArbeitszeitView.GridControl = Me.dbArbeitszeit
         Me.dbArbeitszeit.DataSource = Me.ArbeitstagBindingSource
+        Me.dbArbeitszeit.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemTimeEdit1})
         Me.dbProvisionGrid.MainView = Me.dbProvisionGridView
         Me.dbProvisionGrid.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.dbProvisionGridView})
         Me.dbProvisionGridView.GridControl = Me.dbProvisionGrid
@@ -722,21 +723,25 @@ Partial Class MdiMitarbeiter
         Me.colvon.FieldName = "von"
         Me.colvon.Caption = "von"
         Me.colvon.Name = "colvon"
+        Me.colvon.ColumnEdit = Me.RepositoryItemTimeEdit1
         Me.colvon.Visible = True
         Me.colvon.VisibleIndex = 4
         Me.colbis.FieldName = "bis"
         Me.colbis.Caption = "bis"
         Me.colbis.Name = "colbis"
+        Me.colbis.ColumnEdit = Me.RepositoryItemTimeEdit1
         Me.colbis.Visible = True
         Me.colbis.VisibleIndex = 5
         Me.colpause_von.FieldName = "pause_von"
         Me.colpause_von.Caption = "pause_von"
         Me.colpause_von.Name = "colpause_von"
+        Me.colpause_von.ColumnEdit = Me.RepositoryItemTimeEdit1
         Me.colpause_von.Visible = True
         Me.colpause_von.VisibleIndex = 6
         Me.colpause_bis.FieldName = "pause_bis"
         Me.colpause_bis.Caption = "pause_bis"
         Me.colpause_bis.Name = "colpause_bis"
+        Me.colpause_bis.ColumnEdit = Me.RepositoryItemTimeEdit1
         Me.colpause_bis.Visible = True
         Me.colpause_bis.VisibleIndex = 7
         Me.colstunden.FieldName = "stunden"

@@ -146,6 +146,21 @@ Public Class StaffJobTests
         Assert.AreEqual(35D, CEmployee.Create.GetHoursOfTheWeek(empl.id, KW.odd))
     End Sub
 
+    ' Issue 55: the working-time grid shows its times as times of day; a time typed into it keeps the
+    ' day of the cell, as the working-time assistant's time editor keeps its own, and the hours follow.
+    <Test>
+    Public Sub TimeTypedInTheWorkingTimeGridKeepsTheDay()
+        Dim frm As MdiMitarbeiter = EmployeeModule(NewEmployee("Elke", "Zeit"))
+        frm.MATab.SelectedTabPage = frm.MATabWorkTime
+        Dim day As Date = CDate(frm.dbArbeitszeitView.GetRowCellValue(0, "von")).Date
+        Dim row As DataGridViewRow = frm.dbArbeitszeit.Controls.OfType(Of DataGridView)().Single().Rows(0)
+        row.Cells("colvon").Value = "08:00"
+        row.Cells("colbis").Value = "16:30"
+        Assert.AreEqual("16:30", row.Cells("colbis").FormattedValue)
+        Assert.AreEqual(day.AddHours(8), frm.dbArbeitszeitView.GetRowCellValue(0, "von"))
+        Assert.AreEqual(8.5, CDbl(frm.dbArbeitszeitView.GetRowCellValue(0, "stunden")))
+    End Sub
+
     ' A deactivated employee (the state the dialog names) leaves the appointment book on saving.
     <Test>
     Public Sub DeactivatedEmployeeLeavesTheAppointmentBook()

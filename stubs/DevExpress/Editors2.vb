@@ -544,33 +544,13 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Private Function TimeFormat() As String
-            Dim m = Properties.Mask.EditMask
-            If Not String.IsNullOrEmpty(m) Then Return m
-            If Not String.IsNullOrEmpty(Properties.DisplayFormat.FormatString) Then Return Properties.DisplayFormat.FormatString
-            Return "t"
-        End Function
-
         Protected Overrides Function FormatValue(value As Object, editing As Boolean) As String
-            If TypeOf value Is Date Then
-                Try
-                    Return CDate(value).ToString(TimeFormat(), CultureInfo.CurrentCulture)
-                Catch ex As FormatException
-                    Return CDate(value).ToShortTimeString()
-                End Try
-            End If
+            If TypeOf value Is Date Then Return Properties.GetDisplayText(value)
             Return MyBase.FormatValue(value, editing)
         End Function
 
         Protected Overrides Function ParseText(text As String) As Object
-            If text.Trim() = "" Then Return Nothing
-            Dim d As Date
-            If Date.TryParseExact(text, TimeFormat(), CultureInfo.CurrentCulture, DateTimeStyles.NoCurrentDateDefault, d) OrElse
-               Date.TryParse(text, CultureInfo.CurrentCulture, DateTimeStyles.NoCurrentDateDefault, d) Then
-                Dim baseDate = If(TypeOf EditValue Is Date, CDate(EditValue).Date, Date.Today)
-                Return baseDate.Add(d.TimeOfDay)
-            End If
-            Return EditValue
+            Return Properties.ParseTime(text, EditValue)
         End Function
     End Class
 
@@ -1170,11 +1150,39 @@ Namespace DevExpress.XtraEditors.Repository
         End Function
     End Class
 
+    ''' <summary>A time editor's settings, its own and a grid column's: the time of day in the edit mask, else the display format, else the short time.</summary>
     Public Class RepositoryItemTimeEdit
         Inherits RepositoryItemBaseSpinEdit
 
         Friend Overrides Function NewEditor() As BaseEdit
             Return New TimeEdit()
+        End Function
+
+        Private Function TimeFormat() As String
+            If Not String.IsNullOrEmpty(Mask.EditMask) Then Return Mask.EditMask
+            If Not String.IsNullOrEmpty(DisplayFormat.FormatString) Then Return DisplayFormat.FormatString
+            Return "t"
+        End Function
+
+        Public Overrides Function GetDisplayText(editValue As Object) As String
+            If Not TypeOf editValue Is Date Then Return MyBase.GetDisplayText(editValue)
+            Try
+                Return CDate(editValue).ToString(TimeFormat(), CultureInfo.CurrentCulture)
+            Catch ex As FormatException
+                Return CDate(editValue).ToShortTimeString()
+            End Try
+        End Function
+
+        ''' <summary>The typed time of day on the date of the edited value (today when it has none).</summary>
+        Friend Function ParseTime(text As String, editValue As Object) As Object
+            If text.Trim() = "" Then Return Nothing
+            Dim d As Date
+            If Date.TryParseExact(text, TimeFormat(), CultureInfo.CurrentCulture, DateTimeStyles.NoCurrentDateDefault, d) OrElse
+               Date.TryParse(text, CultureInfo.CurrentCulture, DateTimeStyles.NoCurrentDateDefault, d) Then
+                Dim baseDate = If(TypeOf editValue Is Date, CDate(editValue).Date, Date.Today)
+                Return baseDate.Add(d.TimeOfDay)
+            End If
+            Return editValue
         End Function
     End Class
 

@@ -20,7 +20,7 @@ Namespace DevExpress.XtraGrid
         End Function
 
         Public Function FormatText(item As RepositoryItem, value As Object) As String
-            If item.DisplayFormat.FormatType <> FormatType.None AndAlso item.DisplayFormat.FormatString <> "" Then Return item.GetDisplayText(value)
+            If TypeOf item Is RepositoryItemTimeEdit OrElse (item.DisplayFormat.FormatType <> FormatType.None AndAlso item.DisplayFormat.FormatString <> "") Then Return item.GetDisplayText(value)
             Return Nothing
         End Function
 
@@ -45,8 +45,11 @@ Namespace DevExpress.XtraGrid
             Return TypeOf item Is RepositoryItemCheckEdit
         End Function
 
-        ''' <summary>The value for a text typed into a cell: a lookup's display text gives its value.</summary>
-        Public Function ParseText(item As RepositoryItem, v As Object) As Object
+        ''' <summary>The value for a text typed into a cell: a lookup's display text gives its value, a time editor's
+        ''' time goes onto the date of the cell's value.</summary>
+        Public Function ParseText(item As RepositoryItem, v As Object, Optional cellValue As Object = Nothing) As Object
+            Dim te = TryCast(item, RepositoryItemTimeEdit)
+            If te IsNot Nothing AndAlso TypeOf v Is String Then Return te.ParseTime(CStr(v), cellValue)
             Dim lu = TryCast(item, RepositoryItemLookUpEditBase)
             If lu IsNot Nothing AndAlso TypeOf v Is String Then
                 For Each r In lu.GetRows()

@@ -884,7 +884,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim c = TryCast(GridControl.Inner.Columns(e.ColumnIndex).Tag, GridColumn)
             If c Is Nothing OrElse Not IsValidRowHandle(e.RowIndex) Then Return
             Dim v = e.Value
-            If c.ColumnEdit IsNot Nothing Then v = GridEditorHelper.ParseText(c.ColumnEdit, v)
+            If c.ColumnEdit IsNot Nothing Then v = GridEditorHelper.ParseText(c.ColumnEdit, v, GetRowCellValue(e.RowIndex, c))
             Dim a As New CellValueChangedEventArgs(e.RowIndex, c, v)
             RaiseEvent CellValueChanging(Me, a)
             Try
