@@ -166,6 +166,24 @@ Public Class CashJobTests
         StringAssert.Contains(Format(82.1D, "C"), text)
     End Sub
 
+    ' A click on a service's box in the register's service list books it once and ticks it; a second click takes it off.
+    <Test>
+    Public Sub ClickOnAServicesBoxBooksAndUnbooksIt()
+        Call New CServiceData("Damenschnitt", 1) With {.price = 30D, .vat = 2, .pricelist = 1}.insert()
+        ChanceCustomer()
+        GetType(MdiKasse).GetMethod("SelectServiceGroup", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(_kasse, {1})
+        Dim g As Windows.Forms.DataGridView = _kasse.DLGrid.Controls.OfType(Of Windows.Forms.DataGridView)().Single()
+        Dim r As Drawing.Rectangle = g.GetCellDisplayRectangle(0, 0, False)
+        Dim press As New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        For Each booked In {True, False}
+            For Each m In {"OnMouseDown", "OnMouseClick", "OnMouseUp"}
+                GetType(Windows.Forms.DataGridView).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {press})
+            Next
+            Assert.AreEqual(If(booked, 30D, 0D), _invoice.Summe)
+            Assert.AreEqual(booked, g.Rows(0).Cells(0).Value)
+        Next
+    End Sub
+
     <Test>
     Public Sub EcAndMixedPaymentsBookTheirPaymentKinds()
         ChanceCustomer()

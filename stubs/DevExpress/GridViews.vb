@@ -1188,6 +1188,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly
         End Function
 
+        ' A view whose editors open by click leaves the check boxes to its RowCellClick: the program sets the mark.
+        Friend Overrides Function CanEdit(c As GridColumn) As Boolean
+            If OptionsBehavior.EditorShowMode = EditorShowMode.Click AndAlso (c.ColumnType Is GetType(Boolean) OrElse GridEditorHelper.IsCheck(c.ColumnEdit)) Then Return False
+            Return MyBase.CanEdit(c)
+        End Function
+
         Friend Overrides ReadOnly Property IsMultiSelect As Boolean
             Get
                 Return OptionsSelection.MultiSelect
