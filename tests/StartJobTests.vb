@@ -133,6 +133,9 @@ Public Class StartJobTests
     ' The card page switched on ("ein") stays on, and leaving it stores the terminal filled in there.
     <Test>
     Public Sub CardPageSwitchedOnStoresTheTerminal()
+        ' the profile is written under the common data path first: this fixture's folder
+        Dim common = CApplicationManager.CommonAppDataPath
+        CApplicationManager.CommonAppDataPath = _folder
         Using dlg = AssistantWithCompany("Salon Test")
             dlg.InstallationAssistent.SelectedPage = dlg.ECCashPage
             dlg.CCPaymentOnOff.SelectedIndex = 0
@@ -145,6 +148,7 @@ Public Class StartJobTests
                 DeviceJobTests.WithFrame(Sub(frame) dlg.InstallationAssistent.SelectedPage = dlg.BackupPage)
             Finally
                 File.Delete(Path.Combine(CApplicationManager.ProgramDirectory, "cardterm.ini"))
+                CApplicationManager.CommonAppDataPath = common
             End Try
         End Using
         Assert.IsTrue(CConfiguration.SysGetProfile(Of Boolean)("CC System OnOff", False, ""))
