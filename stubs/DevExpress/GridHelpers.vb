@@ -41,8 +41,9 @@ Namespace DevExpress.XtraGrid
             Return Nothing
         End Function
 
-        Public Function IsCheck(item As RepositoryItem) As Boolean
-            Return TypeOf item Is RepositoryItemCheckEdit
+        ''' <summary>A column shown as a check box: a Boolean field or a check editor.</summary>
+        Public Function IsCheck(c As GridColumn) As Boolean
+            Return c.ColumnType Is GetType(Boolean) OrElse TypeOf c.ColumnEdit Is RepositoryItemCheckEdit
         End Function
 
         ''' <summary>The value for a text typed into a cell: a lookup's display text gives its value, a time editor's

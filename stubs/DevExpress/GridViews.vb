@@ -783,7 +783,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             g.Columns.Clear()
             For Each c In DisplayedColumns
                 Dim dc As DataGridViewColumn
-                If c.ColumnType Is GetType(Boolean) OrElse GridEditorHelper.IsCheck(c.ColumnEdit) Then
+                If GridEditorHelper.IsCheck(c) Then
                     dc = New DataGridViewCheckBoxColumn()
                 ElseIf CanEdit(c) AndAlso CanEditView() AndAlso GridEditorHelper.ChoiceTexts(c.ColumnEdit) IsNot Nothing Then
                     Dim cc As New DataGridViewComboBoxColumn() With {.DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing, .FlatStyle = FlatStyle.Flat}
@@ -1190,7 +1190,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ' A view whose editors open by click leaves the check boxes to its RowCellClick: the program sets the mark.
         Friend Overrides Function CanEdit(c As GridColumn) As Boolean
-            If OptionsBehavior.EditorShowMode = EditorShowMode.Click AndAlso (c.ColumnType Is GetType(Boolean) OrElse GridEditorHelper.IsCheck(c.ColumnEdit)) Then Return False
+            If OptionsBehavior.EditorShowMode = EditorShowMode.Click AndAlso GridEditorHelper.IsCheck(c) Then Return False
             Return MyBase.CanEdit(c)
         End Function
 
