@@ -1029,7 +1029,7 @@ Public Class CIncomeValue
     End Function
 
     ''' <summary>
-    ''' The five product groups of one kind with the highest turnover.
+    ''' The five product groups of one kind with the highest turnover on sales receipts.
     ''' </summary>
     Public Shared Function retrieveArtServGroupTops(ByVal from As Date, ByVal until As Date, ByVal kind As EProductKind, ByVal cashAccountId As Integer) As List(Of CIncomeStat)
         Dim ret As New List(Of CIncomeStat)
@@ -1037,9 +1037,10 @@ Public Class CIncomeValue
         With _session
             Try
                 .PrepareSelect("SELECT [position].produktgruppe AS pgroup, SUM([position].summe) AS sval, SUM([position].anzahl) AS cval FROM kassenbon INNER JOIN [position] ON kassenbon.id=[position].id_kassenbon WHERE " &
-                               RangeWhere(cashAccountId) & " AND (kassenbon.storno=@s1) AND ([position].produktart=@a1) GROUP BY [position].produktgruppe ORDER BY SUM([position].summe) DESC")
+                               RangeWhere(cashAccountId) & " AND (kassenbon.storno=@s1)" & SalesWhere & " AND ([position].produktart=@a1) GROUP BY [position].produktgruppe ORDER BY SUM([position].summe) DESC")
                 AddRangeParams(_session, from, until, cashAccountId)
                 AddNoStornoParam(_session)
+                AddSalesParam(_session)
                 .AddParam("produktart", kind, DbType.Byte, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 If .ExecuteSelect() Then
                     Do While ret.Count < 5 AndAlso .Read()

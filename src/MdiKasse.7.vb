@@ -649,7 +649,7 @@ Partial Public Class MdiKasse
                 For rowIdx = 0 To premiumGrid.RowCount - 1
                     ean = premiumGrid.GetRowColumnValue(rowIdx, "ean")
                     idx = MyCreditList.FindRow(ean, 0, True)
-                    If idx >= 0 Then productListGrid.checked(rowIdx) = True
+                    If idx >= 0 Then premiumGrid.checked(rowIdx) = True
                 Next
             End If
         End If
