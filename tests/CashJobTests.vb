@@ -619,6 +619,48 @@ Public Class CashJobTests
         Assert.AreEqual(70, New CCustomerData(customer.id).bonus_credits)
     End Sub
 
+    ' A premium booked by a click on its box is ticked again when its action is chosen again (the article list never
+    ' shown), is on the receipt once, and the next click takes it off.
+    <Test>
+    Public Sub PremiumBookedByItsBoxIsTickedAgainWhenItsActionIsChosenAgain()
+        Call New CServiceData("Kopfmassage", 1) With {.ean = "P-KM", .price = 8D, .vat = 2, .pricelist = 1}.insert()
+        Dim customer As New CCustomerData() With {.nachname = "Müller", .bonus_system = EBonusSystems.PointsSystem, .bonus_credits = 9}
+        customer.insert()
+        Dim agency As String = CCashAccount.CurrentCashAccount.companyID
+        Call New CPremiumSystem() With {.activated = True, .agencyUID = agency, .bonusPointsPerEuro = 10, .standardPremium = 1}.insert()
+        For Each name In {"Treueaktion", "Winteraktion"}
+            Dim a As New CPremiumAction() With {.name = name, .agencyUID = agency, .validFrom = Today}
+            a.insert()
+            Call New CPremium() With {.premiumActionID = a.id, .name = "Gratis " & name, .typ = CPremium.EPremiumType.PremiumService, .ean = If(a.name = "Treueaktion", "P-KM", "P-SH"), .credits = 3}.insert()
+        Next
+        ' as the register's load reads the bonus and premium systems
+        Member("bonusSystem").SetValue(_kasse, New CBonusSystemChecker(agency))
+        GetType(MdiKasse).GetMethod("FillPremiumActions", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(_kasse, Nothing)
+        ' stylist and customer chosen at the register, as SetCustomer leaves the register and the invoice
+        ChanceCustomer()
+        _invoice.Mitarbeiter = "AB"
+        _kasse.currentCustomer = New CCustomerData(customer.id)
+        _invoice.currentCustomer = _kasse.currentCustomer
+        Dim g As Windows.Forms.DataGridView = _kasse.edPremiums.Controls.OfType(Of Windows.Forms.DataGridView)().Single()
+        Dim clickBox = Sub()
+                           Dim r As Drawing.Rectangle = g.GetCellDisplayRectangle(0, 0, False)
+                           Dim press As New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+                           For Each m In {"OnMouseDown", "OnMouseClick", "OnMouseUp"}
+                               GetType(Windows.Forms.DataGridView).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {press})
+                           Next
+                       End Sub
+        _kasse.PremiumActionList.SelectedIndex = 0
+        clickBox()
+        _kasse.PremiumActionList.SelectedIndex = 1
+        _kasse.PremiumActionList.SelectedIndex = 0
+        Assert.AreEqual(True, g.Rows(0).Cells(0).Value)
+        Assert.AreEqual(1, _kasse.MyCreditList.RowCount())
+        Assert.AreEqual(3, _invoice.calcBonusCredits())
+        clickBox()
+        Assert.AreEqual(False, g.Rows(0).Cells(0).Value)
+        Assert.AreEqual(0, _kasse.MyCreditList.RowCount())
+    End Sub
+
     <Test>
     Public Sub CashToEcChangeMovesTheAmountBetweenTheSums()
         Dim day As Date = GlobalCache.Today
