@@ -336,9 +336,9 @@ Public Class StatisticsJobTests
         Assert.AreEqual(1, Export(zone, "persoenlich_leer").Count)
     End Sub
 
-    ' The start page's dashboard (LogonButton, the day tab, the employee page), the employee statistics, the
-    ' personal figures and the monthly close on a day that opened with a cash deposit and has a cabin use, a
-    ' private withdrawal and a Nullbon: they count the two sales and their products alone.
+    ' The start page's dashboard (LogonButton, the day tab, the employee and Take Home pages), the employee
+    ' statistics, the personal figures and the monthly close on a day that opened with a cash deposit and has a
+    ' cabin use, a private withdrawal and a Nullbon: they count the two sales and their products alone.
     <Test>
     Public Sub DashboardAndEmployeeFiguresLeaveTheCashDepositCabinUseWithdrawalAndNullbonOut()
         Dim day As New Date(2026, 4, 6)
@@ -366,6 +366,10 @@ Public Class StatisticsJobTests
         frame.DBDashboardGRID.SelectedTabPage = frame.DBTabEmployee
         Dim anna = CType(frame.DBEmployeeGRID.DataSource, DataTable).Rows.Cast(Of DataRow)().Single(Function(r) CStr(r(0)) = "AB")
         Assert.AreEqual({42.5D, 1}, {CDec(anna(3)), CInt(anna(4))})
+        ' the Take Home page's top groups, as the daily close print's TOP 5 (retrieveArtServGroupTops)
+        frame.DBDashboardGRID.SelectedTabPage = frame.DBTabTakeHome
+        Dim top = CType(frame.DBTakeHomeGRID.DataSource, DataTable).Rows.Cast(Of DataRow)().Single()
+        Assert.AreEqual({"Schnitt", 8D, 1}, {CStr(top(0)), CDec(top(1)), CInt(top(2))})
         frame.DBDashboardGRID.SelectedTabPage = frame.DBTabStatistics
 
         Dim success = Open(Of ModStatisticsEmployeeSuccess)(AddressOf ModStatisticsEmployeeSuccess.Create)
