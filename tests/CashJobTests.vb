@@ -173,14 +173,19 @@ Public Class CashJobTests
         ChanceCustomer()
         GetType(MdiKasse).GetMethod("SelectServiceGroup", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(_kasse, {1})
         Dim g As Windows.Forms.DataGridView = _kasse.DLGrid.Controls.OfType(Of Windows.Forms.DataGridView)().Single()
-        Dim r As Drawing.Rectangle = g.GetCellDisplayRectangle(0, 0, False)
-        Dim press As New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
         For Each booked In {True, False}
-            For Each m In {"OnMouseDown", "OnMouseClick", "OnMouseUp"}
-                GetType(Windows.Forms.DataGridView).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {press})
-            Next
+            ClickFirstBox(g)
             Assert.AreEqual(If(booked, 30D, 0D), _invoice.Summe)
             Assert.AreEqual(booked, g.Rows(0).Cells(0).Value)
+        Next
+    End Sub
+
+    ' A left click in the middle of the first row's box: the mouse events a click sends to the grid.
+    Private Shared Sub ClickFirstBox(g As Windows.Forms.DataGridView)
+        Dim r As Drawing.Rectangle = g.GetCellDisplayRectangle(0, 0, False)
+        Dim press As New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        For Each m In {"OnMouseDown", "OnMouseClick", "OnMouseUp"}
+            GetType(Windows.Forms.DataGridView).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {press})
         Next
     End Sub
 
@@ -642,21 +647,14 @@ Public Class CashJobTests
         _kasse.currentCustomer = New CCustomerData(customer.id)
         _invoice.currentCustomer = _kasse.currentCustomer
         Dim g As Windows.Forms.DataGridView = _kasse.edPremiums.Controls.OfType(Of Windows.Forms.DataGridView)().Single()
-        Dim clickBox = Sub()
-                           Dim r As Drawing.Rectangle = g.GetCellDisplayRectangle(0, 0, False)
-                           Dim press As New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
-                           For Each m In {"OnMouseDown", "OnMouseClick", "OnMouseUp"}
-                               GetType(Windows.Forms.DataGridView).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {press})
-                           Next
-                       End Sub
         _kasse.PremiumActionList.SelectedIndex = 0
-        clickBox()
+        ClickFirstBox(g)
         _kasse.PremiumActionList.SelectedIndex = 1
         _kasse.PremiumActionList.SelectedIndex = 0
         Assert.AreEqual(True, g.Rows(0).Cells(0).Value)
         Assert.AreEqual(1, _kasse.MyCreditList.RowCount())
         Assert.AreEqual(3, _invoice.calcBonusCredits())
-        clickBox()
+        ClickFirstBox(g)
         Assert.AreEqual(False, g.Rows(0).Cells(0).Value)
         Assert.AreEqual(0, _kasse.MyCreditList.RowCount())
     End Sub
