@@ -85,6 +85,8 @@ Public Class CDbAdoxSession
         Catch ex As Exception
             AllowColumnZero = False
             _errMsg = ex.Message
+        Finally
+            CloseConnection()
         End Try
     End Function
     Public Function SetColumnDefault(tablename As String, columname As String, value As Object) As Boolean
@@ -104,6 +106,8 @@ Public Class CDbAdoxSession
         Catch ex As Exception
             SetColumnDefault = False
             _errMsg = ex.Message
+        Finally
+            CloseConnection()
         End Try
     End Function
 
@@ -140,6 +144,8 @@ Public Class CDbAdoxSession
         Catch ex As Exception
             AddColumnToTable = False
             _errMsg = ex.Message
+        Finally
+            CloseConnection()
         End Try
     End Function
     ''' <summary>
@@ -154,8 +160,15 @@ Public Class CDbAdoxSession
             OpenConnection()
             tableObj = catalog.Tables(tablename)
             If tableObj IsNot Nothing Then
-                For Each col As ADOX.Column In columns
-                    tableObj.Columns.Append(col)
+                For Each col As CAdoCol In columns
+                    Dim colObj As New ADOX.Column
+                    colObj.ParentCatalog = catalog
+                    colObj.Name = col.Name
+                    colObj.Attributes = col.Attributes
+                    colObj.Precision = col.Precision
+                    colObj.DefinedSize = col.DefinedSize
+                    tableObj.Columns.Append(colObj, col.Type)
+                    colObj.Properties("Jet OLEDB:Allow Zero Length").Value = col.Zerolength
                 Next
             End If
 
@@ -163,6 +176,8 @@ Public Class CDbAdoxSession
         Catch ex As Exception
             rv = False
             _errMsg = ex.Message
+        Finally
+            CloseConnection()
         End Try
         Return rv
     End Function
@@ -189,6 +204,8 @@ Public Class CDbAdoxSession
             CloseConnection()
         Catch ex As Exception
             rv = False
+        Finally
+            CloseConnection()
         End Try
         Return rv
     End Function
@@ -210,6 +227,8 @@ Public Class CDbAdoxSession
         Catch ex As Exception
             rv = False
             _errMsg = ex.Message
+        Finally
+            CloseConnection()
         End Try
         Return rv
     End Function
@@ -230,6 +249,8 @@ Public Class CDbAdoxSession
         Catch ex As Exception
             RenameColumn = False
             _errMsg = ex.Message
+        Finally
+            CloseConnection()
         End Try
     End Function
 
