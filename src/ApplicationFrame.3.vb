@@ -32,10 +32,10 @@ Partial Public Class ApplicationFrame
         Me.WebNewsSourceTableAdapter.Fill(Me.Sms_pro_rssDataSet.WebNewsSource)
         Me.WebNewsItemTableAdapter.Fill(Me.Sms_pro_rssDataSet.WebNewsItem)
 
-        ' When the setting is missing, the bank button keeps its designer state; otherwise it is
+        ' When the setting is missing or empty, the bank button keeps its designer state; otherwise it is
         ' enabled only when the value compares equal to True.
         Dim value As Object = CConfiguration.SysGetProfile("WithdrawelToTransferAccount", "")
-        If value IsNot Nothing Then
+        If value IsNot Nothing AndAlso CStr(value) <> "" Then
             If value = True Then
                 RBarBank.Enabled = True
             Else
@@ -387,24 +387,25 @@ Partial Public Class ApplicationFrame
         Dim galleryItem = New DevExpress.XtraBars.Ribbon.GalleryItem()
 
         If System.IO.File.Exists(empImage) Then
-            Dim orgBitmap As Bitmap = Image.FromFile(empImage)
+            Using orgBitmap As Bitmap = Image.FromFile(empImage)
             ' The photo is stretched to 37 by 50 pixels regardless of its aspect ratio.
             Dim modBitmap As Bitmap = New Bitmap(37, 50)
             Using grap As Graphics = Graphics.FromImage(modBitmap)
                 grap.DrawImage(orgBitmap, 0, 0, 37, 50)
                 galleryItem.Image = modBitmap
             End Using
+            End Using
         Else
             ' Without a photo, a white 50 by 50 tile with the nickname centred at 25,25 is used
             ' instead.
             Dim newBitmap As Bitmap = New Bitmap(50, 50)
             Using grap As Graphics = Graphics.FromImage(newBitmap)
-                Dim Drawfont As New Font("Arial", 10, FontStyle.Regular, GraphicsUnit.Pixel)
-                Dim drawFormat As New StringFormat
+                Using Drawfont As New Font("Arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), drawFormat As New StringFormat
                 drawFormat.Alignment = StringAlignment.Center
                 drawFormat.LineAlignment = StringAlignment.Center
                 grap.FillRectangle(Brushes.White, New RectangleF(0, 0, 50, 50))
                 grap.DrawString(empNickName, Drawfont, Brushes.Black, 25, 25, drawFormat)
+                End Using
                 galleryItem.Image = newBitmap
             End Using
         End If
