@@ -41,6 +41,7 @@ Partial Public Class ApplicationFrame
             act = CCashAccount.Create.GetLatestCashClose(app.id)
             ' Kasse eröffnen vom aktuellen Tag
             Dim actday As CCashCloseData = CCashAccount.Create.GetCashClose(accountDay, app.id)
+            If Not actday Is Nothing Then allright = True
 
 
             If Not act Is Nothing Then
@@ -116,17 +117,18 @@ Partial Public Class ApplicationFrame
     End Sub
 
     Private Sub AskForCashBalance(ByVal b As CBalance, ByVal cashAcc As CCashAccountData)
-        Dim kasse As New dlgKassenstartbestand
-        kasse.bestand.EditValue = 0.0
-        kasse.kassenid.EditValue = cashAcc.id
-        Dim result As DialogResult = kasse.ShowDialog()
-        If result = Windows.Forms.DialogResult.OK AndAlso kasse.bestand.EditValue > 0 Then
-            b.Balance = kasse.bestand.EditValue
-            b.CashAccountId = kasse.kassenid.EditValue
-            b.BalanceDate = GlobalCache.Today()
-        Else
-            Throw New Exception("Es wurde kein Startbestand für die Kasse eingegeben.")
-        End If
+        Using kasse As New dlgKassenstartbestand
+            kasse.bestand.EditValue = 0.0
+            kasse.kassenid.EditValue = cashAcc.id
+            Dim result As DialogResult = kasse.ShowDialog()
+            If result = Windows.Forms.DialogResult.OK AndAlso kasse.bestand.EditValue > 0 Then
+                b.Balance = kasse.bestand.EditValue
+                b.CashAccountId = kasse.kassenid.EditValue
+                b.BalanceDate = GlobalCache.Today()
+            Else
+                Throw New Exception("Es wurde kein Startbestand für die Kasse eingegeben.")
+            End If
+        End Using
 
         'erzeugt einen leeren CashCloseData- Datensatz sobald die Kasse eröffnet wird. OK ist automatisch auf false, später wird noch Sumclose belegt
         CCashCloseData.openCashClose(b.BalanceDate.Date, cashAcc.id, Decimal.Zero)
@@ -594,8 +596,8 @@ Partial Public Class ApplicationFrame
     End Sub
 
     Private Sub RBarPrintDailyCashClose_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarPrintDailyCashClose.ItemClick
-        SetStandardCashAccount(False)
         Try
+            SetStandardCashAccount(False)
             Dim access As Integer = CUser.Create.CheckModulAccess("close")
 
             If access > 0 Or access = -111 Then
