@@ -153,6 +153,7 @@ Partial Public Class ApplicationFrame
             Next
 
             If Not found Then
+                mod_ = Nothing
                 Dim usrIDresult As Integer = -99
                 Dim empNickname As String = ""
 
@@ -212,7 +213,8 @@ Partial Public Class ApplicationFrame
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Fehler")
         End Try
-        ' Returns the shown window; Nothing when the employee dialog was cancelled.
+        ' Returns the shown window; Nothing when the right is refused or the employee dialog was
+        ' cancelled.
         Return mod_
     End Function
 
@@ -236,8 +238,11 @@ Partial Public Class ApplicationFrame
         statModule.TimespanChanged()
         ' With pathToSaveFiles "C:\out" and ExportFileName "Umsatz" the file is
         ' "C:\out\Umsatz.xlsx"; a trailing backslash on the path would give a doubled one.
-        statModule.ExportExcel(String.Format("{0}\{1}.xlsx", pathToSaveFiles, statModule.ExportFileName))
-        mod_.Dispose()
+        Try
+            statModule.ExportExcel(String.Format("{0}\{1}.xlsx", pathToSaveFiles, statModule.ExportFileName))
+        Finally
+            mod_.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -260,6 +265,7 @@ Partial Public Class ApplicationFrame
 
             'Wenn schon offen, diese Instanz nehmen
             If Not found Then
+                mod_ = Nothing
                 Dim usrIDresult As Integer = -99
                 Dim username As String = ""
                 Dim empNickname As String = ""
@@ -334,6 +340,7 @@ Partial Public Class ApplicationFrame
             Next
 
             If Not found Then
+                mod_ = Nothing
                 Dim usrIDresult As Integer = -99
                 Dim empNickname As String = ""
                 Dim _needsUser As Boolean = True
@@ -472,36 +479,39 @@ Partial Public Class ApplicationFrame
         Static entrances As Integer = 0
         If entrances <> 0 Then Return Nothing
         entrances += 1
-        Dim employees As List(Of CDbSessionObject) = CEmployeeData.retrieveValidOnDate(dateFrom, dateUntil, "Nachname")
-        Dim returnValue As List(Of SalonpilotPluginInterface.CGenericReportData) = Nothing
-        If employees IsNot Nothing Then
-            ' The bar gets one step per employee, matching the single IncreaseProgress per pass;
-            ' 12 employees give 12 steps.
-            CGlobalProgressBar.Init(employees.Count, "")
-            CGlobalProgressBar.comment("Datenermittlung...")
-            ' All RetrieveData calls of the loop run between StartTransaction and
-            ' CommitTransaction.
-            CEmployeeTurnover.StartTransaction()
-            returnValue = New List(Of SalonpilotPluginInterface.CGenericReportData)
-            For Each empl As CEmployeeData In employees
-                Dim empTo As CEmployeeDailyTurnover = New CEmployeeDailyTurnover
-                CGlobalProgressBar.IncreaseProgress()
-                With empTo
-                    .employeeID = empl.id
-                    .employeeName = empl.christianName + " " + empl.familyName
-                    .dateFrom = dateFrom
-                    .dateUntil = dateUntil
-                    .RetrieveData()
-                End With
-                Dim empToReportData As SalonpilotPluginInterface.CEmployeeDailyTurnoverReportData = empTo.CloneAsReportData()
-                returnValue.Add(empToReportData)
-            Next
-            CEmployeeTurnover.CommitTransaction()
-            CGlobalProgressBar.HideProgress()
-            CGlobalProgressBar.comment("")
+        Try
+            Dim employees As List(Of CDbSessionObject) = CEmployeeData.retrieveValidOnDate(dateFrom, dateUntil, "Nachname")
+            Dim returnValue As List(Of SalonpilotPluginInterface.CGenericReportData) = Nothing
+            If employees IsNot Nothing Then
+                ' The bar gets one step per employee, matching the single IncreaseProgress per pass;
+                ' 12 employees give 12 steps.
+                CGlobalProgressBar.Init(employees.Count, "")
+                CGlobalProgressBar.comment("Datenermittlung...")
+                ' All RetrieveData calls of the loop run between StartTransaction and
+                ' CommitTransaction.
+                CEmployeeTurnover.StartTransaction()
+                returnValue = New List(Of SalonpilotPluginInterface.CGenericReportData)
+                For Each empl As CEmployeeData In employees
+                    Dim empTo As CEmployeeDailyTurnover = New CEmployeeDailyTurnover
+                    CGlobalProgressBar.IncreaseProgress()
+                    With empTo
+                        .employeeID = empl.id
+                        .employeeName = empl.christianName + " " + empl.familyName
+                        .dateFrom = dateFrom
+                        .dateUntil = dateUntil
+                        .RetrieveData()
+                    End With
+                    Dim empToReportData As SalonpilotPluginInterface.CEmployeeDailyTurnoverReportData = empTo.CloneAsReportData()
+                    returnValue.Add(empToReportData)
+                Next
+                CEmployeeTurnover.CommitTransaction()
+                CGlobalProgressBar.HideProgress()
+                CGlobalProgressBar.comment("")
+            End If
+            Return returnValue
+        Finally
             entrances -= 1
-        End If
-        Return returnValue
+        End Try
     End Function
 
     Public Function ReportEmployeeRanking_FillData(dateFrom As DateTime, dateUntil As DateTime) As List(Of SalonpilotPluginInterface.CGenericReportData)
@@ -510,34 +520,37 @@ Partial Public Class ApplicationFrame
         Static entrances As Integer = 0
         If entrances <> 0 Then Return Nothing
         entrances += 1
-        Dim employees As List(Of CDbSessionObject) = CEmployeeData.retrieveValidOnDate(dateFrom, dateUntil, "Nachname")
-        Dim returnValue As List(Of SalonpilotPluginInterface.CGenericReportData) = Nothing
-        If employees IsNot Nothing Then
-            ' The bar gets one step per employee, matching the single IncreaseProgress per pass;
-            ' 12 employees give 12 steps.
-            CGlobalProgressBar.Init(employees.Count, "")
-            CGlobalProgressBar.comment("Datenermittlung...")
-            ' All RetrieveData calls of the loop run between StartTransaction and
-            ' CommitTransaction.
-            CEmployeeTurnover.StartTransaction()
-            returnValue = New List(Of SalonpilotPluginInterface.CGenericReportData)
-            For Each empl As CEmployeeData In employees
-                Dim empTo As CEmployeeTurnover = New CEmployeeTurnover(empl.id)
-                CGlobalProgressBar.IncreaseProgress()
-                With empTo
-                    .dateFrom = dateFrom
-                    .dateUntil = dateUntil
-                    .RetrieveData()
-                End With
-                Dim empToReportData As SalonpilotPluginInterface.CEmployeeReportData = empTo.CloneAsReportData()
-                returnValue.Add(empToReportData)
-            Next
-            CEmployeeTurnover.CommitTransaction()
-            CGlobalProgressBar.HideProgress()
-            CGlobalProgressBar.comment("")
+        Try
+            Dim employees As List(Of CDbSessionObject) = CEmployeeData.retrieveValidOnDate(dateFrom, dateUntil, "Nachname")
+            Dim returnValue As List(Of SalonpilotPluginInterface.CGenericReportData) = Nothing
+            If employees IsNot Nothing Then
+                ' The bar gets one step per employee, matching the single IncreaseProgress per pass;
+                ' 12 employees give 12 steps.
+                CGlobalProgressBar.Init(employees.Count, "")
+                CGlobalProgressBar.comment("Datenermittlung...")
+                ' All RetrieveData calls of the loop run between StartTransaction and
+                ' CommitTransaction.
+                CEmployeeTurnover.StartTransaction()
+                returnValue = New List(Of SalonpilotPluginInterface.CGenericReportData)
+                For Each empl As CEmployeeData In employees
+                    Dim empTo As CEmployeeTurnover = New CEmployeeTurnover(empl.id)
+                    CGlobalProgressBar.IncreaseProgress()
+                    With empTo
+                        .dateFrom = dateFrom
+                        .dateUntil = dateUntil
+                        .RetrieveData()
+                    End With
+                    Dim empToReportData As SalonpilotPluginInterface.CEmployeeReportData = empTo.CloneAsReportData()
+                    returnValue.Add(empToReportData)
+                Next
+                CEmployeeTurnover.CommitTransaction()
+                CGlobalProgressBar.HideProgress()
+                CGlobalProgressBar.comment("")
+            End If
+            Return returnValue
+        Finally
             entrances -= 1
-        End If
-        Return returnValue
+        End Try
     End Function
 
     ''' <summary>
