@@ -30,7 +30,8 @@ Partial Public Class ApplicationFrame
 
             Dim TeamViewer As String = CStr(CApplicationManager.ProgramDirectory + "\TeamViewerQS_de.exe")
             myProcess = System.Diagnostics.Process.Start(TeamViewer)
-        Catch
+        Catch ex As Exception
+            MsgBox("TeamViewer konnte nicht gestartet werden.")
         End Try
 
     End Sub
@@ -52,8 +53,9 @@ Partial Public Class ApplicationFrame
                 Dim certId As String = CTseManager.Manager.TseWrapper.GetCertificateId()
                 Dim certExpDate As Date = CTseManager.Manager.TseWrapper.GetCertificateExpirationDate()
                 Dim softwareVersion As String = MyApplication.SerialNumber()
-                Dim dlgInfo As New DlgTseInfo("Swissbit", serialnumber, certId, certExpDate, softwareVersion)
-                dlgInfo.ShowDialog()
+                Using dlgInfo As New DlgTseInfo("Swissbit", serialnumber, certId, certExpDate, softwareVersion)
+                    dlgInfo.ShowDialog()
+                End Using
             Else
                 ' Any exception from this call or from reading the device above ends in the
                 ' generic message below.
