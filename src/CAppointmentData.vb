@@ -123,11 +123,10 @@ Public Class CAppointmentData
                     End If
                 Case "wholeDay", "ganzer_tag"
                     If value.GetType().Name = "String" Then
-                        label = Val(value)
+                        wholeDay = GetBool(value)
                     Else
-                        label = value
+                        wholeDay = value
                     End If
-                    wholeDay = value
                 Case "subject", "betreff"
                     subject = value
                 Case "description", "beschreibung"
@@ -278,8 +277,8 @@ Public Class CAppointmentData
                 .AddParam("blocked", blocked, DbType.Boolean, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 .AddParam("dl_status", seviceStatus, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 ' newUID also writes the generated value into UID. After insert the object
-                ' carries the stored UID, and any UID set before is replaced.
-                .AddParam("UID", newUID(), DbType.AnsiString, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
+                ' carries the stored UID. An empty UID gets a new one, an existing UID is kept.
+                .AddParam("UID", If(UID <> "", UID, newUID()), DbType.AnsiString, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 .AddParam("agency", agency, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 .ExecuteSelect()
                 ' The new key is read before FinishSelect, while the insert statement is still
