@@ -174,6 +174,7 @@ Public Class CAppointmentLabel
         ' Positions become 1..n in their current order; for example 3, 7, 10 become 1, 2, 3. Each
         ' update records its own error and does not stop the loop.
         Dim lalist As List(Of CAppointmentLabel) = retrieveList("[position]")
+        If lalist Is Nothing Then lalist = New List(Of CAppointmentLabel)
         Dim pos As Integer = 1
         For Each al As CAppointmentLabel In lalist
             al.position = pos
