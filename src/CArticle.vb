@@ -79,6 +79,7 @@ Public Class CArticle
             id = Me.GetId()
             Me.FinishSelect()
         Catch ex As Exception
+            Me.AbortSelect()
         End Try
 
         Return id
@@ -332,7 +333,7 @@ Public Class CArticle
         ' Incoming goods are booked first, then outgoing goods. Each list runs in its own
         ' transactions, so a failed outgoing booking does not undo the incoming one.
         Dim ok As Boolean = CArticle.Create.InwardGoodsMovementList(inlist, _date, _staffId, _actionID, _remarkIn)
-        ok = ok Or CArticle.Create.OutwardGoodsMovementList(outlist, _date, _staffId, _actionID, _remarkOut)
+        ok = ok And CArticle.Create.OutwardGoodsMovementList(outlist, _date, _staffId, _actionID, _remarkOut)
         Return ok
     End Function
 
@@ -392,6 +393,7 @@ Public Class CArticle
                 CStockArticleProtocol._session.Finish()  'COMMIT 
             End If
         Catch ex As Exception
+            ok = False
             CArticleData._session.Rollback()           'ROLLBACK 
             CStockArticleProtocol._session.Rollback()  'ROLLBACK 
         End Try
@@ -452,7 +454,7 @@ Public Class CArticle
                     .amountOrdered = IIf(.amountOrdered >= _amount, .amountOrdered - _amount, 0)
                     .update(False)
                 End If
-                CStockArticleProtocol.TransferFromToStockLog(art.id, oldAmount, _amount, _date, _staffId, _actionID, _remark)
+                CStockArticleProtocol.TransferFromToStockLog(art.ean, oldAmount, _amount, _date, _staffId, _actionID, _remark)
             End If
         End With
     End Sub
@@ -492,6 +494,7 @@ Public Class CArticle
                 CStockArticleProtocol._session.Finish()  'COMMIT 
             End If
         Catch ex As Exception
+            ok = False
             CArticleData._session.Rollback()           'ROLLBACK 
             CStockArticleProtocol._session.Rollback()  'ROLLBACK 
         End Try
@@ -520,9 +523,9 @@ Public Class CArticle
                     .stockAmount = IIf(.stockAmount >= _amount, .stockAmount - _amount, 0)
                     .update(False)
                 End If
-                ' Logs the stock before the booking and the requested amount as given, even
-                ' when the stock was clamped.
-                CStockArticleProtocol.TransferFromToStockLog(_artId, oldAmount, _amount, _date, _staffId, _actionID, _remark)
+                ' Logs the stock before the booking and the requested amount as a decrease,
+                ' even when the stock was clamped.
+                CStockArticleProtocol.TransferFromToStockLog(_artId, oldAmount, -_amount, _date, _staffId, _actionID, _remark)
             End If
         End With
     End Sub
