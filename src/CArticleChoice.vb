@@ -259,6 +259,7 @@ Public Class CChoiceManager
 
         For i = 0 To Me.Sources.Count - 1
             If Me.Sources(i).Inc(artNo) Then
+                Inc = True
                 Exit For
             End If
         Next
@@ -269,6 +270,7 @@ Public Class CChoiceManager
 
         For i = 0 To Me.Sources.Count - 1
             If Me.Sources(i).Dec(artNo) Then
+                Dec = True
                 Exit For
             End If
         Next
@@ -279,6 +281,7 @@ Public Class CChoiceManager
 
         For i = 0 To Me.Sources.Count - 1
             If Me.Sources(i).SetAmount(artNo, amount) Then
+                SetAmount = True
                 Exit For
             End If
         Next
