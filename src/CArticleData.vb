@@ -223,16 +223,16 @@ Public Class CArticleData
             If .bnc <> "" Then bnc = .bnc
             If .name <> "" Then name = .name
             If .manufacturer <> "" Then
-                ' The first lookup honours onlyCheck, but the second call runs without it, so an
-                ' unknown manufacturer is created even in a check run.
+                ' The first lookup honours onlyCheck, and the second call runs only outside a check
+                ' run, so an unknown manufacturer is not created in a check run.
                 manufacturer = GetManufacturerId(.manufacturer, onlyCheck)
-                If manufacturer = 0 Then manufacturer = GetManufacturerId(.manufacturer)
+                If manufacturer = 0 AndAlso Not onlyCheck Then manufacturer = GetManufacturerId(.manufacturer)
             End If
             ' This uses the same two-step lookup as the manufacturer, so an unknown distributor is
-            ' created even in a check run.
+            ' not created in a check run.
             If .distributor <> "" Then
                 distributor = GetDistributorId(.distributor, onlyCheck)
-                If distributor = 0 Then distributor = GetDistributorId(.distributor)
+                If distributor = 0 AndAlso Not onlyCheck Then distributor = GetDistributorId(.distributor)
             End If
             If .entity <> "" Then entity = .entity
             pricePurchase = .pricePurchase
@@ -627,10 +627,10 @@ Public Class CArticleData
             amountOrdered = .Value("im_zulauf", Data.DbType.Int32)
             articletype = CType(.Value("artikeltyp", Data.DbType.Int32), EArticleType)
             askForPrice = .Value("preis_erfragen", Data.DbType.Boolean)
-            bnc = .Value("bnc_nummer", Data.DbType.Int32)
-            ean = .Value("interne_artikel_nr", Data.DbType.Int32)
+            bnc = .Value("bnc_nummer", Data.DbType.AnsiString)
+            ean = .Value("interne_artikel_nr", Data.DbType.AnsiString)
             distributor = .Value("lieferant", Data.DbType.Int32)
-            entity = .Value("einheit", Data.DbType.Decimal)
+            entity = .Value("einheit", Data.DbType.AnsiString)
             groupid = .Value("warengruppe", Data.DbType.Int32)
             manufacturer = .Value("hersteller", Data.DbType.Int32)
             minStockAmount = .Value("mindest_lagermenge", Data.DbType.Int32)
@@ -793,6 +793,7 @@ Public Class CArticleData
                 .Finish()
             Catch ex As Exception
                 .AbortSelect()
+                .Finish()
                 _hasError = True
                 _errMessage = ex.Message
                 If ls IsNot Nothing Then ls.Clear()
@@ -835,6 +836,7 @@ Public Class CArticleData
                 .Finish()
             Catch ex As Exception
                 .AbortSelect()
+                .Finish()
                 _hasError = True
                 _errMessage = ex.Message
                 If ls IsNot Nothing Then ls.Clear()
@@ -985,6 +987,7 @@ Public Class CArticleData
         Dim sLine As String = ""
         Dim nTmp As Boolean = True   'firstValue
         Dim objWriter As New IO.StreamWriter(filename, False, System.Text.Encoding.Unicode)
+        Try
 
         Dim sess As CDbSession = _session
         'Lade Spaltenüberschriften
@@ -1031,7 +1034,9 @@ Public Class CArticleData
         Next
         CGlobalProgressBar.HideProgress()
         sess = Nothing
+        Finally
         objWriter.Close()
+        End Try
     End Sub
 
 #End Region
@@ -1121,7 +1126,7 @@ Public Class CArticleData
                 ' off the ordered amount. Both amounts zero also land here and change nothing.
                 Dim newAmount As Integer = _amountIn - _amountOut
                 stockAmount = stockAmount + newAmount
-                amountOrdered = CInt(IIf(amountOrdered >= newAmount, amountOrdered - newAmount, 0))
+                amountOrdered = CInt(IIf(amountOrdered >= newAmount, amountOrdered - Math.Max(newAmount, 0), 0))
                 If stockAmount < 0 Then stockAmount = 0
             End If
             update()
