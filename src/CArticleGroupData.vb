@@ -81,6 +81,7 @@ Class CArticleGroupData
                 .FinishSelect()  'After a successfull select statement this function has to be called. Otherwise it will not be possible to select again with that session
 
             Catch ex As Exception
+                .AbortSelect()
                 Me.hasError = True
                 Me.errMessage = ex.Message
             End Try
