@@ -273,7 +273,11 @@ Public Class CCardTerm
     Public Overloads Shared Function tcs_textanznum(ByVal text1 As String, ByVal text2 As String, ByVal text3 As String, ByVal text4 As String, ByVal text5 As String, ByVal text6 As String, ByVal text7 As String, ByVal text8 As String, ByVal zeit As Integer, ByVal beep As Integer, ByVal taste As Integer, ByVal len_mindaten As Integer, ByVal len_maxdaten As Integer, ByVal echo As Integer, ByVal mac As String, ByRef rueck_eingabe As String, ByRef tcs_rc As Short) As TCS_ERR
         Dim buffer(500) As Char
         Dim result As TCS_ERR
-        result = _tcs_textanznum(ToByteArray(text1), ToByteArray(text2), ToByteArray(text3), ToByteArray(text4), ToByteArray(text5), ToByteArray(text6), ToByteArray(text7), ToByteArray(text8), zeit, beep, taste, len_mindaten, len_maxdaten, echo, mac, ToByteArray(CStr(buffer)), tcs_rc)
+        Dim eingabe() As Byte = ToByteArray(CStr(buffer))
+        result = _tcs_textanznum(ToByteArray(text1), ToByteArray(text2), ToByteArray(text3), ToByteArray(text4), ToByteArray(text5), ToByteArray(text6), ToByteArray(text7), ToByteArray(text8), zeit, beep, taste, len_mindaten, len_maxdaten, echo, mac, eingabe, tcs_rc)
+        For i As Integer = 0 To Math.Min(eingabe.Length, buffer.Length) - 1
+            buffer(i) = ChrW(eingabe(i))
+        Next i
         rueck_eingabe = CStr(buffer)
         Return (result)
     End Function
