@@ -158,6 +158,8 @@ Public Class CCashAccountData
                     ' one read is used.
                     id = 0
                     clear()
+                    transitSkrAccount = ""
+                    AES256Key = ""
                 End If
                 ' Each path ends the select exactly once: FinishSelect on success, AbortSelect
                 ' after an exception.
