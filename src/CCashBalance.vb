@@ -238,6 +238,7 @@ Public Class CCashBalance
     Friend Shared Function GetBalance(kassen_id As Integer) As CBalance
         Dim result As CBalance = Nothing
         result = CBalance.retrieveBalance(kassen_id)
+        If CBalance._hasError Then Throw New System.Exception(CBalance._errMessage)
 
 
         ' No stored balance yet: the user is asked for a starting balance through a dialog instead
@@ -255,7 +256,7 @@ Public Class CCashBalance
     ''' entered amount with turnover and transit at 0.
     ''' </summary>
     Friend Shared Function SetFirstBalance(kassen_id As Integer) As CBalance
-        Dim dlg As New dlgKassenstartbestand
+        Using dlg As New dlgKassenstartbestand
         Dim result As New CBalance
 
 
@@ -271,8 +272,9 @@ Public Class CCashBalance
             result.CashAccountId = dlg.kassenid.EditValue
             result.BalanceDate = GlobalCache.Today()
             ' insert reports a database failure only through hasError; the object is returned
-            ' either way.
+            ' only when it was stored.
             result.insert()
+            If result.hasError Then Throw New System.Exception(result.errMessage)
         Else
             ' Cancelling the dialog throws, so callers of GetBalance and Balance get an exception
             ' when no starting balance is entered.
@@ -280,6 +282,7 @@ Public Class CCashBalance
         End If
 
         Return result
+        End Using
     End Function
 
     ''' <summary>
@@ -310,6 +313,7 @@ Public Class CCashBalance
         If kassen_id <= 0 Then kassen_id = CCashAccount.CurrentCashAccount.id
         ' Reads the stored row directly, so unlike GetBalance no starting-balance dialog is shown.
         best = New CBalance(kassen_id)
+        If best.hasError Then Throw New System.Exception(best.errMessage)
 
         currentBalance = best.Balance
         turnover = best.RunningTurnover
@@ -320,7 +324,12 @@ Public Class CCashBalance
 
         best.Balance = currentBalance
         best.RunningTurnover = turnover
-        best.Update()
+        If best.id = 0 Then
+            best.CashAccountId = kassen_id
+            best.insert()
+        Else
+            best.Update()
+        End If
     End Sub
 
     ''' <summary>
@@ -334,13 +343,19 @@ Public Class CCashBalance
 
         If kassen_id <= 0 Then kassen_id = CCashAccount.CurrentCashAccount.id
         best = New CBalance(kassen_id)
+        If best.hasError Then Throw New System.Exception(best.errMessage)
 
         ' The turnover absorbs the difference, e.g. balance 120, turnover 300, new balance 100
         ' give turnover 280.
         turnover = (neuerBestand - best.Balance)
         best.Balance = neuerBestand
         best.RunningTurnover += turnover
-        best.Update()
+        If best.id = 0 Then
+            best.CashAccountId = kassen_id
+            best.insert()
+        Else
+            best.Update()
+        End If
     End Sub
 
     ''' <summary>
@@ -350,7 +365,7 @@ Public Class CCashBalance
     ''' <remarks></remarks>
     Friend Shared Sub SubFromBalance(value As Decimal, Optional kassen_id As Integer = 0)
         If value < 0 Then
-            AddToBalance(value, kassen_id)
+            AddToBalance(-value, kassen_id)
         Else
             AddToBalance(-value, kassen_id)
         End If

@@ -441,6 +441,8 @@ Public Class DeviceJobTests
         Using t As New Windows.Forms.Timer With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    For Each f In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                       ' the starting balance (no balance stored yet) is confirmed as a user does: with the register picked
+                                       If TypeOf f Is dlgKassenstartbestand Then DirectCast(f, dlgKassenstartbestand).kassenid.EditValue = CCashAccount.CurrentCashAccount.id
                                        f.DialogResult = answer
                                    Next
                                End Sub
