@@ -226,7 +226,7 @@ Public Class CColorData
         Try
             ' Damit die Spalte nur die Länge 60 hat
             If remark.Length > 60 Then
-                remark = Left(remark, 100)
+                remark = Left(remark, 60)
             End If
             sess.PrepareSelect("INSERT INTO " & tablename & " (lfd_nummer, farbmischung, entwickler, bemerkung, rezeptur_id) VALUES (@p1, @p2, @p3, @p4, @p5)")
             sess.AddParam("lfd_nummer", position, Data.DbType.Int32, DataRowVersion.Current, Data.OleDb.OleDbType.Error, ParameterDirection.Input, True, 2)
@@ -252,6 +252,10 @@ Public Class CColorData
         Dim sess As CDbSession
         sess = session
         Try
+            ' Damit die Spalte nur die Länge 60 hat
+            If remark.Length > 60 Then
+                remark = Left(remark, 60)
+            End If
             ' Writes all five columns, so changing formulaID moves this part to another recipe.
             sess.PrepareSelect("UPDATE " & tablename & " SET lfd_nummer=@p1, farbmischung=@p2, entwickler=@p3, bemerkung=@p4, rezeptur_id=@p5 WHERE id=@p30")
             sess.AddParam("lfd_nummer", position, Data.DbType.Int32, DataRowVersion.Current, Data.OleDb.OleDbType.Error, ParameterDirection.Input, True, 2)
