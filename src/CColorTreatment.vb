@@ -280,7 +280,10 @@ Partial Public Class CColorTreatment
             ExecuteSelect()
             LeaveTransactionOpen()
 
-            RemoveColorComponentsOfTreatment(id)
+            If Not RemoveColorComponentsOfTreatment(id) Then
+                TransactionCanBeClosed()
+                Throw New Exception("Error while removing color formulas")
+            End If
 
             TransactionCanBeClosed()
             FinishSelect()
@@ -288,7 +291,7 @@ Partial Public Class CColorTreatment
         Catch ex As Exception
             AbortSelect()
         End Try
-        Return True
+        Return res
     End Function
 
     Friend Function RemoveColorComponent(ByVal id As Integer) As Boolean
@@ -302,7 +305,7 @@ Partial Public Class CColorTreatment
         Catch ex As Exception
             AbortSelect()
         End Try
-        Return True
+        Return res
     End Function
 
     Friend Function RemoveColorComponentsOfTreatment(ByVal colorTreatmentID As Integer) As Boolean
@@ -316,7 +319,7 @@ Partial Public Class CColorTreatment
         Catch ex As Exception
             AbortSelect()
         End Try
-        Return True
+        Return res
     End Function
 
     ''' <summary>
@@ -417,8 +420,8 @@ Partial Public Class CColorTreatment
             If ExecuteSelect() Then
                 If Read() Then
                     myFormula = readColorTreatment()
+                    myFormula.colors = CColorData.retrieveList(myFormula.ID, "")
                 End If
-                myFormula.colors = CColorData.retrieveList(myFormula.ID, "")
             End If
             FinishSelect()
         Catch ex As Exception
@@ -451,6 +454,7 @@ Partial Public Class CColorTreatment
                 cftv.treatmentDate = treatmentDate
                 cftv.colors = CColorData.retrieveList(cftv.ID, "")
                 cftv.ID = AddColorTreatment(cftv)
+                If cftv.ID = 0 Then Return False
             End If
 
             res = True
