@@ -127,7 +127,7 @@ Public Class CCompanyData
     Public Overrides Sub SetValue(fieldName As String, value As Object, Optional onlyCheck As Boolean = False)
         Select Case fieldName
             Case "id"
-                id = id
+                id = value
             Case "bezeichnung"
                 name = value
             Case "strasse"
@@ -487,7 +487,7 @@ Public Class CCompanyData
             Dim companyId As Integer
             Dim c As CCompanyData = Nothing
 
-            companyId = CConfiguration.SysGetProfile("Subsidiary WhoAmI", "")
+            companyId = Val(CConfiguration.SysGetProfile("Subsidiary WhoAmI", ""))
             If companyId > 0 Then
                 c = New CCompanyData(companyId)
                 If c.id > 0 Then Return c
