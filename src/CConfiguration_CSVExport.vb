@@ -6,14 +6,16 @@ Public Class CJournalPosExportColumn
     End Sub
 
     ''' <summary>
-    ''' Stored profile values override the passed visibility and position whenever the caption
-    ''' is non-empty.
+    ''' Stored profile values override the passed visibility and position when readFromRegistry
+    ''' is True and the caption is non-empty.
     ''' </summary>
     Public Sub New(_caption As String, _visible As Boolean, _pos As Integer, Optional readFromRegistry As Boolean = True)
         caption = _caption
         visible = _visible
         pos = _pos
-        Read()
+        If readFromRegistry Then
+            Read()
+        End If
     End Sub
 
 
