@@ -131,7 +131,7 @@ Public Class CCosmeticTreatmentData
         Dim res As List(Of CDbSessionObject) = Nothing
         _hasError = False
         With _session
-            Dim _object As CColorData = Nothing
+            Dim _object As CCosmeticTreatmentData = Nothing
             Try
                 ' orderByField is put into the SQL text as given; an empty string means no ORDER
                 ' BY.
@@ -139,7 +139,7 @@ Public Class CCosmeticTreatmentData
                 If .ExecuteSelect() Then
                     res = New List(Of CDbSessionObject)
                     While .Read
-                        _object = New CColorData()
+                        _object = New CCosmeticTreatmentData()
                         _object.readData(_session)
                         res.Add(_object)
                     End While
@@ -163,14 +163,14 @@ Public Class CCosmeticTreatmentData
         Dim res As List(Of CDbSessionObject) = Nothing
         _hasError = False
         With _session
-            Dim _object As CColorData = Nothing
+            Dim _object As CCosmeticTreatmentData = Nothing
             Try
-                .PrepareSelect("SELECT * FROM " & _tablename & " WHERE rezeptur_id=@p1" + IIf(orderByField <> "", " ORDER BY " & orderByField, ""))
-                .AddParam("action_id", _formulaID, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
+                .PrepareSelect("SELECT * FROM " & _tablename & " WHERE kunden_id=@p1" + IIf(orderByField <> "", " ORDER BY " & orderByField, ""))
+                .AddParam("kunden_id", _formulaID, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 If .ExecuteSelect() Then
                     res = New List(Of CDbSessionObject)
                     While .Read
-                        _object = New CColorData()
+                        _object = New CCosmeticTreatmentData()
                         _object.readData(_session)
                         res.Add(_object)
                     End While
@@ -224,7 +224,7 @@ Public Class CCosmeticTreatmentData
                 .AddParam("mitarbeiter_id", employeeId, DbType.AnsiString, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 .AddParam("datum", treatmentDate, DbType.DateTime, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 .AddParam("bemerkung", remark, DbType.AnsiString, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
-                .AddParam("preis", price, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
+                .AddParam("preis", price, DbType.Decimal, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 .ExecuteSelect()
                 ' The new row's id is taken from the session right after the insert, before the
                 ' select is finished.
@@ -249,7 +249,7 @@ Public Class CCosmeticTreatmentData
                 .AddParam("mitarbeiter_id", employeeId, DbType.AnsiString, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 .AddParam("datum", treatmentDate, DbType.DateTime, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 .AddParam("bemerkung", remark, DbType.AnsiString, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
-                .AddParam("preis", price, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
+                .AddParam("preis", price, DbType.Decimal, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 ' The id parameter is added last because it matches the placeholder in the WHERE
                 ' clause, which comes after the SET values.
                 .AddParam("id", id, DbType.Int32, DataRowVersion.Original, OleDbType.Error, ParameterDirection.Input, True, 2)
@@ -381,6 +381,11 @@ Public Class CCosmeticTreatmentData
                 res = True
             Catch ex As Exception
                 .AbortSelect()
+                CDbSessionObject._hasError = True
+                CDbSessionObject._errMessage = ex.Message
+                ' the caller reads the instance flag
+                hasError = True
+                errMessage = ex.Message
             End Try
         End With
     End Sub
