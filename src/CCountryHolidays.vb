@@ -164,6 +164,7 @@ Public Class CCountryHolidays : Inherits CDbSessionObject
         Dim list = retrieveList(_country, "")
         If list IsNot Nothing Then
             For Each fei In list
+                If Not fei.checkState(_state) Then Continue For
                 With hol
                     ' The same CHolidays object is reloaded for each entry by setting its id.
                     .id = fei.feiertagID
@@ -279,9 +280,11 @@ Public Class CCountryHolidays : Inherits CDbSessionObject
             list = retrieveList(_country, "")
             If list IsNot Nothing Then
                 For Each fei In list
+                    If Not fei.checkState(_state) Then Continue For
                     With hol
                         .id = fei.feiertagID
                         .retrieve()
+                        d = Date.MinValue
                         If .calculated = False Then
                             If .day <> "" Then
                                 ' The day text plus the year is converted implicitly to Date using
@@ -297,6 +300,7 @@ Public Class CCountryHolidays : Inherits CDbSessionObject
                                 End If
                             End If
                         End If
+                        If d = Date.MinValue Then Continue For
                         ' On a duplicate date a calculated holiday replaces the stored name; a
                         ' fixed-date one keeps the earlier name.
                         If _list.ContainsKey(d) Then
@@ -312,6 +316,8 @@ Public Class CCountryHolidays : Inherits CDbSessionObject
             End If
 
         Catch ex As Exception
+            _hasError = True
+            _errMessage = ex.Message
         End Try
 
         ' Exceptions in the loop are caught above, so Finish always runs and the dictionary built
@@ -362,7 +368,9 @@ Public Class CPublicHolidaysOfAYear
         year = _year
         _c = _country
         _s = _state
-        _holidays = CCountryHolidays.getHolidaysOfTheYear(_country, _state, year)
+        ' The holiday rows name their states by abbreviation; a numeric state is a bundesland_lu id
+        ' (the scheduler passes its branch's state so) and is looked up like isHoliday(_stateID, ...).
+        _holidays = CCountryHolidays.getHolidaysOfTheYear(_country, If(IsNumeric(_state), New CStateData(CInt(_state)).shortcut, _state), year)
     End Sub
 
     Public Sub clear()
