@@ -59,6 +59,7 @@ Public Class CCouponUpdater
             ' Existing rows get their value from the 1001 to 1002 data step.
             res = db.AddColumnToTable("coupon", containsVatColumn)
         Catch ex As Exception
+            res = False
             CCouponData._session.AbortSelect()
         End Try
         Return res
@@ -85,6 +86,7 @@ Public Class CCouponUpdater
             db.Finish()
         Catch ex As Exception
             res = False
+            db.AbortSelect()
         End Try
         Return res
     End Function
