@@ -47,6 +47,7 @@ Class CCurrencyDataList
         End If
         _bill.Clear()
         _coin.Clear()
+        _maxbillvalue = Decimal.Zero
         _bill = CCurrencyData.retrieveList(country, True, "currencyValue")
         _coin = CCurrencyData.retrieveList(country, False, "currencyValue")
         _country = country
