@@ -163,14 +163,14 @@ Public Class CCustomer
 
         Try
             If type = ECustomerType.newCustomer Then
-                Dim query = "Count(id) as amount FROM kunde WHERE employeeID=@p1 HAVING (YEAR(datum_erstbesuch)=@p2) AND (MONTH(datum_erstbesuch)=@p3) "
+                Dim query = "SELECT Count(id) as amount FROM kunde WHERE employeeID=@p1 HAVING (YEAR(datum_erstbesuch)=@p2) AND (MONTH(datum_erstbesuch)=@p3) "
 
                 PrepareSelect(query)
                 AddParam("mitarbeiter", employeeID, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
                 AddParam("datum1", year, DbType.Int16, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
                 AddParam("datum2", month, DbType.Int16, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
             ElseIf type = ECustomerType.regularCustomer Then
-                Dim query = "Count(id) as amount FROM kunde WHERE employeeID=@p1 AND stammkunde=@p2 HAVING (YEAR(letzter_besuch)=@p3) AND (MONTH(letzter_besuch)=@p4) "
+                Dim query = "SELECT Count(id) as amount FROM kunde WHERE employeeID=@p1 AND stammkunde=@p2 HAVING (YEAR(letzter_besuch)=@p3) AND (MONTH(letzter_besuch)=@p4) "
 
                 PrepareSelect(query)
                 AddParam("mitarbeiter", employeeID, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
@@ -334,8 +334,10 @@ Public Class CCustomer
                 Read()
                 r = IIf(Value("Anz", "Integer") > 0, True, False)
             End If
+            FinishSelect()
             retval = r
         Catch ex As Exception
+            AbortSelect()
         End Try
 
         Return retval
@@ -370,6 +372,7 @@ Public Class CCustomer
 
         Catch ex As Exception
             AbortSelect()
+            Throw
         End Try
     End Sub
 End Class
