@@ -843,7 +843,7 @@ Public Class CCustomerData
             End Try
         End With
 
-        CArticleGroupData.DisconnectFromSession()
+        DisconnectFromSession()
         Return list
     End Function
 
@@ -966,10 +966,14 @@ Public Class CCustomerData
         Dim first As Boolean
         Dim wr As System.IO.StreamWriter = New System.IO.StreamWriter(filename, False, System.Text.Encoding.Unicode)
 
+        Try
         With _session
 
             ' retrieve articles
             Dim articles As List(Of CDbSessionObject) = retrieveList()
+            If articles Is Nothing Then
+                articles = New List(Of CDbSessionObject)
+            End If
 
             initexport()
 
@@ -1015,9 +1019,9 @@ Public Class CCustomerData
             Next
             CGlobalProgressBar.HideProgress()
         End With
-
-
-        wr.Close()
+        Finally
+            wr.Close()
+        End Try
 
     End Sub
 
@@ -1037,7 +1041,7 @@ Public Class CCustomerData
 
     Public Shared Function checkForTreatmentOn(ByVal customerID As Integer, ByVal day As DateTime) As Boolean
 
-        __session.Begin()
+        _session.Begin()
         ' The constructor loads the customer by id, and the check then uses the id that was
         ' loaded.
         Dim customer As New CCustomerData(customerID)
