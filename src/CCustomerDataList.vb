@@ -292,6 +292,8 @@ Public Class CCustomerDataList
       Next
       session.FinishSelect()
     Catch ex As Exception
+      errMessage = ex.Message
+      hasError = True
       session.AbortSelect()
     End Try
   End Sub
