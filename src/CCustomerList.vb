@@ -16,6 +16,7 @@ Public Class CCustomerList
     Friend WriteOnly Property SortOrder() As DevExpress.Data.ColumnSortOrder
         Set(ByVal value As DevExpress.Data.ColumnSortOrder)
             sorder = value
+            gridView.Columns("Nachname").SortOrder = sorder
         End Set
     End Property
 
@@ -32,8 +33,8 @@ Public Class CCustomerList
         ' InitData must run first: InitGridColumns builds the grid columns from this table's
         ' columns.
         InitData()
-        InitGridColumns()
         sorder = _sortorder
+        InitGridColumns()
         amount = _amount
     End Sub
 
@@ -96,6 +97,7 @@ Public Class CCustomerList
 
             .Columns("Nachname").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
             .Columns("Nachname").Width = 120
+            .Columns("Nachname").SortOrder = sorder
 
             .Columns("Vorname").DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
             .Columns("Vorname").Width = 80
