@@ -209,6 +209,7 @@ Public Class CCustomerQuest
 	Sub New(ByVal id As Integer)
 
 		clear()
+		Me.id = id
 		retrieve()
 
 	End Sub
