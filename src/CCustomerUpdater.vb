@@ -143,15 +143,22 @@ Public Class CCustomerUpdater
         ' The session begins before the list is read, so reading and writing happen in one
         ' session.
         session.Begin()
-        customers.retrieveAllCustomers()
-        CCustomerData.ConnectToSession(session)
-        ' now we have all list elements, let's update them in the database
-        For Each c As CCustomerData In customers.CustomerList
-            c.update()
-        Next
-        session.Finish()
-        customers.clear()
-        CCustomerData.DisconnectFromSession()
+        Try
+            customers.retrieveAllCustomers()
+            CCustomerData.ConnectToSession(session)
+            ' now we have all list elements, let's update them in the database
+            For Each c As CCustomerData In customers.CustomerList
+                c.update()
+            Next
+            session.Finish()
+        Catch ex As Exception
+            ' abort the session
+            session.AbortSelect()
+            ret = False
+        Finally
+            customers.clear()
+            CCustomerData.DisconnectFromSession()
+        End Try
         Return (ret)
     End Function
 
@@ -159,8 +166,8 @@ Public Class CCustomerUpdater
         Dim session As CDbSession = CCustomerDataList._session
         Dim ret As Boolean = True
 
-        ' An exception inside the block is not reported. The session still finishes and the result
-        ' collected so far is returned.
+        ' An exception inside the block is reported as failure. The session still finishes and
+        ' failure is returned.
         session.Begin()
         Try
 
@@ -182,6 +189,7 @@ Public Class CCustomerUpdater
             End If
 
         Catch ex As Exception
+            ret = False
         End Try
         session.Finish()
 
@@ -215,7 +223,7 @@ Public Class CCustomerUpdater
             ' the developer column is set to 100 characters.
             If (.ExistTable("rezeptur_teilfarben")) Then
                 ret = session.ChangeColumnType("rezeptur_teilfarben", "farbmischung", DbType.String, "")
-                ret = session.SetColumnSize("rezeptur_teilfarben", "entwickler", 100)
+                ret = ret And session.SetColumnSize("rezeptur_teilfarben", "entwickler", 100)
 
             End If
         End With
@@ -277,7 +285,7 @@ Public Class CCustomerUpdater
             End If
             If Not (.ExistTable("kosmetiktyp_lu")) Then
 
-                ret = session.AddTable("kosmetiktyp_lu", "id COUNTER CONSTRAINT [id] PRIMARY KEY")
+                ret = ret And session.AddTable("kosmetiktyp_lu", "id COUNTER CONSTRAINT [id] PRIMARY KEY")
                 Dim cols(2) As CAdoCol
 
                 cols(0) = New CAdoCol("bezeichnung", DbType.AnsiString, False, False, False, 30, 1, False, 0, False)
@@ -288,7 +296,7 @@ Public Class CCustomerUpdater
             End If
             If Not (.ExistTable("kosmetiktechnik_lu")) Then
 
-                ret = session.AddTable("kosmetiktechnik_lu", "id COUNTER CONSTRAINT [id] PRIMARY KEY")
+                ret = ret And session.AddTable("kosmetiktechnik_lu", "id COUNTER CONSTRAINT [id] PRIMARY KEY")
                 Dim cols(2) As CAdoCol
 
                 cols(0) = New CAdoCol("bezeichnung", DbType.AnsiString, False, False, False, 30, 1, False, 0, False)
@@ -299,7 +307,7 @@ Public Class CCustomerUpdater
             End If
             If Not (.ExistTable("kosmetik_beh_region_lu")) Then
 
-                ret = session.AddTable("kosmetik_beh_region_lu", "id COUNTER CONSTRAINT [id] PRIMARY KEY")
+                ret = ret And session.AddTable("kosmetik_beh_region_lu", "id COUNTER CONSTRAINT [id] PRIMARY KEY")
                 Dim cols(3) As CAdoCol
 
                 cols(0) = New CAdoCol("bezeichnung", DbType.AnsiString, False, False, False, 30, 1, False, 0, False)
@@ -313,7 +321,7 @@ Public Class CCustomerUpdater
             End If
             If Not (.ExistTable("kosmetik_teilbehandlung")) Then
 
-                ret = session.AddTable("kosmetik_teilbehandlung", "id COUNTER CONSTRAINT [id] PRIMARY KEY")
+                ret = ret And session.AddTable("kosmetik_teilbehandlung", "id COUNTER CONSTRAINT [id] PRIMARY KEY")
                 Dim cols(5) As CAdoCol
 
                 cols(0) = New CAdoCol("kosmetik_behandlung_id", DbType.Int32, False, False, False, 0, False, False, 0, False)
@@ -329,7 +337,7 @@ Public Class CCustomerUpdater
 
                 ' This table is defined with exactly the same columns as kosmetik_teilbehandlung
                 ' above.
-                ret = session.AddTable("collection_kosmetik_teilbehandlung", "id COUNTER CONSTRAINT [id] PRIMARY KEY")
+                ret = ret And session.AddTable("collection_kosmetik_teilbehandlung", "id COUNTER CONSTRAINT [id] PRIMARY KEY")
                 Dim cols(5) As CAdoCol
 
                 cols(0) = New CAdoCol("kosmetik_behandlung_id", DbType.Int32, False, False, False, 0, False, False, 0, False)
