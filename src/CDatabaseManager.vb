@@ -60,7 +60,7 @@ Public NotInheritable Class CDatabaseManager
     Public Sub InitConfig()
         ' This file is registered before the CConfiguration calls and only updated after them.
         ' Keep that order when moving these lines.
-        Dim config As New CDatabase("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\Northwind Studio\Calrodex\DB\sms_pro_config.accdb", "config", "sms_pro_config.accdb", "1.0.0.2")
+        Dim config As New CDatabase("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\sms_pro_config.accdb", "config", "sms_pro_config.accdb", "1.0.0.2")
         Add(config)
         CConfiguration.InitLulist()
         CConfiguration.InitConfigCache()
