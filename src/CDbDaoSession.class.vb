@@ -291,14 +291,15 @@ Public MustInherit Class CDbSessionObject
             For i = 0 To colNames.Length - 1
                 colName = colNames(i)
                 val = vals(i)
+                value = val
                 With session
                     Dim type As DbType = .GetTableColType(tablename, colName)
                     Select Case type
                         Case DbType.Int32, DbType.Int16
-                            If val.Length <> CInt(val).ToString.Length Then
+                            If val <> "" AndAlso val.Length <> CInt(val).ToString.Length Then
                                 value = val
                             Else
-                                value = IIf(val <> "", CInt(val), 0)
+                                value = If(val <> "", CInt(val), 0)
                             End If
                         Case DbType.Date, DbType.DateTime
                             If val <> "" Then
@@ -309,14 +310,15 @@ Public MustInherit Class CDbSessionObject
                         Case DbType.String, DbType.AnsiString, DbType.AnsiStringFixedLength, DbType.StringFixedLength
                             value = val
                         Case DbType.Byte
-                            value = IIf(val <> "", CByte(val), 0)
+                            value = If(val <> "", CByte(val), CByte(0))
                         Case DbType.Single, DbType.Currency
-                            value = IIf(val <> "", CSng(val), 0)
+                            value = If(val <> "", CSng(val), 0)
                     End Select
-                    SetValue(colName, val)
+                    SetValue(colName, value)
                 End With
 
             Next
+            ret = True
 
         End If
 
@@ -393,10 +395,10 @@ Public MustInherit Class CDbSessionObject
                     ' Nothing.
                     Select Case type
                         Case DbType.Int32, DbType.Int16
-                            If value.GetType().Name = "String" OrElse value.Length <> CInt(value).ToString.Length Then
+                            If value <> "" AndAlso value.Length <> CInt(value).ToString.Length Then
                                 val = value
                             Else
-                                val = IIf(value <> "", CInt(value), 0)
+                                val = If(value <> "", CInt(value), 0)
                             End If
                         Case DbType.Date, DbType.DateTime
                             If value <> "" Then
@@ -407,9 +409,9 @@ Public MustInherit Class CDbSessionObject
                         Case DbType.String, DbType.AnsiString, DbType.AnsiStringFixedLength, DbType.StringFixedLength
                             val = value
                         Case DbType.Byte
-                            val = IIf(value <> "", CByte(value), 0)
+                            val = If(value <> "", CByte(value), CByte(0))
                         Case DbType.Single, DbType.Currency
-                            val = IIf(value <> "", CSng(value), 0)
+                            val = If(value <> "", CSng(value), 0)
                     End Select
 
                     SetValue(name, val)
