@@ -15,7 +15,7 @@ Public Class CDbListRetriever(Of T As CDbSessionObject)
             ' orderByField is written into the SQL text as given, so it must be a valid column
             ' expression for this table.
             sess.PrepareSelect(String.Format("SELECT * FROM {0} WHERE id=@p1{1}", sampleObject.DbgTablename, IIf(orderByField <> "", " ORDER BY " + orderByField, "")))
-            sess.AddParam("id", id, DbType.AnsiString, DataRowVersion.Current, OleDb.OleDbType.Error, Data.ParameterDirection.Input, True, 2)
+            sess.AddParam("id", id, DbType.Int32, DataRowVersion.Current, OleDb.OleDbType.Integer, Data.ParameterDirection.Input, True, 4)
 
             If sess.ExecuteSelect() Then
                 rv = New List(Of CDbSessionObject)
