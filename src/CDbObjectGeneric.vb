@@ -277,8 +277,11 @@ Public MustInherit Class CDbObjectGeneric
     Protected Function GetMaxIntOfColumn(tablename As String, columnName As String) As Integer
         Dim maxId As Object = 0
         ' This is checked before PrepareSelect starts a transaction. If a caller's transaction is
-        ' already running, the select is left for the caller's FinishSelect to end.
+        ' already running, only this select's reader, command and nesting level are ended, and
+        ' the caller's command and reader are put back.
         Dim isnewtransaction As Boolean = IIf(transaction Is Nothing, True, False)
+        Dim callerCmd As OleDbCommand = cmd
+        Dim callerReader As OleDbDataReader = dataReader
         PrepareSelect("SELECT Max(" & columnName & ") as maxi" & _
                       " FROM " & tablename)
         If ExecuteSelect() Then
@@ -289,7 +292,15 @@ Public MustInherit Class CDbObjectGeneric
                 maxId = 0
             End If
         End If
-        If isnewtransaction Then FinishSelect()
+        If isnewtransaction Then
+            FinishSelect()
+        Else
+            If Not dataReader Is Nothing AndAlso Not dataReader Is callerReader Then dataReader.Close()
+            dataReader = callerReader
+            CloseConnection()
+            If Not cmd Is Nothing AndAlso Not cmd Is callerCmd Then cmd.Dispose()
+            cmd = callerCmd
+        End If
         Return maxId
     End Function
 
@@ -486,15 +497,16 @@ Public MustInherit Class CDbObjectGeneric
             ' A DateTime column given Nothing is sent as DBNull so that the field is stored as
             ' NULL.
             If colType = DbType.DateTime AndAlso myValue Is Nothing Then
-                AddParam("p1", Convert.DBNull, getDbType(CStr(colType)))
+                AddParam("p1", Convert.DBNull, colType)
             Else
-                AddParam("p1", myValue, getDbType(CStr(colType)))
+                AddParam("p1", myValue, colType)
             End If
             AddParam("p2", id, DbType.Int32)
             ExecuteSelect()
             FinishSelect()
         Catch ex As Exception
             AbortSelect()
+            Throw
         End Try
     End Sub
 
@@ -662,7 +674,7 @@ Public MustInherit Class CDbObjectGeneric
                     ' The table must have externallyManaged, visible, translation_id and
                     ' translation_table columns, or the row throws and the list is cleared.
                     lookup = New CLookupExtended(CInt(Value(idColName, "int")), CStr(Value(descriptionColName, "String")), CBool(Value("externallyManaged", "Boolean")), CBool(Value("visible", "Boolean")))
-                    translationId = CInt(Value("translation_id", "Int"))
+                    translationId = CInt(Value("translation_id", "Integer"))
                     translationTable = CStr(Value("translation_table", "String"))
                     translated = LocalizationManager.GetLocalizedString(translationTable, translationId)
                     ' A non-empty localized string replaces the stored description. An empty one
