@@ -228,7 +228,11 @@ Public Class CDbSession
 
         'commit only if called by the first nested call
         If _nestedTxnCount = 1 AndAlso transaction IsNot Nothing Then
-            transaction.Commit()
+            If pendingRollback Then
+                transaction.Rollback()
+            Else
+                transaction.Commit()
+            End If
             transaction = Nothing
         End If
         EndNestedTxn()
@@ -245,6 +249,7 @@ Public Class CDbSession
             transaction.Rollback()
             transaction.Dispose()
             transaction = Nothing
+            EndNestedTxn()
         ElseIf _nestedCount > 1 AndAlso transaction IsNot Nothing Then
             EndNestedTxn()
         End If
@@ -517,8 +522,17 @@ Public Class CDbSession
 
     Public Sub AbortSelect()
 
+        If dataReader IsNot Nothing Then
+            dataReader.Close()
+            dataReader = Nothing
+        End If
         Call RollbackTransaction()
         Call CloseConnection()
+        If cmd IsNot Nothing Then
+            cmd.Parameters.Clear()
+            cmd.Dispose()
+            cmd = Nothing
+        End If
 
     End Sub
 
@@ -716,9 +730,9 @@ Public Class CDbSession
             PrepareSelect(String.Format("UPDATE [{0}] SET {1}=@p1 WHERE {2}=@p2", table, colName, colNameOfId))
             ' A missing DateTime value is sent as DBNull instead of Nothing.
             If myType = DbType.DateTime AndAlso myValue Is Nothing Then
-                AddParam("p1", Convert.DBNull, getDbType(CStr(myType)))
+                AddParam("p1", Convert.DBNull, myType)
             Else
-                AddParam("p1", myValue, getDbType(CStr(myType)))
+                AddParam("p1", myValue, myType)
             End If
             AddParam("p2", id, DbType.Int32)
             ExecuteSelect()
@@ -727,6 +741,7 @@ Public Class CDbSession
         Catch ex As Exception
 
             AbortSelect()
+            Throw
 
         End Try
 
@@ -991,6 +1006,7 @@ Public Class CDbSession
         Catch ex As Exception
 
             AbortSelect()
+            Throw
 
         End Try
 
@@ -1047,16 +1063,19 @@ Public Class CDbSession
         tableRestrictions(2) = tablename
 
         OpenConnection()
-        'Get primary keys of the table's schema
-        Dim PrimaryKeytable As DataTable = connection.GetOleDbSchemaTable(OleDbSchemaGuid.Primary_Keys, tableRestrictions)
-        ' The table must have a primary key. With none, Rows(0) throws.
-        PrimaryKeyName = PrimaryKeytable.Rows(0).ItemArray(3).ToString()
+        Try
+            'Get primary keys of the table's schema
+            Dim PrimaryKeytable As DataTable = connection.GetOleDbSchemaTable(OleDbSchemaGuid.Primary_Keys, tableRestrictions)
+            ' The table must have a primary key. With none, Rows(0) throws.
+            PrimaryKeyName = PrimaryKeytable.Rows(0).ItemArray(3).ToString()
 
-        For i As Integer = 0 To PrimaryKeytable.Rows.Count - 1
-            datatypeName = CStr(PrimaryKeytable.Rows(i).Item("COLUMN_NAME"))
-            result.Add(datatypeName)
-        Next
-        CloseConnection()
+            For i As Integer = 0 To PrimaryKeytable.Rows.Count - 1
+                datatypeName = CStr(PrimaryKeytable.Rows(i).Item("COLUMN_NAME"))
+                result.Add(datatypeName)
+            Next
+        Finally
+            CloseConnection()
+        End Try
         Return result
 
     End Function
@@ -1119,6 +1138,8 @@ Public Class CDbSession
                     datatype = DbType.Double
                 Case OleDbType.Single
                     datatype = DbType.Single
+                Case Else
+                    datatype = DbType.AnsiString
             End Select
             ' hier wird die Liste der Spaltentypen fuer die aktuelle Tabelle gefuellt
             columnTypes.Add(colName, datatype)
@@ -1193,6 +1214,8 @@ Public Class CDbSession
             CloseConnection()
         Catch ex As Exception
             result = False
+            AbortSelect()
+            CloseConnection()
         End Try
         Return result
     End Function
@@ -1381,6 +1404,7 @@ Public Class CDbSession
 
         Catch ex As Exception
             result = False
+            Me.AbortSelect()
             Me.CloseConnection()
 
         End Try
@@ -1452,6 +1476,7 @@ Public Class CDbSession
             End If
         Catch ex As Exception
             result = False
+            Me.AbortSelect()
             Me.CloseConnection()
 
         End Try
@@ -1519,6 +1544,8 @@ Public Class CDbSession
             End If
         Catch ex As Exception
             result = False
+            AbortSelect()
+            CloseConnection()
         End Try
         Return result
 
