@@ -170,6 +170,7 @@ Public Class CDistributorData
                 .FinishSelect()
 
             Catch ex As Exception
+                .AbortSelect()
                 hasError = True
                 errMessage = ex.Message
             End Try
