@@ -37,6 +37,8 @@ Public Class CDrawer
 
 
     Protected Sub InitPensAndColors(ByVal dc As System.Drawing.Graphics)
+        If blackpen IsNot Nothing Then blackpen.Dispose()
+        If ControlFont IsNot Nothing Then ControlFont.Dispose()
         blackpen = New Pen(System.Drawing.Color.Black, 0.1!)
         ControlFont = New Font("Control", 12)
     End Sub
@@ -81,6 +83,8 @@ Public Class CDrawer
     Protected Overridable Sub Dispose(ByVal disposing As Boolean)
         If Not Me.disposedValue Then
             If disposing Then
+                If blackpen IsNot Nothing Then blackpen.Dispose()
+                If ControlFont IsNot Nothing Then ControlFont.Dispose()
             End If
 
             ' Guarded by disposedValue, so the handler is removed and the document disposed only
