@@ -341,7 +341,7 @@ Public Class CEmailMessageOld
                 res.time = .EmailDate
                 If .NumAttachments > 0 Then
                     For i = 0 To .NumAttachments - 1
-                        res.Attachment.Add(.GetAttachmentFilename(i))
+                        res.AddDataAttachment(.GetAttachmentFilename(i), .GetAttachmentData(i))
                     Next
                 End If
             End With

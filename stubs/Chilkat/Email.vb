@@ -83,17 +83,29 @@ Namespace Chilkat
         ''' <summary>Returns the content type of the attached file, or Nothing when it cannot be read.</summary>
         Public Function AddFileAttachment(path As String) As String
             Try
-                Dim data As Byte() = File.ReadAllBytes(path)
-                Dim part As New MimePart(MimeTypes.GetMimeType(path)) With {
-                    .Content = New MimeContent(New MemoryStream(data)),
-                    .ContentDisposition = New ContentDisposition(ContentDisposition.Attachment),
-                    .ContentTransferEncoding = ContentEncoding.Base64,
-                    .FileName = System.IO.Path.GetFileName(path)}
-                _attachments.Add(part)
-                Return part.ContentType.MimeType
+                AddDataAttachment(System.IO.Path.GetFileName(path), File.ReadAllBytes(path))
+                Return MimeTypes.GetMimeType(path)
             Catch ex As Exception
                 Return Nothing
             End Try
+        End Function
+
+        Public Function AddDataAttachment(fileName As String, data As Byte()) As Boolean
+            Dim part As New MimePart(MimeTypes.GetMimeType(fileName)) With {
+                .Content = New MimeContent(New MemoryStream(data)),
+                .ContentDisposition = New ContentDisposition(ContentDisposition.Attachment),
+                .ContentTransferEncoding = ContentEncoding.Base64,
+                .FileName = fileName}
+            _attachments.Add(part)
+            Return True
+        End Function
+
+        Public Function GetAttachmentData(index As Integer) As Byte()
+            If index < 0 OrElse index >= _attachments.Count Then Return Nothing
+            Using ms As New MemoryStream
+                _attachments(index).Content.DecodeTo(ms)
+                Return ms.ToArray
+            End Using
         End Function
 
         Public Function GetAttachmentFilename(index As Integer) As String
