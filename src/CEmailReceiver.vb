@@ -105,7 +105,7 @@ Public Class CEmailReceiver
                 ' its file in the Inbox folder.
                 _lstMails = New CEmailList(New Chilkat.EmailBundle)
                 For i = 0 To em.MessageCount - 1
-                    outputFile = String.Format("{0}\Mail_{1}.txt", path, Format(Now, "yyyyMMdd_hhmmss"))
+                    outputFile = String.Format("{0}\Mail_{1}_{2}.txt", path, Format(Now, "yyyyMMdd_HHmmss"), i)
                     singleMail = New CEmailMessage
                     em.GetEmail(i).SaveEml(outputFile)
                     singleMail.LoadEml(outputFile)
@@ -120,9 +120,11 @@ Public Class CEmailReceiver
                 End If
                 Close()
             Else
-                ' When no bundle comes back, the error text is shown in a message box only.
-                ' hasErrors stays False, so the method returns True.
+                ' When no bundle comes back, the error text is shown in a message box and stored.
+                ' hasErrors is set, so the method returns False.
                 If (.LastErrorText <> "") Then
+                    errMessage = .LastErrorText
+                    hasErrors = True
                     MsgBox(String.Format("Fehler beim Empfang von Emails: {0}", .LastErrorText), MsgBoxStyle.MsgBoxSetForeground)
                 End If
             End If
