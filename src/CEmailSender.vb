@@ -200,8 +200,8 @@ Public Class CEmailSender
         End With
 
         If mail.isValidEmail Then
-            mail.VerboseLogging = True
-            mailComponent.LogMailSentFilename = "C:\chilkatLog.txt"
+            mail.VerboseLogging = False
+            mailComponent.LogMailSentFilename = ""
             Dim count As Integer = 1
             If Connect() Then
                 If mailComponent.VerifySmtpLogin Then
@@ -212,10 +212,12 @@ Public Class CEmailSender
                     Me.Close()
                 Else
                     success = False
+                    hasErrors = True
                     errMessage = "Es konnte keine Verbindung zum SMTP Server hergestellt werden."
                 End If
             End If
         Else
+            hasErrors = True
             errMessage = "Ungueltige E-Mail Adresse: " & mail.recipient
         End If
 
@@ -244,9 +246,11 @@ Public Class CEmailSender
         Dim success As Boolean = False
         clear()
         If File.Exists(MailFile) Then
+            email = New Chilkat.Email()
 
             With email
                 Dim count As Integer = 1
+                Dim failCause As String = ""
                 If (Connect) Then
                     Try
                         If (email.LoadEml(MailFile)) Then
@@ -256,7 +260,6 @@ Public Class CEmailSender
                                     success = mailComponent.SendEmail(email)
                                     count += 1
                                 Loop
-                                Me.Close()
                             Else
                                 success = False
                                 errMessage = "Es konnte keine Verbindung zum SMTP Server hergestellt werden."
@@ -266,14 +269,16 @@ Public Class CEmailSender
                     Catch ex As Exception
                         Me.Close()
                         success = False
+                        failCause = ex.Message
                     End Try
                 Else
                     success = False
                 End If
                 If Not success Then
-                    errMessage = String.Format("Fehler bei: {0}   E-Mail:{1}  - {2}", .GetToAddr(0), .Subject, mailComponent.LastErrorText)
+                    errMessage = String.Format("Fehler bei: {0}   E-Mail:{1}  - {2}", .GetToAddr(0), .Subject, If(failCause <> "", failCause, mailComponent.LastErrorText))
                     hasErrors = True
                 End If
+                Me.Close()
 
             End With
         End If
@@ -331,7 +336,7 @@ Public Class CEmailSender
         If (path = "") Then
             path = CApplicationManager.UserDataDirectory & "\Outbox"
         Else
-            If (Mid(path, Len(path) - 1) <> "\") Then path = path & "\"
+            If Not path.EndsWith("\") Then path = path & "\"
         End If
 
         If Not System.IO.Directory.Exists(path) Then
@@ -387,7 +392,7 @@ Public Class CEmailSender
         If (path = "") Then
             path = CApplicationManager.UserDataDirectory + "\Outbox"
         Else
-            If (Mid(path, Len(path) - 1) <> "\") Then path = path & "\"
+            If Not path.EndsWith("\") Then path = path & "\"
         End If
 
         If Not System.IO.Directory.Exists(path) Then
