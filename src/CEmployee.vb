@@ -61,7 +61,9 @@ Public Class CEmployee
     Public Shared Function Create() As CEmployee
         If [this] Is Nothing Then
             [this] = CEmployee.CreateInstance()
-            [this].initTransient()
+            If [this] IsNot Nothing Then
+                [this].initTransient()
+            End If
         End If
         Return [this]
     End Function
@@ -205,7 +207,7 @@ Public Class CEmployee
 
         PrepareSelect("SELECT kuerzel FROM mitarbeiter WHERE (id=@p1) AND (mitarbeiter_status=@p2) ")
         ' True only when a row with this id has status Active.
-        AddParam("id", id, DbType.Byte, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
+        AddParam("id", id, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
         AddParam("mitarbeiter_status", CByte(CEmployee.EmployeeState.Active), DbType.Byte, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
         If (ExecuteSelect()) Then
             If (Read()) Then
@@ -320,7 +322,10 @@ Public Class CEmployee
             empData.insert()
 
             '' adding worktime-entries
-            AddNewWorkingTime(empData.id)
+            Dim wtError As Exception = AddNewWorkingTime(empData.id)
+            If (wtError IsNot Nothing) Then
+                Throw wtError
+            End If
             Return empData.id
 
         Catch ex As Exception
@@ -456,8 +461,8 @@ Public Class CEmployee
                     data(dayNo).weekday = CByte(dayNo + 1)
                 Loop
 
-                FinishSelect()
             End If
+            FinishSelect()
 
         Catch ex As Exception
             AbortSelect()
@@ -477,10 +482,10 @@ Public Class CEmployee
             ' follow the order of the placeholders: wochentag is added once for SET and again as
             ' wochentag_key for the WHERE clause.
             PrepareSelect("UPDATE arbeitstag SET wochentag=@p1,von=@p2, bis=@p3,stunden=@p4,pause_von=@p5, pause_bis=@p6, arbeitstag=@p7 WHERE mitarbeiterID=@p8 and evenodd=@p9 and wochentag=@p10")
-            For day As Integer = 1 To 7
+            For day As Integer = 0 To 6
 
                 Me.clearParameters()
-                ' week is read at indexes 1 to 7, so each of those entries must be set. A Nothing
+                ' week is read at indexes 0 to 6, so each of those entries must be set. A Nothing
                 ' entry throws, and the days after it are not updated. The row is matched by the
                 ' entry's own weekday, not by the loop counter.
                 With week(day)
@@ -519,7 +524,9 @@ Public Class CEmployee
         AddParam("mitarbeiterId", id, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
         AddParam("evenodd", evenodd, DbType.Byte, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
         If (ExecuteSelect()) Then
-            result = CDec(Value("std", "Decimal"))
+            If (Read()) Then
+                result = CDec(Value("std", "Decimal"))
+            End If
         End If
         FinishSelect()
         Return result
@@ -834,7 +841,7 @@ Public Class CEmployee
             result = emplDictByPassport.Item(_no)
         Catch
             result = GetEmployeeByPassport(_no)
-            If (result IsNot Nothing) Then
+            If (result.id > 0) Then
                 emplDictByPassport.Add(result.personnelNumber, result)
                 emplDictByID.Add(result.id, result)
             End If
