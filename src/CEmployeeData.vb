@@ -722,7 +722,7 @@ Public Class CEmployeeData
                     While .Read()
                         dbobject = New CEmployeeData
                         dbobject.readData(_session)
-                        If dbobject.id <> _id And _id <> 0 Then
+                        If dbobject.id <> _id Then
                             ret = True
                             Exit While
                         End If
