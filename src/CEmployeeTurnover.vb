@@ -111,6 +111,7 @@ Public Class CEmployeeTurnover
         Me.employeeAlias = _employeeData.nickname
 
         CEmployeeTurnover.StartTransaction()
+        Try
 
         ' Not filtered by employee, so this only tells whether the interval had any tickets at
         ' all.
@@ -148,8 +149,10 @@ Public Class CEmployeeTurnover
             Me.coupon = CIncomeValue.GetIncomesByCategory(Me.employeeID, dateFrom, dateUntil, EProductKind.coupon, ECustomerType.all, 0)
             Me.discount = CIncomeValue.GetIncomesByCategory(Me.employeeID, dateFrom, dateUntil, EProductKind.discount, ECustomerType.all, 0)
             Dim val As Decimal = CIncomeValue.retrieveTurnoverMA(dateFrom, dateUntil, Me.employeeID, 0)
-            CEmployeeTurnover.CommitTransaction()
         End If
+        Finally
+            CEmployeeTurnover.CommitTransaction()
+        End Try
         Return retVal
     End Function
 
