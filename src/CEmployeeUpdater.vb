@@ -107,7 +107,7 @@ Public Class CEmployeeUpdater
                 cols(2) = New CAdoCol("iban", DbType.AnsiString, False, False, False, 34, 1, True, 0, False)
 
                 ret = session.AddColumnsToTable("mitarbeiter", cols)
-                ret = session.SetColumnSize("mitarbeiter", "plz", 8)
+                ret = ret And session.SetColumnSize("mitarbeiter", "plz", 8)
             End If
         End With
 
