@@ -57,6 +57,7 @@ Public Class CExpense
     Friend Function AddNewExpenses(ed As CExpenseData, ByRef lpos As List(Of CExpensePositionData)) As Boolean
         ed.insertWithPositions(lpos)
         lpos.Clear()
+        Return Not ed.hasError
     End Function
 
     ''' <summary>
@@ -126,6 +127,7 @@ Public Class CExpense
         Dim datum, sdat As DateTime
         Dim betrag, mwst1, mwst2 As Decimal
         Dim bemerkung As String = ""
+        Dim found As Boolean = False
 
         Try
             If (_mitarbeiter_id > 0) Then
@@ -142,6 +144,7 @@ Public Class CExpense
                 AddParam("id", _expenseId, DbType.Int32, DataRowVersion.Original, OleDb.OleDbType.Error, ParameterDirection.Input, True)
                 If ExecuteSelect() = True Then
                     If Read() = True Then
+                        found = True
                         beleg_id = Value("belegnummer")
                         datum = Value("datum")
                         ' The void date comes from GlobalCache.Now, and the receipt date is taken
@@ -154,6 +157,7 @@ Public Class CExpense
 
                 End If
                 FinishSelect()
+                If Not found Then Return ret
 
                 ' Positional parameters: the AddParam order must match this column list.
                 PrepareSelect("INSERT INTO storno(belegnummer, belegdatum, stornierungsdatum, mitarbeiter_id, betrag, mwst_satz1, mwst_satz2, bemerkung) VALUES (@param1, @param2, @param3, @param4, @param5, @param6, @param7, @param8)")
@@ -166,6 +170,7 @@ Public Class CExpense
                 AddParam("mwst_satz2", mwst2, DbType.Currency, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True)
                 AddParam("bemerkung", bemerkung, DbType.AnsiString, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True)
                 ExecuteSelect()
+                ret = betrag
                 FinishSelect()
 
                 ' The log entry holds the reason and the amount in the current culture's currency
@@ -181,8 +186,7 @@ Public Class CExpense
 
         Catch ex As Exception
             AbortSelect()
-            ' Nothing assigned to a Decimal is 0, so after any error StornoExpense books nothing.
-            ret = Nothing
+            ' An error before the storno row is written leaves ret at 0, so StornoExpense books nothing.
         End Try
 
         Return ret
