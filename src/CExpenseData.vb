@@ -81,7 +81,7 @@ Public Class CExpenseData
                 retrieveVAT()
             End If
 
-            If Not __noVat Then
+            If Not __noVat AndAlso vatList() IsNot Nothing Then
                 For Each oVatListEntry In vatList()
                     ret += oVatListEntry.vat_value
                 Next
@@ -463,6 +463,7 @@ Public Class CExpenseData
     Public Sub insertWithPositions(ByVal positions As List(Of CExpensePositionData))
         Dim errors As Boolean = False
         Dim receiptIO As CReceiptIO
+        Dim inTransaction As Boolean = False
 
         Dim cashAcc As String = GlobalCache.VatSkr.SkrTable(ESkrFunction.Bank)
         Dim transferAcc As String = GlobalCache.VatSkr.SkrTable(ESkrFunction.TransferAccount)
@@ -476,6 +477,7 @@ Public Class CExpenseData
                 Me.positionList = positions
 
                 session.Begin()
+                inTransaction = True
 
                 ' A receipt that already has an id is not inserted again. Its positions and VAT
                 ' rows are added under the existing id.
@@ -515,6 +517,10 @@ Public Class CExpenseData
                             vat.expense_id = Me.id
 
                             vat.insert()
+                            If vat.hasError Then
+                                errors = True
+                                Exit For
+                            End If
                         Next
 
                         CExpenseVAT.DisconnectFromSession()
@@ -530,6 +536,7 @@ Public Class CExpenseData
                     receiptIO = New CReceiptIO(Me, GlobalCache.LatestReceiptIO)
 
                     receiptIO.insert()
+                    If receiptIO.hasError Then errors = True
 
                     CReceiptIO.DisconnectFromSession()
                 Else
@@ -554,6 +561,7 @@ Public Class CExpenseData
             End If
         Catch ex As Exception
             session.AbortSelect()
+            If inTransaction Then session.Rollback()
 
             hasError = True : errMessage = ex.Message
         End Try
@@ -597,15 +605,19 @@ Public Class CExpenseData
         session.Begin()
 
         deletePositions()
-        deleteVAT()
-        Me.delete("")
+        If Not hasError Then deleteVAT()
+        If Not hasError Then Me.delete("")
 
-        session.Finish()
+        If hasError Then
+            session.Rollback()
+        Else
+            session.Finish()
+        End If
     End Sub
 
     Private Sub deleteVAT()
-        ' hasError is reset on entry here, so an error flag set by deletePositions does not
-        ' survive the next step.
+        ' hasError is reset on entry here, so delete runs this step only when deletePositions
+        ' succeeded.
         hasError = False
 
         With session
@@ -720,9 +732,9 @@ Public Class CExpenseData
 
     Public Shared Function GetMonthlyExpenses(ByVal year As Integer, ByVal month As Integer, Optional ByVal cashAccountID As Integer = 0) As Decimal
         ' The range runs from the first to the last day of the month. For example, February in a
-        ' leap year ends on the 29th. Both ends are midnight values.
+        ' leap year ends on the 29th. The start is midnight and the end is 23:59:59 of the last day.
         Dim dfrom = New Date(year, month, 1)
-        Dim duntil = New Date(year, month, Date.DaysInMonth(year, month))
+        Dim duntil = New Date(year, month, Date.DaysInMonth(year, month), 23, 59, 59)
 
         Return CExpenseData.GetTimeSpanExpenses(dfrom, duntil, cashAccountID)
     End Function
@@ -785,7 +797,7 @@ Public Class CExpenseData
                 If cashAccountID > 0 Then sql = "AND (ausgabe.kassen_id=@p6) "
 
                 Dim dfrom = New Date(year, month, 1)
-                Dim duntil = New Date(year, month, Date.DaysInMonth(year, month))
+                Dim duntil = New Date(year, month, Date.DaysInMonth(year, month), 23, 59, 59)
                 Dim cmd As String = "SELECT SUM(vat_expense.vat_value) AS [sum] FROM(ausgabe INNER JOIN " & _
                                     "vat_expense ON ausgabe.id = vat_expense.expense_id) WHERE " & _
                                     "(ausgabe.datum >= @p1) AND (ausgabe.datum <= @p2) " & sql
