@@ -132,6 +132,7 @@ Public Class CExpensePositionData
             sess.FinishSelect()
 
         Catch ex As Exception
+            sess.AbortSelect()
             hasError = True
             errMessage = ex.Message
         End Try
