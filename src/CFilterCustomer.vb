@@ -466,7 +466,7 @@ Public Class CFilterCustomer
     Public Sub update()
         hasError = False
         Try
-            PrepareSelect("UPDATE [filter] SET [name]=@p1, sex=@p2, christianName=@p3, familyName=@p4, zip=@p5, city=@p6, state=@p7, eMail=@p8, mobil=@p9, birthdayMonth=@p10, age=@p11, stylist=@p12, regularCustomer=@p13, action1=@p14, action2=@p15, action3=@p16, marked=@p17, lastVisitSince=@p18, lastVisitLongerThan=@p19, hasNewAppointment=@p20, customerForColoration=@p21, customerForWaves=@p22, customerForCosmetics=@23, amountVisits=@p24, averageTurnover=@p25 WHERE id=@p26")
+            PrepareSelect("UPDATE [filter] SET [name]=@p1, sex=@p2, christianName=@p3, familyName=@p4, zip=@p5, city=@p6, state=@p7, eMail=@p8, mobil=@p9, birthdayMonth=@p10, age=@p11, stylist=@p12, regularCustomer=@p13, action1=@p14, action2=@p15, action3=@p16, marked=@p17, lastVisitSince=@p18, lastVisitLongerThan=@p19, hasNewAppointment=@p20, customerForColoration=@p21, customerForWaves=@p22, customerForCosmetics=@p23, amountVisits=@p24, averageTurnover=@p25 WHERE id=@p26")
             AddParam("name", name, DbType.AnsiString, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
             AddParam("sex", sex, DbType.Boolean, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
             AddParam("christianName", christianName, DbType.Boolean, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
