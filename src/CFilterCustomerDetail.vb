@@ -111,7 +111,7 @@ Public Class CFilterCustomerDetail
         detail.customerForCosmetics = customerForCosmetics
         detail.amountVisits = amountVisits
         detail.averageTurnover = averageTurnover
-        isEmpty = -1
+        detail.isEmpty = -1
 
         Return detail
     End Function
@@ -411,7 +411,7 @@ Public Class CFilterCustomerDetail
                         "hasNewAppointment=@p20, " &
                         "customerForColoration=@p21, " &
                         "customerForWaves=@p22, " &
-                        "customerForCosmetics=@23, " &
+                        "customerForCosmetics=@p23, " &
                         "amountVisits=@p24, " &
                         "averageTurnover=@p25 WHERE id=@p26")
             AddParam("filterID", filterID, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
@@ -637,9 +637,13 @@ Public Class CFilterCustomerDetail
                 ' than 7 days back.
                 sqlWhere = New CWhereTupel("letzter_besuch<@letzter_besuch", "letzter_besuch", d, DbType.Date, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
             Case "hasNewAppointment"
-                ' Matches customers with a next appointment dated today or later. The branch is
-                ' reached only when bool returned a value for the field.
-                sqlWhere = New CWhereTupel("naechster_termin>=@naechster_termin", "naechster_termin", Today, DbType.Date, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
+                ' True matches customers with a next appointment dated today or later, False those
+                ' without one. The branch is reached only when bool returned a value for the field.
+                If v = True Then
+                    sqlWhere = New CWhereTupel("naechster_termin>=@naechster_termin", "naechster_termin", Today, DbType.Date, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
+                Else
+                    sqlWhere = New CWhereTupel("(naechster_termin<@naechster_termin OR naechster_termin IS NULL)", "naechster_termin", Today, DbType.Date, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
+                End If
             Case "customerForColoration"
                 sqlWhere = New CWhereTupel("colorCustomer=@colorCustomer", "colorCustomer", v, DbType.Boolean, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
             Case "customerForWaves"
