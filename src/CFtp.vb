@@ -116,11 +116,13 @@ Public Class CFtp
 
     Public Function Download(filename$, Optional remotepath$ = "", Optional progressBar As CLocalProgressBar = Nothing) As Boolean
         Dim b As Boolean = False
+        Dim opened As Boolean = False
         Try
             ' The progressBar argument replaces the one given to the constructor. Passing Nothing
             ' means no progress handler is set.
             localProgressBar = progressBar
             b = connect()
+            opened = b
             If b Then
 
                 If localProgressBar IsNot Nothing Then
@@ -137,14 +139,13 @@ Public Class CFtp
 
                 If b Then
                     ' Example: a download dir of C:\Updates with a.zip gives C:\Updates\a.zip.
-                    Dim localFilepath As String = String.Format("{0}\{1}", _DownloadDir, filename)
+                    Dim localFilepath As String = If(_DownloadDir Is Nothing, filename, String.Format("{0}\{1}", _DownloadDir, filename))
                     Dim remoteFilename As String = filename
                     b = ftp.GetFile(remoteFilename, localFilepath)
                     If Not b Then
                         MsgBox(ftp.LastErrorText)
                         b = False
                     End If
-                    Me.disconnect()
                 End If
 
             End If
@@ -158,6 +159,9 @@ Public Class CFtp
             ' Progress events are switched off after every download that used a bar.
             If localProgressBar IsNot Nothing Then
                 Me.RemoveProgressHandler()
+            End If
+            If opened Then
+                Me.disconnect()
             End If
         End Try
         Return b
