@@ -271,7 +271,7 @@ Public Class CMultiColumnSimpleGrid
 
         For rowIdx = 0 To gridView.RowCount - 1
             row = gridView.GetDataRow(rowIdx)
-            created = row.Item(columnname)
+            created = row.Item(columnname).ToString()
             If created = value Then
                 Exit For
             End If
@@ -288,7 +288,7 @@ Public Class CMultiColumnSimpleGrid
         Dim r As DataRow = gridView.GetDataRow(row)
         ' A row handle with no data row, such as one out of range, returns "".
         If Not r Is Nothing Then
-            item = r.Item(column)
+            item = r.Item(column).ToString()
         End If
 
         Return item
@@ -298,7 +298,7 @@ Public Class CMultiColumnSimpleGrid
 
         Dim r As DataRow = gridView.GetDataRow(row)
         If Not r Is Nothing Then
-            item = r.Item(columnName)
+            item = r.Item(columnName).ToString()
         End If
 
         Return item
@@ -353,32 +353,38 @@ Public Class CMultiColumnSimpleGrid
         Dim sep As Object = ";"
         Dim colItem As String = ""
 
-        ' export headers
-        rowtext = ""
-        Dim idx As Integer = 1
-        For Each colHdr As String In columnHeader
-            ' Headers are the field names, not the captions. The separator goes after every column
-            ' except the last, so three columns give "a;b;c".
-            rowtext += colHdr + IIf(idx < columnCount, sep, "")
-            idx += 1
-        Next
-        sw.WriteLine(rowtext)
-
-        ' export rows
-        For rl = 0 To gridView.RowCount - 1
-            row = gridView.GetDataRow(rl)
+        Try
+            ' export headers
             rowtext = ""
-            idx = 1
-            For ci = 0 To columnCount - 1
-                colItem = row(ci)
-                ' Cell values are written as they stand, with no quoting.
-                rowtext += colItem + IIf(idx < columnCount, sep, "")
+            Dim idx As Integer = 1
+            For Each colHdr As String In columnHeader
+                ' Headers are the field names, not the captions. The separator goes after every column
+                ' except the last, so three columns give "a;b;c".
+                rowtext += colHdr + IIf(idx < columnCount, sep, "")
                 idx += 1
             Next
             sw.WriteLine(rowtext)
-        Next
 
-        sw.Close()
+            ' export rows
+            For rl = 0 To gridView.RowCount - 1
+                row = gridView.GetDataRow(rl)
+                rowtext = ""
+                idx = 1
+                For ci = 0 To columnCount - 1
+                    colItem = row(ci).ToString()
+                    ' Cell values holding the separator, a quote or a line break are quoted, with
+                    ' inner quotes doubled.
+                    If colItem.IndexOfAny(New Char() {";"c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+                        colItem = """" + colItem.Replace("""", """""") + """"
+                    End If
+                    rowtext += colItem + IIf(idx < columnCount, sep, "")
+                    idx += 1
+                Next
+                sw.WriteLine(rowtext)
+            Next
+        Finally
+            sw.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -404,16 +410,20 @@ Public Class CPlanServiceData
             Dim sess As CDbSession
             Dim luList As List(Of CLookup)
 
-            ' Loaded once, on first access, through a separate "system" session. It is then shared
-            ' by all instances and never reloaded, so later edits to zielgruppe_lu are not seen.
+            ' Loaded once, on the first access that returns entries, through a separate "system"
+            ' session. It is then shared by all instances and never reloaded, so later edits to
+            ' zielgruppe_lu are not seen.
             If _targetGroupDict Is Nothing Then
-                _targetGroupDict = New Dictionary(Of Integer, String)
                 sess = New CDbSession("system")
                 luList = sess.GetLookupWithBez("zielgruppe_lu")
 
-                For Each l As CLookup In luList
-                    _targetGroupDict.Add(l.id, l.description)
-                Next
+                If luList IsNot Nothing AndAlso luList.Count > 0 Then
+                    Dim dict As New Dictionary(Of Integer, String)
+                    For Each l As CLookup In luList
+                        dict(l.id) = l.description
+                    Next
+                    _targetGroupDict = dict
+                End If
             End If
 
             ' An unknown key throws KeyNotFoundException, which is swallowed, so the name reads as
@@ -577,25 +587,26 @@ Public Class CPlanServiceData
     ''' <returns>Kopie</returns>
     Public Overrides Function clone() As CDbSessionObject
         ' The constructor gives the clone a fresh tempID. Setting id to 0 makes it save as a new
-        ' record. targetGroup is not copied and stays 0 from clear().
+        ' record.
         Dim such As New CPlanServiceData
         With such
             .id = 0
             .name = name
             .description = description
             .used = used
+            .targetGroup = targetGroup
         End With
 
         Return such
     End Function
     Public Function copy(ByRef copyInto As CPlanServiceData) As CPlanServiceData
         With copyInto
-            ' As with clone, id is reset. targetGroup and tempID of copyInto keep their previous
-            ' values.
+            ' As with clone, id is reset. tempID of copyInto keeps its previous value.
             .id = 0
             .name = name
             .description = description
             .used = used
+            .targetGroup = targetGroup
         End With
         Return copyInto
     End Function
