@@ -96,14 +96,17 @@ Public Class CImporter
     ''' </summary>
     Private Function ImportText(fi As System.IO.FileInfo) As Boolean
         d = New DlgImportAssistent(Me)
-        dbColumnNames = CCustomer.Create().GetTableColumns()
-        d.FillDatabaseList()
-        importFileAsStringList = ReadCSV(fi)
-        d.FillImportList()
-        If d.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Import()
-        End If
-        d.Dispose()
+        Try
+            dbColumnNames = CCustomer.Create().GetTableColumns()
+            d.FillDatabaseList()
+            importFileAsStringList = ReadCSV(fi)
+            d.FillImportList()
+            If d.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                Import()
+            End If
+        Finally
+            d.Dispose()
+        End Try
     End Function
 
     Friend Function ReadCSV(fi As System.IO.FileInfo) As List(Of String)
@@ -134,9 +137,11 @@ Public Class CImporter
         For Each importLine In importFileAsStringList
             If getHeader = False Then
                 data = importLine.Split(separator)
-                staffname = data(staffColumn)
-                If stafflist.Contains(staffname) = False Then
-                    stafflist.Add(staffname)
+                If staffColumn < data.Length Then
+                    staffname = data(staffColumn)
+                    If stafflist.Contains(staffname) = False Then
+                        stafflist.Add(staffname)
+                    End If
                 End If
             Else
                 getHeader = False
@@ -217,7 +222,6 @@ Public Class CImporter
                             ' The raw source line is written, so the error file can be corrected
                             ' and imported again.
                             errfile.WriteLine(importLine)
-                        Else
                             errCnt = errCnt + 1
                         End If
                     End If
