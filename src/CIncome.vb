@@ -147,8 +147,8 @@ Partial Public Class CIncome
         ' exception the result is Nothing, as in GetCumulativeIncome.
         Dim SQL_String As String = _
             "SELECT SUM(kassenbon.rabatt) AS [sum], kassenbon.kassen_id, kassenbon.datum " & _
-            "FROM(kassenbon INNER JOIN [position] ON kassenbon.id = [position].id_kassenbon) GROUP BY " & _
-            "kassenbon.kassen_id " & _
+            "FROM kassenbon GROUP BY " & _
+            "kassenbon.kassen_id, kassenbon.datum " & _
             "HAVING (kassenbon.kassen_id = @p1) " & _
             "AND (kassenbon.datum >= @p2) AND (kassenbon.datum <= @p3)"
         Dim _incomeGroups As List(Of CCumulatedData) = Nothing
@@ -357,6 +357,7 @@ Partial Public Class CIncome
                 If Not (sess Is Nothing) Then
                     sess.AbortSelect()
                 End If
+                _stornoIncome = Nothing
                 MsgBox(String.Format("Stornoabbruch.{0}{1}", vbCrLf, ex.Message), vbOKOnly, "Achtung")
 
             Finally
