@@ -26,10 +26,16 @@ Public Class CIncomeValueList
     ' #####################################################################################
     Public Sub retrieveIncomeValuesByTimeSpan(ByVal datefrom As Date, ByVal dateto As Date, Optional ByVal cashAccountId As Integer = 0)
         ' Clears the previous list before replacing it, so a reference obtained earlier from
-        ' incomeList is emptied as well. The loaded values live only in ilist; the BindingList's
-        ' own items are not filled here.
+        ' incomeList is emptied as well. The loaded values are also copied into the BindingList's
+        ' own items.
         If (Not IsNothing(ilist)) Then ilist.Clear()
         ilist = CIncomeValue.retrieveListIncomes(datefrom, dateto, cashAccountId)
+        Me.Clear()
+        If (Not IsNothing(ilist)) Then
+            For Each incomeValue As CIncomeValue In ilist
+                Me.Add(incomeValue)
+            Next
+        End If
     End Sub
 
     ' #####################################################################################
