@@ -445,7 +445,7 @@ Public Class CInvoice
                 newPos.EmployeeId = IIf(ma <= 0, Mitarbeiter_id, ma)
                 newPos.Employee = Mitarbeiter
                 newPos.AssistentId = ass
-                newPos.Assistent = IIf(ass <= 0, "", CEmployee.Create.GetEmployeeByID_TRANS(ass))
+                newPos.Assistent = If(ass <= 0, "", CEmployee.Create.GetEmployeeByID_TRANS(ass).nickname)
                 ' The productkind argument replaces the kind only for services. A service passed
                 ' without it gets kind 0.
                 newPos.ProductKind = CByte(IIf(newPos.ProductKind = EProductKind.service, productkind, newPos.ProductKind))
@@ -535,7 +535,7 @@ Public Class CInvoice
             Case 999996 'Geschenke Privatverbrauch
                 inPos.Account = CSkrBusinessLogic.theNonpaidPickingGoodAccount
                 Exit Sub
-            Case 999995 To 999990
+            Case 999990 To 999995
                 Exit Sub
         End Select
 
@@ -987,7 +987,7 @@ Public Class CInvoice
                 insertMessage = "Bareinlage Kasse"
             Case 999994 'Trinkgeld Unternehmer
                 insertMessage = "Trinkgeld Unternehmer"
-            Case 999993 To 999990  'unberücksichtigte Erstsätze
+            Case 999990 To 999993  'unberücksichtigte Erstsätze
                 insertMessage = ""
             Case Else 'Kunde
                 insertMessage = "Thekenverkauf"
@@ -1020,7 +1020,7 @@ Public Class CInvoice
 
             c.Beleg = beleg
             c.IncomeDate = zeitstempel.Date
-            c.IncomeTime = TimeSpan.FromTicks(zeitstempel.Ticks)
+            c.IncomeTime = zeitstempel.TimeOfDay
             c.CustomerId = Kundennummer
             c.EmployeeId = Mitarbeiter_id
             c.CashKind = zahlungsart
@@ -1047,6 +1047,7 @@ Public Class CInvoice
             ' below therefore land in MyCreditList.positions, and the Clear at the end empties the
             ' grid's list.
             list = _me.MyCreditList.positions
+            Dim gridPositionCount As Integer = list.Count
 
             ' A redeemed coupon becomes a negative position and lowers the receipt sum. For
             ' example, Summe 50 with a 20 coupon gives c.Sum 30. A coupon with VAT gets the rate
@@ -1160,6 +1161,7 @@ Public Class CInvoice
             ' (-20) = 10 > 0 and is rejected, while a repayment of 20 gives 0 and passes.
             If (creditSum > 0) And (creditSum + currentCustomer.credit > 0) Then
                 MsgBox(String.Format("Der Wert für den Kreditausgleich muss kleiner oder gleich der Kreditsumme {0}€ sein", -currentCustomer.credit))
+                list.RemoveRange(gridPositionCount, list.Count - gridPositionCount)
                 Return False
             End If
 
