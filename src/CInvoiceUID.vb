@@ -294,8 +294,8 @@ Partial Public Class CInvoiceUID
 
         r = Me.Belegnummernformat
         ' Zero-padded so that Mid can take the last n digits. Example: 57 becomes "0000000057",
-        ' and N6 takes it from position 5 to give "000057". A number longer than n keeps only its
-        ' last n digits.
+        ' and N6 takes it from position 5 to give "000057". A number longer than n keeps all of
+        ' its digits.
         lz = "00000000" & nr.ToString
         ' Day and month are not zero-padded. This date comes from Date.Today, while the number
         ' range year comes from GlobalCache.Now.
@@ -306,11 +306,11 @@ Partial Public Class CInvoiceUID
         ' four-digit year, then "0057".
         r = r.Replace("(K)", kasse.ToString)
         ' Only N4 to N8 are replaced, so any other count in the template stays as literal text.
-        r = r.Replace("(N4)", Mid(lz, Len(lz) - 3))
-        r = r.Replace("(N5)", Mid(lz, Len(lz) - 4))
-        r = r.Replace("(N6)", Mid(lz, Len(lz) - 5))
-        r = r.Replace("(N7)", Mid(lz, Len(lz) - 6))
-        r = r.Replace("(N8)", Mid(lz, Len(lz) - 7))
+        r = r.Replace("(N4)", Mid(lz, Math.Min(Len(lz) - 3, 9)))
+        r = r.Replace("(N5)", Mid(lz, Math.Min(Len(lz) - 4, 9)))
+        r = r.Replace("(N6)", Mid(lz, Math.Min(Len(lz) - 5, 9)))
+        r = r.Replace("(N7)", Mid(lz, Math.Min(Len(lz) - 6, 9)))
+        r = r.Replace("(N8)", Mid(lz, Math.Min(Len(lz) - 7, 9)))
 
         Return r
 
