@@ -20,11 +20,9 @@ Public Class CLocalProgressBar
 
     ' increases the progress
     Public Sub IncreaseProgress()
-        ' Invoke blocks until the UI thread has run the call. The lock keeps callers in order, so
-        ' _maxval and _editval are not overwritten before they are read.
-        SyncLock Me
-            progress.Invoke(New MethodInvoker(AddressOf ThreadSafeIncrement))
-        End SyncLock
+        ' Invoke blocks until the UI thread has run the call. The setters store _maxval and _editval
+        ' on the UI thread, so they are not overwritten before they are read.
+        progress.Invoke(New MethodInvoker(AddressOf ThreadSafeIncrement))
     End Sub
 
     Public Property EditValue() As Integer
@@ -36,18 +34,18 @@ Public Class CLocalProgressBar
             Return 0
         End Get
         Set(ByVal value As Integer)
-            SyncLock Me
-                _editval = value
-                progress.Invoke(New MethodInvoker(AddressOf ThreadSafeEditValue))
-            End SyncLock
+            progress.Invoke(New MethodInvoker(Sub()
+                                                  _editval = value
+                                                  ThreadSafeEditValue()
+                                              End Sub))
         End Set
     End Property
     Public WriteOnly Property Maximum() As Integer
         Set(ByVal value As Integer)
-            SyncLock Me
-                _maxval = value
-                progress.Invoke(New MethodInvoker(AddressOf ThreadSafeMaximum))
-            End SyncLock
+            progress.Invoke(New MethodInvoker(Sub()
+                                                  _maxval = value
+                                                  ThreadSafeMaximum()
+                                              End Sub))
         End Set
     End Property
 
