@@ -62,6 +62,7 @@ Public Class CLocalizer
 
             Dim filename As New FileInfo(transfile)
             Dim inputstreamreader As New StreamReader(filename.FullName, System.Text.Encoding.Default)
+            Try
             Dim buffer As String
             Dim maxIndex As String = inputstreamreader.ReadLine
 
@@ -91,7 +92,9 @@ Public Class CLocalizer
                 End If
             End While
 
+            Finally
             inputstreamreader.Close()
+            End Try
         Else
             ' Shown in both languages because no localized text could be loaded.
             MsgBox("Language files not found." & vbNewLine & "Die Sprachdateien wurden nicht gefunden." & vbNewLine & vbNewLine & transfile)
