@@ -303,7 +303,7 @@ Public Class CMonthlyTurnover
             Try
                 .PrepareSelect("SELECT * FROM monat WHERE mitarbeiter_id=@p1 AND jahr=@p2")
                 .AddParam("mitarbeiter_id", _employeeID, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
-                .AddParam("jahr", _year, DbType.Date, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
+                .AddParam("jahr", _year, DbType.Int16, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 If .ExecuteSelect Then
                     list = New List(Of CMonthlyTurnover)
                     Dim v As CMonthlyTurnover
@@ -332,7 +332,7 @@ Public Class CMonthlyTurnover
             Try
                 .PrepareSelect("SELECT * FROM monat WHERE jahr=@p1 AND monat=@p2")
                 .AddParam("jahr", _year, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
-                .AddParam("monat", _month, DbType.Date, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
+                .AddParam("monat", _month, DbType.Byte, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 If .ExecuteSelect Then
                     list = New List(Of CMonthlyTurnover)
                     Dim v As CMonthlyTurnover
@@ -448,6 +448,7 @@ Public Class CMonthlyTurnover
         If CIncomeValue.TicketValues(year, month, 0).value = 0 Then
             hasError = True
             errMessage = String.Format("Es gibt für den Monat {0} {1} keinen Umsatz.", MonthName(month, False), year)
+            CIncomeValue._session.Finish()
             Return False
         End If
         ' The totals are queried with ECustomerType.all, not added up from the three customer
