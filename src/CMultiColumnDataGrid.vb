@@ -117,6 +117,10 @@ Public Class CMultiColumnDataGrid
 
             ix = 0
             For Each column As String In columnHeader
+                If checkCol AndAlso ix = 0 Then
+                    ix = ix + 1
+                    Continue For
+                End If
                 If columnFormat IsNot Nothing Then
                     Try
                         value = dataObject.GetValue(column)
@@ -151,7 +155,7 @@ Public Class CMultiColumnDataGrid
                 Else
                     value = dataObject.GetValue(column)
                     If columnType IsNot Nothing Then
-                        row.Item(ix) = IIf(value IsNot Nothing, value, "")
+                        row.Item(ix) = IIf(value IsNot Nothing, value, IIf(data.Columns(ix).DataType Is GetType(String), "", DBNull.Value))
                     Else
                         row.Item(ix) = IIf(value IsNot Nothing, value.ToString(), "#Fehler")
                     End If
@@ -202,15 +206,15 @@ Public Class CMultiColumnDataGrid
                         If columnType IsNot Nothing Then
                             row(ix) = value
                         Else
-                            value = dataObject.GetValue(column).ToString()
-                            row(ix) = IIf(value IsNot Nothing, value, "#Fehler")
+                            value = dataObject.GetValue(column)
+                            row(ix) = If(value IsNot Nothing, value.ToString(), "#Fehler")
                         End If
                     End If
 
                 Catch ex As Exception
-                    value = dataObject.GetValue(column).ToString()
+                    value = dataObject.GetValue(column)
                     If columnType Is Nothing Then
-                        row(ix) = IIf(value IsNot Nothing, value, "#Fehler")
+                        row(ix) = If(value IsNot Nothing, value.ToString(), "#Fehler")
                     End If
                 End Try
             End If
@@ -481,7 +485,7 @@ Public Class CMultiColumnDataGrid
                 Dim format As String = "{0}"
                 If columnFormat IsNot Nothing Then format = columnFormat.Item(cIdx)
                 If format = "" Then format = "{0}"
-                tableRow(columnName) = IIf(columnFormat IsNot Nothing, String.Format(format, value), "#Fehler")
+                tableRow(columnName) = String.Format(format, value)
             End If
         End If
     End Sub
@@ -500,6 +504,7 @@ Public Class CMultiColumnDataGrid
 
         ' Overwrites an existing file and writes in the system's default ANSI code page.
         writer = New StreamWriter(filename, False, Encoding.Default)
+        Try
 
         '' Write the column headers
         textLine = ""
@@ -519,7 +524,7 @@ Public Class CMultiColumnDataGrid
             textLine = ""
             i = 1
             For cc As Integer = 0 To Me.columnCount - 1
-                colValue = CType(csvTable(cc), String)
+                colValue = If(csvTable(cc) Is DBNull.Value, "", CType(csvTable(cc), String))
                 textLine = textLine & colValue & IIf(i < Me.columnCount, comma, "")
                 i = i + 1
             Next
@@ -527,7 +532,9 @@ Public Class CMultiColumnDataGrid
             writer.WriteLine(textLine)
         Next
 
-        writer.Close()
+        Finally
+            writer.Close()
+        End Try
     End Sub
 
     Public Sub exportToExcel(filename As String, sheetName As String)
