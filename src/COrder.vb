@@ -259,6 +259,8 @@ Partial Public Class COrder
                 End With
             End If
         End If
+
+        FinishSelect()
     End Function
 
     ''' <summary>
@@ -316,7 +318,9 @@ Partial Public Class COrder
             '
             FinishSelect()
         Catch ex As Exception
+            AbortSelect()
 
+            MsgBox(ex.Message, , "Fehler")
         End Try
     End Sub
 
@@ -439,11 +443,13 @@ Partial Public Class COrder
 
         ' Add remaining entries to the database
         If update_done = True Then
+            Dim newItems As New List(Of COPosValue)
             For Each vlp As COPosValue In vlist
                 With vlp
-                    If (.id = 0) Then AddPosition(vlp, orderId)
+                    If (.id = 0) Then newItems.Add(vlp)
                 End With
             Next
+            AddPositions(orderId, newItems)
         End If
 
         ' Close procedure
@@ -501,7 +507,7 @@ Partial Public Class COrder
                             Dim mul As Integer = .amount \ bqty
                             ' Rounds up to whole packs, e.g. 8 with a pack of 6: 8 \ 6 = 1, so (1
                             ' + 1) * 6 = 12.
-                            .amount = (mul + 1) * bqty
+                            If .amount Mod bqty <> 0 Then .amount = (mul + 1) * bqty
                         End If
 
                         .price = Value("preis_ek", DbType.Currency)
