@@ -99,13 +99,13 @@ Friend Class COrderPositions
         Dim art As CArticle = CArticle.Create
 
         Dim neu As Boolean = False
-        Dim r As DataRow = findPosition(pos.artno)
+        Dim r As DataRow = If(pos.artno = "<keine>", Nothing, findPosition(pos.artno))
 
         If Not r Is Nothing Then
             r("Anzahl") += pos.amount
             r("Summe") = r("Preis") * r("Anzahl")
         Else
-            data.Rows.Add(0, pos.amount, pos.artno, pos.barcode, pos.name,
+            data.Rows.Add(pos.id, pos.amount, pos.artno, pos.barcode, pos.name,
                         pos.orderno, pos.price, pos.price * pos.amount)
             neu = True
         End If
@@ -314,6 +314,7 @@ Friend Class COrderPositions
 
         For Each pos As COrder.COPosValue In tlist
             id = IIf(asCopy, 0, pos.id)
+            pos.id = id
 
             If (AddToList(pos)) Then
                 rows += 1
