@@ -120,7 +120,7 @@ Public Class CParklistValue
     Public Overrides Sub SetValue(fieldName As String, value As Object, Optional onlyCheck As Boolean = False)
 
         Select Case fieldName
-            Case "id" : id = id
+            Case "id" : id = value
             Case "datum" : ParklistDate = value
             Case "kunden_id" : CustomerId = value
             Case "mitarbeiter_id" : EmployeeId = value
