@@ -169,6 +169,7 @@ Public Class CPremiumSystem
                 .AbortSelect()
                 _hasError = True
                 _errMessage = ex.Message
+                item = Nothing
             End Try
         End With
         Return item
