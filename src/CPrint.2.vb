@@ -74,6 +74,7 @@ Public Class CPrintData
 
     Public Sub setVat(vatlist As List(Of CExpenseVAT))
         Dim vatRecord As CPrintVat = Nothing
+        Dim vatMarker As String = ""
 
         vat.Clear()
         ' zunächst alle Mehrwertsteuersätze
@@ -83,6 +84,10 @@ Public Class CPrintData
             ' mehrwertsteuer==mwsteuer%
             vatRecord.vatset = subVal.vat_set
             vatRecord.vatvalue = subVal.vat_value
+            vatRecord.vatmarker = vatMarker
+            vat.Add(vatRecord)
+
+            vatMarker &= "*"
         Next
 
     End Sub
@@ -316,8 +321,8 @@ Public Class CPrinterHelper
                     ' End the print job.
                     EndDocPrinter(hPrinter)
                 End If
-                ClosePrinter(hPrinter)
             End If
+            ClosePrinter(hPrinter)
 
         End If
         ' If nothing was written, then report failure.
@@ -347,6 +352,8 @@ Public Class CPrinterHelper
         nLength = System.Convert.ToInt32(fs.Length)
         ' Read the contents of the file into the array.
         bytes = br.ReadBytes(nLength)
+        ' Closing the reader also closes the underlying file stream.
+        br.Close()
         ' Allocate some unmanaged memory for those bytes.
         pUnmanagedBytes = Marshal.AllocCoTaskMem(nLength)
         ' Copy the managed byte array into the unmanaged array.
