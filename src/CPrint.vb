@@ -86,6 +86,14 @@ Public MustInherit Class CPrint
     Protected Overridable Sub Dispose(ByVal disposing As Boolean)
         If Not Me.disposedValue Then
             If disposing Then
+                If printer IsNot Nothing Then
+                    printer.Dispose()
+                    printer = Nothing
+                End If
+                If MyPrintDialog IsNot Nothing Then
+                    MyPrintDialog.Dispose()
+                    MyPrintDialog = Nothing
+                End If
             End If
 
             If MyPrintDocument IsNot Nothing Then
