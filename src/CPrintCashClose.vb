@@ -37,8 +37,12 @@ Public Class CPrintCashClose
             'retrieve all active Mitarbeiter
             Dim aMA As List(Of CDbSessionObject) = CEmployeeData.retrieveValidOnDate(day, day, "kuerzel")
 
+            Dim topArts As List(Of CIncomeValue.CIncomeStat) = Nothing
+            Dim topServices As List(Of CIncomeValue.CIncomeStat) = Nothing
+
             ' All CIncomeValue queries for this receipt run between Begin and Finish.
             CIncomeValue._session.Begin()
+            Try
 
 
             'go through every active employee and sort them in a new array
@@ -67,12 +71,14 @@ Public Class CPrintCashClose
             lcl.Sort(sortHP)
 
             'retrieve the top 5 articles
-            Dim topArts As List(Of CIncomeValue.CIncomeStat) = CIncomeValue.retrieveArtServGroupTops(day, day, EProductKind.article, cashClose.cashAccountId)
+            topArts = CIncomeValue.retrieveArtServGroupTops(day, day, EProductKind.article, cashClose.cashAccountId)
 
             'retrieve the top5 services
-            Dim topServices As List(Of CIncomeValue.CIncomeStat) = CIncomeValue.retrieveArtServGroupTops(day, day, EProductKind.service, cashClose.cashAccountId)
+            topServices = CIncomeValue.retrieveArtServGroupTops(day, day, EProductKind.service, cashClose.cashAccountId)
 
-            CIncomeValue._session.Finish()
+            Finally
+                CIncomeValue._session.Finish()
+            End Try
 
 
             'create a new RTFPrint-Object and start the printing process
@@ -88,10 +94,10 @@ Public Class CPrintCashClose
 
                         'define the fonts the report needs
                         '----------------------------------
-                        Dim HF As New Font("Arial", 3, FontStyle.Bold Or FontStyle.Underline, GraphicsUnit.Millimeter)
-                        Dim BF As New Font("Arial", 3, FontStyle.Bold, GraphicsUnit.Millimeter)
-                        Dim NF As New Font("Arial", 3, FontStyle.Regular, GraphicsUnit.Millimeter)
-                        Dim CF As New Font("Arial", 4, FontStyle.Bold, GraphicsUnit.Millimeter)
+                        Using HF As New Font("Arial", 3, FontStyle.Bold Or FontStyle.Underline, GraphicsUnit.Millimeter), _
+                              BF As New Font("Arial", 3, FontStyle.Bold, GraphicsUnit.Millimeter), _
+                              NF As New Font("Arial", 3, FontStyle.Regular, GraphicsUnit.Millimeter), _
+                              CF As New Font("Arial", 4, FontStyle.Bold, GraphicsUnit.Millimeter)
                         '----------------------------------
 
                         'print the items
@@ -219,6 +225,7 @@ Public Class CPrintCashClose
 
                         pr.Print("")
                         res = True
+                        End Using
 
                     End If
 
