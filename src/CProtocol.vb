@@ -175,7 +175,7 @@ Public Class CProtocol
         Else
             rm = String.Format("{0},{1},{2}", app.Start, app.Subject, reason)
         End If
-        write(Modul.scheduler, actionID, 0, rm)
+        write(Modul.scheduler, actionID, 0, rm, timestamp)
     End Sub
 
     Public Shared Sub write(income As CIncomeValue, Optional _timestamp As DateTime = Nothing)
@@ -186,9 +186,9 @@ Public Class CProtocol
         Dim rm = String.Format("{0}-{1} Sum:{2:C}", income.Beleg, income.CustomerName, income.Sum)
         ' Cancellations go to a separate module, but the action is always created.
         If (income.storno) Then
-            write(Modul.stornoincome, Action.created, income.EmployeeId, rm)
+            write(Modul.stornoincome, Action.created, income.EmployeeId, rm, _timestamp)
         Else
-            write(Modul.cashincome, Action.created, income.EmployeeId, rm)
+            write(Modul.cashincome, Action.created, income.EmployeeId, rm, _timestamp)
         End If
     End Sub
 
@@ -199,9 +199,9 @@ Public Class CProtocol
         Dim rm As String = ""
         rm = String.Format("{0}-{1} Sum:{2:C}", expense.expenseNo, expense.description, expense.sum)
         If (expense.storno) Then
-            write(Modul.stornoexpense, Action.created, 0, rm)
+            write(Modul.stornoexpense, Action.created, 0, rm, _timestamp)
         Else
-            write(Modul.cashexpense, Action.created, 0, rm)
+            write(Modul.cashexpense, Action.created, 0, rm, _timestamp)
         End If
     End Sub
 
@@ -220,6 +220,6 @@ Public Class CProtocol
         Else
             rm = String.Format("Kunde:{0} {1} - Stylist:{2} {3}", customer.vorname, customer.nachname, emp.christianName, emp.familyName)
         End If
-        write(Modul.customer, _action, emp.id, rm)
+        write(Modul.customer, _action, emp.id, rm, _timestamp)
     End Sub
 End Class
