@@ -336,12 +336,12 @@ Public Class CProvisionData
             Try
                 If provisionKind >= 0 Then
                     .PrepareSelect("SELECT MIN(absolut_ab) as minimum, faktor_ab, provision_prozent FROM [provision] " &
-                               "WHERE mitarbeiter_id=@p1 and provisionsart=@p2 GROUP BY faktor_ab, provision_prozent")
+                               "WHERE mitarbeiter_id=@p1 and provisionsart=@p2 GROUP BY faktor_ab, provision_prozent ORDER BY MIN(absolut_ab)")
                     .AddParam("mitarbeiter_id", employeeId, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                     .AddParam("provisionsart", provisionKind, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 Else
                     .PrepareSelect("SELECT MIN(absolut_ab) as minimum, faktor_ab, provision_prozent FROM [provision] " &
-                               "WHERE mitarbeiter_id=@p1 GROUP BY faktor_ab, provision_prozent")
+                               "WHERE mitarbeiter_id=@p1 GROUP BY faktor_ab, provision_prozent ORDER BY MIN(absolut_ab)")
                     .AddParam("mitarbeiter_id", employeeId, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 End If
                 If .ExecuteSelect() Then
@@ -383,6 +383,7 @@ Public Class CProvisionData
         End With
     End Sub
     Public Shared Sub remove(ByVal id As Integer)
+        _hasError = False
         With _session
             Try
                 .PrepareSelect("DELETE FROM " & _tablename & " WHERE (id = @param)")
@@ -390,6 +391,8 @@ Public Class CProvisionData
                 .ExecuteSelect()
                 .FinishSelect()
             Catch ex As Exception
+                _hasError = True
+                _errMessage = ex.Message
                 .AbortSelect()
             End Try
         End With
@@ -443,7 +446,7 @@ Public Class CProvisionData
                 Case CEmployeeData.ProvisionModelValue.MinimumSaleryPercentageProvision
                     provData = GetMinProvision(employeeID, EProvKind.turnover)
                     turnPercent = GetProvisionPercentageForTurnover(employeeID, turnover, EProvKind.turnover)
-                    If provData.absoluteFrom < turnover Then
+                    If provData IsNot Nothing AndAlso provData.absoluteFrom < turnover Then
                         CalculateProvision = calcProv(turnover, provData.absoluteFrom, turnPercent)
                     End If
 
