@@ -30,6 +30,7 @@ Public Class CQrCode
         Dim renderer As New GraphicsRenderer(New FixedCodeSize(sizeInPixel, QuietZoneModules.Two), System.Drawing.Brushes.Black, System.Drawing.Brushes.White)
         Dim stream As New MemoryStream()
         renderer.WriteToStream(qrCode.Matrix, System.Drawing.Imaging.ImageFormat.Bmp, stream)
+        stream.Position = 0
         ' The bitmap keeps reading from the stream, so the stream must not be disposed while the
         ' bitmap is in use.
         Return New System.Drawing.Bitmap(stream)
