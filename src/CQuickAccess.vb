@@ -229,7 +229,7 @@ Public Class CQuickAccess
         With session
             Try
                 If image Is Nothing Then image = ""
-                .PrepareSelect(String.Format("UPDATE {0} SET [position]=@p1, [caption]=@p2, barcode=@p3, [image]=@p4, [group]=@p5, [color]=@6, textColor=@p7 WHERE ID=@p30", tablename))
+                .PrepareSelect(String.Format("UPDATE {0} SET [position]=@p1, [caption]=@p2, barcode=@p3, [image]=@p4, [group]=@p5, [color]=@p6, textColor=@p7 WHERE ID=@p30", tablename))
                 .AddParam("position", position, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 .AddParam("caption", caption, DbType.AnsiString, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
                 .AddParam("barcode", barcode, DbType.AnsiString, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
