@@ -147,6 +147,7 @@ Public Class CQuickButtonPanel
             If qalist Is Nothing Then
                 qalist = New List(Of CQuickAccess)
             End If
+            ret = True
         Catch ex As Exception
             ret = False
         End Try
