@@ -7,6 +7,7 @@ Public Class CRSSFeed
     Private rssChangeDate As String
     Private lastUpdate As Date
     Private rssURL As String
+    Private feedFailed As Boolean
 
     Public Sub New(ByVal sourceID As Integer)
         Dim rssItem As New RSSItem(0, sourceID)
@@ -23,7 +24,7 @@ Public Class CRSSFeed
 
         Call GetFeed()
 
-        rssItem.update()
+        If Not feedFailed Then rssItem.update()
     End Sub
 
     Public Sub GetFeed()
@@ -36,10 +37,13 @@ Public Class CRSSFeed
             rssnav = rssdoc.CreateNavigator
             rssIterator = GetIteratorRSSSelect(rssnav, rssSelect)
 
-            Do
-                ProcessNode(rssIterator.Current)
-            Loop While rssIterator.MoveNext
+            If rssIterator.CurrentPosition > 0 Then
+                Do
+                    ProcessNode(rssIterator.Current)
+                Loop While rssIterator.MoveNext
+            End If
         Catch Ex As Exception
+            feedFailed = True
             Console.WriteLine(Ex.Message.ToString)
         End Try
 
@@ -80,16 +84,15 @@ Public Class CRSSFeed
             End If
             If nodeName.ToUpper = rssDescription.ToUpper Then sDescription = lstNodes.Current.Value
 
-            If nodeName.ToUpper = rssChangeDate.ToUpper Then dDate = DateValue(lstNodes.Current.Value)
+            If nodeName.ToUpper = rssChangeDate.ToUpper Then dDate = CDate(lstNodes.Current.Value)
         Loop
         If sLink.Length > 10 And sTitle.Length > 10 Then Call InsertNews(webNewsSourceID, sLink, sTitle, sDescription, dDate)
 
     End Sub
 
     Public Sub InsertNews(ByVal webNewsSourceID As Integer, ByVal link As String, ByVal title As String, ByVal description As String, ByVal changeDate As Date)
+        CWebNewsItem._session.Begin()
         Try
-
-            CWebNewsItem._session.Begin()
 
             If CWebNewsItem.ExistLink(link) = False Then
                 If lastUpdate.Equals(Date.MinValue) Or (lastUpdate.Equals(Date.MinValue) = False And (changeDate > lastUpdate) = True) Then
@@ -105,9 +108,11 @@ Public Class CRSSFeed
 
                 End If
             End If
-            CWebNewsItem._session.Finish()
         Catch ex As Exception
-
+            feedFailed = True
+            Console.WriteLine(ex.Message.ToString)
+        Finally
+            CWebNewsItem._session.Finish()
         End Try
     End Sub
 
