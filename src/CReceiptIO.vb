@@ -375,9 +375,9 @@ Public Class CReceiptIO
             Case "receiptNumberCancelled" : receiptNumberCancelled = value
             Case "receiptDate" : receiptDate = value
             Case "incomeOutputFlag" : incomeOutputFlag = value
-            ' Only totals whose Val is above zero are kept. Zero, negative or non-numeric input
-            ' stores zero. readData does not go through here and keeps negative totals.
-            Case "total" : If Val(value) > 0.0R Then total = value Else total = Decimal.Zero
+            ' Only totals whose Val is non-zero are kept, so negative expense totals survive. Zero
+            ' or non-numeric input stores zero. readData does not go through here.
+            Case "total" : If Val(value) <> 0.0R Then total = value Else total = Decimal.Zero
             Case "runningTurnover" : runningTurnover = value
             Case "sumCash" : SumCash = value
             Case "sumNonCash" : SumNonCash = value
@@ -559,11 +559,12 @@ Public Class CReceiptIO
             If id > 0 Then
                 ret = New CReceiptIO(id)
             End If
-            sess.Finish()
         Catch ex As Exception
             sess.AbortSelect()
             _hasError = True
             _errMessage = ex.Message
+        Finally
+            sess.Finish()
         End Try
 
         Return ret
