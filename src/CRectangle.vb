@@ -29,7 +29,7 @@ Public Class CRectangle
     Public Sub FillGradient(ByVal gr As Graphics, ByVal col As Color)
         Dim col1 As Color = Me.DimTheColor(col, -8)
         Dim col2 As Color = Me.DimTheColor(col, -20)
-        Using pgb As New PathGradientBrush(Me.GetRectPath())
+        Using gp As GraphicsPath = Me.GetRectPath(), pgb As New PathGradientBrush(gp)
             Dim cb As New ColorBlend()
             cb.Colors = New Color() {col2, col1, col}
             ' Colors and Positions must have the same length and run from 0 to 1, or the brush
@@ -42,13 +42,15 @@ Public Class CRectangle
         End Using
     End Sub
     Public Sub Fill(ByVal gr As Graphics, ByVal br As Brush)
-        Using gpr As New Region(Me.GetRectPath())
+        Using gp As GraphicsPath = Me.GetRectPath(), gpr As New Region(gp)
             gr.FillRegion(br, gpr)
         End Using
     End Sub
 
     Public Sub DrawPath(ByVal gr As Graphics, ByVal c As Color, ByVal linewidth As Single)
-        gr.DrawPath(New Pen(c, linewidth), Me.GetRectPath())
+        Using p As New Pen(c, linewidth), gp As GraphicsPath = Me.GetRectPath()
+            gr.DrawPath(p, gp)
+        End Using
     End Sub
 
     ''' <summary>
