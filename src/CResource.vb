@@ -68,6 +68,9 @@ Public Class CResource
         Dim swapVar As Integer
         resource1 = CResourceData.newByRID(id1)
         resource2 = CResourceData.newByRID(id2)
+        If id1 = id2 OrElse resource1.id <= 0 OrElse resource2.id <= 0 Then
+            Exit Sub
+        End If
         ' Equal orders cannot be swapped. After renumbering, two existing resources hold distinct
         ' orders, so the repeated call takes the swap branch.
         If resource1.resource_order = resource2.resource_order Then
@@ -80,7 +83,16 @@ Public Class CResource
             resource1.resource_order = resource2.resource_order
             resource2.resource_order = swapVar
             resource1.update()
+            If resource1.hasError Then
+                MsgBox("Reihenfolge konnte nicht getauscht werden. Grund:" & resource1.errMessage, MsgBoxStyle.OkOnly, "Fehler")
+                Exit Sub
+            End If
             resource2.update()
+            If resource2.hasError Then
+                resource1.resource_order = swapVar
+                resource1.update()
+                MsgBox("Reihenfolge konnte nicht getauscht werden. Grund:" & resource2.errMessage, MsgBoxStyle.OkOnly, "Fehler")
+            End If
         End If
     End Sub
 
