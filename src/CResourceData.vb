@@ -340,7 +340,7 @@ Public Class CResourceData
             sess.AddParam("color", Me.color.ToArgb, DbType.Int32)
             sess.AddParam("resource_order", Me.resource_order, DbType.Int32)
             ' An empty UID is filled from the employee record before saving.
-            sess.AddParam("UID", IIf(Me.UID <> "", Me.UID, Me.newUID), DbType.AnsiString)
+            sess.AddParam("UID", If(Me.UID <> "", Me.UID, Me.newUID()), DbType.AnsiString)
             sess.AddParam("valid", Me.valid, DbType.Boolean)
             sess.AddParam("agency", Me.agency, DbType.Int32)
             sess.AddParam("valid_from", IIf(Me.validFrom.Equals(Nothing), Convert.DBNull, Me.validFrom), DbType.DateTime)
