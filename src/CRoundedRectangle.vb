@@ -104,7 +104,7 @@ Public Class CRoundedRectangle
     Public Sub FillGradient(ByVal gr As Graphics, ByVal col As Color)
         Dim col1 As Color = Me.DimTheColor(col, -8)
         Dim col2 As Color = Me.DimTheColor(col, -20)
-        Using pgb As New PathGradientBrush(Me.GetRoundedRectPath())
+        Using gp As GraphicsPath = Me.GetRoundedRectPath(), pgb As New PathGradientBrush(gp)
             Dim cb As New ColorBlend()
             cb.Colors = New Color() {col2, col1, col}
             cb.Positions = New Single() {0.0F, 0.15F, 1.0F}
@@ -115,13 +115,15 @@ Public Class CRoundedRectangle
         End Using
     End Sub
     Public Sub Fill(ByVal gr As Graphics, ByVal br As Brush)
-        Using gpr As New Region(Me.GetRoundedRectPath())
+        Using gp As GraphicsPath = Me.GetRoundedRectPath(), gpr As New Region(gp)
             gr.FillRegion(br, gpr)
         End Using
     End Sub
 
     Public Sub DrawPath(ByVal gr As Graphics, ByVal c As Color, ByVal linewidth As Single)
-        gr.DrawPath(New Pen(c, linewidth), Me.GetRoundedRectPath())
+        Using p As New Pen(c, linewidth), gp As GraphicsPath = Me.GetRoundedRectPath()
+            gr.DrawPath(p, gp)
+        End Using
     End Sub
 
     Public Function DimTheColor(ByVal DimColor As Color, ByVal DimDegree As Integer) As Color
