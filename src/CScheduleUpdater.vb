@@ -41,8 +41,8 @@ Public Class CScheduleUpdater
     End Function
 
     ''' <summary>
-    ''' The data step's return value is discarded and retVal stays True, so the data version always
-    ''' advances. Versions without a case (for example 1004 and 1005) advance without any work.
+    ''' Except for the agency step, the data step's return value is discarded and retVal stays True,
+    ''' so the data version advances. Versions without a case (for example 1004 and 1005) advance without any work.
     ''' </summary>
     Public Overrides Function DataUpdate() As Boolean
         Dim retVal As Boolean = True
@@ -50,7 +50,7 @@ Public Class CScheduleUpdater
         If requiredVerData.Int > existingVerData.Int Then
             Select Case existingVerData.Int
                 Case 1001
-                    schedule1001to1002Data()
+                    retVal = schedule1001to1002Data()
                 Case 1002
                     schedule1002To1003Data()
                 Case 1003
@@ -107,13 +107,14 @@ Public Class CScheduleUpdater
 
     ''' <summary>
     ''' The column is added only when the "Subsidiary WhoAmI" profile holds a positive number;
-    ''' otherwise nothing changes and True is returned. CInt runs outside the Try, so an empty or
-    ''' non-numeric value throws to the caller.
+    ''' otherwise nothing changes and True is returned. An empty or non-numeric value counts as
+    ''' zero.
     ''' </summary>
     Private Function schedule1001to1002() As Boolean
         Dim rv As Boolean = True
 
-        Dim agency As Integer = CInt(CConfiguration.SysGetProfile("Subsidiary WhoAmI", ""))
+        Dim agency As Integer = 0
+        Integer.TryParse(CConfiguration.SysGetProfile("Subsidiary WhoAmI", ""), agency)
         If agency > 0 Then
             Dim session As CDbSession = CResourceData._session
             Try
@@ -126,7 +127,7 @@ Public Class CScheduleUpdater
                 col.Required = True
                 col.Zerolength = True
                 col.Compressed = True
-                col.Unique = True
+                col.Unique = False
 
                 rv = session.AddColumnToTable("termin", col)
             Catch ex As Exception
@@ -169,10 +170,12 @@ Public Class CScheduleUpdater
     ''' when the profile value is not positive.
     ''' </summary>
     Private Function schedule1001to1002Data() As Boolean
+        Dim rv As Boolean = True
         Dim session As CDbSession = CResourceData._session
         Dim atList As List(Of CAppointmentData) = Nothing
         Try
-            Dim agency As Integer = CInt(CConfiguration.SysGetProfile("Subsidiary WhoAmI", ""))
+            Dim agency As Integer = 0
+            Integer.TryParse(CConfiguration.SysGetProfile("Subsidiary WhoAmI", ""), agency)
             If agency > 0 Then
                 session.Begin()
 
@@ -200,7 +203,9 @@ Public Class CScheduleUpdater
             End If
         Catch ex As Exception
             session.AbortSelect()
+            rv = False
         End Try
+        Return rv
     End Function
 
     ''' <summary>
@@ -301,7 +306,7 @@ Public Class CScheduleUpdater
             If Not session.ExistTable("planservice_detail") Then
                 Dim columns(5) As CAdoCol
 
-                rv = session.AddTable("planservice_detail", "id COUNTER CONSTRAINT [id] PRIMARY KEY")
+                rv = rv And session.AddTable("planservice_detail", "id COUNTER CONSTRAINT [id] PRIMARY KEY")
 
                 columns(0) = New CAdoCol("typ", DbType.Int32)
                 columns(1) = New CAdoCol("kommentar", DbType.AnsiString, , , , 80, True, True)
@@ -351,6 +356,7 @@ Public Class CScheduleUpdater
 
                 Dim res1 As New CResourceData
                 .Begin()
+                Try
                 For Each employee As CEmployeeData In employeeList
                     res1.clear()
                     res1.resource_id = employee.id
@@ -366,8 +372,8 @@ Public Class CScheduleUpdater
                 CAppointmentLabel.changetemp("labels_old")
                 Dim llAlt As List(Of CAppointmentLabel) = CAppointmentLabel.retrieveList("")
                 For Each apl As CAppointmentLabel In llAlt
-                    ' Keys by position; a duplicate position in labels_old makes Add throw, and
-                    ' this method does not catch it.
+                    ' Keys by position; a duplicate position in labels_old makes Add throw, which
+                    ' aborts the remap and is passed on to the caller.
                     dict.Add(apl.position, apl.id)
                     ' Old labels that idmap covers are deleted from labels_old, so the re-read
                     ' below returns only the unmapped ones.
@@ -425,6 +431,11 @@ Public Class CScheduleUpdater
                 Next
                 'Cleanup
                 .Finish()
+                Catch ex As Exception
+                    CAppointmentLabel.changetemp("")
+                    .AbortSelect()
+                    Throw
+                End Try
                 .DeleteTable("labels_old")
                 'erzeuge neue planservice
 
