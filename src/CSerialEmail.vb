@@ -37,6 +37,7 @@ Public Class CSerialEmail
     Friend Function SendMail(_to As String, _subj As String, _mess As String) As Boolean
 
         Message = _mess
+        Attachment = Nothing
         ' The array alternates placeholder key and value. GenerateInternal reads each value back
         ' through FindReplacer by its key.
         Return Me.Send(New String() {"%to%", _to, _
@@ -44,6 +45,7 @@ Public Class CSerialEmail
     End Function
     Friend Function SendMail(_to As String, _cc As String, _subj As String, _mess As String) As Boolean
         Message = _mess
+        Attachment = Nothing
         Return Me.Send(New String() {"%to%", _to, _
                                      "%subject%", _subj, _
                                      "%cc%", _cc})
