@@ -19,6 +19,7 @@ Public Class CSerialPort
     Dim TextboxAktualisieren As New DelegateSub(AddressOf Wertübergabe)
 
     Public Sub Me_Closed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        CommStop()
         objDateiMacher.Close()
     End Sub
 
@@ -42,7 +43,7 @@ Public Class CSerialPort
             Loop
         End With
         ' StateConnection is True only if the last attempt threw.
-        If StateConnection Or zaehler = 10 Then
+        If StateConnection Or Not SerialPort.IsOpen Then
             Dim msgb As System.Windows.Forms.DialogResult = MessageBox.Show("Verbindung nicht möglich." & vbCrLf & Sendesequenz, "Fehler", MessageBoxButtons.OK)
         End If
         StateConnection = False
