@@ -116,10 +116,13 @@ Public Class CSerialRTFLetter
             Next h
 
             rtf.RtfText = rtfPrint
-            rtf.Print()
-
-            ' This is skipped if Print throws; the control then keeps the filled-in text.
-            rtf.RtfText = rtfOrig
+            Try
+                rtf.Print()
+                ret = True
+            Finally
+                ' The template is put back even if Print throws.
+                rtf.RtfText = rtfOrig
+            End Try
             '----------------------------------------------------------------------------------
             'print-using-datasource
         Catch ex As Exception
@@ -156,6 +159,7 @@ Public Class CSerialRTFLetter
             ' The filled-in text is not restored here. A later print starts from text whose keys
             ' are already replaced.
             rtf.RtfText = rtfPrint
+            ret = True
             '----------------------------------------------------------------------------------
             'print-using-datasource
         Catch ex As Exception
@@ -172,9 +176,8 @@ Public Class CSerialRTFLetter
     ''' <remarks></remarks>
     Protected Overrides Function OpenInternal() As Boolean
 
-        ' Message is used as the file path. EndsWith is case-sensitive here, so a file ending in
-        ' ".RTF" loads as plain text.
-        If Message.EndsWith(".rtf") Then
+        ' Message is used as the file path. The extension is compared without regard to case.
+        If Message.EndsWith(".rtf", StringComparison.OrdinalIgnoreCase) Then
             rtf.LoadDocument(Message, DocumentFormat.Rtf)
         Else
             rtf.LoadDocument(Message, DocumentFormat.PlainText)
