@@ -30,6 +30,7 @@ Friend Class CServiceData
     ''' leading-zero matching.
     ''' </summary>
     Public Sub New(_code As String, getby As ESearchKind)
+        clear()
         If getby = ESearchKind.byEAN Then
             retrieveByEAN(_code)
         Else
@@ -203,6 +204,8 @@ Friend Class CServiceData
             .bonusCredits = Me.bonusCredits
             .serviceType = Me.serviceType
             .serviceFactor = Me.serviceFactor
+            .parallelPlanning = Me.parallelPlanning
+            .hairVariant = Me.hairVariant
         End With
         Return result
     End Function
