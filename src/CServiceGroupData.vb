@@ -96,6 +96,7 @@ Friend Class CServiceGroupData
 
         Catch ex As Exception
 
+            session.AbortSelect()
             hasError = True
             errMessage = ex.Message
 
