@@ -109,7 +109,7 @@ Public Class CSkrBusinessLogic : Implements IDisposable
       ' The setting is read on every call. True sends the transfer to the transfer account,
       ' otherwise to the bank account.
       Dim v As Object = CConfiguration.SysGetProfile("WithdrawelToTransferAccount", "")
-      If v Is Nothing Then
+      If v Is Nothing OrElse v.ToString() = "" Then
         v = False
       End If
       If v Then
