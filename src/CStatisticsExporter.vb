@@ -48,6 +48,7 @@ Public Class CStatisticsExporter
             ' Files written before the failure stay in the folder.
             Return dirName
         Catch ex As Exception
+            MsgBox(String.Format("Beim Export der Statistiken ist ein Fehler aufgetreten: {0}", ex.Message))
             Return ""
         End Try
 
@@ -77,6 +78,8 @@ Public Class CStatisticsExporter
                 ' The folder is only removed if SendMail did not throw. Otherwise the catch below
                 ' shows the error and returns False.
                 dir.Delete(True)
+            Else
+                retVal = False
             End If
         Catch ex As Exception
             MsgBox(String.Format("Beim Export/Versenden der Statistiken ist ein Fehler aufgetreten: {0}", ex.Message))
@@ -91,14 +94,16 @@ Public Class CStatisticsExporter
     Public Function SaveAllStatistics(ByVal dateFrom As Date, ByVal dateUntil As Date, ByVal mailAdrTo As String, ByVal mailSubject As String, ByVal mailContent As String, ByVal chosenDocuments As Integer) As Boolean
         Dim retVal As Boolean = True
         'frage wo man speichern möchte
-        Dim dlg As FolderBrowserDialog = New FolderBrowserDialog
-        dlg.ShowDialog()
-        Dim dirToSaveFiles As String = dlg.SelectedPath
+        Dim dirToSaveFiles As String
+        Using dlg As FolderBrowserDialog = New FolderBrowserDialog
+            dlg.ShowDialog()
+            dirToSaveFiles = dlg.SelectedPath
+        End Using
         If Not String.IsNullOrEmpty(dirToSaveFiles) Then
             Dim dir As DirectoryInfo = New DirectoryInfo(dirToSaveFiles)
             If dir.Exists Then
                 ' The files land in a Statistiken_<from>_<until> subfolder of the chosen folder.
-                CreateAllStatistics(dateFrom, dateUntil, chosenDocuments, dirToSaveFiles)
+                retVal = Not String.IsNullOrEmpty(CreateAllStatistics(dateFrom, dateUntil, chosenDocuments, dirToSaveFiles))
             End If
         End If
         Return retVal
@@ -135,9 +140,9 @@ Public Class CStatisticsExporter
             End If
         End Using
 
-        ' Date.MinValue means no send has been recorded yet. Only the day of the month of the
-        ' stored start date is compared.
-        If Not lastSentOn.Equals(Date.MinValue) AndAlso lastSentFromDate.Day = dateFrom.Day Then
+        ' Date.MinValue means no send has been recorded yet. The stored start date is compared
+        ' with the chosen start date.
+        If Not lastSentOn.Equals(Date.MinValue) AndAlso lastSentFromDate.Date = dateFrom.Date Then
             Dim msg = String.Format("Die Statistiken vom {0}-{1} wurde bereits am {2} verschickt. Möchten Sie die Statistiken nochmal verschicken?", dateFrom.ToString("dd.MM.yyyy"), dateUntil.ToString("dd.MM.yyyy"), lastSentOn.ToString("dd.MM.yyyy"))
             Dim msgResult = MsgBox(msg, MsgBoxStyle.YesNo)
             If msgResult = MsgBoxResult.No Then
@@ -200,7 +205,7 @@ Public Class CStatisticsExporter
         ' The arguments are already dd.MM.yyyy strings, so the :d specifier has no effect.
         mailSubject = String.Format("Statistiken {0:d}-{1:d}", dateFrom.ToString("dd.MM.yyyy"), dateUntil.ToString("dd.MM.yyyy"))
 
-        If Not lastSentOn.Equals(Date.MinValue) AndAlso lastSentFromDate.Day = dateFrom.Day Then
+        If Not lastSentOn.Equals(Date.MinValue) AndAlso lastSentFromDate.Date = dateFrom.Date Then
             Dim msg = String.Format("Die Statistiken vom {0}-{1} wurde bereits am {2} verschickt. Möchten Sie die Statistiken nochmal verschicken?", dateFrom.ToString("dd.MM.yyyy"), dateUntil.ToString("dd.MM.yyyy"), lastSentOn.ToString("dd.MM.yyyy"))
             Dim msgResult = MsgBox(msg, MsgBoxStyle.YesNo)
             If msgResult = MsgBoxResult.No Then
@@ -237,10 +242,13 @@ Public Class CStatisticsExporter
         statmodule.DateUntil = dateUntil
         ' The dates must be set and TimespanChanged called before ExportExcel, otherwise the
         ' export would not cover the requested period.
-        statmodule.TimespanChanged()
-        ' The file name comes from the module. An existing file with that name in the folder is
-        ' replaced.
-        statmodule.ExportExcel(String.Format("{0}\{1}.xlsx", pathToSaveFiles, statmodule.ExportFileName))
-        statwindow.Dispose()
+        Try
+            statmodule.TimespanChanged()
+            ' The file name comes from the module. An existing file with that name in the folder is
+            ' replaced.
+            statmodule.ExportExcel(String.Format("{0}\{1}.xlsx", pathToSaveFiles, statmodule.ExportFileName))
+        Finally
+            statwindow.Dispose()
+        End Try
     End Sub
 End Class
