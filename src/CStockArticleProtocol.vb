@@ -266,7 +266,7 @@ Public Class CStockArticleProtocol
             Try
                 .PrepareSelect("SELECT * FROM " & _tablename & " WHERE (datum>=@p1) AND (datum<=@p2) ")
                 .AddParam("datum", fromDate, DbType.Date)
-                .AddParam("datum", untilDate, DbType.Date)
+                .AddParam("datum", untilDate, DbType.DateTime)
                 If .ExecuteSelect() Then
                     l = New List(Of CDbSessionObject)
                     While .Read()
@@ -372,8 +372,10 @@ Public Class CStockArticleProtocol
 
         ' Overwrites an existing file and writes UTF-16 little-endian with a byte order mark.
         Dim wr = New IO.StreamWriter(filename, False, System.Text.Encoding.Unicode)
+        Try
         Dim ses = _session
         Dim l = retrieveList(dateFrom, dateUntil)
+        If l Is Nothing Then l = New List(Of CDbSessionObject)
 
         Call initexport()
 
@@ -420,7 +422,9 @@ Public Class CStockArticleProtocol
 
         CGlobalProgressBar.HideProgress()
         ses = Nothing
+        Finally
         wr.Close()
+        End Try
     End Sub
 #End Region
 
