@@ -280,6 +280,9 @@ Public Class CStornoData
             Case "cashAccountId", "kassen_id"
                 Return cashAccountId
 
+            Case "sum", "betrag"
+                Return sum
+
             Case "VAT1", "mwst1"
                 Return vat
 
