@@ -25,7 +25,7 @@ Public Class CSync
         Get
             'für die aktuelle Filiale
             If _myEmail = "" Or dirty Then
-                Dim subsidiary As Integer = CInt(CConfiguration.SysGetProfile("Subsidiary WhoAmI", ""))
+                Dim subsidiary As Integer = CInt(Val(CConfiguration.SysGetProfile("Subsidiary WhoAmI", "")))
                 ' With no subsidiary set (0 or less), the cached address is kept, which starts out
                 ' empty.
                 If subsidiary > 0 Then
@@ -134,6 +134,7 @@ Public Class CSync
         Dim mail As New CEmailMessage
         Dim conn As New CEmailSendConnectionData
         Dim sender As New CEmailSender(conn)
+        Try
         mail.recipient = recipient
         mail.cc = ""
         mail.Subject = subject
@@ -145,8 +146,10 @@ Public Class CSync
         mail.FromName = conn.SenderName
         ' Sending counts as successful when Save returns a non-empty string.
         Dim ok As Boolean = sender.Save(mail, "") <> ""
-        sender.Dispose()
         Return ok
+        Finally
+            sender.Dispose()
+        End Try
     End Function
 
 
@@ -158,6 +161,7 @@ Public Class CSync
         Dim maillist As New List(Of CEmailMessage)
         Dim conn As New CEmailSendConnectionData
         Dim sender As New CEmailSender(conn)
+        Try
         For Each line As String In datalist
             mail = New CEmailMessage
             mail.recipient = recipient
@@ -170,9 +174,11 @@ Public Class CSync
             maillist.Add(mail)
         Next
         Dim ok As Boolean = sender.Save(maillist, "")
-        sender.Dispose()
         maillist.Clear()
         Return ok
+        Finally
+            sender.Dispose()
+        End Try
     End Function
 
 
