@@ -67,7 +67,7 @@ Public Class CTicketThermoPrinterCompact
             If Pos.amount = 1 Then
                 positiontext = Pos.description
             Else
-                positiontext = Pos.description & " " & Pos.amount.ToString & " x " & Format(Pos.price, "C")
+                positiontext = Pos.description & " " & Pos.amount.ToString & " x " & dbPrintData.getVatMarker(Pos.vatset) & Format(Pos.price, "C")
             End If
             sizeName = dc.MeasureString(positiontext, p)
             sizeSum = dc.MeasureString(Format(Pos.sum, "C"), p)
@@ -77,10 +77,11 @@ Public Class CTicketThermoPrinterCompact
             Dim LinesFilled As Integer
             ' The box is as wide as the space left of the sum and one line tall, so each
             ' measurement reports how many characters fit on one line.
-            Dim areaOfDraw = New SizeF(CType(xs(2), Single) - sizeSum.Width, CType(lineHeightD, Single))
+            Dim areaOfDraw = New SizeF(CType(xs(2) - xs(1), Single) - sizeSum.Width, CType(lineHeightD, Single))
             dc.MeasureString(positiontext, p, areaOfDraw, sf, actCharsFittedInALine, LinesFilled)
             Dim startchar As Object = 0
-            If sizeName.Width > CType(xs(2), Single) - sizeSum.Width Then
+            If sizeName.Width > CType(xs(2) - xs(1), Single) - sizeSum.Width Then
+                currentY += lineHeightD
 
                 ' Each pass moves past the characters that fit and measures the rest. The loop
                 ' ends once the remainder fills no line.
@@ -181,12 +182,12 @@ Public Class CTicketThermoPrinterCompact
 
             ' The width check uses the sum without its VAT marker, which is added later at the
             ' sum's own drawing step.
-            If sz.Width > CType(xs(2), Single) - sizeSum.Width Then
+            If sz.Width > CType(xs(2) - xs(1), Single) - sizeSum.Width Then
                 Dim sf As System.Drawing.StringFormat = New System.Drawing.StringFormat
                 sf.Trimming = System.Drawing.StringTrimming.EllipsisWord
                 Dim actCharsFittedInALine As Integer
                 Dim LinesFilled As Integer
-                Dim areaOfDraw = New SizeF(CType(xs(2), Single) - sizeSum.Width, CType(lineHeight, Single))
+                Dim areaOfDraw = New SizeF(CType(xs(2) - xs(1), Single) - sizeSum.Width, CType(lineHeight, Single))
 
                 Dim startchar As Object = 0
                 dc.MeasureString(positiontext, p, areaOfDraw, sf, actCharsFittedInALine, LinesFilled)
