@@ -63,6 +63,7 @@ Public Class CTranslator
                 Case "kunde"
                     table = kunde
                 Case Else
+                    Return pKey
             End Select
 
             ' Linear search where the first matching row wins, so a duplicate key resolves to its
@@ -93,6 +94,7 @@ Public Class CTranslator
                 Case "kunde"
                     table = kunde
                 Case Else
+                    Return pKey
             End Select
             For i = 0 To table.GetUpperBound(0) - 1
                 If table(i, languageIndex) = pKey Then
