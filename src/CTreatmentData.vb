@@ -416,6 +416,7 @@ Public Class CTreatmentData
     End Sub
 
     Public Shared Sub [remove](ByVal id As Integer)
+        _hasError = False
         With _session
             .Begin()
             Try
@@ -429,6 +430,10 @@ Public Class CTreatmentData
                 .FinishSelect()
                 CTreatmentPosition.DisconnectFromSession()
             Catch ex As Exception
+                .AbortSelect()
+                CTreatmentPosition.DisconnectFromSession()
+                _hasError = True
+                _errMessage = ex.Message
 
             End Try
             .Finish()
