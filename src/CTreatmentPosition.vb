@@ -128,9 +128,9 @@ Public Class CTreatmentPosition : Inherits CDbSessionObject
         ' order of @p1..@p5.
         .PrepareSelect("INSERT INTO " & tablename & " (behandlungs_id,artikel,anzahl,preis,prod_type) VALUES (@p1, @p2, @p3, @p4, @p5)")
         .AddParam("behandlungs_id", TreatmentId, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
-        ' Long texts are cut before storage, e.g. a 150-character text keeps its first 99
+        ' Long texts are cut before storage, e.g. a 150-character text keeps its first 100
         ' characters.
-        If Article.Length > 100 Then Article = Article.Substring(0, 99)
+        If Article.Length > 100 Then Article = Article.Substring(0, 100)
         .AddParam("artikel", Article, DbType.AnsiString, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
         .AddParam("anzahl", Amount, DbType.Int16, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
         .AddParam("preis", Price, DbType.Currency, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True, 2)
