@@ -85,7 +85,7 @@ Public MustInherit Class CTseBonBase
             Me.sumNoVat = CType(bon(0), Double)
             Me.sumCash = .SumCash
             Me.sumNonCash = .SumNonCash
-            Me.sumSpecial = CType(special1, Double)
+            Me.sumSpecial = CType(bon(special1), Double)
             ' Cumulated turnover is the latest receipt's running turnover plus this receipt's
             ' total, e.g. 1000.00 + 25.50 = 1025.50; the first receipt has no latest receipt.
             Me.turnoverCumulated = CType(If(GlobalCache.LatestReceiptIO Is Nothing, 0D, GlobalCache.LatestReceiptIO.runningTurnover) + .total, Double) 'aktueller Kassenstand
