@@ -99,9 +99,13 @@ Public Class CTseManager
                 ' device on that drive fails.
                 configTseData.TseDrive = newDrive
                 configTseData.WriteToConfig()
-                isTseActive = ReinitTseWithNewConfig(configTseData)
+                If Not ReinitTseWithNewConfig(configTseData) Then
+                    MsgBox(String.Format("Die TSE konnte nicht im Laufwerk {0} gefunden werden.", configTseData.TseDrive), MsgBoxStyle.MsgBoxSetForeground)
+                    Return False
+                End If
+                Return CheckTseAvailabilityAndNotifyUser()
 
-            ElseIf String.IsNullOrEmpty(newDrive) Then
+            Else
                 MsgBox(String.Format("Die TSE konnte nicht im Laufwerk {0} gefunden werden.", configTseData.TseDrive), MsgBoxStyle.MsgBoxSetForeground)
                 Return False
             End If
