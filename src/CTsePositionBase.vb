@@ -14,7 +14,7 @@ Public MustInherit Class CTsePositionBase
             Me.amount = .Amount
             Me.price = .Price
             Me.sum = .Sum
-            vat = .VatValue
+            Me.vat = .VatValue
             Me.ean = .ArticleNo
             Me.description = .Description
         End With
@@ -27,7 +27,7 @@ Public MustInherit Class CTsePositionBase
             Me.amount = 1
             Me.price = .value
             Me.sum = .value
-            vat = .vat
+            Me.vat = .vat
             Me.ean = ""
             Me.description = .description
         End With
