@@ -99,6 +99,7 @@ Partial Public NotInheritable Class CTseWrapperGermany
                     Else
                         IsAvailable = True
                     End If
+                    TseModule.Dispose()
                 End If
 
             End If
