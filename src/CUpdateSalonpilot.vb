@@ -263,8 +263,7 @@ Public Class CUpdateSalonpilot
         If File.Exists(info) Then
             availableUpdates.Clear()
             Dim infoFile As FileInfo = New FileInfo(info)
-            Dim reader As StreamReader
-            reader = New StreamReader(infoFile.FullName, System.Text.Encoding.Default)
+            Using reader As StreamReader = New StreamReader(infoFile.FullName, System.Text.Encoding.Default)
 
             Dim data As String = reader.ReadLine
             CUpdateInfo.HeaderIndex(data)
@@ -278,7 +277,7 @@ Public Class CUpdateSalonpilot
 
             End While
 
-            reader.Close()
+            End Using
 
             parsed = True
         End If
@@ -483,6 +482,8 @@ Public Class CUpdateSalonpilot
         Dim host As String = CConfiguration.SysGetProfile("SalonpilotFtpHost", "")
         Dim ftp As CFtp = New CFtp(host, uid, pwd, ImportPath, Nothing)
 
+        hasError = False
+        errMessage = ""
         If ftp.connect Then
             If Not ftp.Download(fileName, "", progressBar) Then
                 hasError = True
@@ -491,6 +492,9 @@ Public Class CUpdateSalonpilot
 
             ' trennen vom ftp-server
             ftp.disconnect(False)
+        Else
+            hasError = True
+            errMessage = ftp.errMessage
         End If
 
         Return destinationfile
@@ -537,13 +541,13 @@ Public Module StreamX
             End While
 
         Else
-            Do
+            Do While count <> 0
                 If count < bufSize Then bufSize = CInt(count)
                 read = readStream.Read(buffer, 0, bufSize)
                 If read = 0 Then Throw New System.ArgumentException("Die angegebene Anzahl Bytes konnte nicht aus dem Lese-Stream gelesen werden", "readStream + count")
                 count -= read
                 writeStream.Write(buffer, 0, CInt(read))
-            Loop While count <> 0
+            Loop
         End If
     End Sub
 End Module
@@ -568,10 +572,10 @@ Public Class CTransitAccount
 
         ' erzeuge neuen bestand
         Dim bestand = CCashBalance.GetBalance(cashAccountId)
-        bestand.BalanceTransferAccount += value
 
         ' neue bestandsposition erzeugen
         If bestand IsNot Nothing Then
+            bestand.BalanceTransferAccount += value
             With New CTransitAccountData
                 ' setzen der zeit und datumsfelder
                 .sumIn = value
@@ -586,10 +590,11 @@ Public Class CTransitAccount
                 .description = description
                 .insert()
             End With
+            bestand.Update()
         End If
 
-        bestand.Update()
         CCashAccountData._session.Finish()
+        Return bestand IsNot Nothing
     End Function
 
     Public Shared Function newExpense(ByVal description As String, ByVal account As String, ByVal value As Decimal, ByVal cashAccountId As Integer) As String
@@ -729,7 +734,7 @@ End Class
                 timeStamp = New TimeSpan
             Else
                 If oT.GetType().Name.Contains("Date") = True Then
-                    timeStamp = New TimeSpan(CDate(oT).Ticks)
+                    timeStamp = CDate(oT).TimeOfDay
                 Else
                     timeStamp = CType(oT, TimeSpan)
                 End If
