@@ -6,6 +6,7 @@ Public NotInheritable Class CUser
     Protected Shared [this] As CUser
     Protected Shared _adminModeUserID As Integer
     Protected Shared logged As New List(Of String)
+    Protected Shared ReadOnly loggedKey As String = DateTime.Today.Year.ToString()
 
     Class CUserData
         Public id As Int32
@@ -25,7 +26,7 @@ Public NotInheritable Class CUser
         Get
             Dim ret As New List(Of String)
             For Each lu In logged
-                lu = Decrypt(DateTime.Today.Year.ToString(), lu)
+                lu = Decrypt(loggedKey, lu)
                 ret.Add(lu)
             Next
             Return ret
@@ -33,15 +34,15 @@ Public NotInheritable Class CUser
     End Property
 
     Private Sub LoggedAdd(ByVal lu As String)
-        lu = Encrypt(DateTime.Today.Year.ToString(), lu)
+        lu = Encrypt(loggedKey, lu)
         logged.Add(lu)
     End Sub
     Private Function LoggedExist(ByVal lu As String)
-        lu = Encrypt(DateTime.Today.Year.ToString(), lu)
+        lu = Encrypt(loggedKey, lu)
         Return logged.Contains(lu)
     End Function
     Private Sub LoggedRemove(ByVal lu As String)
-        lu = Encrypt(DateTime.Today.Year.ToString(), lu)
+        lu = Encrypt(loggedKey, lu)
         logged.Remove(lu)
     End Sub
     Friend Function LoggedEmpty() As Boolean
@@ -148,6 +149,7 @@ Public NotInheritable Class CUser
                 FinishSelect()
                 ret = True
             Catch exc As Exception
+                AbortSelect()
                 ret = False
                 MsgBox("Das Zurücksetzen des Stornopassworts ist fehlgeschlagen.", MsgBoxStyle.OkOnly, "Hinweis")
             End Try
@@ -245,7 +247,7 @@ Public NotInheritable Class CUser
     End Property
 
     Friend Function GetAdminUser() As Integer
-        Dim adminid = CheckUserRight(2)
+        Dim adminid = CheckUserRight(1)
         If adminid < 0 And Not adminid = -111 Then
             MsgBox("Sie haben keine Berechtigung für diese Funktion. Zugang nur als Systemadministrator.", MsgBoxStyle.OkOnly, "Hinweis")
         End If
@@ -393,6 +395,7 @@ Public NotInheritable Class CUser
                 _res = userid
             End If
         End If
+        If dlg IsNot Nothing Then dlg.Dispose()
         Return _res
     End Function
 
@@ -424,6 +427,7 @@ Public NotInheritable Class CUser
                 username = GetColumnById(id, "username")
                 If Not username Is Nothing Then
                     If LoggedExist(username) = True And _in = LoginFunction.login Then
+                        dlg.Dispose()
                         Return _res
                     End If
                     pw = Encrypt(username, pw)
@@ -489,6 +493,7 @@ Public NotInheritable Class CUser
                 If id > 0 Then
                     username = CEmployee.Create().GetEmployeePassportNoById(id)
                     If LoggedExist(username) = True And _in = LoginFunction.login Then
+                        dlg.Dispose()
                         Return _res
                     End If
                     If Not username = "" Then
@@ -509,6 +514,7 @@ Public NotInheritable Class CUser
                 _res = -99
             End If
         End If
+        dlg.Dispose()
         Return _res
     End Function
 
@@ -768,12 +774,15 @@ Public NotInheritable Class CUser
                     id = Value("id", "Int32")
                 End If
             End If
+            FinishSelect()
 
+            If id > 0 Then
             PrepareSelect("UPDATE [user] SET [name]=@p1 WHERE (id=@p2)")
             AddParam("name", newName, DbType.AnsiString, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
             AddParam("id", id, DbType.Int32, DataRowVersion.Current, OleDbType.Error, ParameterDirection.Input, True)
             ExecuteSelect()
             FinishSelect()
+            End If
         End If
     End Sub
 
