@@ -204,8 +204,7 @@ Public Class CVatData
                 If (.ExecuteSelect()) Then
                     vat = New CVatData
                     While (.Read())
-                        vat.vatDefault = .Value("default", DbType.Boolean)
-                        If (vat.vatDefault) Then
+                        If (CBool(.Value("default", DbType.Boolean))) Then
                             vat.readData(_session)
                         End If
                     End While
@@ -309,6 +308,6 @@ Public Class CVatData
     Public Shared Function GetVATid(ByVal value As Decimal) As Integer
         GetVATid = 0
         Dim vat As CVatData = retrieveByValue(value)
-        If (Not vat.hasError) Then GetVATid = vat.id
+        If (vat IsNot Nothing AndAlso Not vat.hasError) Then GetVATid = vat.id
     End Function
 End Class
