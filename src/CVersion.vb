@@ -66,9 +66,9 @@ Public Class CVersion
     Public Sub New(_connection As OleDbConnection, Optional _transaction As OleDbTransaction = Nothing)
         connection = _connection : transaction = _transaction
         Initialize()
-        RetrieveVersion()
+        Dim retrieved As Boolean = RetrieveVersion()
         ' das sollte sinnvoll nur einmal aktiviert werden
-        If Not IsCorrect Then
+        If retrieved And Not IsCorrect Then
             main = 1
             CreateVersion()
         End If
