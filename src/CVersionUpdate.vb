@@ -1,3 +1,4 @@
+Imports System.Data
 Imports System.Data.OleDb
 
 Public Class CVersionUpdate
@@ -89,6 +90,7 @@ Public Class CVersionUpdate
             CloseConnection()
         Catch ex As Exception
             erg = False
+            If _conn.State <> ConnectionState.Closed Then CloseConnection()
         End Try
         Return erg
     End Function
