@@ -42,13 +42,15 @@ Public Class CWord
     End Function
 
     ''' <summary>
-    ''' Returns False when no application was opened. wordApp is not reset afterwards, so a second
-    ''' call passes the same object again.
+    ''' Returns False when no application was opened. wordApp is reset afterwards, so a second
+    ''' call returns False.
     ''' </summary>
     Public Function CloseWord() As Boolean
 
         If wordApp IsNot Nothing Then
-            Return word.CloseWordApp(wordApp)
+            Dim closed As Boolean = word.CloseWordApp(wordApp)
+            wordApp = Nothing
+            Return closed
         Else
         End If
 
@@ -80,7 +82,9 @@ Public Class CWord
     Public Function CloseDocument() As Boolean
 
         If docFile IsNot Nothing Then
-            Return word.CloseWordDoc(docFile, False)
+            Dim closed As Boolean = word.CloseWordDoc(docFile, False)
+            docFile = Nothing
+            Return closed
         Else
         End If
 
