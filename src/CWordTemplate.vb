@@ -80,15 +80,17 @@ Public Class CWordTemplate
             dbsession.AddParam("betreff", subject, DbType.AnsiString, DataRowVersion.Current, System.Data.OleDb.OleDbType.Error, ParameterDirection.Input, True, 2)
             dbsession.AddParam("inhalt", content, DbType.AnsiString, DataRowVersion.Current, System.Data.OleDb.OleDbType.Error, ParameterDirection.Input, True, 2)
             dbsession.AddParam("word_template", wordTemplate, DbType.AnsiString, DataRowVersion.Current, System.Data.OleDb.OleDbType.Error, ParameterDirection.Input, True, 2)
-            ' The stored date is always the insert day. creationDate in memory is neither
-            ' written here nor updated.
-            dbsession.AddParam("datum", Today, DbType.Date, DataRowVersion.Current, System.Data.OleDb.OleDbType.Error, ParameterDirection.Input, True, 2)
+            ' The stored date is always the insert day. creationDate in memory is not
+            ' written here; it is set to that day after a successful insert.
+            Dim insertDate As Date = Today
+            dbsession.AddParam("datum", insertDate, DbType.Date, DataRowVersion.Current, System.Data.OleDb.OleDbType.Error, ParameterDirection.Input, True, 2)
 
             dbsession.ExecuteSelect()
 
             ' The new id is read before FinishSelect ends the command. On failure, id keeps
             ' its old value and hasError and errMessage are set.
             id = dbsession.GetId()
+            creationDate = insertDate
             dbsession.FinishSelect()
 
         Catch ex As Exception
