@@ -112,10 +112,14 @@ Public Class CConfiguration
     Protected Shared _tablename As String = "configuration"
     Protected Shared __session As New CDbSession("config")
     ''' <summary>
-    ''' The cache key is groupName concatenated directly with key, for example group "Print" and key
-    ''' "Copies" give "PrintCopies". Every lookup in this class builds it the same way.
+    ''' The cache key is the length of groupName, a colon, groupName and key, for example group "Print"
+    ''' and key "Copies" give "5:PrintCopies". Every lookup in this class builds it the same way.
     ''' </summary>
     Private Shared ConfigCache As New Dictionary(Of String, CConfiguration)
+
+    Private Shared Function CacheKey(ByVal groupName As String, ByVal key As String) As String
+        Return Len(groupName) & ":" & groupName & key
+    End Function
 
 
     Public Shared Sub ConnectToSession(ByRef sess As CDbSession)
@@ -159,7 +163,7 @@ Public Class CConfiguration
         ConfigCache.Clear()
         If Not l Is Nothing Then
             For Each obj As CConfiguration In l
-                ConfigCache.Add(obj.groupName & obj.key, obj)
+                ConfigCache.Add(CacheKey(obj.groupName, obj.key), obj)
             Next
         End If
     End Sub
@@ -299,8 +303,8 @@ Public Class CConfiguration
                     .AddParam("[key]", key, DbType.AnsiString, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, CByte(2))
                 Else
                     .PrepareSelect(String.Format("SELECT * FROM [{0}] WHERE [group_name] like @p1 and [key] like @p2", _tablename))
-                    .AddParam("[key]", key, DbType.AnsiString, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, CByte(2))
                     .AddParam("[group_name]", groupName, DbType.AnsiString, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, CByte(2))
+                    .AddParam("[key]", key, DbType.AnsiString, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, CByte(2))
                 End If
                 If .ExecuteSelect() Then
                     If .Read() Then
@@ -351,7 +355,7 @@ Public Class CConfiguration
     Public Shared Function SysGetProfile(ByVal name As String, Optional ByVal group As String = "") As Object
         Dim result As Object = Nothing
         Dim obj As CConfiguration
-        Dim key As Object = group & name
+        Dim key As Object = CacheKey(group, name)
         If ConfigCache.ContainsKey(key) Then
             obj = ConfigCache(key)
         Else
@@ -394,7 +398,7 @@ Public Class CConfiguration
     Public Shared Function SysGetProfile(Of T)(ByVal name As String, defaultValue As T, Optional ByVal group As String = "") As T
 
 
-        Dim key As Object = group & name
+        Dim key As Object = CacheKey(group, name)
         Dim value As Object = defaultValue
         Dim obj As CConfiguration
 
@@ -435,13 +439,16 @@ Public Class CConfiguration
     Public Shared Sub SysSetProfile(Of T)(ByVal name As String, value As T, Optional ByVal groupName As String = "")
 
         Dim bUpdate As Boolean = True
-        Dim key As Object = groupName & name
+        Dim key As Object = CacheKey(groupName, name)
         Dim obj As CConfiguration
 
         If ConfigCache.ContainsKey(key) Then
             obj = ConfigCache(key)
         Else
             obj = _retrieve(groupName, name)
+            If String.IsNullOrEmpty(groupName) AndAlso Not obj Is Nothing AndAlso Not String.IsNullOrEmpty(obj.groupName) Then
+                obj = Nothing
+            End If
         End If
 
         If obj Is Nothing Then
@@ -483,6 +490,9 @@ Public Class CConfiguration
             End If
         Else
             obj.insert()
+            If obj.hasError Then
+                Exit Sub
+            End If
         End If
         If Not ConfigCache.ContainsKey(key) Then
             ConfigCache.Add(key, obj)
@@ -496,12 +506,15 @@ Public Class CConfiguration
     ''' </summary>
     Public Shared Sub SysSetProfile(ByVal name As String, value As Object, Optional ByVal groupName As String = "")
         Dim bUpdate As Boolean = True
-        Dim key As Object = groupName & name
+        Dim key As Object = CacheKey(groupName, name)
         Dim obj As CConfiguration
         If ConfigCache.ContainsKey(key) Then
             obj = ConfigCache(key)
         Else
             obj = _retrieve(groupName, name)
+            If String.IsNullOrEmpty(groupName) AndAlso Not obj Is Nothing AndAlso Not String.IsNullOrEmpty(obj.groupName) Then
+                obj = Nothing
+            End If
         End If
         If obj Is Nothing Then
             obj = New CConfiguration()
@@ -539,6 +552,9 @@ Public Class CConfiguration
             End If
         Else
             obj.insert()
+            If obj.hasError Then
+                Exit Sub
+            End If
         End If
         If Not ConfigCache.ContainsKey(key) Then
             ConfigCache.Add(key, obj)
