@@ -23,9 +23,9 @@ Public Class CCashCardTeleCash
 	Friend Overrides Sub Clear()
 		MyBase.Clear()
 		' Releases every open count so the terminal ends up logged off before the base state is
-		' reused.
+		' reused; stops when a logoff does not succeed.
 		While _CCOpenCount > 0
-			Disconnect()
+			If Disconnect() <> ECode.OK Then Exit While
 		End While
 	End Sub
 	Friend Overrides Function IsAlive() As Boolean
@@ -127,8 +127,8 @@ Public Class CCashCardTeleCash
 			If IsConnected() = False Then
 				Connect()
 			End If
-			' Amounts below 1000 end up as e.g. 12,50 whether the culture writes 12,50 or 12.50.
-			sValue = String.Format("{0:N2}", value)
+			' Amounts end up without grouping as e.g. 1234,50 whether the culture writes 1234,50 or 1234.50.
+			sValue = String.Format("{0:F2}", value)
 			If sValue.Contains(".") Then
 				' Format sieht euro gleich XXXX,XX nur tausender trennzeichen(.), für 
 				' das Terminal Tausendertrennzeichen löschen und Punkt durch Komma ersetzen
@@ -189,9 +189,9 @@ Public Class CCashCardTeleCash
 				Connect()
 			End If
 			If IsConnected() Then
-				' N uses the culture's number of decimal digits; the terminal receives the amount
+				' F uses the culture's number of decimal digits; the terminal receives the amount
 				' as text with a comma.
-				sValue = String.Format("{0:N}", value)
+				sValue = String.Format("{0:F}", value)
 				If sValue.Contains(".") Then
 					' Format sieht euro gleich XXXX,XX nur tausender trennzeichen(.), für 
 					' das Terminal Tausendertrennzeichen löschen und Punkt durch Komma ersetzen
@@ -272,6 +272,7 @@ Public Class CCashCardTeleCash
 				' The file has to be saved before it can be moved below.
 				iniDictionary.Save(iniFile)
 
+				If programIniPath <> "" Then
 				Try
 					' Nutzerrechte haben oft zuwenig Rechte - einfach die Datei im ProgramDirectory löschen und diejenige im User 
 					' Temporary Verzeichnis dahinverschieben
@@ -298,6 +299,7 @@ Public Class CCashCardTeleCash
 					' common application data path.
 					Exit Function
 				End Try
+				End If
 				result = True
 			Else
 				result = False
