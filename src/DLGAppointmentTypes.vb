@@ -76,6 +76,7 @@ Public Class DLGAppointmentTypes
 
         Dim focusedColumnGroup() As DevExpress.XtraGrid.Columns.GridColumn = Me.LabelGridView.GetSelectedCells(selectedRowHandle)
         If focusedColumnGroup.Length > 0 Then
+            Me.LabelGridView.ClearSelection()
             Me.LabelGridView.SelectCell(selectedRowHandle + 1, focusedColumnGroup(0))
         End If
     End Sub
