@@ -303,7 +303,7 @@ Partial Class DlgBonusSystemAssistent
         Me.GroupControl12.Location = New System.Drawing.Point(66, 380)
         Me.GroupControl12.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.GroupControl12.Name = "GroupControl12"
-        Me.GroupControl12.Size = New System.Drawing.Size(0, 130)
+        Me.GroupControl12.Size = New System.Drawing.Size(912, 130)
         Me.GroupControl12.TabIndex = 6
         Me.GroupControl12.Text = "G" & Global.Microsoft.VisualBasic.ChrW(252) & "ltigkeit"
         '
