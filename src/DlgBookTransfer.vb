@@ -101,12 +101,13 @@ Public Class DlgBookTransfer
                     anon.nachname = "Bareinlage Kasse"
                     anon.id = "999995"
                     CIncomeValue.CashContribution(sum, DateAndTime.Now, 0, "", anon, cacc, cacc.transitSkrAccount, remark)
-                    CCashBalance.AddToBalance(sum, 0)
+                    CCashBalance.AddToBalance(sum, cashAccountId)
                 Else
                     MsgBox(res)
                 End If
             Case Else
-                CTransitAccount.newExpense(remark, account, edSum.EditValue, cashAccountId)
+                Dim resOut As String = CTransitAccount.newExpense(remark, account, edSum.EditValue, cashAccountId)
+                If resOut <> "" Then MsgBox(resOut)
         End Select
 
         Me.Close()
@@ -123,6 +124,7 @@ Public Class DlgBookTransfer
     End Sub
 
     Private Sub edCash_EditValueChanged(sender As Object, e As EventArgs) Handles edCash.EditValueChanged
+        cashAccountId = edCash.EditValue
         If inFlag = EXfer.toCash Then
             cacc = New CCashAccountData(cashAccountId)
             account = cacc.skrAccount
