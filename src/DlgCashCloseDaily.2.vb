@@ -159,6 +159,7 @@ Partial Public Class DlgCashCloseDaily
             ' withdrawal, balance and transit bookings are finished or aborted together. Every
             ' path after Begin must disconnect both.
             Call CExpenseData._session.Begin()
+            Try
             Call CBalance.ConnectToSession(CExpenseData._session)
             Call CTransitAccountData.ConnectToSession(CExpenseData._session)
             Dim expense As CExpense = CExpense.CreateInstance
@@ -197,7 +198,7 @@ Partial Public Class DlgCashCloseDaily
                 Dim bookWithdrawelToTransferAccount = CConfiguration.SysGetProfile("WithdrawelToTransferAccount", "")
                 ' The withdrawal is booked as transit income only when this profile value is set
                 ' and equals True.
-                If bookWithdrawelToTransferAccount IsNot Nothing Then
+                If bookWithdrawelToTransferAccount IsNot Nothing AndAlso CStr(bookWithdrawelToTransferAccount) <> "" Then
                     If bookWithdrawelToTransferAccount = True Then Call CTransitAccount.newIncome(transferText, cashAccount.skrAccount, data.sum, cashClose.cashAccountId)
                 End If
                 With cashClose
@@ -221,6 +222,12 @@ Partial Public Class DlgCashCloseDaily
                 MsgBox(msg)
                 Return False
             End If
+            Catch ex As Exception
+                Call CExpenseData._session.AbortSelect()
+                Call CBalance.DisconnectFromSession()
+                Call CTransitAccountData.DisconnectFromSession()
+                Throw
+            End Try
             Return True
         End If
 
@@ -239,7 +246,7 @@ Partial Public Class DlgCashCloseDaily
 
             Dim openOffice = CConfiguration.SysGetProfile("CashClosePwdOO", "")
             Dim oo As Boolean
-            If openOffice IsNot Nothing Then
+            If openOffice IsNot Nothing AndAlso CStr(openOffice) <> "" Then
                 oo = openOffice = 1
             Else
                 oo = False
