@@ -86,7 +86,7 @@ Partial Public Class DlgCashCloseDaily
     ''' </summary>
     Private Function printCashCloseOnBon() As Boolean
         Dim mProc As New CPrintCashClose(cashClose)
-        mProc.printCashCloseOnBon(day)
+        Return mProc.printCashCloseOnBon(day)
     End Function
 
 End Class
