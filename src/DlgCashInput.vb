@@ -51,9 +51,9 @@ Public Class DlgCashInput
             Exit Sub
         End If
         If Me.edAccount.Text <> "" Then
-            ' Val reads only leading digits, so "abc" or "0" is rejected while "12a" passes as
-            ' account 12.
-            If Val(Me.edAccount.Text) > 0 Then
+            ' The account must consist of digits only and be greater than zero, so "abc", "0" and
+            ' "12a" are rejected.
+            If Not Me.edAccount.Text Like "*[!0-9]*" AndAlso Val(Me.edAccount.Text) > 0 Then
                 Me.DialogResult = DialogResult.OK
                 Me.Close()
             Else
