@@ -22,7 +22,7 @@ Public Class DlgCheckArticlePrice
     Private Sub checkID(ByVal id As String)
         Warning.Visible = False
         ' Cleared first so a failed or throwing lookup never leaves the previous product on
-        ' screen; an exception also shows no warning.
+        ' screen; an exception also shows a warning.
         SetProduct("", "", 0, 0)
         Try
             Dim DataPro As CArticleData = CArticle.Create.GetDataByBarcode(id)
@@ -40,6 +40,8 @@ Public Class DlgCheckArticlePrice
                 End If
             End If
         Catch ex As Exception
+            Warning.Text = "Fehler bei der Abfrage: " & ex.Message
+            Warning.Visible = True
         End Try
     End Sub
 
