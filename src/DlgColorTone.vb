@@ -71,12 +71,14 @@ Public Class DlgColorTone
 
     Private Sub dlgNewFields_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles dlgManufacuturer.EditValueChanged, _
         dlgDescription.EditValueChanged, dlgDeveloper.EditValueChanged, dlgColortoneGroup.EditValueChanged, dlgToneFormula.EditValueChanged
-        ' This only ever enables the button; cmdNew_Click disables it after each create.
+        ' Enables the button only while the required fields are filled; cmdNew_Click also disables it after each create.
         If dlgDescription.Text <> "" And _
             dlgDeveloper.Text <> "" And _
             dlgManufacuturer.EditValue IsNot Nothing And _
             dlgToneFormula.Text <> "" Then
             Me.cmdNew.Enabled = True
+        Else
+            Me.cmdNew.Enabled = False
         End If
     End Sub
 
@@ -127,11 +129,15 @@ Public Class DlgColorTone
     End Sub
 
     ''' <summary>
-    ''' Same save as cmdOK but without closing; errors are not caught here.
+    ''' Same save as cmdOK but without closing.
     ''' </summary>
     Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton1.Click
-        Me.Collection_farbtonTableAdapter.Update(Me.Sms_pro_customerDataSet.collection_farbton)
-        Me.Sms_pro_customerDataSet.collection_farbton.AcceptChanges()
+        Try
+            Me.Collection_farbtonTableAdapter.Update(Me.Sms_pro_customerDataSet.collection_farbton)
+            Me.Sms_pro_customerDataSet.collection_farbton.AcceptChanges()
+        Catch ex As Exception
+            MsgBox("Ihre Änderungen konnten nicht gespeichert werden. Grund: " & ex.Message)
+        End Try
     End Sub
 
     Private Sub dlgColorToneListView_CellValueChanged(sender As System.Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles dlgColorToneListView.CellValueChanged
@@ -139,8 +145,12 @@ Public Class DlgColorTone
         ' Commits the grid editor's value into the DataRow first; otherwise Update would not see
         ' the edit. Each cell change is written to the database at once.
         dummy = dlgColorToneListView.UpdateCurrentRow()
-        Me.Collection_farbtonTableAdapter.Update(Me.Sms_pro_customerDataSet.collection_farbton)
-        Me.Sms_pro_customerDataSet.collection_farbton.AcceptChanges()
+        Try
+            Me.Collection_farbtonTableAdapter.Update(Me.Sms_pro_customerDataSet.collection_farbton)
+            Me.Sms_pro_customerDataSet.collection_farbton.AcceptChanges()
+        Catch ex As Exception
+            MsgBox("Ihre Änderungen konnten nicht gespeichert werden. Grund: " & ex.Message)
+        End Try
 
     End Sub
 
