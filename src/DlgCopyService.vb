@@ -115,7 +115,7 @@ Public Class DlgCopyService
 
         If PriceListToNameCheck.Checked Then
             If serviceText.Count > 1 Then
-                If Mid(edName.Text, edName.Text.Length - 2) = "]" Then
+                If edName.Text.EndsWith("]") Then
                     edName.Text = String.Format("{0} [{1}]", serviceText(0).TrimEnd(" "c), edPricelist.Text)
                 Else
                     Dim cutStrings As String() = Split(serviceText(1), "]")
