@@ -573,6 +573,7 @@ Public Class AppointmentJobTests
         Dim user As Object = CApplicationManager.UserDataDirectory
         CApplicationManager.UserDataDirectory = Path.Combine(_folder, "user")
         Dim outbox As String = Path.Combine(_folder, "user", "Outbox")
+        Dim sentUID As String = ""
         Using server As New OutsideTests.LocalMailServer("geheim")
             CEmailSendConnectionData.SaveConnectionData("127.0.0.1", "salon", "geheim", "Salon", "salon@example.de", "",
                                                         CEmailSendConnectionData.E_AUTHMODE.LOGIN, False, server.SmtpPort, False)
@@ -580,7 +581,8 @@ Public Class AppointmentJobTests
             Try
                 ' an appointment with its GUID (the assistant's appointments carry one), moved with sending on
                 Dim apt = MakeAppointment(f, _tomorrow.AddHours(10), 45, _employees(0), "Straehnen")
-                apt.CustomFields("GUID") = "A-" & Guid.NewGuid().ToString()
+                sentUID = "A-" & Guid.NewGuid().ToString()
+                apt.CustomFields("GUID") = sentUID
                 CConfiguration.SysSetProfile("SubsidiarySync SendMode", 3, "")
                 CConfiguration.SysSetProfile("SubsidiarySync SendToEmailAddress", "filiale2@example.de", "")
                 apt.Start = _tomorrow.AddHours(12)
@@ -625,6 +627,8 @@ Public Class AppointmentJobTests
                 Dim arrived As CAppointmentData = StoredAppointments().Single()
                 Assert.AreEqual("Straehnen", arrived.subject)
                 Assert.AreEqual(_tomorrow.AddHours(12), arrived.startDate)
+                ' it keeps the sender's UID, so later changes and deletes from there find it
+                Assert.AreEqual(sentUID, arrived.UID)
                 Assert.AreEqual(0, server.Mails.Count)
             Finally
                 reader.SetValue(Nothing, Nothing)
