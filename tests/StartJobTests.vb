@@ -251,4 +251,26 @@ Public Class StartJobTests
         End Try
     End Sub
 
+    ' The register opened again the same day after all cash left the drawer (balance 0,00): the day
+    ' is open already, so no start balance is asked for again and no second deposit is booked.
+    <Test>
+    Public Sub TheRegisterOpensAgainTheSameDayWithAnEmptyDrawer()
+        CCashAccount.CurrentCashAccount = StandardRegister()
+        Dim id As Integer = CCashAccount.CurrentCashAccount.id
+        CCashCloseData.openCashClose(GlobalCache.Today, id, 100D)
+        CCashBalance.SetBalanceAbsolute(0D, id)
+        Dim asked As New List(Of String)
+        Using answer As New Windows.Forms.Timer With {.Interval = 50}
+            AddHandler answer.Tick, Sub()
+                                        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                            asked.Add(f.Text)
+                                            f.DialogResult = DialogResult.Cancel
+                                        Next
+                                    End Sub
+            answer.Start()
+            DeviceJobTests.WithFrame(Sub(frame) Invoke(frame, "SetStandardCashAccount", True))
+        End Using
+        CollectionAssert.IsEmpty(asked)
+    End Sub
+
 End Class
