@@ -301,6 +301,32 @@ Public Class CashJobTests
         Assert.AreEqual(3, back.stockAmount)
     End Sub
 
+    ' A return paid out 8,00 in cash; its storno (cash back) puts the 8,00 back into the till.
+    <Test>
+    Public Sub StornoOfAReturnPutsTheCashBackIntoTheTill()
+        Dim returned As CArticleData = Article("K-RS", 8D, 2, 2)
+        ChanceCustomer()
+        _invoice.BookingState = EnumStateBooking.withdraw
+        Try
+            _invoice.AddProductToCreditlist(returned)
+        Finally
+            _invoice.BookingState = EnumStateBooking.normal
+        End Try
+        Dim balance As Decimal = CCashBalance.Balance(1)
+        Assert.IsTrue(Pay(CIncomeValue.ECashKindConst.CASH, -8D, 0D, 0D))
+        Assert.AreEqual(balance - 8D, CCashBalance.Balance(1))
+        Dim sale As New CIncomeValue(_invoice.InvoiceID)
+        CollectionAssert.IsEmpty(Answering(
+            Function(f)
+                If Not TypeOf f Is DlgStornotext Then Return False
+                f.Controls.Find("Eingabe", True)(0).Text = "Rückgabe falsch"
+                f.DialogResult = Windows.Forms.DialogResult.OK
+                Return True
+            End Function,
+            Sub() CIncome.CreateInstance().CancellationOfIncome(sale.id, 7)))
+        Assert.AreEqual(balance, CCashBalance.Balance(1))
+    End Sub
+
     <Test>
     Public Sub CouponSoldForFiftyPaysTwentyAndKeepsThirty()
         Dim coupon As New CCouponData() With {.couponNumber = "G-5000", ._sellingValue = 50D, .remainingValue = 50D,
