@@ -457,6 +457,16 @@ Public Class StaffJobTests
         Assert.AreEqual(19D, art.vatValue)
         Assert.AreEqual(10, art.stockAmount)
         Assert.IsTrue(art.onStock)
+
+        ' a correction down to 7 shows in the day's stock movements as a decrease of 3
+        Invoke(frm, "dbLagermenge_DoubleClick", frm.dbLagermenge, EventArgs.Empty)
+        frm.dbLagermenge.EditValue = 7
+        Invoke(frm, "dbLagermenge_KeyDown", frm.dbLagermenge, New KeyEventArgs(Keys.Enter))
+        frm.LookupDate.EditValue = GlobalCache.Today
+        Invoke(frm, "FillArticleMoves")
+        Dim moves = CType(GetType(MdiArtikelverwaltung).GetProperty("ArticleTransferList", Instance).GetValue(frm), IEnumerable(Of CStockArticleProtocol)).Where(Function(m) m.EAN = art.ean).ToList()
+        Assert.AreEqual({10, -3}, moves.Select(Function(m) m.Movement).ToArray())
+        Assert.AreEqual(7, moves.Last().NewAmount)
     End Sub
 
     ' Job 64: five pieces delivered on an order are booked into stock (10 + 5).
