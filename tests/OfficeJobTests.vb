@@ -138,6 +138,15 @@ Public Class OfficeJobTests
         ' the reversal is booked on the day of the cancellation
         Assert.AreEqual(GlobalCache.Today, rev.bookingDate.Date)
         Assert.AreEqual(-5.35D, CExpenseData.GetTimeSpanExpenses(GlobalCache.Today, GlobalCache.Today.AddDays(1), 1))
+
+        ' an expense booked in the afternoon of a month's last day counts in that month's expenses and VAT
+        Dim late As New CExpenseData With {.expenseDate = New Date(2026, 4, 30), .bookingDate = New Date(2026, 4, 30, 17, 0, 0), .description = "Farbe",
+                                           .sum = 11.9D, .VAT1 = 1.9D, .cashAccountId = 1}
+        late.insertWithPositions(New List(Of CExpensePositionData) From {
+            New CExpensePositionData With {.description = "Farbtuben", .value = 11.9D, .vat = 19D, .contraAccount = "4980"}})
+        Assert.IsFalse(late.hasError, late.errMessage)
+        Assert.AreEqual(11.9D, CExpenseData.GetMonthlyExpenses(2026, 4, 1))
+        Assert.AreEqual(1.9D, CExpenseData.GetVAT(2026, 4, 1))
     End Sub
 
     ' Job: a new expense position (DlgExpensePrice) takes the VAT rate of its account; a credit voucher's
