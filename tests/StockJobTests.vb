@@ -87,6 +87,11 @@ Public Class StockJobTests
     Public Sub OrderOfFiveIsPrintedAndReceivedIntoStock()
         Dim supplier As New CDistributorData With {.company = "Friseurbedarf GmbH", .email = "bestellung@friseurbedarf.test"}
         supplier.insert()
+        ' the automatic order rounds up to whole packs: 12 missing with a pack of 6 orders 12
+        Dim packed As New CArticleData("Shampoo Gebinde", 0) With {.ean = "4006000333222", .price = 4.5D, .vat = 19D, .stockAmount = 0,
+                                                                 .minStockAmount = 12, .bundle = 6, .distributor = supplier.id}
+        packed.insert()
+        Assert.AreEqual(12, COrder.Create.FindArticlesToOrder(supplier.id, 0, True).Single(Function(p) p.artno = packed.ean).amount)
         Dim art As New CArticleData("Haarkur Bestellung", 0) With {.ean = "4006000333111", .price = 9.9D, .vat = 19D, .stockAmount = 10}
         art.insert()
 
