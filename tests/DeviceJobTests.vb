@@ -211,6 +211,10 @@ Public Class DeviceJobTests
             ' "Kassenschnitt"
             Assert.AreEqual(CCashCardGeneric.ECode.OK, terminal.TerminalCashClose())
             StringAssert.Contains("Anzahl: 1" & vbLf & "Summe: 42,00 EUR", IO.File.ReadAllText(journal))
+            ' an amount of four digits reaches the terminal as it reads amounts (1234,50)
+            Assert.AreEqual(CCashCardGeneric.ECode.OK, terminal.BookValue(1234.5D))
+            Assert.AreEqual(CCashCardGeneric.ECode.OK, terminal.TerminalCashClose())
+            StringAssert.Contains("Anzahl: 1" & vbLf & "Summe: 1234,50 EUR", IO.File.ReadAllText(journal))
         Finally
             CConfiguration.SysSetProfile("CC System OnOff", False, "")
             terminal.Clear()

@@ -4,8 +4,9 @@
  * There is no terminal: every call answers TCS_NOTERM unless the cardterm.ini the program writes
  * (beside this library, else in the current folder) has in [Haendler] "Terminal=SIMULATOR". Then a
  * payment is approved, except an amount named after a colon ("Terminal=SIMULATOR:13,13"), which the
- * simulated customer declines (TCS_ABBRUCH). The end-of-day writes the count and sum of payments
- * since the last one to the ini's Printfile and starts again. Totals are kept in
+ * simulated customer declines (TCS_ABBRUCH), and an amount not written as the terminal reads it (digits,
+ * then perhaps a comma and two digits: "1234,50"), which it refuses (TCS_FBETRAG). The end-of-day writes
+ * the count and sum of payments since the last one to the ini's Printfile and starts again. Totals are kept in
  * cardterm_sim.txt beside the ini. No card is charged.
  */
 #define _GNU_SOURCE
@@ -19,6 +20,7 @@
 
 #define TCS_OK 0
 #define TCS_ABBRUCH 10
+#define TCS_FBETRAG 11
 #define TCS_NOTERM 15
 
 typedef struct { char dir[1024]; char terminal[256]; char printfile[1024]; } Config;
@@ -56,11 +58,19 @@ static int simulated(Config *c) {
     return found && !strncasecmp(c->terminal, "SIMULATOR", 9);
 }
 
-/* An amount as the program sends it ("12,50", "1.234,50") in cents: its digits. */
+/* An amount as the program sends it ("12,50", "1234,50") in cents: its digits. */
 static long long cents(const char *s) {
     long long v = 0;
     for (; s && *s; s++) if (isdigit((unsigned char)*s)) v = v * 10 + (*s - '0');
     return v;
+}
+
+/* The terminal's amount format: digits, then perhaps a comma and two digits ("1234,50", "1"). */
+static int wellformed(const char *s) {
+    size_t n = s ? strlen(s) : 0, i, comma = (n >= 4 && s[n - 3] == ',') ? n - 3 : n;
+    if (n == 0) return 0;
+    for (i = 0; i < n; i++) if (i != comma && !isdigit((unsigned char)s[i])) return 0;
+    return 1;
 }
 
 static void totals(const Config *c, long long *count, long long *sum, int write) {
@@ -86,6 +96,7 @@ short tcs_abmeld(short *rc) { Config c; return answer(simulated(&c) ? TCS_OK : T
 short tcs_buch_wkz(const char *amount, const char *currency, int paymentKind, short *rc) {
     Config c; long long count, sum; char *colon;
     if (!simulated(&c)) return answer(TCS_NOTERM, rc);
+    if (!wellformed(amount)) return answer(TCS_FBETRAG, rc);
     colon = strchr(c.terminal, ':');
     if (colon && cents(colon + 1) == cents(amount)) return answer(TCS_ABBRUCH, rc);
     totals(&c, &count, &sum, 0);
@@ -97,6 +108,7 @@ short tcs_buch_wkz(const char *amount, const char *currency, int paymentKind, sh
 short tcs_storno_wkz(const char *receipt, const char *amount, const char *currency, short *rc) {
     Config c; long long count, sum;
     if (!simulated(&c)) return answer(TCS_NOTERM, rc);
+    if (!wellformed(amount)) return answer(TCS_FBETRAG, rc);
     totals(&c, &count, &sum, 0);
     count++; sum -= cents(amount);
     totals(&c, &count, &sum, 1);
