@@ -650,6 +650,27 @@ Public Class CashJobTests
         Assert.AreEqual(70, New CCustomerData(customer.id).bonus_credits)
     End Sub
 
+    ' A repayment ("Ablöse Kredit") above the open debt is refused; the coupon line the payment
+    ' appended does not stay on the receipt, so paying again redeems the coupon once.
+    <Test>
+    Public Sub RefusedCreditRepaymentLeavesNoCouponLineOnTheReceipt()
+        Dim coupon As New CCouponData() With {.couponNumber = "G-KR", ._sellingValue = 50D, .remainingValue = 50D,
+                                              .sellingDate = Date.Today, .validDate = Date.Today.AddYears(1)}
+        coupon.insert()
+        Dim customer As New CCustomerData() With {.nachname = "Schuld", .credit = -20D}
+        customer.insert()
+        ChanceCustomer()
+        _invoice.Kundennummer = customer.id.ToString()
+        _invoice.InvoiceType = CInvoice.EnumInvoiceType.Customer
+        _invoice.currentCustomer = New CCustomerData(customer.id)
+        _invoice.AddProductToCreditlist(Position("D-KR", "Schneiden", 1, 40D, 19D, EProductKind.service), True)
+        _invoice.AddProductToCreditlist(Position("-", "Ablöse Kredit", 1, 30D, 19D, EProductKind.credit), True)
+
+        ' the refusal and the question about a first visit are closed
+        Answering(Function(f) False, Sub() Assert.IsFalse(Pay(CIncomeValue.ECashKindConst.CASH, 60D, 0D, 60D, 10D, "G-KR")))
+        Assert.AreEqual(2, _kasse.MyCreditList.positions.Count)
+    End Sub
+
     ' A premium booked by a click on its box is ticked again when its action is chosen again (the article list never
     ' shown), is on the receipt once, and the next click takes it off.
     <Test>
