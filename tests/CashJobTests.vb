@@ -327,6 +327,20 @@ Public Class CashJobTests
         Assert.AreEqual(balance, CCashBalance.Balance(1))
     End Sub
 
+    ' The standard format (no settings: four digits for the running number) keeps all digits of
+    ' receipt 10000 instead of repeating the number of receipt 0000.
+    <Test>
+    Public Sub ReceiptNumberGoesOnPastTheDigitsOfItsFormat()
+        CInvoiceUID.Create.NewBelegnummer()
+        Dim range As New CDbSession("rechnung")
+        range.PrepareSelect("UPDATE belegnummernkreis SET startbelegnummer = @p1")
+        range.AddParam("p1", 9999)
+        range.ExecuteSelect()
+        range.FinishSelect()
+        Assert.AreEqual("9999", CInvoiceUID.Create.NewBelegnummer())
+        Assert.AreEqual("10000", CInvoiceUID.Create.NewBelegnummer())
+    End Sub
+
     <Test>
     Public Sub CouponSoldForFiftyPaysTwentyAndKeepsThirty()
         Dim coupon As New CCouponData() With {.couponNumber = "G-5000", ._sellingValue = 50D, .remainingValue = 50D,
