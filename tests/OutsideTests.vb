@@ -90,6 +90,8 @@ Public Class OutsideTests
     Public Sub SendMailWithAWrongPasswordReportsTheServersAnswer()
         Using s As CEmailSender = Sender("falsch")
             Assert.IsFalse(s.SendMail(Letter("Test")))
+            ' the customer card logs the mail as a contact unless hasErrors is set
+            Assert.IsTrue(s.hasErrors)
             Assert.AreEqual("Es konnte keine Verbindung zum SMTP Server hergestellt werden.", s.errMessage)
             StringAssert.Contains("535", s.LastError())
         End Using
