@@ -146,6 +146,21 @@ Public Class DataLayerTests
     End Sub
 
     <Test>
+    Public Sub AWriteAfterAFailedStatementOnTheSameSessionIsKept()
+        Dim session As New CDbSession("kunde")
+        Dim marker As String = "afterfail" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        session.PrepareSelect("SELECT * FROM kein_tisch WHERE id=@p1")
+        session.AddParam("p1", 1, DbType.Int32)
+        Assert.IsFalse(session.ExecuteSelect())
+        session.AbortSelect()
+        session.PrepareSelect("INSERT INTO kunde (nachname) VALUES (@p1)")
+        session.AddParam("p1", marker, DbType.AnsiString)
+        session.ExecuteSelect()
+        session.FinishSelect()
+        Assert.AreEqual(1, CountRows(New CDbSession("kunde"), "SELECT id FROM kunde WHERE nachname=@p1", marker))
+    End Sub
+
+    <Test>
     Public Sub GenericObjectAddsReadsChangesAndRemovesALookup()
         Dim task As CTask = CTask.CreateInstance()
         Assert.That(task.GetPrios().Count, Iz.GreaterThan(0))
