@@ -375,7 +375,7 @@ Public Class CCreditUpdater
         End If
         If Not sess.ExistTable("monat") Then
             ' add table monat
-            success = sess.AddTable("monat")
+            success = success And sess.AddTable("monat")
             Dim fd1(32) As CAdoCol
             fd1(0) = New CAdoCol("jahr", DbType.Int32)
             fd1(1) = New CAdoCol("monat", DbType.Int32)
@@ -738,7 +738,7 @@ Public Class CCreditUpdater
         End If
 
         If not sess.ExistTable("ReceiptIO") Then
-            success = sess.AddTable("ReceiptIO")
+            success = success And sess.AddTable("ReceiptIO")
             dim receiptList(14) as CAdoCol
             receiptList(0) = New CAdoCol("incomeId", DbType.Int32)
             receiptList(1) = New CAdoCol("expenseId", DbType.Int32)
@@ -760,7 +760,7 @@ Public Class CCreditUpdater
             success = success And sess.AddColumnsToTable("ReceiptIO", receiptList)
         End If
         If not sess.ExistTable("SerialNumbers") Then
-            success = sess.AddTable("SerialNumbers")
+            success = success And sess.AddTable("SerialNumbers")
             Dim snList(4) as CAdoCol
             snList(0) = New CAdoCol("cashId",DbType.Int32,FALSE,FALSE,FALSE,0,FALSE,FALSE,0,TRUE)
             snList(1) = New CAdoCol("publicKey",DbType.AnsiString,FALSE,FALSE,FALSE,0,FALSE,FALSE,0,TRUE)
@@ -770,15 +770,15 @@ Public Class CCreditUpdater
             success = success AND sess.AddColumnsToTable("SerialNumbers",snList)
         End If
         fd = New CAdoCol("uhrzeit", DbType.Currency)
-        success = sess.AddColumnToTable("kassenbon", fd)
+        success = success And sess.AddColumnToTable("kassenbon", fd)
         fd = New CAdoCol("AES256Key", DbType.AnsiString)
-        success = sess.AddColumnToTable("kasse", fd)
+        success = success And sess.AddColumnToTable("kasse", fd)
         fd = New CAdoCol("nummerStornierterBeleg", DbType.AnsiString, False, False, False, 10,TRUE)
-        success = sess.AddColumnToTable("storno", fd)
+        success = success And sess.AddColumnToTable("storno", fd)
         Dim fdList(1) As CAdoCol
         fdList(0) = New CAdoCol("latestBonSignature", DbType.AnsiString)
         fdList(1) = New CAdoCol("runningTurnover", DbType.Currency)
-        success = sess.AddColumnsToTable("kassenbestand", fdList)
+        success = success And sess.AddColumnsToTable("kassenbestand", fdList)
         If success then
             sess.Finish()
         Else
