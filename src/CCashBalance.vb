@@ -324,6 +324,13 @@ Public Class CCashBalance
 
         best.Balance = currentBalance
         best.RunningTurnover = turnover
+        StoreBalance(best, kassen_id)
+    End Sub
+
+    ''' <summary>
+    ''' Writes the balance back; a register without a stored row gets one.
+    ''' </summary>
+    Private Shared Sub StoreBalance(best As CBalance, kassen_id As Integer)
         If best.id = 0 Then
             best.CashAccountId = kassen_id
             best.insert()
@@ -350,12 +357,7 @@ Public Class CCashBalance
         turnover = (neuerBestand - best.Balance)
         best.Balance = neuerBestand
         best.RunningTurnover += turnover
-        If best.id = 0 Then
-            best.CashAccountId = kassen_id
-            best.insert()
-        Else
-            best.Update()
-        End If
+        StoreBalance(best, kassen_id)
     End Sub
 
     ''' <summary>

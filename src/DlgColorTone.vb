@@ -118,39 +118,39 @@ Public Class DlgColorTone
     ''' AcceptChanges is skipped, so the changes stay pending and the dialog stays open.
     ''' </summary>
     Private Sub cmdOK_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOK.CheckedChanged
-        Try
-            Me.Collection_farbtonTableAdapter.Update(Me.Sms_pro_customerDataSet.collection_farbton)
-            Me.Sms_pro_customerDataSet.collection_farbton.AcceptChanges()
+        If SaveColorTones() Then
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
-        Catch ex As Exception
-            MsgBox("Ihre Änderungen konnten nicht gespeichert werden. Grund: " & ex.Message)
-        End Try
+        End If
     End Sub
 
     ''' <summary>
     ''' Same save as cmdOK but without closing.
     ''' </summary>
     Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton1.Click
+        SaveColorTones()
+    End Sub
+
+    ''' <summary>
+    ''' Writes the colour tones to the database; a failure is shown and leaves the changes pending.
+    ''' </summary>
+    Private Function SaveColorTones() As Boolean
         Try
             Me.Collection_farbtonTableAdapter.Update(Me.Sms_pro_customerDataSet.collection_farbton)
             Me.Sms_pro_customerDataSet.collection_farbton.AcceptChanges()
+            Return True
         Catch ex As Exception
             MsgBox("Ihre Änderungen konnten nicht gespeichert werden. Grund: " & ex.Message)
         End Try
-    End Sub
+        Return False
+    End Function
 
     Private Sub dlgColorToneListView_CellValueChanged(sender As System.Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles dlgColorToneListView.CellValueChanged
         Dim dummy As Object
         ' Commits the grid editor's value into the DataRow first; otherwise Update would not see
         ' the edit. Each cell change is written to the database at once.
         dummy = dlgColorToneListView.UpdateCurrentRow()
-        Try
-            Me.Collection_farbtonTableAdapter.Update(Me.Sms_pro_customerDataSet.collection_farbton)
-            Me.Sms_pro_customerDataSet.collection_farbton.AcceptChanges()
-        Catch ex As Exception
-            MsgBox("Ihre Änderungen konnten nicht gespeichert werden. Grund: " & ex.Message)
-        End Try
+        SaveColorTones()
 
     End Sub
 
