@@ -119,16 +119,17 @@ Public Class DlgCouponEncash
                 If p1.Initialize() Then
                     ReadForm()
                     p1.PrintTheFooter = True
-                    Dim normalFont = New Font("Arial", 3, FontStyle.Regular, GraphicsUnit.Millimeter)
-                    Dim boldFont = New Font("Arial", 6, FontStyle.Bold, GraphicsUnit.Millimeter)
-                    Dim barcodeFont = New Font("Code 128", 15, FontStyle.Regular, GraphicsUnit.Millimeter)
-                    p1.addLine(String.Format("Gutscheinnummer: {0}", coup.couponNumber), normalFont)
-                    p1.addLine(String.Format("Gültig bis: {0:d}", coup.validDate.Date), normalFont)
-                    p1.addLine(String.Format("Gültig für: {0}", coup.validForCustomerName), normalFont)
-                    p1.addLine(String.Format("Restwert: {0:c}", coup.remainingValue), boldFont)
-                    p1.addLine(Barcode, barcodeFont)
-                    p1.DocumentName = String.Format("Gutschein {0}", coup.couponNumber)
-                    p1.Print("")
+                    Using normalFont = New Font("Arial", 3, FontStyle.Regular, GraphicsUnit.Millimeter),
+                          boldFont = New Font("Arial", 6, FontStyle.Bold, GraphicsUnit.Millimeter),
+                          barcodeFont = New Font("Code 128", 15, FontStyle.Regular, GraphicsUnit.Millimeter)
+                        p1.addLine(String.Format("Gutscheinnummer: {0}", coup.couponNumber), normalFont)
+                        p1.addLine(String.Format("Gültig bis: {0:d}", coup.validDate.Date), normalFont)
+                        p1.addLine(String.Format("Gültig für: {0}", coup.validForCustomerName), normalFont)
+                        p1.addLine(String.Format("Restwert: {0:c}", coup.remainingValue), boldFont)
+                        p1.addLine(Barcode, barcodeFont)
+                        p1.DocumentName = String.Format("Gutschein {0}", coup.couponNumber)
+                        p1.Print("")
+                    End Using
 
                     printed = True
                     printCoupon = True
