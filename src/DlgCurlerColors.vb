@@ -7,6 +7,8 @@ Public Class DlgCurlerColors
         Try
             ' On failure the dialog stays open and rows keep their pending changes, so OK can be
             ' pressed again.
+            Me.LabelGridView.CloseEditor()
+            Me.LabelGridView.UpdateCurrentRow()
             Me.Welle_wickler_luTableAdapter.Update(Me.Sms_pro_customerDataSet.welle_wickler_lu)
             Me.Sms_pro_customerDataSet.welle_wickler_lu.AcceptChanges()
 
