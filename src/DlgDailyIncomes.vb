@@ -62,7 +62,7 @@ Public Class DlgDailyIncomes
             Me.IncomeGrid.Print()
             Me.WaitText.Visible = False
         Catch ex As Exception
-            Dim fn As String = "c:\" & GlobalCache.Today().ToShortDateString() & ".pdf"
+            Dim fn As String = CApplicationManager.UserDataDirectory & "\" & CDate(Me.edDate.EditValue).ToShortDateString() & ".pdf"
             Me.IncomeGrid.ExportToPdf(fn)
             Me.WaitText.Visible = False
             MsgBox("Das Drucken ist fehlgeschlagen. Das Dokument wurde unter folgendem Dateinamen gespeichert: " & fn, vbOKOnly, "Achtung")
@@ -71,7 +71,7 @@ Public Class DlgDailyIncomes
     End Sub
 
     Private Sub EMailButton_Click(sender As System.Object, e As System.EventArgs) Handles EMailButton.Click
-        Dim FileName As String = CApplicationManager.UserDataDirectory + "\" + GlobalCache.Today().ToShortDateString() + ".pdf"
+        Dim FileName As String = CApplicationManager.UserDataDirectory + "\" + CDate(Me.edDate.EditValue).ToShortDateString() + ".pdf"
 
         Me.WaitText.Visible = True
         ' Refresh paints the label now, because the export blocks the UI thread.
@@ -81,7 +81,7 @@ Public Class DlgDailyIncomes
 
         Using Dlg = New DlgSendNewEmail()
             Dlg.AddAttachmentToMail(FileName)
-            Dlg.edSubject.Text = "Tageseinnahmen " + Today.ToShortDateString()
+            Dlg.edSubject.Text = "Tageseinnahmen " + CDate(Me.edDate.EditValue).ToShortDateString()
             Dlg.ShowDialog()
         End Using
 
