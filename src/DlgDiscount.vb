@@ -81,7 +81,7 @@ Public Class DlgDiscount
             vs = value
 
             mwst = CVatBusinessLogic.LookupVAT(vs)
-            dbPercent.EditValue = vs
+            VAT.EditValue = vs
         End Set
     End Property
 
@@ -178,6 +178,7 @@ Public Class DlgDiscount
         Else
             br = 0
             ne = 0
+            m = 0
         End If
 
 		' The percentage is recomputed only while neither it nor the basis is being edited.
