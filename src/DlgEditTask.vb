@@ -134,8 +134,9 @@ Public Class DlgEditTask
     Private Sub edTags_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles edTags.ButtonClick
         ' Index 1 is the second, plain button added in the designer; index 0 opens the dropdown.
         If e.Button.Index = 1 Then
-            Dim f = New DlgLookupEdit("Stichworte eingeben", "aufgaben_tag_lu", CTask.Create, "bezeichnung")
-            f.ShowDialog()
+            Using f = New DlgLookupEdit("Stichworte eingeben", "aufgaben_tag_lu", CTask.Create, "bezeichnung")
+                f.ShowDialog()
+            End Using
             ' Reloads the list so keywords added in the lookup dialog can be chosen.
             InitializeTags()
         End If
