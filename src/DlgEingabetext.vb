@@ -39,7 +39,7 @@ Public Class DlgEingabetext
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ok_Button.Click
         ' The text must still be non-empty after trimming spaces, dots, commas and hyphens, so " -
         ' ." is rejected.
-        If obligatory AndAlso Me.Eingabe.Text <> "" AndAlso Me.Eingabe.Text.Trim(" "c, "."c, ","c, "-"c) <> "" Then
+        If Not obligatory OrElse (Me.Eingabe.Text <> "" AndAlso Me.Eingabe.Text.Trim(" "c, "."c, ","c, "-"c) <> "") Then
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
         Else
