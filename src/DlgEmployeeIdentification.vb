@@ -129,9 +129,14 @@ Public Class DlgEmployeeIdentification
                 Dim idx As Object = result.id
                 ' Only an id above zero selects the employee and confirms without pressing OK.
                 If idx > 0 Then
-                    EmployeeList.SelectedValue = idx
-                    e.Handled = True
-                    OK_Button_Click(OK_Button, New EventArgs)
+                    For Each item As DevExpress.XtraEditors.Controls.ImageListBoxItem In EmployeeList.Items
+                        If item.ImageIndex = CInt(idx) Then
+                            EmployeeList.SelectedItem = item
+                            e.Handled = True
+                            OK_Button_Click(OK_Button, New EventArgs)
+                            Exit For
+                        End If
+                    Next
                 End If
             End If
         Else
