@@ -110,6 +110,7 @@ Public Class DlgExpensePrice
         Else
             br = 0
             ne = 0
+            m = 0
         End If
 
         paintinfo()
