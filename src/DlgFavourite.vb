@@ -89,7 +89,7 @@ Public Class DlgFavourite
         ' The preselection runs only after Fill, because the grid has no rows before that.
         If _bnc <> "" Then
             Dim i As Integer
-            For i = 0 To DLGridView.RowCount - 1
+            For i = 0 To DLGridView.DataRowCount - 1
                 If DLGridView.GetRowCellValue(i, "bnc_nummer") = _bnc Then
                     DLGridView.FocusedRowHandle = i
                     Exit For
@@ -100,6 +100,7 @@ Public Class DlgFavourite
 
     Private Sub DLGridView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DLGridView.DoubleClick
         Dim rowHandle As Integer = DLGridView.FocusedRowHandle
+        If DLGridView.IsGroupRow(rowHandle) Then Exit Sub
         ' setService then reloads the service by this id, so name and barcode come from
         ' CServiceData, not the grid.
         serviceId = DLGridView.GetRowCellValue(rowHandle, "id")
@@ -123,8 +124,14 @@ Public Class DlgFavourite
     End Sub
 
     Private Sub RemovePictureButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemovePictureButton.Click
-        Pic.Image = Nothing
+        replacePic(Nothing)
         _pathImg = Nothing
+    End Sub
+
+    Private Sub replacePic(ByVal newImage As Drawing.Image)
+        Dim oldImage As Drawing.Image = Pic.Image
+        Pic.Image = newImage
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub OpenPictureButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenPictureButton.Click
@@ -145,7 +152,7 @@ Public Class DlgFavourite
                 Dim f As String = .FileName
                 ' Files already inside QuickIcons are not copied; the path is stored relative to
                 ' it, e.g. "C:\Img\QuickIcons\sub\a.png" gives "sub\a.png". The test ignores case.
-                If f.ToLower.Contains(.InitialDirectory.ToLower) Then
+                If f.ToLower.StartsWith(.InitialDirectory.ToLower & IO.Path.DirectorySeparatorChar) Then
                     _pathImg = f.Substring(.InitialDirectory.Length + 1)
                 Else
                     Dim info As New System.IO.FileInfo(f)
@@ -191,7 +198,7 @@ load:
 
                 End If
 
-                Pic.Image = Drawing.Image.FromFile(f)
+                replacePic(Drawing.Image.FromFile(f))
             End If
         End With
     End Sub
