@@ -133,23 +133,25 @@ Public Class DlgFavouriteCosmetic
   Private Sub EditCosmeticTechnique_Click(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles RepositoryItemLookUpTechnique.ButtonClick
     ' Only the ellipsis button opens the list editor. The combo button keeps its dropdown.
     If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
-      Dim dlg As New DlgLookupEdit("Technik", "kosmetiktechnik_lu", CCosmeticTreatmentData._session, "bezeichnung")
+      Using dlg As New DlgLookupEdit("Technik", "kosmetiktechnik_lu", CCosmeticTreatmentData._session, "bezeichnung")
 
       ' The lookup table is refilled only after OK, so a newly added entry appears in the
       ' dropdown.
       If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
         kosmetikTechnik_luTableAdapter.Fill(Sms_pro_customerDataSet.kosmetiktechnik_lu)
       End If
+      End Using
     End If
   End Sub
 
   Private Sub EditCosmeticTyp_Click(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles RepositoryItemLookUpTyp.ButtonClick
     If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
-      Dim dlg As New DlgLookupEdit("Behandlungstyp", "kosmetiktyp_lu", CCosmeticTreatmentData._session, "bezeichnung")
+      Using dlg As New DlgLookupEdit("Behandlungstyp", "kosmetiktyp_lu", CCosmeticTreatmentData._session, "bezeichnung")
 
       If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
         Kosmetiktyp_luTableAdapter.Fill(Sms_pro_customerDataSet.kosmetiktyp_lu)
       End If
+      End Using
     End If
   End Sub
 
