@@ -62,7 +62,7 @@ Public Class DlgFindArticle
             Dim aBar As String = ""
             If ArticleGridView.SelectedRowsCount > 0 Then
                 Dim index As Integer = ArticleGridView.GetSelectedRows(0)
-                aBar = ArticleGridView.GetRowCellValue(index, "bnc_nummer")
+                aBar = Convert.ToString(ArticleGridView.GetRowCellValue(index, "bnc_nummer"))
             End If
             Return aBar
         End Get
@@ -84,7 +84,7 @@ Public Class DlgFindArticle
             Dim aID As String = ""
             If ArticleGridView.SelectedRowsCount > 0 Then
                 Dim index As Integer = ArticleGridView.GetSelectedRows(0)
-                aID = ArticleGridView.GetRowCellValue(index, "bestellnummer")
+                aID = Convert.ToString(ArticleGridView.GetRowCellValue(index, "bestellnummer"))
             End If
             Return aID
         End Get
