@@ -59,7 +59,8 @@ Public Class DlgFindService
 
             If Me.ServiceGridView.SelectedRowsCount > 0 Then
                 Dim RowIndex As Integer = Me.ServiceGridView.GetSelectedRows()(0)
-                str = Me.ServiceGridView.GetRowCellValue(RowIndex, "bnc_nummer")
+                Dim cellValue As Object = Me.ServiceGridView.GetRowCellValue(RowIndex, "bnc_nummer")
+                If Not IsDBNull(cellValue) Then str = cellValue
             End If
 
             Return str
