@@ -159,6 +159,7 @@ Public Class DlgFormularColor
         If e.Button.Index = 1 Then
             Dim dlg As New DlgLookupEdit("Colorationstechnik", "farbtechnik_lu", CColorData._session, "bezeichnung")
             dlg.ShowDialog()
+            dlg.Dispose()
             Me.Farbtechnik_luTableAdapter1.Fill(Me.Sms_pro_customerDataSet.farbtechnik_lu)
         End If
     End Sub
