@@ -221,6 +221,7 @@ Public Class DlgFreeFilter
             ' clickedColumn stays 0 until the grid is clicked, so the first alternative is
             ' targeted by default.
             rowdetailID = CInt(FilterGrid.GetCellValue(Me.id, clickedColumn))
+            StoreFilter()
             For Each filterDetailItem As CFilterCustomerDetail In filterDetail
                 If filterDetailItem.id = rowdetailID Then
                     filterDetailDeleted.Add(filterDetailItem.id)
