@@ -72,6 +72,7 @@ Public Class DlgFreeFilterEdit
 
 
     Private Sub Ok_Button_Click(sender As Object, e As EventArgs) Handles Ok_Button.Click
+        DialogResult = Windows.Forms.DialogResult.None
         ' An empty first value keeps the dialog open and shows a message.
         If edCritConstraint1.Text = "" Then
             MsgBox("Bitte geben Sie einen Wert für die Bedingung(en) ein.")
