@@ -284,6 +284,7 @@ Public Class DlgFreePrice
         Else
             br = 0
             ne = 0
+            m = 0
         End If
         paintinfo()
     End Sub
