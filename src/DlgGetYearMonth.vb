@@ -19,12 +19,15 @@ Public Class DlgGetYearMonth
         End Set
     End Property
 
+    Private _cashAccountSet As Boolean
+
     Friend Property CashAccount() As Integer
         Get
             Return edCashAccount.EditValue
         End Get
         Set(value As Integer)
             edCashAccount.EditValue = value
+            _cashAccountSet = True
         End Set
     End Property
 
@@ -53,8 +56,8 @@ Public Class DlgGetYearMonth
 
     Private Sub DlgGetYearMonth_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.KasseTableAdapter.Fill(Me.Sms_pro_creditDataSet.kasse)
-        ' Runs after the fill so the lookup already has rows. It also replaces any CashAccount the
+        ' Runs after the fill so the lookup already has rows. It keeps any CashAccount the
         ' caller set before showing the dialog.
-        edCashAccount.EditValue = 1
+        If Not _cashAccountSet Then edCashAccount.EditValue = 1
     End Sub
 End Class
