@@ -137,6 +137,14 @@ Public Class DlgImportAssistent
   Friend Sub FillImportList()
     ListImport.Items.Clear()
 
+    ' Pairs refer to the previous column names, so they are undone and their fields return to the list.
+    If data IsNot Nothing Then
+      For Each r As DataRow In data.Rows
+        ListDatabase.Items.Add(r.Item(1))
+      Next
+      data.Rows.Clear()
+    End If
+
     If importer.importFileList Is Nothing Then
       Return
     End If
@@ -338,6 +346,9 @@ Public Class DlgImportAssistent
   Private Sub assignmentGridView_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles assignmentGridView.DoubleClick
 
     Dim selRows() As Integer = assignmentGridView.GetSelectedRows
+    If selRows.Length = 0 Then
+      Return
+    End If
     Dim rowNo As Integer = selRows(0)
     ' Undoing a pair puts both names back into their lists so they can be reassigned.
     ListImport.Items.Add(data.Rows(rowNo).Item(0))
