@@ -187,9 +187,9 @@ Partial Class DlgImportAssistentArticles
         '
         'ImportWithTitle
         '
-        Me.ImportWithTitle.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.ImportWithTitle.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.ImportWithTitle.EditValue = True
-        Me.ImportWithTitle.Location = New System.Drawing.Point(92, 105)
+        Me.ImportWithTitle.Location = New System.Drawing.Point(92, 72)
         Me.ImportWithTitle.Name = "ImportWithTitle"
         Me.ImportWithTitle.Properties.Caption = "Die Datei (siehe unten) hat Überschriftenzeile z.B. Artikelnummer, Preis, usw."
         Me.ImportWithTitle.Size = New System.Drawing.Size(452, 19)
