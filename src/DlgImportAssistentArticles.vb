@@ -225,6 +225,7 @@ Public Class DlgImportAssistentArticles
 
             If ListImport.ItemCount > 0 Then
                 ListImport.Enabled = True
+                cmdAssign.Enabled = True
             End If
         End If
     End Sub
@@ -288,9 +289,9 @@ Public Class DlgImportAssistentArticles
         If e.Page Is WizardPage0 Then
 
         ElseIf e.Page Is WizardPage1 Then
-            ' Next stays disabled on entering this page until edImportFile_EditValueChanged
-            ' accepts a file.
-            WizardPage1.AllowNext = False
+            ' Without a chosen file Next is disabled on entering this page;
+            ' edImportFile_EditValueChanged enables it once it accepts a file.
+            If edImportFile.Text = "" Then WizardPage1.AllowNext = False
         ElseIf e.Page Is Me.WizardPage2 Then
 
             ' Clearing the assignments is what lets Analyse match names again, since it only acts
@@ -468,13 +469,14 @@ Public Class DlgImportAssistentArticles
                     End If
                 Else
                     If s.Length > 0 Then
+                        c2 = 0
                         For i As Integer = 0 To s.Length - 1
                             If s.Chars(i) = separator Then
                                 c2 += 1
                             End If
                         Next
-                        If c2 >= c1 Then
-                            ok = ok And strict
+                        If c2 < c1 Then
+                            ok = ok And Not strict
                         End If
                     End If
                 End If
