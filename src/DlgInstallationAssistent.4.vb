@@ -86,6 +86,8 @@ Partial Public Class DlgInstallationAssistent
         ' Only printer type 2 shows the expert settings group.
         If BonPrinterType.EditValue = 2 Then
             BonExpertGrp.Visible = True
+        Else
+            BonExpertGrp.Visible = False
         End If
     End Sub
 
@@ -108,7 +110,9 @@ Partial Public Class DlgInstallationAssistent
             If .ShowDialog = Windows.Forms.DialogResult.OK Then
                 BonLogoPath.Text = .FileName
 
+                Dim oldImage As System.Drawing.Image = BonLogoPic.Image
                 BonLogoPic.Image = System.Drawing.Image.FromFile(BonLogoPath.Text)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
 
             End If
         End With
