@@ -178,7 +178,7 @@ Public Class DlgKassieren
         ' A missing profile value leaves the card terminal off.
         Dim setPar As Object = CConfiguration.SysGetProfile("CC System OnOff", "")
 
-        If setPar Is Nothing Then
+        If setPar Is Nothing OrElse setPar.ToString() = "" Then
             Me.CCPaymentOnOff = False
         Else
             Me.CCPaymentOnOff = CBool(setPar)
@@ -254,10 +254,10 @@ Public Class DlgKassieren
                 topayAdditional = Me.Coupon
                 topayBalance = topayBack - topayAdditional
 
-                ' Change larger than the bill can only come from an oversized coupon. Example: Sum
+                ' Change larger than the bill with a coupon above the bill means an oversized coupon. Example: Sum
                 ' 20, Coupon 50 gives Back 30 and a balance of 10 to issue as credit. The coupon
                 ' is cut to Sum and the dialog stays open for a second confirmation.
-                If topayBack > 0 And topayBack > Me.Sum Then
+                If topayBack > 0 And topayBack > Me.Sum AndAlso Me.Coupon > Me.Sum Then
                     topayBalance = topayBack - Me.Sum
                     MsgBox("Das Ausbezahlen eines Gutscheines ist nicht möglich." + vbLf + "Es muss eine Gutschrift in Höhe des folg. Restbetrages ausgestellt werden:" +
                             vbLf + topayBalance.ToString, vbOKOnly + vbInformation, "ACHTUNG")
@@ -307,6 +307,7 @@ Public Class DlgKassieren
                             ' With terminal use off, card, transfer and debit kinds close straight
                             ' away with the entered amount.
                             If CCPaymentOnOff Then
+                                If CCTerminal Is Nothing Then Me.ActivateCCTerminal()
 
                                 'kartenzahlung durchführen
                                 Me.Wait.Visible = True
@@ -341,8 +342,9 @@ Public Class DlgKassieren
                                         Return
                                         '++++++ Ende wenn nein, dann Zahlungsart wechseln zu bar ++++++++++
                                     ElseIf ec_term = Windows.Forms.DialogResult.Cancel Then
-                                        ' Closes the checkout without payment; the terminal is not
-                                        ' disconnected on this path.
+                                        ' Closes the checkout without payment and disconnects the
+                                        ' terminal.
+                                        Me.DeactivateCCTerminal()
                                         Me.DialogResult = Windows.Forms.DialogResult.Cancel
                                         Me.Close()
                                         Return
@@ -364,6 +366,7 @@ Public Class DlgKassieren
 
                     End Select
 
+                    Me.DeactivateCCTerminal()
                     Me.DialogResult = Windows.Forms.DialogResult.OK
                     Me.Close()
                 End If
@@ -709,11 +712,12 @@ Public Class DlgKassieren
 
                     Me.Coupon = couponEncash.EncashValue
                     If Me.k_zahlweise.EditValue = 2 Then
-                        Me.Given = Me.Sum - Me.Coupon
+                        Me.Given = 0
+                        Me.GivenEC = Me.Sum - Me.Coupon
                     Else
                         Me.Given = 0
                     End If
-                    Me.Back = -(Me.Sum - Me.Coupon - Me.Given - Me.Credit)
+                    Me.Back = -(Me.Sum - Me.Coupon - Me.Given - Me.Credit - Me.GivenEC)
 
                 End If
             End If
@@ -731,9 +735,9 @@ Public Class DlgKassieren
     End Sub
 
     Private Sub k_gegeben_EC_Leave(sender As System.Object, e As System.EventArgs) Handles k_gegeben_EC.Leave, k_iban.Leave
-        ' On leaving the field the card amount is never below Sum minus cash. Example: Sum 50,
+        ' On leaving the field the card amount is never below Sum minus coupon, credit and cash. Example: Sum 50,
         ' Given 20, GivenEC 10 becomes 30.
-        If Me.GivenEC < Me.Sum - Me.Given Then Me.GivenEC = Me.Sum - Me.Given
+        If Me.GivenEC < Me.Sum - Me.Coupon - Me.Credit - Me.Given Then Me.GivenEC = Me.Sum - Me.Coupon - Me.Credit - Me.Given
     End Sub
 
     Private Sub MaskForIban_SelectedIndexChanged(sender As Object, e As EventArgs) Handles maskForIban.SelectedIndexChanged
