@@ -214,11 +214,20 @@ Public Class DlgKundensuche
         ElseIf e.KeyCode = Keys.Enter Then
             ' Enter in a filter field takes the highlighted row directly, without offering to
             ' create a customer.
-            Dim rowNumber As Integer = custGrid.GetSelectedRow()
-            Dim customerID As Integer = CInt(custGrid.GetRowColumnValue(rowNumber, "id"))
+            selectedCustomer.clear()
 
-            selectedCustomer.id = customerID
-            selectedCustomer.retrieve()
+            If custGrid.RowCount > 0 Then
+                Dim rowNumber As Integer = custGrid.GetSelectedRow()
+                Dim customerID As Integer = CInt(custGrid.GetRowColumnValue(rowNumber, "id"))
+
+                selectedCustomer.id = customerID
+                selectedCustomer.retrieve()
+            End If
+
+            If selectedCustomer.id = 0 Then
+                selectedCustomer.nachname = edFamilyName.Text
+                selectedCustomer.vorname = edFirstName.Text
+            End If
 
             Me.DialogResult = DialogResult.OK
             Me.Close()
