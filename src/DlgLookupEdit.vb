@@ -4,10 +4,10 @@ Public Class DlgLookupEdit
 
     Dim edittext As String
     ''' <summary>
-    ''' Shared, so every open instance of this dialog uses the table name passed to the most recent
+    ''' Per instance, so every open instance of this dialog uses the table name passed to its own
     ''' constructor.
     ''' </summary>
-    Shared tabname As String
+    Dim tabname As String
     Dim list As List(Of CLookup)
     Dim myDb As CDbObjectGeneric
 
@@ -136,7 +136,7 @@ Public Class DlgLookupEdit
             Dim selectedId = CInt(ObjectList.SelectedRows(0).Cells(0).Value)
 
             If selectedId > 0 Then
-                Dim description = CStr(ObjectList.SelectedRows(0).Cells(1).Value)
+                Dim description = Convert.ToString(ObjectList.SelectedRows(0).Cells(1).Value)
 
                 ' Nothing is saved here; the database update happens in CellEndEdit once editing
                 ' finishes.
@@ -152,7 +152,7 @@ Public Class DlgLookupEdit
             Dim selectedId = CInt(ObjectList.SelectedRows(0).Cells(0).Value)
 
             If selectedId > 0 Then
-                Dim description = CStr(ObjectList.SelectedRows(0).Cells(1).Value)
+                Dim description = Convert.ToString(ObjectList.SelectedRows(0).Cells(1).Value)
 
 
                 If Not myDb Is Nothing Then
