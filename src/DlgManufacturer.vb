@@ -77,7 +77,9 @@ Public Class DlgManufacturer
                 EditIt.Visible = False
             End If
 
-        Catch
+        Catch ex As Exception
+            Sms_pro_artikelDataSet.hersteller.RejectChanges()
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             EditIt.Visible = False
         End Try
     End Sub
