@@ -50,7 +50,7 @@ Public Class DlgNewEmployee
 
 	Private Sub dlgAnualHoliday_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dlgEntryDate.EditValueChanged, dlgAnualHoliday.EditValueChanged
 		Dim entrydate As Date = Me.dlgEntryDate.EditValue
-		Dim tage As Decimal = 365 - entrydate.DayOfYear
+		Dim tage As Decimal = New Date(entrydate.Year, 12, 31).DayOfYear - entrydate.DayOfYear + 1
 		' Prorates annual leave over the days left and rounds to the nearest half day, e.g. 30
 		' days with 183 left gives 15.04, doubled 30.08, rounded 30, halved 15.0.
 		Dim holidayThisYear As Decimal = Math.Round(Me.dlgAnualHoliday.EditValue / 365 * tage * 2) / 2
