@@ -92,7 +92,7 @@ Public Class DlgNewVacation
 		' Special leave skips the balance check, and so does constructing with
 		' checkRemainingVacation False.
 		If _check AndAlso Val(VacationDays.Text) > Me.poolOfAvailableDays And Sonderurlaub.Checked = False Then
-			MsgBox("Der Mitarbeiter hat nur noch " + Me.edRemainingDays.Text + " Tage Urlaub zur Verfügung. Bitte korrigieren Sie die Zeitspanne", MsgBoxStyle.OkOnly, "Achtung")
+			MsgBox("Der Mitarbeiter hat nur noch " + Me.poolOfAvailableDays.ToString() + " Tage Urlaub zur Verfügung. Bitte korrigieren Sie die Zeitspanne", MsgBoxStyle.OkOnly, "Achtung")
 		Else
 			' Equal start and end dates are a valid one-day period.
 			If Me.until >= Me.start Then
