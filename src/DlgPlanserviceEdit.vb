@@ -136,7 +136,7 @@ Public Class DlgPlanserviceEdit
         ' Services and their tasks are loaded in one session. CTaskPlanningData is connected to
         ' the same session before the retrieval starts.
         CPlanServiceData._session.Begin()
-
+        Try
         CTaskPlanningData.ConnectToSession(CPlanServiceData._session)
         Dim dblocal As New CDbSession("system")
         Dim sl As List(Of CLookup) = dblocal.GetLookupWithBez("zielgruppe_lu")
@@ -154,8 +154,10 @@ Public Class DlgPlanserviceEdit
             Next
             
         End If
+        Finally
         CPlanServiceData._session.Finish()
         CTaskPlanningData.DisconnectFromSession()
+        End Try
     End Sub
 
     
@@ -226,10 +228,12 @@ Public Class DlgPlanserviceEdit
                     Select Case .SelectedNode.Tag.GetType.Name
                         Case "CLookup"
                             Dim service As CPlanServiceData = NewPlanservice(.SelectedNode.Tag)
-                            Dim Tn As TreeNode = New TreeNode(service.ToString)
-                            Tn.Tag = service
-                            .SelectedNode.Nodes.Add(Tn)
-                            .SelectedNode.Expand()
+                            If service IsNot Nothing Then
+                                Dim Tn As TreeNode = New TreeNode(service.ToString)
+                                Tn.Tag = service
+                                .SelectedNode.Nodes.Add(Tn)
+                                .SelectedNode.Expand()
+                            End If
                         Case "CPlanServiceData"
                             NewDetailPlanning(.SelectedNode.Tag)
                             ' The task nodes are rebuilt from the service's task list, so the new
@@ -331,6 +335,7 @@ Public Class DlgPlanserviceEdit
         Dim session As CDbSession = CPlanServiceData._session
         CTaskPlanningData.ConnectToSession(session)
         session.Begin()
+        Try
         saveTree(root)
         ' Only objects with an id above 0 exist in the database. Objects removed before they were
         ' ever saved are skipped.
@@ -349,8 +354,10 @@ Public Class DlgPlanserviceEdit
                 End If
             Next
         End If
+        Finally
         session.Finish()
         CTaskPlanningData.DisconnectFromSession()
+        End Try
     End Sub
 
     ''' <summary>
