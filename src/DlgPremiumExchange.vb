@@ -88,6 +88,7 @@ Public Class DlgPremiumExchange
 
     Private Sub GridView1_CellValueChanging(sender As System.Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridView1.CellValueChanging
         If e.Column.FieldName = "check" Then
+            GridView1.PostEditor()
             CalculateSum()
         End If
     End Sub

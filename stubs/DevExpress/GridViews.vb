@@ -270,6 +270,15 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return If(i < 0, XtraGrid.GridControl.InvalidRowHandle, i)
         End Function
 
+        ''' <summary>Rows show in handle order and groups are shown as sorting only, so no handle is a group row.</summary>
+        Public Function IsGroupRow(rowHandle As Integer) As Boolean
+            Return False
+        End Function
+
+        Public Function GetVisibleIndex(rowHandle As Integer) As Integer
+            Return rowHandle
+        End Function
+
         Public Function GetFocusedDataSourceRowIndex() As Integer
             Return GetDataSourceRowIndex(_focused)
         End Function
@@ -566,6 +575,17 @@ Namespace DevExpress.XtraGrid.Views.Base
             If GridControl IsNot Nothing AndAlso GridControl.Inner.IsCurrentCellInEditMode Then Return GridControl.Inner.EndEdit()
             Return True
         End Function
+
+        ''' <summary>Writes the value being edited to the data source now (inside CellValueChanging too).</summary>
+        Public Sub PostEditor()
+            If _pending Is Nothing Then
+                CloseEditor()
+                Return
+            End If
+            Dim p = _pending
+            _pending = Nothing
+            SetRowCellValue(p.RowHandle, p.Column, p.Value)
+        End Sub
 
         Public Function UpdateCurrentRow() As Boolean
             CloseEditor()
@@ -880,13 +900,18 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
         End Sub
 
+        Private _pending As CellValueChangedEventArgs
+
         Friend Overridable Sub OnCellValuePushed(e As DataGridViewCellValueEventArgs)
             Dim c = TryCast(GridControl.Inner.Columns(e.ColumnIndex).Tag, GridColumn)
             If c Is Nothing OrElse Not IsValidRowHandle(e.RowIndex) Then Return
             Dim v = e.Value
             If c.ColumnEdit IsNot Nothing Then v = GridEditorHelper.ParseText(c.ColumnEdit, v, GetRowCellValue(e.RowIndex, c))
             Dim a As New CellValueChangedEventArgs(e.RowIndex, c, v)
+            _pending = a
             RaiseEvent CellValueChanging(Me, a)
+            If _pending Is Nothing Then Return
+            _pending = Nothing
             Try
                 SetRowCellValue(e.RowIndex, c, v)
             Catch ex As Exception
