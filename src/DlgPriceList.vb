@@ -86,8 +86,10 @@ Public Class DlgPriceList
             Else
                 EditIt.Visible = False
             End If
-        Catch
+        Catch ex As Exception
+            Sms_pro_serviceDataSet.preisliste_lu.RejectChanges()
             EditIt.Visible = False
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
 
     End Sub
