@@ -12,10 +12,12 @@ Public Class DlgPrintReceipt
 
         Me.InitializeComponent()
         printData = _printData
-        Me.dbBelegnr = printData.invoiceNumber
-        Me.dbDate = CStr(printData.invoiceDate)
         Me.showDia = _showDia
-        Me.isStorno = printData.needsCashBackTicket
+        If printData IsNot Nothing Then
+            Me.dbBelegnr = printData.invoiceNumber
+            Me.dbDate = CStr(printData.invoiceDate)
+            Me.isStorno = printData.needsCashBackTicket
+        End If
         Me.Cancel_Button.Visible = True
 
 
@@ -59,7 +61,7 @@ Public Class DlgPrintReceipt
         Dim pOTBonLaenge As Object = CConfiguration.SysGetProfile("Invoice Ticket Column Count", "")
         Dim invoicePrinterType As Object = CConfiguration.SysGetProfile("Invoice Printer Type", "")
         ' A missing profile value counts as type 1, which is not a POS printer.
-        Dim printerType As Integer = IIf(invoicePrinterType Is Nothing, 1, invoicePrinterType)
+        Dim printerType As Integer = IIf(String.IsNullOrEmpty(CStr(invoicePrinterType)), 1, invoicePrinterType)
 
         Dim errorInitialize As Boolean = False
 
@@ -69,7 +71,7 @@ Public Class DlgPrintReceipt
             If printerType = 1 Then 'Drucker nicht POS Printer
                 ' A column count of 2 selects the compact thermal layout. Any other value,
                 ' including none, selects the endless one.
-                If pOTBonLaenge = 2 Then
+                If Not String.IsNullOrEmpty(CStr(pOTBonLaenge)) AndAlso pOTBonLaenge = 2 Then
                     printer = New CTicketThermoPrinterCompact
                 Else
                     printer = New CTicketThermoPrinterEndless
