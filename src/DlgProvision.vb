@@ -60,9 +60,9 @@ Public Class DlgProvision
     End Sub
 
     Private Sub provPercent_EditValueChanged(sender As Object, e As EventArgs)
-        If provModell.EditValue = 2 Then
-            ' Example: salary 2000 and 10 percent give a minimum of 200.
-            Dim minABs As Decimal = provSalery.EditValue / provPercent.EditValue
+        If provModell.EditValue = 2 AndAlso provPercent.EditValue > 0 Then
+            ' Example: salary 2000 and 10 percent give a minimum of 20000.
+            Dim minABs As Decimal = provSalery.EditValue * 100 / provPercent.EditValue
             If provAbs.EditValue < minABs Then
                 MsgBox("Bei diesem Prozentwert der Provision muss der Mindestumsatz " & Format(minABs, "c2") & " sein. Es wird automatisch auf diesen Wert angepasst.", 0, "Provisionsgrenzen")
                 provAbs.EditValue = minABs
