@@ -47,7 +47,7 @@ Public Class DlgProvisionAssist
         Public Property factor As Decimal
             Get
                 If asFactor Then
-                    factor = factor
+                    factor = _factor
                 Else
                     ' Throws DivideByZeroException when salery is zero, as Decimal division does.
                     factor = _euro / salery
