@@ -171,10 +171,13 @@ Partial Public Class DlgRTFTemplate
         If changedData Then
             result = CType(MsgBox("Die Daten wurden verändert. Möchten Sie die Änderungen speichern?", MsgBoxStyle.YesNoCancel, "Hinweis"), System.Windows.Forms.DialogResult)
             If result = System.Windows.Forms.DialogResult.Yes Then
+                Dim focusedHandle As Integer = EmailTemplateGridView.FocusedRowHandle
                 save()
-                ' After saving, the list is reloaded and the same template is focused again.
+                ' After saving, the list is reloaded and the row that was focused in the grid is focused again.
+                openingForm = True
                 Me.RTFTableAdapter.Fill(Me.Sms_pro_templatesDataSet.RTF)
-                setCurrentTemplate(currentTemplate.id)
+                EmailTemplateGridView.FocusedRowHandle = focusedHandle
+                openingForm = False
             ElseIf result = System.Windows.Forms.DialogResult.No Then
                 changedData = False
             End If
@@ -222,6 +225,7 @@ Partial Public Class DlgRTFTemplate
             ' An empty path gives a blank portrait A4 document.
             If currentTemplate.content = "" Then
                 Content.Text = ""
+                Content.Options.DocumentSaveOptions.CurrentFileName = ""
                 Content.Document.Sections(0).Page.PaperKind = PaperKind.A4
                 Content.Document.Sections(0).Page.Landscape = False
             Else
@@ -233,9 +237,12 @@ Partial Public Class DlgRTFTemplate
                         Content.LoadDocument(currentTemplate.content, DevExpress.XtraRichEdit.DocumentFormat.PlainText)
                     End If
                 Else
-                    ' A missing file only shows a message; the editor keeps the document it had
-                    ' before.
+                    ' A missing file shows a message and clears the editor, so saving asks for a
+                    ' file name.
                     MsgBox(String.Format("Die Datei '{0}' existiert nicht. Bitte suchen Sie die Datei und speichern Sie die Vorlage erneut ab.", currentTemplate.content))
+                    Content.Text = ""
+                    Content.Options.DocumentSaveOptions.CurrentFileName = ""
+                    currentTemplate.content = ""
                 End If
             End If
         Else
@@ -269,7 +276,9 @@ Partial Public Class DlgRTFTemplate
         Else
             ' A template without a file asks the user for a file name, and that name becomes the
             ' stored path below.
-            Content.SaveDocumentAs()
+            If Not Content.SaveDocumentAs() Then
+                Return
+            End If
         End If
         currentTemplate.description = Description.Text
         currentTemplate.content = Content.Options.DocumentSaveOptions.CurrentFileName
@@ -291,10 +300,10 @@ Partial Public Class DlgRTFTemplate
         If r < 0 Then
             Return
         End If
-        ' The binding source index is used as the grid row handle, which matches only while the
-        ' view is not sorted, grouped or filtered.
+        ' The binding source index is converted to the grid row handle of that record.
+        r = EmailTemplateGridView.GetRowHandle(r)
         EmailTemplateGridView.FocusedRowHandle = r
-        EmailTemplateGridView.TopRowIndex = r
+        EmailTemplateGridView.TopRowIndex = EmailTemplateGridView.GetVisibleIndex(r)
         FillDetailWithData(id)
     End Sub
 

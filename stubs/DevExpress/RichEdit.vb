@@ -94,16 +94,17 @@ Namespace DevExpress.XtraRichEdit
             Options.DocumentSaveOptions.CurrentFileName = fileName
         End Sub
 
-        ''' <summary>Asks for a file name (rtf or txt) and saves there.</summary>
-        Public Sub SaveDocumentAs()
+        ''' <summary>Asks for a file name (rtf or txt) and saves there; False when cancelled.</summary>
+        Public Function SaveDocumentAs() As Boolean
             Using dlg As New SaveFileDialog()
                 dlg.Filter = "Rich Text Format (*.rtf)|*.rtf|Text (*.txt)|*.txt"
                 dlg.DefaultExt = "rtf"
                 dlg.FileName = Options.DocumentSaveOptions.CurrentFileName
-                If dlg.ShowDialog() <> DialogResult.OK Then Return
+                If dlg.ShowDialog() <> DialogResult.OK Then Return False
                 SaveDocument(dlg.FileName, If(dlg.FileName.EndsWith(".txt", StringComparison.OrdinalIgnoreCase), DocumentFormat.PlainText, DocumentFormat.Rtf))
+                Return True
             End Using
-        End Sub
+        End Function
 
         ''' <summary>The text laid out on pages of the first section's paper size and margins.</summary>
         Friend Function CreatePrintDocument() As PrintDocument
