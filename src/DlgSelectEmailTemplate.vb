@@ -62,7 +62,7 @@ Public Class DlgSelectEmailTemplate
     End Sub
 
     Private Sub cmdNewTemplate_Click(sender As Object, e As EventArgs) Handles cmdNewTemplate.Click
-        Dim dlg As New DlgEmailNewTemplate
+        Using dlg As New DlgEmailNewTemplate
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim template As New CTemplate.CEmailTemplate
             template.description = dlg.Description.Text
@@ -73,6 +73,7 @@ Public Class DlgSelectEmailTemplate
             ' duplicates.
             Me.EmailTableAdapter.Fill(Me.Sms_pro_templatesDataSet.Email)
         End If
+        End Using
     End Sub
 
     Private Sub cmdEditTemplate_Click(sender As Object, e As EventArgs) Handles cmdEditTemplate.Click
@@ -80,7 +81,7 @@ Public Class DlgSelectEmailTemplate
     End Sub
 
     Private Sub OpenEmailTemplate()
-        Dim dlg As New DlgEmailNewTemplate
+        Using dlg As New DlgEmailNewTemplate
         ' Nothing is opened when the list has no selected row.
         If Me.edTemplateListView.SelectedRowsCount > 0 Then
             Dim EditID As Integer
@@ -99,6 +100,7 @@ Public Class DlgSelectEmailTemplate
                 Me.EmailTableAdapter.Fill(Me.Sms_pro_templatesDataSet.Email)
             End If
         End If
+        End Using
     End Sub
 
 End Class
