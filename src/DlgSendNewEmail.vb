@@ -71,11 +71,13 @@ Public Class DlgSendNewEmail
         End If
         Me.ProgressBar.Visibility = BarItemVisibility.Never
         Me.Send.Enabled = True
-        ' The dialog closes with OK whether or not SendMail succeeded. A failure is reported only
-        ' in the message box.
-        Me.Close()
+        ' The dialog closes with OK only when SendMail succeeded. A failure is reported in the
+        ' message box and the dialog stays open.
+        If ret Then
+            Me.Close()
 
-        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+            Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        End If
     End Sub
 
     Public Sub OnProgress(ByVal percentage As Decimal)
