@@ -62,12 +62,12 @@ Public Class DlgTreatmentEdit
       MitarbeiterTableAdapter.FillByActivityAndID(Sms_pro_employeeDataSet.mitarbeiter, 0, currentTreatment.EmployeeId)
     End If
 
+    ' FillByBesuch, FillData and UpdateDatasource read treatmentId, so it is set here before the
+    ' article fill, InitData and FillData run.
+    treatmentId = currentTreatment.id
+
     'Fill artikel
     Me.Behandlung_artikelTableAdapter.FillByBesuch(Me.Sms_pro_customerDataSet.behandlung_artikel, treatmentId)
-
-    ' FillData and UpdateDatasource read treatmentId, so it is set here before InitData and
-    ' FillData run.
-    treatmentId = currentTreatment.id
 
     dlgSum.EditValue = currentTreatment.Sum
     dlgDiscount.EditValue = currentTreatment.Discount
@@ -219,7 +219,7 @@ Public Class DlgTreatmentEdit
       ' Callers read hasError and errMessage after the dialog closes, and the dialog still returns
       ' OK.
       hasError = True
-      errMessage = "Die Änderung konnte nicht gespeichert werden, da mindestens eine Zeile in der Positionsliste leere Einträge hat."
+      errMessage = "Die Änderung konnte nicht gespeichert werden: " & ex.Message
       MsgBox(errMessage, MsgBoxStyle.OkOnly, "Fehler")
     End Try
 
