@@ -245,7 +245,7 @@ Public Class DlgTseSetup
       End If
       ' If the stored manufacturer's module turns up on a drive, only the drive letter is updated
       ' (OnlyDrive) and the rest of this method is skipped.
-      If Not String.IsNullOrEmpty(cDrive) And Not cDrive = DriveTse.Text Then
+      If Not String.IsNullOrEmpty(cDrive) And Not cDrive = CStr(config.TseDrive) Then
         NameTse.Text = config.Manufacturer
         DriveTse.Text = cDrive
         TseDriveAuto.Checked = config.TseDriveAuto
@@ -262,10 +262,19 @@ Public Class DlgTseSetup
         ' Otherwise the module is set up again with the stored values. Client ID becomes editable
         ' and the Test button is hidden.
         MsgBox("Es muss ein Selbsttest der TSE durchgeführt werden, der ein wenig dauern kann.")
-        Cursor.Current = Cursors.WaitCursor
-        Dim ErrorCode = CTseManager.Manager.TestIfTseIsAccessable(config.Manufacturer, CStr(config.TseDrive))
-        Dim b1 As Boolean = (ErrorCode <> CTseAPIBase.TseErrorCode.TSE_ERROR_NOERROR)
-        Cursor.Current = Cursors.Default
+        If Not IsNothing(CTseManager.Manager) Then
+          Cursor.Current = Cursors.WaitCursor
+          Dim ErrorCode = CTseManager.Manager.TestIfTseIsAccessable(config.Manufacturer, CStr(config.TseDrive))
+          Dim b1 As Boolean = (ErrorCode <> CTseAPIBase.TseErrorCode.TSE_ERROR_NOERROR) And (ErrorCode <> CTseAPIBase.TseErrorCode.TSE_ERROR_CLIENT_NOT_REGISTERED)
+          Cursor.Current = Cursors.Default
+          If b1 Then
+            MsgBox(String.Format("Auf die TSE kann nicht zugegriffen werden. " + vbNewLine + "Fehler: {0} " + vbNewLine + "Bitte wenden Sie sich an den Support", CTseManager.Manager.GetErrorMessage(CInt(ErrorCode))))
+            dialogState = State.GeneralError
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
+            Me.Close()
+            Return
+          End If
+        End If
         MsgBox(String.Format("Die TSE {0} wurde gefunden, ist aber noch nicht initialisiert obwohl schon Konfigurationsdaten vorliegen. Die TSE muss erneut initialisiert werden.", config.Manufacturer))
         LoginDataGroup.Enabled = True
         ClientTse.Enabled = True
