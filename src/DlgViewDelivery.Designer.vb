@@ -175,7 +175,7 @@ Partial Class DlgViewDelivery
         Me.colspeicherdatum.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.colspeicherdatum.FieldName = "speicherdatum"
         Me.colspeicherdatum.Name = "colspeicherdatum"
-        Me.colspeicherdatum.SortMode = DevExpress.XtraGrid.ColumnSortMode.DisplayText
+        Me.colspeicherdatum.SortMode = DevExpress.XtraGrid.ColumnSortMode.Value
         Me.colspeicherdatum.Visible = True
         Me.colspeicherdatum.VisibleIndex = 0
         Me.colspeicherdatum.Width = 108
