@@ -103,6 +103,7 @@ Public Class DlgWordLetter
             Me.WordTableAdapter.Fill(Me.Sms_pro_templatesDataSet.Word)
 
         End If
+        frmDlg.Dispose()
     End Sub
 
     Private Sub WordTemplates_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles WordTemplates.CellDoubleClick
@@ -141,6 +142,7 @@ Public Class DlgWordLetter
 
             End If
         End If
+        frmDlg.Dispose()
     End Sub
 
 
