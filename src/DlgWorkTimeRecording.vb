@@ -47,7 +47,8 @@ Public Class DlgWorkTimeRecording
     Private Sub DlgWorkTimeRecording_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Not comeFlag Then
             Dim defBreak As Integer
-            defBreak = CInt(CConfiguration.SysGetProfile("WorkTimeRecordingLunchBreak", ""))
+            Dim breakSetting As String = CConfiguration.SysGetProfile("WorkTimeRecordingLunchBreak", "")
+            If breakSetting <> "" Then defBreak = CInt(breakSetting)
 
             todaysWorkTime = CWorkTimeRecording.retrieveByEmployeeAndDay(emplId, day)
             If Not todaysWorkTime Is Nothing Then
@@ -82,7 +83,9 @@ Public Class DlgWorkTimeRecording
             edDayLabel.Enabled = False
             todaysWorkTime = CWorkTimeRecording.retrieveByEmployeeAndDay(emplId, day)
             ed = New CEmployeeData(emplId)
-            edComeLabel.Text = String.Format("{0:t}", todaysWorkTime.enter)
+            If todaysWorkTime IsNot Nothing Then
+                edComeLabel.Text = String.Format("{0:t}", todaysWorkTime.enter)
+            End If
         End If
     End Sub
 
