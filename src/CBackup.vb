@@ -65,7 +65,7 @@ Public Class CBackup
                         fileName = dbPath & "\" & dbase.FileName
                         flist.Add(fileName)
                     Next dbase
-                    dlg.Compress(flist, zipName, GetZipPasswort(), dlg.dbNames)
+                    If Not dlg.Compress(flist, zipName, GetZipPasswort(), dlg.dbNames) Then zipName = ""
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Fehler")
                     ' An empty result tells callers that no backup file was written.
@@ -106,7 +106,7 @@ Public Class CBackup
                 fi.Delete()
             Next dbase
             ' Extracts into the data folder with the same password used for creating backups.
-            dlg.Uncompress(ZipFileName, dbPath, GetZipPasswort())
+            If Not dlg.Uncompress(ZipFileName, dbPath, GetZipPasswort()) Then errString = "Die Sicherung konnte nicht entpackt werden."
         Catch ex As Exception
             errString = ex.Message
         End Try

@@ -13,13 +13,15 @@ Public Class DlgZip
             ' Compress.
             If password <> "" Then
                 objImportZipFile.EncryptPassword = password
+                objImportZipFile.DecryptPassword = password
                 objImportZipFile.Encryption = 0
                 objImportZipFile.PasswordProtect = True
             End If
-            objImportZipFile.OpenZip(strZipFileName)
-            objImportZipFile.Unzip(strLocation)
+            Dim success As Boolean = objImportZipFile.OpenZip(strZipFileName)
+            If success Then success = (objImportZipFile.Unzip(strLocation) >= 0)
 
             objImportZipFile.CloseZip()
+            Return success
         Catch ex As Exception
             Throw New Exception(ex.Message)
         End Try
@@ -47,7 +49,7 @@ Public Class DlgZip
                 ' Missing files are collected instead of aborting at once, so the error lists all
                 ' of them, one path per line.
                 If IO.File.Exists(fileName) Then
-                    success = objExportZipFile.AppendOneFileOrDir(fileName, False)
+                    success = objExportZipFile.AppendOneFileOrDir(fileName, False) And success
                 Else
                     ' Dateien die nicht existieren werden später in einer Fehlermeldung ausgegeben
                     filesmissing &= fileName & vbNewLine
@@ -62,9 +64,9 @@ Public Class DlgZip
 
             ' The archive is written only after every file has been checked, so a missing file
             ' throws before WriteZip is reached.
-            success = objExportZipFile.WriteZip()
+            success = objExportZipFile.WriteZip() And success
             objExportZipFile.CloseZip()
-            Return True
+            Return success
         Catch ex As Exception
             objExportZipFile.CloseZip()
             If filesmissing <> "" Then

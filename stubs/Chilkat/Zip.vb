@@ -8,6 +8,7 @@ Namespace Chilkat
     Public Class Zip
 
         Public Property EncryptPassword As String = ""
+        Public Property DecryptPassword As String = ""
         ''' <summary>0 = none/classic (the program only sets 0).</summary>
         Public Property Encryption As Integer
         Public Property PasswordProtect As Boolean
@@ -66,7 +67,7 @@ Namespace Chilkat
             Try
                 Dim count As Integer = 0
                 Using zf As New ZipFile(_path)
-                    If Not String.IsNullOrEmpty(EncryptPassword) Then zf.Password = EncryptPassword
+                    If Not String.IsNullOrEmpty(DecryptPassword) Then zf.Password = DecryptPassword
                     For Each entry As ZipEntry In zf
                         Dim target As String = Path.Combine(dir, entry.Name)
                         If entry.IsDirectory Then
