@@ -7,7 +7,7 @@ Public Class DsfinvkExporter
     ''' example month 3 gives "3_&lt;year&gt;". The subfolder is created if missing.
     ''' </summary>
     Public Shared Sub ExecuteCashAccountExport(month As Integer, year As Integer)
-        Dim folder As String = String.Format("{0}\\{1}_{2}", GetBackupPath, month, year)
+        Dim folder As String = String.Format("{0}\{1}_{2}", GetBackupPath, month, year)
 
         If IO.Directory.Exists(folder) = False Then
             IO.Directory.CreateDirectory(folder)
