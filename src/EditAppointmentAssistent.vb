@@ -106,9 +106,12 @@ Public Class EditAppointmentAssistent
                 If NewCustomer.Visible AndAlso NewCustomer.Checked Then
                     Using dlg As New DlgNewCustomer(Familyname.Text + "," + ChristianName.Text)
                         dlg.dlgSex.EditValue = Gender.EditValue
-                        dlg.ShowDialog()
-                        currentCustomer = dlg.getCustomerData
-                        currentCustomer.insert()
+                        If dlg.ShowDialog() = DialogResult.OK Then
+                            currentCustomer = dlg.getCustomerData
+                            If currentCustomer IsNot Nothing Then currentCustomer.insert()
+                        Else
+                            currentCustomer = Nothing
+                        End If
                     End Using
                 Else
                     currentCustomer = New CCustomerData
@@ -151,6 +154,7 @@ Public Class EditAppointmentAssistent
             Next
 
         End If
+        FillDetailList()
     End Sub
 
     ''' <summary>
@@ -180,6 +184,10 @@ Public Class EditAppointmentAssistent
         ElseIf e.Page.Name = WizardPage1.Name Then
             ' This must run before the description below, which reads currentCustomer.
             SetCustomer()
+            If currentCustomer Is Nothing Then
+                e.Handled = True
+                Exit Sub
+            End If
             FillPlannedServices(False)
             WizardPage2.DescriptionText = String.Format("Wählen Sie die durchzuführenden Dienstleistungen für {0} aus. Die Tätigkeiten werden automatisch ermittelt.", currentCustomer.ToString)
 
