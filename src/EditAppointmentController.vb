@@ -206,14 +206,14 @@ Public Class EditAppointmentController
 
     Private Property SourceCustomerState() As Integer
         Get
-            Dim obj As Object = SourceAppointment.CustomFields("state")
+            Dim obj As Object = SourceAppointment.CustomFields("status")
             If Not Convert.IsDBNull(obj) Then
                 If obj IsNot Nothing Then Return CInt(obj)
             End If
             Return Nothing
         End Get
         Set(ByVal value As Integer)
-            SourceAppointment.CustomFields("state") = value
+            SourceAppointment.CustomFields("status") = value
         End Set
     End Property
 
@@ -269,7 +269,7 @@ Public Class EditAppointmentController
         ' the form opens.
         AppointmentPlaceOf = rd.agency
         ' Any send mode other than 0 turns on collecting changed appointments for e-mail.
-        EmailSync = CConfiguration.SysGetProfile("SubsidiarySync SendMode", "") <> 0
+        EmailSync = Val(CConfiguration.SysGetProfile("SubsidiarySync SendMode", "")) <> 0
         ' The list is shared, so entries left from an earlier form are dropped here.
         aptlist.Clear()
     End Sub
@@ -318,6 +318,7 @@ Public Class EditAppointmentController
                 calrodex.MdiTerminplaner.this.SendChangedAppointmentsAsEmail(aptlist)
             End If
         Catch ex As Exception
+            MsgBox("Fehler beim Speichern: " + ex.Message)
         End Try
 
     End Sub
@@ -342,12 +343,12 @@ Public Class EditAppointmentController
                         apt.Start = apt.Start.AddDays(dayDiff.Days)
                         apt.Start = apt.Start.AddMinutes(timeSpan.TotalMinutes)
                         apt.CustomFields("VIP") = EditedAppointmentCopy.CustomFields("VIP")
-                        apt.CustomFields("blocked") = EditedAppointmentCopy.CustomFields("blocked")
+                        apt.CustomFields("blockiert") = EditedAppointmentCopy.CustomFields("blockiert")
                         apt.CustomFields("status") = EditedAppointmentCopy.CustomFields("status")
                         apt.CustomFields("Agency") = EditedAppointmentCopy.CustomFields("Agency")
                         apt.CustomFields("KundenID") = EditedAppointmentCopy.CustomFields("KundenID")
                         apt.CustomFields("Kundenname") = EditedAppointmentCopy.CustomFields("Kundenname")
-                        If Not EditedAppointmentCopy.CustomFields("Geburtstag").Equals(Nothing) Then apt.CustomFields("Geburtstag") = EditedAppointmentCopy.CustomFields("Geburtstag")
+                        If EditedAppointmentCopy.CustomFields("Geburtstag") IsNot Nothing Then apt.CustomFields("Geburtstag") = EditedAppointmentCopy.CustomFields("Geburtstag")
                         apt.EndUpdate()
                         If EmailSync Then aptlist.Add(New CSyncInfo(CStr(apt.CustomFields("GUID")), CSyncMethod.Updated))
                     End If
@@ -370,8 +371,8 @@ Public Class EditAppointmentController
         If Not Convert.IsDBNull(o.CustomFields("VIP")) Then
             If o.CustomFields("VIP") <> Me.EditedAppointmentCopy.CustomFields("VIP") Then changed = True
         End If
-        If Not Convert.IsDBNull(o.CustomFields("blocked")) Then
-            If o.CustomFields("blocked") <> Me.EditedAppointmentCopy.CustomFields("blocked") Then changed = True
+        If Not Convert.IsDBNull(o.CustomFields("blockiert")) Then
+            If o.CustomFields("blockiert") <> Me.EditedAppointmentCopy.CustomFields("blockiert") Then changed = True
         End If
         If Not Convert.IsDBNull(o.CustomFields("status")) Then
             If o.CustomFields("status") <> Me.EditedAppointmentCopy.CustomFields("status") Then changed = True
@@ -382,11 +383,20 @@ Public Class EditAppointmentController
         If Not Convert.IsDBNull(o.CustomFields("label")) Then
             If o.CustomFields("label") <> Me.EditedAppointmentCopy.CustomFields("label") Then changed = True
         End If
+        If Not Convert.IsDBNull(o.CustomFields("KundenID")) Then
+            If Not Object.Equals(o.CustomFields("KundenID"), Me.EditedAppointmentCopy.CustomFields("KundenID")) Then changed = True
+        End If
+        If Not Convert.IsDBNull(o.CustomFields("Kundenname")) Then
+            If Not Object.Equals(o.CustomFields("Kundenname"), Me.EditedAppointmentCopy.CustomFields("Kundenname")) Then changed = True
+        End If
+        If Not Convert.IsDBNull(o.CustomFields("Geburtstag")) Then
+            If Not Object.Equals(o.CustomFields("Geburtstag"), Me.EditedAppointmentCopy.CustomFields("Geburtstag")) Then changed = True
+        End If
         Return changed
     End Function
 
     Public Overrides Sub DeleteAppointment()
-        Dim aptsOfTheDay As AppointmentBaseCollection = GetSubAppointmentsOfTheDay(EditedAppointmentCopy.Start)
+        Dim aptsOfTheDay As AppointmentBaseCollection = GetSubAppointmentsOfTheDay(SourceAppointment.Start)
         Dim deleteerror As MsgBoxResult = MsgBoxResult.Yes
         Dim reason = "???"
         ' The reason is asked for before the question about other parts. Cancelling this dialog
@@ -448,7 +458,7 @@ Public Class EditAppointmentController
         ' matches.
         If predCustomerID = "" And predCustomerName = "" Then Return False
         ' Both ID and name must match. The same name under another ID is not grouped.
-        If apt.CustomFields("KundenID").ToString = predCustomerID Then
+        If Convert.ToString(apt.CustomFields("KundenID")) = predCustomerID Then
             If apt.CustomFields("Kundenname") = predCustomerName Then
                 Return True
             End If
