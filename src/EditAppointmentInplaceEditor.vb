@@ -86,16 +86,8 @@ Public Partial Class EditAppointmentInplaceEditor
         End Sub
 
         Private Sub AppointmentLabelEdit_KeyDown(sender As Object, e As KeyEventArgs)
-            If Not appointmentLabelEdit.IsPopupOpen Then
+            If Not appointmentLabelEdit.IsPopupOpen AndAlso Not edtCustomerName.IsPopupOpen AndAlso Not edtPlannedDL.IsPopupOpen Then
                 Editor_KeyDown(sender, e)
-            Else
-                If Not edtCustomerName.IsPopupOpen Then
-                    Editor_KeyDown(sender, e)
-                Else
-                    If Not edtPlannedDL.IsPopupOpen Then
-                        Editor_KeyDown(sender, e)
-                    End If
-                End If
             End If
         End Sub
 
@@ -192,7 +184,7 @@ Public Partial Class EditAppointmentInplaceEditor
             ' Width 0 leaves the popup width free. Each row gets at least 20 pixels and the height
             ' is capped at 400, so 12 services need 240 and 30 services get 400.
             Dim popupSize As System.Drawing.Size = _
-                New System.Drawing.Size(0, Math.Min(400, services.Count * Math.Max(Me.edtPlannedDL.Font.Height, 20)))
+                New System.Drawing.Size(0, Math.Min(400, If(services Is Nothing, 0, services.Count) * Math.Max(Me.edtPlannedDL.Font.Height, 20)))
             Me.edtPlannedDL.Properties.PopupFormMinSize = popupSize
 
             ' The planned services sit between the first "(" and the first ")" of the subject, the
