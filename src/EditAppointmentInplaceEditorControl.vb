@@ -92,7 +92,7 @@ Public Class EditAppointmentInplaceEditorControl
         Dim result As New Rectangle(r.Left, editorTop, editorWidth, editorHeight)
         ' If the right side overflows the scheduler, the popup flips to the left of the
         ' appointment with a wider gap in DayView.
-        If controlBounds.Right < r.Right Then
+        If controlBounds.Right < result.Right Then
             Dim offsetValue As Integer = 8
             If TypeOf control.ActiveView Is DayView Then
                 offsetValue = 12
