@@ -145,7 +145,9 @@ Public Class EditSpecialAppointmentForm
 		controller.CustomerBlocked = True
 		controller.Subject = "bockiert"
 		controller.Description = txDescription.Text
-		controller.ResourceId = CType(txResources.SelectedItem, DevExpress.XtraEditors.Controls.ComboBoxItem).Value
+		If txResources.SelectedItem IsNot Nothing Then
+			controller.ResourceId = CType(txResources.SelectedItem, DevExpress.XtraEditors.Controls.ComboBoxItem).Value
+		End If
 
 		controller.ApplyChanges()
 
@@ -278,6 +280,5 @@ Public Class EditSpecialAppointmentForm
 	End Sub
 
 	Private Sub EditSpecialAppointmentForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-		btnOK_Click(sender, Nothing)
 	End Sub
 End Class
