@@ -36,7 +36,7 @@ Public Class GermanEditorsLocalizer
             Case DevExpress.XtraEditors.Controls.StringId.PictureEditMenuDelete
                 Return "Löschen"
             Case DevExpress.XtraEditors.Controls.StringId.PictureEditMenuSave
-                Return "Rückgängig"
+                Return "Speichern ..."
 
             Case DevExpress.XtraEditors.Controls.StringId.PictureEditMenuLoad
                 Return "Öffnen ..."
@@ -176,6 +176,7 @@ Public Class CExport(Of T As CDbSessionObject)
                 End If
             Catch ex As Exception
                 sLine += IIf(first, "", ";")
+                first = False
             End Try
         Next
         ' The stream stays open after each line, so closing it is up to the caller.
@@ -196,7 +197,9 @@ Public Class CExport(Of T As CDbSessionObject)
 
         ' ExportAll opens its own stream, which replaces any stream assigned before, and it closes
         ' that stream at the end.
+        If ExportStream IsNot Nothing Then ExportStream.Close()
         ExportStream = New StreamWriter(filename, False, System.Text.Encoding.Unicode)
+        Try
 
         ' For a deferred LINQ query, Count enumerates the sequence once more before the export
         ' loop.
@@ -251,13 +254,16 @@ Public Class CExport(Of T As CDbSessionObject)
                         sLine += ";" & valueString
                     End If
                 Catch ex As Exception
-                    sLine += ";" & valueString
+                    sLine += IIf(first, "", ";")
+                    first = False
                 End Try
             Next
             ExportStream.WriteLine(sLine)
         Next
+        Finally
         ' Closing flushes the buffered lines to the file.
         ExportStream.Close()
+        End Try
 
         ' The progress text is cleared before the bar is hidden.
         CGlobalProgressBar.comment("")
