@@ -96,7 +96,7 @@ Public Class ExportTableGoDB(Of ExportType As {CDbSessionObject, New})
     Private Sub WriteColumnTypeToXMLHelper(ByVal columnName As String, ByVal columnType As DbType, ByVal xmlType As String, ByRef xmlParent As Chilkat.Xml)
         Dim newChild = xmlParent.NewChild(xmlType, "")
         newChild.NewChild("Name", columnName)
-        ' Types not listed here, such as String or Int64, get only a Name element with no type
+        ' Types not listed here, such as Int64, get only a Name element with no type
         ' child.
         Select Case columnType
             Case DbType.Int16, DbType.Int32
@@ -118,7 +118,7 @@ Public Class ExportTableGoDB(Of ExportType As {CDbSessionObject, New})
             Case DbType.Byte
                 newChild.NewChild("Numeric", "")
                 Exit Select
-            Case DbType.AnsiString
+            Case DbType.AnsiString, DbType.String
                 newChild.NewChild("AlphaNumeric", "")
                 Exit Select
             Case DbType.Currency, DbType.Decimal, DbType.Double, DbType.Single
