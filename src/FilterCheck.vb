@@ -72,6 +72,7 @@ Public Class FilterCheck
     End Sub
 
     Public Function GetFilter() As CSqlFilter
+        sqlInst = New CSqlFilter
         sqlInst = GetFilterClause()
         Return sqlInst
     End Function
@@ -134,9 +135,9 @@ Public Class FilterCheck
 
                 ' now check if string empty - add it
                 If wherestr <> "" Then
-                    ' Only attributes before the last one get a trailing " AND ".
-                    If count < list.Count Then
-                        filterClause = filterClause + "(" + wherestr + ") AND "
+                    ' Every attribute group after the first non-empty one gets a leading " AND ".
+                    If filterClause <> "" Then
+                        filterClause = filterClause + " AND (" + wherestr + ")"
                     Else
                         filterClause = filterClause + "(" + wherestr + ")"
                     End If
