@@ -18,8 +18,8 @@ Public Class GermanGridLocalizer
     End Property
 
     ''' <summary>
-    ''' Every branch returns without calling the base class. An id missing from the list below
-    ''' therefore shows as an empty string, not as the English default. To translate a further id,
+    ''' Every listed branch returns without calling the base class. An id missing from the list below
+    ''' falls back to the base class's English default. To translate a further id,
     ''' add both a resource entry and a Case here.
     ''' </summary>
     Public Overrides Function GetLocalizedString(ByVal id As DevExpress.XtraGrid.Localization.GridStringId) As String
@@ -599,9 +599,9 @@ Public Class GermanGridLocalizer
                 Return My.Resources.GridStringId.WindowErrorCaption
 
             ' Every id not listed above lands here, including ids added to the enum later. They
-            ' render as empty text, because the base class's English default is not consulted.
+            ' fall back to the base class's English default.
             Case Else
-                ret = ""
+                ret = MyBase.GetLocalizedString(id)
                 Return ret
         End Select
     End Function
