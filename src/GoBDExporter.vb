@@ -49,7 +49,7 @@ Public Class GoBDExporter
         Dim excludeReceiptIO As New List(Of String) From {
                 "runningTurnover", "signatureValue", "signatureCount"
                 }
-        exportMgr.AddExportTable(Of CReceiptIO)("rechnung", "ReceiptIO", "Kassenbon", Nothing)
+        exportMgr.AddExportTable(Of CReceiptIO)("rechnung", "ReceiptIO", "Kassenbon", excludeReceiptIO)
 
         ' Each registered table is exported in registration order to <tablename>.csv in path.
         exportMgr.ExportTables(DateFrom, DateUntil, path)
