@@ -28,7 +28,7 @@ Public Class HolidayCalculator
         Dim temp = CConfiguration.SysGetProfile("CalculationMethodHolidays", "")
         Dim CalcType As HolidayCalculationType
         ' When no setting is stored, CalcType keeps its default 0, so the hourly base is used.
-        If Not temp Is Nothing Then CalcType = CInt(temp)
+        If Not temp Is Nothing AndAlso CStr(temp) <> "" Then CalcType = CInt(temp)
         If (CalcType = HolidayCalculationType.HourlyBase) Then
             Return (calcUrlaubHourlyBase(beginn, ende))
         Else
