@@ -375,7 +375,7 @@ Friend Class LocalizationManager
 
                 translateRibbon(CType(c, DevExpress.XtraBars.Ribbon.RibbonControl), locFile)
 
-            ElseIf helpClassName.Contains("GridControl") Then
+            ElseIf helpClassName.Contains("GridControl") AndAlso TypeOf c Is GridControl Then
 
                 translateGrid(CType(c, GridControl), locFile)
 
@@ -508,7 +508,7 @@ Friend Class LocalizationManager
 
                             'DevExpress.XtraEditors.BaseButton
                             Dim h As BaseButton = TryCast(c, BaseButton)
-                            If h.Tag IsNot Nothing And h.Tag <> "" Then
+                            If h.Tag IsNot Nothing AndAlso CStr(h.Tag) <> "" Then
                                 helpString = GetLocalizedString(locFile, CInt(h.Tag))
                                 If helpString <> "" Then
                                     h.Text = helpString
@@ -637,7 +637,7 @@ Friend Class LocalizationManager
 
     ''' <summary>
     ''' Unlike translateComponents, this version has no exception handling, so any failure leaves
-    ''' the method. It has no GridControl branch and sends any class name containing "Ribbon" to
+    ''' the method. It has no GridControl branch and sends ribbon controls to
     ''' translateRibbon. Its recursion goes into translateComponents, so only the first level
     ''' follows these rules.
     ''' </summary>
@@ -666,7 +666,7 @@ Friend Class LocalizationManager
 
                 translateVGrid(CType(c, VGridControl), locFile)
 
-            ElseIf helpClassName.Contains("Ribbon") Then
+            ElseIf helpClassName.Contains("Ribbon") AndAlso TypeOf c Is DevExpress.XtraBars.Ribbon.RibbonControl Then
 
                 translateRibbon(CType(c, DevExpress.XtraBars.Ribbon.RibbonControl), locFile)
 
