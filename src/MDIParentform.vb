@@ -26,7 +26,7 @@ Partial Public Class MdiTerminplaner
         Dim address As String = ""
         Dim msgList As New List(Of CMessData)
         Dim subject As String = ""
-        If Not IsNothing(AsyncEmailThread) Then
+        If Not IsNothing(AsyncEmailThread) AndAlso Not EmailThread.IsBusy Then
             AsyncEmailThread.Dispose()
         End If
 
@@ -110,6 +110,7 @@ Partial Public Class MdiTerminplaner
 
                     Catch ex As Exception
                         e.Cancel = True
+                        MsgBox(ex.Message)
                     End Try
                 End Using
             End If
@@ -172,8 +173,10 @@ Partial Public Class MdiTerminplaner
         Dim schedulerObject As MdiTerminplaner = constThreadVar.aScheduler
         If Not worker.CancellationPending Then
             Try
-                constThreadVar.aFrame.RBarSynchronizing.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-                constThreadVar.aFrame.ApplicationStatusBar.Refresh()
+                constThreadVar.aFrame.Invoke(New MethodInvoker(Sub()
+                                                                   constThreadVar.aFrame.RBarSynchronizing.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                                                                   constThreadVar.aFrame.ApplicationStatusBar.Refresh()
+                                                               End Sub))
                 If Not IsNothing(constThreadVar) Then
                     Dim ret As Boolean
                     ret = constThreadVar.eMailReceiver.ReceiveMail(False)
@@ -195,9 +198,12 @@ Partial Public Class MdiTerminplaner
 
             Catch ex As Exception
                 e.Cancel = True
+                MsgBox(ex.Message)
             Finally
-                constThreadVar.aFrame.RBarSynchronizing.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-                constThreadVar.aFrame.ApplicationStatusBar.Refresh()
+                constThreadVar.aFrame.Invoke(New MethodInvoker(Sub()
+                                                                   constThreadVar.aFrame.RBarSynchronizing.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                                                                   constThreadVar.aFrame.ApplicationStatusBar.Refresh()
+                                                               End Sub))
                 If constThreadVar.canBeDisposed Then
                     constThreadVar.Dispose()
                 End If
@@ -576,7 +582,9 @@ Namespace DravaNia.SalonPilot
         <STAThread()> _
         Shared Sub Main()
 
-            Dim _args() As String = Environment.CommandLine.Split(" "c)
+            Dim _cmdArgs() As String = Environment.GetCommandLineArgs()
+            Dim _args(_cmdArgs.Length - 2) As String
+            Array.Copy(_cmdArgs, 1, _args, 0, _args.Length)
 
             ' fix for bug in DevExpress:
             System.Threading.Thread.CurrentThread.CurrentUICulture = System.Threading.Thread.CurrentThread.CurrentCulture
