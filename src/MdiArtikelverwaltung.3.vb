@@ -52,6 +52,7 @@ Partial Public Class MdiArtikelverwaltung
                 End If
             End If
         Catch ex As Exception
+            MsgBox("Die Artikel konnten nicht geladen werden. Grund: " & ex.Message)
         End Try
     End Sub
 
@@ -219,17 +220,22 @@ Partial Public Class MdiArtikelverwaltung
             ' Retrieval and transientClone run inside one session. Every plugin receives the same
             ' list and the same file name.
             CArticleData._session.Begin()
-            Dim conv_data As List(Of SalonpilotPluginInterface.CArticleImportData) = New List(Of SalonpilotPluginInterface.CArticleImportData)
-            Dim article_data As IList(Of CArticleData) = CType(CArticleData.retrieveList(""), System.Collections.IEnumerable).Cast(Of CArticleData)()
-            For Each a In article_data
-                conv_data.Add(a.transientClone)
-            Next
-            For Each _plugin In importPlugins
-                _plugin.ExportArticleData(_file, conv_data)
-            Next
-            CArticleData._session.Finish()
-            conv_data.Clear()
-            article_data.Clear()
+            Try
+                Dim conv_data As List(Of SalonpilotPluginInterface.CArticleImportData) = New List(Of SalonpilotPluginInterface.CArticleImportData)
+                Dim article_data As IList(Of CArticleData) = CType(CArticleData.retrieveList(""), System.Collections.IEnumerable).Cast(Of CArticleData)()
+                For Each a In article_data
+                    conv_data.Add(a.transientClone)
+                Next
+                For Each _plugin In importPlugins
+                    _plugin.ExportArticleData(_file, conv_data)
+                Next
+                CArticleData._session.Finish()
+                conv_data.Clear()
+                article_data.Clear()
+            Catch
+                CArticleData._session.Finish()
+                Throw
+            End Try
         End If
     End Sub
 
@@ -259,7 +265,7 @@ Partial Public Class MdiArtikelverwaltung
     End Sub
 
     Private Sub RBarOpenInventory_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarInventoryOpen.ItemClick
-        Dim dlg As New DlgOpenInventory(DlgOpenInventory.ButtonState.open)
+        Using dlg As New DlgOpenInventory(DlgOpenInventory.ButtonState.open)
         Dim _selectedInventory As Integer
         If dlg.ShowDialog() = DialogResult.OK Then
             _selectedInventory = dlg.selectedInventory
@@ -277,10 +283,11 @@ Partial Public Class MdiArtikelverwaltung
                 End If
             End If
         End If
+        End Using
     End Sub
 
     Private Sub RBarInventoryDelete_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarInventoryDelete.ItemClick
-        Dim dlg As New DlgOpenInventory(DlgOpenInventory.ButtonState.delete)
+        Using dlg As New DlgOpenInventory(DlgOpenInventory.ButtonState.delete)
         Dim _selectedInventory As Integer
         If dlg.ShowDialog() = DialogResult.OK Then
             _selectedInventory = dlg.selectedInventory
@@ -288,6 +295,7 @@ Partial Public Class MdiArtikelverwaltung
                 CInventory.Create.RemoveInventory(_selectedInventory)
             End If
         End If
+        End Using
     End Sub
 
     ''' <summary>
