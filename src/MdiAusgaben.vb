@@ -299,7 +299,7 @@ Public Class MdiAusgaben
             Select Case dlg.ShowMsg()
                 Case CMsgBox.DialogResultType.Button1
                     RBarBook_ItemClick(RBarBook, e)
-                    InitForm()
+                    If CreditListGridView.RowCount = 0 Then InitForm()
                 Case CMsgBox.DialogResultType.Button2
                     InitForm()
                 Case CMsgBox.DialogResultType.Cancel
@@ -331,7 +331,7 @@ Public Class MdiAusgaben
             Select Case dlg.ShowMsg()
                 Case CMsgBox.DialogResultType.Button1
                     RBarBook_ItemClick(RBarBook, e)
-                    InitForm()
+                    If CreditListGridView.RowCount = 0 Then InitForm()
                 Case CMsgBox.DialogResultType.Button2
                     InitForm()
                 Case CMsgBox.DialogResultType.Cancel
