@@ -220,6 +220,7 @@ Public Class MdiBank
         ' The same range always gives the same name, so an earlier file is overwritten.
         Dim fullpath As String = CApplicationManager.CommonAppDataPath + String.Format("\Geldtransferkonto {0:d}-{1:d}.pdf", dateFrom, dateTo)
         report.ExportToPdf(fullpath)
+        report.Dispose()
 
         ' The mail dialog only opens if the export actually produced the file.
         If System.IO.File.Exists(fullpath) Then
