@@ -135,6 +135,10 @@ Partial Public Class MdiDienstleistungen
             ' SelectedValue is Nothing while the list is binding. Reloading only on a different
             ' group keeps the current service when the same group is clicked again.
             If ServiceGroupList.SelectedValue IsNot Nothing AndAlso _currentSelectedServiceGroupValue <> ServiceGroupList.SelectedValue Then
+                If Me.SaveWithQuestion() = System.Windows.Forms.DialogResult.Cancel Then
+                    ServiceGroupList.SelectedValue = _currentSelectedServiceGroupValue
+                    Return
+                End If
                 Me.DienstleistungTableAdapter.SucheDienstleistungstyp(Me.Sms_pro_serviceDataSet.dienstleistung, ServiceGroupList.SelectedValue)
                 DLtyp.Text = ServiceGroupList.Text
 
@@ -158,6 +162,16 @@ Partial Public Class MdiDienstleistungen
 
     Private Sub Dienstleistungen_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Dienstleistungen.SelectedIndexChanged
         If _currentSelectedServiceValue <> Dienstleistungen.SelectedValue Then
+            Dim curtext As String = Dienstleistungen.Text
+            If Me.SaveWithQuestion() = System.Windows.Forms.DialogResult.Cancel Then
+                Dienstleistungen.SelectedValue = _currentSelectedServiceValue
+                Return
+            End If
+            ' Saving reloads the list, so the chosen entry is found again by its text.
+            Dim index As Integer = Dienstleistungen.FindStringExact(curtext, 0)
+            If (index >= 0) Then
+                Dienstleistungen.SelectedIndex = index
+            End If
             _currentSelectedServiceValue = Dienstleistungen.SelectedValue
             ' workaround : silentupdate
             currentService.clear()
@@ -377,7 +391,9 @@ Partial Public Class MdiDienstleistungen
                 EditIt.Visible = False
             End If
         Catch ex As Exception
+            Me.Sms_pro_serviceDataSet.dienstleistung_typ_lu.RejectChanges()
             EditIt.Visible = False
+            MsgBox(String.Format("Die Dienstleistungsart konnte nicht umbenannt werden. Grund:{0}{1}", Microsoft.VisualBasic.vbLf, ex.Message))
         End Try
 
     End Sub
@@ -515,12 +531,12 @@ Partial Public Class MdiDienstleistungen
         Dim _value As Object = dbBnc_nummer.Text
         Dim _vglService As New CServiceData
         _vglService.retrieveByBarcode(_value)
-        ' Saving is blocked only when the found record's bnc differs from the entered text; a
-        ' match with the same bnc is accepted.
+        ' Saving is blocked only when a non-empty barcode belongs to a record other than the
+        ' current one; a match with the current record is accepted.
         If _vglService.id > 0 Then
             ' Dienstleistung mit diesem BCode gefunden...
             ' Datensätze vergleichen, sofern es nicht der aktuelle Datensatz ist, Fehlermeldung
-            If _value <> _vglService.bnc Then
+            If _value <> "" AndAlso _vglService.id <> dbId.EditValue Then
                 dbBnc_nummer.Focus()
                 CMsgBallon.Create(dbBnc_nummer, "Dieser Barcode ist bereits bei einer " &
                                   "Dienstleistung oder einem Artikel in Verwendung",
@@ -547,6 +563,10 @@ Partial Public Class MdiDienstleistungen
 
             If _dlgResult = System.Windows.Forms.DialogResult.Yes Then
                 save()
+                ' A refused or failed save keeps the changes and is treated like Cancel.
+                If changedArticle Then
+                    _dlgResult = System.Windows.Forms.DialogResult.Cancel
+                End If
             End If
             If _dlgResult <> System.Windows.Forms.DialogResult.Cancel Then
                 changedArticle = False
@@ -559,7 +579,10 @@ Partial Public Class MdiDienstleistungen
                 _dlgResult = CType(MsgBox("Die veränderten Daten sind noch nicht gespeichert. Möchten Sie speichern?", MsgBoxStyle.YesNoCancel, "Daten speichern?"), System.Windows.Forms.DialogResult)
                 If _dlgResult = System.Windows.Forms.DialogResult.Yes Then
                     save()
-
+                    ' A refused or failed save keeps the changes and is treated like Cancel.
+                    If changedArticle Then
+                        _dlgResult = System.Windows.Forms.DialogResult.Cancel
+                    End If
                 End If
                 If _dlgResult <> System.Windows.Forms.DialogResult.Cancel Then
                     changedArticle = False
@@ -608,8 +631,6 @@ Partial Public Class MdiDienstleistungen
             ' When CheckBarcode fails, nothing is written and the change flags stay set.
             If CheckBarcode() Then
 
-                changedArticle = False
-                editingNewArticle = False
                 GetServiceFromForm()
                 currentService.update(False)
                 ' update reports failures through hasError, not by throwing; the throw routes them
@@ -617,6 +638,8 @@ Partial Public Class MdiDienstleistungen
                 If currentService.hasError Then
                     Throw New System.Exception(currentService.errMessage)
                 End If
+                changedArticle = False
+                editingNewArticle = False
                 Me.DienstleistungTableAdapter.SucheDienstleistungstyp(Me.Sms_pro_serviceDataSet.dienstleistung, Me.ServiceGroupList.SelectedValue)
 
             End If
@@ -632,6 +655,9 @@ Partial Public Class MdiDienstleistungen
     ''' Dienstleistungen_SelectedIndexChanged.
     ''' </summary>
     Private Sub NewDienstleistung()
+        If Me.SaveWithQuestion() = System.Windows.Forms.DialogResult.Cancel Then
+            Return
+        End If
         Dim _group As Integer = ServiceGroupList.SelectedValue
         Dim _service As New CServiceData
         _service.name = CServiceData.getUniqueName("Neue Dienstleistung")
