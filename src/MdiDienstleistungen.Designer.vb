@@ -7,7 +7,7 @@ Partial Class MdiDienstleistungen
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Dim control As ApplicationFrame = CType(Me.MdiParent, ApplicationFrame)
 
-        control.disposeServiceverwaltung()
+        If control IsNot Nothing Then control.disposeServiceverwaltung()
 
 
         Try
