@@ -39,12 +39,21 @@ Public Class MdiEmailTemplate
 
     Private Sub EmailTemplateGridView_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles EmailTemplateGridView.FocusedRowChanged
         If openingForm Then Exit Sub
-        ' The prompt runs before the detail fields are overwritten, so unsaved edits of the
-        ' previously focused template can still be saved.
-        SaveWithQuestion()
         Dim rowhandle As Integer = e.FocusedRowHandle
         Dim id As Integer = EmailTemplateGridView.GetRowCellValue(rowhandle, "id")
-        FillDetailWithData(id)
+        ' The prompt runs before the detail fields are overwritten, so unsaved edits of the
+        ' previously focused template can still be saved.
+        If SaveWithQuestion() = Windows.Forms.DialogResult.Cancel Then
+            openingForm = True
+            EmailTemplateGridView.FocusedRowHandle = e.PrevFocusedRowHandle
+            openingForm = False
+            Exit Sub
+        End If
+        If EmailTemplateGridView.FocusedRowHandle = rowhandle Then
+            FillDetailWithData(id)
+        Else
+            setCurrentTemplate(id)
+        End If
 
 
     End Sub
@@ -59,6 +68,7 @@ Public Class MdiEmailTemplate
     End Sub
 
     Private Sub RBarNew_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarNew.ItemClick
+        If SaveWithQuestion() = Windows.Forms.DialogResult.Cancel Then Exit Sub
         ' Holds a snapshot so a failed insert restores the previous template.
         Dim storeTemplate As New CEmailTemplate
         Try
@@ -74,16 +84,18 @@ Public Class MdiEmailTemplate
             setCurrentTemplate(currentTemplate.id)
 
         Catch ex As Exception
+            openingForm = False
             currentTemplate.assign(storeTemplate)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hinweis")
         End Try
     End Sub
 
 
     Private Sub Field_EditValueChanged(sender As Object, e As EventArgs) Handles Subject.EditValueChanged, Description.EditValueChanged, Content.EditValueChanged
-        ' A value edited back to its OldEditValue clears the flag again.
+        ' A value edited back to its OldEditValue leaves the flag as it is, since other fields may still be changed.
         If Not openingForm AndAlso CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue <> CType(sender, DevExpress.XtraEditors.BaseEdit).OldEditValue Then
             changedData = True
-        Else
+        ElseIf openingForm Then
             changedData = False
         End If
     End Sub
@@ -91,9 +103,10 @@ Public Class MdiEmailTemplate
     Private Sub RBarInsertAdress_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarInsertAdress.ItemClick
         Dim insert As String = "%anrede%"
         If Content.IsEditorActive Then
-            Content.Text = insertString(Content.Text, Content.SelectionStart, insert)
+            Dim pos As Integer = Content.SelectionStart
+            Content.Text = insertString(Content.Text, pos, insert)
             ' Moves the caret behind the placeholder so that repeated inserts follow each other.
-            Content.SelectionStart += insert.Length
+            Content.SelectionStart = pos + insert.Length
         End If
 
     End Sub
@@ -101,8 +114,9 @@ Public Class MdiEmailTemplate
     Private Sub RBarInsertDate_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarInsertDate.ItemClick
         Dim insert As String = "%datum%"
         If Content.IsEditorActive Then
-            Content.Text = insertString(Content.Text, Content.SelectionStart, insert)
-            Content.SelectionStart += insert.Length
+            Dim pos As Integer = Content.SelectionStart
+            Content.Text = insertString(Content.Text, pos, insert)
+            Content.SelectionStart = pos + insert.Length
         End If
 
     End Sub
@@ -110,8 +124,9 @@ Public Class MdiEmailTemplate
     Private Sub RBarInsertName_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RBarInsertName.ItemClick
         Dim insert As String = "%vorname% %nachname%"
         If Content.IsEditorActive Then
-            Content.Text = insertString(Content.Text, Content.SelectionStart, insert)
-            Content.SelectionStart += insert.Length
+            Dim pos As Integer = Content.SelectionStart
+            Content.Text = insertString(Content.Text, pos, insert)
+            Content.SelectionStart = pos + insert.Length
         End If
 
     End Sub
