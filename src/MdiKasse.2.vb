@@ -68,7 +68,18 @@ Partial Public Class MdiKasse
 
         ' Every button is rebuilt from the list, in list order, so the list order is the display
         ' order.
+        Dim oldControls(Me.QuickPanelControl.Controls.Count - 1) As Control
+        Me.QuickPanelControl.Controls.CopyTo(oldControls, 0)
         Me.QuickPanelControl.Controls.Clear()
+        For Each oldControl As Control In oldControls
+            If TypeOf oldControl Is SimpleButton Then
+                Dim oldButton As SimpleButton = DirectCast(oldControl, SimpleButton)
+                If oldButton.Image IsNot Nothing Then
+                    oldButton.Image.Dispose()
+                End If
+                oldButton.Dispose()
+            End If
+        Next
 
         For i As Integer = 0 To Me.quickpanel.Count - 1
 
@@ -190,6 +201,7 @@ Partial Public Class MdiKasse
             If Not Me.quickpanel Is Nothing Then
 
                 Dim quickAccess As CQuickAccess = Me.quickpanel.getQuickAccess(markedButton)
+                If quickAccess Is Nothing Then Return
                 Dim tempImage As Object = quickAccess.image
 
                 With dlg
@@ -358,7 +370,7 @@ Partial Public Class MdiKasse
         If drag AndAlso MenuItemChangeOrderQuickButtons.Checked Then
 
             Dim indexEndeBeiGeklickteEcke = New Point(dragButton.Top + e.X, dragButton.Left + e.Y)
-            Dim positionIndex = CalcPosition(indexEndeBeiGeklickteEcke)
+            Dim positionIndex = Math.Max(CalcPosition(indexEndeBeiGeklickteEcke), 1)
             Dim neuePosition = CalcPositionForButton(positionIndex)
             dragButton.Location = (neuePosition)
             ' The slot is one-based. The largest value CalcPosition returns is Count + 1, which
