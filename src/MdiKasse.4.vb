@@ -226,9 +226,9 @@ Partial Public Class MdiKasse
                 End If
             Next
         Catch ex As Exception
-            ' Any failure while building the list shows the missing-badge message. Entries added
+            ' Any failure while building the list shows the error that occurred. Entries added
             ' before the failure stay in the list.
-            MsgBox("Es gibt mindestens einen Mitarbeiter in Ihren Personaldaten, der keine Ausweisnummer hat. Bitte korrigieren Sie das.")
+            MsgBox("Fehler beim Laden der angemeldeten Mitarbeiter: " & ex.Message, MsgBoxStyle.Critical, "Fehler")
         End Try
 
 
@@ -459,10 +459,10 @@ Partial Public Class MdiKasse
 
                                     If Not .encashed Then
                                         ' The owner check only runs when the coupon names a
-                                        ' customer UID or name. A mismatch in either one asks the
-                                        ' user, and No abandons the whole key event.
+                                        ' customer UID or name. A mismatch in either given one asks
+                                        ' the user, and No abandons the whole key event.
                                         If (Not (.validForCustomer = "" And .validForCustomerName = "")) And
-                                           (currentCustomer.UID <> .validForCustomer Or currentCustomer.FullName <> .validForCustomerName) Then
+                                           ((.validForCustomer <> "" And currentCustomer.UID <> .validForCustomer) Or (.validForCustomerName <> "" And currentCustomer.FullName <> .validForCustomerName)) Then
                                             If MsgBox(String.Format("Hinweis: Kunde und Gutscheinbesitzer stimmen nicht überein. Der Gutschein ist für {0} ausgestellt." & vbCrLf & vbCrLf &
                                                       "Bestätigen Sie mit <OK>, wenn der Gutschein dennoch eingelöst werden soll.", .validForCustomerName), MsgBoxStyle.YesNo, "Hinweis") = MsgBoxResult.No Then
                                                 Exit Sub
@@ -711,6 +711,7 @@ Partial Public Class MdiKasse
 
         Catch ex As Exception
             Dim p As Object = 0
+            MsgBox(ex.Message, MsgBoxStyle.Critical, errMsg)
         End Try
 
     End Sub
@@ -725,7 +726,7 @@ Partial Public Class MdiKasse
                 FillProductList(cliData)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler")
         Finally
             If Not cliData Is Nothing Then cliData.Clear()
         End Try
