@@ -91,12 +91,16 @@ Partial Public Class MdiKasse
             If (Me.InvoiceListNewView.SelectedRowsCount > 0) Then
                 Dim userCheck = CUser.Create.LoginStorno("")
                 If userCheck Then
-                    ' If the dialog is cancelled, employeeId stays 0 and the change still goes
-                    ' ahead under that id.
+                    ' If the dialog is cancelled, employeeId stays 0 and the change is not made.
                     Dim employeeId As Integer = 0
                     Using dlg As New DlgEmployeeIdentification(DlgEmployeeIdentification.EMode.ActiveEmployees)
                         If dlg.ShowDialog = DialogResult.OK Then employeeId = dlg.SelectedEmployeeId
                     End Using
+                    If employeeId = 0 Then
+                        MsgBox("Umbuchung abgebrochen", MsgBoxStyle.OkOnly, "Hinweis")
+                        Me.CreditListNew.Focus()
+                        Exit Sub
+                    End If
                     Dim rowHandles As Integer() = Me.InvoiceListNewView.GetSelectedRows
                     Dim id As Integer = Me.InvoiceListNewView.GetRowCellValue(rowHandles(0), "id")
                     Dim bon As CIncomeValue = New CIncomeValue(id)
@@ -129,12 +133,15 @@ Partial Public Class MdiKasse
                                         balance.Update()
 
                                         CIncomeValue._session.Finish()
+                                        CProtocol.write(2, 3, employeeId, String.Format("Wechsel des Zahlungsmittels bei Kassenbon Nr {0}", bon.Beleg), GlobalCache.Now)
                                         SetKassenbestand()
                                         Dim _Customer As CCustomerData = Nothing
                                         ' Customer ids of 999990 and above print without loading
                                         ' customer data.
                                         If storno.CustomerId < 999990 Then _Customer = New CCustomerData(storno.CustomerId)
                                         CInvoice.Print(storno, _Customer, True, False)
+                                    Else
+                                        CIncomeValue._session.AbortSelect()
                                     End If
 
                                 Catch ex As Exception
@@ -142,9 +149,6 @@ Partial Public Class MdiKasse
                                     MsgBox(String.Format("Das Umbuchen EC<->BAR konnte nicht durchgeführt werden. Grund: {0}", ex.Message))
                                 Finally
                                 End Try
-                                ' This runs after the Try block, so the payment change is logged
-                                ' even when the exception handler ran.
-                                CProtocol.write(2, 3, employeeId, String.Format("Wechsel des Zahlungsmittels bei Kassenbon Nr {0}", bon.Beleg), GlobalCache.Now)
 
                             Case Else
 
@@ -168,6 +172,8 @@ Partial Public Class MdiKasse
                                             balance.Balance -= storno.byEC
                                         End If
                                         balance.Update()
+                                    Else
+                                        Throw New Exception("Der neue Kassenbon konnte nicht gespeichert werden.")
                                     End If
 
                                     CIncomeValue._session.Finish()
@@ -182,6 +188,7 @@ Partial Public Class MdiKasse
 
                                 Catch ex As Exception
                                     CIncomeValue._session.AbortSelect()
+                                    CBalance.DisconnectFromSession()
                                     MsgBox(String.Format("Das Umbuchen EC<->BAR konnte nicht durchgeführt werden. Grund: {0}", ex.Message))
                                 End Try
                         End Select
@@ -348,8 +355,8 @@ Partial Public Class MdiKasse
         If Not pos Is Nothing Then
             Dim CrLFErr As Object = False
 
-            ' If the decrease is refused, NewPosAmount stays 0, and the list updates below use 0.
-            Dim NewPosAmount As Integer = 0
+            ' If the decrease is refused, NewPosAmount keeps the current amount of the position.
+            Dim NewPosAmount As Integer = pos.Amount
             If Invoice.PositionAmountDecrease(pos, 1) Then
                 NewPosAmount = pos.Amount
                 Erfolg = True
@@ -484,7 +491,9 @@ Partial Public Class MdiKasse
                 newStock = CInt(CreditValue.GetValue("stockAmount"))
 
                 ' A stock item with zero stock cannot be added in the normal category.
-                If newStock = 0 AndAlso isStockware AndAlso Category = ECategory.Normal Then
+                If CrLFErr <> "" Then
+                    MsgBox(CrLFErr, MsgBoxStyle.OkOnly, "Warnung")
+                ElseIf newStock = 0 AndAlso isStockware AndAlso Category = ECategory.Normal Then
                     MsgBox("Artikel ist nicht auf Lager", MsgBoxStyle.OkOnly, "Warnung")
                 Else
                     If CreditProduct IsNot Nothing Then
@@ -517,7 +526,9 @@ Partial Public Class MdiKasse
             End If
             newStock = CInt(CreditValue.GetValue("stockAmount"))
 
-            If newStock = 0 AndAlso isStockware AndAlso Category = ECategory.Normal Then
+            If CrLFErr <> "" Then
+                MsgBox(CrLFErr, MsgBoxStyle.OkOnly, "Warnung")
+            ElseIf newStock = 0 AndAlso isStockware AndAlso Category = ECategory.Normal Then
                 MsgBox("Artikel ist nicht auf Lager", MsgBoxStyle.OkOnly, "Warnung")
             Else
                 If Invoice.AddProductToCreditlist_Ask4Price(CreditEAN, 1) Then sender(CurrentRow) = Not isSelected
@@ -728,7 +739,8 @@ Partial Public Class MdiKasse
     End Sub
 
     ''' <summary>
-    ''' Parks the current bill first if it has positions, then starts a new invoice. The customer is
+    ''' Parks the current bill first if it has positions, then starts a new invoice unless the bill
+    ''' is still there after parking. The customer is
     ''' set only when setUser succeeds. Returns whether a park was attempted.
     ''' </summary>
     Friend Function NewInvoiceWithAutoPark(ByVal userID As Integer, ByVal customerID As Integer, Optional customerByChanceName As String = "", Optional forceStylist As Boolean = False) As Boolean
@@ -736,6 +748,7 @@ Partial Public Class MdiKasse
         If MyCreditList.RowCount() > 0 Then
             parkBon = True
             Park()
+            If MyCreditList.RowCount() > 0 Then Return parkBon
         End If
         NewInvoice(False)
         If setUser(userID, forceStylist) Then
