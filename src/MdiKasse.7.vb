@@ -90,7 +90,7 @@ Partial Public Class MdiKasse
 
         Try
 
-            ' Errors are shown to the user here, while the cash check handler discards them.
+            ' Errors are shown to the user here.
             If CGScriptedBoolean.GetValue("CashCheckWithPwd") Then
                 Dim pwdOK As Boolean = CUser.Create.LoginStorno(string.format("Zum Durchführen eines Kassensturzes geben Sie bitte {0}das Storno-/Kassenaufsichtspasswort ein.", vbCrLf))
                 If pwdOK = True Then
@@ -138,6 +138,7 @@ Partial Public Class MdiKasse
             End If
 
         Catch x As Exception
+            MsgBox(string.format("Fehler beim Kassensturz: {0}", x.Message))
         End Try
     End Sub
 
@@ -167,10 +168,11 @@ Partial Public Class MdiKasse
     ''' </summary>
     Friend shared Function CloseCashAccount(cashClose As CCashCloseData, balance As CBalance) as Boolean
         dim result as Boolean = False
-        Dim dialog As New DlgCashCloseDaily(cashClose, balance, False, CCashAccount.CurrentCashAccount)
-        If dialog.ShowDialog() = DialogResult.OK Then
-            result = True
-        End If
+        Using dialog As New DlgCashCloseDaily(cashClose, balance, False, CCashAccount.CurrentCashAccount)
+            If dialog.ShowDialog() = DialogResult.OK Then
+                result = True
+            End If
+        End Using
         return result
     End Function
 
@@ -281,14 +283,17 @@ Partial Public Class MdiKasse
             If CGScriptedBoolean.GetValue("OpenDailyIncomeWithPwd") Then
                 Dim pwdOK As Boolean = CUser.Create().LoginStorno("Zum Anzeigen der Tageseinnahmen geben Sie bitte " + vbCrLf + "das Storno-/Kassenaufsichtspasswort ein.")
                 If pwdOK = True Then
-                    Dim dlg As New DlgDailyIncomes
-                    dlg.ShowDialog()
+                    Using dlg As New DlgDailyIncomes
+                        dlg.ShowDialog()
+                    End Using
                 End If
             Else
-                Dim dlg As New DlgDailyIncomes
-                dlg.ShowDialog()
+                Using dlg As New DlgDailyIncomes
+                    dlg.ShowDialog()
+                End Using
             End If
         Catch x As Exception
+            MsgBox(string.format("Fehler beim Anzeigen der Tageseinnahmen: {0}", x.Message))
         End Try
     End Sub
 
@@ -349,6 +354,7 @@ Partial Public Class MdiKasse
             End If
             MyCreditList.Focus()
         End If
+        dlg.Dispose()
     End Sub
 
     Private Sub MdiKasse_Shown(sender As Object, e As EventArgs) Handles Me.Shown
@@ -506,6 +512,7 @@ Partial Public Class MdiKasse
                 End If
             End If
         Catch x As Exception
+            MsgBox(string.format("Fehler bei der Passwortabfrage: {0}", x.Message))
         End Try
     End Sub
     Friend sub TicketsVisibility()
