@@ -78,6 +78,7 @@ Partial Public Class MdiKasse
         Try
             BucheAuswahl(serviceListGrid, 0)
         Catch
+            MessageBox.Show("Diese Leistung beinhaltet ein fehlerhaftes Feld. Bitte in der Verwaltung der Dienstleistungen überprüfen und ändern.", "Fehlerhafte Dienstleistung", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 
@@ -104,6 +105,7 @@ Partial Public Class MdiKasse
                 BucheAuswahl(serviceListGrid, 0)
             End If
         Catch ex As Exception
+            MessageBox.Show("Diese Leistung beinhaltet ein fehlerhaftes Feld. Bitte in der Verwaltung der Dienstleistungen überprüfen und ändern.", "Fehlerhafte Dienstleistung", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
 
     End Sub
