@@ -605,7 +605,7 @@ Partial Class MdiKasse
         Me.RibbonControlCashAccount.ExpandCollapseItem.Name = ""
         Me.RibbonControlCashAccount.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.RibbonControlCashAccount.ExpandCollapseItem, Me.RBarFindCustomer, Me.RBarChanceCustomer, Me.RBarStaffDiscountSales, Me.RBarCabinUse, Me.RBarPresentPrivate, Me.RBarNewInvoice, Me.RBarPark, Me.RBarReturnArticle, Me.RBarCash, Me.DbMitarbeiterID, Me.RBarClose, Me.RBarClosingCash, Me.RBarFreeBooking, Me.RBarDailyIncomeList, Me.RBarDiscount, Me.RBarDefaultStylistName, Me.RBarCheckPrice, Me.RBarQuickPayment, Me.BarButtonItem1, Me.BarButtonItem2, Me.RBarCashCheck, Me.RBarPremium, Me.RBarMenuMore, Me.BarButtonItem4, Me.RBarCoupon, Me.BarButtonItem3, Me.RBarCashInput, Me.RBarFunctions, Me.RBarNullBon, Me.RBarTip})
         Me.RibbonControlCashAccount.Location = New System.Drawing.Point(0, 0)
-        Me.RibbonControlCashAccount.MaxItemId = 50
+        Me.RibbonControlCashAccount.MaxItemId = 51
         Me.RibbonControlCashAccount.Name = "RibbonControlCashAccount"
         Me.RibbonControlCashAccount.Pages.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPage() {Me.RibbonPageCashAccount})
         Me.RibbonControlCashAccount.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemLookUpEdit1, Me.DbMitarbeiterIDRepository, Me.RepositoryItemComboBox1, Me.RepositoryItemTextEdit1})
@@ -1074,7 +1074,7 @@ Partial Class MdiKasse
         '
         Me.RBarNullBon.Caption = "Nullbon"
         Me.RBarNullBon.Glyph = My.Resources.Resources.printer1
-        Me.RBarNullBon.Id = 49
+        Me.RBarNullBon.Id = 50
         Me.RBarNullBon.Name = "RBarNullBon"
         '
         'RibbonPageCashAccount
