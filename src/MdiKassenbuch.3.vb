@@ -58,7 +58,7 @@ Partial Public Class MdiKassenbuch
             Dim currentDate As DateTime = start.Date
 
             ' If the period starts on or before cashData.billingDate, the balance starts from
-            ' sumOpen, otherwise from sumClose. The start row below always shows sumOpen.
+            ' sumOpen, otherwise from sumClose. The start row below shows the same starting balance.
             If start <= myJ.cashData.billingDate Then
                 dayIncome = myJ.cashData.sumOpen
             Else
@@ -70,13 +70,14 @@ Partial Public Class MdiKassenbuch
             labelKasseStart.EditValue = dayIncome
 
             ' The start row has no value, only the opening cash, and the neutral flag "-".
-            Dim kasse1 = New CJournalData With {.invoiceDate = start, .cash = myJ.cashData.sumOpen, .desciption = "Startbestand", .incomeExpenseFlag = "-"}
+            Dim kasse1 = New CJournalData With {.invoiceDate = start, .cash = dayIncome, .desciption = "Startbestand", .incomeExpenseFlag = "-"}
 
             ' The start row is added only when there are receipts. With none, the list stays empty
-            ' and the end balance label is not updated.
+            ' and the end balance label equals the start balance.
             If jCount > 0 Then
                 myList.Add(kasse1)
             Else
+                labelKasseEnde.EditValue = dayIncome
                 Return myList
             End If
 
@@ -221,7 +222,7 @@ Partial Public Class MdiKassenbuch
                                     ' byEC is only listed as an information row flagged "A", or
                                     ' "AS" when cancelled and negative. It never changes the cash
                                     ' balance.
-                                    If objIncome.byEC > 0D Then
+                                    If objIncome.byEC <> 0D Then
                                         cO = New CJournalData
                                         cO.invoiceDate = objIncome.IncomeDate.Date
                                         cO.contraAccount = CSkrBusinessLogic.theSkrAccountByFunction(ESkrFunction.CashIncomeVATFull)
@@ -371,7 +372,8 @@ Partial Public Class MdiKassenbuch
             labelKasseEnde.EditValue = dayIncome
 
         Catch ex As Exception
-
+            Call CMsgbox.showWarningOK(Nothing, "Das Kassenbuch konnte nicht vollständig aufbereitet werden: {0}", ex.Message)
+            myList.Clear()
         End Try
         Return myList
     End Function
@@ -460,6 +462,7 @@ Partial Public Class MdiKassenbuch
         ' The dialog result is read after the dialog has closed. Without confirmation nothing is
         ' exported or created.
         Dim confirmed As Boolean = (export.DialogResult = DialogResult.OK)
+        export.Dispose()
 
         If Not confirmed Then Return
 
@@ -603,10 +606,12 @@ Partial Public Class MdiKassenbuch
     End Sub
 
     Private Sub RButTextEmail_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RButTextEmail.ItemClick
-        ' The path is cleared first, so a cancelled save dialog leaves an empty entry, which
-        ' sendWithAttachment skips.
+        ' The paths are cleared first, so a cancelled save dialog leaves them empty and no mail
+        ' is sent.
         csvpath = ""
+        csvcumpath = ""
         RButTextExport_ItemClick(RButTextExport, Nothing)
+        If csvpath = "" Then Return
         Dim fileList(2) As String
         fileList(0) = csvpath
         fileList(1) = csvcumpath
@@ -614,10 +619,12 @@ Partial Public Class MdiKassenbuch
     End Sub
 
     Private Sub RButExcelEmail_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RButExcelEmail.ItemClick
-        ' The path is cleared first, so a cancelled save dialog leaves an empty entry, which
-        ' sendWithAttachment skips.
+        ' The paths are cleared first, so a cancelled save dialog leaves them empty and no mail
+        ' is sent.
         xlspath = ""
+        xlscumpath = ""
         RButExcel_ItemClick(RButExcel, Nothing)
+        If xlspath = "" Then Return
         ' The array has three slots and the third stays Nothing. In Visual Basic, Nothing compares
         ' equal to "", so it is skipped as well.
         Dim fileList(2) As String
