@@ -392,7 +392,7 @@ Partial Class MdiKassenbuch
         Me.RibbonControl1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.RibbonControl1.ExpandCollapseItem, Me.RButWeek, Me.RButMonth, Me.RButClose, Me.RButPrint, Me.RButExcel, Me.RButExcelEmail, Me.RBarIncomeDetail, Me.RBar1Income, Me.RBarExpenseDetail, Me.RButTextExport, Me.RButTextEmail, Me.RButCumulated, Me.RButDay, Me.RButQuarter, Me.RButYear, Me.RButInterval, Me.RDateYear, Me.RDateMonth, Me.RDateQuarter, Me.RDateDay, Me.RDateUntil, Me.RDateFrom, Me.BarButtonItem1, Me.RBarSendAsEmail, Me.RBarConfigCSV, Me.CmdGoDBExport})
         Me.RibbonControl1.Location = New System.Drawing.Point(0, 0)
         Me.RibbonControl1.Margin = New System.Windows.Forms.Padding(4)
-        Me.RibbonControl1.MaxItemId = 34
+        Me.RibbonControl1.MaxItemId = 35
         Me.RibbonControl1.Name = "RibbonControl1"
         Me.RibbonControl1.Pages.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPage() {Me.RibbonPageJournal})
         Me.RibbonControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemDateEdit1, Me.RepositoryItemDateEdit2, Me.RepositoryItemDateEdit3, Me.RepositoryItemSpinEdit1, Me.RepositoryItemMonth1, Me.RepositoryItemComboBox1, Me.RepItemDay, Me.RepositoryItemDateEdit5, Me.RepositoryItemDateEdit6, Me.RepositoryItemSpinEdit2})
@@ -622,7 +622,7 @@ Partial Class MdiKassenbuch
         Me.RButInterval.Caption = "Zeitraum"
         Me.RButInterval.Glyph = CType(resources.GetObject("RButInterval.Glyph"), System.Drawing.Image)
         Me.RButInterval.GroupIndex = 1
-        Me.RButInterval.Id = 1
+        Me.RButInterval.Id = 34
         Me.RButInterval.Name = "RButInterval"
         '
         'RDateYear
