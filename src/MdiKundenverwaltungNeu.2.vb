@@ -193,7 +193,7 @@ Partial Public Class MdiKundenverwaltungNeu
                 Dim listVisibilityProfile As Object = CConfiguration.SysGetProfile("CustomerListVisibility", "")
                 ' A missing profile value defaults to showing the list. IIf evaluates both
                 ' branches before choosing one.
-                listVisibility = IIf(listVisibilityProfile Is Nothing, True, listVisibilityProfile)
+                listVisibility = IIf(String.IsNullOrEmpty(Convert.ToString(listVisibilityProfile)), True, listVisibilityProfile)
 
                 ' These contact buttons start disabled; nothing in this method enables them.
                 cmdSendReplay.Enabled = False
