@@ -196,9 +196,9 @@ Partial Public Class MdiKundenverwaltungNeu
         DlgBW.Briefanrede.Text = MyCurrentCustomer.letterPhraseWithCreationIfDatafieldIsEmpty
         DlgBW.Adresse.Text = ConcatAdresse()
         If DlgBW.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' The %adresse% token in the message is replaced by the text of dbBriefanrede before
-            ' the letter is logged as a contact.
-            DlgBW.message = DlgBW.message.Replace("%adresse%", dbBriefanrede.Text)
+            ' The %adresse% token in the message is replaced by the address text of the dialog
+            ' before the letter is logged as a contact.
+            DlgBW.message = DlgBW.message.Replace("%adresse%", DlgBW.Adresse.Text)
             CCustomer.Create().AddNewContact(IdKunde.Text, DlgBW.subject, enumOfContactType.contact.letter, DlgBW.message, GlobalCache.Now(), " ")
             FillContactList()
         End If
@@ -210,7 +210,7 @@ Partial Public Class MdiKundenverwaltungNeu
         Dim CDSC As New CEmailSendConnectionData
         Try
             If dbEmail.Text <> "" Then
-                Dim DlgS As New DlgSerialEmailSend(False)
+                Using DlgS As New DlgSerialEmailSend(False)
                 Dim sbject As String
                 DlgS.anrede = MyCurrentCustomer.letterPhraseWithCreationIfDatafieldIsEmpty
                 DlgS.nname = dbNachname.Text
@@ -250,7 +250,7 @@ Partial Public Class MdiKundenverwaltungNeu
                     CCustomer.Create().AddNewContact(IdKunde.Text, sbject, enumOfContactType.contact.email, DlgS.content, GlobalCache.Now(), " ")
                     FillContactList()
                 End If
-                DlgS.Dispose()
+                End Using
             Else 'Kontrolle ob e-mail adresse vorhanden ist
                 ' A missing address is routed through the same catch block, so the user sees one
                 ' uniform failure message.
@@ -581,7 +581,7 @@ Partial Public Class MdiKundenverwaltungNeu
 
     Private Sub customerListGridView_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles customerListGrid.KeyPress
 
-        Dim now As DateTime = GlobalCache.Today()
+        Dim now As DateTime = GlobalCache.Now()
         'setze die Zeit des letzten Tastendrucks nach einer Sekunde zurück
         If now - lastklick > New TimeSpan(0, 0, 0, 1) Then
             searchname = ""
