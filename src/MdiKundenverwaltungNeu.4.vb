@@ -344,10 +344,11 @@ Partial Public Class MdiKundenverwaltungNeu
                 Rezeptur_welleTableAdapter.FillByIdSorted _
                             (Sms_pro_customerDataSet.rezeptur_welle, MyCurrentCustomer.id)
                 ' save data for customer datalayer send to server
+                Dim lIsWave As Boolean = MyCurrentCustomer.checkWaveCustomer()
                 CCustomerData._session.Begin()
                 Dim lCustomer As New CCustomerData(MyCurrentCustomer.id)
-                If Not lCustomer.waveCustomer Then
-                    lCustomer.waveCustomer = True
+                If lCustomer.waveCustomer <> lIsWave Then
+                    lCustomer.waveCustomer = lIsWave
                     lCustomer.update()
                 End If
                 CCustomerData._session.Finish()
@@ -420,7 +421,7 @@ Partial Public Class MdiKundenverwaltungNeu
                 lDate = CDate(TreatmentListView.GetRowCellValue(viewRow, "datum"))
                 ' This loads the wave treatment of this customer on the selected visit date.
                 Dim waveTreatment As New CWaveData(lCustomerId, lDate)
-                If waveTreatment IsNot Nothing Then
+                If waveTreatment.id > 0 Then
                     updateWaveTreatment(waveTreatment)
                 End If
             End If
@@ -493,6 +494,8 @@ Partial Public Class MdiKundenverwaltungNeu
 
                     b.DocumentName = "Termin"
                     b.Print("")
+                    fontStandard.Dispose()
+                    fontBold.Dispose()
                 Else
                     Dim lMessage As String = String.Format _
                     ("Der Drucker konnte nicht initialisiert werden. Grund: {0} " & vbNewLine & _
@@ -524,13 +527,7 @@ Partial Public Class MdiKundenverwaltungNeu
                     ' The frame holds the worker only while printing. The Finally block clears it
                     ' again.
                     state.aFrame.ThreadAnchor = worker
-                    state.aFrame.StatusbarProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-                    state.aFrame.RBarCancelPrint.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-                    state.aFrame.EditProgressBar.Minimum = 0
-                    state.aFrame.EditProgressBar.Maximum = 100
-                    state.aFrame.StatusbarProgress.EditValue = 0
-                    state.aFrame.RBarCancelPrint.Caption = "Druck abbrechen"
-                    state.aFrame.ApplicationStatusBar.Refresh()
+                    OnFrame(AddressOf ShowPrintProgress, state)
                     If state.program = CSThread.wordProcessor.word Then
                         printer = New CSerialWordLetter
                     Else
@@ -547,6 +544,7 @@ Partial Public Class MdiKundenverwaltungNeu
                     Dim customer As New CCustomerData
                     If printer.Open(True) Then
                         printer.isBatch = True
+                        Try
                         For Each customerID As Integer In state.serialletter
                             ' Check if user wants to cancel the command
                             If Not worker.CancellationPending Then
@@ -596,22 +594,21 @@ Partial Public Class MdiKundenverwaltungNeu
                                 Exit For
                             End If
                         Next
-                        ' Close runs only when Open succeeded, and it also runs after a cancel has
-                        ' left the loop.
-                        printer.Close()
+                        Finally
+                            ' Close runs only when Open succeeded, and it also runs after a cancel
+                            ' or an error has left the loop.
+                            printer.Close()
+                        End Try
                     End If
                 End If
             Catch ex As Exception
-                ' Any exception ends the whole run and is reported as cancelled. The completion
-                ' handler then shows the same message as a user cancel, and later customers get no
-                ' letter.
-                e.Cancel = True
+                ' Any exception ends the whole run and is passed on to the completion handler,
+                ' which shows its message. Later customers get no letter.
+                Throw
             Finally
                 If state IsNot Nothing Then
-                    state.aFrame.StatusbarProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-                    state.aFrame.RBarCancelPrint.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                    OnFrame(AddressOf HidePrintProgress, state)
                     state.aFrame.ThreadAnchor = Nothing
-                    state.aFrame.Refresh()
                     ' Only the RTF printer is disposed here. The Word printer is just closed.
                     If state.program = CSThread.wordProcessor.rtf And printer IsNot Nothing Then
                         CType(printer, CSerialRTFLetter).Dispose()
@@ -624,6 +621,27 @@ Partial Public Class MdiKundenverwaltungNeu
         End If
     End Sub
 
+    ' The status bar belongs to the frame: run on its thread when called from the worker.
+    Private Sub OnFrame(ByVal action As Action(Of CSThread), ByVal state As CSThread)
+        If state.aFrame.InvokeRequired Then state.aFrame.Invoke(action, state) Else action(state)
+    End Sub
+
+    Private Sub ShowPrintProgress(ByVal state As CSThread)
+        state.aFrame.StatusbarProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        state.aFrame.RBarCancelPrint.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        state.aFrame.EditProgressBar.Minimum = 0
+        state.aFrame.EditProgressBar.Maximum = 100
+        state.aFrame.StatusbarProgress.EditValue = 0
+        state.aFrame.RBarCancelPrint.Caption = "Druck abbrechen"
+        state.aFrame.ApplicationStatusBar.Refresh()
+    End Sub
+
+    Private Sub HidePrintProgress(ByVal state As CSThread)
+        state.aFrame.StatusbarProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        state.aFrame.RBarCancelPrint.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        state.aFrame.Refresh()
+    End Sub
+
     Private Sub PrinterThread_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles PrinterThread.ProgressChanged
 
         ' ProgressChanged is raised through the worker's synchronization context, which is the UI
@@ -634,7 +652,9 @@ Partial Public Class MdiKundenverwaltungNeu
     End Sub
 
     Private Sub PrinterThread_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles PrinterThread.RunWorkerCompleted
-        If e.Cancelled = True Then
+        If e.Error IsNot Nothing Then
+            MsgBox("Der Druck der Serienbriefe wurde wegen eines Fehlers abgebrochen: " & e.Error.Message, MsgBoxStyle.OkOnly, "Achtung")
+        ElseIf e.Cancelled = True Then
             MsgBox("Der Druck der Serienbriefe wurde durch den Benutzer abgebrochen", MsgBoxStyle.OkOnly, "Hinweis")
 
         End If
