@@ -227,8 +227,16 @@ Partial Public Class MdiKundenverwaltungNeu
 
                 If Not hasTreatment Then
 
+                    CCustomerData._session.Begin()
+                    Dim cust As New CCustomerData(MyCurrentCustomer.id)
+                    If cust.cosmeticCustomer = True Then
+                        cust.cosmeticCustomer = False
+                        cust.update()
+                    End If
+                    CCustomerData._session.Finish()
+
                     changedCustomer = True
-                    MyCurrentCustomer.cosmeticCustomer = True
+                    MyCurrentCustomer.cosmeticCustomer = False
 
                 End If
 
