@@ -26,7 +26,7 @@ Partial Public Class MdiMitarbeiter : Inherits DevExpress.XtraBars.Ribbon.Ribbon
     End Sub
 
     ''' <summary>
-    ''' Only Cancel keeps the window open. Yes (after Save) and No both let it close, and so
+    ''' Only Cancel keeps the window open. Yes (after a successful Save) and No both let it close, and so
     ''' does the empty result returned when nothing changed.
     ''' </summary>
     Public Function ValidateAndClose() As Boolean Implements INormModule.ValidateAndClose
@@ -101,12 +101,12 @@ CpickPanel.EditValueChanged, _
 dbCurrentAnualVacation.EditValueChanged, _
 dbKonfessionHelper.EditValueChanged
 
-        ' Only the editor that raised the event decides the flag, so editing a field back to
-        ' its old value clears changedEmployee even if other fields still differ. openingForm
+        ' A change in any editor sets changedEmployee, and editing a field back to its old
+        ' value does not clear it while other fields may still differ. openingForm
         ' keeps the values loaded by FillControl from counting as changes.
         If Not openingForm AndAlso CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue <> CType(sender, DevExpress.XtraEditors.BaseEdit).OldEditValue Then
             changedEmployee = True
-        Else
+        ElseIf openingForm Then
             changedEmployee = False
         End If
 
@@ -391,6 +391,7 @@ dbKonfessionHelper.EditValueChanged
                     fontFile.CopyTo(sName)
                     FotoPath = fName
                 End If
+                If MAFoto.Image IsNot Nothing Then MAFoto.Image.Dispose()
                 MAFoto.Image = Image.FromFile(sName)
                 _currentEmployee.foto = FotoPath
                 Me.changedEmployee = True
@@ -458,6 +459,7 @@ dbKonfessionHelper.EditValueChanged
         CalculateHoliday()
 
         Dim fotoname As String = _currentEmployee.foto
+        If MAFoto.Image IsNot Nothing Then MAFoto.Image.Dispose()
         MAFoto.Image = Nothing
         If fotoname <> "" Then
             ' A stored name without a drive (":\") is taken as relative to the MA image
@@ -643,6 +645,7 @@ dbKonfessionHelper.EditValueChanged
 
             If response = System.Windows.Forms.DialogResult.Yes Then
                 Me.Save()
+                If Me.changedEmployee Then response = System.Windows.Forms.DialogResult.Cancel
             ElseIf response = System.Windows.Forms.DialogResult.No Then
                 Me.changedEmployee = False
             Else
