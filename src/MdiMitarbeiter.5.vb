@@ -120,7 +120,7 @@ Partial Public Class MdiMitarbeiter
         If dbID.Text <> "" Then
 
 
-            Dim Dlg As New DlgInactivateStaff
+            Using Dlg As New DlgInactivateStaff
             Dim ActualPage As Object
 
             ' The current page is remembered so it can be restored after the internal page was
@@ -142,6 +142,7 @@ Partial Public Class MdiMitarbeiter
                     Exit Sub
                 End If
             End If
+            End Using
         End If
     End Sub
 
@@ -264,13 +265,13 @@ Partial Public Class MdiMitarbeiter
                 'Farben
                 ComboPalette.EditValue = CConfiguration.SysGetProfile("Employee Chart Palette", "")
                 ' An empty palette profile falls back to palette 0.
-                If ComboPalette.EditValue Is Nothing Then
+                If ComboPalette.EditValue Is Nothing OrElse ComboPalette.EditValue.ToString() = "" Then
                     ComboPalette.EditValue = 0
                 End If
 
 
                 Dim visibility As Integer
-                visibility = CConfiguration.SysGetProfile("Employee Chart Visibility", "")
+                Integer.TryParse(Convert.ToString(CConfiguration.SysGetProfile("Employee Chart Visibility", "")), visibility)
                 ' A stored chart visibility of 0 falls back to mode 2.
                 If visibility = 0 Then
                     visibility = 2
@@ -377,6 +378,11 @@ Partial Public Class MdiMitarbeiter
 
         End If
 
+        If calcAusweis = "" Then
+            MsgBox("Der Ausweis kann nicht berechnet werden. Bitte ID, Vorname, Nachname, Geburtsdatum und Seriennummer ausfüllen.", MsgBoxStyle.OkOnly, "Hinweis")
+            Exit Sub
+        End If
+
         ' The last character becomes the serial and the rest the ID card number. "0007AB050319901"
         ' splits into "0007AB05031990" and 1. Setting the text raises TextChanged, which rebuilds
         ' labelBarCode with the serial still in the field at that moment.
@@ -400,6 +406,7 @@ Partial Public Class MdiMitarbeiter
             dbAusweisnummer.Text = ausweisnummer.Substring(0, ausweisnummer.Length - 1)
             dbPassportSerial.EditValue = CInt(ausweisnummer.Substring(ausweisnummer.Length - 1))
         End If
+        dlg.Dispose()
 
     End Sub
 
@@ -575,6 +582,7 @@ Partial Public Class MdiMitarbeiter
                         UpdateHoliday(empID, year)
                     End If
                 End If
+                DlgNewHoliday.Dispose()
 
             End If
         End If
