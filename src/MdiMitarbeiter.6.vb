@@ -35,7 +35,7 @@ Partial Public Class MdiMitarbeiter
         Dim HoildayCalculationTypeIsAnual = _currentEmployee.anualVacation > 0
         Dim dlgYear As Integer = YearOfHoliday
 
-        Dim dlgNewHoliday = New DlgNewVacation(_currentEmployee, dlgYear, HoildayCalculationTypeIsAnual)
+        Using dlgNewHoliday = New DlgNewVacation(_currentEmployee, dlgYear, HoildayCalculationTypeIsAnual)
 
 
         If UrlaubGridView.SelectedRowsCount <= 0 Then
@@ -121,6 +121,7 @@ Partial Public Class MdiMitarbeiter
             UrlaubGridView.FocusedRowHandle = pos
 
         End If
+        End Using
 
 
     End Sub
@@ -232,11 +233,10 @@ Partial Public Class MdiMitarbeiter
                 If YearOfHoliday <= _today.Year Then
                     ' vorhandendes Jahr anzeigen 
                     currentVacationYearData = CEmployee.Create().getVacationOfYear(_currentEmployee.id, Me.YearOfHoliday)
+                    If currentVacationYearData.isEmpty Then
+                        currentVacationYearData = CEmployee.Create().createVacationYear(_currentEmployee.id, Me.YearOfHoliday, _currentEmployee.anualVacation)
+                    End If
                     With currentVacationYearData
-
-                        If .isEmpty Then
-                            currentVacationYearData = CEmployee.Create().createVacationYear(_currentEmployee.id, Me.YearOfHoliday, _currentEmployee.anualVacation)
-                        End If
 
                         .anualVacation = CDec(dbCurrentAnualVacation.EditValue)
                         .availableVacation = .completeVacation - .plannedVacation
@@ -403,7 +403,7 @@ Partial Public Class MdiMitarbeiter
 
     Private Sub NewAbsence()
 
-        Dim dlgFehlzeit As New DlgFehlzeitEintragen(_currentEmployee)
+        Using dlgFehlzeit As New DlgFehlzeitEintragen(_currentEmployee)
 
         Dim row As DataRowView = CompanyBindingSource.Current
         ' Eintrag für JAHR 
@@ -466,6 +466,7 @@ Partial Public Class MdiMitarbeiter
             End If
 
         End With
+        End Using
 
 
     End Sub
