@@ -116,8 +116,9 @@ Partial Public Class MdiMitarbeiter
 
     Private Sub dbKonfession_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles dbKonfessionHelper.ButtonClick
         If e.Button.Index = 1 Then
-            Dim dlg As New DlgLookupEdit("Konfession oder Religion erweitern", "confession_lu", CEmployee.Create, "bezeichnung")
-            dlg.ShowDialog()
+            Using dlg As New DlgLookupEdit("Konfession oder Religion erweitern", "confession_lu", CEmployee.Create, "bezeichnung")
+                dlg.ShowDialog()
+            End Using
         End If
     End Sub
 
