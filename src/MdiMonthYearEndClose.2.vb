@@ -143,6 +143,7 @@ Partial Public Class MdiMonthYearEndClose
             NavigationTree.Nodes.Add(tnCashAccount)
             If (Not yearMonthList Is Nothing) Then
                 For Each mec As CMonthEndClosing In yearMonthList
+                    If mec.cashAccountID <> dbo.id Then Continue For
                     yearNode = Nothing
                     ' Year nodes are matched by their text, so each year appears at most once
                     ' under an account.
