@@ -150,8 +150,13 @@ Public Class MdiStatisticsMain
                 weekDay = IIf(weekDay = DayOfWeek.Sunday, 6, weekDay - 1)
                 DateFrom = GlobalCache.Today().AddDays(-weekDay)
                 ' Setting the editor raises RDateFrom_EditValueChanged, which sets DateUntil to
-                ' Monday + 6 (Sunday).
-                RDateFrom.EditValue = DateFrom
+                ' Monday + 6 (Sunday). If the editor already holds that Monday, no event fires, so
+                ' the handler is called directly.
+                If Object.Equals(RDateFrom.EditValue, DateFrom) Then
+                    RDateFrom_EditValueChanged(sender, Nothing)
+                Else
+                    RDateFrom.EditValue = DateFrom
+                End If
 
             Case "RButMonth"
                 currentModule.Period = 2 ' Month
