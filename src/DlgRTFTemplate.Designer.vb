@@ -4,8 +4,8 @@ Partial Class DlgRTFTemplate
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Dim frame As ApplicationFrame = CType(MdiParent, ApplicationFrame)
-        frame.disposeRtfTemplate()
+        Dim frame As ApplicationFrame = TryCast(MdiParent, ApplicationFrame)
+        If frame IsNot Nothing Then frame.disposeRtfTemplate()
 
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()

@@ -6,8 +6,8 @@ Partial Class MdiMonthYearEndClose
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Dim appFrame As ApplicationFrame = CType(Me.MdiParent, ApplicationFrame)
-        appFrame.disposeMonthClose()
+        Dim appFrame As ApplicationFrame = TryCast(Me.MdiParent, ApplicationFrame)
+        If appFrame IsNot Nothing Then appFrame.disposeMonthClose()
         MdiMonthYearEndClose._this = Nothing
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()

@@ -5,8 +5,8 @@ Partial Class MdiStatisticsMain
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Dim parentForm As ApplicationFrame = DirectCast(Me.MdiParent, ApplicationFrame)
-        parentForm.disposeStatistics(Me)
+        Dim parentForm As ApplicationFrame = TryCast(Me.MdiParent, ApplicationFrame)
+        If parentForm IsNot Nothing Then parentForm.disposeStatistics(Me)
 
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()

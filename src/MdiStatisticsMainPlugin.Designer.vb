@@ -6,8 +6,8 @@ Partial Class MdiStatisticsMainPlugin
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Dim frm As ApplicationFrame
-        frm = CType(Me.MdiParent, ApplicationFrame)
-        frm.disposeStatisticsPlugin(Me)
+        frm = TryCast(Me.MdiParent, ApplicationFrame)
+        If frm IsNot Nothing Then frm.disposeStatisticsPlugin(Me)
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If

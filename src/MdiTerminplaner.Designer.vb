@@ -5,7 +5,7 @@ Partial Class MdiTerminplaner
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        DirectCast(MyBase.MdiParent, ApplicationFrame).disposeTerminverwaltung()
+        If TypeOf MyBase.MdiParent Is ApplicationFrame Then DirectCast(MyBase.MdiParent, ApplicationFrame).disposeTerminverwaltung()
         _this = Nothing
         Try
             If disposing AndAlso components IsNot Nothing Then

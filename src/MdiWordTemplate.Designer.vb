@@ -5,8 +5,8 @@ Public Partial Class MdiWordTemplate
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Dim mdi As ApplicationFrame = DirectCast(Me.MdiParent, ApplicationFrame)
-        mdi.disposeWordTemplate()
+        Dim mdi As ApplicationFrame = TryCast(Me.MdiParent, ApplicationFrame)
+        If mdi IsNot Nothing Then mdi.disposeWordTemplate()
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
