@@ -82,9 +82,9 @@ Public Class MdiStatisticsMainPlugin
         RDateYear.EditValue = Date.Today.Year
         RDateDay.EditValue = Date.Today
         RDateMonth.EditValue = Date.Today.Month
-        ' Moves back to the Monday of the current week. DayOfWeek counts from Sunday as 0, so on a
+        ' Moves back to the Monday of the current week. Weekday counted from Monday gives 1 to 7, so on a
         ' Wednesday (3) this adds -2 days.
-        Dim weekLast As Date = Date.Today.AddDays(-Date.Today.DayOfWeek + 1)
+        Dim weekLast As Date = Date.Today.AddDays(-DateAndTime.Weekday(Date.Today, FirstDayOfWeek.Monday) + 1)
         RDateFrom.EditValue = weekLast
         ' A week is seven days, Monday through Sunday inclusive.
         RDateUntil.EditValue = weekLast.AddDays(6)
