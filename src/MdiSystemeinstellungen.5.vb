@@ -11,10 +11,9 @@ Partial Public Class MdiSystemeinstellungen
     Friend ReadOnly Property BonPrefixFormat() As String
         Get
             Dim strPrefixFormat As String = ""
-            ' Both settings must hold integers, because CInt raises an exception on an empty or
-            ' non-numeric value.
-            Dim intSelectIndex As Integer = CInt(CConfiguration.SysGetProfile("Invoice Template Receipt Format", ""))
-            Dim intNumberLength As Integer = CInt(CConfiguration.SysGetProfile("Invoice Template Receipt Number Length", ""))
+            ' Both settings are read as numbers; an empty or non-numeric value counts as 0.
+            Dim intSelectIndex As Integer = CInt(Val(CConfiguration.SysGetProfile("Invoice Template Receipt Format", "")))
+            Dim intNumberLength As Integer = CInt(Val(CConfiguration.SysGetProfile("Invoice Template Receipt Number Length", "")))
             Dim strFreePrefixFormat As String = CStr(CConfiguration.SysGetProfile("Invoice Template Receipt Free Format", ""))
 
             Select Case intSelectIndex
