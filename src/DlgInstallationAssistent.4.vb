@@ -191,7 +191,9 @@ Partial Public Class DlgInstallationAssistent
 
         If BonLogoPath.Text <> String.Empty Then
             If File.Exists(BonLogoPath.Text) Then
+                Dim oldImage As Image = BonLogoPic.Image
                 BonLogoPic.Image = Image.FromFile(BonLogoPath.Text)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
             Else
                 BonLogoPath.Text = ""
             End If
@@ -262,6 +264,7 @@ Partial Public Class DlgInstallationAssistent
         BonPOSCpl.Value = IIf(res Is Nothing, 42, res)
 
         ' add all installed printers 
+        BonPrinterName.Properties.Items.Clear()
         For Each printer As String In PrinterSettings.InstalledPrinters
             BonPrinterName.Properties.Items.Add(printer)
         Next

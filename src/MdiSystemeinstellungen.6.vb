@@ -368,7 +368,9 @@ Partial Public Class MdiSystemeinstellungen
                     If File.Exists(BackgroundLogoPath) Then
                         ' Image.FromFile keeps the file locked while the image is in use. The
                         ' stored width is applied only when the image file exists.
+                        Dim oldBackgroundImage = BackgroundLogo.Image
                         BackgroundLogo.Image = Image.FromFile(BackgroundLogoPath)
+                        If oldBackgroundImage IsNot Nothing Then oldBackgroundImage.Dispose()
 
                         Dim bgWidth = CConfiguration.SysGetProfile("UsedBackgroundImageWidth", "")
                         If Not bgWidth Is Nothing Then
@@ -398,7 +400,9 @@ Partial Public Class MdiSystemeinstellungen
                     If File.Exists(BonLogoPath.Text) Then
                         ' A missing logo file clears the path shown. The image also keeps the file
                         ' locked while it is displayed.
+                        Dim oldBonLogoImage = BonLogoPic.Image
                         BonLogoPic.Image = Image.FromFile(BonLogoPath.Text)
+                        If oldBonLogoImage IsNot Nothing Then oldBonLogoImage.Dispose()
                     Else
                         BonLogoPath.Text = ""
                     End If
@@ -451,6 +455,7 @@ Partial Public Class MdiSystemeinstellungen
                 OpenDrawerWithPassword.Checked = CGScriptedBoolean.GetValue("OpenDrawerWithPwd")
 
                 'Fill Combo with System Printers
+                BonPrinterName.Properties.Items.Clear()
                 For Each prnt As String In Printing.PrinterSettings.InstalledPrinters
                     BonPrinterName.Properties.Items.Add(prnt)
                 Next
