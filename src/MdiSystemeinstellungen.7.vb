@@ -169,7 +169,9 @@ Partial Public Class MdiSystemeinstellungen
             If (.ShowDialog() = DialogResult.OK) Then
                 BonLogoPath.Text = .FileName
                 ' Image.FromFile keeps the file open as long as the image is in use.
+                Dim oldLogo As Image = BonLogoPic.Image
                 BonLogoPic.Image = Image.FromFile(BonLogoPath.Text)
+                If oldLogo IsNot Nothing Then oldLogo.Dispose()
             End If
         End With
     End Sub
@@ -434,7 +436,9 @@ Partial Public Class MdiSystemeinstellungen
                     prevSelectedAccount = KassenListe.SelectedIndex
                 End If
             Else
+                whileChangingCA = True
                 KassenListe.SelectedIndex = prevSelectedAccount
+                whileChangingCA = False
             End If
             CAAccountFrame.ClosePopup()
             CAName.Focus()
@@ -593,7 +597,9 @@ Partial Public Class MdiSystemeinstellungen
                 ' they were.
                 If IO.File.Exists(.FileName) Then
                     BackgroundLogoPath = .FileName
+                    Dim oldBackgroundImage As Image = BackgroundLogo.Image
                     BackgroundLogo.Image = Image.FromFile(BackgroundLogoPath)
+                    If oldBackgroundImage IsNot Nothing Then oldBackgroundImage.Dispose()
                 End If
             End If
         End With
