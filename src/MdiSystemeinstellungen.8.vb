@@ -134,6 +134,7 @@ Partial Public Class MdiSystemeinstellungen
     End Sub
 
     Private Sub RBarAccountRemove_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarAccountRemove.ItemClick
+        If SkrGridView.SelectedRowsCount = 0 Then Exit Sub
         Dim account As CSkrData = SelectedAccount
         If MsgBox(String.Format("Möchten Sie das Konto [{0}] wirklich löschen?", account.account), MsgBoxStyle.YesNo, "Löschen") = MsgBoxResult.Yes Then
             account.delete()
@@ -469,6 +470,7 @@ Partial Public Class MdiSystemeinstellungen
         Dim listExpenseWithoutPositionsList As List(Of CExpenseData) = CExpenseData.retrieveListBySQL(sql)
         ' Für Kassenentnahme Positionen wiederherstellen
         If listExpenseWithoutPositionsList.Any Then
+            Dim restoredCount As Integer = 0
             For Each positionToRepair As CExpenseData In listExpenseWithoutPositionsList
                 If positionToRepair.description.Contains("Kassenentnahme") Then
                     Dim p As New CExpensePositionData
@@ -478,11 +480,11 @@ Partial Public Class MdiSystemeinstellungen
                     p.contraAccount = CSkrBusinessLogic.theCashTransferToBank
                     p.vat = 0
                     p.insert()
+                    restoredCount += 1
                 End If
             Next
-            ' The count covers all expenses found, including those without "Kassenentnahme" that
-            ' got no position.
-            MsgBox(String.Format("{0} Positionen der Kassenentnahmen für Geldtasche wurden wiederhergestellt.", listExpenseWithoutPositionsList.Count))
+            ' The count covers only the positions actually inserted.
+            MsgBox(String.Format("{0} Positionen der Kassenentnahmen für Geldtasche wurden wiederhergestellt.", restoredCount))
         End If
     End Sub
 
@@ -495,10 +497,10 @@ Partial Public Class MdiSystemeinstellungen
         Try
 
             ' passwort abfragen
-            Dim enterPassword As New DlgEingabetextSternchen("Supportfunktion", "Geben Sie das Passwort ein", 0, True, True)
+            Using enterPassword As New DlgEingabetextSternchen("Supportfunktion", "Geben Sie das Passwort ein", 0, True, True)
             If enterPassword.ShowDialog = Windows.Forms.DialogResult.OK Then
                 If enterPassword.Value = "SUPPORT_PASSWORD" Then
-                    Dim entry As New DlgEingabeDatum("Überprüfung Kassenabschlüsse", "Ab wann sollen die Kassenabschlüsse überprüft werden?", Date.MinValue)
+                    Using entry As New DlgEingabeDatum("Überprüfung Kassenabschlüsse", "Ab wann sollen die Kassenabschlüsse überprüft werden?", Date.MinValue)
                     If entry.ShowDialog() = Windows.Forms.DialogResult.OK Then
                         Dim fromDate As Date = entry.Value
                         ' Reparatur der tagesumsätze aufrufen
@@ -507,10 +509,12 @@ Partial Public Class MdiSystemeinstellungen
                         ' Reparatur der Positionen
                         RepairExpensesWithNullPositions()
                     End If
+                    End Using
                 Else
                     MsgBox("Passwort falsch")
                 End If
             End If
+            End Using
         Catch ex As Exception
             MsgBox("Bei der Reparatur der Tagesabschlüsse trat ein Fehler auf. Bitte melden Sie sich beim Support.")
         End Try
@@ -541,8 +545,9 @@ Partial Public Class MdiSystemeinstellungen
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
-        Dim ustUpdateForm As UstUpdate = New UstUpdate()
-        UstUpdate.ShowDialog()
+        Using ustUpdateForm As UstUpdate = New UstUpdate()
+            ustUpdateForm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub TseDriveAuto_CheckedChanged(sender As Object, e As EventArgs) Handles TseDriveAuto.CheckedChanged
