@@ -147,7 +147,8 @@ Partial Public Class MdiTerminplaner
             ElseIf e.Menu.Id = SchedulerMenuItemId.DefaultMenu Then
                 ' If the user right-clicks an empty space within the Scheduler, add a custom item.
 
-                Dim default_past_apt As Boolean = CBool(CConfiguration.SysGetProfile("DefaultScheduleNewAptInPast", ""))
+                Dim past_apt_setting As String = CStr(CConfiguration.SysGetProfile("DefaultScheduleNewAptInPast", ""))
+                Dim default_past_apt As Boolean = past_apt_setting <> "" AndAlso CBool(past_apt_setting)
                 ' Blocked time is offered for today or later, unless the profile setting allows
                 ' new appointments in the past.
                 If activeDay.Date >= Today.Date OrElse default_past_apt = True Then
@@ -449,9 +450,13 @@ Partial Public Class MdiTerminplaner
     Private Shared Function RequiredApt(ByVal apt As Appointment) As Boolean
         Dim obj As Object = apt.CustomFields("KundenID")
         Dim kid As Integer = 0
+        Dim kidText As String = ""
         ' A DBNull customer ID counts as 0. CInt accepts both the integer and the string form that
         ' are written into this field elsewhere.
-        If Not IsDBNull(obj) Then kid = CInt(obj)
+        If Not IsDBNull(obj) AndAlso CStr(obj) <> "" Then
+            kid = CInt(obj)
+            kidText = kid.ToString
+        End If
         ' IDs below 999990 are real customer files and match on ID alone. An empty ID or one from
         ' 999990 upward (such as the placeholder 999999) is shared by several people, so the name
         ' must match as well.
@@ -462,7 +467,7 @@ Partial Public Class MdiTerminplaner
                 Return False
             End If
         Else
-            If kid.ToString = predCustomerID AndAlso apt.CustomFields("Kundenname") = predCustomerName Then
+            If kidText = predCustomerID AndAlso apt.CustomFields("Kundenname") = predCustomerName Then
                 Return True
             Else
                 Return False
