@@ -213,7 +213,7 @@ Partial Public Class MdiTerminplaner
             imageIndex += 1
         Next
         ' The selected item is the one whose value equals the stored company id.
-        Dim myKey As Integer = CConfiguration.SysGetProfile("Subsidiary WhoAmI", "")
+        Dim myKey As Integer = CConfiguration.SysGetProfile(Of Integer)("Subsidiary WhoAmI", 0, "")
         SubsidiaryCombo.EditValue = myKey
     End Sub
 
