@@ -260,6 +260,7 @@ Partial Public Class MdiTerminplaner
         Dim syncInfo As CSyncInfo = Nothing
 
         Try
+            Try
             If CConfiguration.SysGetProfile("SubsidiarySync SendMode", "") <> 0 Then
                 ' sync with subsidiary is going on
                 If silist Is Nothing Then
@@ -283,9 +284,12 @@ Partial Public Class MdiTerminplaner
                     silist = Nothing
                 End If
             End If
+            Catch exSync As Exception
+
+            End Try
 
             ' The GUIDs are read before the table is saved and accepted. If building or sending
-            ' the sync list throws, the Catch below also skips this save.
+            ' the sync list throws, this save still runs.
             OnApptChangedInsertedDeleted(sender, e)
         Catch ex As Exception
 
@@ -332,15 +336,16 @@ Partial Public Class MdiTerminplaner
     End Sub
 
     Private Sub NachObenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NachObenToolStripMenuItem.Click
+        Dim iSel As Integer = ResourceList.SelectedIndex
+
+        ' The first entry cannot move up, and -1 means nothing is selected.
+        If (iSel < 1) Then Exit Sub
+
         Dim selItem As CheckedListBoxItem = CType(ResourceList.SelectedItem, CheckedListBoxItem)
         Dim selRes As ResourceCheckedListBoxItem = CType(selItem.Value, ResourceCheckedListBoxItem)
         Dim selResId As Integer = CInt(selRes.Resource.Id)
         Dim switchResId As Integer
-        Dim iSel As Integer = ResourceList.SelectedIndex
         Dim itemSwitch As CheckedListBoxItem
-
-        ' The first entry cannot move up, and -1 means nothing is selected.
-        If (iSel < 1) Then Exit Sub
 
         itemSwitch = ResourceList.Items(iSel - 1)
         switchResId = itemSwitch.Value.Resource.Id
@@ -356,16 +361,17 @@ Partial Public Class MdiTerminplaner
     End Sub
 
     Private Sub NachUntenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NachUntenToolStripMenuItem.Click
-        Dim selItem As CheckedListBoxItem = CType(ResourceList.SelectedItem, CheckedListBoxItem)
-        Dim selRes As ResourceCheckedListBoxItem = CType(selItem.Value, ResourceCheckedListBoxItem)
-        Dim selResId As Integer = CInt(selRes.Resource.Id)
-        Dim switchResId As Integer
         Dim iSel As Integer = ResourceList.SelectedIndex
-        Dim itemSwitch As CheckedListBoxItem
         Dim iLast As Integer = ResourceList.Items.Count - 1
 
         ' The last entry cannot move down, and -1 means nothing is selected.
         If (iSel < 0) Or (iSel >= iLast) Then Exit Sub
+
+        Dim selItem As CheckedListBoxItem = CType(ResourceList.SelectedItem, CheckedListBoxItem)
+        Dim selRes As ResourceCheckedListBoxItem = CType(selItem.Value, ResourceCheckedListBoxItem)
+        Dim selResId As Integer = CInt(selRes.Resource.Id)
+        Dim switchResId As Integer
+        Dim itemSwitch As CheckedListBoxItem
 
         itemSwitch = ResourceList.Items(iSel + 1)
         switchResId = itemSwitch.Value.Resource.Id
@@ -424,6 +430,7 @@ Partial Public Class MdiTerminplaner
             If (ResourceList.CheckedItems.Count = 1) Then
                 If e.NewValue = CheckState.Unchecked Then
                     e.Cancel = True
+                    Exit Sub
                 End If
             End If
 
@@ -494,6 +501,8 @@ Partial Public Class MdiTerminplaner
             If (daySelected.Date >= Today.Date) OrElse delInPast Then
                 ' appointment has to take place today or later or deletion of appointments in the past is allowed
                 RBarAppointmentDelete.Enabled = True
+            Else
+                RBarAppointmentDelete.Enabled = False
             End If
 
             If sc.SelectedAppointments.Count = 1 Then
