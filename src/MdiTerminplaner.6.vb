@@ -383,7 +383,7 @@ Partial Public Class MdiTerminplaner
             ' always keep black, because their background is drawn white.
             If labc <= 98 And block = False Then
                 aBrush = Brushes.White
-                aPen = New Pen(Color.White, 0.5F)
+                aPen.Color = Color.White
             End If
 
             e.Graphics.DrawString(apv.DisplayText, apv.Appearance.Font, aBrush, rect, apv.Appearance.TextOptions.GetStringFormat(TextOptions.DefaultOptionsMultiLine))
@@ -405,6 +405,7 @@ Partial Public Class MdiTerminplaner
                 e.Graphics.DrawString(apt.Description, apv.Appearance.Font, aBrush, actRect, apv.Appearance.TextOptions.GetStringFormat(TextOptions.DefaultOptionsMultiLine))
             End If
 
+            aPen.Dispose()
             apt = Nothing
             e.Handled = True
         Catch ex As Exception
@@ -471,7 +472,7 @@ Partial Public Class MdiTerminplaner
 
                 ' On a public holiday every cell gets the out-of-hours colour, whatever the
                 ' working hours are.
-                If Not os.worktime Is Nothing AndAlso (os.worktime Is Nothing OrElse Not os.isFree(cell.Interval.Start, cell.Interval.End)) OrElse (currentHolidayName <> "") Then
+                If os.worktime Is Nothing OrElse Not os.isFree(cell.Interval.Start, cell.Interval.End) OrElse (currentHolidayName <> "") Then
                     cell.Appearance.BackColor = prevResource.colorOut
                     cell.Appearance.BorderColor = prevResource(cell.Interval.End.TimeOfDay.Minutes)
                 Else
@@ -555,6 +556,9 @@ Partial Public Class MdiTerminplaner
                     pd.DocumentName = "Termin"
 
                     pd.Print("")
+
+                    fnt.Dispose()
+                    fnt2.Dispose()
                 Else
                     Dim errStr As String = String.Format("Der Drucker konnte nicht initialisiert werden. Grund: {0} " & vbNewLine & "Bitte kontrollieren Sie die Werte im Menü 'Salon' > 'Einstellungen' für den 'Belegdrucker'.", pd.errorMsg)
 
