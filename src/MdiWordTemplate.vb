@@ -48,19 +48,20 @@ Public Class MdiWordTemplate
         ' Fill rebuilds the rows and moves the focus. Without this guard every refill would ask to
         ' save and reload the details.
         If openingForm Then Exit Sub
+        ' The id is read before SaveWithQuestion, whose refill can move the focus and the rows.
+        Dim rHandle As Integer = e.FocusedRowHandle
+        Dim id As Integer = EmailTemplateGridView.GetRowCellValue(rHandle, "id")
         Dim rc As DialogResult = SaveWithQuestion()
-        If rc = Windows.Forms.DialogResult.Yes Then
-            Dim rHandle As Integer = e.FocusedRowHandle
-            Dim id As Integer = EmailTemplateGridView.GetRowCellValue(rHandle, "id")
-            FillDetailWithData(id)
+        If rc <> Windows.Forms.DialogResult.Cancel Then
+            setCurrentTemplate(id)
         End If
     End Sub
 
     Private Sub RBarDelete_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarDelete.ItemClick
         If EmailTemplateGridView.SelectedRowsCount > 0 Then
-            ' Deletes the template last loaded into currentTemplate, then the focused grid row.
+            ' Deletes the template last loaded into currentTemplate, then its grid row.
             currentTemplate.delete()
-            Dim row As Integer = EmailTemplateGridView.FocusedRowHandle()
+            Dim row As Integer = WordBindingSource.Find("id", currentTemplate.id)
             EmailTemplateGridView.DeleteRow(row)
         End If
     End Sub
@@ -83,10 +84,10 @@ Public Class MdiWordTemplate
 
     Private Sub Field_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles Description.EditValueChanged, Subject.EditValueChanged, Content.EditValueChanged, TemplateFile.EditValueChanged
         ' While openingForm is set, the flag is cleared instead of set. An edit back to the old
-        ' value also clears it.
+        ' value leaves it as it is.
         If Not openingForm AndAlso CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue <> CType(sender, DevExpress.XtraEditors.BaseEdit).OldEditValue Then
             changedData = True
-        Else
+        ElseIf openingForm Then
             changedData = False
         End If
     End Sub
@@ -96,24 +97,27 @@ Public Class MdiWordTemplate
         ' Only while the memo's editor is active does SelectionStart give the caret. The caret is
         ' then moved past the inserted text.
         If Content.IsEditorActive Then
-            Content.Text = insertString(Content.Text, Content.SelectionStart, insertText)
-            Content.SelectionStart += insertText.Length
+            Dim pos As Integer = Content.SelectionStart
+            Content.Text = insertString(Content.Text, pos, insertText)
+            Content.SelectionStart = pos + insertText.Length
         End If
     End Sub
 
     Private Sub RBarInsertDate_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarInsertDate.ItemClick
         Dim insertText As String = "%datum%"
         If Content.IsEditorActive Then
-            Content.Text = insertString(Content.Text, Content.SelectionStart, insertText)
-            Content.SelectionStart += insertText.Length
+            Dim pos As Integer = Content.SelectionStart
+            Content.Text = insertString(Content.Text, pos, insertText)
+            Content.SelectionStart = pos + insertText.Length
         End If
     End Sub
 
     Private Sub RBarInsertName_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarInsertName.ItemClick
         Dim insertText As String = "%vorname% %nachname%"
         If Content.IsEditorActive Then
-            Content.Text = insertString(Content.Text, Content.SelectionStart, insertText)
-            Content.SelectionStart += insertText.Length
+            Dim pos As Integer = Content.SelectionStart
+            Content.Text = insertString(Content.Text, pos, insertText)
+            Content.SelectionStart = pos + insertText.Length
         End If
     End Sub
 
