@@ -173,9 +173,9 @@ Public Class ModStatAttendence
     End Sub
 
     Sub Mail() Implements IStatisticModule.Mail
-        ' Unlike ExportPDF(), this path gets no ".pdf" suffix, so the export and the File.Exists
+        ' Like ExportPDF(), this path gets a ".pdf" suffix, and the export and the File.Exists
         ' check use the same string.
-        Dim targetPath As String = String.Format("{0}\{1}", CApplicationManager.ExportDirectory, ExportFileName)
+        Dim targetPath As String = String.Format("{0}\{1}.pdf", CApplicationManager.ExportDirectory, ExportFileName)
 
         ' After Exports we have the pdf
         ExportPDF(targetPath)
