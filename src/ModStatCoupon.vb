@@ -252,7 +252,7 @@ Public Class ModStatCoupon
                 directory = Mid(directory, 1, directory.Length - 1)
             End If
         End If
-        Dim filename As String = String.Format("{0}\{1}", directory, ExportFileName)
+        Dim filename As String = String.Format("{0}\{1}.pdf", directory, ExportFileName)
         ExportPDF(filename)
 
         ' The mail dialog opens only if the export actually wrote the file.
@@ -278,12 +278,12 @@ Public Class ModStatCoupon
         CheckButOpenCoupon.Checked = Not CheckButEncashedCoupon.Checked
         ' This line must stay after toggling the other button. That toggle runs the other handler,
         ' which sets its own filter, and this assignment overrides it.
-        CouponListGridView.ActiveFilterString = "[encashed] = true"
+        CouponListGridView.ActiveFilterString = If(CheckButEncashedCoupon.Checked, "[encashed] = true", "[encashed] = false")
     End Sub
 
     Private Sub CheckButOpenCoupon_CheckedChanged(sender As Object, e As EventArgs) Handles CheckButOpenCoupon.CheckedChanged
         CheckButEncashedCoupon.Checked = Not CheckButOpenCoupon.Checked
-        CouponListGridView.ActiveFilterString = "[encashed] = false"
+        CouponListGridView.ActiveFilterString = If(CheckButOpenCoupon.Checked, "[encashed] = false", "[encashed] = true")
     End Sub
 
     Public Sub Print() Implements IStatisticModule.Print
