@@ -402,8 +402,8 @@ Public Class MdiStatisticsMain
                 PrintableComponentLinkSalesStatistics.Landscape = True
                 PrintableComponentLinkSalesStatistics.CreateDocument()
                 ' The format follows the chosen file's extension, not the selected filter. The
-                ' comparison is case-sensitive, and anything other than ".xls" is written as xlsx.
-                If fname.Extension = ".xls" Then
+                ' comparison ignores case, and anything other than ".xls" is written as xlsx.
+                If String.Equals(fname.Extension, ".xls", StringComparison.OrdinalIgnoreCase) Then
                     PrintableComponentLinkSalesStatistics.PrintingSystem.ExportToXls(.FileName)
                 Else
                     PrintableComponentLinkSalesStatistics.PrintingSystem.ExportToXlsx(.FileName)

@@ -227,9 +227,8 @@ Public Class ModStatCoupon
             System.IO.Directory.CreateDirectory(fileInfo.DirectoryName)
         End If
 
-        ' The comparison is case-sensitive. Only a lower-case ".xls" gives the old format;
-        ' everything else, ".XLS" included, is written as xlsx.
-        If fileInfo.Extension = ".xls" Then
+        ' The extension check ignores case, so ".XLS" is exported as xls too.
+        If String.Equals(fileInfo.Extension, ".xls", StringComparison.OrdinalIgnoreCase) Then
             openCouponsGrit.ExportToXls(path)
         Else
             openCouponsGrit.ExportToXlsx(path)

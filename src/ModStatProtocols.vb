@@ -179,9 +179,8 @@ Public Class ModStatProtocols : Implements IStatisticModule
         If Not Directory.Exists(fi.DirectoryName) Then
             Directory.CreateDirectory(fi.DirectoryName)
         End If
-        ' Only a lowercase ".xls" selects the old format. Any other extension, including ".XLS",
-        ' is written as xlsx.
-        If fi.Extension = ".xls" Then
+        ' The extension check ignores case, so ".XLS" is exported as xls too.
+        If String.Equals(fi.Extension, ".xls", StringComparison.OrdinalIgnoreCase) Then
             ProtocolGrid.ExportToXls(path)
         Else
             ProtocolGrid.ExportToXlsx(path)

@@ -212,8 +212,8 @@ Public Class ModStatisticsCustomerView
             Directory.CreateDirectory(ff.DirectoryName)
         End If
 
-        ' The extension check is case-sensitive, so ".XLS" is exported as xlsx.
-        If ff.Extension = ".xls" Then
+        ' The extension check ignores case, so ".XLS" is exported as xls.
+        If String.Equals(ff.Extension, ".xls", StringComparison.OrdinalIgnoreCase) Then
             CustomViewPivotGrid.ExportToXls(path)
         Else
             CustomViewPivotGrid.ExportToXlsx(path)
@@ -230,8 +230,8 @@ Public Class ModStatisticsCustomerView
     End Sub
 
     Public Sub Mail() Implements IStatisticModule.Mail
-        ' The path has no extension, so the PDF is written under the bare ExportFileName.
-        Dim path As String = String.Format("{0}\{1}", CApplicationManager.ExportDirectory, ExportFileName)
+        ' The PDF is written under ExportFileName with a .pdf extension.
+        Dim path As String = String.Format("{0}\{1}.pdf", CApplicationManager.ExportDirectory, ExportFileName)
         ExportPDF(path)
 
         ' The mail dialog opens only if the export actually produced the file.
@@ -279,9 +279,11 @@ Public Class ModStatisticsCustomerView
         ' Some display-text calls carry no field, and the cast below would fail on them.
         If e.Field Is Nothing Then Return
         If CType(e.Field, PivotGridField).FieldName = "geschlecht" Then
-            ' Only keys 0 to 4 exist, so any other value makes the lookup throw. CInt of a DBNull
-            ' value also throws.
-            e.DisplayText = customerTyp(CInt(e.Value))
+            ' Only keys 0 to 4 exist. Null values and other keys keep their default display text.
+            Dim caption As String = Nothing
+            If e.Value IsNot Nothing AndAlso Not IsDBNull(e.Value) AndAlso customerTyp.TryGetValue(CInt(e.Value), caption) Then
+                e.DisplayText = caption
+            End If
         End If
 
     End Sub

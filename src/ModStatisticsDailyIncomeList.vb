@@ -199,9 +199,8 @@ Public Class ModStatisticsDailyIncomeList
             IO.Directory.CreateDirectory(filefo.DirectoryName)
         End If
 
-        ' The comparison is case-sensitive. Any extension other than exactly ".xls" is written as
-        ' xlsx.
-        If filefo.Extension = ".xls" Then
+        ' The extension check ignores case, so ".XLS" is exported as xls too.
+        If String.Equals(filefo.Extension, ".xls", StringComparison.OrdinalIgnoreCase) Then
             DailyIncomeListGrid.ExportToXls(path)
         Else
             DailyIncomeListGrid.ExportToXlsx(path)

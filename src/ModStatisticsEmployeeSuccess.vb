@@ -213,7 +213,7 @@ Public Class ModStatisticsEmployeeSuccess
     Public Sub ExportExcel(path As String) Implements IStatisticModule.ExportExcel
         Dim fi As New FileInfo(path)
         If Not Directory.Exists(fi.DirectoryName) Then Directory.CreateDirectory(fi.DirectoryName)
-        If fi.Extension = ".xls" Then
+        If String.Equals(fi.Extension, ".xls", StringComparison.OrdinalIgnoreCase) Then
             EmployeeGrid.ExportToXls(path)
         Else
             EmployeeGrid.ExportToXlsx(path)

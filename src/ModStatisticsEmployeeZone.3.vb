@@ -190,7 +190,7 @@ Partial Public Class ModStatisticsEmployeeZone
     Public Sub ExportExcel(path As String) Implements IStatisticModule.ExportExcel
         Dim fi As New FileInfo(path)
         If Not Directory.Exists(fi.DirectoryName) Then Directory.CreateDirectory(fi.DirectoryName)
-        If fi.Extension = ".xls" Then
+        If String.Equals(fi.Extension, ".xls", StringComparison.OrdinalIgnoreCase) Then
             positionGrid.ExportToXls(path)
         Else
             positionGrid.ExportToXlsx(path)

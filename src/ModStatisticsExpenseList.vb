@@ -112,9 +112,8 @@ Public Class ModStatisticsExpenseList
         If Not Directory.Exists(file.DirectoryName) Then
             Directory.CreateDirectory(file.DirectoryName)
         End If
-        ' Only a lower-case ".xls" extension produces the old format; any other extension, ".XLS"
-        ' included, is written as xlsx.
-        If file.Extension = ".xls" Then
+        ' The extension check ignores case, so ".XLS" is exported as xls too.
+        If String.Equals(file.Extension, ".xls", StringComparison.OrdinalIgnoreCase) Then
             Me.ExpenseGrid.ExportToXls(path)
         Else
             Me.ExpenseGrid.ExportToXlsx(path)

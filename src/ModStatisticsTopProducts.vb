@@ -209,9 +209,8 @@ Public Class ModStatisticsTopProducts
             IO.Directory.CreateDirectory(fi.DirectoryName)
         End If
 
-        ' Only an exact lower-case ".xls" selects the old format. Any other extension, including
-        ' ".XLS", is written as xlsx.
-        If fi.Extension = ".xls" Then
+        ' The extension check ignores case, so ".XLS" is exported as xls too.
+        If String.Equals(fi.Extension, ".xls", StringComparison.OrdinalIgnoreCase) Then
             TopProductsPivotGrid.ExportToXls(path)
         Else
             TopProductsPivotGrid.ExportToXlsx(path)

@@ -201,9 +201,8 @@ Public Class ModStatisticsTurnover
         If Not Directory.Exists(fi.DirectoryName) Then
             Directory.CreateDirectory(fi.DirectoryName)
         End If
-        ' The comparison is case-sensitive, so any other extension, including ".XLS", is written
-        ' as xlsx.
-        If fi.Extension = ".xls" Then
+        ' The extension check ignores case, so ".XLS" is exported as xls too.
+        If String.Equals(fi.Extension, ".xls", StringComparison.OrdinalIgnoreCase) Then
             TurnoverGrid.ExportToXls(path)
         Else
             TurnoverGrid.ExportToXlsx(path)

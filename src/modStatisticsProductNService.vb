@@ -186,9 +186,8 @@ Public Class ModStatisticsProductNService
         ' Creates a missing target folder so the export does not fail on a new path.
         If Not System.IO.Directory.Exists(fi.DirectoryName) Then System.IO.Directory.CreateDirectory(fi.DirectoryName)
 
-        ' This comparison is case-sensitive. Only a lower-case ".xls" gives the old format; any
-        ' other extension, including ".XLS", is written as xlsx.
-        If fi.Extension = ".xls" Then
+        ' The extension check ignores case, so ".XLS" is exported as xls too.
+        If String.Equals(fi.Extension, ".xls", StringComparison.OrdinalIgnoreCase) Then
             Me.ProductNServicePivotGrid.ExportToXls(path)
         Else
             Me.ProductNServicePivotGrid.ExportToXlsx(path)

@@ -187,9 +187,8 @@ Public Class ModStatisticsTicketlist
         ' The export directory is created first, because exporting into a missing folder would
         ' fail.
         If Not Directory.Exists(file.DirectoryName) Then Directory.CreateDirectory(file.DirectoryName)
-        ' The extension check is case-sensitive. Any other extension, ".XLS" included, is written
-        ' in xlsx format.
-        If file.Extension = ".xls" Then
+        ' The extension check ignores case, so ".XLS" is exported as xls too.
+        If String.Equals(file.Extension, ".xls", StringComparison.OrdinalIgnoreCase) Then
             Me.IncomeGrid.ExportToXls(path)
 
         Else

@@ -192,9 +192,8 @@ Public Class ModStatisticsTicketlistNew
             Directory.CreateDirectory(fi.DirectoryName)
         End If
 
-        ' Only a lowercase ".xls" extension selects the old Excel format; every other extension,
-        ' including ".XLS", is written as xlsx.
-        If fi.Extension = ".xls" Then
+        ' The extension check ignores case, so ".XLS" is exported as xls too.
+        If String.Equals(fi.Extension, ".xls", StringComparison.OrdinalIgnoreCase) Then
             IncomeGrid.ExportToXls(path)
 
         Else : IncomeGrid.ExportToXlsx(path)
