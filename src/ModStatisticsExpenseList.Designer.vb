@@ -163,7 +163,7 @@ Partial Class ModStatisticsExpenseList
         Me.ExpenseView.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colid, Me.colbelegnummer, Me.coldatum, Me.colbelegdatum, Me.colbeschreibung, Me.colsumme, Me.coltxnNumber})
         Me.ExpenseView.GridControl = Me.ExpenseGrid
         Me.ExpenseView.GroupPanelText = "Um zu gruppieren, ziehen Sie eine Spaltenüberschrift hierher."
-        Me.ExpenseView.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "summe", Me.colsumme, "{0:c2}", 0)})
+        Me.ExpenseView.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "sum", Me.colsumme, "{0:c2}", 0)})
         Me.ExpenseView.Name = "ExpenseView"
         Me.ExpenseView.OptionsBehavior.Editable = False
         Me.ExpenseView.OptionsView.ColumnAutoWidth = False
