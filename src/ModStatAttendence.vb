@@ -240,7 +240,7 @@ Public Class ModStatAttendence
 
     ReadOnly Property ExportFileName() As String Implements IStatisticModule.ExportFileName
         Get
-            Return String.Format("Anwesenheitsliste {0:d}-{1:d}", DateFrom, DateUntil)
+            Return String.Format("Anwesenheitsliste {0:dd.MM.yyyy}-{1:dd.MM.yyyy}", DateFrom, DateUntil)
         End Get
     End Property
 End Class

@@ -312,7 +312,7 @@ Public Class ModStatCoupon
     Public ReadOnly Property ExportFileName As String Implements IStatisticModule.ExportFileName
         Get
             ' Both dates use the current culture's short date pattern.
-            Return String.Format("OffeneGutscheine {0:d}-{1:d}", DateFrom, DateUntil)
+            Return String.Format("OffeneGutscheine {0:dd.MM.yyyy}-{1:dd.MM.yyyy}", DateFrom, DateUntil)
         End Get
     End Property
 

@@ -215,7 +215,7 @@ Public Class ModStatProtocols : Implements IStatisticModule
     Public ReadOnly Property ExportFileName As String Implements IStatisticModule.ExportFileName
         Get
             ' Uses the same pattern as the mail attachment name.
-            Return String.Format("Protokoll {0:d}-{1:d}", DateFrom, DateUntil)
+            Return String.Format("Protokoll {0:dd.MM.yyyy}-{1:dd.MM.yyyy}", DateFrom, DateUntil)
         End Get
     End Property
 

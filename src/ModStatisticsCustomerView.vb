@@ -262,9 +262,8 @@ Public Class ModStatisticsCustomerView
 
     Public ReadOnly Property ExportFileName() As String Implements IStatisticModule.ExportFileName
         Get
-            ' {0:d} uses the current culture's short date pattern, so its separators end up in
-            ' export file names and mail subjects.
-            Return String.Format("Auswertung Kundengruppen {0:d}-{1:d}", DateFrom, DateUntil)
+            ' The dates use a fixed pattern without path separators.
+            Return String.Format("Auswertung Kundengruppen {0:dd.MM.yyyy}-{1:dd.MM.yyyy}", DateFrom, DateUntil)
         End Get
     End Property
 

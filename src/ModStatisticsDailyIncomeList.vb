@@ -250,7 +250,7 @@ Public Class ModStatisticsDailyIncomeList
         Get
             ' This is both the file name and the mail subject. The dates use the current culture's
             ' short date pattern.
-            Return String.Format("Tageseinnahmen {0:d}-{1:d}", DateFrom, DateUntil)
+            Return String.Format("Tageseinnahmen {0:dd.MM.yyyy}-{1:dd.MM.yyyy}", DateFrom, DateUntil)
         End Get
     End Property
 

@@ -132,7 +132,7 @@ Public Class ModStatisticsEmployeeSuccess
 
     Public ReadOnly Property ExportFileName As String Implements IStatisticModule.ExportFileName
         Get
-            Return String.Format("Statistik Angestellte {0:d}-{1:d}", DateFrom, DateUntil)
+            Return String.Format("Statistik Angestellte {0:dd.MM.yyyy}-{1:dd.MM.yyyy}", DateFrom, DateUntil)
         End Get
     End Property
 

@@ -107,7 +107,7 @@ Partial Public Class ModStatisticsEmployeeZone
 
     Public ReadOnly Property ExportFileName As String Implements IStatisticModule.ExportFileName
         Get
-            Return String.Format("Persönliche Zahlen {0} {1:d}-{2:d}", _employee, DateFrom, DateUntil)
+            Return String.Format("Persönliche Zahlen {0} {1:dd.MM.yyyy}-{2:dd.MM.yyyy}", _employee, DateFrom, DateUntil)
         End Get
     End Property
 

@@ -155,9 +155,9 @@ Public Class ModStatisticsExpenseList
 
     Public ReadOnly Property ExportFileName As String Implements IStatisticModule.ExportFileName
         Get
-            ' The {0:d} format uses the current culture's short date pattern, and this text serves
+            ' The dates use a fixed pattern without path separators, and this text serves
             ' as both the file name and the mail subject.
-            Return String.Format("Ausgabenliste {0:d}-{1:d}", Me.DateFrom, Me.DateUntil)
+            Return String.Format("Ausgabenliste {0:dd.MM.yyyy}-{1:dd.MM.yyyy}", Me.DateFrom, Me.DateUntil)
         End Get
     End Property
 End Class

@@ -244,7 +244,7 @@ Public Class ModStatisticsTopProducts
         Get
             ' The dates use the current culture's short date pattern, so the file name changes
             ' with regional settings.
-            Return String.Format("Top X {0:d}-{1:d}", DateFrom, DateUntil)
+            Return String.Format("Top X {0:dd.MM.yyyy}-{1:dd.MM.yyyy}", DateFrom, DateUntil)
         End Get
     End Property
 

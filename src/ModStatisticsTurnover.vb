@@ -220,9 +220,8 @@ Public Class ModStatisticsTurnover
 
     Public ReadOnly Property ExportFileName As String Implements IStatisticModule.ExportFileName
         Get
-            ' {0:d} uses the current culture's short date pattern, so the file name changes with
-            ' the culture.
-            Return String.Format("Umsatzzahlen {0:d}-{1:d}", DateFrom, DateUntil)
+            ' The dates use a fixed pattern without path separators.
+            Return String.Format("Umsatzzahlen {0:dd.MM.yyyy}-{1:dd.MM.yyyy}", DateFrom, DateUntil)
         End Get
     End Property
 End Class

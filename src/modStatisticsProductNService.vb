@@ -235,9 +235,8 @@ Public Class ModStatisticsProductNService
 
     Public ReadOnly Property ExportFileName As String Implements IStatisticModule.ExportFileName
         Get
-            ' {0:d} uses the current culture's short date format, so the file name changes with
-            ' the regional settings.
-            Dim _filename As String = "DL + Produktverkauf {0:d}-{1:d}"
+            ' The dates use a fixed pattern without path separators.
+            Dim _filename As String = "DL + Produktverkauf {0:dd.MM.yyyy}-{1:dd.MM.yyyy}"
             Return String.Format(_filename, DateFrom, DateUntil)
         End Get
     End Property

@@ -121,7 +121,7 @@ Public Class ModStatisticsTicketlist
     Public ReadOnly Property ExportFileName As String Implements IStatisticModule.ExportFileName
         Get
             ' The dates use the current culture's short date format.
-            Return String.Format("Kassenbonliste {0:d}-{1:d}", Me.DateFrom, Me.DateUntil)
+            Return String.Format("Kassenbonliste {0:dd.MM.yyyy}-{1:dd.MM.yyyy}", Me.DateFrom, Me.DateUntil)
         End Get
     End Property
 

@@ -179,7 +179,7 @@ Public Class ModStatDiagramTurnover
         Get
             ' "d" uses the current culture's short date pattern, so the file name differs between
             ' cultures.
-            Return String.Format("Umsatz {0:d}-{1:d}", DateFrom, DateUntil)
+            Return String.Format("Umsatz {0:dd.MM.yyyy}-{1:dd.MM.yyyy}", DateFrom, DateUntil)
         End Get
     End Property
 #End Region

@@ -289,7 +289,7 @@ Public Class ModStatisticsTicketlistNew
         Get
             ' The file name and the mail subject both come from this text, with the dates in the
             ' culture's short format.
-            Return String.Format("Kassenbonliste {0:d}-{1:d}", Me.DateFrom, Me.DateUntil)
+            Return String.Format("Kassenbonliste {0:dd.MM.yyyy}-{1:dd.MM.yyyy}", Me.DateFrom, Me.DateUntil)
         End Get
     End Property
 
