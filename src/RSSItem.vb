@@ -294,7 +294,7 @@ Public Class RSSItem
                 .AddParam("RSSDescription", Me.Description, DbType.AnsiString, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, 2)
                 .AddParam("RSSChangeDate", Me.ChangeDate, DbType.AnsiString, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, 2)
                 .AddParam("FeedName", Me.Name, DbType.AnsiString, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, 2)
-                .AddParam("LastUpdate", dnull(Me.LastUpdate), DbType.Date, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, 2)
+                .AddParam("LastUpdate", dnull(Me.LastUpdate), DbType.DateTime, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, 2)
                 .AddParam("ID", id, DbType.Int32, DataRowVersion.Current, OleDb.OleDbType.Error, ParameterDirection.Input, True, 2)
 
                 .ExecuteSelect()
