@@ -928,7 +928,7 @@ Partial Class RepMonthlyCloseN
         Me.PageHeight = 1169
         Me.PageWidth = 826
         Me.PaperKind = System.Drawing.Printing.PaperKind.A4
-        Me.ReportUnit = DevExpress.XtraReports.UI.ReportUnit.TenthsOfAMillimeter
+        Me.ReportUnit = DevExpress.XtraReports.UI.ReportUnit.HundredthsOfAnInch
         Me.Version = "10.2"
         Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
