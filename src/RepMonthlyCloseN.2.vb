@@ -9,8 +9,8 @@ Partial Public Class RepMonthlyCloseN
     ''' regular-customer label from the current row, so those labels get their text from here.
     ''' </summary>
     Private Sub FreqTotalValPerCust_BeforePrint(sender As Object, e As PrintEventArgs) Handles FreqTotalValPerCust.BeforePrint
-        ' Any exception, such as a null or non-numeric column, ends the handler silently and
-        ' leaves the labels not yet set with their previous text.
+        ' Any exception, such as a null or non-numeric column, ends the handler and clears
+        ' all the regular-customer labels.
         Try
             ' "{0:c}" and "{0:C}" are the same currency format of the current culture.
             FreqTotalAbs.Text = String.Format("{0:c}", freqTotalTurnaround)
@@ -47,6 +47,7 @@ Partial Public Class RepMonthlyCloseN
             End If
 
         Catch ex As Exception
+            ClearTexts(FreqTotalAbs, FreqServRel, FreqTakeHomeRel, FreqServAmtPerCust, FreqTakeHomeAmtPerCust, FreqServValPerCust, FreqTakeHomeValPerCust, FreqTotalValPerCust)
 
         End Try
     End Sub
@@ -80,6 +81,7 @@ Partial Public Class RepMonthlyCloseN
             End If
 
         Catch ex As Exception
+            ClearTexts(NewTotalAbs, NewServRel, NewTakeHomeRel, NewServAmtPerCust, NewTakeHomeAmtPerCust, NewServValPerCust, NewTakeHomeValPerCust, NewTotalValPerCust)
 
         End Try
     End Sub
@@ -113,6 +115,7 @@ Partial Public Class RepMonthlyCloseN
             End If
 
         Catch ex As Exception
+            ClearTexts(ChanceTotalAbs, ChanceServRel, ChanceTakeHomeRel, ChanceServAmtPerCust, ChanceTakeHomeAmtPerCust, ChanceServValPerCust, ChanceTakeHomeValPerCust, ChanceTotalValPerCust)
 
         End Try
     End Sub
@@ -146,8 +149,14 @@ Partial Public Class RepMonthlyCloseN
             End If
 
         Catch ex As Exception
-
+            ClearTexts(TotalTotalAbs, TotalServRel, TotalTakeHomeRel, TotalServAmtPerCust, TotalTakeHomeAmtPerCust, TotalServValPerCust, TotalTakeHomeValPerCust, TotalTotalValPerCust)
         End Try
+    End Sub
+
+    Private Sub ClearTexts(ParamArray controls As XRControl())
+        For Each c As XRControl In controls
+            c.Text = String.Empty
+        Next
     End Sub
 
 End Class
