@@ -430,7 +430,7 @@ Partial Class RepMonthlyCloseN
         Me.DetailReport.DataSource = Me.Sms_pro_employeeDataSet
         Me.DetailReport.FilterString = "([einstellungsdatum] <= ?ParFirst Or [einstellungsdatum] >= ?ParFirst And [einstell" & _
             "ungsdatum] <= ?ParLast) And ([ausscheidungsdatum] Is Null Or [ausscheidungsdatum]" & _
-            " > ?ParLast)"
+            " >= ?ParFirst)"
         Me.DetailReport.Level = 0
         Me.DetailReport.Name = "DetailReport"
         '
