@@ -13,7 +13,8 @@ Public Class RepServiceList
             rp = New CBarCode(bnc.Text)
             barcode = rp.Code
             Me.barcode.Text = barcode
-
+        Else
+            Me.barcode.Text = ""
         End If
     End Sub
 
