@@ -160,6 +160,7 @@ Public Class CServiceGrid
         Dim notused As Object
         ' Replaces any existing file and uses code page 850.
         Dim sw As New System.IO.StreamWriter(filename, False, System.Text.Encoding.GetEncoding(850))
+        Try
         Dim lineToSave As String
         Dim lineToSaveHdr As String
         Dim splitter As Object = ";"
@@ -193,7 +194,9 @@ Public Class CServiceGrid
             End If
             sw.WriteLine(lineToSave)
         Next
+        Finally
         sw.Close()
+        End Try
     End Sub
 
     Public Sub exportToExcel(ByVal filename As String, ByVal sheetName As String)
