@@ -325,7 +325,7 @@ Public MustInherit Class CTseAPIBase
     ''' </summary>
     Protected Function PtrToIntegerArray(srcPtr As IntPtr, srcLength As Integer, Optional srcOffset As Integer = 0) As Integer()
         Dim ints(0 To srcLength - 1) As Integer
-        If 0 < srcLength Then Marshal.Copy(srcPtr, ints, srcOffset, srcLength)
+        If 0 < srcLength Then Marshal.Copy(IntPtr.Add(srcPtr, srcOffset * Marshal.SizeOf(GetType(Integer))), ints, 0, srcLength)
         Return ints
     End Function
 
