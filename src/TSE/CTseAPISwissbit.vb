@@ -78,7 +78,7 @@ Namespace TSE
         End Function
 
         <DllImport("WormAPI.dll", CallingConvention:=CallingConvention.Cdecl)>
-        Private Shared Function worm_user_logout(worm_context As IntPtr, id As WormUserId) As Object
+        Private Shared Function worm_user_logout(worm_context As IntPtr, id As WormUserId) As Integer
         End Function
 
         <DllImport("WormAPI.dll", CallingConvention:=CallingConvention.Cdecl)>
@@ -169,6 +169,8 @@ Namespace TSE
             ' The mount point is the drive letter plus a colon, for example E becomes E:.
             Dim mountPoint As String = driveletter & ":"
             ' worm_init fills worm_context, which every later native call depends on.
+            ' A context left from an earlier initialisation is released first.
+            Dispose(False)
             res = worm_init(worm_context, mountPoint)
             If res <> 0 Then
                 ' The native code is returned unchanged. MapError also passes numbers through, so
@@ -209,6 +211,11 @@ Namespace TSE
 
 
         Protected Overrides Sub Dispose(disposeManagedObjects As Boolean)
+            If worm_context <> IntPtr.Zero Then
+                worm_cleanup(worm_context)
+                worm_context = IntPtr.Zero
+                _info = Nothing
+            End If
         End Sub
 
         Public Overrides Function TransactionStart(clientId As String, processData As Byte(), processType As String) As TransactionReturn
@@ -278,14 +285,14 @@ _end:
             ' Widened to ULong to match the native length parameter.
             Dim len As ULong = processData.Length
             Dim ret As Integer = worm_transaction_finish(worm_context, clientId, transactionNumber, processData, len, processType, response.ptr)
-            ' Any nonzero native result is recorded as TSE_ERROR_UNKNOWN, and the native code
-            ' itself is not kept. The response fields are still copied below.
+            ' Any nonzero native result is recorded in LastError as TSE_ERROR_UNKNOWN, and the
+            ' native code itself is returned. The response fields are still copied below.
             If ret <> 0 Then
                 LastError = TseErrorCode.TSE_ERROR_UNKNOWN
             End If
 
             With ReturnData
-                .returnCode = LastError
+                .returnCode = ret
                 .logTime = response.LogTime
                 .serialNumber = response.SerialNumber
                 .signatureCounter = response.SignatureCounter
