@@ -87,6 +87,10 @@ Public Class TableExporter(Of ExportType As {New, CDbSessionObject})
             End If
 
             ' The retrieval methods return Nothing when their select fails.
+            If lst Is Nothing Then
+                MsgBox("Der Export konnte nicht durchgeführt werden.")
+                Return
+            End If
             Dim data As IEnumerable(Of ExportType) = lst.Cast(Of ExportType)
             Dim dbcol As New TableColumns
             dbcol.Colnames = Me.GetColumnNames
@@ -158,6 +162,10 @@ Public Class TableExporter(Of ExportType As {New, CDbSessionObject})
                 lst = RetrieveValuesOfTable(orderBy)
             End If
 
+            If lst Is Nothing Then
+                MsgBox("Der Export konnte nicht durchgeführt werden.")
+                Return
+            End If
             Dim data As IEnumerable(Of ExportType) = lst.Cast(Of ExportType)
             Dim dbcol As New TableColumns
             dbcol.Colnames = Me.GetColumnNames
