@@ -49,9 +49,9 @@ Public Class barcodeErfassen
             Me.barcodenummer.Focus()
             Me.barcodenummer.SelectAll()
         End If
-        ' OK starts disabled even if Barcode was set before showing, and only a later edit enables
-        ' it.
+        ' OK starts disabled and is then set from the Barcode already present when showing.
         OK_Button.Enabled = False
+        barcodenummer_EditValueChanged(barcodenummer, EventArgs.Empty)
     End Sub
 
     Private Sub barcodenummer_EditValueChanged(sender As Object, e As EventArgs) Handles barcodenummer.EditValueChanged
@@ -110,7 +110,7 @@ Public Class barcodeErfassen
     End Sub
 
     Private Sub barcodenummer_Key(sender As Object, e As KeyEventArgs) Handles barcodenummer.KeyUp
-        If e.KeyCode = Keys.Enter And barcodenummer.Text <> "" Then
+        If e.KeyCode = Keys.Enter And barcodenummer.Text <> "" And OK_Button.Enabled Then
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
             pos = Me.Location
