@@ -44,10 +44,9 @@ Public Class CCurrencyControl
         Dim country As New CCountryData(company.country)
         Dim currentCurrencies As New CCurrencyDataList(country.currencyCode)
 
-        ' Adds only while no key 0 exists. After the currency-code overload has registered key 0,
-        ' further registers are not added. Dictionary.Add throws if this account id is already
-        ' open.
-        If control.Count <= 0 OrElse Not control.ContainsKey(0) Then
+        ' Adds only while no list is open for this account id. A register that is already open
+        ' keeps its list.
+        If Not control.ContainsKey(cacc.id) Then
             control.Add(cacc.id, currentCurrencies)
         End If
     End Sub
