@@ -351,7 +351,7 @@ Public Class CMyWeek
                 f = newyear
                 t = newyear.AddDays(7 - newyear.DayOfWeek)
             Else
-                f = newyear.AddDays(days).AddDays(newyear.DayOfWeek - 7)
+                f = newyear.AddDays(days).AddDays(3 - (CInt(newyear.AddDays(3).DayOfWeek) + 6) Mod 7)
                 t = f.AddDays(6)
             End If
         End If
