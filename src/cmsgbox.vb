@@ -34,22 +34,22 @@ Public Class CMsgBox
     Protected _focus As Integer
 
     ''' <summary>
-    ''' The form is built on the first call only and shared by all later calls.
+    ''' Each call builds the form anew for the given preset and keeps it as the shared form.
     ''' </summary>
     Public Shared Function Create(ByVal MsgText As String, Optional ByVal type As DialogButtonType = DialogButtonType.OkOnly, Optional ByVal title As String = "Info") As Object
-        If [this] Is Nothing Then
-            [this] = New CMsgBox(MsgText, type, title)
-        End If
+        [this] = New CMsgBox(MsgText, type, title)
         Return [this]
     End Function
 
     ''' <summary>
-    ''' On later calls only the three button captions are replaced on the shared form.
+    ''' On later calls the message, title and three button captions are replaced on the shared form.
     ''' </summary>
     Public Shared Function Create(ByVal MsgText As String, ByVal Button1Text As String, Optional ByVal Button2Text As String = "", Optional ByVal Button3Text As String = "", Optional ByVal title As String = "Info") As Object
         If [this] Is Nothing Then
             [this] = New CMsgBox(MsgText, Button1Text, Button2Text, Button3Text, title, 3)
         Else
+            [this]._text = MsgText
+            [this]._title = title
             [this]._b1 = Button1Text
             [this]._b2 = Button2Text
             [this]._b3 = Button3Text
@@ -106,6 +106,7 @@ Public Class CMsgBox
         End Select
         Me.TopMost = True
         ' This is modal and returns once a button handler has set myresult and closed the form.
+        myresult = DialogResultType.NoResult
         Me.ShowDialog()
         Return myresult
     End Function
