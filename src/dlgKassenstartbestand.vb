@@ -62,8 +62,8 @@ Public Class dlgKassenstartbestand
          End If
 
       End If
-      ' Kasse selbst auswählen
-      Me.kassenid.ItemIndex = 1
+      ' Kasse selbst auswählen, unless the caller's register is already in the list
+      If Me.kassenid.GetSelectedDataRow() Is Nothing Then Me.kassenid.ItemIndex = 0
 
    End Sub
 End Class
