@@ -50,6 +50,7 @@ Public Class DlgPrintPassport
         ' and 3 mm here, 10 mm and 6 mm when printing at scale 1.
         dc.PageScale = 1 / 2
         PrintDoc(dc, 85, 55)
+        dc.Dispose()
         BitmapMitarbeiterKarte.Image = b
     End Sub
 
@@ -102,6 +103,8 @@ Public Class DlgPrintPassport
         End If
 
         dc.DrawString(dbAusweisnummer, nummerFont, Brushes.Black, 2, 38)
+        nummerFont.Dispose()
+        nameFont1.Dispose()
     End Sub
 
     Private Function printPassport() As Boolean
