@@ -207,7 +207,7 @@ Partial Public Class MdiKasse
             Dim curMousePos As Point = New Point(CType(sender, Control).PointToClient(Control.MousePosition))
             Dim articlesGrid As DataGridView = CType(sender, DataGridView)
             ' RowIndex is -1 for the header row. In that case the row of the current cell is used.
-            Dim irow As Integer = IIf(arow >= 0, arow, articlesGrid.CurrentCell.RowIndex)
+            Dim irow As Integer = If(arow >= 0, arow, articlesGrid.CurrentCell.RowIndex)
             If Not (irow < 0) Then
                 ' Columns 1 to 4 are read by position, so the tooltip depends on the column order
                 ' of the grid. Column 2 is the heading line.
@@ -421,7 +421,7 @@ Partial Public Class MdiKasse
 
 
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Fehler")
 
             End Try
         End If
@@ -459,8 +459,12 @@ Partial Public Class MdiKasse
 
         fotoPath = currentEmployee.fotoPath
         If fotoPath <> "" Then
-            ' Image.FromFile keeps the file open while the image is in use.
-            If File.Exists(fotoPath) Then Bild.Image = Image.FromFile(fotoPath)
+            ' A copy of the loaded image is shown, so the file is closed at once.
+            If File.Exists(fotoPath) Then
+                Using img As Image = Image.FromFile(fotoPath)
+                    Bild.Image = New Bitmap(img)
+                End Using
+            End If
         End If
 
         Invoice.InvoiceType = EnumInvoiceType.Employee
