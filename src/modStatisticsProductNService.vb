@@ -203,7 +203,7 @@ Public Class ModStatisticsProductNService
 
     Public Sub Mail() Implements IStatisticModule.Mail
         'when not exported yet, export
-        Dim filepath As String = String.Format("{0}\{1}", CApplicationManager.ExportDirectory, ExportFileName)
+        Dim filepath As String = String.Format("{0}\{1}.pdf", CApplicationManager.ExportDirectory, ExportFileName)
         ' Writes a fresh PDF on every call, replacing a file at the same path. The mail dialog
         ' opens only if the file exists afterwards.
         Me.ExportPDF(filepath)
