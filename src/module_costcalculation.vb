@@ -80,6 +80,7 @@ Public Class CostElementDefinition
     Public Shared Sub CopyFromMasterdata(Optional force As Boolean = False)
         If (force Or CostElementDefinition._session.Count("CostElementDefinitions") = 0) Then
             Dim costElements As List(Of CCostElementDefinitionMasterdata) = CCostElementDefinitionMasterdata.retrieveList()
+            If costElements Is Nothing Then Exit Sub
             For Each ce As CCostElementDefinitionMasterdata In costElements
                 ' Each master element is inserted as it is, so it keeps its master id.
                 Dim c As CostElementDefinition = ce
