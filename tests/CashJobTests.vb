@@ -786,4 +786,18 @@ Public Class CashJobTests
         StringAssert.Contains(String.Format("Gezählte Kassensumme: {0:c2}", 123.45D), text)
     End Sub
 
+    <Test>
+    Public Sub CashGivenAboveTheBillClosesCheckoutWithoutCouponWarning()
+        ' DlgKassieren: 20,00 owed, 50,00 given in cash; the change (30,00) is larger than the bill
+        Using dlg As New DlgKassieren("DE")
+            dlg.Show()
+            dlg.Sum = 20D
+            dlg.CashBalance = 500D
+            dlg.Given = 50D
+            Dim messages = Answering(Function(f) False, Sub() dlg.OK.PerformClick())
+            CollectionAssert.IsEmpty(messages)
+            Assert.AreEqual(Windows.Forms.DialogResult.OK, dlg.DialogResult)
+        End Using
+    End Sub
+
 End Class
