@@ -228,6 +228,11 @@ Public Class OfficeJobTests
         ' the month before holds nothing: an empty list
         Dim none = CType(CallPrivate(form, "RetrieveData", New Date(2026, 1, 1), New Date(2026, 1, 31, 23, 59, 59)), List(Of CJournalData))
         Assert.AreEqual(0, none.Count)
+
+        ' a period starting after the day of the cash close: its start row holds the same opening cash as the balance
+        Dim later = CType(CallPrivate(form, "RetrieveData", _day2.Date, New Date(2026, 2, 28, 23, 59, 59)), List(Of CJournalData))
+        Assert.AreEqual(CDec(form.labelKasseStart.EditValue), later(0).cash)
+        Assert.AreEqual(CDec(form.labelKasseEnde.EditValue), later(0).cash + later.Skip(1).Sum(Function(l) l.value))
     End Sub
 
     ' Job: the tax-office export writes one CSV per table and an index.xml listing each, with the DTD.
