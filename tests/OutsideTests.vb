@@ -203,6 +203,14 @@ Public Class OutsideTests
         For Each f As String In files
             CollectionAssert.AreEqual(saved(Path.GetFileName(f)), IO.File.ReadAllBytes(f), f)
         Next
+
+        ' with the backup password changed since, the restore cannot unpack the backup and says so
+        CConfiguration.SysSetProfile("BackupP", New CCryptWrapper("SMS Pro").EncryptData("Anders!45"), "")
+        Assert.AreNotEqual("", CBackup.RecoverDBases(zip))
+        CConfiguration.SysSetProfile("BackupP", New CCryptWrapper("SMS Pro").EncryptData("Sicher!123"), "")
+        Using unzip As New DlgZip()
+            Assert.IsTrue(unzip.Uncompress(zip, CStr(CApplicationManager.DataDirectory), "Sicher!123"))
+        End Using
     End Sub
 
 #End Region
