@@ -212,6 +212,33 @@ Public Class CustomerJobTests
         frm.Close()
     End Sub
 
+    ' Job 33: a criterion switched on but left empty adds no condition; the filter still shows the
+    ' customers of the other criteria (no dangling AND in the query).
+    <Test>
+    Public Sub FreeFilterWithAnEmptyCriterionShowsTheCustomersOfTheOthers()
+        Dim c1 As CCustomerData = NewCustomer("Leerort, Lene", "1")
+        c1.geschlecht = 4 : c1.update()
+        NewCustomer("Andersort, Anton", "2")
+        Using dlg As New DlgFreeFilter(0)
+            dlg.Show()
+            dlg.filterName.Text = "Leerort"
+            For Each row In {dlg.sex, dlg.city}
+                dlg.FilterGrid.FocusedRow = row
+                Invoke(dlg, "FilterGrid_DoubleClick", dlg.FilterGrid, EventArgs.Empty)
+            Next
+            dlg.Sms_pro_customerDataSet.filter_details(0)("sex") = 4
+            Click(dlg.Ok_Button)
+        End Using
+        Dim frm As New MdiKundenverwaltungNeu()
+        frm.Show()
+        frm.RBarFilterTyp.EditValue = 19
+        frm.RBarFreeFilterCombo.EditValue = frm.Sms_pro_customerDataSet.filter.Select("name = 'Leerort'").Single()("id")
+        frm.RBarFilterOn.PerformClick()
+        CollectionAssert.Contains(Listed(frm), "Leerort")
+        CollectionAssert.DoesNotContain(Listed(frm), "Andersort")
+        frm.Close()
+    End Sub
+
     ' Job 34: the action named in DlgEingabetext is set on the found customers only, and "delete
     ' all found" removes exactly the found ones once the question is answered.
     <Test>
