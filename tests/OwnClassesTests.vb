@@ -114,6 +114,14 @@ Public Class OwnClassesTests
     End Sub
 
     <Test>
+    Public Sub WeekRunsFromMondayToSunday()
+        Dim week As New CMyWeek(#3/5/2025#)
+        Assert.AreEqual(10, week.number)
+        Assert.AreEqual(#3/3/2025#, week.monday)
+        Assert.AreEqual(#3/9/2025#, week.sunday)
+    End Sub
+
+    <Test>
     Public Sub WorkdayHoursAreSpanLessPause()
         Dim wt As New CWorkTimeData With {.from = #9:00:00 AM#, .until = #6:00:00 PM#, .pauseFrom = #12:00:00 PM#, .pauseUntil = #1:00:00 PM#}
         Assert.AreEqual(8.0, wt.HoursPerDay(), 0.0001)
