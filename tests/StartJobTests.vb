@@ -198,6 +198,14 @@ Public Class StartJobTests
         Assert.AreEqual(New TimeSpan(8, 30, 0), rec.work_time)
     End Sub
 
+    ' Leaving without an arrival stored that day: the dialog still opens.
+    <Test>
+    Public Sub LogoutWithoutArrivalOpensTheDialog()
+        Using go As New DlgWorkTimeRecording(Today.Date, Today.Date.AddHours(17), 78, False)
+            Assert.AreEqual("Gegangen", go.QText.Text)
+        End Using
+    End Sub
+
     ' Staff login at the register's prompt ("pay" from the appointment book with the appointment's
     ' employee not logged in): without user administration another employee may log in there and
     ' becomes the register's stylist.
