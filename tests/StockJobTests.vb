@@ -187,4 +187,25 @@ Public Class StockJobTests
         Assert.Greater(added.distributor, 0)
     End Sub
 
+    ' Job 57: a barcode that another service already has is not saved for the service shown.
+    <Test>
+    Public Sub ServiceBarcodeOfAnotherServiceIsRefused()
+        Dim groupId As Integer = CService.Create().AddNewServiceGroup("Barcode Doppelt")
+        Dim first As New CServiceData("Färben", groupId) With {.price = 40D, .bnc = "4099000000017"}
+        first.insert()
+        Dim second As New CServiceData("Tönen", groupId) With {.price = 20D, .bnc = "4099000000024"}
+        second.insert()
+
+        Dim frm As New MdiDienstleistungen()
+        frm.Show()
+        frm.SetServiceGroup(groupId)
+        frm.SetCurrentService(second.id)
+        Invoke(frm, "Dienstleistungen_SelectedIndexChanged", frm.Dienstleistungen, EventArgs.Empty)
+        frm.dbBnc_nummer.Text = first.bnc
+        frm.RibBarSave.PerformClick()
+        frm.Hide()
+
+        Assert.AreEqual("4099000000024", New CServiceData(second.id).bnc)
+    End Sub
+
 End Class
