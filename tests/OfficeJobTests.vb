@@ -445,4 +445,25 @@ Public Class OfficeJobTests
         End Using
     End Sub
 
+    ' MdiAusgaben's "Beleg noch nicht gebucht" box (CMsgBox.Create with Buchen/Verwerfen/Abbrechen), shown
+    ' twice: the second box shows its own text, and closing it without a button gives no result (the first
+    ' box's "Buchen" would book the expense again).
+    <Test>
+    Public Sub SecondExpenseBoxShowsItsTextAndClosedGivesNoResult()
+        Dim answers As New Queue(Of Action(Of CMsgBox))({Sub(b) b.Button1.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b.Button1, {EventArgs.Empty}), Sub(b) b.Close()})
+        Dim texts As New List(Of String)
+        Using timer As New Windows.Forms.Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       Dim box = Application.OpenForms.OfType(Of CMsgBox)().FirstOrDefault(Function(f) f.Visible)
+                                       If box Is Nothing OrElse answers.Count = 0 Then Return
+                                       texts.Add(box.Textfeld1.Text)
+                                       answers.Dequeue()(box)
+                                   End Sub
+            timer.Start()
+            Assert.AreEqual(CMsgBox.DialogResultType.Button1, CType(CMsgBox.Create("Erster Beleg", "Buchen", "Verwerfen", "Abbrechen"), CMsgBox).ShowMsg())
+            Assert.AreEqual(CMsgBox.DialogResultType.NoResult, CType(CMsgBox.Create("Zweiter Beleg", "Buchen", "Verwerfen", "Abbrechen"), CMsgBox).ShowMsg())
+        End Using
+        CollectionAssert.AreEqual({"Erster Beleg", "Zweiter Beleg"}, texts)
+    End Sub
+
 End Class
