@@ -316,6 +316,11 @@ Public Class StatisticsJobTests
         Assert.AreEqual(2, rows.Count)
         StringAssert.Contains(";G-1;", rows(1))
         StringAssert.EndsWith(";50;50;", rows(1))
+        ' unchecking one filter button checks the other, and the list follows the checked one
+        window.CheckButOpenCoupon.Checked = False
+        Assert.AreEqual("G-2", window.CouponListGridView.GetRowCellValue(0, "couponNumber"))
+        window.CheckButEncashedCoupon.Checked = False
+        Assert.AreEqual("G-1", window.CouponListGridView.GetRowCellValue(0, "couponNumber"))
         EmptyPeriod(window)
         Assert.AreEqual(0, window.CouponListGridView.RowCount)
         Assert.AreEqual(0D, CDec(window.SumOpenCoupons.EditValue))
