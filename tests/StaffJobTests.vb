@@ -118,6 +118,13 @@ Public Class StaffJobTests
 
         Assert.AreEqual(40D, CEmployee.Create.GetHoursOfTheWeek(empl.id, 1))
         Assert.IsTrue(CResourceData.newByRID(empl.id).valid)
+
+        ' the entry year's leave counts the entry day: 25 days for 77 of 365 days give 5.5
+        Using dlg As New DlgNewEmployee()
+            dlg.dlgAnualHoliday.EditValue = 25
+            dlg.dlgEntryDate.EditValue = New Date(2025, 10, 16)
+            Assert.AreEqual(5.5D, CDec(dlg.dlgHolidayThisYear.EditValue))
+        End Using
     End Sub
 
     ' Job 51: a new employee's empty week shows in the working-time grid; Monday to Friday of the even
