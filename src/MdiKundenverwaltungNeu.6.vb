@@ -41,17 +41,10 @@ Partial Public Class MdiKundenverwaltungNeu
             If SaveCosmeticTreatment() Then
 
                 '' Kunde als Kosmetikkunden markieren
-                CCustomerData._session.Begin()
-
                 ' The customer is loaded fresh by id rather than taken from MyCurrentCustomer. It
                 ' is written only when the flag is not yet set, so repeated treatments cause no
                 ' extra update.
-                Dim cust As New CCustomerData(MyCurrentCustomer.id)
-                If cust.cosmeticCustomer = False Then
-                    cust.cosmeticCustomer = True
-                    cust.update()
-                End If
-                CCustomerData._session.Finish()
+                StoreCosmeticCustomerFlag(True)
 
                 ' This runs only when the grid had no rows before this treatment. Only then are
                 ' changedCustomer and the in-memory customer updated.
@@ -227,13 +220,7 @@ Partial Public Class MdiKundenverwaltungNeu
 
                 If Not hasTreatment Then
 
-                    CCustomerData._session.Begin()
-                    Dim cust As New CCustomerData(MyCurrentCustomer.id)
-                    If cust.cosmeticCustomer = True Then
-                        cust.cosmeticCustomer = False
-                        cust.update()
-                    End If
-                    CCustomerData._session.Finish()
+                    StoreCosmeticCustomerFlag(False)
 
                     changedCustomer = True
                     MyCurrentCustomer.cosmeticCustomer = False
@@ -369,5 +356,16 @@ Private Sub RBarDeleteAllCustomers_ItemClick(sender As Object, e As DevExpress.X
 End Sub
 
 #End Region
+
+    ' Stores the customer's cosmetic flag; the customer is written only when the flag changes.
+    Private Sub StoreCosmeticCustomerFlag(ByVal isCosmetic As Boolean)
+        CCustomerData._session.Begin()
+        Dim cust As New CCustomerData(MyCurrentCustomer.id)
+        If cust.cosmeticCustomer <> isCosmetic Then
+            cust.cosmeticCustomer = isCosmetic
+            cust.update()
+        End If
+        CCustomerData._session.Finish()
+    End Sub
 
 End Class
