@@ -77,7 +77,7 @@ Partial Public Class ApplicationFrame
         ImageToUpdate.Image = _NewImage
     End Sub
     Private Sub CloseSplashScreen()
-        InitiaIizeComponent()
+        InitializeCredentials()
     End Sub
 
     Friend Property ThreadAnchor As BackgroundWorker
@@ -300,7 +300,7 @@ Partial Public Class ApplicationFrame
         End If
 
         CloseSplashScreen()
-        TagOptimize()
+        StoreConnectionCredentials()
 
         ' This runs only for installs whose assistant is done and whose stored version reads below
         ' 1437. It must run before the Version profile is overwritten below, or the condition

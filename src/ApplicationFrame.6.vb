@@ -184,7 +184,7 @@ Partial Public Class ApplicationFrame
         Return color
     End Function
 
-    Private Sub InitiaIizeComponent()
+    Private Sub InitializeCredentials()
         Dim year As CCryptWrapper
         Dim crv As CCryptWrapper
 
@@ -210,7 +210,7 @@ Partial Public Class ApplicationFrame
 
     '' this method contains the final settings for the settings object
     '' it has to be called right before publishing the product.
-    Private Sub TagOptimize()
+    Private Sub StoreConnectionCredentials()
 
         My.Settings.CodeCreditConnectionString = _credp_
 

@@ -31,7 +31,7 @@ Public Class UstUpdate
         ' The credentials are not in this source (their cipher texts are placeholders): without them
         ' the databases open as at the start.
         Try
-            InitiaIize_Component()
+            InitializeCredentials()
         Catch ex As FormatException
         Catch ex As System.Security.Cryptography.CryptographicException
         End Try
@@ -114,7 +114,7 @@ Public Class UstUpdate
         Return result
     End Function
 
-    Private Sub InitiaIize_Component()
+    Private Sub InitializeCredentials()
 
         Dim bday As String = "Dipl.-Inform. Max Mustermann"
         Dim credDate As String = "CRED_DATE_PLACEHOLDER"
@@ -134,7 +134,7 @@ Public Class UstUpdate
 
     End Sub
 
-    Private Sub TagOptimize()
+    Private Sub StoreConnectionCredentials()
         My.Settings.CodeCreditConnectionString = _credp_
     End Sub
     Private Sub cmdStart_Click(sender As System.Object, e As System.EventArgs) Handles cmdStart.Click
