@@ -1,5 +1,5 @@
 /*
- * Stand-in for winspool.Drv, the Windows spooler calls CPrinterHelper (src/CPrint.2.vb) uses for raw
+ * Stand-in for winspool.Drv, the Windows spooler calls CPrinterHelper (src/CPrint.Receipt.vb) uses for raw
  * printing (the cash drawer kick). There is no spooler here: the raw bytes of each job are appended
  * to a file named after the printer in the folder $SALONPILOT_PRINT_DIR (default
  * /tmp/salonpilot-print), byte for byte.
