@@ -1,4 +1,0 @@
-Partial Class RepMonthlyCloseN
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
