@@ -141,7 +141,7 @@ Public Class CCountryHolidays : Inherits CDbSessionObject
         Dim state As New CStateData(_stateID)
         ' Returns False when the loaded state has no positive id.
         If state.id > 0 Then
-            Return isHoliday(CStr(state.country), CStr(state.shortcut), _date)
+            Return isHoliday(state.country, state.shortcut, _date)
         End If
         Return False
     End Function

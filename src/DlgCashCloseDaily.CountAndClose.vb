@@ -257,7 +257,7 @@ Partial Public Class DlgCashCloseDaily
                 Dim pwd As String = CConfiguration.SysGetProfile("CashClosePwd", "")
                 If pwd <> "" Then
                     Dim CCrypt As New CCryptWrapper("<crypt-passphrase>")
-                    If pwd <> "" Then zpwd = CCrypt.DecryptData(CType(pwd, String))
+                    If pwd <> "" Then zpwd = CCrypt.DecryptData(pwd)
 
                     Dim zip As New Chilkat.Zip
                     Dim bResult As Boolean

@@ -46,7 +46,7 @@ Public Class DlgFreeFilterEdit
         ' Replaces the designer's six items with eight, valued 0 to 7 and labelled from
         ' translation keys 10 to 17; the checks against 6 elsewhere depend on this numbering.
         For i As Integer = 0 To 7
-            edCritOperand.Properties.Items.Add(New DevExpress.XtraEditors.Controls.ImageComboBoxItem(translate(CStr(10 + i)), CInt(i), -1))
+            edCritOperand.Properties.Items.Add(New DevExpress.XtraEditors.Controls.ImageComboBoxItem(translate(CStr(10 + i)), i, -1))
         Next
 
     End Sub

@@ -164,7 +164,7 @@ Public Class CSerialNumbers
         With _session
             Try
                 .PrepareSelect("SELECT * FROM SerialNumbers WHERE cashId = @p1 And (validFrom <= @p2)")
-                .AddParam("cashId", CInt(cashId), DbType.Int32, DataRowVersion.Current)
+                .AddParam("cashId", cashId, DbType.Int32, DataRowVersion.Current)
                 .AddParam("validFrom", lookupDate, DbType.DateTime, DataRowVersion.Current)
                 If .ExecuteSelect() Then
                     ' Only the first row returned is read.
