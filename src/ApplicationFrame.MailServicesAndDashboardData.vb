@@ -179,9 +179,7 @@ Partial Public Class ApplicationFrame
 
         Dim skin As Skin = DevExpress.Skins.CommonSkins.GetSkin(DefaultLookAndFeel1.LookAndFeel)
         Dim element As SkinElement = skin(DevExpress.Skins.CommonSkins.SkinForm)
-        Dim color As Color = element.Color.GetBackColor()
-
-        Return color
+        Return element.Color.GetBackColor()
     End Function
 
     Private Sub InitializeCredentials()

@@ -133,8 +133,7 @@ Public Class CArticle
     ''' </summary>
     Public Overrides Function GetVATValue(ByVal artId As String) As Decimal
         Dim vat_id As Int32 = Me.GetColumnByArticleNo(artId, "mwst_satz")
-        Dim lookupVATValue As Decimal = CVatBusinessLogic.LookupVAT(vat_id)
-        Return lookupVATValue
+        Return CVatBusinessLogic.LookupVAT(vat_id)
     End Function
 
     ''' <summary>

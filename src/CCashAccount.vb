@@ -122,8 +122,7 @@ Public Class CCashAccount
     Friend Function isCashAccountOpen(billingDate As Date,
                                       cashAccountId As Integer) As Boolean
         ' True exactly when findCashClose returns a record for that date and register.
-        Dim res As Boolean = IIf(CCashCloseData.findCashClose(billingDate, cashAccountId) IsNot Nothing, True, False)
-        Return res
+        Return IIf(CCashCloseData.findCashClose(billingDate, cashAccountId) IsNot Nothing, True, False)
     End Function
 
 End Class

@@ -77,8 +77,7 @@ Public Class CCoupon
     ''' Always 2, whatever artNr is passed.
     ''' </summary>
     Public Overrides Function GetVATValue(ByVal artNr As String) As Decimal
-        Dim vat_value As Decimal = 2
-        Return vat_value
+        Return 2
     End Function
 
     Public Overrides Function IsStockWare(ByVal artNr As String) As Boolean

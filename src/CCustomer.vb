@@ -305,10 +305,7 @@ Public Class CCustomer
         End If
     End Sub
     Friend Function HasCredit(ByVal id As Integer) As Decimal
-        Dim cr As Decimal = GetColumnByName("kunde", id, "id", "credit")
-
-
-        Return cr
+        Return GetColumnByName("kunde", id, "id", "credit")
     End Function
     Friend Function NumberOfVisits(ByVal customerID As Integer) As Integer
         Return GetCustomerColumnById(customerID, "anzahl_besuche")

@@ -70,8 +70,7 @@ Public Class CGlobalVariables
     ''' </summary>
     Public Shared Function GetValue(ByVal varName As String) As CGlobalVariable
         Try
-            Dim v As CGlobalVariable = variableList.Item(varName)
-            Return v
+            Return variableList.Item(varName)
         Catch ex As Exception
             Return Nothing
         End Try

@@ -12,8 +12,7 @@ Public Class CSync
     'entspricht der Value in sys_profile für SubsidiarySync SendMode
     Public Shared ReadOnly Property SyncMode As Integer
         Get
-            Dim _mode As Integer = CInt(CConfiguration.SysGetProfile("SubsidiarySync SendMode", ""))
-            Return _mode
+            Return CInt(CConfiguration.SysGetProfile("SubsidiarySync SendMode", ""))
         End Get
     End Property
 
@@ -145,8 +144,7 @@ Public Class CSync
         mail.From = conn.SenderEmailAdr
         mail.FromName = conn.SenderName
         ' Sending counts as successful when Save returns a non-empty string.
-        Dim ok As Boolean = sender.Save(mail, "") <> ""
-        Return ok
+        Return sender.Save(mail, "") <> ""
         Finally
             sender.Dispose()
         End Try

@@ -272,8 +272,7 @@ Public NotInheritable Class CUser
     End Function
 
     Friend Function GetNormalUser() As Integer
-        Dim nid = CheckUserRight(4)
-        Return nid
+        Return CheckUserRight(4)
     End Function
 
     Friend Function CheckUserRight(ByVal groupid As Integer) As Integer

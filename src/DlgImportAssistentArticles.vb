@@ -57,8 +57,7 @@ Public Class DlgImportAssistentArticles
         ' columns with the same header both get the first matching assignment.
         For i As Integer = 0 To data.Rows.Count - 1
             If data.Rows.Item(i).Item(0) = csvcolumn.t Then
-                Dim s As String = data.Rows.Item(i).Item(1)
-                Return s
+                Return data.Rows.Item(i).Item(1)
             End If
         Next
 

@@ -30,8 +30,7 @@ Public Class DlgOpenDelivery
             Dim selectedRows() As Integer = GridView1.GetSelectedRows
             ' Returns 0 when no row is selected, so callers must treat 0 as no choice.
             If selectedRows.Length > 0 Then
-                Dim order As Integer = CInt(GridView1.GetRowCellValue(selectedRows(0), "id"))
-                Return order
+                Return CInt(GridView1.GetRowCellValue(selectedRows(0), "id"))
             Else
                 Return 0
             End If
@@ -42,8 +41,7 @@ Public Class DlgOpenDelivery
         Get
             Dim selectedRows() As Integer = GridView1.GetSelectedRows
             If selectedRows.Length > 0 Then
-                Dim distributorID As Integer = CInt(GridView1.GetRowCellValue(selectedRows(0), "lieferant"))
-                Return distributorID
+                Return CInt(GridView1.GetRowCellValue(selectedRows(0), "lieferant"))
             Else
                 Return 0
             End If

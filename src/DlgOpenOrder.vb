@@ -8,8 +8,7 @@ Public Class DlgOpenOrder
             Dim selRows As Integer() = GridView1.GetSelectedRows()
 
             If selRows.Length > 0 Then
-                Dim id As Integer = CInt(GridView1.GetRowCellValue(selRows(0), "id"))
-                Return id
+                Return CInt(GridView1.GetRowCellValue(selRows(0), "id"))
             Else
                 Return 0
             End If
@@ -26,8 +25,7 @@ Public Class DlgOpenOrder
             Dim selRows As Integer() = GridView1.GetSelectedRows()
 
             If selRows.Length > 0 Then
-                Dim id As Integer = CInt(GridView1.GetRowCellValue(selRows(0), "lieferant"))
-                Return id
+                Return CInt(GridView1.GetRowCellValue(selRows(0), "lieferant"))
             Else
                 Return 0
             End If

@@ -438,8 +438,7 @@ Public Class EditAppointmentController
         ' Covers 00:00:01 to 23:59:59 of the given date. The time part of the argument is ignored.
         Dim startFilter As Date = New Date(day.Year, day.Month, day.Day, 0, 0, 1)
         Dim endFilter As Date = New Date(day.Year, day.Month, day.Day, 23, 59, 59)
-        Dim apts As AppointmentBaseCollection = Control.Storage.GetAppointments(startFilter, endFilter)
-        Return apts
+        Return Control.Storage.GetAppointments(startFilter, endFilter)
     End Function
 
     ''' <summary>

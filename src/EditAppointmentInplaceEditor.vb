@@ -272,8 +272,7 @@ Public Partial Class EditAppointmentInplaceEditor
             ' The day's range runs from 00:00:01 to 23:59:59.
             Dim dayStart As Date = New Date(day.Year, day.Month, day.Day, 0, 0, 1)
             Dim dayEnd As Date = New Date(day.Year, day.Month, day.Day, 23, 59, 59)
-            Dim apts As AppointmentBaseCollection = control.Storage.GetAppointments(dayStart, dayEnd)
-            Return apts
+            Return control.Storage.GetAppointments(dayStart, dayEnd)
         End Function
 
         Friend Function GetSubAppointmentsOfTheDay(day As Date) As AppointmentBaseCollection

@@ -41,8 +41,7 @@ Public Class CConfigurationUpdater
     End Function
 
     Private Function MigrateRegistryData() As Boolean
-        Dim retVal As Boolean = True
-        Return retVal
+        Return True
     End Function
 
     Private Function configSchema1001to1002() As Boolean

@@ -29,8 +29,7 @@ Namespace TSE
         ''' The constructor is private, so instances come only from this factory.
         ''' </summary>
         Public Shared Function Create() As CTseAPIBase
-            Dim CTseAPI As CTseAPIBase = New CTseAPISwissbit
-            Return CTseAPI
+            Return New CTseAPISwissbit
         End Function
 
         Private Sub New()
