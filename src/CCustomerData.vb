@@ -189,11 +189,9 @@ Public Class CCustomerData
 
     ReadOnly Property customerBarcode As String
         Get
-            Dim bc As String
             ' Example: id 42 in ladengeschaeft 3 gives "C00000042S0003". An id above 99,999,999
             ' produces more than eight digits, so the length is not fixed.
-            bc = "C" + VB.Format(id, "00000000") + "S" + VB.Format(ladengeschaeft, "0000")
-            Return bc
+            Return "C" + VB.Format(id, "00000000") + "S" + VB.Format(ladengeschaeft, "0000")
         End Get
     End Property
     ''' <summary>

@@ -641,9 +641,7 @@ Public Class CInvoice
     End Function
 
     Public Function PositionAmount(ByVal p_id As String, ByVal kat As Integer) As Integer
-        Dim anz As Integer
-        anz = _me.MyCreditList.GetAmountOfAll(p_id, kat)
-        Return anz
+        Return _me.MyCreditList.GetAmountOfAll(p_id, kat)
     End Function
 
     ''' <summary>

@@ -74,9 +74,7 @@ Partial Public Class CService
     ''' </summary>
     Public Overrides Function GetVATValue(artId As String) As Decimal
         Dim service As New CServiceData(CInt(artId))
-        Dim value As Decimal
-        value = CVatBusinessLogic.LookupVAT(service.vat)
-        Return value
+        Return CVatBusinessLogic.LookupVAT(service.vat)
     End Function
 
     Public Overrides Function GetColumnById(id As Integer, columnName As String) As Object

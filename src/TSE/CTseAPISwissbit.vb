@@ -613,9 +613,7 @@ _end:
 
 
         Public Overrides Function TseRunSelfTest(clientId As String) As TseErrorCode
-            Dim ret_code As Integer
-            ret_code = worm_tse_runSelfTest(worm_context, clientId)
-            Return ret_code
+            Return worm_tse_runSelfTest(worm_context, clientId)
         End Function
 
         Public Overrides Function TseSetup(adminPuk As Byte(), adminPin As Byte(), timeAdminPin As Byte(),
