@@ -193,7 +193,7 @@ Partial Public NotInheritable Class CTseWrapperGermany
                 End If
 
                 If Not info.isErsInterfaceActive Then
-                    Return 4097
+                    Return CTseAPIBase.TseErrorCode.TSE_ERROR_UNKNOWN
                 End If
 
                 Return CTseAPIBase.TseErrorCode.TSE_ERROR_NOERROR
@@ -201,29 +201,29 @@ Partial Public NotInheritable Class CTseWrapperGermany
                 ' falls die TSE fest definiert ist, dann checken ob in anderem Laufwerk
                 If configTseData.Successful = True Then
                     ' This needs CTseManager.Manager to be set; otherwise the exception is caught
-                    ' and 4097 is returned.
+                    ' and TSE_ERROR_UNKNOWN is returned.
                     Dim newDrv As String = CTseManager.Manager.FindTse(configTseData.Manufacturer.ToUpper())
 
-                    ' Returns 61166 whenever the scan result differs from the configured letter,
+                    ' Returns TSE_NOT_FOUND whenever the scan result differs from the configured letter,
                     ' including "" when no drive matches.
                     If Not newDrv = configTseData.TseDrive Then
-                        Return 61166
+                        Return CTseAPIBase.TseErrorCode.TSE_NOT_FOUND
                     End If
                 End If
 
                 IsAvailable = False
-                Return 4097
+                Return CTseAPIBase.TseErrorCode.TSE_ERROR_UNKNOWN
             End If
 
         Catch ex As Exception
             IsAvailable = False
-            Return 4097
+            Return CTseAPIBase.TseErrorCode.TSE_ERROR_UNKNOWN
         End Try
     End Function
 
     ''' <summary>
-    ''' Returns 4351 when no API object can be created. The time is set only after a passing
-    ''' self-test.
+    ''' Returns TSE_ERROR_TSE_NOT_INITIALIZED when no API object can be created. The time is set
+    ''' only after a passing self-test.
     ''' </summary>
     Public Overrides Function RunSelfTest() As Integer
         Dim errResult As Integer = 0
@@ -231,7 +231,7 @@ Partial Public NotInheritable Class CTseWrapperGermany
             InitTseModule()
 
             If IsNothing(myTseApi) Then
-                Return 4351
+                Return CTseAPIBase.TseErrorCode.TSE_ERROR_TSE_NOT_INITIALIZED
             End If
         End If
 
@@ -254,7 +254,7 @@ Partial Public NotInheritable Class CTseWrapperGermany
             InitTseModule()
 
             If IsNothing(myTseApi) Then
-                Return 4351
+                Return CTseAPIBase.TseErrorCode.TSE_ERROR_TSE_NOT_INITIALIZED
             End If
         End If
 
@@ -297,7 +297,8 @@ Partial Public NotInheritable Class CTseWrapperGermany
 
     ''' <summary>
     ''' The order is interface check, self-test, time, record, start, then finish. Start is retried
-    ''' once: after a time update on 4098 or 4181, or after a self-test plus time update on 4180.
+    ''' once: after a time update on TSE_ERROR_NO_TIME_SET or TSE_ERROR_WRONG_STATE_NEEDS_TIME_SET,
+    ''' or after a self-test plus time update on TSE_ERROR_WRONG_STATE_NEEDS_SELF_TEST.
     ''' Failures throw, but errorMessage is set only on the inactive-interface path.
     ''' </summary>
     Public Overrides Function RecordAndSignBon(bon As CReceiptIO, ByRef errorMessage As String) As TSE.CTseAPIBase.TransactionEssentialData
@@ -312,7 +313,7 @@ Partial Public NotInheritable Class CTseWrapperGermany
             info = myTseApi.GetTseInfo()
 
             If Not info.isErsInterfaceActive Then
-                strErrorMessage = myTseApi.GetErrorMessage(4179)
+                strErrorMessage = myTseApi.GetErrorMessage(CTseAPIBase.TseErrorCode.TSE_ERROR_WRONG_STATE_NEEDS_ACTIVE_ERS)
                 errorMessage = strErrorMessage
 
                 Throw New Exception(strErrorMessage)
@@ -333,11 +334,11 @@ Partial Public NotInheritable Class CTseWrapperGermany
         ' Start Transaktion
         result = myTseApi.TransactionStart(configTseData.ClientId)
 
-        If result.returnCode = 4098 Or result.returnCode = 4181 Then
+        If result.returnCode = CTseAPIBase.TseErrorCode.TSE_ERROR_NO_TIME_SET Or result.returnCode = CTseAPIBase.TseErrorCode.TSE_ERROR_WRONG_STATE_NEEDS_TIME_SET Then
             UpdateTimeOnTse()
             ' Try Again
             result = myTseApi.TransactionStart(configTseData.ClientId)
-        ElseIf result.returnCode = 4180 Then
+        ElseIf result.returnCode = CTseAPIBase.TseErrorCode.TSE_ERROR_WRONG_STATE_NEEDS_SELF_TEST Then
             ' Time out of sync try selftest before
             myTseApi.TseRunSelfTest(configTseData.ClientId)
             UpdateTimeOnTse()

@@ -116,7 +116,7 @@ Public Class DlgTseSetup
     Dim result As Integer = tseWrapperGermany.RunSelfTest()
     ' Zero and TSE_ERROR_CLIENT_NOT_REGISTERED both count as a passed self-test. Any other code
     ' marks the stored config as not successful.
-    If (result <> 0) And Not (result = CTseAPIBase.TseErrorCode.TSE_ERROR_CLIENT_NOT_REGISTERED) Then
+    If (result <> CTseAPIBase.TseErrorCode.TSE_ERROR_NOERROR) And Not (result = CTseAPIBase.TseErrorCode.TSE_ERROR_CLIENT_NOT_REGISTERED) Then
       MsgBox(String.Format("Der Selbsttest des TSE Moduls ist fehlerhaft. Fehlernummer: {0}", result))
       config.Successful = False
       TseProfileValues.WriteToConfig(config)

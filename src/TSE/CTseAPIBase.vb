@@ -363,7 +363,7 @@ Public MustInherit Class CTseAPIBase
             LogTimeStartInSeconds = logTimeStartInSec
             TransactionNumber = CType(transreturn.transactionNumber, Decimal)
             ' Only a return code of exactly 0 counts as a successful transaction.
-            TransactionOk = If(transreturn.returnCode = 0, True, False)
+            TransactionOk = If(transreturn.returnCode = TseErrorCode.TSE_ERROR_NOERROR, True, False)
         End Sub
 
 

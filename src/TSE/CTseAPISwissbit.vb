@@ -469,7 +469,7 @@ _end:
             End If
 
             Try
-                ReturnValue.returnCode = 0 'fake it
+                ReturnValue.returnCode = TseErrorCode.TSE_ERROR_NOERROR 'fake it
 
                 ReturnValue.hasValidTime = _info.HasValidTime
                 ReturnValue.hasPassedSelftest = _info.HasPassedSelftest
@@ -485,7 +485,7 @@ _end:
                 ReturnValue.publicKey = _info.TsePublicKey
                 ReturnValue.certificateExpirationDate = _info.TseCertificateExpirationDate
             Catch ex As Exception
-                ReturnValue.returnCode = 4097
+                ReturnValue.returnCode = TseErrorCode.TSE_ERROR_UNKNOWN
                 ReturnValue.hasValidTime = Nothing
                 ReturnValue.hasPassedSelftest = Nothing
                 ReturnValue.isErsInterfaceActive = Nothing
