@@ -177,7 +177,7 @@ Public Class CExpense
                 ' format.
                 If CProtocol.enabled = True Then
                     Dim str = String.Format("{0}, Betrag: {1:c}", bemerkung, betrag)
-                    CProtocol.write(10, 1, _mitarbeiter_id, str, DateTime.MinValue)
+                    CProtocol.write(CProtocol.Modul.stornoexpense, CProtocol.Action.created, _mitarbeiter_id, str, DateTime.MinValue)
                 End If
 
                 ret = betrag

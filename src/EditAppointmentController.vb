@@ -428,7 +428,7 @@ Public Class EditAppointmentController
         If Not deleteerror = MsgBoxResult.Cancel Then
             ' Only the source appointment gets a protocol entry. The other parts deleted above are
             ' not written here.
-            If CProtocol.enabled Then CProtocol.write(SourceAppointment, 2, reason, Date.MinValue)
+            If CProtocol.enabled Then CProtocol.write(SourceAppointment, CProtocol.Action.deleted, reason, Date.MinValue)
             MyBase.DeleteAppointment()
         End If
     End Sub
