@@ -286,8 +286,6 @@ Namespace DevExpress.XtraEditors
     Public Class CheckButton
         Inherits BaseButton
 
-        Private _updating As Boolean
-
         Public Sub New()
             AddHandler Box.CheckedChanged, AddressOf Box_CheckedChanged
         End Sub

@@ -278,10 +278,6 @@ Namespace DevExpress.XtraEditors.Repository
             Return If(l, New ArrayList())
         End Function
 
-        Friend Function GetRowProperties() As PropertyDescriptorCollection
-            Return ListBindingHelper.GetListItemProperties(_dataSource)
-        End Function
-
         Friend Function GetField(row As Object, field As String) As Object
             If row Is Nothing OrElse String.IsNullOrEmpty(field) Then Return row
             Dim pd = TypeDescriptor.GetProperties(row).Find(field, True)

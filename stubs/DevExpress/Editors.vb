@@ -341,10 +341,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Function GetColumnValue(fieldName As String) As Object
-            Return Properties.GetField(Properties.FindRow(EditValue), fieldName)
-        End Function
-
         Public Function GetSelectedDataRow() As Object
             Return Properties.FindRow(EditValue)
         End Function

@@ -215,10 +215,6 @@ Namespace DevExpress.XtraGrid
         Public Sub Print()
             If ColumnMain IsNot Nothing Then GridExport.Print(ColumnMain, False)
         End Sub
-
-        Public Sub ShowPrintPreview()
-            If ColumnMain IsNot Nothing Then GridExport.Print(ColumnMain, True)
-        End Sub
     End Class
 
 End Namespace

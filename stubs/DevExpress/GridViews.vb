@@ -47,12 +47,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property Row As Object
         Public Property Value As Object
 
-        Public ReadOnly Property IsSetData As Boolean
-            Get
-                Return Not IsGetData
-            End Get
-        End Property
-
         Public Sub New(column As GridColumn, listSourceRowIndex As Integer, row As Object, value As Object, isGetData As Boolean)
             Me.Column = column
             Me.ListSourceRowIndex = listSourceRowIndex
@@ -457,10 +451,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, value))
             End Set
         End Property
-
-        Public Sub MoveFirst()
-            FocusedRowHandle = 0
-        End Sub
 
         Public Sub MoveNext()
             If _focused < Data.Rows.Count - 1 Then FocusedRowHandle = _focused + 1

@@ -98,7 +98,6 @@ Namespace DevExpress.XtraScheduler
     Public Class AppointmentFormEventArgs
         Inherits ShowFormEventArgs
         Public ReadOnly Property Appointment As Appointment
-        Public Property OpenRecurrenceForm As Boolean
         Public Property [ReadOnly] As Boolean
 
         Public Sub New(apt As Appointment)

@@ -173,12 +173,6 @@ Namespace DevExpress.XtraScheduler
             Next
         End Sub
 
-        Friend ReadOnly Property Names As IEnumerable(Of String)
-            Get
-                Return _values.Keys
-            End Get
-        End Property
-
         Public ReadOnly Property Count As Integer
             Get
                 Return _values.Count
@@ -545,7 +539,6 @@ Namespace DevExpress.XtraScheduler
 
     Public Class AppointmentMappingInfo
         Public Property AllDay As String = ""
-        Public Property AppointmentId As String = ""
         Public Property Description As String = ""
         Public Property [End] As String = ""
         Public Property Label As String = ""

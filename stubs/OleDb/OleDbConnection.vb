@@ -318,101 +318,12 @@ Namespace Global.System.Data.OleDb
     Public NotInheritable Class OleDbException
         Inherits DbException
 
-        Private ReadOnly _errors As OleDbErrorCollection
-
-        Friend Sub New(message As String, Optional nativeError As Integer = 0)
+        Friend Sub New(message As String)
             MyBase.New(message, &H80004005)
-            _errors = New OleDbErrorCollection(New OleDbError(message, nativeError))
         End Sub
 
         Friend Shared Function From(ex As SqliteException) As OleDbException
-            Return New OleDbException(ex.Message, CInt(ex.ErrorCode))
-        End Function
-
-        Public ReadOnly Property Errors As OleDbErrorCollection
-            Get
-                Return _errors
-            End Get
-        End Property
-    End Class
-
-    Public NotInheritable Class OleDbError
-        Private ReadOnly _message As String
-        Private ReadOnly _native As Integer
-
-        Friend Sub New(message As String, nativeError As Integer)
-            _message = message
-            _native = nativeError
-        End Sub
-
-        Public ReadOnly Property Message As String
-            Get
-                Return _message
-            End Get
-        End Property
-
-        Public ReadOnly Property NativeError As Integer
-            Get
-                Return _native
-            End Get
-        End Property
-
-        Public ReadOnly Property Source As String
-            Get
-                Return "Microsoft Access Database Engine"
-            End Get
-        End Property
-
-        Public ReadOnly Property SQLState As String
-            Get
-                Return "3000"
-            End Get
-        End Property
-
-        Public Overrides Function ToString() As String
-            Return _message
-        End Function
-    End Class
-
-    Public NotInheritable Class OleDbErrorCollection
-        Implements ICollection
-
-        Private ReadOnly items As New List(Of OleDbError)
-
-        Friend Sub New(e As OleDbError)
-            items.Add(e)
-        End Sub
-
-        Default Public ReadOnly Property Item(index As Integer) As OleDbError
-            Get
-                Return items(index)
-            End Get
-        End Property
-
-        Public ReadOnly Property Count As Integer Implements ICollection.Count
-            Get
-                Return items.Count
-            End Get
-        End Property
-
-        Public Sub CopyTo(array As Array, index As Integer) Implements ICollection.CopyTo
-            CType(items, ICollection).CopyTo(array, index)
-        End Sub
-
-        Public ReadOnly Property IsSynchronized As Boolean Implements ICollection.IsSynchronized
-            Get
-                Return False
-            End Get
-        End Property
-
-        Public ReadOnly Property SyncRoot As Object Implements ICollection.SyncRoot
-            Get
-                Return Me
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return items.GetEnumerator()
+            Return New OleDbException(ex.Message)
         End Function
     End Class
 
