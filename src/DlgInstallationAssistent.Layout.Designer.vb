@@ -1,4 +1,4 @@
-' Creates the controls the other pieces declare (plain layout: one wizard page per setup step).
+' Creates the controls the form's other partial files declare (plain layout: one wizard page per setup step).
 Partial Class DlgInstallationAssistent
     Inherits DevExpress.XtraEditors.XtraForm
 

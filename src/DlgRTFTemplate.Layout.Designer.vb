@@ -1,4 +1,4 @@
-' Creates the controls the other pieces declare (plain layout: template list on the left, editor on the right).
+' Creates the controls the form's other partial files declare (plain layout: template list on the left, editor on the right).
 Partial Class DlgRTFTemplate
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
