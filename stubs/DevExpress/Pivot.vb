@@ -352,7 +352,6 @@ Namespace DevExpress.XtraPivotGrid
                 c.SortMode = DataGridViewColumnSortMode.NotSortable
             Next
             If _grid.Columns.Count = 0 Then Return
-            Dim colTotals As New Dictionary(Of Object(), Decimal())(kc)
             ' a data field shown as a share of its column: its totals are parts of the field's whole
             Dim percent = Function(f As PivotGridField) f.SummaryDisplayType = DevExpress.Data.PivotGrid.PivotSummaryDisplayType.PercentOfColumn
             Dim whole = New Decimal(dataFields.Count - 1) {}
