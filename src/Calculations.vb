@@ -455,29 +455,29 @@ Public Class CConfiguration
             obj = New CConfiguration()
             bUpdate = False
         End If
-        Dim dummy As Object = value
+        Dim boxedValue As Object = value
         obj.key = name
         obj.groupName = groupName
         ' The typeIds set below match those read by the non-generic SysGetProfile: 1 Integer, 2
         ' Double or Decimal, 3 Boolean, 4 String.
         Dim valueType As Type = value.GetType()
         If valueType Is GetType(Integer) Then
-            obj.valueInt = dummy
+            obj.valueInt = boxedValue
             obj.typeId = 1
         ElseIf valueType Is GetType(Double) Then
-            obj.valueDouble = dummy
+            obj.valueDouble = boxedValue
             obj.typeId = 2
         ElseIf valueType Is GetType(Decimal) Then
-            obj.valueDouble = dummy
+            obj.valueDouble = boxedValue
             obj.typeId = 2
         ElseIf valueType Is GetType(Boolean) Then
-            obj.valueBool = dummy
+            obj.valueBool = boxedValue
             obj.typeId = 3
         ElseIf valueType Is GetType(Date) Then
-            Dim d As Date = dummy
+            Dim d As Date = boxedValue
             obj.valueString = d.ToString("dd.MM.yyyy")
         Else
-            obj.valueString = dummy
+            obj.valueString = boxedValue
             obj.typeId = 4
         End If
 

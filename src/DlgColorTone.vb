@@ -146,10 +146,9 @@ Public Class DlgColorTone
     End Function
 
     Private Sub dlgColorToneListView_CellValueChanged(sender As System.Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles dlgColorToneListView.CellValueChanged
-        Dim dummy As Object
         ' Commits the grid editor's value into the DataRow first; otherwise Update would not see
         ' the edit. Each cell change is written to the database at once.
-        dummy = dlgColorToneListView.UpdateCurrentRow()
+        dlgColorToneListView.UpdateCurrentRow()
         SaveColorTones()
 
     End Sub
