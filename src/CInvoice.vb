@@ -862,8 +862,8 @@ Public Class CInvoice
                         currentCustomer.bankAccount = .Iban
                     Else
                         If currentCustomer.bankAccount <> .Iban And Not String.IsNullOrEmpty(currentCustomer.bankAccount) Then
-                            Dim res99 As MsgBoxResult = MsgBox("Die angegebene IBAN stimmt nicht mit der in den Kundendaten überein. Soll die neue IBAN in den Kundendaten gespeichert werden?", vbYesNo)
-                            If (res99 = MsgBoxResult.Yes) Then
+                            Dim ibanAnswer As MsgBoxResult = MsgBox("Die angegebene IBAN stimmt nicht mit der in den Kundendaten überein. Soll die neue IBAN in den Kundendaten gespeichert werden?", vbYesNo)
+                            If (ibanAnswer = MsgBoxResult.Yes) Then
                                 currentCustomer.bankAccount = .Iban
                             End If
                         Else
@@ -967,7 +967,7 @@ Public Class CInvoice
         Dim isOK As Boolean = False
         ' Computed from the grid positions before the coupon and credit lines are appended. A
         ' non-zero result means bonus points are being spent on this receipt.
-        Dim fullAmountFromFactor1 As Integer = calcBonusCredits()
+        Dim spentBonusCredits As Integer = calcBonusCredits()
         Dim customerState As Byte = 0
 
         ' customerState 2 marks a chance customer and 1 a real customer who is not new today.
@@ -1144,12 +1144,12 @@ Public Class CInvoice
                 ' Points spent on the receipt are stored as a negative value. Only when none are
                 ' spent does the checker work out the points earned. Checker errors are ignored,
                 ' so the points earned stay at the default.
-                If fullAmountFromFactor1 = 0 Then
+                If spentBonusCredits = 0 Then
                     If Not boni Is Nothing Then
                         c.bonusCredits = boni.checkReceipt(c.IncomeDate, list)
                     End If
                 Else
-                    c.bonusCredits = -fullAmountFromFactor1
+                    c.bonusCredits = -spentBonusCredits
                 End If
             Catch
             End Try
@@ -1276,10 +1276,10 @@ Public Class CInvoice
                         End If
                     End If
 
-                    If fullAmountFromFactor1 = 0 Then
+                    If spentBonusCredits = 0 Then
                         currentCustomer.bonus_credits += c.bonusCredits
                     Else
-                        currentCustomer.bonus_credits -= fullAmountFromFactor1
+                        currentCustomer.bonus_credits -= spentBonusCredits
                     End If
 
                     ' currentCustomer must be set here. The visit count and the bonus balance are

@@ -39,8 +39,8 @@ Public Class CQrCode
     Public Function RenderAsBitmap(ByVal sizeInMM As Single, ByVal dpi As Integer) As System.Drawing.Bitmap
         ' first convert to inches
         ' then to dots/pixels
-        Dim dim1 As Integer = CInt(sizeInMM / 25.4 * dpi)
+        Dim sizeInPixel As Integer = CInt(sizeInMM / 25.4 * dpi)
 
-        Return RenderAsBitmap(dim1)
+        Return RenderAsBitmap(sizeInPixel)
     End Function
 End Class

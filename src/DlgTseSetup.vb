@@ -312,7 +312,7 @@ Public Class DlgTseSetup
           Dim result As Object = MsgBox("Die TSE ist bereits eingerichtet und aktiv. Möchten Sie es außer Betrieb nehmen und durch ein neues ersetzen?", vbYesNo)
           If result = vbYes Then
 
-            Dim needAGain1 As Boolean = False
+            Dim askPinAgain As Boolean = False
             'TSE muss nun außer Betrieb genommen werden.
             Dim dlgPin As New DlgEingabetext("TSE außer Betrieb nehmen", "Zur Dekomissionierung des TSE geben Sie bitte" + vbNewLine + "die Admin PIN des TSE ein.", 5, True, True)
             ' This loop repeats only on a wrong PIN. Cancelling leaves it without decommissioning,
@@ -325,15 +325,15 @@ Public Class DlgTseSetup
                   tseWrapperGermany.DecommissionTse()
                   MsgBox("Sie können die alte TSE nun entfernen.")
                   MsgBox("Stecken Sie die neue TSE ein.")
-                  needAGain1 = False
+                  askPinAgain = False
                 Else
-                  needAGain1 = True
+                  askPinAgain = True
                   MsgBox("Falsche PIN")
                 End If
               Else
-                needAGain1 = False
+                askPinAgain = False
               End If
-            Loop While (needAGain1)
+            Loop While (askPinAgain)
           Else
             ' If the user declines decommissioning, a factory reset is offered. Declining that too
             ' closes the dialog with Cancel.
