@@ -427,9 +427,9 @@ Class CBonusSystemChecker
         If blist IsNot Nothing Then
             For Each bonus In blist
                 If bonus.typ = bonusType.bonusOnSepcifiedService Then
-                    ' This matches positions whose ProductKind is 0 and whose ArticleNo equals the
+                    ' This matches positions whose ProductKind is service and whose ArticleNo equals the
                     ' bonus ean.
-                    If pos.ProductKind = 0 AndAlso pos.ArticleNo = bonus.ean Then
+                    If pos.ProductKind = EProductKind.service AndAlso pos.ArticleNo = bonus.ean Then
                         result += bonus.credits
                         posIdList.Add(pos.PositionNo)
                     End If

@@ -1293,7 +1293,7 @@ Public Class CInvoice
             End If
 
             ' Kassenstand fortschreiben
-            If (zahlungsart = 1 Or zahlungsart = 6) Then 'Bar, Gutschein
+            If (zahlungsart = CIncomeValue.ECashKindConst.CASH Or zahlungsart = CIncomeValue.ECashKindConst.CASH_AND_EC) Then 'Bar, Bar und EC
                 ' Modes 1 and 6 add the cash part to the drawer balance. For every other mode only
                 ' a negative cash part is taken out. For example, byCash -5 removes 5, and a
                 ' positive byCash is not booked.
@@ -1518,7 +1518,7 @@ Public Class CInvoice
 
         If list IsNot Nothing Then
             For Each a As CIncomePositionValue In list
-                If Not (a.ProductKind <> EProductKind.article AndAlso (CByte(a.ProductKind) <> CByte(0))) OrElse (a.ProductKind = EProductKind.discount) Then
+                If Not (a.ProductKind <> EProductKind.article AndAlso (a.ProductKind <> EProductKind.service)) OrElse (a.ProductKind = EProductKind.discount) Then
                     ret += a.Amount * a.bonusCredits
                 End If
             Next
