@@ -277,25 +277,25 @@ Public NotInheritable Class CUser
 
     Friend Function CheckUserRight(ByVal groupid As Integer) As Integer
         'In Abhängigkeit der gewählten Rechtestufe lasse ich den Nutzer sich einloggen und prüfe ob er berechtigt ist. Wenn nicht, wird eine entsprechende Meldung ausgegeben und der Vorgang abgebrochen
-        Dim username As Integer = -1
+        Dim userId As Integer = -1
         If UserAdministrationActivated() Then
             If _adminModeUserID > 0 Then
-                username = _adminModeUserID
+                userId = _adminModeUserID
             Else
                 Dim useridtemp As Integer = Login(LoginFunction.check, "", True)
                 If useridtemp > 0 Then
                     If GetColumnById(useridtemp, "group_id") <= groupid Then
-                        username = useridtemp
+                        userId = useridtemp
                     End If
                 Else
-                    username = useridtemp
+                    userId = useridtemp
                 End If
             End If
         Else
-            username = -111
+            userId = -111
         End If
 
-        Return username
+        Return userId
     End Function
 
     'Encryption
