@@ -539,11 +539,11 @@ Namespace DevExpress.XtraBars
             Dim item = link.Item
             Dim ti As ToolStripItem
             If TypeOf item Is BarSubItem Then
-                Dim sub1 = DirectCast(item, BarSubItem)
+                Dim subItem = DirectCast(item, BarSubItem)
                 Dim dd As New ToolStripDropDownButton()
                 AddHandler dd.DropDownOpening, Sub(s, e)
-                                                   sub1.RaisePopup()
-                                                   Fill(dd.DropDownItems, sub1.ItemLinks)
+                                                   subItem.RaisePopup()
+                                                   Fill(dd.DropDownItems, subItem.ItemLinks)
                                                End Sub
                 dd.DropDownItems.Add(New ToolStripMenuItem(""))
                 ti = dd

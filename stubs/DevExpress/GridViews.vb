@@ -1237,9 +1237,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If e.RowIndex < 0 Then Return
             Dim c As GridColumn = Nothing
             If e.ColumnIndex >= 0 Then c = TryCast(GridControl.Inner.Columns(e.ColumnIndex).Tag, GridColumn)
-            Dim me2 As New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, e.Delta)
-            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(me2, e.RowIndex, c))
-            RaiseEvent RowClick(Me, New RowClickEventArgs(me2, e.RowIndex))
+            Dim mouseArgs As New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, e.Delta)
+            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(mouseArgs, e.RowIndex, c))
+            RaiseEvent RowClick(Me, New RowClickEventArgs(mouseArgs, e.RowIndex))
         End Sub
 
         Friend Overrides Sub OnGridCellFormatting(e As DataGridViewCellFormattingEventArgs)

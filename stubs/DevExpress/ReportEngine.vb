@@ -172,10 +172,10 @@ Namespace DevExpress.XtraReports.UI
             If TypeOf ds Is DataView Then Return DirectCast(ds, DataView).Table
             If TypeOf ds Is DataTable Then Return DirectCast(ds, DataTable)
             If TypeOf ds Is DataSet Then
-                Dim set1 = DirectCast(ds, DataSet)
+                Dim tableSet = DirectCast(ds, DataSet)
                 Dim name = If(member.Contains("."), member.Substring(0, member.IndexOf("."c)), member)
-                If name = "" Then Return If(set1.Tables.Count > 0, set1.Tables(0), Nothing)
-                Return If(set1.Tables.Contains(name), set1.Tables(name), Nothing)
+                If name = "" Then Return If(tableSet.Tables.Count > 0, tableSet.Tables(0), Nothing)
+                Return If(tableSet.Tables.Contains(name), tableSet.Tables(name), Nothing)
             End If
             Return Nothing
         End Function
