@@ -103,7 +103,7 @@ Namespace DevExpress.XtraGrid
                 If tp.IsClass AndAlso tp IsNot GetType(String) Then tp = GetType(String)
                 t.Columns.Add(f, tp)
             Next
-            Dim t2 = t.Columns.Add("__index", GetType(Integer))
+            Dim indexColumn = t.Columns.Add("__index", GetType(Integer))
             For i = 0 To view.Data.SourceCount - 1
                 Dim r = t.NewRow()
                 For Each f In fields
@@ -111,13 +111,13 @@ Namespace DevExpress.XtraGrid
                     Dim v = If(pd Is Nothing, Nothing, pd.GetValue(view.Data.List(i)))
                     r(f) = If(v, DBNull.Value)
                 Next
-                r(t2) = i
+                r(indexColumn) = i
                 t.Rows.Add(r)
             Next
             Dim res As New HashSet(Of Integer)
             Try
                 For Each r In t.Select(expr)
-                    res.Add(CInt(r(t2)))
+                    res.Add(CInt(r(indexColumn)))
                 Next
             Catch ex As Exception
                 Return Nothing
