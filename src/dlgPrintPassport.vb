@@ -1,4 +1,4 @@
-Imports DevExpress.RichEdit.API.Native
+Imports DevExpress.XtraRichEdit.API.Native
 Imports SalonLibrary
 Imports System.Xml.Serialization
 Imports DevExpress.XtraPivotGrid
