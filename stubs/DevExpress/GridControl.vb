@@ -213,7 +213,7 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Public Sub Print()
-            If ColumnMain IsNot Nothing Then GridExport.Print(ColumnMain, False)
+            If ColumnMain IsNot Nothing Then GridExport.Print(ColumnMain)
         End Sub
     End Class
 

@@ -218,7 +218,7 @@ Namespace DevExpress.XtraGrid
             DevExpress.XtraPrinting.PdfExport.Write(layout.Build(v.GridControl), path)
         End Sub
 
-        Public Sub Print(v As ColumnView, preview As Boolean)
+        Public Sub Print(v As ColumnView)
             If v.GridControl Is Nothing Then Return
             Dim link As New DevExpress.XtraPrinting.PrintableComponentLink()
             link.Component = v.GridControl
