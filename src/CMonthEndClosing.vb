@@ -785,7 +785,7 @@ Public Class CMonthEndClosing
 
                     For Each m In employeeList
                         'daten erzeugen
-                        monthData = New CMonthlyTurnover(CInt(m.id), year, month)
+                        monthData = New CMonthlyTurnover(m.id, year, month)
 
                         'Monatsumsätze ermitteln
                         monthData.Evaluation(m)

@@ -637,8 +637,8 @@ Public Class CReceiptPositionController
                 Case Else
                     Using dlg As DlgReceiptPositionChange = New DlgReceiptPositionChange()
                         dlg.Amount = pos.Amount
-                        dlg.AssistentID = CType(pos.AssistentId, Integer)
-                        dlg.StylistID = CType(pos.EmployeeId, Integer)
+                        dlg.AssistentID = pos.AssistentId
+                        dlg.StylistID = pos.EmployeeId
                         dlg.Price = pos.Price
                         If pos.bonusCredits Then
                             ' On loyalty lines the price comes from the premium, so it is not
