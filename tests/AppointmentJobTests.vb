@@ -162,7 +162,7 @@ Public Class AppointmentJobTests
         Next
     End Sub
 
-    ' Job 46: tomorrow 10:00 for 45 minutes with AB is saved and is in AB's column after a restart.
+    ' Tomorrow 10:00 for 45 minutes with AB is saved and is in AB's column after a restart.
     <Test>
     Public Sub AppointmentIsSavedAndShownAfterRestart()
         RemoveAll()
@@ -195,7 +195,7 @@ Public Class AppointmentJobTests
         Return form
     End Function
 
-    ' Job 46/48: an appointment made in the edit form for a customer chosen in its customer search
+    ' An appointment made in the edit form for a customer chosen in its customer search
     ' is stored with the customer's id and a GUID, and "customer here" marks it; a name only typed in
     ' the form is stored as the walk-in customer.
     <Test>
@@ -230,7 +230,7 @@ Public Class AppointmentJobTests
         End Try
     End Sub
 
-    ' Job 46/48: moving it to 11:00 and marking the customer here are saved; deleting removes the row.
+    ' Moving it to 11:00 and marking the customer here are saved; deleting removes the row.
     <Test>
     Public Sub MoveHereAndDeleteAreSaved()
         RemoveAll()
@@ -252,7 +252,7 @@ Public Class AppointmentJobTests
         End Try
     End Sub
 
-    ' Job 46: with the protocol on, deleting asks for the reason (the dialog is answered with its
+    ' With the protocol on, deleting asks for the reason (the dialog is answered with its
     ' second reason) and stores it with the appointment in the protocol.
     <Test>
     Public Sub DeleteAsksForTheReasonAndStoresIt()
@@ -284,7 +284,7 @@ Public Class AppointmentJobTests
         End Try
     End Sub
 
-    ' Job 46: with the absence check on, a booking on an employee's day off (Sunday) asks first;
+    ' With the absence check on, a booking on an employee's day off (Sunday) asks first;
     ' without "yes" nothing is booked.
     <Test>
     Public Sub DayOffAsksBeforeBooking()
@@ -339,7 +339,7 @@ Public Class AppointmentJobTests
         Press(sc, "OnDragDrop", New DragEventArgs(New DataObject(data), 0, p.X, p.Y, DragDropEffects.All, DragDropEffects.Copy))
     End Sub
 
-    ' Job 47: the assistant plans two services for a customer; their steps, dragged from the planner
+    ' The assistant plans two services for a customer; their steps, dragged from the planner
     ' panel into CD's column one after another, are booked back to back for that customer.
     <Test>
     Public Sub AssistantPlansTwoServicesBackToBack()
@@ -395,7 +395,7 @@ Public Class AppointmentJobTests
         End Try
     End Sub
 
-    ' Job 48: "pay" on an appointment of today opens the register with that customer and the
+    ' "pay" on an appointment of today opens the register with that customer and the
     ' appointment's employee, and marks all the customer's appointments of the day as left.
     <Test>
     Public Sub PayOpensTheRegisterWithCustomerAndEmployee()
@@ -429,7 +429,7 @@ Public Class AppointmentJobTests
         End Try
     End Sub
 
-    ' Job 49: the day plan holds both appointments of the day with their employees.
+    ' The day plan holds both appointments of the day with their employees.
     <Test>
     Public Sub DayPlanListsTheAppointmentsOfTheDay()
         RemoveAll()
@@ -447,7 +447,7 @@ Public Class AppointmentJobTests
         End Using
     End Sub
 
-    ' Job 49: the reminder slip of a customer's appointment goes to the receipt printer with the
+    ' The reminder slip of a customer's appointment goes to the receipt printer with the
     ' customer's name and the time.
     <Test>
     Public Sub ReminderSlipNamesTheCustomerAndTheTime()
@@ -468,7 +468,7 @@ Public Class AppointmentJobTests
         StringAssert.Contains("um 10:00", slip)
     End Sub
 
-    ' Job 45: the activity types are the calendar's labels.
+    ' The activity types are the calendar's labels.
     <Test>
     Public Sub ActivityTypesAreTheCalendarLabels()
         Dim f = OpenBook()
@@ -481,7 +481,7 @@ Public Class AppointmentJobTests
         End Try
     End Sub
 
-    ' Job 50: a task for tonight with a reminder of 15 minutes chosen in the task dialog is saved by OK.
+    ' A task for tonight with a reminder of 15 minutes chosen in the task dialog is saved by OK.
     <Test>
     Public Sub TaskDialogSavesTheTaskWithItsReminder()
         Using dlg As New DlgEditTask(Today, Today.AddHours(23))
@@ -496,7 +496,7 @@ Public Class AppointmentJobTests
         Assert.AreEqual(15, task.reminder)
     End Sub
 
-    ' Job 45: "hide all others" in the employee list hides the other employee's column and stores it
+    ' "hide all others" in the employee list hides the other employee's column and stores it
     ' as hidden, "show all" shows and stores it again; moving CD up puts CD first in the list and the
     ' columns.
     <Test>
@@ -546,7 +546,7 @@ Public Class AppointmentJobTests
         End Try
     End Sub
 
-    ' Job 50: a task due in one minute with a reminder raises its reminder window.
+    ' A task due in one minute with a reminder raises its reminder window.
     <Test>
     Public Sub TaskDueInOneMinuteRaisesItsReminder()
         Dim task As New CTaskData With {.subject = "Rückruf", .remark = "", .tags = "", .employee = _employees(0),
@@ -564,7 +564,7 @@ Public Class AppointmentJobTests
         End Try
     End Sub
 
-    ' Job 86: an appointment moved in the book goes out through the outbox as an encrypted "Sync
+    ' An appointment moved in the book goes out through the outbox as an encrypted "Sync
     ' Schedule" mail; in the other branch (its own data folder) the receive timer's step fetches it
     ' from the POP3 box, applies it to that book and deletes it from the box.
     <Test>

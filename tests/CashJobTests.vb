@@ -577,7 +577,7 @@ Public Class CashJobTests
         Assert.AreEqual({"D-QB1"}, CQuickAccess.retrieveList("[position]").Where(Function(q) q.barcode.StartsWith("D-QB")).Select(Function(q) q.barcode).ToArray())
     End Sub
 
-    ' Job 4, employee by code: the short code typed into the stylist field (F5) and the field left
+    ' Employee by code: the short code typed into the stylist field (F5) and the field left
     ' (DbMitarbeiterID_HiddenEditor) makes the logged-in employee the stylist and opens the customer step.
     <Test>
     Public Sub TypedShortCodeOfALoggedInEmployeeOpensTheCustomerStep()

@@ -79,7 +79,7 @@ Public Class CustomerJobTests
         Return names
     End Function
 
-    ' Job 31/32: customers entered, listed, found by the first letters of the name, edited, saved
+    ' Customers entered, listed, found by the first letters of the name, edited, saved
     ' and one deleted.
     <Test>
     Public Sub CustomersAreCreatedFoundEditedSavedAndDeleted()
@@ -108,7 +108,7 @@ Public Class CustomerJobTests
         frm.Close()
     End Sub
 
-    ' Job 33: the filter by town shows only the customers of that town.
+    ' The filter by town shows only the customers of that town.
     <Test>
     Public Sub FilterByTownShowsOnlyItsCustomers()
         Dim c1 As CCustomerData = NewCustomer("Ortmann, Olga", "1")
@@ -125,7 +125,7 @@ Public Class CustomerJobTests
         frm.Close()
     End Sub
 
-    ' Job 34: the mark set on the found list reaches every customer shown, and only those.
+    ' The mark set on the found list reaches every customer shown, and only those.
     <Test>
     Public Sub MarkSetOnTheFoundCustomersOnly()
         Dim c1 As CCustomerData = NewCustomer("Marx, Mia", "1")
@@ -172,7 +172,7 @@ Public Class CustomerJobTests
         Return messages
     End Function
 
-    ' Job 31: a new customer without a last name is refused with the program's message.
+    ' A new customer without a last name is refused with the program's message.
     <Test>
     Public Sub NewCustomerWithoutLastNameIsRefused()
         Using dlg As New DlgNewCustomer("")
@@ -184,7 +184,7 @@ Public Class CustomerJobTests
         End Using
     End Sub
 
-    ' Job 33: a free filter made in DlgFreeFilter (criterion "Geschlecht" switched on by a double
+    ' A free filter made in DlgFreeFilter (criterion "Geschlecht" switched on by a double
     ' click and filled in) is stored and, chosen in the filter group, shows only its customers.
     <Test>
     Public Sub FreeFilterMadeInItsDialogShowsOnlyItsCustomers()
@@ -212,7 +212,7 @@ Public Class CustomerJobTests
         frm.Close()
     End Sub
 
-    ' Job 33: a criterion switched on but left empty adds no condition; the filter still shows the
+    ' A criterion switched on but left empty adds no condition; the filter still shows the
     ' customers of the other criteria (no dangling AND in the query).
     <Test>
     Public Sub FreeFilterWithAnEmptyCriterionShowsTheCustomersOfTheOthers()
@@ -239,7 +239,7 @@ Public Class CustomerJobTests
         frm.Close()
     End Sub
 
-    ' Job 34: the action named in DlgEingabetext is set on the found customers only, and "delete
+    ' The action named in DlgEingabetext is set on the found customers only, and "delete
     ' all found" removes exactly the found ones once the question is answered.
     <Test>
     Public Sub ActionAndDeleteAllReachOnlyTheFoundCustomers()
@@ -287,7 +287,7 @@ Public Class CustomerJobTests
         Return frm
     End Function
 
-    ' Job 37: a colour formula with two tones entered in DlgFormularColor is stored for the
+    ' A colour formula with two tones entered in DlgFormularColor is stored for the
     ' customer (as cmdNewColorFormula stores it), shown again and printed.
     <Test>
     Public Sub ColourFormulaWithTwoTonesIsSavedReopenedAndPrinted()
@@ -324,7 +324,7 @@ Public Class CustomerJobTests
         frm.Close()
     End Sub
 
-    ' Job 38: a cosmetic treatment with one part entered in DlgFormularCosmetic is saved as
+    ' A cosmetic treatment with one part entered in DlgFormularCosmetic is saved as
     ' cmdNewCosmeticTreatment saves it, reopened from the list and printed.
     <Test>
     Public Sub CosmeticTreatmentIsSavedReopenedAndPrinted()
@@ -415,7 +415,7 @@ Public Class CustomerJobTests
         frm.Close()
     End Sub
 
-    ' Job 36: the customer's appointments from today on are listed under "Nächste Termine" and printed
+    ' The customer's appointments from today on are listed under "Nächste Termine" and printed
     ' (cmdPrintAppointments); yesterday's is left out.
     <Test>
     Public Sub NextAppointmentsAreListedAndPrinted()
@@ -455,7 +455,7 @@ Public Class CustomerJobTests
         frm.Close()
     End Sub
 
-    ' Job 39: a photo put into the customer's image folder and stored (as cmdNewPhoto does) is
+    ' A photo put into the customer's image folder and stored (as cmdNewPhoto does) is
     ' shown in the photo strip; deleted with its file (cmdDelPhoto, "Verweis+Foto") it is gone, and the
     ' control taken away holds no disposed image a pending paint would draw.
     <Test>
@@ -497,7 +497,7 @@ Public Class CustomerJobTests
         frm.Close()
     End Sub
 
-    ' Job 35: a CSV of two customers is read by CImporter, its columns assigned in
+    ' A CSV of two customers is read by CImporter, its columns assigned in
     ' DlgImportAssistent (by name, then the two Next steps) and both customers imported.
     <Test>
     Public Sub CsvOfTwoCustomersIsImported()
@@ -531,7 +531,7 @@ Public Class CustomerJobTests
         Assert.AreEqual("Plön", found.First(Function(c) c.nachname = "Importb").ort)
     End Sub
 
-    ' Job 35: the export writes the found customers into the CSV and each one into the
+    ' The export writes the found customers into the CSV and each one into the
     ' data-protection protocol (RBarExport after its password, reason and file dialogs).
     <Test>
     Public Sub ExportWritesTheCsvAndTheProtocol()
@@ -577,7 +577,7 @@ Public Class CustomerJobTests
         CollectionAssert.Contains(remarks, "Kunde:Erna Export - Stylist: unbekannt")
     End Sub
 
-    ' Job 36: the customer card (RepCustomerData) is made for the customer chosen by its parameter.
+    ' The customer card (RepCustomerData) is made for the customer chosen by its parameter.
     <Test>
     Public Sub CustomerCardShowsTheCustomer()
         Dim c As CCustomerData = NewCustomer("Karte, Klara", "0451 12")
@@ -592,7 +592,7 @@ Public Class CustomerJobTests
         End Using
     End Sub
 
-    ' Job 40/44: an RTF template made in DlgRTFTemplate with the name placeholders gives the
+    ' An RTF template made in DlgRTFTemplate with the name placeholders gives the
     ' letter for the customer with her name in place; the letter is logged as a contact.
     <Test>
     Public Sub RtfTemplateGivesTheLetterWithTheNameAndAContact()
@@ -634,7 +634,7 @@ Public Class CustomerJobTests
         data.Save()
     End Sub
 
-    ' Job 41: an e-mail to one customer reaches the SMTP server with subject, text and attachment
+    ' An e-mail to one customer reaches the SMTP server with subject, text and attachment
     ' and is logged as a contact (the steps of RBarEmail after DlgSerialEmailSend).
     <Test>
     Public Sub EmailToOneCustomerReachesTheServer()
@@ -667,7 +667,7 @@ Public Class CustomerJobTests
         End Using
     End Sub
 
-    ' Job 40: a Word template gives the letter (DlgWordLetter's "new letter": CSerialWordLetter
+    ' A Word template gives the letter (DlgWordLetter's "new letter": CSerialWordLetter
     ' over CWord) as a .docx with the placeholders replaced.
     <Test>
     Public Sub WordTemplateGivesADocxWithThePlaceholdersReplaced()
@@ -692,7 +692,7 @@ Public Class CustomerJobTests
         End Using
     End Sub
 
-    ' Job 43: the serial e-mail stores one mail per found customer with an address in the outbox
+    ' The serial e-mail stores one mail per found customer with an address in the outbox
     ' (the steps of EmailThread_DoWork for each customer); one without address gets none.
     <Test>
     Public Sub SerialEmailPutsOneMailPerFoundCustomerIntoTheOutbox()

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' Serial letters for the found customers (job 42): the customer module's PrinterThread_DoWork with the
+''' Serial letters for the found customers: the customer module's PrinterThread_DoWork with the
 ''' job RBarSerialRTF / RBarSerialWord build, run on a fresh data folder with the file printer.
 ''' </summary>
 <TestFixture, NonParallelizable>
@@ -85,7 +85,7 @@ Public Class LetterJobTests
         Return _ids.Sum(Function(id) If(CContactData.retrieveList(id, "versanddatum DESC")?.Count, 0))
     End Function
 
-    ' Job 42 (RTF): one letter per found customer with an address goes to the printer, with name
+    ' RTF: one letter per found customer with an address goes to the printer, with name
     ' and address in place, and each is logged as a contact; the one without a street gets none.
     <Test>
     Public Sub SerialRtfLetterPrintsOneLetterPerCustomerWithAddress()
@@ -104,7 +104,7 @@ Public Class LetterJobTests
         Assert.AreEqual(DevExpress.XtraBars.BarItemVisibility.Never, ApplicationFrame.this.RBarCancelPrint.Visibility)
     End Sub
 
-    ' Job 42 (Word): the Word template gives one filled .docx per customer with an address.
+    ' Word: the Word template gives one filled .docx per customer with an address.
     <Test>
     Public Sub SerialWordLetterGivesOneDocumentPerCustomerWithAddress()
         Dim template As String = Path.Combine(_folder, "Serie.dotx")

@@ -99,7 +99,7 @@ Public Class StaffJobTests
         Return previews.Count > 0
     End Function
 
-    ' Job 51: a new employee is listed by its short name; working days Monday to Friday 9-17 entered
+    ' A new employee is listed by its short name; working days Monday to Friday 9-17 entered
     ' in the working-time grid are saved and the employee becomes a column of the appointment book.
     <Test>
     Public Sub NewEmployeeIsListedAndSavedWithItsWorkingWeek()
@@ -127,7 +127,7 @@ Public Class StaffJobTests
         End Using
     End Sub
 
-    ' Job 51: a new employee's empty week shows in the working-time grid; Monday to Friday of the even
+    ' A new employee's empty week shows in the working-time grid; Monday to Friday of the even
     ' week typed in as 9-17 with a pause 12-13 count 7 hours a day, the copy button gives the odd week
     ' the same days, and both are saved.
     <Test>
@@ -153,7 +153,7 @@ Public Class StaffJobTests
         Assert.AreEqual(35D, CEmployee.Create.GetHoursOfTheWeek(empl.id, KW.odd))
     End Sub
 
-    ' Issue 55: the working-time grid shows its times as times of day; a time typed into it keeps the
+    ' The working-time grid shows its times as times of day; a time typed into it keeps the
     ' day of the cell, as the working-time assistant's time editor keeps its own, and the hours follow.
     <Test>
     Public Sub TimeTypedInTheWorkingTimeGridKeepsTheDay()
@@ -195,7 +195,7 @@ Public Class StaffJobTests
         Assert.IsTrue(CBool(Invoke(frm, "ValidateData", False)))
     End Sub
 
-    ' Job 52: the ID card's barcode text is the Code 128 of the employee's card number.
+    ' The ID card's barcode text is the Code 128 of the employee's card number.
     <Test>
     Public Sub IdCardBarcodeEncodesTheCardNumber()
         Dim empl As CEmployeeData = NewEmployee("Cora", "Lind")
@@ -212,7 +212,7 @@ Public Class StaffJobTests
         Assert.AreEqual(frm.dbAusweisnummer.Text & frm.dbPassportSerial.Text, expected.Substring(1, expected.Length - 3))
     End Sub
 
-    ' Job 53: a holiday of three working days (Monday to Wednesday) is counted by the holiday dialog,
+    ' A holiday of three working days (Monday to Wednesday) is counted by the holiday dialog,
     ' stored, shown in the module's holiday list and printed.
     <Test>
     Public Sub HolidayOfThreeDaysIsStoredListedAndPrinted()
@@ -242,7 +242,7 @@ Public Class StaffJobTests
         Assert.IsTrue(PreviewOpen())
     End Sub
 
-    ' Job 54: an absence day counted by the absence dialog from the working week is stored, listed
+    ' An absence day counted by the absence dialog from the working week is stored, listed
     ' and printed.
     <Test>
     Public Sub AbsenceDayIsStoredListedAndPrinted()
@@ -274,7 +274,7 @@ Public Class StaffJobTests
         Assert.IsTrue(PreviewOpen())
     End Sub
 
-    ' Job 55: a 10 % service commission (model: base salary plus commission) gives 3.00 on a 30.00
+    ' A 10 % service commission (model: base salary plus commission) gives 3.00 on a 30.00
     ' service sold by the employee in the month's overview. In the module the commission tab offers
     ' its ribbon items and lists the rule; the monthly figures tab shows the month, and a palette is
     ' chosen for its chart.
@@ -344,7 +344,7 @@ Public Class StaffJobTests
         Assert.AreEqual(1, again.sms_pro_employeeDataSet.arbeitstag.Select("arbeitstag = True").Length)
     End Sub
 
-    ' Job 56: sending an employee to a branch puts the sync message into the outbox.
+    ' Sending an employee to a branch puts the sync message into the outbox.
     <Test>
     Public Sub EmployeeIsSentToTheBranchOutbox()
         Dim empl As CEmployeeData = NewEmployee("Hanna", "Maier")
@@ -352,7 +352,7 @@ Public Class StaffJobTests
         Assert.IsTrue(CEmployeeData.SendAllByEmail("filiale@salon.test"))
     End Sub
 
-    ' Job 57: a service "Schnitt" at 30.00 in a new group, stored as the module's new-group menu and
+    ' A service "Schnitt" at 30.00 in a new group, stored as the module's new-group menu and
     ' save store it; the service list prints.
     <Test>
     Public Sub NewServiceInANewGroupIsSavedAndListed()
@@ -378,7 +378,7 @@ Public Class StaffJobTests
         Assert.IsTrue(PreviewOpen())
     End Sub
 
-    ' Job 59: the service list exported as CSV lands in the user's data folder.
+    ' The service list exported as CSV lands in the user's data folder.
     <Test>
     Public Sub ServiceListIsExportedToTheUserDataFolder()
         Dim grp As New CServiceGroupData() With {.name = "Export"}
@@ -450,7 +450,7 @@ Public Class StaffJobTests
         Return New CArticleData(ean, ESearchKind.byEAN)
     End Function
 
-    ' Job 60: an article with EAN, price, VAT and stock 10 entered in the module is saved and found
+    ' An article with EAN, price, VAT and stock 10 entered in the module is saved and found
     ' by its EAN; the VAT chosen is stored as its index in the VAT set, as the register reads it.
     <Test>
     Public Sub NewArticleIsSavedAndFoundByEan()
@@ -476,7 +476,7 @@ Public Class StaffJobTests
         Assert.AreEqual(7, moves.Last().NewAmount)
     End Sub
 
-    ' Job 64: five pieces delivered on an order are booked into stock (10 + 5).
+    ' Five pieces delivered on an order are booked into stock (10 + 5).
     <Test>
     Public Sub DeliveryBooksTheDeliveredAmountIntoStock()
         Dim frm As New MdiArtikelverwaltung()
@@ -492,7 +492,7 @@ Public Class StaffJobTests
         Assert.IsTrue(CDeliveryData.retrieveList().Any(Function(d) CDeliveryPosition.retrieveList(d.id).Any(Function(p) p.ean = art.ean AndAlso p.amount = 5)))
     End Sub
 
-    ' Job 65: a stock-taking that counts 12 pieces of an article with 10 in stock books the
+    ' A stock-taking that counts 12 pieces of an article with 10 in stock books the
     ' difference and closes.
     <Test>
     Public Sub StockTakingCorrectsTheStockToTheCountedAmount()
@@ -521,7 +521,7 @@ Public Class StaffJobTests
         Assert.IsTrue(CBool(CType(field.GetValue(frm), Object).closed))
     End Sub
 
-    ' Job 61: a CSV file of two articles imported as new articles.
+    ' A CSV file of two articles imported as new articles.
     <Test>
     Public Sub CsvOfTwoArticlesImportsBoth()
         Dim csv As String = Path.Combine(_folder, "artikel.csv")
@@ -549,7 +549,7 @@ Public Class StaffJobTests
     End Sub
 
     ' A CSV without a VAT column: the VAT rates of the VAT set are offered, the one chosen is taken
-    ' and both new articles are imported; an article already there keeps its 19 % (issue 47).
+    ' and both new articles are imported; an article already there keeps its 19 %.
     <Test>
     Public Sub CsvWithoutVatColumnImportsBothWithTheRateChosen()
         Dim known As New CArticleData("Spray Bestand", 0) With {.ean = "4006000333100", .vat = 2}
@@ -581,7 +581,7 @@ Public Class StaffJobTests
         Assert.AreEqual(19D, New CArticleData(known.id).vatValue)
     End Sub
 
-    ' Job 66: a bonus system of one point per euro, set in the bonus module, gives 30 points for a
+    ' A bonus system of one point per euro, set in the bonus module, gives 30 points for a
     ' 30.00 sale; 30 points redeemed at 10 points per euro are worth 3.00.
     <Test>
     Public Sub BonusSystemGivesOnePointPerEuro()

@@ -201,7 +201,7 @@ Public Class StatisticsJobTests
         Assert.AreEqual({New Date(2025, 7, 1), New Date(2025, 9, 30)}, {m.DateFrom, m.DateUntil})
     End Sub
 
-    ' Job 67: the receipt list shows the period's receipts and exports them; DlgChangeSeller moves a receipt to another seller.
+    ' The receipt list shows the period's receipts and exports them; DlgChangeSeller moves a receipt to another seller.
     <Test>
     Public Sub ReceiptListShowsThePeriodAndTheChangedSeller()
         Dim window = Open(Of ModStatisticsTicketlistNew)(AddressOf ModStatisticsTicketlistNew.Create)
@@ -230,7 +230,7 @@ Public Class StatisticsJobTests
         Assert.AreEqual(0, window.kassenbonView.RowCount)
     End Sub
 
-    ' Job 68: the daily takings list shows each closed day with its takings and the evening cash.
+    ' The daily takings list shows each closed day with its takings and the evening cash.
     <Test>
     Public Sub DailyTakingsListShowsEachClosedDay()
         Dim window = Open(Of ModStatisticsDailyIncomeList)(AddressOf ModStatisticsDailyIncomeList.Create)
@@ -246,7 +246,7 @@ Public Class StatisticsJobTests
         Assert.AreEqual(0, view.RowCount)
     End Sub
 
-    ' Job 69: the attendance list shows the logged days with their hours; the protocol list names module and action.
+    ' The attendance list shows the logged days with their hours; the protocol list names module and action.
     <Test>
     Public Sub AttendanceAndProtocolLists()
         Dim attendance = Open(Of ModStatAttendence)(AddressOf ModStatAttendence.Create)
@@ -263,7 +263,7 @@ Public Class StatisticsJobTests
         Assert.AreEqual(28, rows.Where(Function(r) r.Contains(";Kasse;angelegt;")).Count())
     End Sub
 
-    ' Job 70: products and services, the turnover overview, the top products and the turnover chart add up to the receipts.
+    ' Products and services, the turnover overview, the top products and the turnover chart add up to the receipts.
     <Test>
     Public Sub SalesAnalysesAddUpToTheReceipts()
         ' all positions of the period, the cancelled receipt of the 15th included (its reversal is booked today)
@@ -291,7 +291,7 @@ Public Class StatisticsJobTests
         Assert.AreEqual(0, chart.Sms_pro_creditDataSet1.dailyPositions.Count)
     End Sub
 
-    ' Job 71: customers and turnover splits the turnover by customer group.
+    ' Customers and turnover splits the turnover by customer group.
     <Test>
     Public Sub CustomerGroupsSplitTheTurnover()
         Dim window = Open(Of ModStatisticsCustomerView)(AddressOf ModStatisticsCustomerView.Create)
@@ -302,7 +302,7 @@ Public Class StatisticsJobTests
         Assert.AreEqual(1, Export(window, "kunden_leer").Count)
     End Sub
 
-    ' Job 72: the coupon evaluation lists the period's coupons with sold and redeemed values and the open ones.
+    ' The coupon evaluation lists the period's coupons with sold and redeemed values and the open ones.
     <Test>
     Public Sub CouponEvaluationShowsSoldRedeemedAndOpen()
         Dim window = Open(Of ModStatCoupon)(AddressOf ModStatCoupon.Create)
@@ -326,7 +326,7 @@ Public Class StatisticsJobTests
         Assert.AreEqual(0D, CDec(window.SumOpenCoupons.EditValue))
     End Sub
 
-    ' Job 73: the employee statistics and the personal figures show each employee's turnover.
+    ' The employee statistics and the personal figures show each employee's turnover.
     <Test>
     Public Sub EmployeeSuccessAndPersonalFigures()
         Dim success = Open(Of ModStatisticsEmployeeSuccess)(AddressOf ModStatisticsEmployeeSuccess.Create)
@@ -423,7 +423,7 @@ Public Class StatisticsJobTests
         Next
     End Sub
 
-    ' Job 74: without a plug-in the "Zusätzliche Auswertungen" menu is hidden; a plug-in report is handed each
+    ' Without a plug-in the "Zusätzliche Auswertungen" menu is hidden; a plug-in report is handed each
     ' employee's figures of the period from the bookings (ReportEmployeeRanking_FillData, the window's fillData).
     <Test>
     Public Sub PluginReportMenuIsHiddenWithoutPluginAndGetsTheEmployeeFigures()
@@ -438,7 +438,7 @@ Public Class StatisticsJobTests
         Assert.AreEqual(429D, figures("BC").customerTotal.serviceSales + figures("BC").customerTotal.productSales)
     End Sub
 
-    ' Job 75: the statistics pack (DlgSendStatistics' choice after OK) goes out as one mail with the five tables;
+    ' The statistics pack (DlgSendStatistics' choice after OK) goes out as one mail with the five tables;
     ' the automatic sending at start sends the month's pack and remembers the day.
     <Test>
     Public Sub StatisticsPackIsMailedAndTheMonthlySendingRemembersTheDay()

@@ -80,7 +80,7 @@ Public Class StockJobTests
         Return previews.Count > 0
     End Function
 
-    ' Job 63/64: an order of 5 pieces from a supplier is printed and finished; its goods receipt
+    ' An order of 5 pieces from a supplier is printed and finished; its goods receipt
     ' (the open order chosen, 5 delivered, "Lieferung vollständig") raises the stock from 10 to 15
     ' and marks the order delivered.
     <Test>
@@ -124,7 +124,7 @@ Public Class StockJobTests
         Assert.IsNotNull(COrder.Create.GetOrder(orderId).deliveryDate)
     End Sub
 
-    ' Job 57: a new price list "Premium" (price list dialog) and a copy of "Schnitt" into it at
+    ' A new price list "Premium" (price list dialog) and a copy of "Schnitt" into it at
     ' 35.00 (copy dialog): the register, filtered by price list, offers Schnitt at 35.00 there.
     <Test>
     Public Sub PriceListGivesTheServiceItsOwnPrice()
@@ -158,9 +158,9 @@ Public Class StockJobTests
         Assert.AreEqual(2, CServiceData.retrieveListByGroup(groupId).Count)
     End Sub
 
-    ' Issue 10 / job 62: the articles a manufacturer plug-in downloads are taken over: a new one is
+    ' The articles a manufacturer plug-in downloads are taken over: a new one is
     ' added with its group, manufacturer and supplier, a known one (same internal number) updated,
-    ' and the program says how many were taken; the rate 19 is stored as the VAT set (issue 47).
+    ' and the program says how many were taken; the rate 19 is stored as the VAT set.
     <Test>
     Public Sub DownloadedArticleDataAddsAndUpdatesArticles()
         Dim known As New CArticleData("Alter Name", 0) With {.ean = "4000000000990", .price = 1D}
@@ -187,7 +187,7 @@ Public Class StockJobTests
         Assert.Greater(added.distributor, 0)
     End Sub
 
-    ' Job 57: a barcode that another service already has is not saved for the service shown.
+    ' A barcode that another service already has is not saved for the service shown.
     <Test>
     Public Sub ServiceBarcodeOfAnotherServiceIsRefused()
         Dim groupId As Integer = CService.Create().AddNewServiceGroup("Barcode Doppelt")
