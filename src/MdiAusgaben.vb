@@ -616,7 +616,7 @@ Public Class MdiAusgaben
             Dim scanner As CScan = CScan.Create
             Dim resultstring = scanner.GetCode(e.KeyCode)
             If resultstring IsNot Nothing AndAlso resultstring <> "" Then
-                scanbuffer = CStr(resultstring)
+                scanbuffer = resultstring
                 ' Only codes of 13, 12 or 8 characters are looked up. Codes of other lengths are
                 ' ignored.
                 Select Case (scanbuffer.Length)

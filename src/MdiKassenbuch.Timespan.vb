@@ -376,7 +376,7 @@ Partial Public Class MdiKassenbuch
                                 If my.Count > 0 AndAlso my.ContainsKey(ausgleichsKonto) Then
                                     thejdA = my(ausgleichsKonto)
                                 Else
-                                    thejdA = CJournalData.CreateExpense(ausgleichsKonto, skr.getAccountName(ausgleichsKonto), CDate(ic.IncomeDate))
+                                    thejdA = CJournalData.CreateExpense(ausgleichsKonto, skr.getAccountName(ausgleichsKonto), ic.IncomeDate)
                                     my.Add(ausgleichsKonto, thejdA)
                                 End If
                                 thejdA.value += ic.byCash
@@ -391,7 +391,7 @@ Partial Public Class MdiKassenbuch
                                         If my.Count > 0 AndAlso my.ContainsKey(einnahmenKonto) Then
                                             thejdE = my(einnahmenKonto)
                                         Else
-                                            thejdE = CJournalData.CreateIncome(einnahmenKonto, skr.getAccountName(ip.Account), CDate(ic.IncomeDate))
+                                            thejdE = CJournalData.CreateIncome(einnahmenKonto, skr.getAccountName(ip.Account), ic.IncomeDate)
                                             my.Add(einnahmenKonto, thejdE)
                                         End If
                                         thejdE.value += Math.Round(ic.byCash, 2)
@@ -407,7 +407,7 @@ Partial Public Class MdiKassenbuch
                                             If my.Count > 0 AndAlso my.ContainsKey(ip.Account) Then
                                                 thejdE = my(ip.Account)
                                             Else
-                                                thejdE = CJournalData.CreateIncome(ip.Account, skr.getAccountName(ip.Account), CDate(ic.IncomeDate))
+                                                thejdE = CJournalData.CreateIncome(ip.Account, skr.getAccountName(ip.Account), ic.IncomeDate)
                                                 my.Add(ip.Account, thejdE)
                                             End If
                                             thejdE.value += Math.Round(ip.Sum, 2)

@@ -387,7 +387,7 @@ Partial Public Class MdiSystemeinstellungen
                         ' A day counts as missing when no close has exactly this billing date,
                         ' time part included.
                         If Not cashCloses.Any(Function(cc) cc.billingDate = iv.IncomeDate) Then
-                            lDelta.Add(CDate(iv.IncomeDate))
+                            lDelta.Add(iv.IncomeDate)
                         End If
                     End If
                 Next
