@@ -271,8 +271,7 @@ Partial Public Class MdiTerminplaner
         apt.EndUpdate()
         MySchedulerStorage.EndUpdate()
         aptList.Add(apt)
-        Dim data As SchedulerDragData = New SchedulerDragData(aptList, 0)
-        Return data
+        Return New SchedulerDragData(aptList, 0)
     End Function
 
     Private Sub schedulerControl_AppointmentDrop(ByVal sender As System.Object, ByVal e As DevExpress.XtraScheduler.AppointmentDragEventArgs) Handles dbTerminplaner.AppointmentDrop

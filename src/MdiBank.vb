@@ -9,8 +9,7 @@ Public Class MdiBank
 
     Public Function ValidateAndClose() As Boolean Implements INormModule.ValidateAndClose
         ' Always True, so this module never blocks closing.
-        Dim retVal As Boolean = True
-        Return retVal
+        Return True
     End Function
 
     Public Shared Function Open(ByVal parent As System.Windows.Forms.Form) As INormModule

@@ -436,8 +436,7 @@ Partial Public Class MdiTerminplaner
         ' touches a midnight boundary of the day falls outside it.
         Dim first As DateTime = New DateTime(day.Year, day.Month, day.Day, 0, 0, 1)
         Dim last As DateTime = New DateTime(day.Year, day.Month, day.Day, 23, 59, 59)
-        Dim apts As AppointmentBaseCollection = MySchedulerStorage.GetAppointments(first, last)
-        Return apts
+        Return MySchedulerStorage.GetAppointments(first, last)
     End Function
     Private Function GetSubAppointmentsOfTheDay(ByVal day As Date, ByVal cid As String, ByVal cname As String) As AppointmentBaseCollection
         Dim apts As AppointmentBaseCollection = GetAppointmentsOfTheDay(day)
