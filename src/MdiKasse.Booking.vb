@@ -1,6 +1,6 @@
 Imports salonpilot.cConfiguration
 Imports System.Drawing.Printing
-Imports ChilkatX
+Imports Chilkat
 Imports DevExpress.XtraGrid.Columns
 Imports System.Math
 Imports salonpilot.dBVersion
