@@ -434,7 +434,7 @@ Partial Public Class MdiMitarbeiter
             .until = .from
             .Text = "Fehlzeit eintragen"
             .days = 1
-            .startReason = 2
+            .startReason = CAbsence.AbsenceReason.illExcused
 
             If dlgFehlzeit.ShowDialog(Me) = DialogResult.OK Then
 
@@ -525,7 +525,7 @@ Partial Public Class MdiMitarbeiter
 
         ' Reason 0 and special leave are vacation entries kept by the vacation logic, so they can
         ' be neither deleted nor changed here.
-        If _absence.reason = 0 _
+        If _absence.reason = CAbsence.AbsenceReason.vacationPayed _
         OrElse _absence.reason = CAbsence.AbsenceReason.specialLeave Then
             MsgBox("Diese Fehlzeit ist ein automatisch generierter Urlaubseintrag und kann nicht gelöscht werden!",, "Achtung!")
             Exit Sub
@@ -594,7 +594,7 @@ Partial Public Class MdiMitarbeiter
 
             ' Vacation entries are refused before the dialog opens, so only other reasons can be
             ' edited.
-            If _absence.reason = 0 _
+            If _absence.reason = CAbsence.AbsenceReason.vacationPayed _
             OrElse _absence.reason = CAbsence.AbsenceReason.specialLeave Then
 
 
@@ -640,7 +640,7 @@ Partial Public Class MdiMitarbeiter
                     ' If the reason is changed to vacation (0) or special leave, the absence is
                     ' saved only after the user agrees to turn it into a vacation entry. With No
                     ' or Cancel it is not written, but the vacation year below is still updated.
-                    If _absence.reason = 0 _
+                    If _absence.reason = CAbsence.AbsenceReason.vacationPayed _
                     OrElse _absence.reason = CAbsence.AbsenceReason.specialLeave Then
 
                         f_update = False
@@ -711,11 +711,11 @@ Partial Public Class MdiMitarbeiter
         If DirectCast(e.Item, DevExpress.XtraBars.BarButtonItem).Name = RBarProvisionNewT.Name Then
             ' The kind follows the button that was clicked: T gives 0, S gives 1, and anything
             ' else gives 2.
-            provKind = 0
+            provKind = CProvisionData.EProvKind.turnover
         ElseIf DirectCast(e.Item, DevExpress.XtraBars.BarButtonItem).Name = RBarProvisionNewS.Name Then
-            provKind = 1
+            provKind = CProvisionData.EProvKind.service
         Else
-            provKind = 2
+            provKind = CProvisionData.EProvKind.takehome
         End If
 
 

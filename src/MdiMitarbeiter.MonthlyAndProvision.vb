@@ -44,7 +44,7 @@ Partial Public Class MdiMitarbeiter
         RibbonGroupEnable(RibGrpProvision, True)
         ProvisionGroup.Visible = model <> 0
         dbProvisionGrid.Visible = model <> 0
-        If dbProvisionGridView.Columns("faktor_ab") IsNot Nothing Then dbProvisionGridView.Columns("faktor_ab").Visible = (model = 1)
+        If dbProvisionGridView.Columns("faktor_ab") IsNot Nothing Then dbProvisionGridView.Columns("faktor_ab").Visible = (model = CEmployeeData.ProvisionModelValue.BaseSaleryPlusProvision)
         SetMinProvision()
     End Sub
 
