@@ -655,7 +655,7 @@ Partial Public Class MdiKasse
                 ' Premium rows whose EAN is already on the receipt are pre-checked.
                 For rowIdx = 0 To premiumGrid.RowCount - 1
                     ean = premiumGrid.GetRowColumnValue(rowIdx, "ean")
-                    idx = MyCreditList.FindRow(ean, 0, True)
+                    idx = MyCreditList.FindRow(ean, ECategory.Normal, True)
                     If idx >= 0 Then premiumGrid.checked(rowIdx) = True
                 Next
             End If

@@ -54,7 +54,7 @@ Partial Public Class MdiKasse
                 If prem.typ = CPremium.EPremiumType.PremiumProduct OrElse prem.typ = CPremium.EPremiumType.PremiumService Then
                     If creditCountAvail - prem.credits >= 0 Then
                         Dim rowInCreditList As Integer
-                        rowInCreditList = MyCreditList.FindRow(premiumGrid.GetRowColumnValue(selectedRow, "ean"), 0, True)
+                        rowInCreditList = MyCreditList.FindRow(premiumGrid.GetRowColumnValue(selectedRow, "ean"), ECategory.Normal, True)
 
                         Dim cip As CIncomePositionValue
                         cip = MyCreditList.FindPositionObject(rowInCreditList)
@@ -281,7 +281,7 @@ Partial Public Class MdiKasse
             Dim posInList As Integer
             Dim articleNo As String
             articleNo = premiumGrid.GetRowColumnValue(row, "ean")
-            posInList = MyCreditList.FindRow(articleNo, 0, True)
+            posInList = MyCreditList.FindRow(articleNo, ECategory.Normal, True)
             If posInList >= 0 Then
                 Dim civ As CIncomePositionValue
                 civ = MyCreditList.FindPositionObject(posInList)
@@ -597,7 +597,7 @@ Partial Public Class MdiKasse
                 'und: welche Artikel sind schon drauf???
                 For wo = 0 To Me.productListGrid.RowCount - 1
                     artikel_nr = Me.productListGrid.GetRowColumnValue(wo, "interne_artikel_nr")
-                    Dim getAt As Integer = Me.MyCreditList.FindRow(artikel_nr, 0, False)
+                    Dim getAt As Integer = Me.MyCreditList.FindRow(artikel_nr, ECategory.Normal, False)
                     If getAt >= 0 Then
                         lmenge = Me.productListGrid.GetRowColumnValue(wo, "lagermenge")
                         ' A stock of "-" or empty is not adjusted; the row is only checked.
@@ -754,7 +754,7 @@ Partial Public Class MdiKasse
             Dim posnr As Integer
             Dim articleNo As String
             articleNo = Me.productListGrid.GetRowColumnValue(row, "interne_artikel_nr")
-            posnr = Me.MyCreditList.FindRow(articleNo, 0, False)
+            posnr = Me.MyCreditList.FindRow(articleNo, ECategory.Normal, False)
             If posnr >= 0 Then
                 'bestand ermitteln
                 Dim civ As CIncomePositionValue
@@ -838,7 +838,7 @@ Partial Public Class MdiKasse
             'und: welche Artikel sind schon drauf???
             For wo = 0 To Me.serviceListGrid.RowCount - 1
                 artikel_nr = Me.serviceListGrid.GetRowColumnValue(wo, "interne_artikel_nr")
-                Dim getAt As Integer = Me.MyCreditList.FindRow(artikel_nr, 0, False)
+                Dim getAt As Integer = Me.MyCreditList.FindRow(artikel_nr, ECategory.Normal, False)
                 If getAt >= 0 Then
                     Me.serviceListGrid(wo) = True
                 End If
