@@ -135,7 +135,7 @@ Public Class CashJobTests
 
     <Test>
     Public Sub SaleOfAServiceAndTwoArticlesInCashStoresTotalsVatLowersStockAndPrints()
-        Dim a7 As CArticleData = Article("K-07", 10.7D, 1, 4)
+        Article("K-07", 10.7D, 1, 4)
         Article("K-19", 11.9D, 2, 4)
         Dim balanceBefore As Decimal = CCashBalance.Balance(1)
         ChanceCustomer()
