@@ -81,7 +81,7 @@ Public Class MdiStatisticsMain
     ''' EditValueChanged handler, which writes the module's range and may call TimespanChanged
     ''' before FillData.
     ''' </summary>
-    Private Sub XtraForm1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub MdiStatisticsMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         currentModule.Init()
 

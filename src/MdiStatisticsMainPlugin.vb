@@ -76,7 +76,7 @@ Public Class MdiStatisticsMainPlugin
 
     End Sub
 
-    Private Sub XtraForm1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MdiStatisticsMainPlugin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         whileloading = True
         currentModule.Init()
         RDateYear.EditValue = Date.Today.Year

@@ -144,7 +144,7 @@ Public Class StatisticsJobTests
         Dim m As IStatisticModule = create(1)
         Dim host As New MdiStatisticsMain(1, m, m.ModuleName)
         If employee <> "" Then m.Employee = employee
-        GetType(MdiStatisticsMain).GetMethod("XtraForm1_Load", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(host, {host, EventArgs.Empty})
+        GetType(MdiStatisticsMain).GetMethod("MdiStatisticsMain_Load", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(host, {host, EventArgs.Empty})
         m.Period = 2
         m.DateFrom = _from
         m.DateUntil = _until
@@ -187,7 +187,7 @@ Public Class StatisticsJobTests
     Public Sub PeriodButtonsGiveTheWindowsRange()
         Dim m As IStatisticModule = ModStatisticsTicketlistNew.Create(1)
         Dim host As New MdiStatisticsMain(1, m, "Periode")
-        GetType(MdiStatisticsMain).GetMethod("XtraForm1_Load", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(host, {host, EventArgs.Empty})
+        GetType(MdiStatisticsMain).GetMethod("MdiStatisticsMain_Load", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(host, {host, EventArgs.Empty})
         Assert.AreEqual(GlobalCache.Today, m.DateFrom)
         host.RButYear.PerformClick()
         host.RDateYear.EditValue = 2025
