@@ -42,7 +42,7 @@ Partial Public Class MdiMitarbeiter : Inherits DevExpress.XtraBars.Ribbon.Ribbon
 
     End Function
 
-    Private Sub MdiKundenverwaltung_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub MdiMitarbeiter_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If Me.ValidateAndClose Then
             e.Cancel = False
         Else

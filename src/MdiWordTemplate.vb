@@ -37,7 +37,7 @@ Public Class MdiWordTemplate
         End Set
     End Property
 
-    Private Sub MdiEmailTemplate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MdiWordTemplate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Keeps the initial fill from asking to save or marking fields as changed.
         openingForm = True
         Me.WordTableAdapter.Fill(Me.Sms_pro_templatesDataSet.Word)
