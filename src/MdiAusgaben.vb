@@ -536,7 +536,7 @@ Public Class MdiAusgaben
         End Using
     End Sub
 
-    Private Sub PositionLöschenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PositionEditToolStripMenuItem.Click
+    Private Sub PositionEditToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PositionEditToolStripMenuItem.Click
         EditPosition()
     End Sub
 

@@ -33,7 +33,7 @@ Partial Public Class MdiDienstleistungen
         End Using
     End Sub
 
-    Private Sub dbKategorie_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles dbPlanService.ButtonClick
+    Private Sub dbPlanService_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles dbPlanService.ButtonClick
         ' Only button 1 opens the template editor; the lookup's other buttons keep their
         ' default behaviour.
         If e.Button.Index = 1 Then

@@ -401,7 +401,7 @@ Partial Public Class MdiKassenbuch
     ''' <summary>
     ''' Expense detail is independent of the two income modes.
     ''' </summary>
-    Private Sub RBarExceedDetail_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarExpenseDetail.ItemClick
+    Private Sub RBarExpenseDetail_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarExpenseDetail.ItemClick
         Call FillGrid()
     End Sub
 

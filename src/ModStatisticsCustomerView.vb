@@ -274,7 +274,7 @@ Public Class ModStatisticsCustomerView
         TimespanChanged()
     End Sub
 
-    Private Sub ProductNServicePivotGrid_FieldValueDisplayText(sender As Object, e As PivotFieldDisplayTextEventArgs) Handles CustomViewPivotGrid.FieldValueDisplayText
+    Private Sub CustomViewPivotGrid_FieldValueDisplayText(sender As Object, e As PivotFieldDisplayTextEventArgs) Handles CustomViewPivotGrid.FieldValueDisplayText
         ' Some display-text calls carry no field, and the cast below would fail on them.
         If e.Field Is Nothing Then Return
         If CType(e.Field, PivotGridField).FieldName = "geschlecht" Then
