@@ -387,7 +387,7 @@ Partial Public Class MdiMonthYearEndClose
     ''' Computes a closing for the month picked in the dialog. If that month is already closed, the
     ''' user decides whether to recompute it or keep the stored result.
     ''' </summary>
-    Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarNewMonClose.ItemClick
+    Private Sub RBarNewMonClose_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarNewMonClose.ItemClick
         Dim difference As Decimal = 0
         Dim oldTurnover As Decimal = 0
         Using dlg As New DlgGetYearMonth()

@@ -362,7 +362,7 @@ Public Class MdiStatisticsMainPlugin
         End If
     End Sub
 
-    Private Sub BarButtonItem2_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarSaveAsXLS.ItemClick
+    Private Sub RBarSaveAsXLS_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarSaveAsXLS.ItemClick
         currentModule.ExportExcel()
     End Sub
 End Class

@@ -14,7 +14,7 @@ Partial Public Class MdiSystemeinstellungen
     ''' <summary>
     ''' Both check boxes run this handler, but the panel only follows autoBackupToggle.
     ''' </summary>
-    Private Sub CheckEdit1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles autoBackupToggle.CheckedChanged, DeleteArchivedAppointmentsCheckEdit.CheckedChanged
+    Private Sub autoBackupToggle_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles autoBackupToggle.CheckedChanged, DeleteArchivedAppointmentsCheckEdit.CheckedChanged
         If autoBackupToggle.Checked Then
             backupIntervalPanel.Enabled = True
         Else
@@ -299,7 +299,7 @@ Partial Public Class MdiSystemeinstellungen
         End If
     End Sub
 
-    Private Sub cmdCashCloseECTerminal_Click_1(sender As System.Object, e As System.EventArgs) Handles cmdCashCloseECTerminal.Click
+    Private Sub cmdCashCloseECTerminal_Click(sender As System.Object, e As System.EventArgs) Handles cmdCashCloseECTerminal.Click
         ' This local TerminalAPI hides the form field of the same name. The cash close uses the
         ' terminal held by ApplicationFrame, not the one set up in
         ' CCPaymentOnOff_EditValueChanged.

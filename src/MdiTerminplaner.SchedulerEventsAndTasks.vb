@@ -581,7 +581,7 @@ Partial Public Class MdiTerminplaner
 
     End Sub
 
-    Private Sub CheckEdit1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles AllTasksVisible.CheckedChanged
+    Private Sub AllTasksVisible_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles AllTasksVisible.CheckedChanged
         Call FillTaskGrid()
     End Sub
 

@@ -196,12 +196,12 @@ Public Class ModStatAttendence
     ''' EmployeeCheckButton and DayCheckButton share GroupIndex 0, so checking one unchecks the
     ''' other.
     ''' </summary>
-    Private Sub CheckButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmployeeCheckButton.CheckedChanged
+    Private Sub EmployeeCheckButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmployeeCheckButton.CheckedChanged
         AttendenceGridView.Columns("employee_id").GroupIndex = 0
         AttendenceGridView.Columns("work_day").GroupIndex = -1
     End Sub
 
-    Private Sub CheckButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DayCheckButton.CheckedChanged
+    Private Sub DayCheckButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DayCheckButton.CheckedChanged
         AttendenceGridView.Columns("employee_id").GroupIndex = -1
         AttendenceGridView.Columns("employee_id").Visible = True
         ' Grouped columns are hidden in the view, so ungrouping shows the employee column again as
@@ -210,7 +210,7 @@ Public Class ModStatAttendence
         AttendenceGridView.Columns("work_day").GroupIndex = 0
     End Sub
 
-    Private Sub OpenCloseCheckButton_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenCloseCheckButton.CheckedChanged
+    Private Sub OpenCloseCheckButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenCloseCheckButton.CheckedChanged
         ' Switching AutoExpandAllGroups off leaves expanded groups open, so the else branch
         ' collapses them explicitly.
         AttendenceGridView.OptionsBehavior.AutoExpandAllGroups = OpenCloseCheckButton.Checked
