@@ -102,8 +102,7 @@ Public Class ModStatisticsTopProducts
 
     Public Shared Function Create(ByVal id As Integer) As IStatisticModule
         ' The module always works on the current cash account; the id argument does not select it.
-        Dim mod1 As New ModStatisticsTopProducts(CCashAccount.CurrentCashAccount.id)
-        Return mod1
+        Return New ModStatisticsTopProducts(CCashAccount.CurrentCashAccount.id)
     End Function
 
     Friend Shared Function NeedsUser() As Boolean
