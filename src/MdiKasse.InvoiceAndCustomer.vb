@@ -255,9 +255,9 @@ Partial Public Class MdiKasse
                             dbAdresse.Text = .plz & " " & .ort
                             ' Here a missing birthday is Nothing, not Date.MinValue as in
                             ' SetCustomer.
-                            Dim myTest As Object = .geburtstag
-                            If (Not myTest Is Nothing) Then
-                                Dim geburtstag As Date = CType(myTest, Date)
+                            Dim storedBirthday As Object = .geburtstag
+                            If (Not storedBirthday Is Nothing) Then
+                                Dim geburtstag As Date = CType(storedBirthday, Date)
                                 Dim today As Date = CType(aktDatum.Text, Date)
                                 If (geburtstag.Day = today.Day And geburtstag.Month = today.Month) Then
                                     GebMerker.Visible = True

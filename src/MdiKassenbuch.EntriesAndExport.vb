@@ -70,12 +70,12 @@ Partial Public Class MdiKassenbuch
             labelKasseStart.EditValue = dayIncome
 
             ' The start row has no value, only the opening cash, and the neutral flag "-".
-            Dim kasse1 = New CJournalData With {.invoiceDate = start, .cash = dayIncome, .desciption = "Startbestand", .incomeExpenseFlag = "-"}
+            Dim startRow = New CJournalData With {.invoiceDate = start, .cash = dayIncome, .desciption = "Startbestand", .incomeExpenseFlag = "-"}
 
             ' The start row is added only when there are receipts. With none, the list stays empty
             ' and the end balance label equals the start balance.
             If jCount > 0 Then
-                myList.Add(kasse1)
+                myList.Add(startRow)
             Else
                 labelKasseEnde.EditValue = dayIncome
                 Return myList

@@ -435,7 +435,7 @@ Partial Public Class MdiSystemeinstellungen
 
                         ' nun werden die neuen hinzugefügten Daten persistiert
                         Dim insertTreshold As Object = id - lDelta.Count
-                        Dim last1 As CCashCloseData = Nothing
+                        Dim lastClose As CCashCloseData = Nothing
                         For Each cc As CCashCloseData In cashCloses
                             If cc.id >= insertTreshold Then
                                 cc.insert()
@@ -443,13 +443,13 @@ Partial Public Class MdiSystemeinstellungen
                             ' Every close, new or existing, is updated so renumbered ids and
                             ' recalculated sums are stored.
                             cc.internalUpdate()
-                            last1 = cc
+                            lastClose = cc
                         Next
-                        If last1 IsNot Nothing Then
+                        If lastClose IsNot Nothing Then
                             ' Balance an neue letzte Verbuchung anpassen
                             Dim balance As CBalance = CBalance.retrieveBalance(CCashAccount.CurrentCashAccount.id)
-                            balance.Balance = last1.sumClose
-                            balance.BalanceDate = last1.billingDate
+                            balance.Balance = lastClose.sumClose
+                            balance.BalanceDate = lastClose.billingDate
                             balance.InternalUpdate()
                         End If
                         MsgBox("Die Tagesabschlüsse der Kasse wurden repariert.")

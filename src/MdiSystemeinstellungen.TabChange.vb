@@ -57,9 +57,9 @@ Partial Public Class MdiSystemeinstellungen
                             ' The stored connection is matched against item descriptions, and the
                             ' index of the match becomes the edit value. With no match the edit
                             ' value is left unchanged.
-                            For Z00 As Integer = 0 To .Count - 1
-                                If .Item(Z00).Description = TerminalAPI.CCConnection Then
-                                    CCConnection.EditValue = Z00
+                            For index As Integer = 0 To .Count - 1
+                                If .Item(index).Description = TerminalAPI.CCConnection Then
+                                    CCConnection.EditValue = index
                                     Exit For
                                 End If
                             Next
@@ -471,8 +471,8 @@ Partial Public Class MdiSystemeinstellungen
     Private Sub RibbonGroupEnable(rp As RibbonPageGroup, enable As Boolean)
         With rp.ItemLinks
             If .Count > 0 Then
-                For Index00 As Integer = 0 To .Count - 1
-                    .Item(Index00).Item.Enabled = enable
+                For index As Integer = 0 To .Count - 1
+                    .Item(index).Item.Enabled = enable
                 Next
             End If
         End With

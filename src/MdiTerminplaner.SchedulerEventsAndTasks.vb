@@ -461,8 +461,8 @@ Partial Public Class MdiTerminplaner
     End Sub
 
     Private Sub SubsidiaryCombo_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles SubsidiaryCombo.SelectedIndexChanged
-        Dim proxy1 As Integer = CInt(SubsidiaryCombo.EditValue)
-        currentSubsidiary = New CCompanyData(proxy1)
+        Dim subsidiaryId As Integer = CInt(SubsidiaryCombo.EditValue)
+        currentSubsidiary = New CCompanyData(subsidiaryId)
         Call FilterResourcesAndUpdateScheduler()
     End Sub
 
