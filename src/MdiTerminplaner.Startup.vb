@@ -147,7 +147,7 @@ Partial Public Class MdiTerminplaner
             dbTerminplaner.WorkDays.EndUpdate()
 
             dbTerminplaner.GoToToday()
-            Dim employeeList = CEmployee.Create().GetAllEmployeesByActivityKind(0)
+            Dim employeeList = CEmployee.Create().GetAllEmployeesByActivityKind(CEmployee.EmployeeState.Active)
 
             loadLabels()
             RBarGroupBy.EditValue = 1
