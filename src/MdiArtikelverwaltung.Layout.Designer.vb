@@ -1,4 +1,4 @@
-' Creates the controls the other pieces declare (plain layout: one tab page per module area).
+' Creates the controls the form's other partial files declare (plain layout: one tab page per module area).
 Partial Class MdiArtikelverwaltung
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 

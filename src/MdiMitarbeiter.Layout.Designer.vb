@@ -1,4 +1,4 @@
-' Creates the controls the other pieces declare (plain layout: the employee list on the left, one tab page per area).
+' Creates the controls the form's other partial files declare (plain layout: the employee list on the left, one tab page per area).
 Partial Class MdiMitarbeiter
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
