@@ -51,9 +51,8 @@ Public Class CSkrBusinessLogic : Implements IDisposable
     Return nm
   End Function
   Public Function getSKRAccount(ByVal _account As String) As CSkrData
-    ' Numbers shorter than four characters give Nothing. Any other unknown number throws
-    ' KeyNotFoundException.
-    If _account.Length < 4 Then Return Nothing
+    ' Numbers shorter than four characters and unknown numbers give Nothing.
+    If _account.Length < 4 OrElse Not skr.ContainsKey(_account) Then Return Nothing
     Return skr(_account)
   End Function
   Public Function GetVATvalueFromAccount(ByVal _account As String) As Decimal

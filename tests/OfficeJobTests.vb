@@ -162,6 +162,18 @@ Public Class OfficeJobTests
         End Using
     End Sub
 
+    ' Job: an account number typed into the position that is not in the chart (4711) keeps the VAT rate.
+    <Test>
+    Public Sub ExpensePositionWithAnUnknownAccountKeepsItsVat()
+        Using dlg As New DlgExpensePrice
+            dlg.Show()
+            dlg.contraAccount = "4250"
+            dlg.contraAccount = "4711"
+            Assert.AreEqual("4711", dlg.contraAccount)
+            Assert.AreEqual(19D, dlg.VATpercent)
+        End Using
+    End Sub
+
     ' Job: the voucher of a credit booked in MdiAusgaben prints (PrintVoucher) with its lines and the negative total.
     <Test>
     Public Sub ExpenseVoucherPrintsToTheTicketPrinter()
