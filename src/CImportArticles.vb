@@ -470,6 +470,7 @@ Public Class CImportArticles
         Dim cnt3 As Integer = 0
         Dim cnt2 As Integer = 0
 
+        _imported.Clear()
         ' Runs its own session, closed before Import opens the one for writing.
         CArticleData._session.Begin()
         For Each importLine In importFileAsStringList

@@ -548,6 +548,26 @@ Public Class StaffJobTests
         Assert.Greater(New CArticleData("4006000222111", ESearchKind.byEAN).id, 0)
     End Sub
 
+    ' A check run followed by the import of the same file counts and imports the two articles once.
+    <Test>
+    Public Sub CheckRunThenImportTakesEachArticleOnce()
+        Dim csv As String = Path.Combine(_folder, "pruefen.csv")
+        File.WriteAllLines(csv, {"4006000444111;Lack Import;" & 6.5D.ToString() & ";19",
+                                 "4006000444222;Tonic Import;" & 7.5D.ToString() & ";19"}, Text.Encoding.Default)
+        Dim importer As New CImportArticles(New DevExpress.XtraEditors.ProgressBarControl(), New DevExpress.XtraEditors.LabelControl())
+        importer.importfile = csv
+        Assert.AreEqual(0, importer.ImportArticles().Count)
+        importer.RedimMapping(4)
+        Dim columns() As String = {"interne_artikel_nr", "bezeichnung", "preis", "mwst_satz"}
+        For i As Integer = 0 To 3
+            importer.SetMapping(i, columns(i))
+        Next
+        importer.Import(False, {";"c}, False, "interne_artikel_nr", 0)
+        Assert.AreEqual(2, importer.NewArticles)
+        Assert.AreEqual(2, importer.Import(False, {";"c}, False, "interne_artikel_nr", 3))
+        Assert.AreEqual(2, importer.NewArticles)
+    End Sub
+
     ' A CSV without a VAT column: the VAT rates of the VAT set are offered, the one chosen is taken
     ' and both new articles are imported; an article already there keeps its 19 %.
     <Test>
