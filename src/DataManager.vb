@@ -171,7 +171,7 @@ Public Class CDbObjectManager
         Dim BemerkungPrefix As String = ""
         For i = 0 To Sources.Count - 1
             If Sources.Item(i).Exist(_artId) Then
-                Sources.Item(i).TransferFromToStockLog(_artId, _menge, _datum, _mitarbeiter, _bemerkung)
+                Sources.Item(i).TransferFromToStockLog(_artId, _menge, _datum, _mitarbeiter, CStockArticleProtocol.ACTIONS.selling, _bemerkung)
                 Exit For
             End If
         Next

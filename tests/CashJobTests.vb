@@ -301,6 +301,16 @@ Public Class CashJobTests
         Assert.AreEqual(3, back.stockAmount)
     End Sub
 
+    ' A counter sale booked through the object manager is logged as a sale with its remark.
+    <Test>
+    Public Sub CounterSaleThroughTheObjectManagerIsLoggedAsASale()
+        Article("K-TL", 5D, 2, 4)
+        CDbObjectManager.Create().TransferFromToStockLog("K-TL", -1, GlobalCache.Now, 1)
+        Dim logged = CStockArticleProtocol.retrieveList().Cast(Of CStockArticleProtocol)().Last(Function(m) m.EAN = "K-TL")
+        StringAssert.StartsWith("Thekenverkauf", logged.Remark)
+        Assert.AreEqual(CStockArticleProtocol.ACTIONS.selling, logged.ActionId)
+    End Sub
+
     ' A return paid out 8,00 in cash; its storno (cash back) puts the 8,00 back into the till.
     <Test>
     Public Sub StornoOfAReturnPutsTheCashBackIntoTheTill()
