@@ -144,8 +144,7 @@ Namespace EmployeesTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.OleDb.OleDbConnection()
-            Me._connection.ConnectionString = "Data Source=C:\Programmierung\Kundenverwaltung\Source\velnovel\velnovel\sms_pro_employ"& _ 
-                "ee.accdb"
+            Me._connection.ConnectionString = Global.calrodex.My.MySettings.Default.sms_pro_employeeConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
