@@ -98,9 +98,11 @@ Public Class DlgFormularCosmetic
         Next
 
         ' Stored partly treatments removed in the grid are deleted only here, once the dialog is
-        ' confirmed; cancelling leaves them in storage.
+        ' confirmed; cancelling leaves them in storage. They leave the treatment's list too, so the
+        ' caller does not save them again.
         For Each teilbehandl In removedPartlyTreatments
             teilbehandl.delete()
+            myValue.PartlyTreatments.Remove(teilbehandl)
         Next
 
         Me.Close()

@@ -359,6 +359,29 @@ Public Class CustomerJobTests
         frm.Close()
     End Sub
 
+    ' A stored part removed in DlgFormularCosmetic and confirmed with OK is gone from storage
+    ' and from the treatment the dialog hands back.
+    <Test>
+    Public Sub CosmeticPartRemovedInTheDialogLeavesTheTreatment()
+        Dim c As CCustomerData = NewCustomer("Teil, Tina", "8")
+        Dim stored As New CCosmeticTreatmentData With {.customerId = c.id, .treatmentDate = Date.Today}
+        stored.PartlyTreatments.Add(New CCosmeticPartlyTreatmentData With {.description = "Maske", .product = ""})
+        stored.PartlyTreatments.Add(New CCosmeticPartlyTreatmentData With {.description = "Peeling", .product = ""})
+        Assert.IsTrue(stored.SaveWithChildren())
+        Dim treatment As New CCosmeticTreatmentData(stored.id)
+        Using dlg As New DlgFormularCosmetic()
+            dlg.cosmeticTreatment = treatment
+            dlg.Show()
+            Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(dlg.cosmeticPartlyTreatmentGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            view.FocusedRowHandle = 1
+            Click(dlg.cmdRemovePartlyTreatment)
+            dlg.cmdOK.Checked = True
+            treatment = dlg.cosmeticTreatment
+        End Using
+        Assert.AreEqual({"Maske"}, treatment.PartlyTreatments.Cast(Of CCosmeticPartlyTreatmentData)().Select(Function(p) p.description).ToArray())
+        Assert.AreEqual(1, New CCosmeticTreatmentData(stored.id).PartlyTreatments.Count)
+    End Sub
+
     ' Visits tab: a visit entered in DlgTreatmentEdit is stored and listed for the customer.
     <Test>
     Public Sub VisitEnteredInItsDialogIsListed()
