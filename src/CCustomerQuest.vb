@@ -44,7 +44,7 @@ Public Class CCustomerQuest
        Public suggestionByLetter As Boolean
        Public suggestionByWWW As Boolean
        Public suggestionByMisc As Boolean
-       Public suggestionByMiscText As Boolean
+       Public suggestionByMiscText As String
        Public styleNatural As Boolean
        Public styleClassical As Boolean
        Public styleStylish As Boolean
@@ -133,7 +133,7 @@ Public Class CCustomerQuest
            suggestionByLetter = False
            suggestionByWWW = False
            suggestionByMisc = False
-           suggestionByMiscText = False
+           suggestionByMiscText = ""
            styleNatural = False
            styleClassical = False
            styleStylish = False
@@ -189,7 +189,7 @@ Public Class CCustomerQuest
            suggestionByLetter = CBool(s.Value("empfehlung_anschreiben", DbType.Boolean))
            suggestionByWWW = CBool(s.Value("empfehlung_internet", DbType.Boolean))
            suggestionByMisc = CBool(s.Value("empfehlung_sonstiges", DbType.Boolean))
-           suggestionByMiscText = CBool(s.Value("empfehlung_sonstiges_text", DbType.AnsiString))
+           suggestionByMiscText = CStr(s.Value("empfehlung_sonstiges_text", DbType.AnsiString))
            styleNatural = CBool(s.Value("stil_natuerlich", DbType.Boolean))
            styleClassical = CBool(s.Value("stil_klassisch", DbType.Boolean))
            styleStylish = CBool(s.Value("stil_stylish", DbType.Boolean))

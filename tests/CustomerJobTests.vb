@@ -382,6 +382,24 @@ Public Class CustomerJobTests
         Assert.AreEqual(1, New CCosmeticTreatmentData(stored.id).PartlyTreatments.Count)
     End Sub
 
+    ' Questionnaire tab: a questionnaire created by a click starts with an empty "Sonstiges" text;
+    ' the text typed there is saved and read back with the questionnaire.
+    <Test>
+    Public Sub QuestionnaireKeepsTheOtherRecommendationText()
+        Dim c As CCustomerData = NewCustomer("Frage, Frieda", "10")
+        Dim frm As MdiKundenverwaltungNeu = OpenCustomer(c)
+        Invoke(frm, "Fragebogen_Click", frm.HinweisFragebogen, EventArgs.Empty)
+        Dim row As DataRowView = CType(frm.Neukunden_fragebogenBindingSource.Current, DataRowView)
+        Assert.AreEqual("", Convert.ToString(row("empfehlung_sonstiges_text")))
+        row("empfehlung_sonstiges_text") = "Nachbarin"
+        frm.ActiveControl = frm.dbOrt
+        frm.RBarSave.PerformClick()
+        Dim quest As New CCustomerQuest(c.id)
+        Assert.IsFalse(quest.hasError, quest.errMessage)
+        Assert.AreEqual("Nachbarin", quest.suggestionByMiscText)
+        frm.Close()
+    End Sub
+
     ' Visits tab: a visit entered in DlgTreatmentEdit is stored and listed for the customer.
     <Test>
     Public Sub VisitEnteredInItsDialogIsListed()
