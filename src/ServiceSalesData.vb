@@ -151,8 +151,8 @@ Public Class CServiceGrid
     End Sub
 
     ''' <summary>
-    ''' Writes one semicolon-separated line per view row in the header's field order. Empty dates
-    ''' and texts become empty fields, and empty amounts become 0, which "#.00" writes as ".00"
+    ''' Writes one semicolon-separated line per view row in the header's field order. Empty texts
+    ''' and counts become empty fields, and empty amounts become 0, which "#.00" writes as ".00"
     ''' (12.5 gives "12.50").
     ''' </summary>
     Public Sub exportToCSV(ByVal filename As String)
@@ -164,33 +164,28 @@ Public Class CServiceGrid
         Dim lineToSave As String
         Dim lineToSaveHdr As String
         Dim splitter As Object = ";"
-        lineToSaveHdr = "Belegdatum;Belegnr;Buchungstext;Betrag bar;Kasse;Art;Gegenkonto"
+        lineToSaveHdr = "Zeitraum;Total;Positionen;Tickets;Pos/Tick;Summe/h"
         sw.WriteLine(lineToSaveHdr)
         For i As Integer = 0 To gridView.RowCount - 1
             row = gridView.GetDataRow(i)
             lineToSave = ""
             ' A view row without a DataRow still produces an empty line.
             If row IsNot Nothing Then
-                notused = row.Item("Belegdatum")
-                If Convert.IsDBNull(notused) Then
-                    lineToSave += splitter
-                Else
-                    lineToSave += Format(notused, "dd.MM.yyyy") + splitter
-                End If
-                notused = row.Item("Belegnr")
+                notused = row.Item("Zeitraum")
                 lineToSave += IIf(Convert.IsDBNull(notused), "", notused) + splitter
-                notused = row.Item("Buchungstext")
-                lineToSave += IIf(Convert.IsDBNull(notused), "", notused) + splitter
-                notused = row.Item("Betrag bar")
+                notused = row.Item("Total")
                 If Convert.IsDBNull(notused) Then notused = 0.0
                 lineToSave += Format(notused, "#.00") + splitter
-                notused = row.Item("Kasse")
+                notused = row.Item("Positionen")
+                lineToSave += IIf(Convert.IsDBNull(notused), "", notused.ToString) + splitter
+                notused = row.Item("Tickets")
+                lineToSave += IIf(Convert.IsDBNull(notused), "", notused.ToString) + splitter
+                notused = row.Item("Pos/Tick")
                 If Convert.IsDBNull(notused) Then notused = 0.0
                 lineToSave += Format(notused, "#.00") + splitter
-                notused = row.Item("Art")
-                lineToSave += IIf(Convert.IsDBNull(notused), "", notused) + splitter
-                notused = row.Item("Gegenkonto")
-                lineToSave += IIf(Convert.IsDBNull(notused), "", notused.ToString)
+                notused = row.Item("Summe/h")
+                If Convert.IsDBNull(notused) Then notused = 0.0
+                lineToSave += Format(notused, "#.00")
             End If
             sw.WriteLine(lineToSave)
         Next

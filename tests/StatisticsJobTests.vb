@@ -408,6 +408,20 @@ Public Class StatisticsJobTests
         Assert.AreEqual({1, 1, 3}, {Convert.ToInt32(frame.DBServiceCountS.EditValue), Convert.ToInt32(frame.DBTakeHomeCountS.EditValue), Convert.ToInt32(frame.DBTicketCountS.EditValue)})
     End Sub
 
+    ' The dashboard's product group grid (CServiceGrid) writes its rows to a CSV file.
+    <Test>
+    Public Sub ProductGroupGridIsExportedToCsv()
+        Dim gridControl As New DevExpress.XtraGrid.GridControl()
+        gridControl.MainView = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Dim grid As New CServiceGrid(gridControl)
+        grid.FillData(New List(Of CServiceSalesData) From {New CServiceSalesData("Schnitt", 120D, 3, 2, 0, 0)})
+        Dim csv As String = Path.Combine(_folder, "gruppen.csv")
+        grid.exportToCSV(csv)
+        Dim rows = File.ReadAllLines(csv, System.Text.Encoding.GetEncoding(850))
+        Assert.AreEqual(2, rows.Length)
+        Assert.AreEqual("Schnitt;120,00;3;2;1,50;,00", rows(1).Replace(".", ","))
+    End Sub
+
     ' The dashboard's week tab: a typed calendar week and year give that ISO week's Monday to Sunday.
     <Test>
     Public Sub TypedCalendarWeekGivesItsIsoMondayToSunday()
