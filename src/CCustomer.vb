@@ -66,6 +66,8 @@ Public Class CCustomer
         Dim retval As String = ""
 
         Dim customer As CCustomerData = GetCustomerById(id)
+        ' A customer whose record cannot be loaded has no address.
+        If customer Is Nothing Then Return retval
 
         Dim newline = ControlChars.CrLf
 

@@ -524,9 +524,14 @@ Partial Public Class MdiTerminplaner
                     If cid < 999990 Then
                         kunde = CCustomer.Create.GetCustomerById(cid)
 
-                        With kunde
-                            str1 &= String.Format("{0} {1} {2} ", .anrede, .vorname, .nachname)
-                        End With
+                        ' A customer whose record cannot be loaded is printed with the stored name.
+                        If kunde Is Nothing Then
+                            str1 &= String.Format("{0} ", cname)
+                        Else
+                            With kunde
+                                str1 &= String.Format("{0} {1} {2} ", .anrede, .vorname, .nachname)
+                            End With
+                        End If
                     Else
                         str1 &= String.Format("{0} ", cname)
                     End If
