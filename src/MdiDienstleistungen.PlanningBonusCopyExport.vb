@@ -57,9 +57,9 @@ Partial Public Class MdiDienstleistungen
     Private Sub bonusOn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bonusOn.CheckedChanged
         dbBonusCredits.Visible = bonusOn.Checked
         ' 1 and 0 follow the rule in checkBonusCredits, so the EditValueChanged round trip
-        ' leaves the check state as it is.
+        ' leaves the check state as it is. Credits already set (a loaded service) are kept.
         If bonusOn.Checked Then
-            dbBonusCredits.EditValue = 1
+            If dbBonusCredits.EditValue = 0 Then dbBonusCredits.EditValue = 1
         Else
             dbBonusCredits.EditValue = 0
         End If

@@ -208,4 +208,22 @@ Public Class StockJobTests
         Assert.AreEqual("4099000000024", New CServiceData(second.id).bnc)
     End Sub
 
+    ' A service with 5 bonus credits, picked while the bonus box is unchecked, shows and saves 5.
+    <Test>
+    Public Sub ServiceBonusCreditsSurviveLoadAndSave()
+        Dim groupId As Integer = CService.Create().AddNewServiceGroup("Bonus Punkte")
+        Dim svc As New CServiceData("Strähnen", groupId) With {.price = 50D, .bonusCredits = 5}
+        svc.insert()
+
+        Dim frm As New MdiDienstleistungen()
+        frm.Show()
+        frm.SetServiceGroup(groupId)
+        frm.SetCurrentService(svc.id)
+        Invoke(frm, "Dienstleistungen_SelectedIndexChanged", frm.Dienstleistungen, EventArgs.Empty)
+        frm.RibBarSave.PerformClick()
+        frm.Hide()
+
+        Assert.AreEqual(5, New CServiceData(svc.id).bonusCredits)
+    End Sub
+
 End Class
