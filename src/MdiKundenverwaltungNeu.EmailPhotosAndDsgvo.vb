@@ -55,18 +55,21 @@ Partial Public Class MdiKundenverwaltungNeu
                     ' The frame holds this worker in ThreadAnchor for the length of the run. It is
                     ' cleared again in Finally.
                     mythread.aFrame.ThreadAnchor = myBackgroundWorker
-                    mythread.aFrame.StatusbarProgress.EditValue = 0
+                    ' The status bar belongs to the UI thread, so it is set up there.
+                    OnFrame(Sub(t)
+                                t.aFrame.StatusbarProgress.EditValue = 0
 
-                    mythread.aFrame.StatusbarProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                                t.aFrame.StatusbarProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
 
-                    'Abbruchbutton anzeigen und aktivieren
-                    mythread.aFrame.RBarCancelPrint.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                                'Abbruchbutton anzeigen und aktivieren
+                                t.aFrame.RBarCancelPrint.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
 
-                    mythread.aFrame.EditProgressBar.Minimum = 0
-                    mythread.aFrame.EditProgressBar.Maximum = 100
-                    mythread.aFrame.RBarCancelPrint.Caption = "Versand abbrechen"
+                                t.aFrame.EditProgressBar.Minimum = 0
+                                t.aFrame.EditProgressBar.Maximum = 100
+                                t.aFrame.RBarCancelPrint.Caption = "Versand abbrechen"
 
-                    mythread.aFrame.ApplicationStatusBar.Refresh()
+                                t.aFrame.ApplicationStatusBar.Refresh()
+                            End Sub, mythread)
 
                     'Serienbrief erzeugen
                     If emailSendingData.Server <> "" And emailSendingData.User <> "" Then
@@ -211,11 +214,13 @@ Partial Public Class MdiKundenverwaltungNeu
                             dlg.ShowDialog()
                         End Using
                     End If
-                    mythread.aFrame.StatusbarProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                    OnFrame(Sub(t)
+                                t.aFrame.StatusbarProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
 
-                    mythread.aFrame.RBarCancelPrint.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-                    mythread.aFrame.ThreadAnchor = Nothing
-                    mythread.aFrame.Refresh()
+                                t.aFrame.RBarCancelPrint.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                                t.aFrame.ThreadAnchor = Nothing
+                                t.aFrame.Refresh()
+                            End Sub, mythread)
                     mythread.Dispose()
                 End If
 
