@@ -229,7 +229,7 @@ Partial Public Class MdiTerminplaner
 
             If (CProtocol.enabled) Then
                 For i1 As Integer = 0 To e.Objects.Count - 1
-                    CProtocol.write(e.Objects(i1), CProtocol.Action.created)
+                    CProtocol.write(e.Objects(i1), CProtocol.Action.changed)
                 Next
             End If
         Catch ex As Exception

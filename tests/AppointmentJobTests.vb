@@ -284,6 +284,32 @@ Public Class AppointmentJobTests
         End Try
     End Sub
 
+    ' With the protocol on, moving an appointment is logged as a change, not as a new one.
+    <Test>
+    Public Sub MoveIsLoggedAsAChange()
+        RemoveAll()
+        Dim f = OpenBook()
+        CProtocol.enabled = True
+        Try
+            Dim apt = MakeAppointment(f, _tomorrow.AddHours(10), 45, _employees(0), "Dauerwelle")
+            apt.Start = _tomorrow.AddHours(12)
+            Dim remarks As New List(Of String)
+            Dim s As New CDbSession("protocol")
+            s.PrepareSelect("SELECT remark FROM protocol WHERE actionID = @p1")
+            s.AddParam("p1", CInt(CProtocol.Action.changed))
+            If s.ExecuteSelect() Then
+                While s.Read()
+                    remarks.Add(CStr(s.Value("remark", DbType.AnsiString)))
+                End While
+            End If
+            s.FinishSelect()
+            CollectionAssert.Contains(remarks, String.Format("{0},{1}", _tomorrow.AddHours(12), "Dauerwelle"))
+        Finally
+            CProtocol.enabled = False
+            CloseBook(f)
+        End Try
+    End Sub
+
     ' With the absence check on, a booking on an employee's day off (Sunday) asks first;
     ' without "yes" nothing is booked.
     <Test>
