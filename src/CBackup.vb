@@ -98,7 +98,7 @@ Public Class CBackup
             ' Die alten eben noch sichern
             Dim securitybackup As String = String.Format("Securitybackup_{0:d}_{0:t}.zip", GlobalCache.Now()).Replace(":", ".").Replace("/", ".")
             Dim dbPath As String = CApplicationManager.DataDirectory
-            BackupDBases(securitybackup)
+            If BackupDBases(securitybackup) = "" Then Return "Die Sicherungskopie der alten Daten konnte nicht angelegt werden."
 
             For Each dbase As CDatabase In dbs
                 ' DataDirectory ends with a backslash, so the file name is appended directly.

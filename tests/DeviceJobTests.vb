@@ -257,6 +257,32 @@ Public Class DeviceJobTests
         Assert.AreEqual("Sicherung", New CCustomerData(id).nachname)
     End Sub
 
+    ' With a database file missing the safety backup before a restore fails (its message is
+    ' answered); a backup that cannot be unpacked then leaves the other databases in place.
+    <Test>
+    Public Sub RestoreWithoutSafetyBackupKeepsTheDatabases()
+        Dim dataDir As String = Environment.GetEnvironmentVariable("SALONPILOT_DATA")
+        CApplicationManager.DataDirectory = dataDir & "/"
+        CApplicationManager.BackupDirectory = Path.Combine(_folder, "backup") & "/"
+        Dim files As List(Of String) = CDatabaseManager.Create.DbList.Select(Function(d) Path.Combine(dataDir, d.FileName)).ToList()
+        Dim missing As String = files.Last()
+        File.Move(missing, missing & ".weg")
+        Try
+            Using t As New Windows.Forms.Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       For Each f In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                           f.DialogResult = DialogResult.OK
+                                       Next
+                                   End Sub
+                t.Start()
+                Assert.AreNotEqual("", CBackup.RecoverDBases(Path.Combine(_folder, "fehlt.zip")))
+            End Using
+            CollectionAssert.AreEqual(files.Take(files.Count - 1).ToList(), files.Where(Function(f) File.Exists(f)).ToList())
+        Finally
+            File.Move(missing & ".weg", missing)
+        End Try
+    End Sub
+
     ' A fresh install (no backup folder set): a day chosen under "Daten wiederherstellen" lists the
     ' backup "Datensicherung jetzt durchführen" wrote.
     <Test>
