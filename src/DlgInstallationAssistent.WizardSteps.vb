@@ -57,7 +57,7 @@ Partial Public Class DlgInstallationAssistent
             Case "PrinterPage2"
 
             Case "ECCashPage"
-                If e.PrevPage.Name = "PrinterPage2" Then
+                If e.PrevPage.Name = "PrinterPage2" OrElse e.PrevPage.Name = "PrinterPage" Then
                     SavePrinterData()
                 End If
                 FillECCash()

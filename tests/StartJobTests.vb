@@ -156,6 +156,19 @@ Public Class StartJobTests
         Assert.AreEqual("SIMULATOR", CConfiguration.SysGetProfile(Of String)("CC Terminal Type", "", ""))
     End Sub
 
+    ' Without a receipt printer name the second printer page is skipped; leaving the first one for
+    ' the card page still stores the receipt settings entered there.
+    <Test>
+    Public Sub PrinterPageWithoutPrinterNameStoresTheReceiptSettings()
+        Using dlg = AssistantWithCompany("Salon Test")
+            dlg.InstallationAssistent.SelectedPage = dlg.PrinterPage
+            dlg.BonPrinterName.Text = ""
+            dlg.BonHeaderText.Text = "Salon Test, Hauptstr. 1"
+            dlg.InstallationAssistent.SelectedPage = dlg.ECCashPage
+        End Using
+        Assert.AreEqual("Salon Test, Hauptstr. 1", CConfiguration.SysGetProfile(Of String)("Invoice Template Address Data", "", ""))
+    End Sub
+
     <Test>
     Public Sub StaffPasswordIsCheckedAgainstTheStoredOne()
         Dim user = CUser.Create()
