@@ -115,7 +115,7 @@ Partial Class DlgStornoLogin
         'OK_Button
         '
         Me.OK_Button.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.OK_Button.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.OK_Button.DialogResult = System.Windows.Forms.DialogResult.None
         Me.OK_Button.Image = CType(resources.GetObject("OK_Button.Image"), System.Drawing.Image)
         Me.OK_Button.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
         Me.OK_Button.Location = New System.Drawing.Point(334, 194)

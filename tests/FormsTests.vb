@@ -189,6 +189,18 @@ Public Class FormsTests
         CollectionAssert.AreEqual({"Die Eingabe eines Textes ist Pflicht."}, messages)
     End Sub
 
+    ' The storno login refuses an empty password (a balloon, no message box) and stays open, though its
+    ' OK button is the form's accept button; a password closes it with OK.
+    <Test>
+    Public Sub StornoLoginRefusesAnEmptyPasswordAndStaysOpen()
+        Dim messages As New List(Of String)
+        Using dlg As New DlgStornoLogin()
+            Assert.IsTrue(StaysOpenUntilFilled(dlg, dlg.OK_Button, Sub() dlg.Pass.Text = "4711", messages))
+            Assert.AreEqual(DialogResult.OK, dlg.DialogResult)
+            Assert.AreEqual("4711", dlg.Passphrase)
+        End Using
+    End Sub
+
     ' The storno reason dialog: every kind of cancellation shows its caption, its button as high as its text.
     <Test>
     Public Sub StornoReasonsShowEveryCaption()
