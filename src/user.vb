@@ -16,7 +16,11 @@ Public Class user
     End Sub
     Protected Friend Sub checkUser(ByVal user As String, ByVal password As String)
 
-        Me.userchecked = True
+        ' CUser keeps the password encrypted with the user name as key.
+        Dim id As Integer = CUser.Create().GetUserIdByUsername(user)
+        Dim stored As CLookup = Nothing
+        If id > 0 Then stored = CUser.Create().GetLookupList("[user]", "id", "pwd").Find(Function(u) u.id = id)
+        Me.userchecked = stored IsNot Nothing AndAlso stored.description = New CCryptWrapper(user).EncryptData(password)
 
     End Sub
 

@@ -186,6 +186,23 @@ Public Class StartJobTests
         Assert.IsFalse(user.UserAdministrationActivated())
     End Sub
 
+    ' The password dialog's check: a wrong password for a stored user is refused, the right one accepted.
+    <Test>
+    Public Sub PasswordDialogCheckRefusesAWrongPassword()
+        Dim users = CUser.Create()
+        Dim id = users.SaveUser(New CUser.CUserData With {.name = "Test Zwei", .user = "4712", .group = 1})
+        users.SetPasswordOfUser("geheim", CStr(id), "4712")
+        Dim check As New user()
+        Try
+            check.checkUser("4712", "falsch")
+            Assert.IsFalse(check.isChecked())
+            check.checkUser("4712", "geheim")
+            Assert.IsTrue(check.isChecked())
+        Finally
+            users.RemoveUser(id)
+        End Try
+    End Sub
+
     <Test>
     Public Sub AdminModeStaysOffWithoutUserAdministration()
         Dim user = CUser.Create()
