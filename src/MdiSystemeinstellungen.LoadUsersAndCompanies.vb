@@ -109,24 +109,13 @@ Partial Public Class MdiSystemeinstellungen
 
     End Sub
 
-    Private Sub FeldCompany_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dbUserGroupCombo.Enter, dbUsername.Enter, dbUser.Enter
-        If sender.GetType.Name.Contains("TextBox") Then
-            CType(sender, TextBox).BackColor = Color.Azure
-            previousValue = CType(sender, TextBox).Text
-        ElseIf sender.GetType.Name.Contains("ComboBox") Then
-            CType(sender, ComboBox).BackColor = Color.Azure
-            previousValue = CType(sender, ComboBox).SelectedIndex
-        End If
+    ' The company fields are DevExpress editors; previousValue holds the edit value.
+    Private Sub FeldCompany_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bezeichnung.Enter, StrasseTextEdit.Enter, PlzTextEdit.Enter, OrtTextEdit.Enter, LandLookUpEdit.Enter, BundeslandLookUpEdit.Enter, TelefonTextEdit.Enter, FaxTextEdit.Enter, EmailTextEdit.Enter, SteuernummerTextEdit.Enter, BetriebsnummerTextEdit.Enter, Inhaber_vornameTextEdit.Enter, Inhaber_nameTextEdit.Enter, WwwTextEdit.Enter, CompSyncAdr.Enter, CompHeadquarter.Enter, SmallBusiness.Enter
+        previousValue = CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue
     End Sub
 
-    Private Sub FeldCompany_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dbUserGroupCombo.Leave, dbUsername.Leave, dbUser.Leave
-        If sender.GetType.Name.Contains("TextBox") Then
-            CType(sender, TextBox).BackColor = Color.White
-            If CType(sender, TextBox).Text <> previousValue Then changedCompanyFlag = True
-        ElseIf sender.GetType.Name.Contains("ComboBox") Then
-            CType(sender, ComboBox).BackColor = Color.White
-            If CType(sender, ComboBox).SelectedIndex <> previousValue Then changedCompanyFlag = True
-        End If
+    Private Sub FeldCompany_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bezeichnung.Leave, StrasseTextEdit.Leave, PlzTextEdit.Leave, OrtTextEdit.Leave, LandLookUpEdit.Leave, BundeslandLookUpEdit.Leave, TelefonTextEdit.Leave, FaxTextEdit.Leave, EmailTextEdit.Leave, SteuernummerTextEdit.Leave, BetriebsnummerTextEdit.Leave, Inhaber_vornameTextEdit.Leave, Inhaber_nameTextEdit.Leave, WwwTextEdit.Leave, CompSyncAdr.Leave, CompHeadquarter.Leave, SmallBusiness.Leave
+        If Not Equals(CType(sender, DevExpress.XtraEditors.BaseEdit).EditValue, previousValue) Then changedCompanyFlag = True
     End Sub
 
     Private Sub RibBarClose_ItemClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles RibBarClose.ItemClick

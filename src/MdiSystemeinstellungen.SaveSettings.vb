@@ -124,6 +124,8 @@ Partial Public Class MdiSystemeinstellungen
                 ' in the form.
                 If mdata.hasError Then
                     MsgBox("Beim Speichern der Betriebsdaten ist ein Fehler aufgetreten. " & vbCrLf & mdata.errMessage, vbOKOnly, "Fehler")
+                Else
+                    changedCompanyFlag = False
                 End If
 
             Case XtraTabCashAccounts.Name

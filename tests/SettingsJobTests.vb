@@ -128,6 +128,30 @@ Public Class SettingsJobTests
         StringAssert.Contains("12345 Musterstadt", text)
     End Sub
 
+    ' 76: leaving an edited field of the company tab marks the company as changed; leaving an edited
+    ' user field does not.
+    <Test>
+    Public Sub EditedCompanyFieldMarksTheCompanyAndAUserFieldDoesNot()
+        Dim form As New MdiSystemeinstellungen()
+        GC.SuppressFinalize(form)
+        form.Show()
+        Try
+            EditAndLeave(form.dbUser, "Anna")
+            Assert.IsFalse(form.changeCompany.Visible)
+            EditAndLeave(form.StrasseTextEdit, "Lindenweg 4")
+            Assert.IsTrue(form.changeCompany.Visible)
+        Finally
+            form.Hide()
+        End Try
+    End Sub
+
+    ''' <summary>What focus does to a field the user types into and leaves: Enter, the text, Leave.</summary>
+    Private Shared Sub EditAndLeave(field As Control, text As String)
+        CallPrivate(field, GetType(Control), "OnEnter", EventArgs.Empty)
+        field.Text = text
+        CallPrivate(field, GetType(Control), "OnLeave", EventArgs.Empty)
+    End Sub
+
     ' 76: a second cash account saved (saveAcashAccount writes the details through update).
     <Test>
     Public Sub SecondCashAccountIsSaved()
