@@ -160,6 +160,8 @@ Public Class StartJobTests
     ' the card page still stores the receipt settings entered there.
     <Test>
     Public Sub PrinterPageWithoutPrinterNameStoresTheReceiptSettings()
+        ' a salon without card terminal: the card page then writes no terminal profile
+        CConfiguration.SysSetProfile("CC System OnOff", False, "")
         Using dlg = AssistantWithCompany("Salon Test")
             dlg.InstallationAssistent.SelectedPage = dlg.PrinterPage
             dlg.BonPrinterName.Text = ""
