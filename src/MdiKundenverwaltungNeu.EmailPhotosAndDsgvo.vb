@@ -181,39 +181,42 @@ Partial Public Class MdiKundenverwaltungNeu
 
                 If Not mythread Is Nothing Then
 
-                    Dim b As Boolean = True
+                    ' The question and the log dialog belong to the UI thread, so they are shown there.
+                    OnFrame(Sub(t)
+                                Dim b As Boolean = True
 
-                    ' The Finally block runs after a normal end, a user cancel and an unexpected
-                    ' error alike. b decides whether the log dialog is shown afterwards.
-                    If myBackgroundWorker.CancellationPending Then
-                        If MsgBox("Sie haben das Versenden der Serienmails abgebrochen. Möchten Sie die noch nicht verschickten Nachrichten löschen?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                                ' The Finally block runs after a normal end, a user cancel and an unexpected
+                                ' error alike. b decides whether the log dialog is shown afterwards.
+                                If myBackgroundWorker.CancellationPending Then
+                                    If MsgBox("Sie haben das Versenden der Serienmails abgebrochen. Möchten Sie die noch nicht verschickten Nachrichten löschen?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
-                            ' The log is suppressed only when the user chose to delete and at
-                            ' least one stored message existed. With nothing stored, b stays True
-                            ' and the log is still shown.
-                            If protliste.Count > 0 Then
-                                For Each newMessage In protliste
-                                    If System.IO.File.Exists(newMessage) Then
-                                        System.IO.File.Delete(newMessage)
+                                        ' The log is suppressed only when the user chose to delete and at
+                                        ' least one stored message existed. With nothing stored, b stays True
+                                        ' and the log is still shown.
+                                        If protliste.Count > 0 Then
+                                            For Each newMessage In protliste
+                                                If System.IO.File.Exists(newMessage) Then
+                                                    System.IO.File.Delete(newMessage)
+                                                End If
+                                            Next
+                                            b = False
+                                        End If
+                                    Else
+                                        b = True
                                     End If
-                                Next
-                                b = False
-                            End If
-                        Else
-                            b = True
-                        End If
-                    End If
+                                End If
 
-                    If b Then
-                        Using dlg As New DlgErrlist()
+                                If b Then
+                                    Using dlg As New DlgErrlist()
 
-                            For Each fehlermeldung In mythread.protList
-                                dlg.ErrorList.Items.Add(fehlermeldung)
-                            Next
+                                        For Each fehlermeldung In mythread.protList
+                                            dlg.ErrorList.Items.Add(fehlermeldung)
+                                        Next
 
-                            dlg.ShowDialog()
-                        End Using
-                    End If
+                                        dlg.ShowDialog(t.aFrame)
+                                    End Using
+                                End If
+                            End Sub, mythread)
                     OnFrame(Sub(t)
                                 t.aFrame.StatusbarProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
 

@@ -774,4 +774,39 @@ Public Class CustomerJobTests
         End Try
     End Sub
 
+    ' The list that ends a serial e-mail run (EmailThread_DoWork on its worker thread) is shown by
+    ' the main window's thread, not by the worker's.
+    <Test>
+    Public Sub SerialEmailResultListIsShownByTheMainWindowsThread()
+        If GetType(ApplicationFrame).GetField("_this", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing) Is Nothing Then
+            ForgetMainWindow()
+            Try
+                ApplicationFrame.Create()
+            Catch ex As InvalidOperationException
+            End Try
+        End If
+        ' The main window has its window handle, as when the program shows it.
+        Assert.AreNotEqual(IntPtr.Zero, ApplicationFrame.this.Handle)
+        Dim frm As New MdiKundenverwaltungNeu()
+        Dim onMainThread As New List(Of Boolean)
+        Dim args As New ComponentModel.DoWorkEventArgs(New CSThread With {.aFrame = ApplicationFrame.this})
+        Dim worker As New Threading.Thread(Sub() Invoke(frm, "EmailThread_DoWork", New ComponentModel.BackgroundWorker(), args))
+        Using t As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f As DlgErrlist In Application.OpenForms.OfType(Of DlgErrlist)().Where(Function(x) x.Visible AndAlso x.Tag Is Nothing).ToList()
+                                       f.Tag = "seen"
+                                       onMainThread.Add(Not f.InvokeRequired)
+                                       f.BeginInvoke(New Action(AddressOf f.Close))
+                                   Next
+                               End Sub
+            t.Start()
+            worker.Start()
+            While worker.IsAlive
+                Application.DoEvents()
+            End While
+        End Using
+        frm.Dispose()
+        CollectionAssert.AreEqual({True}, onMainThread)
+    End Sub
+
 End Class
