@@ -353,7 +353,7 @@ Partial Public Class MdiKundenverwaltungNeu
             End If
 
             'Protokolleinträge
-            If CProtocol.enabled Then CProtocol.write(CProtocol.Modul.customer, CProtocol.Action.exported, 0, String.Format("Export von {0} Kundenadressen", customerListGridView.RowCount), Nothing)
+            If CProtocol.enabled Then CProtocol.write(CProtocol.Modul.customer, CProtocol.Action.exported, 0, String.Format("Export von {0} Kundenadressen, Grund: {1}", customerListGridView.RowCount, purpose), Nothing)
 
             Dim path As String = ChooseFile()
 

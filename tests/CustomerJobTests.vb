@@ -618,6 +618,39 @@ Public Class CustomerJobTests
         CollectionAssert.Contains(remarks, "Kunde:Erna Export - Stylist: unbekannt")
     End Sub
 
+    ' The reason asked for by the export (RBarExport: password, reason, file dialog) is kept in
+    ' the protocol entry of the export.
+    <Test>
+    Public Sub ExportReasonIsKeptInTheProtocol()
+        Dim frm As MdiKundenverwaltungNeu = OpenCustomer(NewCustomer("Grund, Greta", "0461 98"))
+        CProtocol.enabled = True
+        Try
+            Using t As New Windows.Forms.Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible).ToList()
+                                           If TypeOf f Is DlgStornoLogin Then
+                                               CType(f, DlgStornoLogin).Pass.Text = "000000"
+                                               Click(CType(f, DlgStornoLogin).OK_Button)
+                                           ElseIf f.GetType().Name = "DialogForm" Then
+                                               f.Close()
+                                           End If
+                                       Next
+                                   End Sub
+                t.Start()
+                Answering("Anfrage der Kundin", Sub() Invoke(frm, "RBarExport_ItemClick", frm.RBarExport, Nothing))
+            End Using
+        Finally
+            CProtocol.enabled = False
+        End Try
+        frm.Close()
+        Dim s As New CDbSession("protocol")
+        s.PrepareSelect("SELECT remark FROM protocol WHERE remark LIKE @p1")
+        s.AddParam("p1", "Export von % Kundenadressen, Grund: Anfrage der Kundin", DbType.AnsiString)
+        Dim found As Boolean = s.ExecuteSelect() AndAlso s.Read()
+        s.FinishSelect()
+        Assert.IsTrue(found)
+    End Sub
+
     ' The customer card (RepCustomerData) is made for the customer chosen by its parameter.
     <Test>
     Public Sub CustomerCardShowsTheCustomer()
