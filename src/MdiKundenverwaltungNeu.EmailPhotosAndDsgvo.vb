@@ -375,6 +375,7 @@ Partial Public Class MdiKundenverwaltungNeu
                     Dim sw As New System.IO.StreamWriter(path, False, System.Text.Encoding.Unicode)
 
                     If Not sw Is Nothing Then
+                        Try
                         CCustomerData.initexport()
 
                         'globaler Header mit Feldnamen
@@ -396,6 +397,7 @@ Partial Public Class MdiKundenverwaltungNeu
                                 ' Finish is guarded by the same condition so the two calls pair
                                 ' up.
                                 If CProtocol.enabled Then CEmployeeData._session.Begin()
+                                Try
                                 For i As Integer = 0 To anz
                                     ' Rows are read through the grid view, so exactly the rows the
                                     ' grid currently shows are exported, in its order.
@@ -409,13 +411,20 @@ Partial Public Class MdiKundenverwaltungNeu
 
                                     CGlobalProgressBar.IncreaseProgress()
                                 Next
+                                Finally
+                                ' Also after an error in a row, so the sessions are not left open
+                                ' and the progress bar does not stay on.
                                 If CProtocol.enabled Then CEmployeeData._session.Finish()
                                 CCustomerData._session.Finish()
 
                                 CGlobalProgressBar.hideProgress()
+                                End Try
                             End If
                         End With
+                        Finally
+                        ' Closed also after an error, so the file is not left open and locked.
                         sw.Close()
+                        End Try
                     Else
                         MsgBox("Die Datei konnte nicht zum Schreiben geöffnet werden.")
                     End If
