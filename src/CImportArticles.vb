@@ -252,6 +252,14 @@ Public Class CImportArticles
         Dim errfile As System.IO.StreamWriter = Nothing
         Dim progCount As Integer = 0
         Dim errMessage As String = ""
+        ' Lines ReadFile could not read go into the error file first.
+        For Each errLine As String In Me.errlist
+            If errfile Is Nothing Then
+                errfile = New StreamWriter(errorFI.FullName, False, Encoding.Default)
+            End If
+            errfile.WriteLine(errLine)
+            cntr2 = cntr2 + 1
+        Next
         _PTitle.Text = "Daten in Artikel importieren..."
         _PTitle.Refresh()
         Dim existingArticle As New CArticleData
@@ -422,7 +430,7 @@ Public Class CImportArticles
         Dim tabCols As List(Of String) = CArticle.Create.GetTableColumns
 
         ' Cells whose mapped name has no grid column are dropped by the empty Catch; empty cells
-        ' stay blank.
+        ' and cells past the mapping stay blank.
         preview.Rows.Clear()
         For Each importLine In importFileAsStringList
             If getHeader = False Then
@@ -431,7 +439,7 @@ Public Class CImportArticles
                 data = importLine.Split(separator)
                 For Each datum In data
                     With preview.Rows(rowNo)
-                        If datum <> String.Empty Then
+                        If datum <> String.Empty AndAlso datacount < mapping.Count Then
                             colname = GetMapping(datacount)
                             If colname <> "" Then
                                 Try
@@ -471,6 +479,7 @@ Public Class CImportArticles
         Dim cnt2 As Integer = 0
 
         _imported.Clear()
+        errlist.Clear()
         ' Runs its own session, closed before Import opens the one for writing.
         CArticleData._session.Begin()
         For Each importLine In importFileAsStringList
@@ -545,14 +554,15 @@ Public Class CImportArticles
                         datacount = datacount + 1
                     Next
 
-                    ' A line whose lookup throws is skipped by the Catch below and never reaches
-                    ' _imported.
+                    ' A line whose lookup or values throw is listed in errlist by the Catch below
+                    ' and never reaches _imported.
                     _imported.Add(art)
                     rowNo = rowNo + 1
                 Else
                     getHeader = False
                 End If
             Catch ex As Exception
+                errlist.Add(importLine & " - Einlesen nicht möglich. " & ex.Message)
             End Try
         Next
         CArticleData._session.Finish()

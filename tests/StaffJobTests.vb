@@ -521,13 +521,15 @@ Public Class StaffJobTests
         Assert.IsTrue(CBool(CType(field.GetValue(frm), Object).closed))
     End Sub
 
-    ' A CSV file of two articles imported as new articles.
+    ' A CSV file of two articles imported as new articles; a third line with one field more than
+    ' the columns, shown in the preview as far as it is assigned, goes into the error file beside the CSV.
     <Test>
     Public Sub CsvOfTwoArticlesImportsBoth()
         Dim csv As String = Path.Combine(_folder, "artikel.csv")
         File.WriteAllLines(csv, {"Artikelnummer;Bezeichnung;Preis;MwSt;Warengruppe",
                                  "4006000222111;Shampoo Import;" & 8.9D.ToString() & ";19;Import",
-                                 "4006000222222;Kur Import;" & 12.4D.ToString() & ";19;Import"}, Text.Encoding.Default)
+                                 "4006000222222;Kur Import;" & 12.4D.ToString() & ";19;Import",
+                                 "4006000222333;Spray Import;" & 3.2D.ToString() & ";19;Import;Spray"}, Text.Encoding.Default)
         Dim importer As New CImportArticles(New DevExpress.XtraEditors.ProgressBarControl(), New DevExpress.XtraEditors.LabelControl())
         importer.importfile = csv
         Assert.AreEqual(0, importer.ImportArticles().Count)
@@ -536,11 +538,25 @@ Public Class StaffJobTests
         For i As Integer = 0 To 4
             importer.SetMapping(i, columns(i))
         Next
+        Dim preview As New Windows.Forms.DataGridView()
+        preview.Columns.Add("bezeichnung", "Bezeichnung")
+        importer.PreviewImport(True, {";"c}, preview)
+        Assert.AreEqual("Spray Import", preview.Rows(2).Cells("bezeichnung").Value)
         CArticleData.InitImportArtGroupDict()
-        importer.Import(True, {";"c}, False, "interne_artikel_nr", 3)
+        ' The hint that names the error file is confirmed.
+        Using t As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.GetType().Name = "MessageBoxForm").ToList()
+                                       f.Controls.OfType(Of Button)().First().PerformClick()
+                                   Next
+                               End Sub
+            t.Start()
+            importer.Import(True, {";"c}, False, "interne_artikel_nr", 3)
+        End Using
         CArticleData.FinishImportArtGroupDict()
 
         Assert.AreEqual(2, importer.NewArticles)
+        StringAssert.StartsWith("4006000222333;Spray Import;", File.ReadAllText(Path.Combine(_folder, "artikel (NICHT IMP).csv"), Text.Encoding.Default))
         Dim a As New CArticleData("4006000222222", ESearchKind.byEAN)
         Assert.AreEqual("Kur Import", a.name)
         Assert.AreEqual(12.4D, a.price)
