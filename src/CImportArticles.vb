@@ -146,6 +146,7 @@ Public Class CImportArticles
         Try
             importFileAsStringList = ReadCSV(fi)
         Catch ex As Exception
+            importFileAsStringList = Nothing
             isOK = False
         End Try
 

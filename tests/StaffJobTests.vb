@@ -564,6 +564,24 @@ Public Class StaffJobTests
         Assert.Greater(New CArticleData("4006000222111", ESearchKind.byEAN).id, 0)
     End Sub
 
+    ' A file still open elsewhere leaves no lines of the file read before it, so the assistant
+    ' reports it instead of showing and importing the earlier file.
+    <Test>
+    Public Sub LockedCsvLeavesNoLinesOfTheFileBefore()
+        Dim first As String = Path.Combine(_folder, "erste.csv")
+        Dim locked As String = Path.Combine(_folder, "offen.csv")
+        File.WriteAllLines(first, {"4006000999111;Erste Datei;1;19"}, Text.Encoding.Default)
+        File.WriteAllLines(locked, {"4006000999222;Offene Datei;1;19"}, Text.Encoding.Default)
+        Dim importer As New CImportArticles(New DevExpress.XtraEditors.ProgressBarControl(), New DevExpress.XtraEditors.LabelControl())
+        importer.importfile = first
+        importer.ImportArticles()
+        Using New FileStream(locked, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            importer.importfile = locked
+            importer.ImportArticles()
+        End Using
+        Assert.IsNull(importer.importFileList)
+    End Sub
+
     ' A check run followed by the import of the same file counts and imports the two articles once.
     <Test>
     Public Sub CheckRunThenImportTakesEachArticleOnce()
