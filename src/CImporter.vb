@@ -229,6 +229,10 @@ Public Class CImporter
                     getHeader = False
                 End If
             Catch ex As Exception
+                If errfile Is Nothing Then
+                    errfile = New StreamWriter(errorFI.FullName, False, Encoding.GetEncoding(850))
+                End If
+                errfile.WriteLine(importLine)
                 errCnt = errCnt + 1
             End Try
 

@@ -539,7 +539,8 @@ Public Class CustomerJobTests
     End Sub
 
     ' A CSV of two customers is read by CImporter, its columns assigned in
-    ' DlgImportAssistent (by name, then the two Next steps) and both customers imported.
+    ' DlgImportAssistent (by name, then the two Next steps) and both customers imported; a third
+    ' line whose visit count cannot be read goes into the error file to be corrected and imported again.
     <Test>
     Public Sub CsvOfTwoCustomersIsImported()
         ' The main window (status bar and progress of the import), built as the program builds it once.
@@ -551,7 +552,7 @@ Public Class CustomerJobTests
             End Try
         End If
         Dim file As String = Path.Combine(_folder, "kunden.csv")
-        IO.File.WriteAllLines(file, {"Nachname;Vorname;Ort", "Importa;Ida;Eutin", "Importb;Ilse;Plön"}, Text.Encoding.GetEncoding(850))
+        IO.File.WriteAllLines(file, {"Nachname;Vorname;Ort;Anzahl Besuche", "Importa;Ida;Eutin;2", "Importb;Ilse;Plön;3", "Importc;Carla;Kiel;viele"}, Text.Encoding.GetEncoding(850))
         Dim importer As CImporter = CImporter.CreateInstance()
         ' What ImportText does with the file chosen in ImportCustomer's file dialog.
         GetType(CImporter).GetField("importfile", Instance).SetValue(importer, file)
@@ -570,6 +571,7 @@ Public Class CustomerJobTests
         Dim found As List(Of CCustomerData) = New CCustomerDataList().retrieveByAttribute("nachname", "Import%")
         CollectionAssert.AreEquivalent({"Importa", "Importb"}, found.Select(Function(c) c.nachname))
         Assert.AreEqual("Plön", found.First(Function(c) c.nachname = "Importb").ort)
+        Assert.AreEqual("Importc;Carla;Kiel;viele", IO.File.ReadAllText(Path.Combine(_folder, "kunden (NICHT IMP).csv"), Text.Encoding.GetEncoding(850)).Trim())
     End Sub
 
     ' The export writes the found customers into the CSV and each one into the
