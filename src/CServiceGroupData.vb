@@ -152,11 +152,11 @@ Friend Class CServiceGroupData
 
     End Sub
 
-    Public Overloads Shared Function retrieveList(Optional orderByField As String = "") As List(Of CArticleGroupData)
+    Public Overloads Shared Function retrieveList(Optional orderByField As String = "") As List(Of CServiceGroupData)
 
-        Dim list As List(Of CArticleGroupData) = Nothing
+        Dim list As List(Of CServiceGroupData) = Nothing
         _hasError = False
-        Dim art As CArticleGroupData = Nothing
+        Dim art As CServiceGroupData = Nothing
 
         ' Any character other than letters, digits, underscore, dot, comma or space empties the
         ' order clause, because orderByField is pasted into the SQL unquoted. "bezeichnung DESC"
@@ -175,10 +175,10 @@ Friend Class CServiceGroupData
 
                 If (.ExecuteSelect()) Then
 
-                    list = New List(Of CArticleGroupData)
+                    list = New List(Of CServiceGroupData)
 
                     Do While (.Read())
-                        art = New CArticleGroupData
+                        art = New CServiceGroupData
                         art.id = .Value("id", System.Data.DbType.Int32)
                         art.name = .Value("bezeichnung", System.Data.DbType.AnsiString)
                         list.Add(art)

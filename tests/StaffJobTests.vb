@@ -378,6 +378,14 @@ Public Class StaffJobTests
         Assert.IsTrue(PreviewOpen())
     End Sub
 
+    ' The service categories are listed as service groups, not as article groups.
+    <Test>
+    Public Sub ServiceGroupsAreListedAsServiceGroups()
+        Dim groupId As Integer = CService.Create().AddNewServiceGroup("Herren Farbe")
+        Dim found As Object = CServiceGroupData.retrieveList().Single(Function(g) g.id = groupId)
+        Assert.IsInstanceOf(Of CServiceGroupData)(found)
+    End Sub
+
     ' The service list exported as CSV lands in the user's data folder.
     <Test>
     Public Sub ServiceListIsExportedToTheUserDataFolder()
