@@ -93,7 +93,14 @@ Public Class CUserGroupData
         With session
             Try
                 ' The id is written explicitly, then replaced by the value GetId returns after the
-                ' insert.
+                ' insert. The updater's table keys on a plain LONG id without a counter, so a group
+                ' whose id was never set takes the highest id plus one.
+                If id = 0 Then
+                    .PrepareSelect("SELECT MAX(id) AS Expr FROM " & _tablename)
+                    If .ExecuteSelect() AndAlso .Read() AndAlso Not System.Convert.DBNull.Equals(.Value("Expr")) Then id = .Value("Expr")
+                    .FinishSelect()
+                    id = id + 1
+                End If
                 .PrepareSelect("INSERT INTO " & _tablename & " (id, bezeichnung,translation_id,translation_table) VALUES (@p1,@p2,@p3,@p4)")
                 .AddParam("id", id, DbType.Int32)
                 .AddParam("bezeichnung", name, DbType.AnsiString)

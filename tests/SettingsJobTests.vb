@@ -240,6 +240,15 @@ Public Class SettingsJobTests
         Assert.AreEqual(-111, users.CheckModulAccess("email"))
     End Sub
 
+    ' Two user groups added one after the other, neither with an id set, are both stored.
+    <Test>
+    Public Sub TwoNewUserGroupsAreBothStored()
+        CUserGroupData.addNew("Azubi")
+        CUserGroupData.addNew("Aushilfe")
+        Dim names = CUserGroupData.retrieveList().Cast(Of CUserGroupData)().Select(Function(g) g.name).ToList()
+        CollectionAssert.IsSupersetOf(names, {"Azubi", "Aushilfe"})
+    End Sub
+
     ' 78: "Passwort zurücksetzen": an empty password again, so the next login is a first login that asks
     ' for the new password twice; the old one alone is refused, the dialog stays open, nobody logs in.
     <Test>
