@@ -15,8 +15,8 @@ Public Class CFilterCustomerDetail
     Public zip As String
     Public city As String
     Public state As String
-    Public eMail As Int32 ' -1 = unwichtig 1 = mit eMail    0 = ohne eMail 
-    Public mobil As Int32 ' -1 = unwichtig 1 = mit mobil    0 = ohne mobil
+    Public eMail As Int32 ' -1 = unwichtig 1 = mit eMail    2 = ohne eMail 
+    Public mobil As Int32 ' -1 = unwichtig 1 = mit mobil    2 = ohne mobil
     Public birthdayMonth As Int32
     ''' <summary>
     ''' Operator expressions such as "&gt;=30" joined by the localized "and" keyword, evaluated
@@ -24,20 +24,20 @@ Public Class CFilterCustomerDetail
     ''' </summary>
     Public age As String
     Public stylist As Int32
-    Public regularCustomer As Int32 ' -1 = unwichtig 1 = Stammkunde    0 = kein Stammkunde 
+    Public regularCustomer As Int32 ' -1 = unwichtig 1 = Stammkunde    2 = kein Stammkunde 
     Public action1 As String
     Public action2 As String
     Public action3 As String
-    Public marked As Int32 ' -1 = unwichtig 1 = markiert    0 = nicht markiert 
+    Public marked As Int32 ' -1 = unwichtig 1 = markiert    2 = nicht markiert 
     ''' <summary>
     ''' Period code 0 to 9, see GetWhere.
     ''' </summary>
     Public lastVisitSince As Int32
     Public lastVisitLongerThan As Int32
-    Public hasNewAppointment As Int32   ' -1 = unwichtig und 1 = hat neuen termin  0 = hat keinen neuen termin
-    Public customerForColoration As Int32   ' -1 = unwichtig und 1 kunde für coloration 0 = kein Kunde für Coloration
-    Public customerForWaves As Int32        ' -1 = unwichtig und 1 kunde für dauerwelle 0 = kein Kunde für Dauerwelle
-    Public customerForCosmetics As Int32    ' -1 = unwichtig und 1 kunde für kosmetik 0 = kein Kunde für Kosmetik
+    Public hasNewAppointment As Int32   ' -1 = unwichtig und 1 = hat neuen termin  2 = hat keinen neuen termin
+    Public customerForColoration As Int32   ' -1 = unwichtig und 1 kunde für coloration 2 = kein Kunde für Coloration
+    Public customerForWaves As Int32        ' -1 = unwichtig und 1 kunde für dauerwelle 2 = kein Kunde für Dauerwelle
+    Public customerForCosmetics As Int32    ' -1 = unwichtig und 1 kunde für kosmetik 2 = kein Kunde für Kosmetik
     ''' <summary>
     ''' Operator expressions such as "&gt;=3" joined by the localized "and" keyword.
     ''' </summary>
