@@ -87,7 +87,7 @@ Partial Public Class MdiDienstleistungen
         ' While the form is opening, the plan service lookup is not refiltered by target
         ' group.
         If Not openingForm Then
-            If dbZielgruppe.EditValue IsNot Nothing Then
+            If e.NewValue IsNot Nothing Then
                 Planservice_luTableAdapter.FillByTargetGroup(Sms_pro_terminDataSet.planservice_lu, e.NewValue)
             Else
                 Planservice_luTableAdapter.Fill(Sms_pro_terminDataSet.planservice_lu)

@@ -226,4 +226,24 @@ Public Class StockJobTests
         Assert.AreEqual(5, New CServiceData(svc.id).bonusCredits)
     End Sub
 
+    ' The target group decides the plan services offered: Damen its own, cleared all of them, then
+    ' Herren its own.
+    <Test>
+    Public Sub PlanServicesFollowTheTargetGroupAndAClearedOneOffersAll()
+        Dim damen As New CPlanServiceData("Damen Plan", "", False, 1)
+        damen.insert()
+        Dim herren As New CPlanServiceData("Herren Plan", "", False, 2)
+        herren.insert()
+        Dim frm As New MdiDienstleistungen()
+        frm.Show()
+        Dim offered As Func(Of String()) = Function() frm.Sms_pro_terminDataSet.planservice_lu.Select("", "bezeichnung").Select(Function(r) CStr(r("bezeichnung"))).ToArray()
+        frm.dbZielgruppe.EditValue = 1
+        Assert.AreEqual({"Damen Plan"}, offered())
+        frm.dbZielgruppe.EditValue = Nothing
+        Assert.AreEqual({"Damen Plan", "Herren Plan"}, offered())
+        frm.dbZielgruppe.EditValue = 2
+        Assert.AreEqual({"Herren Plan"}, offered())
+        frm.Hide()
+    End Sub
+
 End Class
