@@ -145,6 +145,7 @@ Partial Public Class MdiDienstleistungen
         CServiceData.removeAll()
         CServiceGroupData.removeAll()
         Dienstleistung_typ_luTableAdapter.Update(Sms_pro_serviceDataSet.dienstleistung_typ_lu)
+        Dienstleistung_typ_luTableAdapter.FillSorted(Sms_pro_serviceDataSet.dienstleistung_typ_lu)
 
         ' Reloads with group 0 and clears the current service, so nothing deleted stays on
         ' screen.

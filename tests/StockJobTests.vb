@@ -246,4 +246,22 @@ Public Class StockJobTests
         frm.Hide()
     End Sub
 
+    ' "Preisliste löschen", confirmed with the storno password: no deleted group stays in the group list.
+    <Test>
+    Public Sub DeletedPriceListLeavesNoGroupInTheList()
+        CService.Create().AddNewServiceGroup("Gruppe Weg")
+        Dim frm As New MdiDienstleistungen()
+        frm.Show()
+        Assert.That(frm.ServiceGroupList.ItemCount, Iz.GreaterThan(0))
+        _dialogs(GetType(DlgStornoLogin)) = Sub(f)
+                                                Dim d As DlgStornoLogin = CType(f, DlgStornoLogin)
+                                                d.Pass.Text = "000000"
+                                                d.OK_Button.PerformClick()
+                                            End Sub
+        frm.RBarDeleteAll.PerformClick()
+        frm.Hide()
+
+        Assert.AreEqual(0, frm.ServiceGroupList.ItemCount)
+    End Sub
+
 End Class
