@@ -94,10 +94,10 @@ Partial Public Class MdiSystemeinstellungen
     Private Sub RBarUserNew_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RBarUserNew.ItemClick
         Dim intEmployeeID As Integer = CEmployee.Create.GetEmployeeIdByDialog
         If intEmployeeID > 0 Then
-            ' Index 1 first saves an Administrator account and then requires a login as that
-            ' account. If the user cancels, the handler returns before any employee user is
-            ' prepared, but the Administrator account stays saved.
-            If dbUserAdministration.SelectedIndex = 1 Then
+            ' Index 1 with no Administrator account yet first saves one and then requires a login
+            ' as that account. If the user cancels, the handler returns before any employee user
+            ' is prepared, but the Administrator account stays saved.
+            If dbUserAdministration.SelectedIndex = 1 AndAlso Not CUser.Create.ExistUsername("Administrator") Then
                 Dim cbUser As New CUser.CUserData
                 cbUser.group = 1
                 cbUser.name = "Administrator"

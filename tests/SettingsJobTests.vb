@@ -287,6 +287,37 @@ Public Class SettingsJobTests
         Assert.IsFalse(users.ExistStornoPW())
     End Sub
 
+    ' 78: RBarUserNew again while the list still shows "AUS" (the first click saved the Administrator
+    ' account): the chosen employee's user is prepared, with no second first-account notice or login.
+    <Test>
+    Public Sub NewUserAfterTheAdministratorAccountIsPrepared()
+        CUser.CreateInstance().SaveUser(New CUser.CUserData With {.name = "Administrator", .user = "Administrator", .group = 1})
+        Dim emp As New CEmployeeData With {.christianName = "Carla", .familyName = "Kamm", .nickname = "CK",
+                                           .birthday = New Date(1990, 1, 1), .entryDate = New Date(2020, 1, 1), .position = 1, .companyID = 1}
+        emp.CalculatePassport(1)
+        emp.insert()
+        Dim form As New MdiSystemeinstellungen()
+        GC.SuppressFinalize(form)
+        form.Show()
+        Try
+            ' the items "AN|AUS" come from the language file the program's start loads
+            form.dbUserAdministration.Properties.Items.Clear()
+            form.dbUserAdministration.Properties.Items.AddRange({"AN", "AUS"})
+            form.dbUserAdministration.SelectedIndex = 1
+            Using answers As New DialogAnswers()
+                answers.Answer(Of DlgEmployeeIdentification)(Sub(d)
+                                                                 d.EmployeeList.SelectedItem = d.EmployeeList.Items.Cast(Of DevExpress.XtraEditors.Controls.ImageListBoxItem)().First(Function(i) i.ImageIndex = emp.id)
+                                                                 d.OK_Button.PerformClick()
+                                                             End Sub).Answer(Of DlgUserLogin)(Sub(d) d.Cancel_Button.PerformClick())
+                CallPrivate(form, GetType(MdiSystemeinstellungen), "RBarUserNew_ItemClick", Nothing, Nothing)
+                    Assert.IsEmpty(answers.Messages)
+            End Using
+            Assert.AreEqual("CK", form.dbUsername.Text)
+        Finally
+            form.Hide()
+        End Try
+    End Sub
+
     Private Shared Sub Login(d As DlgUserLogin, name As String, password As String)
         d.MA.Text = name
         d.Pass.Text = password
