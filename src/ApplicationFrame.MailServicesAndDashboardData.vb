@@ -416,8 +416,10 @@ Partial Public Class ApplicationFrame
 
         If worker.CancellationPending = False Then
             Try
-                syncThread.aFrame.RBarSynchronizing.Visibility = BarItemVisibility.Always
-                syncThread.aFrame.ApplicationStatusBar.Refresh()
+                syncThread.aFrame.Invoke(New MethodInvoker(Sub()
+                                                               syncThread.aFrame.RBarSynchronizing.Visibility = BarItemVisibility.Always
+                                                               syncThread.aFrame.ApplicationStatusBar.Refresh()
+                                                           End Sub))
                 If syncThread IsNot Nothing Then
                     If syncThread.eMailReceiver.ReceiveMail(True) Then
                         With syncThread.emailList
@@ -448,15 +450,17 @@ Partial Public Class ApplicationFrame
             Catch ex As Exception
                 e.Cancel = True
             Finally
-                syncThread.aFrame.RBarSynchronizing.Visibility = BarItemVisibility.Never
-                syncThread.aFrame.ApplicationStatusBar.Refresh()
+                syncThread.aFrame.Invoke(New MethodInvoker(Sub()
+                                                               syncThread.aFrame.RBarSynchronizing.Visibility = BarItemVisibility.Never
+                                                               syncThread.aFrame.ApplicationStatusBar.Refresh()
+                                                           End Sub))
                 If syncThread.canBeDisposed Then
                     syncThread.Dispose()
                 End If
                 'Starts a timer for the commandservice
                 syncThread.aFrame.StartReceiveTimer()
                 If ownermdi IsNot Nothing Then
-                    ownermdi.ReloadAppointments()
+                    ownermdi.StartReloadAppointments()
                 End If
             End Try
         End If

@@ -667,4 +667,45 @@ Public Class AppointmentJobTests
             End Try
         End Using
     End Sub
+    ' A receive round while the book is open reloads the book on the book's own thread and ends
+    ' without an error; cross-thread checks are on, as the program's receiver leaves them after
+    ' its first round.
+    <Test>
+    Public Sub ReceiveRoundWithTheBookOpenEndsWithoutError()
+        Dim reader As FieldInfo = GetType(ApplicationFrame).GetField("AsyncEmailReaderObject", BindingFlags.NonPublic Or BindingFlags.Static)
+        Dim frame = ApplicationFrame.Create()
+        Dim failure As Exception = Nothing
+        Dim done As Boolean = False
+        Dim completed As ComponentModel.RunWorkerCompletedEventHandler = Sub(s, ev)
+                                                                             failure = ev.Error
+                                                                             done = True
+                                                                         End Sub
+        Dim checks As Boolean = Control.CheckForIllegalCrossThreadCalls
+        Using server As New OutsideTests.LocalMailServer("geheim")
+            Dim f = OpenBook()
+            AddHandler frame.CommandServiceBW.RunWorkerCompleted, completed
+            Try
+                Dim password As String = New CCryptWrapper("sync" & "127.0.0.1").EncryptData("geheim")
+                CConfiguration.SysSetProfile("EmailReceiveServerName", "127.0.0.1", "")
+                CConfiguration.SysSetProfile("EmailReceiveScheduleSyncUser", "sync", "")
+                reader.SetValue(Nothing, New CThreadSimpleEmailReceiver With {.eMailReceiver = New CEmailReceiver("127.0.0.1", "sync", password, server.Pop3Port, False)})
+                Control.CheckForIllegalCrossThreadCalls = True
+                frame.ReceiveCommandsAsEmail()
+                Dim waited = Stopwatch.StartNew()
+                While Not done AndAlso waited.ElapsedMilliseconds < 10000
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                End While
+                Assert.IsTrue(done)
+                Assert.IsNull(failure)
+            Finally
+                Control.CheckForIllegalCrossThreadCalls = checks
+                RemoveHandler frame.CommandServiceBW.RunWorkerCompleted, completed
+                reader.SetValue(Nothing, Nothing)
+                CConfiguration.SysSetProfile("EmailReceiveServerName", "", "")
+                CConfiguration.SysSetProfile("EmailReceiveScheduleSyncUser", "", "")
+                CloseBook(f)
+            End Try
+        End Using
+    End Sub
 End Class
