@@ -216,6 +216,9 @@ Public Class DlgTreatmentEdit
       trpList.Clear()
 
     Catch ex As Exception
+      ' The session begun above is rolled back and closed, and the positions leave it.
+      CTreatmentData._session.Rollback()
+      CTreatmentPosition.DisconnectFromSession()
       ' Callers read hasError and errMessage after the dialog closes, and the dialog still returns
       ' OK.
       hasError = True

@@ -423,6 +423,33 @@ Public Class CustomerJobTests
         frm.Close()
     End Sub
 
+    ' A visit whose bonus points field is emptied is not saved and says so; the visit saved after it
+    ' is stored for good: a connection of its own (another thread's, as after a restart) finds it.
+    <Test>
+    Public Sub VisitSavedAfterAFailedSaveIsStored()
+        Dim c As CCustomerData = NewCustomer("Besuch, Bodo", "5")
+        For Each bonus As String In {"", "0"}
+            Using dlg As New DlgTreatmentEdit(New CTreatmentData With {.CustomerID = c.id, .TreatmentDate = Date.Today})
+                dlg.customerID = c.id
+                dlg.Show()
+                dlg.dlgDescription.Text = "Schnitt"
+                dlg.dlgBonusCredits.Text = bonus
+                Dim messages As List(Of String) = Answering("", Sub() Click(dlg.cmdOK))
+                Assert.AreEqual(bonus = "", dlg.hasError, dlg.errMessage)
+                Assert.AreEqual(If(bonus = "", 1, 0), messages.Count)
+            End Using
+        Next
+        Dim stored As Integer = -1
+        Dim reader As New Threading.Thread(Sub()
+                                               Dim table As New sms_pro_customerDataSet.behandlungDataTable()
+                                               Call New sms_pro_customerDataSetTableAdapters.behandlungTableAdapter().FillSorted(table)
+                                               stored = table.Select("kunden_id = " & c.id).Length
+                                           End Sub)
+        reader.Start()
+        reader.Join()
+        Assert.AreEqual(1, stored)
+    End Sub
+
     ' Contacts tab: a contact logged for the customer is changed in DlgContactEdit and shown.
     <Test>
     Public Sub ContactEditedInItsDialogIsSaved()
