@@ -81,12 +81,12 @@ Public Class DlgFavouriteCosmetic
         myValue.PartlyTreatments.Add(listRow)
       End If
 
-      ' Each of these cells must hold a value, because CType throws on DBNull.
-      listRow.description = CType(row("beschreibung"), String)
-      listRow.regionId = CType(row("region_id"), Integer)
-      listRow.product = CType(row("produkt"), String)
-      listRow.techniqueId = CType(row("technik_id"), Integer)
-      listRow.typId = CType(row("typ_id"), Integer)
+      ' An empty cell (DBNull) is saved as an empty text or as id 0.
+      listRow.description = If(IsDBNull(row("beschreibung")), "", CType(row("beschreibung"), String))
+      listRow.regionId = If(IsDBNull(row("region_id")), 0, CType(row("region_id"), Integer))
+      listRow.product = If(IsDBNull(row("produkt")), "", CType(row("produkt"), String))
+      listRow.techniqueId = If(IsDBNull(row("technik_id")), 0, CType(row("technik_id"), Integer))
+      listRow.typId = If(IsDBNull(row("typ_id")), 0, CType(row("typ_id"), Integer))
       If rowId > 0 Then
         listRow.update()
       Else

@@ -121,11 +121,12 @@ Public Class DlgFormularCosmetic
             result = New CCosmeticPartlyTreatmentData
         End If
         result.cosmeticTreatmentId = myValue.id
-        result.description = row("beschreibung")
-        result.regionId = row("region_id")
-        result.product = row("produkt")
-        result.techniqueId = row("technik_id")
-        result.typId = row("typ_id")
+        ' An empty cell (DBNull) is taken as an empty text or as id 0.
+        result.description = If(IsDBNull(row("beschreibung")), "", row("beschreibung"))
+        result.regionId = If(IsDBNull(row("region_id")), 0, row("region_id"))
+        result.product = If(IsDBNull(row("produkt")), "", row("produkt"))
+        result.techniqueId = If(IsDBNull(row("technik_id")), 0, row("technik_id"))
+        result.typId = If(IsDBNull(row("typ_id")), 0, row("typ_id"))
         Return result
     End Function
 

@@ -382,6 +382,41 @@ Public Class CustomerJobTests
         Assert.AreEqual(1, New CCosmeticTreatmentData(stored.id).PartlyTreatments.Count)
     End Sub
 
+    ' A region emptied in the favourites dialog (the grid's empty lookup entry stores DBNull) is saved
+    ' as no region when OK is pressed, and the favourites after it are saved too; a part without
+    ' region in DlgFormularCosmetic is taken likewise.
+    <Test>
+    Public Sub EmptiedCosmeticRegionIsSavedAsNoRegion()
+        Dim first As New CCollectionCosmeticPartlyTreatmentData With {.regionId = 1, .description = "Maske", .product = "Aloe"}
+        first.insert()
+        Dim second As New CCollectionCosmeticPartlyTreatmentData With {.regionId = 8, .description = "Peeling", .product = ""}
+        second.insert()
+        Using dlg As New DlgFavouriteCosmetic()
+            dlg.Show()
+            Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(dlg.cosmeticPartlyTreatmentGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            For h As Integer = 0 To view.RowCount - 1
+                If CInt(view.GetRowCellValue(h, "id")) = first.id Then view.SetRowCellValue(h, "region_id", DBNull.Value)
+                If CInt(view.GetRowCellValue(h, "id")) = second.id Then view.SetRowCellValue(h, "beschreibung", "Peeling sanft")
+            Next
+            dlg.cmdOK.Checked = True
+        End Using
+        Assert.AreEqual(0, New CCollectionCosmeticPartlyTreatmentData(first.id).regionId)
+        Assert.AreEqual("Peeling sanft", New CCollectionCosmeticPartlyTreatmentData(second.id).description)
+
+        Dim treatment As New CCosmeticTreatmentData With {.treatmentDate = Date.Today}
+        Using dlg As New DlgFormularCosmetic()
+            dlg.cosmeticTreatment = treatment
+            dlg.Show()
+            Click(dlg.cmdNewPartlyTreatment)
+            Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(dlg.cosmeticPartlyTreatmentGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            view.SetRowCellValue(0, "beschreibung", "Maske")
+            view.SetRowCellValue(0, "region_id", DBNull.Value)
+            dlg.cmdOK.Checked = True
+            treatment = dlg.cosmeticTreatment
+        End Using
+        Assert.AreEqual({"Maske"}, treatment.PartlyTreatments.Cast(Of CCosmeticPartlyTreatmentData)().Select(Function(p) p.description).ToArray())
+    End Sub
+
     ' Questionnaire tab: a questionnaire created by a click starts with an empty "Sonstiges" text;
     ' the text typed there is saved and read back with the questionnaire.
     <Test>
