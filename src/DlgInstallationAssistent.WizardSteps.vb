@@ -212,8 +212,9 @@ Partial Public Class DlgInstallationAssistent
         CConfiguration.SysSetProfile(Of Decimal)("Invoice Template Receipt Number Count", BonReceiptNumberCount.Value, "")
         CConfiguration.SysSetProfile(Of String)("Invoice Template Receipt Free Format", BonFreeFormatString.Text, "")
 
+        ' An emptied field is stored as 0, as the cash register reads the value as a number.
         Dim farg As Object = DefaultEmployeeDiscountValue.EditValue
-        CConfiguration.SysSetProfile("DefaultEmployeeDiscountValue", IIf(farg Is Nothing, 0, farg), "")
+        CConfiguration.SysSetProfile("DefaultEmployeeDiscountValue", IIf(farg Is Nothing OrElse CStr(farg) = "", 0, farg), "")
         CConfiguration.SysSetProfile("DefaultEmployeeDiscountType", DefaultEmployeeDiscountType.EditValue, "")
 
         ' An empty field is skipped. Exactly 6 characters are stored once, and the field is then

@@ -171,6 +171,18 @@ Public Class StartJobTests
         Assert.AreEqual("Salon Test, Hauptstr. 1", CConfiguration.SysGetProfile(Of String)("Invoice Template Address Data", "", ""))
     End Sub
 
+    ' An emptied staff discount in the assistant is stored as 0, which the cash register reads as a number.
+    <Test>
+    Public Sub EmptiedStaffDiscountIsStoredAsZero()
+        Using dlg = AssistantWithCompany("Salon Test")
+            dlg.InstallationAssistent.SelectedPage = dlg.MiscPage
+            dlg.DefaultEmployeeDiscountValue.Text = "10"
+            dlg.DefaultEmployeeDiscountValue.Text = ""
+            dlg.InstallationAssistent.SelectedPage = dlg.SkinPage
+        End Using
+        Assert.AreEqual(0D, CDec(CConfiguration.SysGetProfile("DefaultEmployeeDiscountValue", "")))
+    End Sub
+
     <Test>
     Public Sub StaffPasswordIsCheckedAgainstTheStoredOne()
         Dim user = CUser.Create()
