@@ -310,7 +310,7 @@ Public Class SettingsJobTests
                                                                  d.OK_Button.PerformClick()
                                                              End Sub).Answer(Of DlgUserLogin)(Sub(d) d.Cancel_Button.PerformClick())
                 CallPrivate(form, GetType(MdiSystemeinstellungen), "RBarUserNew_ItemClick", Nothing, Nothing)
-                    Assert.IsEmpty(answers.Messages)
+                Assert.IsEmpty(answers.Messages)
             End Using
             Assert.AreEqual("CK", form.dbUsername.Text)
         Finally
