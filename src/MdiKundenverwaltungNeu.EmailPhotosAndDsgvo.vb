@@ -376,54 +376,54 @@ Partial Public Class MdiKundenverwaltungNeu
 
                     If Not sw Is Nothing Then
                         Try
-                        CCustomerData.initexport()
+                            CCustomerData.initexport()
 
-                        'globaler Header mit Feldnamen
-                        CCustomerData.exportHeader(sw, felder)
+                            'globaler Header mit Feldnamen
+                            CCustomerData.exportHeader(sw, felder)
 
-                        With customerListGridView
+                            With customerListGridView
 
-                            If .RowCount > 0 Then
+                                If .RowCount > 0 Then
 
-                                ' anz is the last row index, not the row count.
-                                Dim anz As Integer = .RowCount - 1
-                                Dim cid As Integer
+                                    ' anz is the last row index, not the row count.
+                                    Dim anz As Integer = .RowCount - 1
+                                    Dim cid As Integer
 
-                                CGlobalProgressBar.Init(.RowCount, "")
+                                    CGlobalProgressBar.Init(.RowCount, "")
 
-                                'Kunden in Transaction
-                                CCustomerData._session.Begin()
-                                ' The employee session is opened only when protocolling is on.
-                                ' Finish is guarded by the same condition so the two calls pair
-                                ' up.
-                                If CProtocol.enabled Then CEmployeeData._session.Begin()
-                                Try
-                                For i As Integer = 0 To anz
-                                    ' Rows are read through the grid view, so exactly the rows the
-                                    ' grid currently shows are exported, in its order.
-                                    cid = CType(.GetRowCellValue(i, "id"), Integer)
-                                    ob.clear()
-                                    ob.id = cid
-                                    ob.retrieve()
-                                    ob.exportLine(sw, felder)
-                                    'Protokollieren....
-                                    If CProtocol.enabled Then CProtocol.write(ob, CProtocol.Action.exported, Nothing)
+                                    'Kunden in Transaction
+                                    CCustomerData._session.Begin()
+                                    ' The employee session is opened only when protocolling is on.
+                                    ' Finish is guarded by the same condition so the two calls pair
+                                    ' up.
+                                    If CProtocol.enabled Then CEmployeeData._session.Begin()
+                                    Try
+                                        For i As Integer = 0 To anz
+                                            ' Rows are read through the grid view, so exactly the rows the
+                                            ' grid currently shows are exported, in its order.
+                                            cid = CType(.GetRowCellValue(i, "id"), Integer)
+                                            ob.clear()
+                                            ob.id = cid
+                                            ob.retrieve()
+                                            ob.exportLine(sw, felder)
+                                            'Protokollieren....
+                                            If CProtocol.enabled Then CProtocol.write(ob, CProtocol.Action.exported, Nothing)
 
-                                    CGlobalProgressBar.IncreaseProgress()
-                                Next
-                                Finally
-                                ' Also after an error in a row, so the sessions are not left open
-                                ' and the progress bar does not stay on.
-                                If CProtocol.enabled Then CEmployeeData._session.Finish()
-                                CCustomerData._session.Finish()
+                                            CGlobalProgressBar.IncreaseProgress()
+                                        Next
+                                    Finally
+                                        ' Also after an error in a row, so the sessions are not left open
+                                        ' and the progress bar does not stay on.
+                                        If CProtocol.enabled Then CEmployeeData._session.Finish()
+                                        CCustomerData._session.Finish()
 
-                                CGlobalProgressBar.hideProgress()
-                                End Try
-                            End If
-                        End With
+                                        CGlobalProgressBar.hideProgress()
+                                    End Try
+                                End If
+                            End With
                         Finally
-                        ' Closed also after an error, so the file is not left open and locked.
-                        sw.Close()
+                            ' Closed also after an error, so the file is not left open and locked.
+                            sw.Close()
                         End Try
                     Else
                         MsgBox("Die Datei konnte nicht zum Schreiben geöffnet werden.")
