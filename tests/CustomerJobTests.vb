@@ -48,6 +48,17 @@ Public Class CustomerJobTests
         Next
     End Sub
 
+    ''' <summary>The main window, built as the program builds it once.</summary>
+    Private Shared Sub MainWindowOnce()
+        If GetType(ApplicationFrame).GetField("_this", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing) Is Nothing Then
+            ForgetMainWindow()
+            Try
+                ApplicationFrame.Create()
+            Catch ex As InvalidOperationException
+            End Try
+        End If
+    End Sub
+
     Private Shared Sub Invoke(frm As Object, name As String, ParamArray args() As Object)
         Dim m As MethodInfo = frm.GetType().GetMethods(Instance Or BindingFlags.Public).First(Function(x) x.Name = name AndAlso x.GetParameters().Length = args.Length)
         m.Invoke(frm, args)
@@ -606,13 +617,7 @@ Public Class CustomerJobTests
     <Test>
     Public Sub CsvOfTwoCustomersIsImported()
         ' The main window (status bar and progress of the import), built as the program builds it once.
-        If GetType(ApplicationFrame).GetField("_this", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing) Is Nothing Then
-            ForgetMainWindow()
-            Try
-                ApplicationFrame.Create()
-            Catch ex As InvalidOperationException
-            End Try
-        End If
+        MainWindowOnce()
         Dim file As String = Path.Combine(_folder, "kunden.csv")
         IO.File.WriteAllLines(file, {"Nachname;Vorname;Ort;Anzahl Besuche", "Importa;Ida;Eutin;2", "Importb;Ilse;Plön;3", "Importc;Carla;Kiel;viele"}, Text.Encoding.GetEncoding(850))
         Dim importer As CImporter = CImporter.CreateInstance()
@@ -875,13 +880,7 @@ Public Class CustomerJobTests
     ' the main window's thread, not by the worker's.
     <Test>
     Public Sub SerialEmailResultListIsShownByTheMainWindowsThread()
-        If GetType(ApplicationFrame).GetField("_this", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing) Is Nothing Then
-            ForgetMainWindow()
-            Try
-                ApplicationFrame.Create()
-            Catch ex As InvalidOperationException
-            End Try
-        End If
+        MainWindowOnce()
         ' The main window has its window handle, as when the program shows it.
         Assert.AreNotEqual(IntPtr.Zero, ApplicationFrame.this.Handle)
         Dim frm As New MdiKundenverwaltungNeu()
